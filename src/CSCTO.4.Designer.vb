@@ -1,0 +1,4 @@
+Partial Class CSCTO
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class CSCTO
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CSCTR_S
+    Inherits System.Windows.Forms.Form
+
+End Class

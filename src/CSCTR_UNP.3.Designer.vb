@@ -1,0 +1,50 @@
+Partial Class CSCTR_UNP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TbxScrapKGs As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxCutMachine As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxDeliveryDate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents TbxCustCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxCustName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TbxActualCutDate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents TbxIssuedDate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents CboJobNo As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TbxOrderSheetNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GridControl_FG As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView_FG As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GridControl_MAT As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView_MAT As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPALLETE_NO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSIZE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCUST_CODE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colQTY As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colWT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colST_AREA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREMARK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ResSTArea_MAT As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ResCustCode_MAT As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ResWHCode_MAT As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents colPACK_NO1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPART_CODE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSIZE1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCUST_PO_NO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCUST_CODE1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOD1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colID1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colACTUAL_PC As DevExpress.XtraGrid.Columns.GridColumn
+End Class

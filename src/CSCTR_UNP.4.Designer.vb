@@ -1,0 +1,61 @@
+Partial Class CSCTR_UNP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents colACTUAL_WT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colST_AREA1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREMARK1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ResPartCode_FG As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ResCustPoNo_FG As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ResSTArea_FG As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ResID_MAT As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResOD_MAT As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResQty_MAT As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResWt_MAT As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents GridControl_DEF As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView_DEF As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ResID_DEF As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResOD_DEF As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResQty_DEF As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResWt_DEF As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colPACK_NO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCUST_CODE2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOD2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colID2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSIZE2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colACTUAL_QTY As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colACTUAL_WT1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colST_AREA2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colREMARK2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ResCustCode_DEF As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ResSTArea_DEF As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents ResSize_MAT As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResSize_FG As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ResSize_DEF As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents CheckEdit1 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TbxScrapReturnWg As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TbxScrapReturnQty As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxScrapReturnNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TbxScrapWg As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxScrap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TbxActualScrap As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents colCOIL_DETAIL1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_DETAIL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_DETAIL2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ResCoilDetail1 As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+    Friend WithEvents Rescoildetail As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+    Friend WithEvents Rescoildetail2 As DevExpress.XtraEditors.Repository.RepositoryItemMemoExEdit
+
+    Friend WithEvents RepCustPoNo_FG As DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEdit
+    Friend WithEvents RepositoryItemGridLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+End Class

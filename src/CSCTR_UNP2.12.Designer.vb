@@ -1,0 +1,66 @@
+Partial Class CSCTR_UNP2
+    Inherits System.Windows.Forms.Form
+
+
+    Friend WithEvents BtnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnClear As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents DataTable1 As System.Data.DataTable
+    Friend WithEvents DataTable2 As System.Data.DataTable
+    Friend WithEvents DataColumn14 As System.Data.DataColumn
+    Friend WithEvents DataColumn17 As System.Data.DataColumn
+    Friend WithEvents DataColumn18 As System.Data.DataColumn
+    Friend WithEvents DataColumn19 As System.Data.DataColumn
+    Friend WithEvents DataColumn25 As System.Data.DataColumn
+    Friend WithEvents DataColumn26 As System.Data.DataColumn
+    Friend WithEvents DataColumn27 As System.Data.DataColumn
+    Friend WithEvents DataColumn28 As System.Data.DataColumn
+    Friend WithEvents DataColumn29 As System.Data.DataColumn
+    Friend WithEvents DataColumn30 As System.Data.DataColumn
+    Friend WithEvents DataColumn31 As System.Data.DataColumn
+    Friend WithEvents DataColumn32 As System.Data.DataColumn
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPACK_NO2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_NO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSIZE3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_QTY As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ResN As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colCOIL_WT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents ResN3 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents colCOIL_REMARK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colPACK_NO3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_NO1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSIZE4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_QTY1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_WT1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCOIL_REMARK1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents Repn As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents Repn3 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents TbxBarcode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents DataColumn33 As System.Data.DataColumn
+    Friend WithEvents DataColumn34 As System.Data.DataColumn
+    Friend WithEvents DataColumn35 As System.Data.DataColumn
+    Friend WithEvents DataColumn49 As System.Data.DataColumn
+    Friend WithEvents colTOTAL_QTY1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTOTAL_WT1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTOTAL_QTY As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTOTAL_WT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TbxMatNoCheck As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BtnSubmit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents lblCuttingMatCheckResult As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents TbxTop As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxTopWt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BtnPrintCoilLabel2D As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnPreview3MC As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnPreview5MC As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnPreview4MC As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents XtraTabInspection As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabSheetInspection As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PanelControl8 As DevExpress.XtraEditors.PanelControl
+End Class

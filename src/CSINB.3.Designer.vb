@@ -1,0 +1,4 @@
+Partial Class CSINB
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

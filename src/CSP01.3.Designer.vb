@@ -1,0 +1,4 @@
+Partial Class CSP01
+    Inherits System.Windows.Forms.Form
+
+End Class

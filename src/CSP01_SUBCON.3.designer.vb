@@ -1,0 +1,4 @@
+Partial Class CSP01_SUBCON
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CSP02
+    Inherits System.Windows.Forms.Form
+
+End Class

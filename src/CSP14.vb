@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls, layout and Dispose come from the designer partial class.
+''' </summary>
+Public Class CSP14
+
+End Class

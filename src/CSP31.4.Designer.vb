@@ -1,0 +1,4 @@
+Partial Class CSP31
+    Inherits System.Windows.Forms.Form
+
+End Class

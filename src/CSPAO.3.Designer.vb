@@ -1,0 +1,4 @@
+Partial Class CSPAO
+    Inherits System.Windows.Forms.Form
+
+End Class

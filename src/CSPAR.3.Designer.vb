@@ -1,0 +1,4 @@
+Partial Class CSPAR
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CSPO_CLOSE
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CSRM58_EXCEL
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CSSM001
+    Inherits System.Windows.Forms.Form
+
+End Class

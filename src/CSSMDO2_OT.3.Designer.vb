@@ -1,0 +1,4 @@
+Partial Class CSSMDO2_OT
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CSSMOS
+    Inherits System.Windows.Forms.Form
+
+End Class

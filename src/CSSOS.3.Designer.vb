@@ -1,0 +1,4 @@
+Partial Class CSSOS
+    Inherits System.Windows.Forms.Form
+
+End Class

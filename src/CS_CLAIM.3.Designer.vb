@@ -1,0 +1,4 @@
+Partial Class CS_CLAIM
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CS_PLAN
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class MainMenu
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class MainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NavRFR011 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFR012 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP41 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents DefaultLookAndFeel1 As DevExpress.LookAndFeel.DefaultLookAndFeel
+    Friend WithEvents NavCSINB As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup5 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSP01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP02 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP03_1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup6 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSP12 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP14 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP24 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP03_2 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP03_3 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP26 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup7 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavLIST_NC_FG As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavLIST_NC_MC As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavLIST_C1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavLIST_C2 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup8 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCANCEL_DO As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP28 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSTFG As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSTMC As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl6 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup10 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSR002 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup9 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCAL01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCAL02 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR005 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR005A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR005B As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR007 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR007A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR033 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR034 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup11 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSR008 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR008A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR008C As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR009A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010_SUM As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010B As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010C As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010D As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010G As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010H As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR036 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl7 As DevExpress.XtraNavBar.NavBarControl
+End Class

@@ -1,0 +1,57 @@
+Partial Class MainMenu
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NavIPCS01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavIPCS02 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavIPCQ01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavIPCQ02 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavIPCW02 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavIPCA01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavIPCW01 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR030F As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR001C As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl15 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup30 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSR038 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSSMTF1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSSMTF2 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents LblBOI As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents NavBarControl16 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup35 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSRPO1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRPO2 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl17 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup37 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavAddMat As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavAddFG As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavAdjMat As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavAdjFG As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavDelMat As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavDelFG As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup36 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItem1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem2 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem3 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem4 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem5 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem6 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem7 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup38 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavQTY As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavWT As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavAREA As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM19 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem8 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSSMDO_OT As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSSMDO2_OT As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM20 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM21 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM22 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSPP As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM23 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM24 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRF013 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSEFIND As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP13 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSMFIND As DevExpress.XtraNavBar.NavBarItem
+End Class

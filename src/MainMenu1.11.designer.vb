@@ -1,0 +1,54 @@
+Partial Class MainMenu1
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NavCSCTR As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSPAR As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSCTRS As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSCTR_UNP As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSPLAN As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup44 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSPP As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl7 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup15 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSR030 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR030B As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR030C As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR030D As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR030E As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR030F As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup13 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSR040A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR045 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR046 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR046A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR046B As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR34 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR35 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR37 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRCH13 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRCH14 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSUMP1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSUMP3 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSUMP5 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup14 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSR052 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR052A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR052B As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR052C As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl5 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup19 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSPD As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP12 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP24 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup45 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSRM20 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010C As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR036 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM11 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM12 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM13 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM16 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup30 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSRPO1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRPO2 As DevExpress.XtraNavBar.NavBarItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class MainMenu1
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NavCS_CLAIM As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCS_INB As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup48 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSP03_1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSP03_2 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem45 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem46 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem47 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem48 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup50 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItem49 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem50 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSTFG As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSTMC As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup51 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItem53 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem54 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup52 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavSMFIND As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRF013 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSSD As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSSP As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSMT As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSMTC As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem61 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem62 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem63 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem64 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem65 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM36 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM37 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM38 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl20 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup5 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSB001 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSB002 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSB003 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSB004 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRF018 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSB005 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSA011 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSA012 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM39 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM40 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM41 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavMTST As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRO64_05 As DevExpress.XtraNavBar.NavBarItem
+End Class

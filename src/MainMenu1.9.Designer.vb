@@ -1,0 +1,52 @@
+Partial Class MainMenu1
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents NavCSRM06 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM07 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM08 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM26 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM28 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM29 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM30 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSRM31 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR008 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR008A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR008C As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR009A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010_SUM As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010B As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010D As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010G As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR010H As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup12 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavCSR051 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR053 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR054 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR36 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR43 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavCSR43A As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPF009 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPF001 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPF008 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup1 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavPF002 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPF004 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavPF005 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavRFR010 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRF012 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFR009 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFR011 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFR008 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFR012 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFFIND As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarControl3 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents NavBarGroup3 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavPFFIND As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavSEFIND As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFR007 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarGroup4 As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavRFR001 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavRFR002 As DevExpress.XtraNavBar.NavBarItem
+End Class

@@ -1,0 +1,4 @@
+Partial Class RF006
+    Inherits System.Windows.Forms.Form
+
+End Class

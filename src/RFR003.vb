@@ -1,0 +1,17 @@
+Public Class RFR003
+    ''' <summary>
+    ''' Re-enables the link on the My.Forms default MainMenu1 instance only.
+    ''' </summary>
+    Private Sub RFR003_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        My.Forms.MainMenu1.NavRFR003.Enabled = True
+    End Sub
+
+    Private Sub RFR003_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' One report code keys both calls; keep them matching.
+        Dim doc As DataTable
+        doc = ReportViewer1.InitParameterTable("RFR003")
+        Dim hs As New Hashtable
+        Dim rpt As New RFR003_Report
+        ReportViewer1.InitReport(doc, rpt, "RFR003", hs)
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class TALTAFEN08
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

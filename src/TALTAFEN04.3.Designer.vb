@@ -1,0 +1,4 @@
+Partial Class TALTAFEN04
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class TALTAFEN07
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
