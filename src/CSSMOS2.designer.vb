@@ -883,4 +883,736 @@ Partial Class CSSMOS2
         Me.InitializeComponentPart8()
         Me.InitializeComponentPart9()
     End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        Me.TextEdit4 = New DevExpress.XtraEditors.TextEdit()
+        Me.CheckEdit1 = New DevExpress.XtraEditors.CheckEdit()
+        CType(Me.DeliDate_GainQty.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeliDate_JobType.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeliDate_Size.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeliDate_ItemNo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeliDate_DeliQty.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeliDate_JobNo.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeliDate_DeliDate.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTable_OrderJob, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTable_CustPoNo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTableSlitItem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTableCutItem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTableDeliDateItem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTableRerollItem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabReport.SuspendLayout()
+        Me.PanelControl4.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'XtraTabControl2
+        '
+        Me.XtraTabControl2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.XtraTabControl2.TabIndex = 0
+        Me.XtraTabControl2.SelectedTabPage = Me.XtraTabPage9
+        Me.XtraTabControl2.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtraTabPage9, Me.XtraTabPage10})
+        Me.XtraTabControl2.Name = "XtraTabControl2"
+        '
+        'XtraTabPage9
+        '
+        Me.XtraTabPage9.Controls.Add(Me.GroupControl4)
+        Me.XtraTabPage9.Controls.Add(Me.GroupControl2)
+        Me.XtraTabPage9.Text = "Material Detail"
+        Me.XtraTabPage9.Size = New System.Drawing.Size(952, 315)
+        Me.XtraTabPage9.Name = "XtraTabPage9"
+        '
+        'Label15
+        '
+        Me.Label15.Location = New System.Drawing.Point(377, 26)
+        Me.Label15.Size = New System.Drawing.Size(52, 16)
+        Me.Label15.TabIndex = 10
+        Me.Label15.Text = "Use Qty :"
+        Me.Label15.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label15.Name = "Label15"
+        '
+        'Label14
+        '
+        Me.Label14.Location = New System.Drawing.Point(222, 26)
+        Me.Label14.Size = New System.Drawing.Size(71, 16)
+        Me.Label14.TabIndex = 6
+        Me.Label14.Text = "Remain Qty :"
+        Me.Label14.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label14.Name = "Label14"
+        '
+        'Slit_TbxUseQty
+        '
+        Me.Slit_TbxUseQty.Location = New System.Drawing.Point(435, 22)
+        Me.Slit_TbxUseQty.Size = New System.Drawing.Size(88, 20)
+        Me.Slit_TbxUseQty.TabIndex = 11
+        Me.Slit_TbxUseQty.EnterMoveNextControl = True
+        Me.Slit_TbxUseQty.Properties.Mask.EditMask = "d"
+        Me.Slit_TbxUseQty.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.Slit_TbxUseQty.Name = "Slit_TbxUseQty"
+        '
+        'Label17
+        '
+        Me.Label17.Location = New System.Drawing.Point(526, 77)
+        Me.Label17.Size = New System.Drawing.Size(59, 16)
+        Me.Label17.TabIndex = 21
+        Me.Label17.Text = "Scrap To :"
+        Me.Label17.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label17.Name = "Label17"
+        '
+        'Slit_TbxScrapTo
+        '
+        Me.Slit_TbxScrapTo.Location = New System.Drawing.Point(591, 73)
+        Me.Slit_TbxScrapTo.EnterMoveNextControl = True
+        '
+        'Slit_CboEYE
+        '
+        Me.Slit_CboEYE.Location = New System.Drawing.Point(770, 73)
+        Me.Slit_CboEYE.Size = New System.Drawing.Size(66, 20)
+        Me.Slit_CboEYE.TabIndex = 28
+        Me.Slit_CboEYE.EditValue = "SKY"
+        Me.Slit_CboEYE.EnterMoveNextControl = True
+        Me.Slit_CboEYE.Properties.Items.AddRange(New Object() {"SKY", "WALL"})
+        Me.Slit_CboEYE.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
+        Me.Slit_CboEYE.Name = "Slit_CboEYE"
+        '
+        'Label31
+        '
+        Me.Label31.Location = New System.Drawing.Point(701, 77)
+        Me.Label31.Size = New System.Drawing.Size(63, 16)
+        Me.Label31.TabIndex = 27
+        Me.Label31.Text = "EYE :"
+        Me.Label31.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label31.Name = "Label31"
+        '
+        'Label19
+        '
+        Me.Label19.Location = New System.Drawing.Point(836, 77)
+        Me.Label19.Size = New System.Drawing.Size(40, 16)
+        Me.Label19.TabIndex = 33
+        Me.Label19.Text = "Cut L :"
+        Me.Label19.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label19.Name = "Label19"
+        '
+        'Slit_SpnCutL
+        '
+        Me.Slit_SpnCutL.Location = New System.Drawing.Point(878, 73)
+        Me.Slit_SpnCutL.Size = New System.Drawing.Size(49, 20)
+        Me.Slit_SpnCutL.TabIndex = 34
+        Me.Slit_SpnCutL.EditValue = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.Slit_SpnCutL.EnterMoveNextControl = True
+        Me.Slit_SpnCutL.Name = "Slit_SpnCutL"
+        '
+        'Label16
+        '
+        Me.Label16.Location = New System.Drawing.Point(380, 77)
+        Me.Label16.Size = New System.Drawing.Size(49, 16)
+        Me.Label16.TabIndex = 15
+        Me.Label16.Text = "Total L :"
+        Me.Label16.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label16.Name = "Label16"
+        '
+        'Slit_TbxUseL
+        '
+        Me.Slit_TbxUseL.Location = New System.Drawing.Point(435, 73)
+        Me.Slit_TbxUseL.Size = New System.Drawing.Size(88, 20)
+        Me.Slit_TbxUseL.TabIndex = 16
+        Me.Slit_TbxUseL.Properties.Mask.EditMask = "f2"
+        Me.Slit_TbxUseL.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.Slit_TbxUseL.Properties.ReadOnly = True
+        Me.Slit_TbxUseL.TabStop = False
+        Me.Slit_TbxUseL.Name = "Slit_TbxUseL"
+        '
+        'Label28
+        '
+        Me.Label28.Location = New System.Drawing.Point(842, 25)
+        Me.Label28.Size = New System.Drawing.Size(34, 16)
+        Me.Label28.TabIndex = 29
+        Me.Label28.Text = "ID :"
+        Me.Label28.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label28.Name = "Label28"
+        '
+        'TbxOrderRefNo
+        '
+        Me.TbxOrderRefNo.Location = New System.Drawing.Point(348, 24)
+        Me.TbxOrderRefNo.Size = New System.Drawing.Size(120, 20)
+        Me.TbxOrderRefNo.TabIndex = 3
+        Me.TbxOrderRefNo.EnterMoveNextControl = True
+        Me.TbxOrderRefNo.Name = "TbxOrderRefNo"
+        '
+        'Label23
+        '
+        Me.Label23.Location = New System.Drawing.Point(244, 28)
+        Me.Label23.Size = New System.Drawing.Size(100, 16)
+        Me.Label23.TabIndex = 2
+        Me.Label23.Text = "Order Ref No. :"
+        Me.Label23.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label23.Name = "Label23"
+        '
+        'LueDeliveryPlace
+        '
+        Me.LueDeliveryPlace.Location = New System.Drawing.Point(586, 99)
+        Me.LueDeliveryPlace.Size = New System.Drawing.Size(120, 20)
+        Me.LueDeliveryPlace.TabIndex = 28
+        Me.LueDeliveryPlace.Properties.NullText = ""
+        Me.LueDeliveryPlace.Name = "LueDeliveryPlace"
+        '
+        'GroupControl14
+        '
+        Me.GroupControl14.Controls.Add(Me.TextEdit4)
+        '
+        'TextEdit4
+        '
+        Me.TextEdit4.Location = New System.Drawing.Point(620, 51)
+        Me.TextEdit4.Size = New System.Drawing.Size(100, 20)
+        Me.TextEdit4.TabIndex = 0
+        Me.TextEdit4.Visible = False
+        Me.TextEdit4.Name = "TextEdit4"
+        '
+        'CheckEdit1
+        '
+        Me.CheckEdit1.Location = New System.Drawing.Point(837, 97)
+        Me.CheckEdit1.Size = New System.Drawing.Size(100, 20)
+        Me.CheckEdit1.TabIndex = 0
+        Me.CheckEdit1.Properties.Caption = "CheckEdit1"
+        Me.CheckEdit1.Visible = False
+        Me.CheckEdit1.Name = "CheckEdit1"
+        '
+        'TbxCRCreditUsed
+        '
+        Me.TbxCRCreditUsed.Location = New System.Drawing.Point(820, 124)
+        Me.TbxCRCreditUsed.Size = New System.Drawing.Size(120, 20)
+        Me.TbxCRCreditUsed.TabIndex = 36
+        Me.TbxCRCreditUsed.Properties.ReadOnly = True
+        Me.TbxCRCreditUsed.Name = "TbxCRCreditUsed"
+        '
+        'Label156
+        '
+        Me.Label156.Location = New System.Drawing.Point(720, 103)
+        Me.Label156.Size = New System.Drawing.Size(100, 16)
+        Me.Label156.TabIndex = 29
+        Me.Label156.Text = "Credit Line :"
+        Me.Label156.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label156.Name = "Label156"
+        '
+        'TbxCRCreditLine
+        '
+        Me.TbxCRCreditLine.Location = New System.Drawing.Point(824, 99)
+        Me.TbxCRCreditLine.Size = New System.Drawing.Size(120, 20)
+        Me.TbxCRCreditLine.TabIndex = 30
+        Me.TbxCRCreditLine.Properties.ReadOnly = True
+        Me.TbxCRCreditLine.Name = "TbxCRCreditLine"
+        '
+        'Label157
+        '
+        Me.Label157.Location = New System.Drawing.Point(716, 128)
+        Me.Label157.Size = New System.Drawing.Size(100, 16)
+        Me.Label157.TabIndex = 35
+        Me.Label157.Text = "Credit Used :"
+        Me.Label157.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label157.Name = "Label157"
+        '
+        'Label94
+        '
+        Me.Label94.Location = New System.Drawing.Point(720, 78)
+        Me.Label94.Size = New System.Drawing.Size(100, 16)
+        Me.Label94.TabIndex = 21
+        Me.Label94.Text = "Credit Expire :"
+        Me.Label94.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label94.Name = "Label94"
+        '
+        'TbxCreditExpireDate
+        '
+        Me.TbxCreditExpireDate.Location = New System.Drawing.Point(824, 74)
+        Me.TbxCreditExpireDate.Size = New System.Drawing.Size(120, 20)
+        Me.TbxCreditExpireDate.TabIndex = 22
+        Me.TbxCreditExpireDate.Properties.ReadOnly = True
+        Me.TbxCreditExpireDate.Name = "TbxCreditExpireDate"
+        '
+        'TbxJobNoRemain
+        '
+        Me.TbxJobNoRemain.Location = New System.Drawing.Point(824, 24)
+        Me.TbxJobNoRemain.Size = New System.Drawing.Size(120, 20)
+        Me.TbxJobNoRemain.TabIndex = 7
+        Me.TbxJobNoRemain.Properties.ReadOnly = True
+        Me.TbxJobNoRemain.Visible = False
+        Me.TbxJobNoRemain.Name = "TbxJobNoRemain"
+        '
+        'TbxTempMatRemain
+        '
+        Me.TbxTempMatRemain.Location = New System.Drawing.Point(810, 49)
+        Me.TbxTempMatRemain.Size = New System.Drawing.Size(120, 20)
+        Me.TbxTempMatRemain.TabIndex = 14
+        Me.TbxTempMatRemain.Properties.ReadOnly = True
+        Me.TbxTempMatRemain.Visible = False
+        Me.TbxTempMatRemain.Name = "TbxTempMatRemain"
+        '
+        'LblJobRemain
+        '
+        Me.LblJobRemain.Location = New System.Drawing.Point(720, 28)
+        Me.LblJobRemain.Size = New System.Drawing.Size(100, 16)
+        Me.LblJobRemain.TabIndex = 6
+        Me.LblJobRemain.Text = "Job No. Remain :"
+        Me.LblJobRemain.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.LblJobRemain.Visible = False
+        Me.LblJobRemain.Name = "LblJobRemain"
+        '
+        'LblTempRemain
+        '
+        Me.LblTempRemain.Location = New System.Drawing.Point(706, 53)
+        Me.LblTempRemain.Size = New System.Drawing.Size(100, 16)
+        Me.LblTempRemain.TabIndex = 13
+        Me.LblTempRemain.Text = "Temp Mat Remain :"
+        Me.LblTempRemain.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.LblTempRemain.Visible = False
+        Me.LblTempRemain.Name = "LblTempRemain"
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Controls.Add(Me.LabelControl1)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.TabIndex = 0
+        Me.PanelControl1.Size = New System.Drawing.Size(300, 50)
+        Me.PanelControl1.Name = "PanelControl1"
+        '
+        'LabelControl1
+        '
+        Me.LabelControl1.Location = New System.Drawing.Point(12, 5)
+        Me.LabelControl1.Size = New System.Drawing.Size(992, 40)
+        Me.LabelControl1.TabIndex = 0
+        Me.LabelControl1.Text = "(CSSMOS2)   MAKE ORDER SHEET"
+        Me.LabelControl1.Name = "LabelControl1"
+        '
+        'GroupControl1
+        '
+        Me.GroupControl1.Controls.Add(Me.Label1)
+        Me.GroupControl1.Controls.Add(Me.TbxORDER_SHEET_NO)
+        Me.GroupControl1.Controls.Add(Me.Label23)
+        Me.GroupControl1.Controls.Add(Me.TbxOrderRefNo)
+        Me.GroupControl1.Controls.Add(Me.Label12)
+        Me.GroupControl1.Controls.Add(Me.TbxJobNo)
+        Me.GroupControl1.Controls.Add(Me.LblJobRemain)
+        Me.GroupControl1.Controls.Add(Me.TbxJobNoRemain)
+        Me.GroupControl1.Controls.Add(Me.Label13)
+        Me.GroupControl1.Controls.Add(Me.TbxOrderCustCode)
+        Me.GroupControl1.Controls.Add(Me.TbxOrderCustName)
+        Me.GroupControl1.Controls.Add(Me.Label2)
+        Me.GroupControl1.Controls.Add(Me.TbxCredit)
+        Me.GroupControl1.Controls.Add(Me.LblTempRemain)
+        Me.GroupControl1.Controls.Add(Me.TbxTempMatRemain)
+        Me.GroupControl1.Controls.Add(Me.Label8)
+        Me.GroupControl1.Controls.Add(Me.CboJobType)
+        Me.GroupControl1.Controls.Add(Me.Label9)
+        Me.GroupControl1.Controls.Add(Me.CboSaleType)
+        Me.GroupControl1.Controls.Add(Me.Label11)
+        Me.GroupControl1.Controls.Add(Me.CboDeliveryType)
+        Me.GroupControl1.Controls.Add(Me.Label94)
+        Me.GroupControl1.Controls.Add(Me.TbxCreditExpireDate)
+        Me.GroupControl1.Controls.Add(Me.Label3)
+        Me.GroupControl1.Controls.Add(Me.TbxDeliveryDate)
+        Me.GroupControl1.Controls.Add(Me.Label4)
+        Me.GroupControl1.Controls.Add(Me.TbxDeliveryTime)
+        Me.GroupControl1.Controls.Add(Me.Label10)
+        Me.GroupControl1.Controls.Add(Me.LueDeliveryPlace)
+        Me.GroupControl1.Controls.Add(Me.Label156)
+        Me.GroupControl1.Controls.Add(Me.TbxCRCreditLine)
+        Me.GroupControl1.Controls.Add(Me.Label5)
+        Me.GroupControl1.Controls.Add(Me.TbxDebitTo)
+        Me.GroupControl1.Controls.Add(Me.Label6)
+        Me.GroupControl1.Controls.Add(Me.TbxHandTo)
+        Me.GroupControl1.Controls.Add(Me.Label157)
+        Me.GroupControl1.Controls.Add(Me.TbxCRCreditUsed)
+        Me.GroupControl1.Location = New System.Drawing.Point(12, 54)
+        Me.GroupControl1.Size = New System.Drawing.Size(992, 154)
+        Me.GroupControl1.TabIndex = 1
+        Me.GroupControl1.Text = "Order Sheet"
+        Me.GroupControl1.Name = "GroupControl1"
+        '
+        'CboDeliveryType
+        '
+        Me.CboDeliveryType.Location = New System.Drawing.Point(586, 74)
+        Me.CboDeliveryType.Size = New System.Drawing.Size(120, 20)
+        Me.CboDeliveryType.TabIndex = 20
+        Me.CboDeliveryType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CboDeliveryType.Name = "CboDeliveryType"
+        '
+        'CboSaleType
+        '
+        Me.CboSaleType.Location = New System.Drawing.Point(348, 74)
+        Me.CboSaleType.Size = New System.Drawing.Size(120, 20)
+        Me.CboSaleType.TabIndex = 18
+        Me.CboSaleType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CboSaleType.Name = "CboSaleType"
+        '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(482, 78)
+        Me.Label11.Size = New System.Drawing.Size(100, 16)
+        Me.Label11.TabIndex = 19
+        Me.Label11.Text = "Delivery Type :"
+        Me.Label11.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label11.Name = "Label11"
+        '
+        'TbxDeliveryTime
+        '
+        Me.TbxDeliveryTime.Location = New System.Drawing.Point(348, 99)
+        Me.TbxDeliveryTime.Size = New System.Drawing.Size(120, 20)
+        Me.TbxDeliveryTime.TabIndex = 26
+        Me.TbxDeliveryTime.EnterMoveNextControl = True
+        Me.TbxDeliveryTime.Name = "TbxDeliveryTime"
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(244, 103)
+        Me.Label4.Size = New System.Drawing.Size(100, 16)
+        Me.Label4.TabIndex = 25
+        Me.Label4.Text = "Delivery Time :"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label4.Name = "Label4"
+        '
+        'TbxDeliveryDate
+        '
+        Me.TbxDeliveryDate.Location = New System.Drawing.Point(110, 99)
+        Me.TbxDeliveryDate.Size = New System.Drawing.Size(120, 20)
+        Me.TbxDeliveryDate.TabIndex = 24
+        Me.TbxDeliveryDate.EnterMoveNextControl = True
+        Me.TbxDeliveryDate.Name = "TbxDeliveryDate"
+        '
+        'Label10
+        '
+        Me.Label10.Location = New System.Drawing.Point(482, 103)
+        Me.Label10.Size = New System.Drawing.Size(100, 16)
+        Me.Label10.TabIndex = 27
+        Me.Label10.Text = "Delivery To :"
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label10.Name = "Label10"
+        '
+        'TbxCredit
+        '
+        Me.TbxCredit.Location = New System.Drawing.Point(572, 49)
+        Me.TbxCredit.Size = New System.Drawing.Size(120, 20)
+        Me.TbxCredit.TabIndex = 12
+        Me.TbxCredit.Properties.ReadOnly = True
+        Me.TbxCredit.Name = "TbxCredit"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(468, 53)
+        Me.Label2.Size = New System.Drawing.Size(100, 16)
+        Me.Label2.TabIndex = 11
+        Me.Label2.Text = "Credit :"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label2.Name = "Label2"
+        '
+        'TbxHandTo
+        '
+        Me.TbxHandTo.Location = New System.Drawing.Point(348, 124)
+        Me.TbxHandTo.Size = New System.Drawing.Size(120, 20)
+        Me.TbxHandTo.TabIndex = 34
+        Me.TbxHandTo.EnterMoveNextControl = True
+        Me.TbxHandTo.Name = "TbxHandTo"
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(244, 128)
+        Me.Label6.Size = New System.Drawing.Size(100, 16)
+        Me.Label6.TabIndex = 33
+        Me.Label6.Text = "Hand To :"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label6.Name = "Label6"
+        '
+        'TbxDebitTo
+        '
+        Me.TbxDebitTo.Location = New System.Drawing.Point(110, 124)
+        Me.TbxDebitTo.Size = New System.Drawing.Size(120, 20)
+        Me.TbxDebitTo.TabIndex = 32
+        Me.TbxDebitTo.EnterMoveNextControl = True
+        Me.TbxDebitTo.Name = "TbxDebitTo"
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(6, 128)
+        Me.Label5.Size = New System.Drawing.Size(100, 16)
+        Me.Label5.TabIndex = 31
+        Me.Label5.Text = "Debit To :"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label5.Name = "Label5"
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(6, 103)
+        Me.Label3.Size = New System.Drawing.Size(100, 16)
+        Me.Label3.TabIndex = 23
+        Me.Label3.Text = "Delivery Date :"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label3.Name = "Label3"
+        '
+        'Label9
+        '
+        Me.Label9.Location = New System.Drawing.Point(244, 78)
+        Me.Label9.Size = New System.Drawing.Size(100, 16)
+        Me.Label9.TabIndex = 17
+        Me.Label9.Text = "Sale Type :"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label9.Name = "Label9"
+        '
+        'TbxJobNo
+        '
+        Me.TbxJobNo.Location = New System.Drawing.Point(586, 24)
+        Me.TbxJobNo.Size = New System.Drawing.Size(120, 20)
+        Me.TbxJobNo.TabIndex = 5
+        Me.TbxJobNo.Properties.ReadOnly = True
+        Me.TbxJobNo.Name = "TbxJobNo"
+        '
+        'Label12
+        '
+        Me.Label12.Location = New System.Drawing.Point(482, 28)
+        Me.Label12.Size = New System.Drawing.Size(100, 16)
+        Me.Label12.TabIndex = 4
+        Me.Label12.Text = "Job No. :"
+        Me.Label12.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label12.Name = "Label12"
+        '
+        'TbxORDER_SHEET_NO
+        '
+        Me.TbxORDER_SHEET_NO.Location = New System.Drawing.Point(110, 24)
+        Me.TbxORDER_SHEET_NO.Size = New System.Drawing.Size(120, 20)
+        Me.TbxORDER_SHEET_NO.TabIndex = 1
+        Me.TbxORDER_SHEET_NO.Properties.ReadOnly = True
+        Me.TbxORDER_SHEET_NO.Name = "TbxORDER_SHEET_NO"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(6, 28)
+        Me.Label1.Size = New System.Drawing.Size(100, 16)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Order Sheet No. :"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label1.Name = "Label1"
+        '
+        'XtraTabControl1
+        '
+        Me.XtraTabControl1.Location = New System.Drawing.Point(12, 212)
+        Me.XtraTabControl1.Size = New System.Drawing.Size(992, 330)
+        Me.XtraTabControl1.TabIndex = 2
+        Me.XtraTabControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.XtraTabControl1.SelectedTabPage = Me.XtabSlit
+        Me.XtraTabControl1.TabPages.AddRange(New DevExpress.XtraTab.XtraTabPage() {Me.XtabSlit, Me.XtabCut, Me.XtabPackDeli, Me.XtabDeliOnly, Me.XtabMatPack, Me.XtabReroll, Me.XtabAnneal, Me.XtabSurface, Me.XtabDeliDate, Me.TabReport})
+        Me.XtraTabControl1.Name = "XtraTabControl1"
+        '
+        'XtabSlit
+        '
+        Me.XtabSlit.Controls.Add(Me.XtraTabControl2)
+        Me.XtabSlit.Text = "Slit"
+        Me.XtabSlit.Size = New System.Drawing.Size(983, 324)
+        Me.XtabSlit.Name = "XtabSlit"
+        '
+        'PanelControl4
+        '
+        Me.PanelControl4.Controls.Add(Me.CheckEdit1)
+        '
+        'GroupControl4
+        '
+        Me.GroupControl4.Controls.Add(Me.Label40)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxPalleteNoSearch)
+        Me.GroupControl4.Controls.Add(Me.Label41)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxPONo)
+        Me.GroupControl4.Controls.Add(Me.Label42)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxCondition)
+        Me.GroupControl4.Controls.Add(Me.Label14)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatRemainQty)
+        Me.GroupControl4.Controls.Add(Me.Label59)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatRemainWt)
+        Me.GroupControl4.Controls.Add(Me.Label15)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxUseQty)
+        Me.GroupControl4.Controls.Add(Me.Label7)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxUseWt)
+        Me.GroupControl4.Controls.Add(Me.Label43)
+        Me.GroupControl4.Controls.Add(Me.Label16)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxUseL)
+        Me.GroupControl4.Controls.Add(Me.Label60)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatSpec)
+        Me.GroupControl4.Controls.Add(Me.Label46)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatSize)
+        Me.GroupControl4.Controls.Add(Me.Label17)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxScrapTo)
+        Me.GroupControl4.Controls.Add(Me.Label45)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatTemper)
+        Me.GroupControl4.Controls.Add(Me.Label44)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatAlloy)
+        Me.GroupControl4.Controls.Add(Me.Label31)
+        Me.GroupControl4.Controls.Add(Me.Slit_CboEYE)
+        Me.GroupControl4.Controls.Add(Me.Label28)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatID)
+        Me.GroupControl4.Controls.Add(Me.Label27)
+        Me.GroupControl4.Controls.Add(Me.Slit_TbxMatOD)
+        Me.GroupControl4.Controls.Add(Me.Label19)
+        Me.GroupControl4.Controls.Add(Me.Slit_SpnCutL)
+        Me.GroupControl4.Location = New System.Drawing.Point(3, 3)
+        Me.GroupControl4.Size = New System.Drawing.Size(949, 101)
+        Me.GroupControl4.TabIndex = 0
+        Me.GroupControl4.Text = "Material to Use"
+        Me.GroupControl4.Name = "GroupControl4"
+        '
+        'Slit_TbxPalleteNoSearch
+        '
+        Me.Slit_TbxPalleteNoSearch.Location = New System.Drawing.Point(90, 23)
+        Me.Slit_TbxPalleteNoSearch.Size = New System.Drawing.Size(116, 20)
+        Me.Slit_TbxPalleteNoSearch.TabIndex = 1
+        Me.Slit_TbxPalleteNoSearch.Name = "Slit_TbxPalleteNoSearch"
+        '
+        'Slit_TbxMatSpec
+        '
+        Me.Slit_TbxMatSpec.Location = New System.Drawing.Point(591, 22)
+        Me.Slit_TbxMatSpec.Size = New System.Drawing.Size(103, 20)
+        Me.Slit_TbxMatSpec.TabIndex = 18
+        Me.Slit_TbxMatSpec.Properties.ReadOnly = True
+        Me.Slit_TbxMatSpec.TabStop = False
+        Me.Slit_TbxMatSpec.Name = "Slit_TbxMatSpec"
+        '
+        'Slit_TbxPONo
+        '
+        Me.Slit_TbxPONo.Location = New System.Drawing.Point(90, 48)
+        Me.Slit_TbxPONo.Size = New System.Drawing.Size(116, 20)
+        Me.Slit_TbxPONo.TabIndex = 3
+        Me.Slit_TbxPONo.Properties.ReadOnly = True
+        Me.Slit_TbxPONo.TabStop = False
+        Me.Slit_TbxPONo.Name = "Slit_TbxPONo"
+        '
+        'Label60
+        '
+        Me.Label60.Location = New System.Drawing.Point(542, 26)
+        Me.Label60.Size = New System.Drawing.Size(43, 16)
+        Me.Label60.TabIndex = 17
+        Me.Label60.Text = "Spec :"
+        Me.Label60.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label60.Name = "Label60"
+        '
+        'Label45
+        '
+        Me.Label45.Location = New System.Drawing.Point(698, 26)
+        Me.Label45.Size = New System.Drawing.Size(66, 16)
+        Me.Label45.TabIndex = 23
+        Me.Label45.Text = "TEMPER :"
+        Me.Label45.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label45.Name = "Label45"
+        '
+        'Label41
+        '
+        Me.Label41.Location = New System.Drawing.Point(5, 52)
+        Me.Label41.Size = New System.Drawing.Size(83, 16)
+        Me.Label41.TabIndex = 2
+        Me.Label41.Text = "Purchase No. :"
+        Me.Label41.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label41.Name = "Label41"
+        '
+        'Label40
+        '
+        Me.Label40.Location = New System.Drawing.Point(15, 27)
+        Me.Label40.Size = New System.Drawing.Size(69, 16)
+        Me.Label40.TabIndex = 0
+        Me.Label40.Text = "Pallete No. :"
+        Me.Label40.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label40.Name = "Label40"
+        '
+        'Label42
+        '
+        Me.Label42.Location = New System.Drawing.Point(21, 78)
+        Me.Label42.Size = New System.Drawing.Size(63, 16)
+        Me.Label42.TabIndex = 4
+        Me.Label42.Text = "Condition :"
+        Me.Label42.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label42.Name = "Label42"
+        '
+        'Label46
+        '
+        Me.Label46.Location = New System.Drawing.Point(542, 52)
+        Me.Label46.Size = New System.Drawing.Size(43, 16)
+        Me.Label46.TabIndex = 19
+        Me.Label46.Text = "Size :"
+        Me.Label46.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label46.Name = "Label46"
+        '
+        'Label43
+        '
+        Me.Label43.Location = New System.Drawing.Point(525, 52)
+        Me.Label43.Size = New System.Drawing.Size(30, 16)
+        Me.Label43.TabIndex = 14
+        Me.Label43.Text = "Kgs."
+        Me.Label43.Name = "Label43"
+        '
+        'Slit_TbxCondition
+        '
+        Me.Slit_TbxCondition.Location = New System.Drawing.Point(90, 74)
+        Me.Slit_TbxCondition.Size = New System.Drawing.Size(116, 20)
+        Me.Slit_TbxCondition.TabIndex = 5
+        Me.Slit_TbxCondition.Properties.ReadOnly = True
+        Me.Slit_TbxCondition.TabStop = False
+        Me.Slit_TbxCondition.Name = "Slit_TbxCondition"
+        '
+        'Slit_TbxMatSize
+        '
+        Me.Slit_TbxMatSize.Location = New System.Drawing.Point(591, 48)
+        Me.Slit_TbxMatSize.Size = New System.Drawing.Size(103, 20)
+        Me.Slit_TbxMatSize.TabIndex = 20
+        Me.Slit_TbxMatSize.Properties.ReadOnly = True
+        Me.Slit_TbxMatSize.TabStop = False
+        Me.Slit_TbxMatSize.Name = "Slit_TbxMatSize"
+        '
+        'TbxOrderCustCode
+        '
+        Me.TbxOrderCustCode.Location = New System.Drawing.Point(110, 49)
+        Me.TbxOrderCustCode.Size = New System.Drawing.Size(70, 20)
+        Me.TbxOrderCustCode.TabIndex = 9
+        Me.TbxOrderCustCode.EnterMoveNextControl = True
+        Me.TbxOrderCustCode.Name = "TbxOrderCustCode"
+        '
+        'Label13
+        '
+        Me.Label13.Location = New System.Drawing.Point(6, 53)
+        Me.Label13.Size = New System.Drawing.Size(100, 16)
+        Me.Label13.TabIndex = 8
+        Me.Label13.Text = "Customer :"
+        Me.Label13.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label13.Name = "Label13"
+        '
+        'TbxOrderCustName
+        '
+        Me.TbxOrderCustName.Location = New System.Drawing.Point(184, 49)
+        Me.TbxOrderCustName.Size = New System.Drawing.Size(270, 20)
+        Me.TbxOrderCustName.TabIndex = 10
+        Me.TbxOrderCustName.Properties.ReadOnly = True
+        Me.TbxOrderCustName.Name = "TbxOrderCustName"
+        '
+        'CboJobType
+        '
+        Me.CboJobType.Location = New System.Drawing.Point(110, 74)
+        Me.CboJobType.Size = New System.Drawing.Size(120, 20)
+        Me.CboJobType.TabIndex = 16
+        Me.CboJobType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CboJobType.Name = "CboJobType"
+        '
+        'Label8
+        '
+        Me.Label8.Location = New System.Drawing.Point(6, 78)
+        Me.Label8.Size = New System.Drawing.Size(100, 16)
+        Me.Label8.TabIndex = 15
+        Me.Label8.Text = "Job Type :"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label8.Name = "Label8"
+        '
+        'CSSMOS2
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1016, 720)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.GroupControl1)
+        Me.Controls.Add(Me.XtraTabControl1)
+        Me.Controls.Add(Me.PanelControl4)
+        Me.Name = "CSSMOS2"
+        Me.Text = "[CSSMOS2] MAKE ORDER SHEET"
+    End Sub
 End Class

@@ -6,7 +6,7 @@ Partial Public Class MainMenu
     ''' Runs before the menu is shown: server choice, then login, then branch look, then the status
     ''' labels. Each step relies on the one before having filled Configuration.
     ''' </summary>
-    Private Sub MainMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MainMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim list As ArrayList = Configuration.ConfigLoader(INIPATH)
         ' Keeps the menu off screen while the server and login dialogs are modal. It becomes
         ' visible again only after login has succeeded.

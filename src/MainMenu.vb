@@ -82,16 +82,15 @@ Partial Public Class MainMenu
     Friend WithEvents NavCSRM36 As DevExpress.XtraNavBar.NavBarItem
 
     ''' <summary>
-    ''' Class-level Dim fields are Private and start as Nothing, so using one before it is assigned
-    ''' throws NullReferenceException.
+    ''' Class-level Dim fields are Private. INIPATH names the ini file beside the program.
     ''' </summary>
-    Dim INIPATH As String
+    Dim INIPATH As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "FenvoRix.ini")
     ''' <summary>
     ''' FormSelectserver and FormLogin are not declared WithEvents, so no Handles clause can name
     ''' their events. Any handler for them has to be attached with AddHandler and removed with
     ''' RemoveHandler.
     ''' </summary>
-    Dim FormSelectserver As SelectServerForm
-    Dim FormLogin As LoginForm
+    Dim FormSelectserver As New SelectServerForm
+    Dim FormLogin As New LoginForm
 
 End Class

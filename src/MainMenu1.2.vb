@@ -10,7 +10,7 @@ Partial Public Class MainMenu1
     ''' Startup order matters. A server must be chosen before login, and login must succeed before
     ''' the menu is shown or labelled with connection details.
     ''' </summary>
-    Private Sub MainMenu1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MainMenu1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim FilterServerList As ArrayList
         FilterServerList = Configuration.ConfigLoader(INIPATH)
         ' The form stays hidden while the server and login dialogs run modally, so no menu link

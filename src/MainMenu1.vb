@@ -6,22 +6,19 @@ Partial Public Class MainMenu1
     Inherits DevExpress.XtraEditors.XtraForm
 
     ''' <summary>
-    ''' Dim at class level makes this field Private. It starts as Nothing and stays that way until
-    ''' something assigns it, so any read must allow for Nothing.
+    ''' Dim at class level makes this field Private. It names the ini file beside the program.
     ''' </summary>
-    Dim INIPATH As String
+    Dim INIPATH As String = IO.Path.Combine(My.Application.Info.DirectoryPath, "FenvoRix.ini")
 
     ''' <summary>
     ''' Not declared WithEvents, so no Handles clause can bind to this form's events. Handlers have
-    ''' to be attached with AddHandler and removed with RemoveHandler. The field is Nothing until a
-    ''' form instance is assigned.
+    ''' to be attached with AddHandler and removed with RemoveHandler.
     ''' </summary>
-    Private FormSelectserver As SelectServerForm
+    Private FormSelectserver As New SelectServerForm
     ''' <summary>
     ''' Same rule as FormSelectserver: no WithEvents, so events are wired only through AddHandler.
-    ''' The field holds Nothing until it is assigned.
     ''' </summary>
-    Private FormLogin As LoginForm
+    Private FormLogin As New LoginForm
 
     ''' <summary>
     ''' Any component placed in this container can be disposed together with the others through it.

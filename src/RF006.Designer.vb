@@ -221,6 +221,7 @@ Partial Public Class RF006
     Friend WithEvents tbxSDCustomer As DevExpress.XtraEditors.TextEdit
     Friend WithEvents ChkSDCustomer As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents ChkCSN As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ChkLORROZA As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents tbxRegisteredTime As DevExpress.XtraEditors.TextEdit
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents tbxRegisteredBy As DevExpress.XtraEditors.TextEdit

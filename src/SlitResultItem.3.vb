@@ -222,19 +222,19 @@ Partial Public Class SlitResultItem
     Public Sub ChangeWt()
         ' Weights are rounded to 3 decimals. Val turns a blank or non-numeric piece box into 0,
         ' giving a weight of 0.
-        TbxGainWtCFG.EditValue = Decimal.Round(CalSlitedWtPerCoil(GetWidth(TbxSizeCFG.Text.Trim)) * Val(TbxGainPcCFG.EditValue), 3)
-        TbxGainWtNFG.EditValue = Decimal.Round(CalSlitedWtPerCoil(Val(TbxWidthNFG.Text.Trim)) * Val(TbxGainPcNFG.EditValue), 3)
-        TbxGainWtTM.EditValue = Decimal.Round(CalSlitedWtPerCoil(Val(TbxWidthTM.Text.Trim)) * Val(TbxGainPcTM.EditValue), 3)
-        TbxGainWtKFG.EditValue = Decimal.Round(CalSlitedWtPerCoil(GetWidth(tbxSizeKFG.Text.Trim)) * Val(TbxGainPCKFG.EditValue), 3)
+        TbxGainWtCFG.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(GetWidth(TbxSizeCFG.Text.Trim)) * Val(TbxGainPcCFG.EditValue)), 3)
+        TbxGainWtNFG.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(Val(TbxWidthNFG.Text.Trim)) * Val(TbxGainPcNFG.EditValue)), 3)
+        TbxGainWtTM.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(Val(TbxWidthTM.Text.Trim)) * Val(TbxGainPcTM.EditValue)), 3)
+        TbxGainWtKFG.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(GetWidth(tbxSizeKFG.Text.Trim)) * Val(TbxGainPCKFG.EditValue)), 3)
 
-        TbxDeliWtCFG.EditValue = Decimal.Round(CalSlitedWtPerCoil(GetWidth(TbxSizeCFG.Text.Trim)) * Val(TbxDeliPcCFG.EditValue), 3)
-        TbxDeliWtNFG.EditValue = Decimal.Round(CalSlitedWtPerCoil(Val(TbxWidthNFG.Text.Trim)) * Val(TbxDeliPcNFG.EditValue), 3)
-        TbxDeliWtTM.EditValue = Decimal.Round(CalSlitedWtPerCoil(Val(TbxWidthTM.Text.Trim)) * Val(TbxDeliPcTM.EditValue), 3)
-        TbxDeliWtKFG.EditValue = Decimal.Round(CalSlitedWtPerCoil(GetWidth(tbxSizeKFG.Text.Trim)) * Val(TbxDeliPcKFG.EditValue), 3)
+        TbxDeliWtCFG.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(GetWidth(TbxSizeCFG.Text.Trim)) * Val(TbxDeliPcCFG.EditValue)), 3)
+        TbxDeliWtNFG.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(Val(TbxWidthNFG.Text.Trim)) * Val(TbxDeliPcNFG.EditValue)), 3)
+        TbxDeliWtTM.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(Val(TbxWidthTM.Text.Trim)) * Val(TbxDeliPcTM.EditValue)), 3)
+        TbxDeliWtKFG.EditValue = Decimal.Round(CDec(CalSlitedWtPerCoil(GetWidth(tbxSizeKFG.Text.Trim)) * Val(TbxDeliPcKFG.EditValue)), 3)
 
         ' The TM piece weight only changes when gain pieces are nonzero; otherwise the previous
         ' value stays.
-        If Val(TbxGainPcTM.Text.Trim) <> 0 Then TbxPcWtTM.EditValue = Decimal.Round(Val(TbxGainWtTM.Text.Trim) / Val(TbxGainPcTM.Text.Trim), 3)
+        If Val(TbxGainPcTM.Text.Trim) <> 0 Then TbxPcWtTM.EditValue = Decimal.Round(CDec(Val(TbxGainWtTM.Text.Trim) / Val(TbxGainPcTM.Text.Trim)), 3)
         ' Raised once, after every gain and delivery box has been rewritten.
         RaiseEvent GainWtChanged()
     End Sub
@@ -356,7 +356,7 @@ Partial Public Class SlitResultItem
             TbxDeliWtTM.Text = FoundRow.Item("DELI_WT").ToString
             ' ChangeWt is not called while loading, so the TM piece weight is derived here from
             ' the saved gain weight and pieces.
-            If Val(TbxGainPcTM.Text.Trim) <> 0 Then TbxPcWtTM.EditValue = Decimal.Round(Val(TbxGainWtTM.Text.Trim) / Val(TbxGainPcTM.Text.Trim), 3)
+            If Val(TbxGainPcTM.Text.Trim) <> 0 Then TbxPcWtTM.EditValue = Decimal.Round(CDec(Val(TbxGainWtTM.Text.Trim) / Val(TbxGainPcTM.Text.Trim)), 3)
 
         ElseIf ResultAs = "KFG" Then
 

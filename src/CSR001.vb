@@ -1,0 +1,17 @@
+Public Class CSR001
+    ''' <summary>
+    ''' Re-enables the link on the My.Forms default MainMenu1 instance only.
+    ''' </summary>
+    Private Sub CSR001_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        My.Forms.MainMenu1.NavCSR001.Enabled = True
+    End Sub
+
+    Private Sub CSR001_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' One report code keys both calls; keep them matching.
+        Dim doc As DataTable
+        doc = ReportViewer1.InitParameterTable("CSR001")
+        Dim hs As New Hashtable
+        Dim rpt As New CSR001_Report
+        ReportViewer1.InitReport(doc, rpt, "CSR001", hs)
+    End Sub
+End Class

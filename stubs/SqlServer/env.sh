@@ -1,0 +1,10 @@
+# Settings shared by the scripts of the SQL Server replacement (sourced, not run).
+export MARIADB_DIR="${MARIADB_DIR:-/tmp/fenvorix/mariadb}"
+export MARIADB_PORT="${MARIADB_PORT:-3306}"
+export MARIADB_SOCKET="$MARIADB_DIR/mariadb.sock"
+export MARIADB_USER="${MARIADB_USER:-fenvorix}"
+export MARIADB_PASSWORD="${MARIADB_PASSWORD:-fenvorix}"
+export SQLSERVER_PORT="${SQLSERVER_PORT:-1433}"
+export SQLSERVER_USER="${SQLSERVER_USER:-sa}"
+export SQLSERVER_PASSWORD="${SQLSERVER_PASSWORD:-YOUR_DB_PASSWORD}"
+export MARIADB_CLIENT="${MARIADB_CLIENT:-mariadb --socket=$MARIADB_SOCKET -u$(id -un)}"

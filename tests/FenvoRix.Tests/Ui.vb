@@ -1,0 +1,98 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Test helper: runs the program's forms on one UI thread with its own message loop, as the
+''' program does; answers modal forms when they show, and closes message boxes, keeping their
+''' text in Messages.
+''' </summary>
+Public Module Ui
+    Private Marshal As Control
+    Private ReadOnly Pending As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button that closes the next message boxes.</summary>
+    Public MessageAnswer As DialogResult = DialogResult.OK
+
+    Private Sub Start()
+        If Marshal IsNot Nothing Then Return
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                Marshal = New Control()
+                                Marshal.CreateControl()
+                                Dim h = Marshal.Handle
+                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler timer.Tick, AddressOf Tick
+                                timer.Start()
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the UI thread and waits for it, modal forms included.</summary>
+    Public Sub Run(action As Action)
+        Start()
+        Dim err As Exception = Nothing
+        Marshal.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 action()
+                                             Catch ex As Exception
+                                                 err = ex
+                                             End Try
+                                         End Sub))
+        If err IsNot Nothing Then Throw New Exception(err.GetType.Name & ": " & err.Message, err)
+    End Sub
+
+    ''' <summary>Runs the function on the UI thread and returns its value.</summary>
+    Public Function [Get](Of T)(f As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = f())
+        Return result
+    End Function
+
+    ''' <summary>Once a form of type T shows, runs the action on it (on the UI thread).</summary>
+    Public Sub WhenShown(Of T As Form)(action As Action(Of T))
+        SyncLock Pending
+            Pending.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(DirectCast(f, T))))
+        End SyncLock
+    End Sub
+
+    ''' <summary>The program's default instance of a form (My.Forms), as its screens reach it.</summary>
+    Public Function DefaultForm(Of T As Form)() As T
+        Dim project = GetType(T).Assembly.GetType("FenvoRix.My.MyProject")
+        Dim forms = project.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing)
+        Return DirectCast(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
+    End Function
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                SyncLock Messages
+                    Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                End SyncLock
+                f.DialogResult = MessageAnswer
+                Continue For
+            End If
+            Dim act As Action(Of Form) = Nothing
+            SyncLock Pending
+                Dim i = Pending.FindIndex(Function(p) p.Key.IsInstanceOfType(f))
+                If i >= 0 Then act = Pending(i).Value : Pending.RemoveAt(i)
+            End SyncLock
+            If act IsNot Nothing Then act(f)
+        Next
+    End Sub
+
+    ''' <summary>Waits until the condition holds on the UI thread, or fails after the timeout.</summary>
+    Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20)
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        While Not [Get](condition)
+            If DateTime.Now > until Then Throw New TimeoutException("condition not met")
+            Thread.Sleep(50)
+        End While
+    End Sub
+End Module
