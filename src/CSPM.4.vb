@@ -114,9 +114,10 @@ Partial Public Class CSPM
         Try
             sqlconn.Open()
             Dim cmd As SqlCommand = sqlconn.CreateCommand
-            cmd.CommandText = "select JOB_NO from lorroza_factory.dbo.CS_ORDER_SHEET where CANCEL_FLAG is null and ORDER_SHEET_NO = @ORDER_SHEET_NO " & _
-                " union select JOB_NO from lorroza_factory_boi.dbo.CS_ORDER_SHEET where CANCEL_FLAG is null and ORDER_SHEET_NO = @ORDER_SHEET_NO " & _
-                " order by JOB_NO"
+            ' Convert(int, JOB_NO) sorts job 2 before job 10, as the siblings' lists do.
+            cmd.CommandText = "select JOB_NO from (select JOB_NO from lorroza_factory.dbo.CS_ORDER_SHEET where CANCEL_FLAG is null and ORDER_SHEET_NO = @ORDER_SHEET_NO " & _
+                " union select JOB_NO from lorroza_factory_boi.dbo.CS_ORDER_SHEET where CANCEL_FLAG is null and ORDER_SHEET_NO = @ORDER_SHEET_NO) J " & _
+                " order by Convert(int,JOB_NO)"
             cmd.Parameters.AddWithValue("@ORDER_SHEET_NO", OrderSheetNo)
             Dim rd As SqlDataReader = cmd.ExecuteReader
             CboJobNo.Properties.Items.Clear()

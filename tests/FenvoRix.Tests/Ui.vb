@@ -4,31 +4,47 @@ Imports System.Threading
 ''' <summary>
 ''' Test helper: runs the program's forms on one UI thread with its own message loop, as the
 ''' program does; answers modal forms when they show, and closes message boxes, keeping their
-''' text in Messages.
+''' text in Messages. Actions run from the thread's own loop, not through Control.Invoke, so the
+''' program's default form instances (My.Forms) stay the same from one call to the next.
 ''' </summary>
 Public Module Ui
-    Private Marshal As Control
+    Private Started As Boolean
+    Private Stopping As Boolean
+    Private ReadOnly Queue As New System.Collections.Concurrent.ConcurrentQueue(Of Action)
     Private ReadOnly Pending As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The button that closes the next message boxes.</summary>
     Public MessageAnswer As DialogResult = DialogResult.OK
 
     Private Sub Start()
-        If Marshal IsNot Nothing Then Return
+        If Started Then Return
+        Started = True
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
-                                Marshal = New Control()
-                                Marshal.CreateControl()
-                                Dim h = Marshal.Handle
-                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                                AddHandler timer.Tick, AddressOf Tick
-                                timer.Start()
+                                ' A control with a handle gives the thread its message queue for the timers.
+                                Dim anchor As New Control()
+                                anchor.CreateControl()
+                                ' The timer answers forms and message boxes; the loop runs the queued
+                                ' actions on this thread itself and keeps its messages flowing.
+                                Dim dialogs As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler dialogs.Tick, AddressOf Tick
+                                dialogs.Start()
                                 ready.Set()
-                                Application.Run()
+                                Do Until Stopping
+                                    Dim queued As Action = Nothing
+                                    If Queue.TryDequeue(queued) Then queued()
+                                    Application.DoEvents()
+                                    Thread.Sleep(10)
+                                Loop
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
+        ' The loop ends before the runner unloads the test domain.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             Stopping = True
+                                                             t.Join(5000)
+                                                         End Sub
         ready.WaitOne()
     End Sub
 
@@ -36,13 +52,16 @@ Public Module Ui
     Public Sub Run(action As Action)
         Start()
         Dim err As Exception = Nothing
-        Marshal.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 action()
-                                             Catch ex As Exception
-                                                 err = ex
-                                             End Try
-                                         End Sub))
+        Dim done As New ManualResetEvent(False)
+        Queue.Enqueue(Sub()
+                          Try
+                              action()
+                          Catch ex As Exception
+                              err = ex
+                          End Try
+                          done.Set()
+                      End Sub)
+        If Not done.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("UI action did not finish")
         If err IsNot Nothing Then Throw New Exception(err.GetType.Name & ": " & err.Message, err)
     End Sub
 
@@ -73,6 +92,7 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                 SyncLock Messages
+                    Console.Error.WriteLine("MSG " & If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
                     Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
                 End SyncLock
                 f.DialogResult = MessageAnswer
@@ -83,7 +103,8 @@ Public Module Ui
                 Dim i = Pending.FindIndex(Function(p) p.Key.IsInstanceOfType(f))
                 If i >= 0 Then act = Pending(i).Value : Pending.RemoveAt(i)
             End SyncLock
-            If act IsNot Nothing Then act(f)
+            ' Posted, so that this timer stays free to close the message boxes the action opens.
+            If act IsNot Nothing Then f.BeginInvoke(act, f)
         Next
     End Sub
 

@@ -203,13 +203,18 @@ Namespace DevExpress.XtraTab
             If cur Is _prev Then Return
             Dim old = _prev
             _prev = cur
+            ' Not raised while the designer code builds the tabs, as with the editors' value events.
+            If _initializing Then Return
             RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(old, cur))
         End Sub
 
+        Private _initializing As Boolean
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initializing = True
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             SyncPages()
+            _initializing = False
         End Sub
     End Class
 

@@ -421,6 +421,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Columns.Add(dc)
                     If gc.Fixed = FixedStyle.Left Then dc.Frozen = True
                 Next
+                If _view.Appearance.HeaderPanel.Font IsNot Nothing Then ColumnHeadersDefaultCellStyle.Font = _view.Appearance.HeaderPanel.Font
                 ColumnHeadersVisible = _view.OptionsView.ShowColumnHeaders
                 RowHeadersVisible = _view.OptionsView.ShowIndicator
                 If _view.ColumnPanelRowHeight > 0 Then ColumnHeadersHeight = _view.ColumnPanelRowHeight
@@ -584,8 +585,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Select Case EditorKind(gc)
                 Case "RepositoryItemCheckEdit"
                     Dim isOn = TypeOf v Is Boolean AndAlso CBool(v)
-                    Dim dt = _view.GetRowCellValue(e.RowIndex, gc)
-                    If TypeOf dt Is Boolean Then
+                    Dim dr = _view.GetDataRow(e.RowIndex)
+                    Dim boolField = dr IsNot Nothing AndAlso dr.Table.Columns.Contains(gc.FieldName) AndAlso dr.Table.Columns(gc.FieldName).DataType Is GetType(Boolean)
+                    If boolField OrElse TypeOf _view.GetRowCellValue(e.RowIndex, gc) Is Boolean Then
                         v = isOn
                     Else
                         v = ri.ValueFor(isOn)
@@ -605,6 +607,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
             MyBase.OnCellBeginEdit(e)
+            Dim gc = GridCol(e.ColumnIndex)
+            If gc IsNot Nothing AndAlso gc.ColumnEdit IsNot Nothing AndAlso gc.ColumnEdit.ReadOnly Then e.Cancel = True : Return
             If Not _view.RaiseShowingEditor() Then e.Cancel = True
         End Sub
 
@@ -692,6 +696,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
             e.ThrowException = False
+        End Sub
+
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            MyBase.OnEnter(e)
+            If _view.GridControl IsNot Nothing Then _view.GridControl.FocusedView = _view
         End Sub
 
         Protected Overrides Sub OnClick(e As EventArgs)

@@ -1,0 +1,431 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class CSR030C_TEMP_LABEL_A4
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'XtraReport overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Report Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Report Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim XrCode128Generator1 As DevExpress.XtraReports.UI.BarCode.XRCode128Generator = New DevExpress.XtraReports.UI.BarCode.XRCode128Generator()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LblBOI = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LblSubcon = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LblConsignFlag = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LblTempMatNo = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrBarCode1 = New DevExpress.XtraReports.UI.XRBarCode()
+        Me.XrLine3 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLabel4 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel5 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel6 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel7 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel8 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel9 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel10 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel11 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel12 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel13 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel14 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel15 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel16 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel17 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel18 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel19 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel20 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel21 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.DataSet1 = New System.Data.DataSet()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel1, Me.LblBOI, Me.LblSubcon, Me.LblConsignFlag, Me.XrLabel2, Me.LblTempMatNo, Me.XrBarCode1, Me.XrLine3, Me.XrLabel4, Me.XrLabel5, Me.XrLabel6, Me.XrLabel7, Me.XrLabel8, Me.XrLabel9, Me.XrLabel10, Me.XrLabel11, Me.XrLabel12, Me.XrLabel13, Me.XrLabel14, Me.XrLabel15, Me.XrLabel16, Me.XrLabel17, Me.XrLabel18, Me.XrLabel19, Me.XrLabel20, Me.XrLabel21})
+        Me.Detail.Dpi = 254.0!
+        Me.Detail.Height = 685
+        Me.Detail.KeepTogether = True
+        Me.Detail.Name = "Detail"
+        Me.Detail.ParentStyleUsing.UseFont = False
+        '
+        'XrLabel1
+        '
+        Me.XrLabel1.Dpi = 254.0!
+        Me.XrLabel1.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel1.Location = New System.Drawing.Point(32, 11)
+        Me.XrLabel1.Name = "XrLabel1"
+        Me.XrLabel1.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel1.ParentStyleUsing.UseFont = False
+        Me.XrLabel1.Size = New System.Drawing.Size(1360, 64)
+        Me.XrLabel1.Text = "EXAMPLE METALS LIMITED  -  TEMP MATERIAL"
+        '
+        'LblBOI
+        '
+        Me.LblBOI.Dpi = 254.0!
+        Me.LblBOI.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold)
+        Me.LblBOI.Location = New System.Drawing.Point(1725, 11)
+        Me.LblBOI.Name = "LblBOI"
+        Me.LblBOI.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.LblBOI.ParentStyleUsing.UseFont = False
+        Me.LblBOI.Size = New System.Drawing.Size(254, 64)
+        Me.LblBOI.Text = "(BOI)"
+        Me.LblBOI.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'LblSubcon
+        '
+        Me.LblSubcon.Dpi = 254.0!
+        Me.LblSubcon.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold)
+        Me.LblSubcon.Location = New System.Drawing.Point(1400, 11)
+        Me.LblSubcon.Name = "LblSubcon"
+        Me.LblSubcon.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.LblSubcon.ParentStyleUsing.UseFont = False
+        Me.LblSubcon.Size = New System.Drawing.Size(320, 64)
+        Me.LblSubcon.Text = "SUBCON"
+        Me.LblSubcon.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'LblConsignFlag
+        '
+        Me.LblConsignFlag.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.CONSIGN_FLAG", "")})
+        Me.LblConsignFlag.Dpi = 254.0!
+        Me.LblConsignFlag.Font = New System.Drawing.Font("Arial", 14.0!)
+        Me.LblConsignFlag.Location = New System.Drawing.Point(1400, 11)
+        Me.LblConsignFlag.Name = "LblConsignFlag"
+        Me.LblConsignFlag.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.LblConsignFlag.ParentStyleUsing.UseFont = False
+        Me.LblConsignFlag.Size = New System.Drawing.Size(50, 40)
+        Me.LblConsignFlag.Text = "LblConsignFlag"
+        Me.LblConsignFlag.Visible = False
+        '
+        'XrLabel2
+        '
+        Me.XrLabel2.Dpi = 254.0!
+        Me.XrLabel2.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel2.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel2.Location = New System.Drawing.Point(32, 85)
+        Me.XrLabel2.Name = "XrLabel2"
+        Me.XrLabel2.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel2.ParentStyleUsing.UseFont = False
+        Me.XrLabel2.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel2.Size = New System.Drawing.Size(420, 42)
+        Me.XrLabel2.Text = "TEMP MAT NO"
+        '
+        'LblTempMatNo
+        '
+        Me.LblTempMatNo.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.TEMP_MAT_NO", "")})
+        Me.LblTempMatNo.Dpi = 254.0!
+        Me.LblTempMatNo.Font = New System.Drawing.Font("Arial Narrow", 26.0!, System.Drawing.FontStyle.Bold)
+        Me.LblTempMatNo.Location = New System.Drawing.Point(32, 110)
+        Me.LblTempMatNo.Name = "LblTempMatNo"
+        Me.LblTempMatNo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.LblTempMatNo.ParentStyleUsing.UseFont = False
+        Me.LblTempMatNo.Size = New System.Drawing.Size(900, 118)
+        Me.LblTempMatNo.Text = "LblTempMatNo"
+        '
+        'XrBarCode1
+        '
+        Me.XrBarCode1.Alignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrBarCode1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.BARCODE", "")})
+        Me.XrBarCode1.Dpi = 254.0!
+        Me.XrBarCode1.Font = New System.Drawing.Font("Verdana", 6.0!)
+        Me.XrBarCode1.Location = New System.Drawing.Point(931, 95)
+        Me.XrBarCode1.Module = 2.6!
+        Me.XrBarCode1.Name = "XrBarCode1"
+        Me.XrBarCode1.PaddingInfo = New DevExpress.XtraPrinting.PaddingInfo(25, 25, 0, 0, 254.0!)
+        Me.XrBarCode1.ParentStyleUsing.UseFont = False
+        Me.XrBarCode1.Size = New System.Drawing.Size(1048, 128)
+        Me.XrBarCode1.Symbology = XrCode128Generator1
+        Me.XrBarCode1.Text = "XrBarCode1"
+        Me.XrBarCode1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomCenter
+        '
+        'XrLine3
+        '
+        Me.XrLine3.Dpi = 254.0!
+        Me.XrLine3.ForeColor = System.Drawing.Color.Gray
+        Me.XrLine3.LineWidth = 3
+        Me.XrLine3.Location = New System.Drawing.Point(32, 232)
+        Me.XrLine3.Name = "XrLine3"
+        Me.XrLine3.ParentStyleUsing.UseForeColor = False
+        Me.XrLine3.Size = New System.Drawing.Size(1949, 20)
+        '
+        'XrLabel4
+        '
+        Me.XrLabel4.Dpi = 254.0!
+        Me.XrLabel4.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel4.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel4.Location = New System.Drawing.Point(32, 250)
+        Me.XrLabel4.Name = "XrLabel4"
+        Me.XrLabel4.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel4.ParentStyleUsing.UseFont = False
+        Me.XrLabel4.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel4.Size = New System.Drawing.Size(600, 42)
+        Me.XrLabel4.Text = "ORDER SHEET NO"
+        '
+        'XrLabel5
+        '
+        Me.XrLabel5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.ORDER_SHEET_NO", "")})
+        Me.XrLabel5.Dpi = 254.0!
+        Me.XrLabel5.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel5.Location = New System.Drawing.Point(32, 282)
+        Me.XrLabel5.Name = "XrLabel5"
+        Me.XrLabel5.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel5.ParentStyleUsing.UseFont = False
+        Me.XrLabel5.Size = New System.Drawing.Size(620, 70)
+        Me.XrLabel5.Text = "XrLabel5"
+        '
+        'XrLabel6
+        '
+        Me.XrLabel6.Dpi = 254.0!
+        Me.XrLabel6.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel6.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel6.Location = New System.Drawing.Point(670, 250)
+        Me.XrLabel6.Name = "XrLabel6"
+        Me.XrLabel6.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel6.ParentStyleUsing.UseFont = False
+        Me.XrLabel6.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel6.Size = New System.Drawing.Size(250, 42)
+        Me.XrLabel6.Text = "JOB NO"
+        '
+        'XrLabel7
+        '
+        Me.XrLabel7.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.JOB_NO", "")})
+        Me.XrLabel7.Dpi = 254.0!
+        Me.XrLabel7.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel7.Location = New System.Drawing.Point(670, 282)
+        Me.XrLabel7.Name = "XrLabel7"
+        Me.XrLabel7.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel7.ParentStyleUsing.UseFont = False
+        Me.XrLabel7.Size = New System.Drawing.Size(250, 70)
+        Me.XrLabel7.Text = "XrLabel7"
+        '
+        'XrLabel8
+        '
+        Me.XrLabel8.Dpi = 254.0!
+        Me.XrLabel8.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel8.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel8.Location = New System.Drawing.Point(940, 250)
+        Me.XrLabel8.Name = "XrLabel8"
+        Me.XrLabel8.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel8.ParentStyleUsing.UseFont = False
+        Me.XrLabel8.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel8.Size = New System.Drawing.Size(400, 42)
+        Me.XrLabel8.Text = "CUSTOMER"
+        '
+        'XrLabel9
+        '
+        Me.XrLabel9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.CUST_CODE", "")})
+        Me.XrLabel9.Dpi = 254.0!
+        Me.XrLabel9.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel9.Location = New System.Drawing.Point(940, 282)
+        Me.XrLabel9.Name = "XrLabel9"
+        Me.XrLabel9.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel9.ParentStyleUsing.UseFont = False
+        Me.XrLabel9.Size = New System.Drawing.Size(400, 70)
+        Me.XrLabel9.Text = "XrLabel9"
+        '
+        'XrLabel10
+        '
+        Me.XrLabel10.Dpi = 254.0!
+        Me.XrLabel10.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel10.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel10.Location = New System.Drawing.Point(1360, 250)
+        Me.XrLabel10.Name = "XrLabel10"
+        Me.XrLabel10.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel10.ParentStyleUsing.UseFont = False
+        Me.XrLabel10.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel10.Size = New System.Drawing.Size(600, 42)
+        Me.XrLabel10.Text = "NEXT PROCESS"
+        '
+        'XrLabel11
+        '
+        Me.XrLabel11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.NEXT_PROCESS", "")})
+        Me.XrLabel11.Dpi = 254.0!
+        Me.XrLabel11.Font = New System.Drawing.Font("Arial", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel11.Location = New System.Drawing.Point(1360, 282)
+        Me.XrLabel11.Name = "XrLabel11"
+        Me.XrLabel11.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel11.ParentStyleUsing.UseFont = False
+        Me.XrLabel11.Size = New System.Drawing.Size(619, 70)
+        Me.XrLabel11.Text = "XrLabel11"
+        '
+        'XrLabel12
+        '
+        Me.XrLabel12.Dpi = 254.0!
+        Me.XrLabel12.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel12.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel12.Location = New System.Drawing.Point(32, 355)
+        Me.XrLabel12.Name = "XrLabel12"
+        Me.XrLabel12.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel12.ParentStyleUsing.UseFont = False
+        Me.XrLabel12.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel12.Size = New System.Drawing.Size(600, 42)
+        Me.XrLabel12.Text = "MAT CODE"
+        '
+        'XrLabel13
+        '
+        Me.XrLabel13.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.MAT_CODE", "")})
+        Me.XrLabel13.Dpi = 254.0!
+        Me.XrLabel13.Font = New System.Drawing.Font("Arial", 14.0!)
+        Me.XrLabel13.Location = New System.Drawing.Point(32, 387)
+        Me.XrLabel13.Name = "XrLabel13"
+        Me.XrLabel13.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel13.ParentStyleUsing.UseFont = False
+        Me.XrLabel13.Size = New System.Drawing.Size(620, 70)
+        Me.XrLabel13.Text = "XrLabel13"
+        '
+        'XrLabel14
+        '
+        Me.XrLabel14.Dpi = 254.0!
+        Me.XrLabel14.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel14.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel14.Location = New System.Drawing.Point(670, 355)
+        Me.XrLabel14.Name = "XrLabel14"
+        Me.XrLabel14.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel14.ParentStyleUsing.UseFont = False
+        Me.XrLabel14.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel14.Size = New System.Drawing.Size(600, 42)
+        Me.XrLabel14.Text = "MATERIAL SPEC"
+        '
+        'XrLabel15
+        '
+        Me.XrLabel15.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.MAT_SPEC", "")})
+        Me.XrLabel15.Dpi = 254.0!
+        Me.XrLabel15.Font = New System.Drawing.Font("Arial", 14.0!)
+        Me.XrLabel15.Location = New System.Drawing.Point(670, 387)
+        Me.XrLabel15.Name = "XrLabel15"
+        Me.XrLabel15.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel15.ParentStyleUsing.UseFont = False
+        Me.XrLabel15.Size = New System.Drawing.Size(1309, 70)
+        Me.XrLabel15.Text = "XrLabel15"
+        '
+        'XrLabel16
+        '
+        Me.XrLabel16.Dpi = 254.0!
+        Me.XrLabel16.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel16.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel16.Location = New System.Drawing.Point(32, 460)
+        Me.XrLabel16.Name = "XrLabel16"
+        Me.XrLabel16.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel16.ParentStyleUsing.UseFont = False
+        Me.XrLabel16.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel16.Size = New System.Drawing.Size(600, 42)
+        Me.XrLabel16.Text = "SIZE"
+        '
+        'XrLabel17
+        '
+        Me.XrLabel17.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.MAT_SIZE", "")})
+        Me.XrLabel17.Dpi = 254.0!
+        Me.XrLabel17.Font = New System.Drawing.Font("Arial", 16.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel17.Location = New System.Drawing.Point(32, 492)
+        Me.XrLabel17.Name = "XrLabel17"
+        Me.XrLabel17.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel17.ParentStyleUsing.UseFont = False
+        Me.XrLabel17.Size = New System.Drawing.Size(900, 80)
+        Me.XrLabel17.Text = "XrLabel17"
+        '
+        'XrLabel18
+        '
+        Me.XrLabel18.Dpi = 254.0!
+        Me.XrLabel18.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel18.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel18.Location = New System.Drawing.Point(940, 460)
+        Me.XrLabel18.Name = "XrLabel18"
+        Me.XrLabel18.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel18.ParentStyleUsing.UseFont = False
+        Me.XrLabel18.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel18.Size = New System.Drawing.Size(400, 42)
+        Me.XrLabel18.Text = "QUANTITY"
+        '
+        'XrLabel19
+        '
+        Me.XrLabel19.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.REMAIN_QTY", "")})
+        Me.XrLabel19.Dpi = 254.0!
+        Me.XrLabel19.Font = New System.Drawing.Font("Arial", 14.0!)
+        Me.XrLabel19.Location = New System.Drawing.Point(940, 492)
+        Me.XrLabel19.Name = "XrLabel19"
+        Me.XrLabel19.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel19.ParentStyleUsing.UseFont = False
+        Me.XrLabel19.Size = New System.Drawing.Size(400, 70)
+        Me.XrLabel19.Text = "XrLabel19"
+        '
+        'XrLabel20
+        '
+        Me.XrLabel20.Dpi = 254.0!
+        Me.XrLabel20.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Italic)
+        Me.XrLabel20.ForeColor = System.Drawing.Color.Gray
+        Me.XrLabel20.Location = New System.Drawing.Point(1360, 460)
+        Me.XrLabel20.Name = "XrLabel20"
+        Me.XrLabel20.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel20.ParentStyleUsing.UseFont = False
+        Me.XrLabel20.ParentStyleUsing.UseForeColor = False
+        Me.XrLabel20.Size = New System.Drawing.Size(600, 42)
+        Me.XrLabel20.Text = "WEIGHT (KGS)"
+        '
+        'XrLabel21
+        '
+        Me.XrLabel21.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Me.DataSet1, "Table1.REMAIN_WT", "")})
+        Me.XrLabel21.Dpi = 254.0!
+        Me.XrLabel21.Font = New System.Drawing.Font("Arial", 14.0!)
+        Me.XrLabel21.Location = New System.Drawing.Point(1360, 492)
+        Me.XrLabel21.Name = "XrLabel21"
+        Me.XrLabel21.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel21.ParentStyleUsing.UseFont = False
+        Me.XrLabel21.Size = New System.Drawing.Size(619, 70)
+        Me.XrLabel21.Text = "XrLabel21"
+        '
+        'DataSet1
+        '
+        Me.DataSet1.DataSetName = "DataSet1"
+        '
+        'CSR030C_TEMP_LABEL_A4
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail})
+        Me.DataSource = Me.DataSet1
+        Me.Dpi = 254.0!
+        Me.Margins = New System.Drawing.Printing.Margins(10, 10, 30, 10)
+        Me.PageHeight = 2969
+        Me.PageWidth = 2101
+        Me.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents LblBOI As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents LblSubcon As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents LblConsignFlag As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents LblTempMatNo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrBarCode1 As DevExpress.XtraReports.UI.XRBarCode
+    Friend WithEvents XrLine3 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel7 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel8 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel9 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel10 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel11 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel12 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel13 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel14 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel15 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel16 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel17 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel18 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel21 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents DataSet1 As System.Data.DataSet
+End Class
