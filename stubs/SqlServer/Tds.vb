@@ -224,10 +224,14 @@ Public Class TdsWriter
     End Sub
 
     Public Sub Row(cols As List(Of TdsType), values As Object())
-        U8(&HD1)
+        ' The row is made apart first, so a value that cannot be sent leaves no half row behind
+        ' and its error reaches the client as an error token.
+        Dim rw As New TdsWriter
+        rw.U8(&HD1)
         For i = 0 To cols.Count - 1
-            cols(i).WriteValue(Me, values(i))
+            cols(i).WriteValue(rw, values(i))
         Next
+        Bytes(rw.Ms.ToArray())
     End Sub
 
     Public Sub ReturnValue(ordinal As Integer, name As String, t As TdsType, value As Object)
@@ -343,7 +347,7 @@ Public Class TdsType
             Case &H6A, &H6C
                 Dim d = Convert.ToDecimal(v)
                 Dim bits = Decimal.GetBits(d)
-                Dim mant = New BigInteger(CUInt(bits(0))) + (New BigInteger(CUInt(bits(1))) << 32) + (New BigInteger(CUInt(bits(2))) << 64)
+                Dim mant = New BigInteger(bits(0) And &HFFFFFFFFL) + (New BigInteger(bits(1) And &HFFFFFFFFL) << 32) + (New BigInteger(bits(2) And &HFFFFFFFFL) << 64)
                 Dim sc = (bits(3) >> 16) And 255
                 If sc < Scale Then mant *= BigInteger.Pow(10, Scale - sc)
                 If sc > Scale Then mant = BigInteger.Divide(mant + BigInteger.Pow(10, sc - Scale) / 2, BigInteger.Pow(10, sc - Scale))

@@ -24,11 +24,16 @@ Public Module Ui
                                 ' A control with a handle gives the thread its message queue for the timers.
                                 Dim anchor As New Control()
                                 anchor.CreateControl()
-                                ' The timer answers forms and message boxes; the loop runs the queued
+                                ' Two timers, since a timer does not tick again while its own Tick runs:
+                                ' one closes message boxes, the other answers the forms awaited, so the
+                                ' boxes that an answer opens are closed too. The loop runs the queued
                                 ' actions on this thread itself and keeps its messages flowing.
-                                Dim dialogs As New System.Windows.Forms.Timer With {.Interval = 50}
-                                AddHandler dialogs.Tick, AddressOf Tick
-                                dialogs.Start()
+                                Dim boxes As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler boxes.Tick, AddressOf CloseMessageBoxes
+                                boxes.Start()
+                                Dim answers As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler answers.Tick, AddressOf AnswerForms
+                                answers.Start()
                                 ready.Set()
                                 Do Until Stopping
                                     Dim queued As Action = Nothing
@@ -86,25 +91,26 @@ Public Module Ui
         Return DirectCast(forms.GetType().GetProperty(GetType(T).Name).GetValue(forms), T)
     End Function
 
-    Private Sub Tick(sender As Object, e As EventArgs)
+    Private Sub CloseMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                SyncLock Messages
-                    Console.Error.WriteLine("MSG " & If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                    Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                End SyncLock
-                f.DialogResult = MessageAnswer
-                Continue For
-            End If
+            If Not f.Visible OrElse f.GetType().Name <> "MessageBoxForm" Then Continue For
+            Dim text = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+            SyncLock Messages
+                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+            End SyncLock
+            f.DialogResult = MessageAnswer
+        Next
+    End Sub
+
+    Private Sub AnswerForms(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse f.GetType().Name = "MessageBoxForm" Then Continue For
             Dim act As Action(Of Form) = Nothing
             SyncLock Pending
                 Dim i = Pending.FindIndex(Function(p) p.Key.IsInstanceOfType(f))
                 If i >= 0 Then act = Pending(i).Value : Pending.RemoveAt(i)
             End SyncLock
-            ' Posted, so that this timer stays free to close the message boxes the action opens.
-            If act IsNot Nothing Then f.BeginInvoke(act, f)
+            If act IsNot Nothing Then act(f)
         Next
     End Sub
 
