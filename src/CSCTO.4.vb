@@ -144,11 +144,11 @@ Partial Public Class CSCTO
         Return True
     End Function
 
-    Private Sub CSCTO_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub CSCTO_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         My.Forms.MainMenu1.NavCSCTO.Enabled = True
     End Sub
 
-    Private Sub CSCTO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSCTO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Every query below uses this connection, so the string must be set first.
         Me.sqlconn.ConnectionString = GetSqlConnString()
 

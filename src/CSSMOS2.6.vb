@@ -312,12 +312,12 @@ Partial Public Class CSSMOS2
 
 #Region "Event"
 
-    Private Sub CSSMOS2_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub CSSMOS2_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         MainMenu1.NavCSSMOS2.Enabled = True
 
     End Sub
 
-    Private Sub CSSMOS2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSSMOS2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The connection string must be set before InitControl and the fills below, since they all
         ' use sqlconn.

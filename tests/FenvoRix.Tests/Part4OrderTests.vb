@@ -1,0 +1,175 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+
+' Part 4: production plan (CS_PLAN), cutting order (CSCTO) and make order sheet (CSSMOS2), each opened
+' by its link on MainMenu1 and driven as a user does. Needs MariaDB with db/ loaded, the SQL Server
+' replacement on 127.0.0.1:1433 and a display. Test rows use keys starting with T04 and are removed.
+<Collection("Configuration")>
+Public Class Part4OrderTests
+
+    Private Shared Sub Connect()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix-p04-" & Guid.NewGuid.ToString("N") & ".ini")
+        File.WriteAllText(path, "[LOCAL]" & vbLf & "DESCRIPTION=Test" & vbLf & "DATASOURCE=127.0.0.1" & vbLf & _
+                          "DATABASE=LORROZA_FACTORY" & vbLf & "USER=sa" & vbLf & "PASSWORD=YOUR_DB_PASSWORD" & vbLf)
+        Try
+            FenvoRix.Configuration.ConfigLoader(path)
+        Finally
+            File.Delete(path)
+        End Try
+        FenvoRix.Configuration.LoginUser = "T04USER"
+    End Sub
+
+    ' Runs SQL with parameters given as name, value, name, value ...
+    Private Shared Function Sql(text As String, ParamArray args As Object()) As DataTable
+        Using conn As New SqlConnection(FenvoRix.Configuration.GetSqlConnString())
+            Dim cmd As SqlCommand = conn.CreateCommand
+            cmd.CommandText = text
+            For i As Integer = 0 To args.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(args(i)), args(i + 1))
+            Next
+            Dim dt As New DataTable
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                dt.Load(r)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    Private Shared Sub CleanUp()
+        Sql("DELETE FROM CS_PLANNING WHERE MC_CODE LIKE 'T04%' OR ORDER_SHEET_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%'")
+    End Sub
+
+    ' Opens the screen from its MainMenu1 link, runs the job, closes it; the link is off while open.
+    Private Shared Function WithScreen(Of T As Form)(linkName As String, job As Action(Of T)) As String()
+        SyncLock Ui.Messages
+            Ui.Messages.Clear()
+        End SyncLock
+        Ui.Run(Sub()
+                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                   Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                   Call New NavBarItemLink(link).PerformClick()
+                   Dim screen = Application.OpenForms.OfType(Of T)().Single()
+                   Assert.False(link.Enabled)
+                   Try
+                       job(screen)
+                   Finally
+                       screen.Close()
+                   End Try
+                   Assert.True(link.Enabled)
+               End Sub)
+        SyncLock Ui.Messages
+            Return Ui.Messages.ToArray()
+        End SyncLock
+    End Function
+
+    Private Shared Function Field(f As Form, name As String) As Object
+        Return f.GetType().GetField("_" & name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+    End Function
+
+    ' OnClick rather than PerformClick: buttons on a closed popup (the plan search) are not visible.
+    Private Shared Sub Click(f As Form, button As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, button), {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub TypeIn(f As Form, box As String, text As String, Optional leave As Boolean = False)
+        Dim c = DirectCast(Field(f, box), Control)
+        c.Text = text
+        If leave Then GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' An order sheet job with a cutting order of two items, not yet planned.
+    Private Shared Sub AddCuttingOrder(no As String)
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, CUST_CODE, CUST_PO_NO, PALLETE_NO, SIZE, MAT_SPEC, USE_WT, DELIVERY_DATE) " & _
+            "VALUES (@n, '1', 'T04C', 'T04PO', 'T04PAL', '1.0X1219XC', 'SPCC', 5000, '2099-01-05')", "@n", no)
+        Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE) VALUES (@n, '1', 'T04MC')", "@n", no)
+        Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, SIZE, QTY, WT) VALUES (@n, '1', 1, '1.0X600X1200', 10, 1000), (@n, '1', 2, '1.0X600X900', 5, 400)", "@n", no)
+    End Sub
+
+    ' Plan: the search lists the unplanned cutting order with its item totals.
+    <Fact>
+    Public Sub CS_PLAN_SearchListsUnplannedCuttingOrder()
+        Connect()
+        CleanUp()
+        Try
+            AddCuttingOrder("T04OS1")
+            Dim rows As DataTable = Nothing
+            WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+                                                           TypeIn(f, "CboSearchMachine", "T04MC")
+                                                           Click(f, "BtnSearch")
+                                                           rows = DirectCast(Field(f, "DataTable8"), DataTable).Copy()
+                                                       End Sub)
+            Dim found = rows.Select("ORDER_SHEET_NO = 'T04OS1'")
+            Assert.Equal(1, found.Length)
+            Assert.Equal(15D, CDec(found(0)("CUT_QTY")))
+            Assert.Equal(1400D, CDec(found(0)("CUT_WT")))
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Plan: a booked row is added and saved for machine, date and shift, reloads when the date is
+    ' entered again, and Cancel removes the plan.
+    <Fact>
+    Public Sub CS_PLAN_SaveReloadAndCancel()
+        Connect()
+        CleanUp()
+        Try
+            Dim reloaded As Integer = -1
+            Dim msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+                TypeIn(f, "CboCutMachine", "T04MC")
+                TypeIn(f, "CboShift", "D")
+                TypeIn(f, "TbxPlanDate", "5/1/2099")
+                TypeIn(f, "TbxOrderSheetNoSpecial", "T04BOOK")
+                TypeIn(f, "TbxJobNoSpecial", "1")
+                TypeIn(f, "TbxShift", "DAY")
+                TypeIn(f, "TbxPlanHours", "4")
+                Click(f, "BtnAdd")
+                Click(f, "BtnSave")
+                DirectCast(Field(f, "DataTable_Detail"), DataTable).Clear()
+                TypeIn(f, "TbxPlanDate", "5/1/2099", True)
+                reloaded = DirectCast(Field(f, "DataTable_Detail"), DataTable).Rows.Count
+            End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Equal(1, reloaded)
+            Dim saved = Sql("SELECT ORDER_SHEET_NO, JOB_NO, PLAN_HOURS FROM CS_PLANNING WHERE MC_CODE = 'T04MC'")
+            Assert.Equal(1, saved.Rows.Count)
+            Assert.Equal("T04BOOK", saved.Rows(0)("ORDER_SHEET_NO").ToString())
+            Assert.Equal(4, Val(saved.Rows(0)("PLAN_HOURS")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            Try
+                msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+                    TypeIn(f, "CboCutMachine", "T04MC")
+                    TypeIn(f, "CboShift", "D")
+                    TypeIn(f, "TbxPlanDate", "5/1/2099")
+                    Click(f, "BtnCancel")
+                End Sub)
+            Finally
+                Ui.MessageAnswer = DialogResult.OK
+            End Try
+            Assert.Contains("Data Cancelled.", msgs)
+            Assert.Equal(0, Sql("SELECT 1 FROM CS_PLANNING WHERE MC_CODE = 'T04MC'").Rows.Count)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Plan: saving without a shift is refused and nothing is written.
+    <Fact>
+    Public Sub CS_PLAN_SaveWithoutShiftIsRefused()
+        Connect()
+        CleanUp()
+        Dim msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+            TypeIn(f, "CboCutMachine", "T04MC")
+            TypeIn(f, "CboShift", "")
+            Click(f, "BtnSave")
+        End Sub)
+        Assert.Contains("Please Fill [Shift] before Save.", msgs)
+        Assert.Equal(0, Sql("SELECT 1 FROM CS_PLANNING WHERE MC_CODE = 'T04MC'").Rows.Count)
+    End Sub
+End Class
