@@ -42,6 +42,11 @@ Public Class Part4OrderTests
         Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE LIKE 'T04%'")
+        Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC LIKE 'T04%'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE LIKE 'T04%'")
     End Sub
 
     ' Opens the screen from its MainMenu1 link, runs the job, closes it; the link is off while open.
@@ -88,6 +93,67 @@ Public Class Part4OrderTests
             "VALUES (@n, '1', 'T04C', 'T04PO', 'T04PAL', '1.0X1219XC', 'SPCC', 5000, '2099-01-05')", "@n", no)
         Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE) VALUES (@n, '1', 'T04MC')", "@n", no)
         Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, SIZE, QTY, WT) VALUES (@n, '1', 1, '1.0X600X1200', 10, 1000), (@n, '1', 2, '1.0X600X900', 5, 400)", "@n", no)
+    End Sub
+
+    ' A slit job of order sheet T04OS2 on mother coil T04COIL, giving 10 pieces (8 delivered).
+    Private Shared Sub AddSlitJob()
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T04C', 'T04 CUSTOMER')")
+        Sql("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC) VALUES ('T04SPEC')")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T04M', 'T04SPEC')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, T, W, L, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T04COIL', 'T04M', '1.0X1219XCOIL', 1, 1219, 0, 1, 5000, 1, 5000)")
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT) VALUES ('T04OS2', '1', '1', 'T04C', 'T04COIL', 1, 5000)")
+        Sql("INSERT INTO CS_ORDER_SHEET_SLIT_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, RESULT_TYPE, TEMP_MAT_NO, SIZE, GAIN_PC, GAIN_WT, DELI_PC, DELI_WT) " & _
+            "VALUES ('T04OS2', '1', 1, 'CFG', 'T04TM1', '1.0X600XCOIL', 10, 2400, 8, 1920)")
+    End Sub
+
+    ' Cutting order: the slit job is looked up, its packs set from the slit item and saved; Cancel
+    ' then flags the order and removes its packs.
+    <Fact>
+    Public Sub CSCTO_SaveAndCancelSlitCuttingOrder()
+        Connect()
+        CleanUp()
+        Try
+            AddSlitJob()
+            Dim msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f)
+                TypeIn(f, "TbxOrderSheetNo", "T04OS2", True)
+                TypeIn(f, "CboJobNo", "1", True)
+                Assert.Equal("Slit", DirectCast(Field(f, "TbxJobType"), Control).Text)
+                TypeIn(f, "CboCutMachine", "T04MC")
+                CallByName(Field(f, "SpnPack"), "EditValue", CallType.Let, 2)
+                CallByName(Field(f, "SpnKeepPack"), "EditValue", CallType.Let, 1)
+                Click(f, "BtnSetPack")
+                Click(f, "BtnSave")
+            End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Equal("T04MC", Sql("SELECT CUT_MACHINE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = 'T04OS2' AND CANCEL_FLAG IS NULL").Rows(0)(0).ToString())
+            Dim packs = Sql("SELECT QTY FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = 'T04OS2' ORDER BY ITEM")
+            Assert.True(packs.Rows.Count >= 2)
+            Assert.Equal(4D, CDec(packs.Rows(0)(0)))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            Try
+                msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f)
+                    TypeIn(f, "TbxOrderSheetNo", "T04OS2", True)
+                    TypeIn(f, "CboJobNo", "1", True)
+                    Click(f, "BtnCancel")
+                End Sub)
+            Finally
+                Ui.MessageAnswer = DialogResult.OK
+            End Try
+            Assert.Contains("Data Cancelled.", msgs)
+            Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = 'T04OS2'").Rows(0)(0).ToString())
+            Assert.Equal(0, Sql("SELECT 1 FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = 'T04OS2'").Rows.Count)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Cutting order: an unknown order sheet is refused.
+    <Fact>
+    Public Sub CSCTO_UnknownOrderSheetIsRefused()
+        Connect()
+        Dim msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f) TypeIn(f, "TbxOrderSheetNo", "T04NONE", True))
+        Assert.Contains("This [Order Sheet No.]not Found.", msgs)
     End Sub
 
     ' Plan: the search lists the unplanned cutting order with its item totals.
