@@ -373,7 +373,7 @@ Partial Public Class CSSOS
 
 #End Region
 
-    Private Sub GridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.Click
+    Private Sub GridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.Click, GridView1.FocusedRowChanged
         ' Clicks are handled only while the grid control has focus.
         If Not GridControl1.IsFocused Then Exit Sub
         If DataTable1.Rows.Count > 0 Then
@@ -411,5 +411,87 @@ Partial Public Class CSSOS
         Else
             BtnUpdateRow.Visible = False
         End If
+    End Sub
+    Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
+        ClearControl()
+        TbxCUST_PO_NO.Text = ""
+        TbxCUST_PO_NO.Focus()
+    End Sub
+
+    ' The lines are saved through CS_ORDER_SHEET_DETAIL, as CSSMOS saves its lines: one per job of
+    ' the customer P/O, with the header's delivery date.
+    Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+        If Not ValidatedSave() Then Exit Sub
+        Try
+            sqlconn.Open()
+            Dim tran As SqlTransaction = sqlconn.BeginTransaction
+            For Each r As DataRow In DataTable1.Rows
+                Dim cmd As SqlCommand = sqlconn.CreateCommand
+                cmd.Transaction = tran
+                cmd.CommandType = CommandType.StoredProcedure
+                cmd.CommandText = "[CS_ORDER_SHEET_DETAIL]"
+                cmd.Parameters.AddWithValue("@CUST_PO_NO", TbxCUST_PO_NO.Text.Trim())
+                cmd.Parameters.AddWithValue("@PART_CODE", r("PART_CODE"))
+                cmd.Parameters.AddWithValue("@JOB_NO", r("JOBNO"))
+                cmd.Parameters.AddWithValue("@JOB_TYPE", r("PROCESS"))
+                cmd.Parameters.AddWithValue("@DELIVERY_TYPE", r("DELIVERY"))
+                cmd.Parameters.AddWithValue("@DELIVERY_TO", TbxHandTo.Text.Trim())
+                cmd.Parameters.AddWithValue("@DELIVERY_DATE", TbxDeliveryDate.Text.Trim())
+                cmd.Parameters.AddWithValue("@DELIVERY_TIME", r("DELIVERY_TIME"))
+                cmd.Parameters.AddWithValue("@EYE", r("EYE"))
+                cmd.Parameters.AddWithValue("@SCRAP_TO", r("SCRAP"))
+                cmd.Parameters.AddWithValue("@TRUCK_PRICE", r("TRUCK"))
+                cmd.Parameters.AddWithValue("@REMARK", r("REMARK"))
+                cmd.Parameters.AddWithValue("@MAT_NO", r("MAT_NO"))
+                cmd.Parameters.AddWithValue("@USE_PC", r("QTY"))
+                cmd.Parameters.AddWithValue("@USE_WT", r("WT"))
+                cmd.Parameters.AddWithValue("@MAT_COST", r("MAT_COST"))
+                cmd.Parameters.AddWithValue("@SCRAP_RATIO", r("SCRAP_RATIO"))
+                cmd.Parameters.AddWithValue("@SELL_PRICE", r("SELL_PRICE"))
+                cmd.Parameters.AddWithValue("@RAW_PROFIT", Val(r("SELL_PRICE").ToString()) - Val(r("MAT_COST").ToString()))
+                cmd.Parameters.AddWithValue("@USER_ID", LoginUser)
+                cmd.ExecuteNonQuery()
+            Next
+            tran.Commit()
+            MsgBox("Data Save Completed.")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            sqlconn.Close()
+        End Try
+    End Sub
+
+    Private Sub CboPartCode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboPartCode.Leave
+        If CboPartCode.Text.Trim() = "" Then Exit Sub
+        GetPartCodeDetail(CboPartCode.Text.Trim())
+    End Sub
+
+    Private Sub TbxPONo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxPONo.Leave
+        GenLotNoLue(TbxPONo.Text.Trim())
+    End Sub
+
+    Private Sub LueLotNo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles LueLotNo.Leave
+        GenMatNoCbo(TbxPONo.Text.Trim(), LueLotNo.Text.Trim())
+    End Sub
+
+    ' The unit price of the chosen coil feeds the material cost.
+    Private Sub CboMatNo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboMatNo.Leave
+        If CboMatNo.Text.Trim() = "" Then Exit Sub
+        Try
+            sqlconn.Open()
+            Dim cmd As SqlCommand = sqlconn.CreateCommand()
+            cmd.CommandText = "select UNIT_PRICE_THB from CS_MOTHER_COIL where MAT_NO = @MAT_NO"
+            cmd.Parameters.AddWithValue("@MAT_NO", CboMatNo.Text.Trim())
+            TbxUnitPrice.EditValue = Val(If(cmd.ExecuteScalar(), "").ToString())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            sqlconn.Close()
+        End Try
+        CalMatCost()
+    End Sub
+
+    Private Sub CalMatCost_Event(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxWt.Leave, TbxSellPrice.Leave, SpnScrapRatio.Leave, SpnScrapRatio.ButtonClick
+        CalMatCost()
     End Sub
 End Class
