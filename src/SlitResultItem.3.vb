@@ -192,10 +192,10 @@ Partial Public Class SlitResultItem
 
     Public Sub ChangeOD()
         ' Outer diameters are rounded to whole units, and weights are recalculated afterwards.
-        TbxODCFG.Text = Decimal.Round(FinalOD(Val(TbxUseLCFG.Text.Trim), GetThick(TbxSizeCFG.Text.Trim), Val(TbxIDCFG.Text.Trim)), 0)
-        TbxODNFG.Text = Decimal.Round(FinalOD(Val(TbxUseLNFG.Text.Trim), GetThick(TbxSizeNFG.Text.Trim), Val(TbxIDNFG.Text.Trim)), 0)
-        TbxODTM.Text = Decimal.Round(FinalOD(Val(TbxUseLTM.Text.Trim), GetThick(TbxSizeTM.Text.Trim), Val(TbxIDTM.Text.Trim)), 0)
-        TbxODKFG.Text = Decimal.Round(FinalOD(Val(TbxUseLKFG.Text.Trim), GetThick(tbxSizeKFG.Text.Trim), Val(TbxIDKFG.Text.Trim)), 0)
+        TbxODCFG.Text = Decimal.Round(GlobalFunction.FinalOD(Val(TbxUseLCFG.Text.Trim), GetThick(TbxSizeCFG.Text.Trim), Val(TbxIDCFG.Text.Trim)), 0)
+        TbxODNFG.Text = Decimal.Round(GlobalFunction.FinalOD(Val(TbxUseLNFG.Text.Trim), GetThick(TbxSizeNFG.Text.Trim), Val(TbxIDNFG.Text.Trim)), 0)
+        TbxODTM.Text = Decimal.Round(GlobalFunction.FinalOD(Val(TbxUseLTM.Text.Trim), GetThick(TbxSizeTM.Text.Trim), Val(TbxIDTM.Text.Trim)), 0)
+        TbxODKFG.Text = Decimal.Round(GlobalFunction.FinalOD(Val(TbxUseLKFG.Text.Trim), GetThick(tbxSizeKFG.Text.Trim), Val(TbxIDKFG.Text.Trim)), 0)
         ChangeWt()
     End Sub
 

@@ -41,7 +41,9 @@ Public Class Part4OrderTests
         Sql("DELETE FROM CS_PLANNING WHERE MC_CODE LIKE 'T04%' OR ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
-        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%' OR CUST_CODE = 'T04C'")
+        Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE CUST_CODE = 'T04C'")
+        Sql("DELETE FROM CS_TEMP_MATERIAL WHERE CUST_CODE = 'T04C'")
         Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE LIKE 'T04%'")
@@ -154,6 +156,65 @@ Public Class Part4OrderTests
         Connect()
         Dim msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f) TypeIn(f, "TbxOrderSheetNo", "T04NONE", True))
         Assert.Contains("This [Order Sheet No.]not Found.", msgs)
+    End Sub
+
+    ' The order sheet screen needs a sale type (4 is its default) and a delivery type; master rows
+    ' the schema does not seed. Test rows are named T04 and removed by DropTypes.
+    Private Shared Sub AddTypes()
+        If Sql("SELECT 1 FROM CS_SALE_TYPE WHERE TYPE_ID = '4'").Rows.Count = 0 Then Sql("INSERT INTO CS_SALE_TYPE (TYPE_ID, SALE_TYPE) VALUES ('4', 'T04 SALE')")
+        If Sql("SELECT 1 FROM CS_DELIVERY_TYPE").Rows.Count = 0 Then Sql("INSERT INTO CS_DELIVERY_TYPE (TYPE_ID, DELIVERY_TYPE) VALUES ('1', 'T04 DELIVERY')")
+    End Sub
+
+    Private Shared Sub DropTypes()
+        Sql("DELETE FROM CS_SALE_TYPE WHERE SALE_TYPE = 'T04 SALE'")
+        Sql("DELETE FROM CS_DELIVERY_TYPE WHERE DELIVERY_TYPE = 'T04 DELIVERY'")
+    End Sub
+
+    ' Order sheet: a slit job of one coil with one result item is added; the sheet gets its 'OS'
+    ' number and the coil's planned remain is taken.
+    <Fact>
+    Public Sub CSSMOS2_AddSlitJob()
+        Connect()
+        CleanUp()
+        Try
+            AddSlitJob()
+            AddTypes()
+            Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = 'T04OS2'")
+            Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO = 'T04OS2'")
+            Sql("UPDATE CS_MOTHER_COIL SET IN_FLAG = '*', P_REMAIN_QTY = 1, P_REMAIN_WT = 5000 WHERE MAT_NO = 'T04COIL'")
+            Dim sheet As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                TypeIn(f, "TbxOrderCustCode", "T04C", True)
+                DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = "1"
+                TypeIn(f, "Slit_TbxPalleteNoSearch", "T04COIL", True)
+                TypeIn(f, "Slit_TbxUseQty", "1", True)
+                Dim item = Field(f, "SlitResultItem1")
+                CallByName(item, "ResultAs", CallType.Let, "NFG")
+                Click(f, "BtnAdd")
+                sheet = DirectCast(Field(f, "TbxORDER_SHEET_NO"), Control).Text
+            End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            Assert.StartsWith("OS", sheet)
+            Assert.Equal("1", Sql("SELECT JOB_TYPE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
+            Assert.Equal(1, Sql("SELECT 1 FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO = @n AND RESULT_TYPE = 'NFG'", "@n", sheet).Rows.Count)
+            Assert.Equal(0D, CDec(Sql("SELECT P_REMAIN_QTY FROM CS_MOTHER_COIL WHERE MAT_NO = 'T04COIL'").Rows(0)(0)))
+        Finally
+            CleanUp()
+            DropTypes()
+        End Try
+    End Sub
+
+    ' Order sheet: adding a job with no customer is refused.
+    <Fact>
+    Public Sub CSSMOS2_AddWithoutCustomerIsRefused()
+        Connect()
+        AddTypes()
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f) Click(f, "BtnAdd"))
+            Assert.Contains("Please Fill [Customer] before Add.", msgs)
+        Finally
+            DropTypes()
+        End Try
     End Sub
 
     ' Plan: the search lists the unplanned cutting order with its item totals.
