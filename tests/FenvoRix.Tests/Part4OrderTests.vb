@@ -186,7 +186,11 @@ Public Class Part4OrderTests
             Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
                 TypeIn(f, "TbxOrderCustCode", "T04C", True)
                 DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = "1"
-                TypeIn(f, "Slit_TbxPalleteNoSearch", "T04COIL", True)
+                DirectCast(Field(f, "CboSaleType"), ComboBox).SelectedValue = "4"
+                ' Typed into the search box's own text box (a value set in code counts as already looked up).
+                Dim search = DirectCast(Field(f, "Slit_TbxPalleteNoSearch"), Control)
+                search.Controls.Find("PopUpTextBox", True)(0).Text = "T04COIL"
+                GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(search, {EventArgs.Empty})
                 TypeIn(f, "Slit_TbxUseQty", "1", True)
                 Dim item = Field(f, "SlitResultItem1")
                 CallByName(item, "ResultAs", CallType.Let, "NFG")
