@@ -290,6 +290,19 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
+    ' Plan: View shows the plan report of machine, date and shift without an error.
+    <Fact>
+    Public Sub CS_PLAN_ViewReport()
+        Connect()
+        Dim msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+            TypeIn(f, "CboCutMachine", "T04MC")
+            TypeIn(f, "CboShift", "D")
+            TypeIn(f, "TbxPlanDate", "5/1/2099")
+            Click(f, "BtnView")
+        End Sub)
+        Assert.Empty(msgs)
+    End Sub
+
     ' Plan: saving without a shift is refused and nothing is written.
     <Fact>
     Public Sub CS_PLAN_SaveWithoutShiftIsRefused()
