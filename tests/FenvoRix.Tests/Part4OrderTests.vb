@@ -171,7 +171,7 @@ Public Class Part4OrderTests
     End Sub
 
     ' Order sheet: a slit job of one coil with one result item is added; the sheet gets its 'OS'
-    ' number and the coil's planned remain is taken.
+    ' number and the coil's planned remain is taken. Del then removes the job and gives it back.
     <Fact>
     Public Sub CSSMOS2_AddSlitJob()
         Connect()
@@ -202,6 +202,22 @@ Public Class Part4OrderTests
             Assert.Equal("1", Sql("SELECT JOB_TYPE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
             Assert.Equal(1, Sql("SELECT 1 FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO = @n AND RESULT_TYPE = 'NFG'", "@n", sheet).Rows.Count)
             Assert.Equal(0D, CDec(Sql("SELECT P_REMAIN_QTY FROM CS_MOTHER_COIL WHERE MAT_NO = 'T04COIL'").Rows(0)(0)))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            Try
+                msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                    TypeIn(f, "TbxORDER_SHEET_NO", sheet, True)
+                    ' The job picked in the grid (its row focused, its number shown in the job box).
+                    CallByName(Field(f, "GridView1"), "FocusedRowHandle", CallType.Let, 0)
+                    TypeIn(f, "TbxJobNo", "1")
+                    Click(f, "BtnDel")
+                End Sub)
+            Finally
+                Ui.MessageAnswer = DialogResult.OK
+            End Try
+            Assert.Contains("Do You Want to Remove this Job ?", msgs)
+            Assert.Equal(0, Sql("SELECT 1 FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows.Count)
+            Assert.Equal(1D, CDec(Sql("SELECT P_REMAIN_QTY FROM CS_MOTHER_COIL WHERE MAT_NO = 'T04COIL'").Rows(0)(0)))
         Finally
             CleanUp()
             DropTypes()
