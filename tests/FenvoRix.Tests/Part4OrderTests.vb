@@ -108,7 +108,7 @@ Public Class Part4OrderTests
             "VALUES ('T04OS2', '1', 1, 'CFG', 'T04TM1', '1.0X600XCOIL', 10, 2400, 8, 1920)")
     End Sub
 
-    ' Cutting order: the slit job is looked up, its packs set from the slit item and saved; Cancel
+    ' Cutting order: the slit job is looked up, its packs set from the slit item, saved and viewed; Cancel
     ' then flags the order and removes its packs.
     <Fact>
     Public Sub CSCTO_SaveAndCancelSlitCuttingOrder()
@@ -125,8 +125,9 @@ Public Class Part4OrderTests
                 CallByName(Field(f, "SpnKeepPack"), "EditValue", CallType.Let, 1)
                 Click(f, "BtnSetPack")
                 Click(f, "BtnSave")
+                Click(f, "BtnView")
             End Sub)
-            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Equal({"Data Save Completed."}, msgs)
             Assert.Equal("T04MC", Sql("SELECT CUT_MACHINE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = 'T04OS2' AND CANCEL_FLAG IS NULL").Rows(0)(0).ToString())
             Dim packs = Sql("SELECT QTY FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = 'T04OS2' ORDER BY ITEM")
             Assert.True(packs.Rows.Count >= 2)
