@@ -24,12 +24,12 @@ Partial Public Class CSSM001
 
     End Sub
 
-    Private Sub CSSM001_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub CSSM001_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The menu entry is enabled again on close so this screen can be opened once more.
         My.Forms.MainMenu1.NavCSSM001.Enabled = True
     End Sub
 
-    Private Sub CSSM001_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CSSM001_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' The connection string must be set before the InitControl calls below, since each of them
         ' receives this connection.

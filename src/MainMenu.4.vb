@@ -227,6 +227,18 @@ Partial Public Class MainMenu
         Dim f As New CSP28 : f.Show() : NavCSP28.Enabled = False
 
     End Sub
+
+    Private Sub NavCSP14_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavCSP14.LinkClicked
+
+        Dim f As New CSP14 : f.Show() : NavCSP14.Enabled = False
+
+    End Sub
+
+    Private Sub NavCANCEL_DO_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavCANCEL_DO.LinkClicked
+
+        Dim f As New CANCEL_DO : f.Show() : NavCANCEL_DO.Enabled = False
+
+    End Sub
     Private Sub NavSTFG_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavSTFG.LinkClicked
 
         Dim f As New STFG : f.Show() : NavSTFG.Enabled = False
