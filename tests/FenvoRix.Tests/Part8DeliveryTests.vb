@@ -131,4 +131,150 @@ Public Class Part8DeliveryTests
         Assert.Contains("Please Fill [Cust P/O No.] before Save.", Messages())
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_DO WHERE CUST_CODE = 'T08C'")))
     End Sub
+    ' A D/O of the given pallets made as CSSMDO makes it; returns its number.
+    Private Shared Function MakeDo(ParamArray packs As String()) As String
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim h As New SqlCommand("CS_DO_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+            h.Parameters.AddWithValue("@P_DO_NO", DBNull.Value)
+            h.Parameters.AddWithValue("@P_DO_DATE", Date.Today)
+            h.Parameters.AddWithValue("@P_CUST_PO_NO", "T08PO1")
+            h.Parameters.AddWithValue("@P_CUST_CODE", "T08C")
+            h.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+            h.Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            h.ExecuteNonQuery()
+            Dim doNo = CStr(h.Parameters("@P_OUT_DO_NO").Value)
+            For i = 0 To packs.Length - 1
+                Dim d As New SqlCommand("CS_DO_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+                d.Parameters.AddWithValue("@P_DO_NO", doNo)
+                d.Parameters.AddWithValue("@P_ITEM", CStr(i + 1))
+                d.Parameters.AddWithValue("@P_PACK_NO", packs(i))
+                d.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+                d.ExecuteNonQuery()
+            Next
+            Return doNo
+        End Using
+    End Function
+
+    ' A pallet already out on a D/O cannot go on a second one: the detail procedure fails, so the
+    ' screen's transaction rolls back.
+    <Fact>
+    Public Sub DoDetail_RefusesPalletAlreadyOut()
+        MakeDo("T08P001")
+        Dim ex = Assert.ThrowsAny(Of SqlException)(Function() MakeDo("T08P001"))
+        Assert.Contains("not in stock", ex.Message)
+    End Sub
+
+    ' CSSMTF2: a transfer (internal D/O) of two pallets is saved, then cancelled.
+    <Fact>
+    Public Sub CSSMTF2_TransfersTwoPalletsAndCancels()
+        Dim f = OpenFrom(Of FenvoRix.CSSMTF2)(Menu1(), "NavCSSMTF2")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T08C")
+                   For Each p In {"T08P001", "T08P002"}
+                       Type(f, "GTbxPalleteNo", p)
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxTransferNo").Text)
+        Assert.Equal("2", CStr(Sql("SELECT DO_TYPE FROM CS_INTERNAL_DO WHERE DO_NO = '" & no & "'")))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG = '*' AND OUT_NO = '" & no & "'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG = '*' AND PACK_NO LIKE 'T08P%'")))
+    End Sub
+
+    ' CSP12: a D/O is posted with its delivery date, and the posting is undone.
+    <Fact>
+    Public Sub CSP12_PostsDeliveryAndUndoesIt()
+        Dim doNo = MakeDo("T08P001", "T08P002")
+        Dim f = OpenFrom(Of FenvoRix.CSP12)(Menu1(), "NavCSP12")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", doNo)
+                   Type(f, "TbxDeliveryDate", FenvoRix.DateFunction.THDateNow())
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'"))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_DATE IS NOT NULL AND OUT_NO = '" & doNo & "'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
+    End Sub
+
+    ' CSP12 refuses a delivery date before the D/O date.
+    <Fact>
+    Public Sub CSP12_RefusesDeliveryBeforeDoDate()
+        Dim doNo = MakeDo("T08P001")
+        Dim f = OpenFrom(Of FenvoRix.CSP12)(Menu1(), "NavCSP12")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", doNo)
+                   Type(f, "TbxDeliveryDate", Date.Today.AddDays(-40).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Delivery Date Must Newer than D/O Date.", Messages())
+        Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
+    End Sub
+
+    ' CANCEL_DO (old menu link, joined here): cancels an F/G D/O; a posted one cannot be cancelled.
+    <Fact>
+    Public Sub CANCEL_DO_CancelsUnpostedAndRefusesPosted()
+        Dim doNo = MakeDo("T08P001")
+        Dim posted = MakeDo("T08P002")
+        Sql("UPDATE CS_DO SET DO_FLAG = '*' WHERE DO_NO = '" & posted & "'")
+        Dim f = OpenFrom(Of FenvoRix.CANCEL_DO)(Ui.Get(Function() CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form)), "NavCANCEL_DO")
+        Messages()
+        Ui.Run(Sub() Type(f, "TbxDONo", posted))
+        Assert.True(Ui.Get(Function() CType(Find(f, "ChkDO"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Assert.False(Ui.Get(Function() Find(f, "BtnCancel").Enabled))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", doNo)
+                   Click(f, "BtnCancel")
+               End Sub)
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'"))
+        Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P001'")))
+    End Sub
+
+    ' CSP28 (old menu): the focused line is taken off the D/O and its pallet is back in stock.
+    <Fact>
+    Public Sub CSP28_DeletesFocusedLineOfDo()
+        Dim doNo = MakeDo("T08P001", "T08P002")
+        Dim f = OpenFrom(Of FenvoRix.CSP28)(Ui.Get(Function() CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form)), "NavCSP28")
+        Messages()
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", doNo)
+                   Dim g = DirectCast(DirectCast(Find(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
+                   g.FocusedRowHandle = 1
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal("T08P001", CStr(Sql("SELECT PACK_NO FROM CS_DO_ITEM WHERE DO_NO = '" & doNo & "'")))
+        Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P002'")))
+    End Sub
+
+    ' CSSM001 (its Load now runs): the sale report lists the coil and its two pallets.
+    <Fact>
+    Public Sub CSSM001_ViewsSaleReportOfCustomer()
+        Dim f = OpenFrom(Of FenvoRix.CSSM001)(Menu1(), "NavCSSM001")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "TbxBDate").Text = Date.Today.AddDays(-5).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+                   Find(f, "TbxEndDate").Text = FenvoRix.DateFunction.THDateNow()
+                   Find(f, "TbxCustCode").Text = "T08C"
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim packs = Ui.Get(Function() f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("PACK_NO").ToString()).OrderBy(Function(x) x).ToArray())
+        Assert.Equal({"T08P001", "T08P002"}, packs)
+    End Sub
 End Class
