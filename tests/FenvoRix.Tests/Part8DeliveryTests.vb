@@ -49,6 +49,7 @@ Public Class Part8DeliveryTests
         Sql("DELETE FROM CS_CUST_PO WHERE CUST_CODE = 'T08C'")
         Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T08%' OR CUST_CODE = 'T08C'")
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T08%'")
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T08PC1'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T08M'")
         Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T08C'")
     End Sub
@@ -276,5 +277,39 @@ Public Class Part8DeliveryTests
         Assert.Equal("", Messages())
         Dim packs = Ui.Get(Function() f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("PACK_NO").ToString()).OrderBy(Function(x) x).ToArray())
         Assert.Equal({"T08P001", "T08P002"}, packs)
+    End Sub
+    ' CSCPO: a customer P/O of two lines is saved under a new number.
+    <Fact>
+    Public Sub CSCPO_SavesCustomerPOWithTwoLines()
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, PART_NO, MAT_CODE, LAST_SIZE) VALUES ('T08PC1', 'T08PN1', 'T08M', '1X100X200')")
+        Dim f = OpenFrom(Of FenvoRix.CSCPO)(Menu1(), "NavCSCPO")
+        Messages()
+        Dim today = FenvoRix.DateFunction.THDateNow()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T08C")
+                   Type(f, "TbxCustPoRefNo", "T08REF")
+                   Type(f, "TbxQuotationNo", "T08Q")
+                   Type(f, "TbxOrderDate", today)
+                   Type(f, "TbxDeliveryPlace", "T08 PLACE")
+                   For Each qty In {"10", "20"}
+                       Type(f, "GTbxSpec", "T08SPEC")
+                       Type(f, "GTbxThick", "1")
+                       Type(f, "GTbxMatCode", "T08M")
+                       Type(f, "GTbxSize", "1X100X200")
+                       CType(Find(f, "GTbxPartCode"), DevExpress.XtraEditors.LookUpEdit).EditValue = "T08PC1"
+                       Type(f, "GTbxPartCode", "T08PC1")
+                       CType(Find(f, "GCboUnitPrice"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 0
+                       Type(f, "GTbxQty", qty)
+                       Type(f, "GTbxWt", "500")
+                       Type(f, "GTbxUnitPrice", "20")
+                       Type(f, "GtbxDeliveryDate", today)
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxCUST_PO_NO").Text)
+        Assert.StartsWith("CPO", no)
+        Assert.Equal(30, CInt(Sql("SELECT SUM(QTY) FROM CS_CUST_PO_ITEM WHERE CUST_PO_NO = '" & no & "' AND PART_CODE = 'T08PC1' AND AMOUNT = 10000")))
     End Sub
 End Class
