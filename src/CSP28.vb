@@ -84,7 +84,7 @@ Public Class CSP28
     Private Sub LoadItems()
         DataSet1.Clear()
         Try
-            Dim da As New SqlClient.SqlDataAdapter(" SELECT ISNULL(DI.PACK_NO, DI.MAT_NO) PACK_NO, DI.MAT_CODE, DI.SIZE, DI.DO_QTY, DI.DO_WT FROM " & _
+            Dim da As New SqlClient.SqlDataAdapter(" SELECT DI.PACK_NO, DI.MAT_CODE, DI.SIZE, DI.DO_QTY, DI.DO_WT FROM " & _
                                                    IIf(Internal(), "CS_INTERNAL_DO_ITEM", "CS_DO_ITEM") & " DI " & _
                                                    " WHERE DI.CANCEL_FLAG IS NULL AND DI.DO_NO = @DO_NO ORDER BY DI.ITEM ", sqlconn)
             da.SelectCommand.Parameters.AddWithValue("@DO_NO", TbxDONo.Text.Trim)

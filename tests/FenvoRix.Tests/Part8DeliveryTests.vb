@@ -43,6 +43,8 @@ Public Class Part8DeliveryTests
     Private Shared Sub CleanUp()
         Sql("DELETE FROM CS_DO_ITEM WHERE DO_NO IN (SELECT DO_NO FROM CS_DO WHERE CUST_CODE = 'T08C')")
         Sql("DELETE FROM CS_DO WHERE CUST_CODE = 'T08C'")
+        Sql("DELETE FROM CS_DO_TEMP_ITEM WHERE DO_NO IN (SELECT DO_NO FROM CS_DO_TEMP WHERE CUST_CODE = 'T08C')")
+        Sql("DELETE FROM CS_DO_TEMP WHERE CUST_CODE = 'T08C'")
         Sql("DELETE FROM CS_INTERNAL_DO_ITEM WHERE DO_NO IN (SELECT DO_NO FROM CS_INTERNAL_DO WHERE CUST_CODE = 'T08C')")
         Sql("DELETE FROM CS_INTERNAL_DO WHERE CUST_CODE = 'T08C'")
         Sql("DELETE FROM CS_CUST_PO_ITEM WHERE CUST_PO_NO IN (SELECT CUST_PO_NO FROM CS_CUST_PO WHERE CUST_CODE = 'T08C')")
@@ -311,5 +313,67 @@ Public Class Part8DeliveryTests
         Dim no = Ui.Get(Function() Find(f, "TbxCUST_PO_NO").Text)
         Assert.StartsWith("CPO", no)
         Assert.Equal(30, CInt(Sql("SELECT SUM(QTY) FROM CS_CUST_PO_ITEM WHERE CUST_PO_NO = '" & no & "' AND PART_CODE = 'T08PC1' AND AMOUNT = 10000")))
+    End Sub
+    ' CSSMTM: a temporary D/O notes two pallets without taking them out of stock.
+    <Fact>
+    Public Sub CSSMTM_SavesTemporaryDoWithoutMovingStock()
+        Dim f = OpenFrom(Of FenvoRix.CSSMTM)(Menu1(), "NavCSSMTM")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   For Each p In {"T08P001", "T08P002"}
+                       Type(f, "GTbxPalleteNo", p)
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.StartsWith("TT", no)
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_DO_TEMP_ITEM WHERE DO_NO = '" & no & "'")))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG = '*' AND PACK_NO LIKE 'T08P%'")))
+    End Sub
+
+    ' CSSMDO3: a D/O of a mother coil takes the coil out of stock; the D/O reloads with it.
+    <Fact>
+    Public Sub CSSMDO3_SavesCoilDeliveryAndReloadsIt()
+        Dim f = OpenFrom(Of FenvoRix.CSSMDO3)(Menu1(), "NavCSSMDO3")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   Type(f, "GTbxPalleteNo", "T08MAT1")
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.Equal("*", Sql("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1' AND DO_NO = '" & no & "'"))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxDONo", no)
+               End Sub)
+        Assert.Equal("T08MAT1", Ui.Get(Function() f.DataTable1.Rows(0)("PALLETE_NO").ToString()))
+    End Sub
+
+    ' CSSMTF1: a transfer of a mother coil (internal D/O type 1) is saved; a coil already out is not found.
+    <Fact>
+    Public Sub CSSMTF1_TransfersCoilOnce()
+        Dim f = OpenFrom(Of FenvoRix.CSSMTF1)(Menu1(), "NavCSSMTF1")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T08C")
+                   Type(f, "GTbxMatNo", "T08MAT1")
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxTransferNo").Text)
+        Assert.Equal("1", CStr(Sql("SELECT DO_TYPE FROM CS_INTERNAL_DO WHERE DO_NO = '" & no & "'")))
+        Assert.Equal(no, CStr(Sql("SELECT DO_NO FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "GTbxMatNo", "T08MAT1")
+               End Sub)
+        Assert.Contains("not Found", Messages())
     End Sub
 End Class
