@@ -51,6 +51,7 @@ Public Class Part8DeliveryTests
         Sql("DELETE FROM CS_CUST_PO WHERE CUST_CODE = 'T08C'")
         Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T08%' OR CUST_CODE = 'T08C'")
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T08%'")
+        Sql("DELETE FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO LIKE 'T08%'")
         Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T08PC1'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T08M'")
         Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T08C'")
@@ -375,5 +376,25 @@ Public Class Part8DeliveryTests
                    Type(f, "GTbxMatNo", "T08MAT1")
                End Sub)
         Assert.Contains("not Found", Messages())
+    End Sub
+    ' CSPD: a coil is delivered directly: it becomes a pack of the process, already out, and the coil is used up.
+    <Fact>
+    Public Sub CSPD_DeliversCoilDirectly()
+        Sql("UPDATE CS_MOTHER_COIL SET P_REMAIN_WT = REMAIN_WT, COMMODITY = 'T08' WHERE MAT_NO = 'T08MAT1'")
+        Sql("INSERT INTO CS_MOTHER_COIL_ITEM (MAT_NO, ITEM) VALUES ('T08MAT1', 1)")
+        Dim f = OpenFrom(Of FenvoRix.CSPD)(Menu1(), "NavCSPD")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TextBoxSearchPFRF1", "T08MAT1")
+                   Type(f, "TbxOrderNo", "T08PO1")
+                   Click(f, "SimpleButton6")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.StartsWith("DD", no)
+        Assert.Equal(3000, CInt(Sql("SELECT OUT_WT FROM CS_FINISH_GOODS WHERE IN_NO = '" & no & "' AND OUT_FLAG = '*' AND MAT_NO = 'T08MAT1'")))
+        Assert.Equal(0, CInt(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
+        Assert.Equal(no, CStr(Sql("SELECT OUT_NO FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO = 'T08MAT1'")))
     End Sub
 End Class
