@@ -54,6 +54,7 @@ Public Class Part8DeliveryTests
         Sql("DELETE FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO LIKE 'T08%'")
         Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T08PC1'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T08M'")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T08W'")
         Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T08C'")
     End Sub
 
@@ -396,5 +397,55 @@ Public Class Part8DeliveryTests
         Assert.Equal(3000, CInt(Sql("SELECT OUT_WT FROM CS_FINISH_GOODS WHERE IN_NO = '" & no & "' AND OUT_FLAG = '*' AND MAT_NO = 'T08MAT1'")))
         Assert.Equal(0, CInt(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
         Assert.Equal(no, CStr(Sql("SELECT OUT_NO FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO = 'T08MAT1'")))
+    End Sub
+    ' CSP08D (code written after CSP08): a truck-charge D/O of two packs is saved under the number typed,
+    ' with the packs' warehouse; without a customer it is refused.
+    <Fact>
+    Public Sub CSP08D_SavesDoOfTwoPacksAndRefusesWithoutCustomer()
+        Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T08W', 'T08 WH')")
+        Dim f = OpenFrom(Of FenvoRix.CSP08D)(Menu1(), "NavCSP08D")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", "T08DO1")
+                   Type(f, "TbxDODate", FenvoRix.DateFunction.THDateNow())
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Cust Code", Messages())
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T08C")
+                   For Each p In {"T08P001", "T08P002"}
+                       Type(f, "GTbxPackNo", p)
+                       Type(f, "GTbxWHCode", "T08W")
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", Messages())
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_DO_ITEM WHERE DO_NO = 'T08DO1'")))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE WH_CODE = 'T08W' AND OUT_NO = 'T08DO1'")))
+    End Sub
+
+    ' CSP14 (old menu link, joined here): a consigned D/O is posted with its delivery date and the posting deleted.
+    <Fact>
+    Public Sub CSP14_PostsConsignedDoAndDeletesPosting()
+        Dim doNo = MakeDo("T08P001")
+        Sql("UPDATE CS_DO SET CONSIGN_FLAG = '*' WHERE DO_NO = '" & doNo & "'")
+        Dim f = OpenFrom(Of FenvoRix.CSP14)(Ui.Get(Function() CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form)), "NavCSP14")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", doNo)
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [Delivery Date] before Save.", Messages())
+        Ui.Run(Sub()
+                   Find(f, "TbxDeliveryDate").Text = FenvoRix.DateFunction.THDateNow()
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'"))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub() Click(f, "BtnDelete"))
+        Assert.Contains("Data Deleted.", Messages())
+        Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
     End Sub
 End Class
