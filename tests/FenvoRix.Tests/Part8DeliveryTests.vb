@@ -448,4 +448,30 @@ Public Class Part8DeliveryTests
         Assert.Contains("Data Deleted.", Messages())
         Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
     End Sub
+    ' CSSMDO_OT (old menu): a D/O of old stock makes its pack, already out; the cancel removes it again.
+    <Fact>
+    Public Sub CSSMDO_OT_SavesOldStockDoAndCancelsIt()
+        Dim f = OpenFrom(Of FenvoRix.CSSMDO_OT)(Ui.Get(Function() CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form)), "NavCSSMDO_OT")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   Type(f, "GTbxPalleteNo", "T08OLD1")
+                   Type(f, "GTbxMatNo", "T08MATOLD")
+                   Type(f, "GTbxSpec", "T08SPEC")
+                   Type(f, "GTbxMatCode", "T08M")
+                   Type(f, "GTbxSize", "1X100X200")
+                   Type(f, "GTbxQty", "5")
+                   Type(f, "GTbxWt", "100")
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.Equal("5", CStr(Sql("SELECT DO_TYPE FROM CS_DO WHERE DO_NO = '" & no & "'")))
+        Assert.Equal(100, CInt(Sql("SELECT OUT_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08OLD1' AND OUT_NO = '" & no & "'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08OLD1'")))
+    End Sub
 End Class
