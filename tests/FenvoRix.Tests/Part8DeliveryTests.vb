@@ -474,4 +474,37 @@ Public Class Part8DeliveryTests
         Assert.Contains("Data Cancelled.", Messages())
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08OLD1'")))
     End Sub
+    ' CSP24: a coil transfer (internal D/O type 1, as CSSMTF1 saves it) is posted with a delivery date
+    ' later than its D/O date, in the same month.
+    <Fact>
+    Public Sub CSP24_PostsInternalDo()
+        Dim no As String
+        Dim doDate = If(Date.Today.Day = 1, Date.Today, Date.Today.AddDays(-1))
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim h As New SqlCommand("CS_IDO2_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+            h.Parameters.AddWithValue("@P_DO_DATE", doDate)
+            h.Parameters.AddWithValue("@P_CUST_CODE", "T08C")
+            h.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+            h.Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            h.ExecuteNonQuery()
+            no = CStr(h.Parameters("@P_OUT_DO_NO").Value)
+            Dim d As New SqlCommand("CS_IDO2_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+            d.Parameters.AddWithValue("@P_DO_NO", no)
+            d.Parameters.AddWithValue("@P_ITEM", "1")
+            d.Parameters.AddWithValue("@P_MAT_NO", "T08MAT1")
+            d.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+            d.ExecuteNonQuery()
+        End Using
+        Dim f = OpenFrom(Of FenvoRix.CSP24)(Menu1(), "NavCSP24")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", no)
+                   Type(f, "TbxDeliveryDate", doDate.AddDays(1).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT DO_FLAG FROM CS_INTERNAL_DO WHERE DO_NO = '" & no & "'"))
+        Assert.False(IsDBNull(Sql("SELECT OUT_DATE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
+    End Sub
 End Class
