@@ -507,4 +507,45 @@ Public Class Part8DeliveryTests
         Assert.Equal("*", Sql("SELECT DO_FLAG FROM CS_INTERNAL_DO WHERE DO_NO = '" & no & "'"))
         Assert.False(IsDBNull(Sql("SELECT OUT_DATE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
+    ' CSSMDO4: a special-case D/O (type 3) of lines as typed; a line naming a pack takes its weight out of it.
+    <Fact>
+    Public Sub CSSMDO4_SavesSpecialDoOfTypedLines()
+        Dim f = OpenFrom(Of FenvoRix.CSSMDO4)(Menu1(), "NavCSSMDO4")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T08C")
+                   For Each p In {"T08SP1", "T08P001"}
+                       Type(f, "GTbxPalleteNo", p)
+                       Type(f, "GTbxQty", "1")
+                       Type(f, "GTbxWt", "200")
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.Equal("3", CStr(Sql("SELECT DO_TYPE FROM CS_DO WHERE DO_NO = '" & no & "'")))
+        Assert.Equal(400, CInt(Sql("SELECT SUM(DO_WT) FROM CS_DO_ITEM WHERE DO_NO = '" & no & "'")))
+        Assert.Equal(300, CInt(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P001'")))
+    End Sub
+
+    ' CSSMDO2: a subcon D/O of consigned pallets is saved as consigned.
+    <Fact>
+    Public Sub CSSMDO2_SavesSubconDo()
+        Sql("UPDATE CS_FINISH_GOODS SET CONSIGN_FLAG = '*' WHERE PACK_NO LIKE 'T08P%'")
+        Dim f = OpenFrom(Of FenvoRix.CSSMDO2)(Menu1(), "NavCSSMDO2")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   For Each p In {"T08P001", "T08P002"}
+                       Type(f, "GTbxPalleteNo", p)
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.Equal("*", Sql("SELECT CONSIGN_FLAG FROM CS_DO WHERE DO_NO = '" & no & "'"))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_NO = '" & no & "'")))
+    End Sub
 End Class
