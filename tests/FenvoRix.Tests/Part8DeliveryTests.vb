@@ -548,4 +548,49 @@ Public Class Part8DeliveryTests
         Assert.Equal("*", Sql("SELECT CONSIGN_FLAG FROM CS_DO WHERE DO_NO = '" & no & "'"))
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_NO = '" & no & "'")))
     End Sub
+    ' CSSMDO: a D/O is made from a temporary D/O (number + Enter) and viewed; the temporary D/O cannot be issued twice.
+    <Fact>
+    Public Sub CSSMDO_IssuesTemporaryDoOnceAndViewsIt()
+        Dim temp As String
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim h As New SqlCommand("CS_DO_TEMP_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+            h.Parameters.AddWithValue("@P_DO_DATE", Date.Today)
+            h.Parameters.AddWithValue("@P_CUST_PO_NO", "T08PO1")
+            h.Parameters.AddWithValue("@P_CUST_CODE", "T08C")
+            h.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+            h.Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            h.ExecuteNonQuery()
+            temp = CStr(h.Parameters("@P_OUT_DO_NO").Value)
+            For Each p In {"T08P001", "T08P002"}
+                Dim d As New SqlCommand("CS_DO_TEMP_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+                d.Parameters.AddWithValue("@P_DO_NO", temp)
+                d.Parameters.AddWithValue("@P_ITEM", p.Substring(6))
+                d.Parameters.AddWithValue("@P_PACK_NO", p)
+                d.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+                d.ExecuteNonQuery()
+            Next
+        End Using
+        Dim f = OpenFrom(Of FenvoRix.CSSMDO)(Menu1(), "NavCSSMDO")
+        Messages()
+        Dim enter = Sub()
+                        Dim c = Find(f, "TbxTempDoNo")
+                        c.Focus()
+                        c.Text = temp
+                        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+                    End Sub
+        Ui.Run(Sub()
+                   enter()
+                   Click(f, "BtnSave")
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_NO = '" & no & "'")))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   enter()
+               End Sub)
+        Assert.Contains("already issued D/O " & no, Messages())
+    End Sub
 End Class
