@@ -448,10 +448,20 @@ Public Class Part8DeliveryTests
         Assert.Contains("Data Deleted.", Messages())
         Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
     End Sub
-    ' CSSMDO_OT (old menu): a D/O of old stock makes its pack, already out; the cancel removes it again.
+    ' CSSMDO_OT and CSSMDO2_OT (subcon), old menu: a D/O of old stock makes its pack, already out; the
+    ' cancel removes it again.
     <Fact>
     Public Sub CSSMDO_OT_SavesOldStockDoAndCancelsIt()
-        Dim f = OpenFrom(Of FenvoRix.CSSMDO_OT)(Ui.Get(Function() CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form)), "NavCSSMDO_OT")
+        OldStockDo(Of FenvoRix.CSSMDO_OT)("NavCSSMDO_OT", "")
+    End Sub
+
+    <Fact>
+    Public Sub CSSMDO2_OT_SavesSubconOldStockDoAndCancelsIt()
+        OldStockDo(Of FenvoRix.CSSMDO2_OT)("NavCSSMDO2_OT", "*")
+    End Sub
+
+    Private Sub OldStockDo(Of T As Form)(link As String, consign As String)
+        Dim f = OpenFrom(Of T)(Ui.Get(Function() CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form)), link)
         Messages()
         Ui.Run(Sub()
                    Type(f, "TbxCustPoNo", "T08PO1")
@@ -469,6 +479,7 @@ Public Class Part8DeliveryTests
         Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
         Assert.Equal("5", CStr(Sql("SELECT DO_TYPE FROM CS_DO WHERE DO_NO = '" & no & "'")))
         Assert.Equal(100, CInt(Sql("SELECT OUT_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08OLD1' AND OUT_NO = '" & no & "'")))
+        Assert.Equal(consign, CStr(Sql("SELECT IFNULL(CONSIGN_FLAG, '') FROM CS_DO WHERE DO_NO = '" & no & "'")))
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Run(Sub() Click(f, "BtnCancel"))
         Assert.Contains("Data Cancelled.", Messages())
