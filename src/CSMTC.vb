@@ -594,7 +594,7 @@ Public Class CSMTC
             sqlcmd.CommandType = CommandType.StoredProcedure
             sqlcmd.CommandText = "[CS_TRANFER_CANCEL]"
             sqlcmd.Parameters.AddWithValue("@P_PROCESS_NO", IIf(TbxProcessNo.Text.Trim = "", System.DBNull.Value, TbxProcessNo.Text.Trim))
-            sqlcmd.Parameters.AddWithValue("@P_PACK_NO", SqlDbType.VarChar)
+            sqlcmd.Parameters.AddWithValue("@P_PACK_NO", System.DBNull.Value)
             sqlcmd.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
             sqlcmd.Parameters.AddWithValue("@P_USER_ID", Configuration.LoginUser)
 

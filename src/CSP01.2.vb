@@ -324,7 +324,7 @@ Partial Public Class CSP01
         End Try
     End Sub
 
-    Private Sub GTbxCustomer_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GTbxCustomer_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GTbxCustomer.Leave
         If GTbxCustomer.Text.Trim = "" Then
             GTbxCustomer.Text = ""
             Exit Sub
