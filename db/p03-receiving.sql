@@ -594,3 +594,7 @@ BEGIN
 END //
 
 DELIMITER ;
+
+-- CSP02 and CSP02_SUBCON (its only readers) compare CS_YEAR.YEAR as text with the 4-digit year of a date:
+-- a whole number, not DECIMAL(18,4) ("2026.0000").
+ALTER TABLE CS_YEAR MODIFY COLUMN `YEAR` INT NULL;

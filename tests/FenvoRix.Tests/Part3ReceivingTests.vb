@@ -1,0 +1,309 @@
+' Part 3 (receiving, returns and stock moves): each job once as a user does it (type, leave the box,
+' click) against MariaDB through the SQL Server replacement, then the rules of the part's procedures.
+' They need MariaDB with db/ loaded, the replacement on 127.0.0.1:1433 and a display (xvfb-run).
+' Test rows use keys starting with T03 and are removed before and after.
+Imports System.Reflection
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part3ReceivingTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T03USER"
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim cmd As New SqlCommand(text, conn)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub CleanUp()
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T03%' OR IN_NO LIKE 'T03%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03%' OR MAT_NO LIKE 'T03%'")
+        Sql("DELETE FROM CS_MAT_TRANFER_ITEM WHERE PACK_NO LIKE 'T03%'")
+        Sql("DELETE FROM CS_MAT_TRANFER WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_CLAIM WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA LIKE 'T03%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03M'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T03C'")
+    End Sub
+
+    Private Shared Sub SetUp()
+        UseDatabase()
+        CleanUp()
+        Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T03A', 'T03 old'), ('T03B', 'T03 new')")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T03M', 'T03SPEC')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T03C', 'T03 customer')")
+    End Sub
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Sub Type(f As Form, name As String, value As String)
+        Dim c = Find(f, name)
+        c.Text = value
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Grid(f As Form, name As String) As GridView
+        Return DirectCast(DirectCast(Find(f, name), DevExpress.XtraGrid.GridControl).MainView, GridView)
+    End Function
+
+    ' Opens a screen from its MainMenu1 link, as the user does.
+    Private Shared Function FromMenu(Of T As Form)(link As String) As T
+        Return Ui.Get(Function()
+                          Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                          Dim nav = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(link, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                          Call New NavBarItemLink(nav).PerformClick()
+                          Return Application.OpenForms.OfType(Of T)().Last()
+                      End Function)
+    End Function
+
+    Private Shared Function Messages() As String()
+        SyncLock Ui.Messages
+            Dim all = Ui.Messages.ToArray()
+            Ui.Messages.Clear()
+            Return all
+        End SyncLock
+    End Function
+
+    ' Two coils are moved to a new stock area in one save.
+    <Fact>
+    Public Sub STMC_MovesCoilsToNewStockArea()
+        SetUp()
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, SIZE, REMAIN_QTY, REMAIN_WT, ST_AREA) VALUES ('T03MC1', '1X100XCOIL', 1, 500, 'T03A'), ('T03MC2', '1X100XCOIL', 1, 400, 'T03A')")
+        Dim f = FromMenu(Of FenvoRix.STMC)("NavSTMC")
+        Messages()
+        Ui.Run(Sub()
+                   Click(f, "BtnSave")
+                   Type(f, "TbxMatNo1", "T03MC1")
+                   Find(f, "LueNewST").Text = "T03B"
+                   Click(f, "BtnAdd")
+                   Type(f, "TbxMatNo1", "T03MC2")
+                   Find(f, "LueNewST").Text = "T03B"
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill Data before Save.", "Data Save Completed."}, Messages())
+        Assert.Equal("T03B", Sql("SELECT ST_AREA FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Assert.Equal("T03B", Sql("SELECT ST_AREA FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC2'"))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' A pack is moved to a new stock area; the old one is kept in OLD_ST_AREA.
+    <Fact>
+    Public Sub STFG_MovesPackToNewStockArea()
+        SetUp()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, CUST_CODE, SIZE, REMAIN_QTY, REMAIN_WT, ST_AREA) VALUES ('T03PK1', 'T03C', '1X100X200', 5, 100, 'T03A')")
+        Dim f = FromMenu(Of FenvoRix.STFG)("NavSTFG")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxPackNo1", "T03PK1")
+                   Click(f, "BtnAdd")
+                   Find(f, "LueNewST").Text = "T03B"
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [New ST] before Add.", "Data Save Completed."}, Messages())
+        Assert.Equal("T03B", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal("T03A", Sql("SELECT OLD_ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' A pallet and a coil are transferred under a new TR number and leave stock; Del. on the pallet
+    ' brings it back with its quantity and weight.
+    <Fact>
+    Public Sub CSMT_TransferTakesStockOutAndDelBringsItBack()
+        SetUp()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, P_REMAIN_QTY, P_REMAIN_WT) VALUES ('T03MC1', 'T03M', '1X100XCOIL', 1, 500, 1, 500, 1, 500)")
+        Dim f = FromMenu(Of FenvoRix.CSMT)("NavCSMT")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T03C")
+                   Type(f, "TbxPalette", "T03PK1")
+                   Click(f, "BtnAdd")
+                   Type(f, "TbxPalette", "T03MC1")
+                   Click(f, "BtnAdd")
+                   Find(f, "TbxPalette").Text = "T03MC1"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^TR\d{7}$", processNo)
+        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Assert.Equal(processNo, Sql("SELECT OUT_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal(0D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Grid(f, "GridControl1").FocusedRowHandle = 0
+                       Click(f, "BtnDel")
+                   End Sub)
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal(DBNull.Value, Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'")))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = '" & processNo & "'")))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' CSMTC: Del. takes one pallet out of a saved cut-stock transfer; the (hidden) Cancel button's
+    ' handler cancels the whole transfer: it sent the number 22 as the pack before, so nothing came back.
+    <Fact>
+    Public Sub CSMTC_DelReturnsOnePalletAndCancelReturnsTheRest()
+        SetUp()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100), ('T03PK2', 'T03M', '1X100X200', 2, 40, 2, 40)")
+        Dim processNo As String
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim h As New SqlCommand("CS_TRANFER_CUTSTOCK_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+            h.Parameters.AddWithValue("@P_CUST_CODE", "T03C")
+            h.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
+            h.Parameters.Add("@P_OUT_PROCESS_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            h.ExecuteNonQuery()
+            processNo = CStr(h.Parameters("@P_OUT_PROCESS_NO").Value)
+            For Each pack In {"T03PK1", "T03PK2"}
+                Dim d As New SqlCommand("CS_TRANFER_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+                d.Parameters.AddWithValue("@P_PROCESS_NO", processNo)
+                d.Parameters.AddWithValue("@P_ITEM", If(pack = "T03PK1", "1", "2"))
+                d.Parameters.AddWithValue("@P_MAT_NO", pack)
+                d.Parameters.AddWithValue("@P_MAT_CODE", "T03M")
+                d.Parameters.AddWithValue("@P_QTY", If(pack = "T03PK1", "5", "2"))
+                d.Parameters.AddWithValue("@P_WT", If(pack = "T03PK1", "100", "40"))
+                d.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
+                d.ExecuteNonQuery()
+            Next
+        End Using
+        Assert.Matches("^TC\d{7}$", processNo)
+        Dim f = FromMenu(Of FenvoRix.CSMTC)("NavCSMTC")
+        Messages()
+        Ui.Run(Sub() Type(f, "TbxProcessNo", processNo))
+        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Grid(f, "GridControl1").FocusedRowHandle = 0
+                       Click(f, "SimpleButton4")
+                   End Sub)
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_FLAG IS NOT NULL")))
+        Ui.Run(Sub()
+                   Find(f, "TbxProcessNo").Text = processNo
+                   GetType(FenvoRix.CSMTC).GetMethod("BtnCancel_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty})
+               End Sub)
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_MAT_TRANFER WHERE PROCESS_NO = '" & processNo & "'"))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_FLAG IS NOT NULL")))
+        Assert.Equal(40D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK2'")))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' CSP02: the lot of a P/O shows its received and pending coils; a ticked coil without its in date
+    ' is refused; a received coil that is unticked is saved as not received. (A ticked coil with its
+    ' date cannot be saved under the DevExpress stand-in: see the part's report, tbxYear.)
+    <Fact>
+    Public Sub CSP02_UntickedCoilIsNoLongerReceived()
+        SetUp()
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, SPEC, SIZE) VALUES ('T03PO', 1, 'T03SPEC', '1X100XCOIL')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, P_REMAIN_QTY, P_REMAIN_WT, IN_FLAG, IN_DATE, ST_AREA) VALUES " &
+            "('T03MC1', 'T03PO', '1', 'T03M', '1X100XCOIL', 1, 500, 1, 500, NULL, NULL, NULL), ('T03MC2', 'T03PO', '1', 'T03M', '1X100XCOIL', 1, 400, 1, 400, '*', '2031-01-05', 'T03A')")
+        Dim f = FromMenu(Of FenvoRix.CSP02)("NavCSP02")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T03PO")
+                   Type(f, "LueLotNo", "1")
+               End Sub)
+        Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl2").RowCount))
+        Dim table = Function(name As String) DirectCast(GetType(FenvoRix.CSP02).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+        Ui.Run(Sub()
+                   table("DataTable2").Rows(0).Item("IN_FLAG") = "*"
+                   Click(f, "BtnSave")
+                   table("DataTable2").Rows(0).Item("IN_FLAG") = DBNull.Value
+                   table("DataTable1").Rows(0).Item("IN_FLAG") = DBNull.Value
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Actual IN Date] in Table before Save.", "Data Save Completed."}, Messages())
+        Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC2'"))
+        Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        CleanUp()
+    End Sub
+
+    ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
+    ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
+    <Fact>
+    Public Sub ReceivingPlan_NumbersCoilsAndKeepsReceivedOnes()
+        SetUp()
+        Dim matNo As String
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim d As New SqlCommand("CSP01_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+            d.Parameters.AddWithValue("@p_inputdate", "2031-03-04")
+            d.Parameters.AddWithValue("@p_po_no", "T03PO")
+            d.Parameters.AddWithValue("@p_lot_no", "1")
+            d.Parameters.AddWithValue("@p_mat_code", "T03M")
+            d.Parameters.AddWithValue("@p_size_T", "1")
+            d.Parameters.AddWithValue("@p_size_W", "100")
+            d.Parameters.AddWithValue("@p_size_L", "COIL")
+            d.Parameters.AddWithValue("@p_commodity", "Z")
+            d.Parameters.AddWithValue("@p_mat_no01", "")
+            d.Parameters.AddWithValue("@p_in_qty01", "1")
+            d.Parameters.AddWithValue("@p_in_wt01", "500")
+            d.Parameters.Add("@p_OUT_MAT_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            d.ExecuteNonQuery()
+            matNo = CStr(d.Parameters("@p_OUT_MAT_NO").Value)
+            Assert.Matches("^Z3103\d{4}$", matNo)
+            Assert.Equal("1X100XCOIL", Sql("SELECT SIZE FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Assert.Equal(500D, CDec(Sql("SELECT P_REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'")))
+            Dim u As New SqlCommand("CSP02_UPDATE", conn) With {.CommandType = CommandType.StoredProcedure}
+            u.Parameters.AddWithValue("@p_in_no", "T03PO")
+            u.Parameters.AddWithValue("@p_in_date", "2031-03-05")
+            u.Parameters.AddWithValue("@p_mat_no01", matNo)
+            u.Parameters.AddWithValue("@p_st_area01", "T03A")
+            u.Parameters.Add("@p_OUT_IN_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            u.ExecuteNonQuery()
+            Assert.Equal("T03PO", u.Parameters("@p_OUT_IN_NO").Value)
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Assert.Equal("T03A", Sql("SELECT ST_AREA FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Sql("UPDATE CS_MOTHER_COIL SET P_REMAIN_WT = 300 WHERE MAT_NO = '" & matNo & "'")
+            Dim c As New SqlCommand("CSP02_CANCEL", conn) With {.CommandType = CommandType.StoredProcedure}
+            c.Parameters.AddWithValue("@p_mat_no01", matNo)
+            c.ExecuteNonQuery()
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Dim del As New SqlCommand("CSP01_DELETE", conn) With {.CommandType = CommandType.StoredProcedure}
+            del.Parameters.AddWithValue("@p_po_no", "T03PO")
+            del.Parameters.AddWithValue("@p_mat_no01", matNo)
+            Assert.ThrowsAny(Of SqlException)(Sub() del.ExecuteNonQuery())
+        End Using
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'")
+        CleanUp()
+    End Sub
+End Class
