@@ -257,6 +257,52 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' CS_CLAIM: a pack of a D/O comes back as a new pack under a new NC number; reloading the number
+    ' shows it, and Cancel takes the whole return back out of stock.
+    <Fact>
+    Public Sub CS_CLAIM_ReturnedPackComesBackAsNewPack()
+        SetUp()
+        Sql("DELETE FROM CS_DO_ITEM WHERE DO_NO = 'T03D1'")
+        Sql("DELETE FROM CS_DO WHERE DO_NO = 'T03D1'")
+        Sql("INSERT INTO CS_DO (DO_NO, DO_DATE, CUST_CODE) VALUES ('T03D1', '2031-02-03', 'T03C')")
+        Sql("INSERT INTO CS_DO_ITEM (DO_NO, ITEM, PACK_NO, MAT_CODE, SIZE, DO_QTY, DO_WT) VALUES ('T03D1', 1, 'T03PK9', 'T03M', '1X100X200', 5, 100)")
+        Dim f = FromMenu(Of FenvoRix.CS_CLAIM)("NavCS_CLAIM")
+        Messages()
+        Ui.Run(Sub()
+                   Click(f, "BtnSave")
+                   Type(f, "TbxDoNo", "T03D1")
+                   Type(f, "GTbxOldPack", "T03PK9")
+                   Find(f, "GTbxSTArea").Text = "T03A"
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [D/O No.] before Add.", "Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^NC\d{7}$", processNo)
+        Dim newPack = CStr(Sql("SELECT PACK_NO FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND MAT_NO = 'T03PK9'"))
+        Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & newPack & "'")))
+        Assert.Equal("T03A", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = '" & newPack & "'"))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxProcessNo", processNo)
+               End Sub)
+        Assert.Equal("T03D1", Ui.Get(Function() Find(f, "TbxDoNo").Text))
+        Assert.Equal(newPack, Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "NEW_PACK").ToString))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = '" & newPack & "'"))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
+        Sql("DELETE FROM CS_DO_ITEM WHERE DO_NO = 'T03D1'")
+        Sql("DELETE FROM CS_DO WHERE DO_NO = 'T03D1'")
+        CleanUp()
+    End Sub
+
     ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
     ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
     <Fact>
