@@ -33,6 +33,7 @@ Public Class Part3ReceivingTests
         Sql("DELETE FROM CS_MAT_TRANFER_ITEM WHERE PACK_NO LIKE 'T03%'")
         Sql("DELETE FROM CS_MAT_TRANFER WHERE CUST_CODE = 'T03C'")
         Sql("DELETE FROM CS_CLAIM WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_CHG_SPEC_SIZE_FG WHERE USER_ID = 'T03USER'")
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA LIKE 'T03%'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03M'")
         Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T03C'")
@@ -300,6 +301,39 @@ Public Class Part3ReceivingTests
         Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
         Sql("DELETE FROM CS_DO_ITEM WHERE DO_NO = 'T03D1'")
         Sql("DELETE FROM CS_DO WHERE DO_NO = 'T03D1'")
+        CleanUp()
+    End Sub
+
+    ' CSP13: a pallet gets a new spec, mat code and size under a new process number (the cursor starts
+    ' in the pallet box: leaving the process number box clears the screen).
+    <Fact>
+    Public Sub CSP13_ChangesSpecCodeAndSizeOfPallet()
+        SetUp()
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03N'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T03N', 'T03SPEC2')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100)")
+        Dim f = FromMenu(Of FenvoRix.CSP13)("NavCSP13")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "GTbxPackNo").Focus()
+                   Type(f, "GTbxPackNo", "T03PK1")
+                   Click(f, "BtnAdd")
+                   Type(f, "GTbxNewSpec", "T03SPEC2")
+                   Type(f, "GTbxNewMatCode", "T03N")
+                   Find(f, "GTbxNewSize").Text = "1X100X300"
+                   Click(f, "BtnAdd")
+               End Sub)
+        Ui.Run(Sub() Click(f, "BtnSave"))
+        Dim shown = Messages()
+        Assert.Equal("Data Save Completed.", shown.Last())
+        Assert.Equal(2, shown.Length)
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^CS\d{7}$", processNo)
+        Assert.Equal("T03N", Sql("SELECT NEW_MAT FROM CS_CHG_SPEC_SIZE_FG WHERE PROCESS_NO = '" & processNo & "' AND PACK_NO = 'T03PK1'"))
+        Assert.Equal("T03N", Sql("SELECT MAT_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal("1X100X300", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03N'")
         CleanUp()
     End Sub
 
