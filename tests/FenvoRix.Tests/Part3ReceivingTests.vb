@@ -337,6 +337,53 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' CSP26: two sizes cut outside from a coil delivered on an internal D/O come back as two packs under
+    ' a new E number.
+    <Fact>
+    Public Sub CSP26_ExternalCutSizesComeBackAsPacks()
+        SetUp()
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'IT03D1'")
+        Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T03M'")
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T03K'")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
+        Sql("INSERT INTO CS_INTERNAL_DO (DO_NO, DO_DATE, CUST_CODE) VALUES ('IT03D1', '2020-01-01', 'T03C')")
+        Sql("INSERT INTO CS_MAT_REF_SIZE (MAT_CODE, SIZE) VALUES ('T03M', '1X100X200'), ('T03M', '1X50X200')")
+        Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T03K', 'T03 maker')")
+        Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T03W', 'T03 wh')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_FLAG, DO_NO, REMAIN_QTY, REMAIN_WT) VALUES ('T03MC1', 'T03M', '1X100XCOIL', '*', 'IT03D1', 1, 500)")
+        Dim f = FromMenu(Of FenvoRix.CSP26)("NavCSP26")
+        Messages()
+        Ui.Run(Sub()
+                   Click(f, "BtnSave")
+                   Find(f, "TbxInvoiceNo").Text = "T03INV"
+                   Type(f, "TbxMakerCode", "T03K")
+                   Type(f, "TbxSourceCoilNo", "T03MC1")
+                   Type(f, "TbxTargetCustCode", "T03C")
+                   Click(f, "BtnSave")
+                   For Each size In {"1X100X200", "1X50X200"}
+                       Find(f, "GCboSize").Text = size
+                       Find(f, "GTbxQty").Text = "2"
+                       Find(f, "GTbxWt").Text = "150"
+                       Find(f, "GCboStArea").Text = "T03A"
+                       Find(f, "GCboWhCode").Text = "T03W"
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Invoice No.] Before Save Data.", "Please Add Data to Table Before Save.", "Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^E\d{7}$", processNo)
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND IN_TYPE = '8' AND MAT_NO = 'T03MC1' AND CUST_CODE = 'T03C'")))
+        Assert.Equal(300D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_EXTERNAL_CUT WHERE PROCESS_NO = '" & processNo & "'")
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'IT03D1'")
+        Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T03M'")
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T03K'")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
+        CleanUp()
+    End Sub
+
     ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
     ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
     <Fact>
