@@ -384,6 +384,47 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' CSP01: two coils of the first sub-lot of an approved P/O lot are saved with new coil numbers; a row
+    ' without its coil number is refused.
+    <Fact>
+    Public Sub CSP01_SavesCoilsOfLot()
+        SetUp()
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        Sql("INSERT INTO CS_PO (PO_NO, APPROVE_FLAG, CUST_PO_NO) VALUES ('T03PO', '*', 'T03CPO')")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, MAT_CODE, SPEC, SIZE, MILL) VALUES ('T03PO', 1, 'T03M', 'T03SPEC', '1X100XCOIL', 'T03K')")
+        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES (903, 'T03 import')")
+        Dim f = FromMenu(Of FenvoRix.CSP01)("NavCSP01")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "GTbxMillNo").Focus()
+                   Type(f, "TbxPONo", "T03PO")
+                   Type(f, "LueLotNo", "1")
+                   Find(f, "TbxContractNo").Text = "T03CT"
+                   Find(f, "TbxLCNo").Text = "T03LC"
+                   DirectCast(Find(f, "LueImportType"), DevExpress.XtraEditors.LookUpEdit).EditValue = 903D
+                   For Each coil In {"T03COIL1", "T03COIL2"}
+                       Find(f, "GTbxCoilNo").Text = coil
+                       Find(f, "GTbxSheet").Text = "1"
+                       Find(f, "GTbxNetWT").Text = "500"
+                       Type(f, "GTbxCustomer", "T03C")
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+                   Find(f, "GTbxCoilNo").Text = ""
+                   Click(f, "BtnAdd")
+               End Sub)
+        Assert.Equal({"Data Save Completed.", "Please Fill [Coil No.] before Add."}, Messages())
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO' AND LOT_NO = '1' AND SUB_LOT_NO = '1' AND MAT_CODE = 'T03M' AND IN_WT = 500 AND IN_FLAG IS NULL")))
+        Assert.Matches("^\d{8}$", CStr(Sql("SELECT MIN(MAT_NO) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO'")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        CleanUp()
+    End Sub
+
     ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
     ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
     <Fact>
