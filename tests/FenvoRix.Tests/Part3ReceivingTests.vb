@@ -425,6 +425,39 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' CSR030: the labels of a range of coil numbers open in the preview.
+    <Fact>
+    Public Sub CSR030_PreviewsLabelsOfCoilRange()
+        SetUp()
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, REMAIN_QTY, REMAIN_WT) VALUES ('T03MC1', 'T03M', '1X100XCOIL', 1, 500), ('T03MC2', 'T03M', '1X100XCOIL', 1, 400), ('T03MC3', 'T03M', '1X100XCOIL', 1, 300)")
+        Dim f = FromMenu(Of FenvoRix.CSR030)("NavCSR030")
+        Messages()
+        ' The helper hands a watch to one open form a tick, in the order the forms opened: one watch
+        ' for each open form, so that the preview (opened last) gets one; the others are handed back.
+        Dim preview As String = Nothing
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(p)
+                      If p.GetType().Name = "ReportPreviewForm" Then
+                          preview = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                          p.Close()
+                      ElseIf preview Is Nothing Then
+                          Ui.WhenShown(Of Form)(onShown)
+                      End If
+                  End Sub
+        For i = 0 To Ui.Get(Function() Application.OpenForms.Count)
+            Ui.WhenShown(Of Form)(onShown)
+        Next
+        Ui.Run(Sub()
+                   Find(f, "TbxMatNoFrom").Text = "T03MC1"
+                   Find(f, "TbxMatNoTo").Text = "T03MC2"
+                   Click(f, "BtnPreview1")
+               End Sub)
+        Assert.Empty(Messages())
+        Assert.Equal("Print Preview - CSR030_MAT_LABEL Page 1 of 2", preview)
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
     ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
     ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
     <Fact>
