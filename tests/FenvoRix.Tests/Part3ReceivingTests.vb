@@ -458,6 +458,48 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' Claim (CSP03_1) and scrap (CSP03_3) receiving return the new process number as a row; its new pack
+    ' is the one CSP03_1's own cancel check finds (FG.IN_NO = the claim, remain = new qty/wt); undo
+    ' cancels both.
+    <Fact>
+    Public Sub ClaimAndScrapReceiving_NewPackAndUndo()
+        SetUp()
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            For Each kind In {"CSP03_1", "CSP03_3"}
+                Dim c As New SqlCommand(kind & "_PROC001", conn) With {.CommandType = CommandType.StoredProcedure}
+                c.Parameters.AddWithValue("@p_process_date", "2031-04-05")
+                c.Parameters.AddWithValue("@p_old_pack", "T03PK1")
+                c.Parameters.AddWithValue("@p_qty", "3")
+                c.Parameters.AddWithValue("@p_wt", "60")
+                c.Parameters.AddWithValue("@p_cust_code", "T03C")
+                c.Parameters.AddWithValue("@p_mat_code", "T03M")
+                c.Parameters.AddWithValue("@p_user_id", "T03USER")
+                Dim processNo As String
+                Using r = c.ExecuteReader()
+                    Assert.True(r.Read())
+                    processNo = r("OUT_PROCESS_NO").ToString
+                End Using
+                Assert.Matches(If(kind = "CSP03_1", "^C\d{7}$", "^S\d{7}$"), processNo)
+                Assert.Equal(60D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND MAT_NO = 'T03PK1'")))
+                If kind = "CSP03_1" Then
+                    Assert.Equal("ALLOW", Sql("SELECT CASE COUNT(*) WHEN 1 THEN 'ALLOW' ELSE 'DENY' END FROM CS_FINISH_GOODS FG, CS_CLAIM CM " &
+                        "WHERE FG.IN_NO = CM.PROCESS_NO AND CM.PROCESS_NO = '" & processNo & "' AND OUT_FLAG IS NULL AND OUT_NO IS NULL " &
+                        "AND FG.REMAIN_QTY = CM.NEW_QTY AND FG.REMAIN_WT = CM.NEW_WT"))
+                End If
+                Dim u As New SqlCommand(kind & "_PROC002", conn) With {.CommandType = CommandType.StoredProcedure}
+                u.Parameters.AddWithValue("@p_process_no", processNo)
+                u.Parameters.AddWithValue("@p_user_id", "T03USER")
+                u.ExecuteNonQuery()
+                Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'"))
+                Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM " & If(kind = "CSP03_1", "CS_CLAIM", "CS_SCRAP") & " WHERE PROCESS_NO = '" & processNo & "'"))
+                Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
+            Next
+        End Using
+        Sql("DELETE FROM CS_SCRAP WHERE CUST_CODE = 'T03C'")
+        CleanUp()
+    End Sub
+
     ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
     ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
     <Fact>
