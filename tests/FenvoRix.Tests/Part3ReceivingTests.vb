@@ -458,6 +458,32 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' CSRM19_EXCEL: the coils received in a period on P/Os with a customer P/O are listed; no dates is refused.
+    <Fact>
+    Public Sub CSRM19_EXCEL_ListsCoilsReceivedInPeriod()
+        SetUp()
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        Sql("INSERT INTO CS_PO (PO_NO, CUST_PO_NO) VALUES ('T03PO', 'T03CPO')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, IN_WT, IN_DATE) VALUES ('T03MC1', 'T03PO', '1', 'T03M', 500, '2031-06-10'), ('T03MC2', 'T03PO', '1', 'T03M', 400, '2031-07-01')")
+        Dim f = FromMenu(Of FenvoRix.CSRM19_EXCEL)("NavCSRM19_EXCEL")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "TbxBDATE").Text = ""
+                   Click(f, "BtnSearch")
+                   Find(f, "TbxBDATE").Text = "01/06/2031"
+                   Find(f, "TbxEDATE").Text = "30/06/2031"
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Equal({"Please input Date."}, Messages())
+        Dim view = Ui.Get(Function() Grid(f, "GridControl1"))
+        Assert.Equal(1, Ui.Get(Function() view.RowCount))
+        Assert.Equal("T03MC1", Ui.Get(Function() view.GetRowCellValue(0, "MAT_NO").ToString))
+        Assert.Equal("10/06/2031", Ui.Get(Function() view.GetRowCellValue(0, "IN_DATE").ToString))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        CleanUp()
+    End Sub
+
     ' Claim (CSP03_1) and scrap (CSP03_3) receiving return the new process number as a row; its new pack
     ' is the one CSP03_1's own cancel check finds (FG.IN_NO = the claim, remain = new qty/wt); undo
     ' cancels both.
