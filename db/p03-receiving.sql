@@ -68,6 +68,7 @@ END //
 
 -- ---------------------------------------------------------------- CSP01_SUBCON: customer-owned coils
 -- First row of a save: a blank IN_NO takes the next 'I' + yymm + 3 digits; later rows get it back.
+-- The screen sends no commodity, so the coil number is the MC_MATNO series alone.
 CREATE OR REPLACE PROCEDURE CSP01_SUBCON_DETAIL(IN p_inputdate VARCHAR(30), IN p_in_no VARCHAR(50),
     IN p_lot_no VARCHAR(50), IN p_order_no VARCHAR(50), IN p_contract_no VARCHAR(50), IN p_lc_no VARCHAR(50),
     IN p_maker_code VARCHAR(50), IN p_wl_date VARCHAR(30), IN p_mat_code VARCHAR(50), IN p_size_T VARCHAR(30),
@@ -88,7 +89,7 @@ BEGIN
     p_wl_date, p_mat_code, p_size_T, p_size_W, p_size_L, p_vssl_name, p_cert_no, p_cert_date, p_unit_price_thb,
     p_unit_price_usd, NULL, p_jis_no, p_import_type, p_OUT_MAT_NO, p_user_id, p_coil_no01, p_mat_no01,
     p_heat_no01, p_od01, p_id01, p_hrb01, p_cust_code, NULL, p_in_qty01, p_in_wt01, p_grade01, p_consign_flag,
-    (SELECT M.COMMODITY FROM CS_MATERIAL M WHERE M.MAT_CODE = p_mat_code LIMIT 1), NULL);
+    NULL, NULL);
 END //
 
 CREATE OR REPLACE PROCEDURE CSP01_SUBCON_DELETE(IN p_in_no VARCHAR(50), IN p_mat_no01 VARCHAR(50), IN p_user_id VARCHAR(50))

@@ -526,6 +526,58 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' Subcon receiving (CSP01_SUBCON): the first coil of a save takes a new I number, which the screen sends
+    ' back with the next coil; both coils are under it. Transfer receiving (CSP03_2): a TX number and its
+    ' packs number-ITEM in stock.
+    <Fact>
+    Public Sub SubconAndTransferReceiving_NumberTheDocumentOnce()
+        SetUp()
+        Dim inNo As String = Nothing
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            For Each coil In {"T03COIL1", "T03COIL2"}
+                Dim d As New SqlCommand("CSP01_SUBCON_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+                d.Parameters.AddWithValue("@p_inputdate", "2031-03-04")
+                d.Parameters.AddWithValue("@p_in_no", If(inNo, CObj(DBNull.Value)))
+                d.Parameters.AddWithValue("@p_lot_no", "1")
+                d.Parameters.AddWithValue("@p_mat_code", "T03M")
+                d.Parameters.AddWithValue("@p_cust_code", "T03C")
+                d.Parameters.AddWithValue("@p_coil_no01", coil)
+                d.Parameters.AddWithValue("@p_in_wt01", "500")
+                d.Parameters.Add("@p_OUT_MAT_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+                d.Parameters.Add("@p_OUT_IN_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+                d.ExecuteNonQuery()
+                inNo = CStr(d.Parameters("@p_OUT_IN_NO").Value)
+            Next
+            Assert.Matches("^I3103\d{3}$", inNo)
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "' AND CUST_CODE = 'T03C'")))
+            Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "'")
+
+            Dim h As New SqlCommand("CSP03_2_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+            h.Parameters.AddWithValue("@p_process_date", "2031-03-04")
+            h.Parameters.AddWithValue("@p_remark", "T03")
+            h.Parameters.Add("@p_OUT_TRANSFER_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            h.ExecuteNonQuery()
+            Dim txNo = CStr(h.Parameters("@p_OUT_TRANSFER_NO").Value)
+            Assert.Matches("^TX3103\d{3}$", txNo)
+            Dim p As New SqlCommand("CSP03_2_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+            p.Parameters.AddWithValue("@p_process_NO", txNo)
+            p.Parameters.AddWithValue("@P_PACK_NO", txNo & "-1")
+            p.Parameters.AddWithValue("@P_MAT_CODE", "T03M")
+            p.Parameters.AddWithValue("@p_size_T", 1.2D)
+            p.Parameters.AddWithValue("@p_size_W", 1219D)
+            p.Parameters.AddWithValue("@p_size_L", 2438D)
+            p.Parameters.AddWithValue("@P_CUST_CODE", "T03C")
+            p.Parameters.AddWithValue("@P_WT", "700")
+            p.ExecuteNonQuery()
+            Assert.Equal("1.2X1219X2438", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'"))
+            Assert.Equal(700D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'")))
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'")
+            Sql("DELETE FROM CS_TRANSFER WHERE PROCESS_NO = '" & txNo & "'")
+        End Using
+        CleanUp()
+    End Sub
+
     ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
     ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
     <Fact>
