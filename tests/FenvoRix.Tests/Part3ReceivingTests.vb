@@ -384,6 +384,43 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' CSP01_SUBCON: two customer-owned coils of a new lot are saved under a new I number; a save without
+    ' the order number is refused.
+    <Fact>
+    Public Sub CSP01_SUBCON_SavesCoilsUnderNewInNumber()
+        SetUp()
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES (903, 'T03 import')")
+        Dim f = FromMenu(Of FenvoRix.CSP01_SUBCON)("NavCSP01_SUBCON")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "GTbxHRB").Focus()
+                   Click(f, "BtnNewLot")
+                   Type(f, "TbxCustCode", "T03C")
+                   Type(f, "TbxMatSpec", "T03SPEC")
+                   Type(f, "CboMatCode", "T03M")
+                   Find(f, "CboSize").Text = "1X100XCOIL"
+                   Find(f, "TbxContractNo").Text = "T03CT"
+                   For Each coil In {"T03COIL1", "T03COIL2"}
+                       Find(f, "GTbxCoilNo").Text = coil
+                       Find(f, "GTbxSheet").Text = "1"
+                       Find(f, "GTbxNetWT").Text = "500"
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+                   Find(f, "TbxOrderNo").Text = "T03ORD"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Order No.] before Save.", "Data Save Completed."}, Messages())
+        Dim inNo As String = Ui.Get(Function() Find(f, "TbxInNo").Text)
+        Assert.Matches("^I\d{7}$", inNo)
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "' AND CUST_CODE = 'T03C' AND MAT_CODE = 'T03M'")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        CleanUp()
+    End Sub
+
     ' CSP01: two coils of the first sub-lot of an approved P/O lot are saved with new coil numbers; a row
     ' without its coil number is refused.
     <Fact>
