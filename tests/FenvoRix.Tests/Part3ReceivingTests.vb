@@ -1,0 +1,667 @@
+' Part 3 (receiving, returns and stock moves): each job once as a user does it (type, leave the box,
+' click) against MariaDB through the SQL Server replacement, then the rules of the part's procedures.
+' They need MariaDB with db/ loaded, the replacement on 127.0.0.1:1433 and a display (xvfb-run).
+' Test rows use keys starting with T03 and are removed before and after.
+Imports System.Reflection
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part3ReceivingTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T03USER"
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim cmd As New SqlCommand(text, conn)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub CleanUp()
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T03%' OR IN_NO LIKE 'T03%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03%' OR MAT_NO LIKE 'T03%'")
+        Sql("DELETE FROM CS_MAT_TRANFER_ITEM WHERE PACK_NO LIKE 'T03%'")
+        Sql("DELETE FROM CS_MAT_TRANFER WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_CLAIM WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_CHG_SPEC_SIZE_FG WHERE USER_ID = 'T03USER'")
+        Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA LIKE 'T03%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03M'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T03C'")
+    End Sub
+
+    Private Shared Sub SetUp()
+        UseDatabase()
+        CleanUp()
+        Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T03A', 'T03 old'), ('T03B', 'T03 new')")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T03M', 'T03SPEC')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T03C', 'T03 customer')")
+    End Sub
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Sub Type(f As Form, name As String, value As String)
+        Dim c = Find(f, name)
+        c.Text = value
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Grid(f As Form, name As String) As GridView
+        Return DirectCast(DirectCast(Find(f, name), DevExpress.XtraGrid.GridControl).MainView, GridView)
+    End Function
+
+    ' Opens a screen from its MainMenu1 link, as the user does.
+    Private Shared Function FromMenu(Of T As Form)(link As String) As T
+        Return Ui.Get(Function()
+                          Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                          Dim nav = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(link, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                          Call New NavBarItemLink(nav).PerformClick()
+                          Return Application.OpenForms.OfType(Of T)().Last()
+                      End Function)
+    End Function
+
+    Private Shared Function Messages() As String()
+        SyncLock Ui.Messages
+            Dim all = Ui.Messages.ToArray()
+            Ui.Messages.Clear()
+            Return all
+        End SyncLock
+    End Function
+
+    ' Two coils are moved to a new stock area in one save.
+    <Fact>
+    Public Sub STMC_MovesCoilsToNewStockArea()
+        SetUp()
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, SIZE, REMAIN_QTY, REMAIN_WT, ST_AREA) VALUES ('T03MC1', '1X100XCOIL', 1, 500, 'T03A'), ('T03MC2', '1X100XCOIL', 1, 400, 'T03A')")
+        Dim f = FromMenu(Of FenvoRix.STMC)("NavSTMC")
+        Messages()
+        Ui.Run(Sub()
+                   Click(f, "BtnSave")
+                   Type(f, "TbxMatNo1", "T03MC1")
+                   Find(f, "LueNewST").Text = "T03B"
+                   Click(f, "BtnAdd")
+                   Type(f, "TbxMatNo1", "T03MC2")
+                   Find(f, "LueNewST").Text = "T03B"
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill Data before Save.", "Data Save Completed."}, Messages())
+        Assert.Equal("T03B", Sql("SELECT ST_AREA FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Assert.Equal("T03B", Sql("SELECT ST_AREA FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC2'"))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' A pack is moved to a new stock area; the old one is kept in OLD_ST_AREA.
+    <Fact>
+    Public Sub STFG_MovesPackToNewStockArea()
+        SetUp()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, CUST_CODE, SIZE, REMAIN_QTY, REMAIN_WT, ST_AREA) VALUES ('T03PK1', 'T03C', '1X100X200', 5, 100, 'T03A')")
+        Dim f = FromMenu(Of FenvoRix.STFG)("NavSTFG")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxPackNo1", "T03PK1")
+                   Click(f, "BtnAdd")
+                   Find(f, "LueNewST").Text = "T03B"
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [New ST] before Add.", "Data Save Completed."}, Messages())
+        Assert.Equal("T03B", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal("T03A", Sql("SELECT OLD_ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' A pallet and a coil are transferred under a new TR number and leave stock; Del. on the pallet
+    ' brings it back with its quantity and weight.
+    <Fact>
+    Public Sub CSMT_TransferTakesStockOutAndDelBringsItBack()
+        SetUp()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, P_REMAIN_QTY, P_REMAIN_WT) VALUES ('T03MC1', 'T03M', '1X100XCOIL', 1, 500, 1, 500, 1, 500)")
+        Dim f = FromMenu(Of FenvoRix.CSMT)("NavCSMT")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T03C")
+                   Type(f, "TbxPalette", "T03PK1")
+                   Click(f, "BtnAdd")
+                   Type(f, "TbxPalette", "T03MC1")
+                   Click(f, "BtnAdd")
+                   Find(f, "TbxPalette").Text = "T03MC1"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^TR\d{7}$", processNo)
+        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Assert.Equal(processNo, Sql("SELECT OUT_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal(0D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Grid(f, "GridControl1").FocusedRowHandle = 0
+                       Click(f, "BtnDel")
+                   End Sub)
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal(DBNull.Value, Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'")))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = '" & processNo & "'")))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' CSMTC: Del. takes one pallet out of a saved cut-stock transfer; the (hidden) Cancel button's
+    ' handler cancels the whole transfer: it sent the number 22 as the pack before, so nothing came back.
+    <Fact>
+    Public Sub CSMTC_DelReturnsOnePalletAndCancelReturnsTheRest()
+        SetUp()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100), ('T03PK2', 'T03M', '1X100X200', 2, 40, 2, 40)")
+        Dim processNo As String
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim h As New SqlCommand("CS_TRANFER_CUTSTOCK_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+            h.Parameters.AddWithValue("@P_CUST_CODE", "T03C")
+            h.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
+            h.Parameters.Add("@P_OUT_PROCESS_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            h.ExecuteNonQuery()
+            processNo = CStr(h.Parameters("@P_OUT_PROCESS_NO").Value)
+            For Each pack In {"T03PK1", "T03PK2"}
+                Dim d As New SqlCommand("CS_TRANFER_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+                d.Parameters.AddWithValue("@P_PROCESS_NO", processNo)
+                d.Parameters.AddWithValue("@P_ITEM", If(pack = "T03PK1", "1", "2"))
+                d.Parameters.AddWithValue("@P_MAT_NO", pack)
+                d.Parameters.AddWithValue("@P_MAT_CODE", "T03M")
+                d.Parameters.AddWithValue("@P_QTY", If(pack = "T03PK1", "5", "2"))
+                d.Parameters.AddWithValue("@P_WT", If(pack = "T03PK1", "100", "40"))
+                d.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
+                d.ExecuteNonQuery()
+            Next
+        End Using
+        Assert.Matches("^TC\d{7}$", processNo)
+        Dim f = FromMenu(Of FenvoRix.CSMTC)("NavCSMTC")
+        Messages()
+        Ui.Run(Sub() Type(f, "TbxProcessNo", processNo))
+        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Grid(f, "GridControl1").FocusedRowHandle = 0
+                       Click(f, "SimpleButton4")
+                   End Sub)
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_FLAG IS NOT NULL")))
+        Ui.Run(Sub()
+                   Find(f, "TbxProcessNo").Text = processNo
+                   GetType(FenvoRix.CSMTC).GetMethod("BtnCancel_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty})
+               End Sub)
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_MAT_TRANFER WHERE PROCESS_NO = '" & processNo & "'"))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_FLAG IS NOT NULL")))
+        Assert.Equal(40D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK2'")))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' CSP02: the lot of a P/O shows its received and pending coils; a ticked coil without its in date
+    ' is refused; a received coil that is unticked is saved as not received. (A ticked coil with its
+    ' date cannot be saved under the DevExpress stand-in: see the part's report, tbxYear.)
+    <Fact>
+    Public Sub CSP02_UntickedCoilIsNoLongerReceived()
+        SetUp()
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, SPEC, SIZE) VALUES ('T03PO', 1, 'T03SPEC', '1X100XCOIL')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, P_REMAIN_QTY, P_REMAIN_WT, IN_FLAG, IN_DATE, ST_AREA) VALUES " &
+            "('T03MC1', 'T03PO', '1', 'T03M', '1X100XCOIL', 1, 500, 1, 500, NULL, NULL, NULL), ('T03MC2', 'T03PO', '1', 'T03M', '1X100XCOIL', 1, 400, 1, 400, '*', '2031-01-05', 'T03A')")
+        Dim f = FromMenu(Of FenvoRix.CSP02)("NavCSP02")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T03PO")
+                   Type(f, "LueLotNo", "1")
+               End Sub)
+        Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl2").RowCount))
+        Dim table = Function(name As String) DirectCast(GetType(FenvoRix.CSP02).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+        Ui.Run(Sub()
+                   table("DataTable2").Rows(0).Item("IN_FLAG") = "*"
+                   Click(f, "BtnSave")
+                   table("DataTable2").Rows(0).Item("IN_FLAG") = DBNull.Value
+                   table("DataTable1").Rows(0).Item("IN_FLAG") = DBNull.Value
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Actual IN Date] in Table before Save.", "Data Save Completed."}, Messages())
+        Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC2'"))
+        Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        CleanUp()
+    End Sub
+
+    ' CS_CLAIM: a pack of a D/O comes back as a new pack under a new NC number; reloading the number
+    ' shows it, and Cancel takes the whole return back out of stock.
+    <Fact>
+    Public Sub CS_CLAIM_ReturnedPackComesBackAsNewPack()
+        SetUp()
+        Sql("DELETE FROM CS_DO_ITEM WHERE DO_NO = 'T03D1'")
+        Sql("DELETE FROM CS_DO WHERE DO_NO = 'T03D1'")
+        Sql("INSERT INTO CS_DO (DO_NO, DO_DATE, CUST_CODE) VALUES ('T03D1', '2031-02-03', 'T03C')")
+        Sql("INSERT INTO CS_DO_ITEM (DO_NO, ITEM, PACK_NO, MAT_CODE, SIZE, DO_QTY, DO_WT) VALUES ('T03D1', 1, 'T03PK9', 'T03M', '1X100X200', 5, 100)")
+        Dim f = FromMenu(Of FenvoRix.CS_CLAIM)("NavCS_CLAIM")
+        Messages()
+        Ui.Run(Sub()
+                   Click(f, "BtnSave")
+                   Type(f, "TbxDoNo", "T03D1")
+                   Type(f, "GTbxOldPack", "T03PK9")
+                   Find(f, "GTbxSTArea").Text = "T03A"
+                   Click(f, "BtnAdd")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [D/O No.] before Add.", "Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^NC\d{7}$", processNo)
+        Dim newPack = CStr(Sql("SELECT PACK_NO FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND MAT_NO = 'T03PK9'"))
+        Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & newPack & "'")))
+        Assert.Equal("T03A", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = '" & newPack & "'"))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxProcessNo", processNo)
+               End Sub)
+        Assert.Equal("T03D1", Ui.Get(Function() Find(f, "TbxDoNo").Text))
+        Assert.Equal(newPack, Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "NEW_PACK").ToString))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Contains("Data Cancel Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = '" & newPack & "'"))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
+        Sql("DELETE FROM CS_DO_ITEM WHERE DO_NO = 'T03D1'")
+        Sql("DELETE FROM CS_DO WHERE DO_NO = 'T03D1'")
+        CleanUp()
+    End Sub
+
+    ' CSP13: a pallet gets a new spec, mat code and size under a new process number (the cursor starts
+    ' in the pallet box: leaving the process number box clears the screen).
+    <Fact>
+    Public Sub CSP13_ChangesSpecCodeAndSizeOfPallet()
+        SetUp()
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03N'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T03N', 'T03SPEC2')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100)")
+        Dim f = FromMenu(Of FenvoRix.CSP13)("NavCSP13")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "GTbxPackNo").Focus()
+                   Type(f, "GTbxPackNo", "T03PK1")
+                   Click(f, "BtnAdd")
+                   Type(f, "GTbxNewSpec", "T03SPEC2")
+                   Type(f, "GTbxNewMatCode", "T03N")
+                   Find(f, "GTbxNewSize").Text = "1X100X300"
+                   Click(f, "BtnAdd")
+               End Sub)
+        Ui.Run(Sub() Click(f, "BtnSave"))
+        Dim shown = Messages()
+        Assert.Equal("Data Save Completed.", shown.Last())
+        Assert.Equal(2, shown.Length)
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^CS\d{7}$", processNo)
+        Assert.Equal("T03N", Sql("SELECT NEW_MAT FROM CS_CHG_SPEC_SIZE_FG WHERE PROCESS_NO = '" & processNo & "' AND PACK_NO = 'T03PK1'"))
+        Assert.Equal("T03N", Sql("SELECT MAT_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Assert.Equal("1X100X300", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03N'")
+        CleanUp()
+    End Sub
+
+    ' CSP26: two sizes cut outside from a coil delivered on an internal D/O come back as two packs under
+    ' a new E number.
+    <Fact>
+    Public Sub CSP26_ExternalCutSizesComeBackAsPacks()
+        SetUp()
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'IT03D1'")
+        Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T03M'")
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T03K'")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
+        Sql("INSERT INTO CS_INTERNAL_DO (DO_NO, DO_DATE, CUST_CODE) VALUES ('IT03D1', '2020-01-01', 'T03C')")
+        Sql("INSERT INTO CS_MAT_REF_SIZE (MAT_CODE, SIZE) VALUES ('T03M', '1X100X200'), ('T03M', '1X50X200')")
+        Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T03K', 'T03 maker')")
+        Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T03W', 'T03 wh')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_FLAG, DO_NO, REMAIN_QTY, REMAIN_WT) VALUES ('T03MC1', 'T03M', '1X100XCOIL', '*', 'IT03D1', 1, 500)")
+        Dim f = FromMenu(Of FenvoRix.CSP26)("NavCSP26")
+        Messages()
+        Ui.Run(Sub()
+                   Click(f, "BtnSave")
+                   Find(f, "TbxInvoiceNo").Text = "T03INV"
+                   Type(f, "TbxMakerCode", "T03K")
+                   Type(f, "TbxSourceCoilNo", "T03MC1")
+                   Type(f, "TbxTargetCustCode", "T03C")
+                   Click(f, "BtnSave")
+                   For Each size In {"1X100X200", "1X50X200"}
+                       Find(f, "GCboSize").Text = size
+                       Find(f, "GTbxQty").Text = "2"
+                       Find(f, "GTbxWt").Text = "150"
+                       Find(f, "GCboStArea").Text = "T03A"
+                       Find(f, "GCboWhCode").Text = "T03W"
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Invoice No.] Before Save Data.", "Please Add Data to Table Before Save.", "Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^E\d{7}$", processNo)
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND IN_TYPE = '8' AND MAT_NO = 'T03MC1' AND CUST_CODE = 'T03C'")))
+        Assert.Equal(300D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_EXTERNAL_CUT WHERE PROCESS_NO = '" & processNo & "'")
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'IT03D1'")
+        Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T03M'")
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T03K'")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
+        CleanUp()
+    End Sub
+
+    ' CSP01_SUBCON: two customer-owned coils of a new lot are saved under a new I number; a save without
+    ' the order number is refused.
+    <Fact>
+    Public Sub CSP01_SUBCON_SavesCoilsUnderNewInNumber()
+        SetUp()
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES (903, 'T03 import')")
+        Dim f = FromMenu(Of FenvoRix.CSP01_SUBCON)("NavCSP01_SUBCON")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "GTbxHRB").Focus()
+                   Click(f, "BtnNewLot")
+                   Type(f, "TbxCustCode", "T03C")
+                   Type(f, "TbxMatSpec", "T03SPEC")
+                   Type(f, "CboMatCode", "T03M")
+                   Find(f, "CboSize").Text = "1X100XCOIL"
+                   Find(f, "TbxContractNo").Text = "T03CT"
+                   For Each coil In {"T03COIL1", "T03COIL2"}
+                       Find(f, "GTbxCoilNo").Text = coil
+                       Find(f, "GTbxSheet").Text = "1"
+                       Find(f, "GTbxNetWT").Text = "500"
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+                   Find(f, "TbxOrderNo").Text = "T03ORD"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Order No.] before Save.", "Data Save Completed."}, Messages())
+        Dim inNo As String = Ui.Get(Function() Find(f, "TbxInNo").Text)
+        Assert.Matches("^I\d{7}$", inNo)
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "' AND CUST_CODE = 'T03C' AND MAT_CODE = 'T03M'")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        CleanUp()
+    End Sub
+
+    ' CSP01: two coils of the first sub-lot of an approved P/O lot are saved with new coil numbers; a row
+    ' without its coil number is refused.
+    <Fact>
+    Public Sub CSP01_SavesCoilsOfLot()
+        SetUp()
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        Sql("INSERT INTO CS_PO (PO_NO, APPROVE_FLAG, CUST_PO_NO) VALUES ('T03PO', '*', 'T03CPO')")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, MAT_CODE, SPEC, SIZE, MILL) VALUES ('T03PO', 1, 'T03M', 'T03SPEC', '1X100XCOIL', 'T03K')")
+        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES (903, 'T03 import')")
+        Dim f = FromMenu(Of FenvoRix.CSP01)("NavCSP01")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "GTbxMillNo").Focus()
+                   Type(f, "TbxPONo", "T03PO")
+                   Type(f, "LueLotNo", "1")
+                   Find(f, "TbxContractNo").Text = "T03CT"
+                   Find(f, "TbxLCNo").Text = "T03LC"
+                   DirectCast(Find(f, "LueImportType"), DevExpress.XtraEditors.LookUpEdit).EditValue = 903D
+                   For Each coil In {"T03COIL1", "T03COIL2"}
+                       Find(f, "GTbxCoilNo").Text = coil
+                       Find(f, "GTbxSheet").Text = "1"
+                       Find(f, "GTbxNetWT").Text = "500"
+                       Type(f, "GTbxCustomer", "T03C")
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+                   Find(f, "GTbxCoilNo").Text = ""
+                   Click(f, "BtnAdd")
+               End Sub)
+        Assert.Equal({"Data Save Completed.", "Please Fill [Coil No.] before Add."}, Messages())
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO' AND LOT_NO = '1' AND SUB_LOT_NO = '1' AND MAT_CODE = 'T03M' AND IN_WT = 500 AND IN_FLAG IS NULL")))
+        Assert.Matches("^\d{8}$", CStr(Sql("SELECT MIN(MAT_NO) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO'")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
+        CleanUp()
+    End Sub
+
+    ' CSR030: the labels of a range of coil numbers open in the preview.
+    <Fact>
+    Public Sub CSR030_PreviewsLabelsOfCoilRange()
+        SetUp()
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, REMAIN_QTY, REMAIN_WT) VALUES ('T03MC1', 'T03M', '1X100XCOIL', 1, 500), ('T03MC2', 'T03M', '1X100XCOIL', 1, 400), ('T03MC3', 'T03M', '1X100XCOIL', 1, 300)")
+        Dim f = FromMenu(Of FenvoRix.CSR030)("NavCSR030")
+        Messages()
+        ' The helper hands a watch to one open form a tick, in the order the forms opened: one watch
+        ' for each open form, so that the preview (opened last) gets one; the others are handed back.
+        Dim preview As String = Nothing
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(p)
+                      If p.GetType().Name = "ReportPreviewForm" Then
+                          preview = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                          p.Close()
+                      ElseIf preview Is Nothing Then
+                          Ui.WhenShown(Of Form)(onShown)
+                      End If
+                  End Sub
+        For i = 0 To Ui.Get(Function() Application.OpenForms.Count)
+            Ui.WhenShown(Of Form)(onShown)
+        Next
+        Ui.Run(Sub()
+                   Find(f, "TbxMatNoFrom").Text = "T03MC1"
+                   Find(f, "TbxMatNoTo").Text = "T03MC2"
+                   Click(f, "BtnPreview1")
+               End Sub)
+        Assert.Empty(Messages())
+        Assert.Equal("Print Preview - CSR030_MAT_LABEL Page 1 of 2", preview)
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
+    ' CSRM19_EXCEL: the coils received in a period on P/Os with a customer P/O are listed; no dates is refused.
+    <Fact>
+    Public Sub CSRM19_EXCEL_ListsCoilsReceivedInPeriod()
+        SetUp()
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        Sql("INSERT INTO CS_PO (PO_NO, CUST_PO_NO) VALUES ('T03PO', 'T03CPO')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, IN_WT, IN_DATE) VALUES ('T03MC1', 'T03PO', '1', 'T03M', 500, '2031-06-10'), ('T03MC2', 'T03PO', '1', 'T03M', 400, '2031-07-01')")
+        Dim f = FromMenu(Of FenvoRix.CSRM19_EXCEL)("NavCSRM19_EXCEL")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "TbxBDATE").Text = ""
+                   Click(f, "BtnSearch")
+                   Find(f, "TbxBDATE").Text = "01/06/2031"
+                   Find(f, "TbxEDATE").Text = "30/06/2031"
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Equal({"Please input Date."}, Messages())
+        Dim view = Ui.Get(Function() Grid(f, "GridControl1"))
+        Assert.Equal(1, Ui.Get(Function() view.RowCount))
+        Assert.Equal("T03MC1", Ui.Get(Function() view.GetRowCellValue(0, "MAT_NO").ToString))
+        Assert.Equal("10/06/2031", Ui.Get(Function() view.GetRowCellValue(0, "IN_DATE").ToString))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
+        CleanUp()
+    End Sub
+
+    ' Claim (CSP03_1) and scrap (CSP03_3) receiving return the new process number as a row; its new pack
+    ' is the one CSP03_1's own cancel check finds (FG.IN_NO = the claim, remain = new qty/wt); undo
+    ' cancels both.
+    <Fact>
+    Public Sub ClaimAndScrapReceiving_NewPackAndUndo()
+        SetUp()
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            For Each kind In {"CSP03_1", "CSP03_3"}
+                Dim c As New SqlCommand(kind & "_PROC001", conn) With {.CommandType = CommandType.StoredProcedure}
+                c.Parameters.AddWithValue("@p_process_date", "2031-04-05")
+                c.Parameters.AddWithValue("@p_old_pack", "T03PK1")
+                c.Parameters.AddWithValue("@p_qty", "3")
+                c.Parameters.AddWithValue("@p_wt", "60")
+                c.Parameters.AddWithValue("@p_cust_code", "T03C")
+                c.Parameters.AddWithValue("@p_mat_code", "T03M")
+                c.Parameters.AddWithValue("@p_user_id", "T03USER")
+                Dim processNo As String
+                Using r = c.ExecuteReader()
+                    Assert.True(r.Read())
+                    processNo = r("OUT_PROCESS_NO").ToString
+                End Using
+                Assert.Matches(If(kind = "CSP03_1", "^C\d{7}$", "^S\d{7}$"), processNo)
+                Assert.Equal(60D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND MAT_NO = 'T03PK1'")))
+                If kind = "CSP03_1" Then
+                    Assert.Equal("ALLOW", Sql("SELECT CASE COUNT(*) WHEN 1 THEN 'ALLOW' ELSE 'DENY' END FROM CS_FINISH_GOODS FG, CS_CLAIM CM " &
+                        "WHERE FG.IN_NO = CM.PROCESS_NO AND CM.PROCESS_NO = '" & processNo & "' AND OUT_FLAG IS NULL AND OUT_NO IS NULL " &
+                        "AND FG.REMAIN_QTY = CM.NEW_QTY AND FG.REMAIN_WT = CM.NEW_WT"))
+                End If
+                Dim u As New SqlCommand(kind & "_PROC002", conn) With {.CommandType = CommandType.StoredProcedure}
+                u.Parameters.AddWithValue("@p_process_no", processNo)
+                u.Parameters.AddWithValue("@p_user_id", "T03USER")
+                u.ExecuteNonQuery()
+                Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'"))
+                Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM " & If(kind = "CSP03_1", "CS_CLAIM", "CS_SCRAP") & " WHERE PROCESS_NO = '" & processNo & "'"))
+                Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
+            Next
+        End Using
+        Sql("DELETE FROM CS_SCRAP WHERE CUST_CODE = 'T03C'")
+        CleanUp()
+    End Sub
+
+    ' Subcon receiving (CSP01_SUBCON): the first coil of a save takes a new I number, which the screen sends
+    ' back with the next coil; both coils are under it. Transfer receiving (CSP03_2): a TX number and its
+    ' packs number-ITEM in stock.
+    <Fact>
+    Public Sub SubconAndTransferReceiving_NumberTheDocumentOnce()
+        SetUp()
+        Dim inNo As String = Nothing
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            For Each coil In {"T03COIL1", "T03COIL2"}
+                Dim d As New SqlCommand("CSP01_SUBCON_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+                d.Parameters.AddWithValue("@p_inputdate", "2031-03-04")
+                d.Parameters.AddWithValue("@p_in_no", If(inNo, CObj(DBNull.Value)))
+                d.Parameters.AddWithValue("@p_lot_no", "1")
+                d.Parameters.AddWithValue("@p_mat_code", "T03M")
+                d.Parameters.AddWithValue("@p_cust_code", "T03C")
+                d.Parameters.AddWithValue("@p_coil_no01", coil)
+                d.Parameters.AddWithValue("@p_in_wt01", "500")
+                d.Parameters.Add("@p_OUT_MAT_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+                d.Parameters.Add("@p_OUT_IN_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+                d.ExecuteNonQuery()
+                inNo = CStr(d.Parameters("@p_OUT_IN_NO").Value)
+            Next
+            Assert.Matches("^I3103\d{3}$", inNo)
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "' AND CUST_CODE = 'T03C'")))
+            Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "'")
+
+            Dim h As New SqlCommand("CSP03_2_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+            h.Parameters.AddWithValue("@p_process_date", "2031-03-04")
+            h.Parameters.AddWithValue("@p_remark", "T03")
+            h.Parameters.Add("@p_OUT_TRANSFER_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            h.ExecuteNonQuery()
+            Dim txNo = CStr(h.Parameters("@p_OUT_TRANSFER_NO").Value)
+            Assert.Matches("^TX3103\d{3}$", txNo)
+            Dim p As New SqlCommand("CSP03_2_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+            p.Parameters.AddWithValue("@p_process_NO", txNo)
+            p.Parameters.AddWithValue("@P_PACK_NO", txNo & "-1")
+            p.Parameters.AddWithValue("@P_MAT_CODE", "T03M")
+            p.Parameters.AddWithValue("@p_size_T", 1.2D)
+            p.Parameters.AddWithValue("@p_size_W", 1219D)
+            p.Parameters.AddWithValue("@p_size_L", 2438D)
+            p.Parameters.AddWithValue("@P_CUST_CODE", "T03C")
+            p.Parameters.AddWithValue("@P_WT", "700")
+            p.ExecuteNonQuery()
+            Assert.Equal("1.2X1219X2438", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'"))
+            Assert.Equal(700D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'")))
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'")
+            Sql("DELETE FROM CS_TRANSFER WHERE PROCESS_NO = '" & txNo & "'")
+        End Using
+        CleanUp()
+    End Sub
+
+    ' Rules of the receiving procedures: a plan row without a MAT_NO gets the next coil number; a
+    ' received coil cannot be deleted from the plan; an unticked coil that was used stays received.
+    <Fact>
+    Public Sub ReceivingPlan_NumbersCoilsAndKeepsReceivedOnes()
+        SetUp()
+        Dim matNo As String
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim d As New SqlCommand("CSP01_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+            d.Parameters.AddWithValue("@p_inputdate", "2031-03-04")
+            d.Parameters.AddWithValue("@p_po_no", "T03PO")
+            d.Parameters.AddWithValue("@p_lot_no", "1")
+            d.Parameters.AddWithValue("@p_mat_code", "T03M")
+            d.Parameters.AddWithValue("@p_size_T", "1")
+            d.Parameters.AddWithValue("@p_size_W", "100")
+            d.Parameters.AddWithValue("@p_size_L", "COIL")
+            d.Parameters.AddWithValue("@p_commodity", "Z")
+            d.Parameters.AddWithValue("@p_mat_no01", "")
+            d.Parameters.AddWithValue("@p_in_qty01", "1")
+            d.Parameters.AddWithValue("@p_in_wt01", "500")
+            d.Parameters.Add("@p_OUT_MAT_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            d.ExecuteNonQuery()
+            matNo = CStr(d.Parameters("@p_OUT_MAT_NO").Value)
+            Assert.Matches("^Z3103\d{4}$", matNo)
+            Assert.Equal("1X100XCOIL", Sql("SELECT SIZE FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Assert.Equal(500D, CDec(Sql("SELECT P_REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'")))
+            Dim u As New SqlCommand("CSP02_UPDATE", conn) With {.CommandType = CommandType.StoredProcedure}
+            u.Parameters.AddWithValue("@p_in_no", "T03PO")
+            u.Parameters.AddWithValue("@p_in_date", "2031-03-05")
+            u.Parameters.AddWithValue("@p_mat_no01", matNo)
+            u.Parameters.AddWithValue("@p_st_area01", "T03A")
+            u.Parameters.Add("@p_OUT_IN_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+            u.ExecuteNonQuery()
+            Assert.Equal("T03PO", u.Parameters("@p_OUT_IN_NO").Value)
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Assert.Equal("T03A", Sql("SELECT ST_AREA FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Sql("UPDATE CS_MOTHER_COIL SET P_REMAIN_WT = 300 WHERE MAT_NO = '" & matNo & "'")
+            Dim c As New SqlCommand("CSP02_CANCEL", conn) With {.CommandType = CommandType.StoredProcedure}
+            c.Parameters.AddWithValue("@p_mat_no01", matNo)
+            c.ExecuteNonQuery()
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'"))
+            Dim del As New SqlCommand("CSP01_DELETE", conn) With {.CommandType = CommandType.StoredProcedure}
+            del.Parameters.AddWithValue("@p_po_no", "T03PO")
+            del.Parameters.AddWithValue("@p_mat_no01", matNo)
+            Assert.ThrowsAny(Of SqlException)(Sub() del.ExecuteNonQuery())
+        End Using
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = '" & matNo & "'")
+        CleanUp()
+    End Sub
+End Class
