@@ -287,6 +287,7 @@ Partial Public Class CSCTR2
     End Sub
 
     Private Sub CSCTR2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        sqlconn = New System.Data.SqlClient.SqlConnection(GetSqlConnString())
         Try
             sqlconn.Open()
 

@@ -195,14 +195,14 @@ Partial Public Class CSCTR_UNP
 
     End Sub
 
-    Private Sub CSCTR_UNP_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub CSCTR_UNP_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         With My.Forms.MainMenu1
             ' Closing the screen re-enables its menu entry.
             .NavCSCTR_UNP.Enabled = True
         End With
     End Sub
 
-    Private Sub CSCTR_UNP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSCTR_UNP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         sqlconn.ConnectionString = GetSqlConnString()
 

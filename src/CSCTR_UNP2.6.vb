@@ -318,12 +318,12 @@ Partial Public Class CSCTR_UNP2
 
 #Region "GUI ACTION"
 
-    Private Sub CSCTR_UNP2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub CSCTR_UNP2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The menu entry for this screen is enabled again when the form closes.
         MainMenu1.NavCSCTR_UNP2.Enabled = True
     End Sub
 
-    Private Sub CSCTR_UNP2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSCTR_UNP2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The connection string must be set before any of the Open calls below.
         sqlconn.ConnectionString = GetSqlConnString()
 

@@ -1,0 +1,205 @@
+' Part 5 and 6: cutting results (CSCTR2), packing orders (CSPAO) and packing results (CSPAR2), each
+' job driven through the screen's controls against MariaDB through the SQL Server replacement.
+' Test rows use keys with T05 (order sheet OST050001, coil T05MC1, packs T05P..) and are removed
+' before and after each test.
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part56ResultTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+    Private Const OS As String = "OST050001"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T05USER"
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim cmd As New SqlCommand(text, conn)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Member(f As Object, name As String) As Object
+        Const all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim p = f.GetType().GetProperty(name, all)
+        If p IsNot Nothing Then Return p.GetValue(f)
+        Return f.GetType().GetField(name, all).GetValue(f)
+    End Function
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return DirectCast(Member(f, name), Control)
+    End Function
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Sub Enter(c As Control)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Private Shared Function Messages() As String
+        SyncLock Ui.Messages
+            Return String.Join("|", Ui.Messages)
+        End SyncLock
+    End Function
+
+    Private Shared Sub ClearMessages()
+        SyncLock Ui.Messages
+            Ui.Messages.Clear()
+        End SyncLock
+    End Sub
+
+    ' Opens a screen from its MainMenu1 link.
+    Private Shared Function OpenFromMenu(Of T As Form)(link As String) As T
+        Return Ui.Get(Function()
+                          Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                          Dim nav = DirectCast(Member(menu, link), NavBarItem)
+                          nav.Enabled = True
+                          Call New NavBarItemLink(nav).PerformClick()
+                          Return Application.OpenForms.OfType(Of T)().Single()
+                      End Function)
+    End Function
+
+    Private Shared Sub RemoveRows()
+        Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T05%' OR PACK_NO LIKE '%T050001%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' OR PACK_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_SCRAP WHERE PROCESS_NO LIKE '" & OS & "%'")
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_PACKING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_CHECK_MC WHERE MAT_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_CUTTING_MAT_CHECKED WHERE PLANNING_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T05M'")
+        Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC = 'T05SPEC'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T05C'")
+        Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T05A'")
+    End Sub
+
+    ' A mother coil T05MC1 (10 pcs, 1000 kg) cut in job 1 (CUT, type 2) of order sheet OST050001 into
+    ' two planned packs T05P1 and T05P2 of 2 pcs / 100 kg each.
+    Private Shared Sub MakeCuttingJob()
+        RemoveRows()
+        If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '2'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('2', 'CUT')")
+        Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T05A', 'T05 AREA')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T05C', 'T05 CUSTOMER')")
+        Sql("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC, ALLOY, TEMPER) VALUES ('T05SPEC', 'A1', 'H1')")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T05M', 'T05SPEC')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_NO, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, CUST_CODE) " &
+            "VALUES ('T05MC1', 'T05M', '1.0X100XCOIL', 'T05PO', 10, 1000, 10, 1000, 'T05C')")
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT, CUST_PO_NO, SIZE) " &
+            "VALUES ('" & OS & "', '1', '2', 'T05C', 'T05MC1', 4, 400, 'T05CPO', '1.0X100X200')")
+        Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE, PALLETE_NO, ISSUED_DATE) VALUES ('" & OS & "', '1', 'T05MC', 'T05MC1', NOW())")
+        Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, PACK_NO, PART_CODE, SIZE, QTY, WT, PC_WT, CUST_PO_NO) VALUES " &
+            "('" & OS & "', '1', 1, 'T05P1', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO'), ('" & OS & "', '1', 2, 'T05P2', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO')")
+    End Sub
+
+    Private Shared Function OpenCuttingJob() As FenvoRix.CSCTR2
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
+        Ui.Run(Sub()
+                   Find(f, "TbxOrderSheetNo").Text = OS
+                   Enter(Find(f, "TbxOrderSheetNo"))
+                   Find(f, "CboJobNo").Text = "1"
+                   ' The material label is scanned: 11 characters of qty and weight, then the mat no.
+                   Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                   Enter(Find(f, "TbxMatNoCheck"))
+               End Sub)
+        Return f
+    End Function
+
+    ' Cutting result: the planned packs load, the produced packs become finish goods, the scrap
+    ' piece is kept, the mother coil is used; cancel takes it all back.
+    <Fact>
+    Public Sub CSCTR2_SaveResultMakesPacksAndUsesCoil_CancelGivesItBack()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenCuttingJob()
+        Try
+            Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_CUTTING_MAT_CHECKED WHERE PLANNING_NO = '" & OS & "' AND MAT_NO = 'T05MC1'")))
+            ClearMessages()
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() dt.Rows.Count))
+            Assert.Equal("T05MC1", Ui.Get(Function() Find(f, "TbxPalleteNo").Text))
+            Assert.Equal("SCRT050001-1", Ui.Get(Function() Find(f, "TbxScrap").Text))
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = 2
+                           r("TOTAL_WT") = 95
+                       Next
+                       Find(f, "TbxTopEndKG").Text = "0"
+                       Find(f, "TbxScrapKGs").Text = "5"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+            Assert.Equal(95D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P2'")))
+            Assert.Equal("T05A", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1'"))
+            Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' A pack row without a stock area is refused before anything is written.
+    <Fact>
+    Public Sub CSCTR2_SaveRefusesPackWithoutStockArea()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxTopEndKG").Text = "0"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("[STOCK AREA]", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' An unknown order sheet number is refused.
+    <Fact>
+    Public Sub CSCTR2_UnknownOrderSheetIsRefused()
+        UseDatabase()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = "OST05NONE"
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                   End Sub)
+            Assert.Contains("not Found", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+End Class
