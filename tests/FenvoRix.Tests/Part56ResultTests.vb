@@ -46,6 +46,10 @@ Public Class Part56ResultTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
+    Private Shared Sub Leave(c As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Messages() As String
         SyncLock Ui.Messages
             Return String.Join("|", Ui.Messages)
@@ -84,6 +88,7 @@ Public Class Part56ResultTests
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T05M'")
         Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC = 'T05SPEC'")
         Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T05C'")
+        Sql("DELETE FROM CS_CUST_PO WHERE CUST_PO_NO = 'T05CPO'")
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T05A'")
     End Sub
 
@@ -94,6 +99,7 @@ Public Class Part56ResultTests
         If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '2'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('2', 'CUT')")
         Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T05A', 'T05 AREA')")
         Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T05C', 'T05 CUSTOMER')")
+        Sql("INSERT INTO CS_CUST_PO (CUST_PO_NO, CUST_CODE, CUST_REF_NO) VALUES ('T05CPO', 'T05C', 'T05REF')")
         Sql("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC, ALLOY, TEMPER) VALUES ('T05SPEC', 'A1', 'H1')")
         Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T05M', 'T05SPEC')")
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_NO, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, CUST_CODE) " &
@@ -197,6 +203,93 @@ Public Class Part56ResultTests
                        Enter(Find(f, "TbxOrderSheetNo"))
                    End Sub)
             Assert.Contains("not Found", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    ' Job 2 of the order sheet packs 4 pcs / 400 kg of coil T05MC1 (JOB_TYPE 3).
+    Private Shared Sub MakePackingJob()
+        MakeCuttingJob()
+        If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '3'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('3', 'PACK')")
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT, BEFORE_QTY, BEFORE_WT, CUST_PO_NO, PART_CODE, SIZE) " &
+            "VALUES ('" & OS & "', '2', '3', 'T05C', 'T05MC1', 4, 400, 10, 1000, 'T05CPO', 'T05PART', '1.0X100XCOIL')")
+    End Sub
+
+    ' Packing order: the job's pieces are split into two packs, each saved with a new pack number;
+    ' the packing result then makes them finish goods from the coil, and its cancel gives the coil back.
+    <Fact>
+    Public Sub CSPAO_SplitAndSave_CSPAR2_PackAndCancel()
+        UseDatabase()
+        MakePackingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Dim g As FenvoRix.CSPAR2 = Nothing
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Leave(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                       Leave(Find(f, "CboJobNo"))
+                       DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 2
+                       Click(f, "BtnSetPack")
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND PACK_NO IS NOT NULL AND CANCEL_FLAG IS NULL")))
+            Assert.Equal(4D, CDec(Sql("SELECT SUM(QTY) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")))
+            Ui.Run(Sub() f.Close())
+
+            g = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+            Ui.Run(Sub()
+                       Find(g, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(g, "TbxOrderSheetNo"))
+                       Find(g, "CboJobNo").Text = "2"
+                   End Sub)
+            ' The user goes on to the grid, leaving the job box.
+            Ui.Run(Sub() Find(g, "GridControl1").Focus())
+            Dim dt = DirectCast(Member(g, "DataTable1"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() dt.Rows.Count))
+            ClearMessages()
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = 2
+                           r("TOTAL_WT") = 195
+                       Next
+                       Click(g, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_WT = 195")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(g, "BtnCancel"))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")))
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub()
+                       If Not f.IsDisposed Then f.Close()
+                       If g IsNot Nothing Then g.Close()
+                   End Sub)
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' A packing order without a job is refused.
+    <Fact>
+    Public Sub CSPAO_SaveWithoutJobIsRefused()
+        UseDatabase()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Please Fill [Job No.] before Save.", Messages())
         Finally
             Ui.Run(Sub() f.Close())
         End Try
