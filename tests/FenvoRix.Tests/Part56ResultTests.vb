@@ -295,4 +295,70 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Pack process: two packs of 2 pcs / 100 kg are merged into one pack of 4 pcs / 200 kg under a new
+    ' process number; cancel puts the two packs back in stock and removes the new one.
+    <Fact>
+    Public Sub CSPP_MergeTwoPacksIntoOne_CancelGivesThemBack()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES " &
+            "('T05F1', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100), ('T05F2', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100)")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPP)("NavCSPP")
+        Dim processNo As String = ""
+        Try
+            Ui.Run(Sub()
+                       ' The user starts in the pallet box, leaving the process number box.
+                       Find(f, "GTbxPalleteNo").Focus()
+                       For Each p In {"T05F1", "T05F2"}
+                           Find(f, "GTbxPalleteNo").Text = p
+                           Leave(Find(f, "GTbxPalleteNo"))
+                           Click(f, "BtnAdd")
+                       Next
+                       DirectCast(Find(f, "SpnMergePack"), DevExpress.XtraEditors.SpinEdit).EditValue = 1
+                       Click(f, "BtnSetPack")
+                       For Each r As DataRow In DirectCast(Member(f, "DataTable_PostProcess"), DataTable).Rows
+                           r("ST_AREA") = "T05A"
+                       Next
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            processNo = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+            Assert.Matches("^PP\d{7}$", processNo)
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05F1', 'T05F2') AND OUT_NO = '" & processNo & "' AND REMAIN_WT = 0")))
+            Assert.Equal(200D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+            Assert.Equal(200D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05F1', 'T05F2') AND OUT_NO IS NULL")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            If processNo <> "" Then Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' A pack already out of stock cannot be taken into a pack process.
+    <Fact>
+    Public Sub CSPP_PackOutOfStockIsNotFound()
+        UseDatabase()
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05F9'")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, OUT_FLAG, OUT_NO) VALUES ('T05F9', 'T05M', 1, 10, 0, 0, '*', 'T05OUT')")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPP)("NavCSPP")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "GTbxPalleteNo").Text = "T05F9"
+                       Leave(Find(f, "GTbxPalleteNo"))
+                   End Sub)
+            Assert.Contains("This [Pallet No.] not Found.", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05F9'")
+        End Try
+    End Sub
+
 End Class
