@@ -361,4 +361,49 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Unplanned result: the screen loads its lists on opening, a finish goods row entered freely gets
+    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned; cancel undoes it.
+    <Fact>
+    Public Sub CSCTR_UNP2_SaveFreePackAsUnplanned_CancelUndoesIt()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
+        Try
+            Assert.Contains("T05C", Ui.Get(Function() DirectCast(Member(f, "ResCustCode_MAT"), DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()))
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "TbxMatNoCheck").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                       Enter(Find(f, "TbxMatNoCheck"))
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            Dim fg = DirectCast(Member(f, "DataTable_FG"), DataTable)
+            ClearMessages()
+            Ui.Run(Sub()
+                       Dim r = fg.NewRow()
+                       r("CUST_CODE") = "T05C" : r("PART_CODE") = "T05PART" : r("CUST_PO_NO") = "T05CPO"
+                       r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 3 : r("ACTUAL_WT") = 300 : r("ST_AREA") = "T05A"
+                       r("TOTAL_QTY") = 3 : r("TOTAL_WT") = 300
+                       fg.Rows.Add(r)
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(300D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_FG'")))
+            Assert.Equal("*", Sql("SELECT UNPLANNED_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
 End Class
