@@ -42,6 +42,15 @@ Public Class Part56ResultTests
         DirectCast(Find(f, name), IButtonControl).PerformClick()
     End Sub
 
+    ' The user first opens the tab pages that hold a control.
+    Private Shared Sub ShowTabOf(c As Control)
+        Dim p = c.Parent
+        While p IsNot Nothing
+            If TypeOf p Is TabPage AndAlso TypeOf p.Parent Is TabControl Then DirectCast(p.Parent, TabControl).SelectedTab = DirectCast(p, TabPage)
+            p = p.Parent
+        End While
+    End Sub
+
     Private Shared Sub Enter(c As Control)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
     End Sub
@@ -156,6 +165,19 @@ Public Class Part56ResultTests
             Assert.Equal("T05A", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1'"))
             Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            ' The coil labels (2D) of the job: one a produced pack, the scrap piece has none.
+            Dim labels As DataTable = Ui.Get(Function()
+                                                 ShowTabOf(Find(f, "BtnPrintCoilLabel2D"))
+                                                 Click(f, "BtnPrintCoilLabel2D")
+                                                 Dim preview = Application.OpenForms.Cast(Of Form)().First(Function(p) p.Text.EndsWith("CSR030D_COIL_LABEL_2D"))
+                                                 Dim rpt = preview.GetType().GetField("_report", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(preview)
+                                                 preview.Close()
+                                                 Return DirectCast(Member(rpt, "DataSet1"), DataSet).Tables(0)
+                                             End Function)
+            Assert.Equal({"T05P1", "T05P2"}, labels.Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).ToArray())
+            Assert.Equal("00020095000T05P2", labels.Rows(1)("BARCODE").ToString)
+            Assert.Equal("T05 CUSTOMER", labels.Rows(0)("CUST_NAME").ToString)
 
             Ui.MessageAnswer = DialogResult.Yes
             ClearMessages()
