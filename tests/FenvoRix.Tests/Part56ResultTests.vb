@@ -91,6 +91,7 @@ Public Class Part56ResultTests
         Sql("DELETE FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_PACKING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_CHECK_MC WHERE MAT_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_KNIFE_SETTING WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_CUTTING_MAT_CHECKED WHERE PLANNING_NO = '" & OS & "'")
         Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T05%'")
@@ -423,6 +424,36 @@ Public Class Part56ResultTests
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Machine check and knife setting of a job: the measured material and each knife row are kept.
+    <Fact>
+    Public Sub CSCTR2_MachineAndKnifeCheckSaved()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxCheckWT").Text = "1000"
+                       Find(f, "TbxCheckT1").Text = "1.01"
+                       Find(f, "TbxCheckWidth").Text = "100"
+                       Dim knife = DirectCast(Member(f, "DTKnifeSetting"), DataTable)
+                       Dim r = knife.NewRow()
+                       r("THICK") = 1 : r("WIDTH") = 100 : r("KNIFE_SIZE") = "K100" : r("SIZE_PLUS") = 0.1 : r("SIZE_MINUS") = 0.1
+                       r("CLEARANCE_CENTER") = "0.05" : r("CLEARANCE_SIDE") = "0.05" : r("FINGER") = "F1" : r("PROCESS") = "1" : r("KNIFE_SET") = "A"
+                       knife.Rows.Add(r)
+                       ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                   End Sub)
+            Assert.Contains("Check MC Data Save Completed.", Messages())
+            Assert.Contains("Knife Setting Data Save Completed.", Messages())
+            Assert.Equal(1.01D, CDec(Sql("SELECT T1 FROM CS_CHECK_MC WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal("K100", Sql("SELECT KNIFE_SIZE FROM CS_KNIFE_SETTING WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND KNIFE_SET = 'A'"))
+        Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
         End Try
