@@ -459,4 +459,34 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Special result: packs entered freely for a mother coil become finish goods, and the coil is used.
+    <Fact>
+    Public Sub CSCTR_S_SavePacksOfCoil()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_S)("NavCSCTRS")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "TbxMatNo").Text = "T05MC1"
+                       Leave(Find(f, "TbxMatNo"))
+                       Find(f, "TbxUseQty").Text = "2"
+                       Find(f, "TbxUseWt").Text = "200"
+                       Find(f, "TbxCutDate").Text = "02/05/2031"
+                       Dim packs = DirectCast(Member(f, "DataTable_Packing"), DataTable)
+                       Dim r = packs.NewRow()
+                       r("PACK_NO") = "T05S1" : r("MAT_CODE") = "T05M" : r("SIZE") = "1.0X100X200" : r("QTY") = 2 : r("WT") = 190 : r("ST_AREA") = "T05A"
+                       packs.Rows.Add(r)
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(190D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05S1' AND MAT_NO = 'T05MC1'")))
+            Assert.Equal(800D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
 End Class
