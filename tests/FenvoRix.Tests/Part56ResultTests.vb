@@ -155,6 +155,13 @@ Public Class Part56ResultTests
                            r("TOTAL_QTY") = 2
                            r("TOTAL_WT") = 95
                        Next
+                       ' Pack T05P1 holds two coils.
+                       Dim coils = DirectCast(Member(f, "DataTable2"), DataTable)
+                       For Each c In {"T05P1-1", "T05P1-2"}
+                           Dim cr = coils.NewRow()
+                           cr("PACK_NO") = "T05P1" : cr("COIL_NO") = c : cr("SIZE") = "1.0X100XCOIL" : cr("COIL_QTY") = 1 : cr("COIL_WT") = 47.5
+                           coils.Rows.Add(cr)
+                       Next
                        Find(f, "TbxTopEndKG").Text = "0"
                        Find(f, "TbxScrapKGs").Text = "5"
                        Find(f, "TbxScrapWg").Text = "10"
@@ -167,7 +174,7 @@ Public Class Part56ResultTests
             Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
 
-            ' The coil labels (2D) of the job: one a produced pack, the scrap piece has none.
+            ' The coil labels (2D) of the job: one a coil.
             Dim labels As DataTable = Ui.Get(Function()
                                                  ShowTabOf(Find(f, "BtnPrintCoilLabel2D"))
                                                  Click(f, "BtnPrintCoilLabel2D")
@@ -176,8 +183,8 @@ Public Class Part56ResultTests
                                                  preview.Close()
                                                  Return DirectCast(Member(rpt, "DataSet1"), DataSet).Tables(0)
                                              End Function)
-            Assert.Equal({"T05P1", "T05P2"}, labels.Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).ToArray())
-            Assert.Equal("00020095000T05P2", labels.Rows(1)("BARCODE").ToString)
+            Assert.Equal({"T05P1-1", "T05P1-2"}, labels.Rows.Cast(Of DataRow).Select(Function(r) r("COIL_NO").ToString).ToArray())
+            Assert.Equal("00010047500T05P1-2", labels.Rows(1)("BARCODE").ToString)
             Assert.Equal("T05 CUSTOMER", labels.Rows(0)("CUST_NAME").ToString)
 
             Ui.MessageAnswer = DialogResult.Yes
