@@ -86,6 +86,7 @@ Public Class Part56ResultTests
         Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T05%' OR PACK_NO LIKE '%T050001%'")
         Sql("DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' OR PACK_NO LIKE 'T05%'")
         Sql("DELETE FROM CS_SCRAP WHERE PROCESS_NO LIKE '" & OS & "%'")
+        Sql("DELETE FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
@@ -103,7 +104,7 @@ Public Class Part56ResultTests
     End Sub
 
     ' A mother coil T05MC1 (10 pcs, 1000 kg) cut in job 1 (CUT, type 2) of order sheet OST050001 into
-    ' two planned packs T05P1 and T05P2 of 2 pcs / 100 kg each.
+    ' two planned packs of 2 pcs / 100 kg each: T05P1 and T05TM2, material kept for a next job (TM).
     Private Shared Sub MakeCuttingJob()
         RemoveRows()
         If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '2'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('2', 'CUT')")
@@ -118,7 +119,7 @@ Public Class Part56ResultTests
             "VALUES ('" & OS & "', '1', '2', 'T05C', 'T05MC1', 4, 400, 'T05CPO', '1.0X100X200')")
         Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE, PALLETE_NO, ISSUED_DATE) VALUES ('" & OS & "', '1', 'T05MC', 'T05MC1', NOW())")
         Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, PACK_NO, PART_CODE, SIZE, QTY, WT, PC_WT, CUST_PO_NO) VALUES " &
-            "('" & OS & "', '1', 1, 'T05P1', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO'), ('" & OS & "', '1', 2, 'T05P2', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO')")
+            "('" & OS & "', '1', 1, 'T05P1', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO'), ('" & OS & "', '1', 2, 'T05TM2', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO')")
     End Sub
 
     Private Shared Function OpenCuttingJob() As FenvoRix.CSCTR2
@@ -169,7 +170,8 @@ Public Class Part56ResultTests
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
-            Assert.Equal(95D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P2'")))
+            Assert.Equal(95D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1'")))
+            Assert.Equal(95D, CDec(Sql("SELECT REMAIN_WT FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO = 'T05TM2' AND ORDER_SHEET_NO = '" & OS & "'")))
             Assert.Equal("T05A", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1'"))
             Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
@@ -192,6 +194,7 @@ Public Class Part56ResultTests
             Ui.Run(Sub() Click(f, "BtnCancel"))
             Assert.Contains("Data Cancelled.", Messages())
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = '" & OS & "'")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
             Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
         Finally
