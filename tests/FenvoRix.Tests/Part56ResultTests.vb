@@ -92,6 +92,7 @@ Public Class Part56ResultTests
         Sql("DELETE FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_PACKING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_CHECK_MC WHERE MAT_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_KNIFE_SETTING WHERE ORDER_SHEET_NO = '" & OS & "'")
         Sql("DELETE FROM CS_CUTTING_MAT_CHECKED WHERE PLANNING_NO = '" & OS & "'")
         Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = '" & OS & "'")
@@ -493,6 +494,36 @@ Public Class Part56ResultTests
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(190D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05S1' AND MAT_NO = 'T05MC1'")))
             Assert.Equal(800D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Inspection sheet of a cut job: after the machine check, one row a planned pack is offered and
+    ' saved with its readings.
+    <Fact>
+    Public Sub CSCTR2_InspectionSheetSaved()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            Dim sheet = DirectCast(Member(f, "DataTable5"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() sheet.Rows.Count))
+            ClearMessages()
+            Ui.Run(Sub()
+                       ' The machine check comes first; it opens the inspection pages.
+                       ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                       ' Back in the job box and out again: the job reloads with its machine check done.
+                       Leave(Find(f, "CboJobNo"))
+                       sheet.Rows(0)("T1") = 1.01
+                       ShowTabOf(Find(f, "BtnSaveInspectionSheet"))
+                       Click(f, "BtnSaveInspectionSheet")
+                   End Sub)
+            Assert.Contains("Inspection Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
+            Assert.Equal(1.01D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05P1'")))
         Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
