@@ -272,6 +272,10 @@ Public Class Part56ResultTests
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND PACK_NO IS NOT NULL AND CANCEL_FLAG IS NULL")))
             Assert.Equal(4D, CDec(Sql("SELECT SUM(QTY) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")))
+            ' The packing order sheet of a coil job is viewed.
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnView"))
+            Assert.Equal("", Messages())
             Ui.Run(Sub() f.Close())
 
             g = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
