@@ -534,4 +534,22 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' The older unplanned result screen fills its lists on opening and gives its menu link back on closing.
+    <Fact>
+    Public Sub CSCTR_UNP_LoadsListsAndClosingGivesLinkBack()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP)("NavCSCTR_UNP")
+        Try
+            Assert.Contains("T05A", Ui.Get(Function() DirectCast(Member(f, "ResSTArea_FG"), DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()))
+            Dim nav = Ui.Get(Function() DirectCast(Member(Ui.DefaultForm(Of FenvoRix.MainMenu1)(), "NavCSCTR_UNP"), NavBarItem))
+            Assert.False(Ui.Get(Function() nav.Enabled))
+            Ui.Run(Sub() f.Close())
+            Assert.True(Ui.Get(Function() nav.Enabled))
+        Finally
+            Ui.Run(Sub() If Not f.IsDisposed Then f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
 End Class
