@@ -1,0 +1,555 @@
+' Part 5 and 6: cutting results (CSCTR2), packing orders (CSPAO) and packing results (CSPAR2), each
+' job driven through the screen's controls against MariaDB through the SQL Server replacement.
+' Test rows use keys with T05 (order sheet OST050001, coil T05MC1, packs T05P..) and are removed
+' before and after each test.
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part56ResultTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+    Private Const OS As String = "OST050001"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T05USER"
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim cmd As New SqlCommand(text, conn)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Member(f As Object, name As String) As Object
+        Const all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim p = f.GetType().GetProperty(name, all)
+        If p IsNot Nothing Then Return p.GetValue(f)
+        Return f.GetType().GetField(name, all).GetValue(f)
+    End Function
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return DirectCast(Member(f, name), Control)
+    End Function
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    ' The user first opens the tab pages that hold a control.
+    Private Shared Sub ShowTabOf(c As Control)
+        Dim p = c.Parent
+        While p IsNot Nothing
+            If TypeOf p Is TabPage AndAlso TypeOf p.Parent Is TabControl Then DirectCast(p.Parent, TabControl).SelectedTab = DirectCast(p, TabPage)
+            p = p.Parent
+        End While
+    End Sub
+
+    Private Shared Sub Enter(c As Control)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Private Shared Sub Leave(c As Control)
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Messages() As String
+        SyncLock Ui.Messages
+            Return String.Join("|", Ui.Messages)
+        End SyncLock
+    End Function
+
+    Private Shared Sub ClearMessages()
+        SyncLock Ui.Messages
+            Ui.Messages.Clear()
+        End SyncLock
+    End Sub
+
+    ' Opens a screen from its MainMenu1 link.
+    Private Shared Function OpenFromMenu(Of T As Form)(link As String) As T
+        Return Ui.Get(Function()
+                          Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                          Dim nav = DirectCast(Member(menu, link), NavBarItem)
+                          nav.Enabled = True
+                          Call New NavBarItemLink(nav).PerformClick()
+                          Return Application.OpenForms.OfType(Of T)().Single()
+                      End Function)
+    End Function
+
+    Private Shared Sub RemoveRows()
+        Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T05%' OR PACK_NO LIKE '%T050001%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' OR PACK_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_SCRAP WHERE PROCESS_NO LIKE '" & OS & "%'")
+        Sql("DELETE FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_PACKING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_CHECK_MC WHERE MAT_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_KNIFE_SETTING WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_CUTTING_MAT_CHECKED WHERE PLANNING_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T05%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T05M'")
+        Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC = 'T05SPEC'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T05C'")
+        Sql("DELETE FROM CS_CUST_PO WHERE CUST_PO_NO = 'T05CPO'")
+        Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T05A'")
+    End Sub
+
+    ' A mother coil T05MC1 (10 pcs, 1000 kg) cut in job 1 (CUT, type 2) of order sheet OST050001 into
+    ' two planned packs of 2 pcs / 100 kg each: T05P1 and T05TM2, material kept for a next job (TM).
+    Private Shared Sub MakeCuttingJob()
+        RemoveRows()
+        If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '2'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('2', 'CUT')")
+        Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T05A', 'T05 AREA')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T05C', 'T05 CUSTOMER')")
+        Sql("INSERT INTO CS_CUST_PO (CUST_PO_NO, CUST_CODE, CUST_REF_NO) VALUES ('T05CPO', 'T05C', 'T05REF')")
+        Sql("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC, ALLOY, TEMPER) VALUES ('T05SPEC', 'A1', 'H1')")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T05M', 'T05SPEC')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_NO, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, CUST_CODE) " &
+            "VALUES ('T05MC1', 'T05M', '1.0X100XCOIL', 'T05PO', 10, 1000, 10, 1000, 'T05C')")
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT, CUST_PO_NO, SIZE) " &
+            "VALUES ('" & OS & "', '1', '2', 'T05C', 'T05MC1', 4, 400, 'T05CPO', '1.0X100X200')")
+        Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE, PALLETE_NO, ISSUED_DATE) VALUES ('" & OS & "', '1', 'T05MC', 'T05MC1', NOW())")
+        Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, PACK_NO, PART_CODE, SIZE, QTY, WT, PC_WT, CUST_PO_NO) VALUES " &
+            "('" & OS & "', '1', 1, 'T05P1', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO'), ('" & OS & "', '1', 2, 'T05TM2', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO')")
+    End Sub
+
+    Private Shared Function OpenCuttingJob() As FenvoRix.CSCTR2
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
+        Ui.Run(Sub()
+                   Find(f, "TbxOrderSheetNo").Text = OS
+                   Enter(Find(f, "TbxOrderSheetNo"))
+                   Find(f, "CboJobNo").Text = "1"
+                   ' The material label is scanned: 11 characters of qty and weight, then the mat no.
+                   Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                   Enter(Find(f, "TbxMatNoCheck"))
+               End Sub)
+        Return f
+    End Function
+
+    ' Cutting result: the planned packs load, the produced packs become finish goods, the scrap
+    ' piece is kept, the mother coil is used; cancel takes it all back.
+    <Fact>
+    Public Sub CSCTR2_SaveResultMakesPacksAndUsesCoil_CancelGivesItBack()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenCuttingJob()
+        Try
+            Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_CUTTING_MAT_CHECKED WHERE PLANNING_NO = '" & OS & "' AND MAT_NO = 'T05MC1'")))
+            ClearMessages()
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() dt.Rows.Count))
+            Assert.Equal("T05MC1", Ui.Get(Function() Find(f, "TbxPalleteNo").Text))
+            Assert.Equal("SCRT050001-1", Ui.Get(Function() Find(f, "TbxScrap").Text))
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = 2
+                           r("TOTAL_WT") = 95
+                       Next
+                       ' Pack T05P1 holds two coils.
+                       Dim coils = DirectCast(Member(f, "DataTable2"), DataTable)
+                       For Each c In {"T05P1-1", "T05P1-2"}
+                           Dim cr = coils.NewRow()
+                           cr("PACK_NO") = "T05P1" : cr("COIL_NO") = c : cr("SIZE") = "1.0X100XCOIL" : cr("COIL_QTY") = 1 : cr("COIL_WT") = 47.5
+                           coils.Rows.Add(cr)
+                       Next
+                       Find(f, "TbxTopEndKG").Text = "0"
+                       Find(f, "TbxScrapKGs").Text = "5"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+            Assert.Equal(95D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1'")))
+            Assert.Equal(95D, CDec(Sql("SELECT REMAIN_WT FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO = 'T05TM2' AND ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal("T05A", Sql("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1'"))
+            Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            ' The coil labels (2D) of the job: one a coil.
+            Dim labels As DataTable = Ui.Get(Function()
+                                                 ShowTabOf(Find(f, "BtnPrintCoilLabel2D"))
+                                                 Click(f, "BtnPrintCoilLabel2D")
+                                                 Dim preview = Application.OpenForms.Cast(Of Form)().First(Function(p) p.Text.EndsWith("CSR030D_COIL_LABEL_2D"))
+                                                 Dim rpt = preview.GetType().GetField("_report", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(preview)
+                                                 preview.Close()
+                                                 Return DirectCast(Member(rpt, "DataSet1"), DataSet).Tables(0)
+                                             End Function)
+            Assert.Equal({"T05P1-1", "T05P1-2"}, labels.Rows.Cast(Of DataRow).Select(Function(r) r("COIL_NO").ToString).ToArray())
+            Assert.Equal("00010047500T05P1-2", labels.Rows(1)("BARCODE").ToString)
+            Assert.Equal("T05 CUSTOMER", labels.Rows(0)("CUST_NAME").ToString)
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' A pack row without a stock area is refused before anything is written.
+    <Fact>
+    Public Sub CSCTR2_SaveRefusesPackWithoutStockArea()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxTopEndKG").Text = "0"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("[STOCK AREA]", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' An unknown order sheet number is refused.
+    <Fact>
+    Public Sub CSCTR2_UnknownOrderSheetIsRefused()
+        UseDatabase()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = "OST05NONE"
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                   End Sub)
+            Assert.Contains("not Found", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    ' Job 2 of the order sheet packs 4 pcs / 400 kg of coil T05MC1 (JOB_TYPE 3).
+    Private Shared Sub MakePackingJob()
+        MakeCuttingJob()
+        If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '3'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('3', 'PACK')")
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT, BEFORE_QTY, BEFORE_WT, CUST_PO_NO, PART_CODE, SIZE) " &
+            "VALUES ('" & OS & "', '2', '3', 'T05C', 'T05MC1', 4, 400, 10, 1000, 'T05CPO', 'T05PART', '1.0X100XCOIL')")
+    End Sub
+
+    ' Packing order: the job's pieces are split into two packs, each saved with a new pack number;
+    ' the packing result then makes them finish goods from the coil, and its cancel gives the coil back.
+    <Fact>
+    Public Sub CSPAO_SplitAndSave_CSPAR2_PackAndCancel()
+        UseDatabase()
+        MakePackingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Dim g As FenvoRix.CSPAR2 = Nothing
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Leave(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                       Leave(Find(f, "CboJobNo"))
+                       DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 2
+                       Click(f, "BtnSetPack")
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND PACK_NO IS NOT NULL AND CANCEL_FLAG IS NULL")))
+            Assert.Equal(4D, CDec(Sql("SELECT SUM(QTY) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")))
+            ' The packing order sheet of a coil job is viewed.
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnView"))
+            Assert.Equal("", Messages())
+            Ui.Run(Sub() f.Close())
+
+            g = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+            Ui.Run(Sub()
+                       Find(g, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(g, "TbxOrderSheetNo"))
+                       Find(g, "CboJobNo").Text = "2"
+                   End Sub)
+            ' The user goes on to the grid, leaving the job box.
+            Ui.Run(Sub() Find(g, "GridControl1").Focus())
+            Dim dt = DirectCast(Member(g, "DataTable1"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() dt.Rows.Count))
+            ClearMessages()
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = 2
+                           r("TOTAL_WT") = 195
+                       Next
+                       Click(g, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_WT = 195")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(g, "BtnCancel"))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")))
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub()
+                       If Not f.IsDisposed Then f.Close()
+                       If g IsNot Nothing Then g.Close()
+                   End Sub)
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' A packing order without a job is refused.
+    <Fact>
+    Public Sub CSPAO_SaveWithoutJobIsRefused()
+        UseDatabase()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Please Fill [Job No.] before Save.", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    ' Pack process: two packs of 2 pcs / 100 kg are merged into one pack of 4 pcs / 200 kg under a new
+    ' process number; cancel puts the two packs back in stock and removes the new one.
+    <Fact>
+    Public Sub CSPP_MergeTwoPacksIntoOne_CancelGivesThemBack()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES " &
+            "('T05F1', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100), ('T05F2', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100)")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPP)("NavCSPP")
+        Dim processNo As String = ""
+        Try
+            Ui.Run(Sub()
+                       ' The user starts in the pallet box, leaving the process number box.
+                       Find(f, "GTbxPalleteNo").Focus()
+                       For Each p In {"T05F1", "T05F2"}
+                           Find(f, "GTbxPalleteNo").Text = p
+                           Leave(Find(f, "GTbxPalleteNo"))
+                           Click(f, "BtnAdd")
+                       Next
+                       DirectCast(Find(f, "SpnMergePack"), DevExpress.XtraEditors.SpinEdit).EditValue = 1
+                       Click(f, "BtnSetPack")
+                       For Each r As DataRow In DirectCast(Member(f, "DataTable_PostProcess"), DataTable).Rows
+                           r("ST_AREA") = "T05A"
+                       Next
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            processNo = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+            Assert.Matches("^PP\d{7}$", processNo)
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05F1', 'T05F2') AND OUT_NO = '" & processNo & "' AND REMAIN_WT = 0")))
+            Assert.Equal(200D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+            Assert.Equal(200D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05F1', 'T05F2') AND OUT_NO IS NULL")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            If processNo <> "" Then Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' A pack already out of stock cannot be taken into a pack process.
+    <Fact>
+    Public Sub CSPP_PackOutOfStockIsNotFound()
+        UseDatabase()
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05F9'")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, OUT_FLAG, OUT_NO) VALUES ('T05F9', 'T05M', 1, 10, 0, 0, '*', 'T05OUT')")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPP)("NavCSPP")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "GTbxPalleteNo").Text = "T05F9"
+                       Leave(Find(f, "GTbxPalleteNo"))
+                   End Sub)
+            Assert.Contains("This [Pallet No.] not Found.", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05F9'")
+        End Try
+    End Sub
+
+    ' Unplanned result: the screen loads its lists on opening, a finish goods row entered freely gets
+    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned; cancel undoes it.
+    <Fact>
+    Public Sub CSCTR_UNP2_SaveFreePackAsUnplanned_CancelUndoesIt()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
+        Try
+            Assert.Contains("T05C", Ui.Get(Function() DirectCast(Member(f, "ResCustCode_MAT"), DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()))
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "TbxMatNoCheck").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                       Enter(Find(f, "TbxMatNoCheck"))
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            Dim fg = DirectCast(Member(f, "DataTable_FG"), DataTable)
+            ClearMessages()
+            Ui.Run(Sub()
+                       Dim r = fg.NewRow()
+                       r("CUST_CODE") = "T05C" : r("PART_CODE") = "T05PART" : r("CUST_PO_NO") = "T05CPO"
+                       r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 3 : r("ACTUAL_WT") = 300 : r("ST_AREA") = "T05A"
+                       r("TOTAL_QTY") = 3 : r("TOTAL_WT") = 300
+                       fg.Rows.Add(r)
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(300D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_FG'")))
+            Assert.Equal("*", Sql("SELECT UNPLANNED_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            Ui.MessageAnswer = DialogResult.Yes
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Machine check and knife setting of a job: the measured material and each knife row are kept.
+    <Fact>
+    Public Sub CSCTR2_MachineAndKnifeCheckSaved()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxCheckWT").Text = "1000"
+                       Find(f, "TbxCheckT1").Text = "1.01"
+                       Find(f, "TbxCheckWidth").Text = "100"
+                       Dim knife = DirectCast(Member(f, "DTKnifeSetting"), DataTable)
+                       Dim r = knife.NewRow()
+                       r("THICK") = 1 : r("WIDTH") = 100 : r("KNIFE_SIZE") = "K100" : r("SIZE_PLUS") = 0.1 : r("SIZE_MINUS") = 0.1
+                       r("CLEARANCE_CENTER") = "0.05" : r("CLEARANCE_SIDE") = "0.05" : r("FINGER") = "F1" : r("PROCESS") = "1" : r("KNIFE_SET") = "A"
+                       knife.Rows.Add(r)
+                       ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                   End Sub)
+            Assert.Contains("Check MC Data Save Completed.", Messages())
+            Assert.Contains("Knife Setting Data Save Completed.", Messages())
+            Assert.Equal(1.01D, CDec(Sql("SELECT T1 FROM CS_CHECK_MC WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal("K100", Sql("SELECT KNIFE_SIZE FROM CS_KNIFE_SETTING WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND KNIFE_SET = 'A'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Special result: packs entered freely for a mother coil become finish goods, and the coil is used.
+    <Fact>
+    Public Sub CSCTR_S_SavePacksOfCoil()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_S)("NavCSCTRS")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "TbxMatNo").Text = "T05MC1"
+                       Leave(Find(f, "TbxMatNo"))
+                       Find(f, "TbxUseQty").Text = "2"
+                       Find(f, "TbxUseWt").Text = "200"
+                       Find(f, "TbxCutDate").Text = "02/05/2031"
+                       Dim packs = DirectCast(Member(f, "DataTable_Packing"), DataTable)
+                       Dim r = packs.NewRow()
+                       r("PACK_NO") = "T05S1" : r("MAT_CODE") = "T05M" : r("SIZE") = "1.0X100X200" : r("QTY") = 2 : r("WT") = 190 : r("ST_AREA") = "T05A"
+                       packs.Rows.Add(r)
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(190D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05S1' AND MAT_NO = 'T05MC1'")))
+            Assert.Equal(800D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Inspection sheet of a cut job: after the machine check, one row a planned pack is offered and
+    ' saved with its readings.
+    <Fact>
+    Public Sub CSCTR2_InspectionSheetSaved()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            Dim sheet = DirectCast(Member(f, "DataTable5"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() sheet.Rows.Count))
+            ClearMessages()
+            Ui.Run(Sub()
+                       ' The machine check comes first; it opens the inspection pages.
+                       ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                       ' Back in the job box and out again: the job reloads with its machine check done.
+                       Leave(Find(f, "CboJobNo"))
+                       sheet.Rows(0)("T1") = 1.01
+                       ShowTabOf(Find(f, "BtnSaveInspectionSheet"))
+                       Click(f, "BtnSaveInspectionSheet")
+                   End Sub)
+            Assert.Contains("Inspection Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
+            Assert.Equal(1.01D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05P1'")))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' The older unplanned result screen fills its lists on opening and gives its menu link back on closing.
+    <Fact>
+    Public Sub CSCTR_UNP_LoadsListsAndClosingGivesLinkBack()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP)("NavCSCTR_UNP")
+        Try
+            Assert.Contains("T05A", Ui.Get(Function() DirectCast(Member(f, "ResSTArea_FG"), DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()))
+            Dim nav = Ui.Get(Function() DirectCast(Member(Ui.DefaultForm(Of FenvoRix.MainMenu1)(), "NavCSCTR_UNP"), NavBarItem))
+            Assert.False(Ui.Get(Function() nav.Enabled))
+            Ui.Run(Sub() f.Close())
+            Assert.True(Ui.Get(Function() nav.Enabled))
+        Finally
+            Ui.Run(Sub() If Not f.IsDisposed Then f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+End Class
