@@ -4,19 +4,30 @@
 -- (CANCEL_FLAG cleared). Named and parameterised as the screens call them (without '@'); blank
 -- boxes arrive as NULL. USER_ID / UPDATE_TIME record who saved last.
 
--- RF021 keeps the QR code picture in CS_TISI_LINK (the logo goes to CS_LOGO under the TISI id);
--- RF021 cancels a TISI id like the other masters.
-ALTER TABLE CS_TISI_LINK MODIFY `TISI_QR_CODE` LONGBLOB NULL,
- ADD COLUMN IF NOT EXISTS `CANCEL_FLAG` VARCHAR(10) NULL;
+-- RF021 keeps the QR code picture in CS_TISI_LINK (the logo goes to CS_LOGO under the TISI id).
+ALTER TABLE CS_TISI_LINK MODIFY `TISI_QR_CODE` LONGBLOB NULL;
 
 DELIMITER //
 
--- RF001 machine code. The capacity columns (thickness, width, T015..T600) are not on the screen and
--- come as NULL; an update leaves them as they are.
+-- RF001 machine code. The capacity parameters (thickness, width, T015..T600) are not on the screen and
+-- always come as NULL; they are taken and left unused, so an update keeps what those columns hold.
 CREATE OR REPLACE PROCEDURE RF001_PROC001(IN p_ACTION VARCHAR(10), IN p_mc_code VARCHAR(50),
     IN p_mc_name VARCHAR(200), IN p_install_date DATETIME, IN p_maker VARCHAR(100), IN p_kw VARCHAR(100),
     IN p_model VARCHAR(100), IN p_mc_wt DECIMAL(18,4), IN p_mfg_date DATETIME, IN p_mc_line VARCHAR(100),
-    IN p_remarks VARCHAR(500), IN p_process VARCHAR(100), IN p_report_flag VARCHAR(10), IN p_USER_ID VARCHAR(50))
+    IN p_remarks VARCHAR(500), IN p_process VARCHAR(100), IN p_report_flag VARCHAR(10), IN p_USER_ID VARCHAR(50),
+    IN p_thick_min VARCHAR(100), IN p_thick_max VARCHAR(100), IN p_width_min VARCHAR(100),
+    IN p_width_max VARCHAR(100), IN p_cutsize_width_min VARCHAR(100), IN p_cutsize_width_max VARCHAR(100),
+    IN p_cutsize_length_min VARCHAR(100), IN p_cutsize_length_max VARCHAR(100),
+    IN p_uncoiler_coil_id VARCHAR(100), IN p_uncoiler_coil_od VARCHAR(100),
+    IN p_recoiler_coil_id VARCHAR(100), IN p_recoiler_coil_od VARCHAR(100), IN p_wtperpack VARCHAR(100),
+    IN p_htperpack VARCHAR(100), IN p_tolerance VARCHAR(100), IN p_cap_weight VARCHAR(100),
+    IN p_t015 VARCHAR(100), IN p_t027 VARCHAR(100), IN p_t030 VARCHAR(100), IN p_t040 VARCHAR(100),
+    IN p_t050 VARCHAR(100), IN p_t060 VARCHAR(100), IN p_t070 VARCHAR(100), IN p_t080 VARCHAR(100),
+    IN p_t090 VARCHAR(100), IN p_t100 VARCHAR(100), IN p_t120 VARCHAR(100), IN p_t140 VARCHAR(100),
+    IN p_t160 VARCHAR(100), IN p_t180 VARCHAR(100), IN p_t200 VARCHAR(100), IN p_t230 VARCHAR(100),
+    IN p_t260 VARCHAR(100), IN p_t280 VARCHAR(100), IN p_t300 VARCHAR(100), IN p_t320 VARCHAR(100),
+    IN p_t360 VARCHAR(100), IN p_t400 VARCHAR(100), IN p_t450 VARCHAR(100), IN p_t500 VARCHAR(100),
+    IN p_t600 VARCHAR(100))
 BEGIN
   IF p_ACTION = 'A' THEN
     INSERT INTO CS_MACHINE_CODE (MC_CODE, MC_NAME, INSTALL_DATE, MAKER, KW, MODEL, MC_WT, MFG_DATE, MC_LINE,
@@ -576,7 +587,9 @@ BEGIN
 END //
 
 -- RF021 TISI link: link, QR code and message in CS_TISI_LINK, the logo in CS_LOGO under the TISI id
--- (RF021 and RF003 read it from there).
+-- (RF021 and RF003 read it from there). CS_TISI_LINK has no cancel mark (RF021 shows none and RF003
+-- joins it with CS_MATERIAL, whose CANCEL_FLAG it reads unqualified), so DELETE removes the id and
+-- its logo; RE-USE has nothing to restore and only records the user.
 CREATE OR REPLACE PROCEDURE RF021_PROC001(IN p_ACTION VARCHAR(10), IN p_TISI_ID VARCHAR(50), IN p_TISI_LINK VARCHAR(100),
     IN p_TISI_QR_CODE LONGBLOB, IN p_TISI_LOGO LONGBLOB, IN p_TISI_MESSAGE VARCHAR(500),
     IN p_IMPORT_LICENSE_FLAG VARCHAR(10), IN p_CUTTING_LICENSE_FLAG VARCHAR(10), IN p_USER_ID VARCHAR(50))
@@ -592,11 +605,12 @@ BEGIN
 END //
 CREATE OR REPLACE PROCEDURE RF021_PROC002(IN p_TISI_ID VARCHAR(50), IN p_USER_ID VARCHAR(50))
 BEGIN
-  UPDATE CS_TISI_LINK SET CANCEL_FLAG = '*', USER_ID = p_USER_ID, UPDATE_TIME = NOW() WHERE TISI_ID = p_TISI_ID;
+  DELETE FROM CS_TISI_LINK WHERE TISI_ID = p_TISI_ID;
+  DELETE FROM CS_LOGO WHERE LOGO_ID = p_TISI_ID;
 END //
 CREATE OR REPLACE PROCEDURE RF021_PROC003(IN p_TISI_ID VARCHAR(50), IN p_USER_ID VARCHAR(50))
 BEGIN
-  UPDATE CS_TISI_LINK SET CANCEL_FLAG = NULL, USER_ID = p_USER_ID, UPDATE_TIME = NOW() WHERE TISI_ID = p_TISI_ID;
+  UPDATE CS_TISI_LINK SET USER_ID = p_USER_ID, UPDATE_TIME = NOW() WHERE TISI_ID = p_TISI_ID;
 END //
 
 DELIMITER ;

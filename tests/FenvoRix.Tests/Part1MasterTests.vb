@@ -1,0 +1,174 @@
+' The master-data screens of part 1 (RF001-RF021), each opened from its MainMenu1 link and driven
+' as a user does: type the code, leave the box, fill the fields, ADD, DELETE (cancel) and RE-USE,
+' through the RF*_PROC00n procedures of db/p01-master.sql. Needs MariaDB with db/ loaded, the SQL
+' Server replacement on 127.0.0.1:1433 and a display (xvfb-run). Test keys start with T01.
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part1MasterTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T01USER"
+        FenvoRix.Configuration.LoginLevel = "1"
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Return New SqlCommand(text, conn).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ' Types a value and leaves the box, as a user tabbing on.
+    Private Shared Sub Type(f As Form, name As String, value As String)
+        Dim c = Find(f, name)
+        c.Text = value
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Messages() As String()
+        SyncLock Ui.Messages
+            Dim m = Ui.Messages.ToArray()
+            Ui.Messages.Clear()
+            Return m
+        End SyncLock
+    End Function
+
+    ' Clicks the screen's MainMenu1 link, runs the job on the open screen and closes it; the link is
+    ' off while the screen is open and on again after it closed.
+    Private Shared Sub WithScreen(linkName As String, job As Action(Of Form))
+        Messages()
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                   Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                   Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+                   Call New NavBarItemLink(link).PerformClick()
+                   Dim screen = Application.OpenForms.Cast(Of Form)().Except(before).Single()
+                   Assert.False(link.Enabled)
+                   Try
+                       job(screen)
+                   Finally
+                       screen.Close()
+                   End Try
+                   Assert.True(link.Enabled)
+               End Sub)
+    End Sub
+
+    ' ADD stores the record, DELETE marks it cancelled, RE-USE takes the mark off; each time the
+    ' screen reloads the row and its button captions follow.
+    <Theory>
+    <InlineData("NavRF001", "TbxMC_CODE", "CS_MACHINE_CODE", "MC_CODE", "MC_NAME", "TbxMCName", "")>
+    <InlineData("NavRF002", "TbxCUST_CODE", "CS_CUSTOMER", "CUST_CODE", "CUST_NAME", "TbxFullName", "TbxAbbrName=T01;TbxOfficeAddr=BKK;TbxFactoryAddr=AYT;TbxCredit=30;TbxDeliveryPlace1=GATE 1")>
+    <InlineData("NavRF003", "TbxMAT_CODE", "CS_MATERIAL", "MAT_CODE", "MAT_ABV", "CboAbbr", "CboMatSpec=T01SPEC;TbxThickness=1.2")>
+    <InlineData("NavRF003A", "TbxMAT_SPEC", "CS_MATERIAL_SPEC", "MAT_SPEC", "ALLOY", "TbxAlloy", "")>
+    <InlineData("NavRF004", "TbxMAKER_CODE", "CS_MAKER", "MAKER_CODE", "MAKER_NAME", "TbxMakerName", "")>
+    <InlineData("NavRF005", "TbxPACK_TYPE", "CS_PACK_TYPE", "PACK_TYPE", "DETAIL", "tbxDetail", "")>
+    <InlineData("NavRF006", "TbxPART_CODE", "CS_PART_CODE", "PART_CODE", "PART_NAME", "TbxPartName", "")>
+    <InlineData("NavRF007", "TbxPROCESS", "CS_PROCESS", "PROCESS", "PROCESS_NAME", "TbxProcessName", "")>
+    <InlineData("NavRF008", "TbxSUPPLIER_CODE", "CS_SUPPLY", "SUP_CODE", "NAME_ENG", "TbxNameEng", "TbxAddress1=BKK;TbxBeginDate=01/02/2567")>
+    <InlineData("NavRF009", "TbxWH_CODE", "CS_WAREHOUSE_CODE", "WH_CODE", "WH_NAME", "TbxWHName", "")>
+    <InlineData("NavRF010", "TbxDELIVERY_CODE", "CS_DELIVERY_PLACE", "DELI_PLACE_CODE", "DELI_PLACE_NAME", "TbxDeliPlaceName", "TbxCustCode=T01C")>
+    <InlineData("NavRF012", "TbxST_AREA", "CS_STOCK_AREA", "ST_AREA", "AREA_NAME", "TbxAreaName", "")>
+    <InlineData("NavRF019", "TbxQPoint", "CS_Q_POINT", "Q_POINT", "REMARKS", "tbxRemark", "")>
+    <InlineData("NavRF020", "TbxLimitSample", "CS_LIMIT_SAMPLE", "LIMIT_SAMPLE", "REMARKS", "tbxRemark", "")>
+    Public Sub MasterIsAddedCancelledAndReused(link As String, keyBox As String, table As String, keyCol As String, col As String, box As String, extra As String)
+        UseDatabase()
+        Dim where = " FROM " & table & " WHERE " & keyCol & " = 'T01K'"
+        Sql("DELETE" & where)
+        Lookups(True)
+        Try
+            Dim shown As New List(Of String)
+            WithScreen(link, Sub(f)
+                                 Type(f, keyBox, "T01K")
+                                 Assert.Equal("ADD", Find(f, "BtnSave").Text)
+                                 Type(f, box, "T01 VALUE")
+                                 For Each pair In extra.Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
+                                     Type(f, pair.Split("="c)(0), pair.Split("="c)(1))
+                                 Next
+                                 Click(f, "BtnSave")
+                                 shown.AddRange(Messages())
+                                 Assert.Equal("UPDATE", Find(f, "BtnSave").Text)
+                                 Assert.Equal("T01 VALUE", CStr(Sql("SELECT " & col & where)))
+                                 Assert.Equal("T01USER", CStr(Sql("SELECT USER_ID" & where)))
+                                 Click(f, "BtnDelete")
+                                 shown.AddRange(Messages())
+                                 Assert.Equal("*", CStr(Sql("SELECT CANCEL_FLAG" & where)))
+                                 Assert.Equal("RE-USE", Find(f, "BtnDelete").Text)
+                                 Click(f, "BtnDelete")
+                                 shown.AddRange(Messages())
+                                 Assert.IsType(Of DBNull)(Sql("SELECT CANCEL_FLAG" & where))
+                             End Sub)
+            Assert.Equal({"Save Data Completed.", "Delete Data Completed.", "Recover Data Completed."}, shown.Where(Function(m) Not m.StartsWith("Do You")).ToArray())
+        Finally
+            Sql("DELETE" & where)
+            Lookups(False)
+        End Try
+    End Sub
+
+    ' The lists the screens fill on opening (delivery types, part symbols) and the customer a
+    ' delivery place belongs to.
+    Private Shared Sub Lookups(add As Boolean)
+        Sql("DELETE FROM CS_DELIVERY WHERE DEL_CODE = 'T01D'")
+        Sql("DELETE FROM CS_PART_SYMBOL WHERE SYMBOL_ID = 'T01S'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T01C'")
+        If Not add Then Return
+        Sql("INSERT INTO CS_DELIVERY (DEL_CODE, DEL_DESC_THAI) VALUES ('T01D', 'T01 TRUCK')")
+        Sql("INSERT INTO CS_PART_SYMBOL (SYMBOL_ID, DESCRIPT) VALUES ('T01S', 'T01 SYMBOL')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T01C', 'T01 CUSTOMER')")
+    End Sub
+
+    ' A TIS id is saved with its link and logo; DELETE removes it, and the screen goes back to ADD.
+    <Fact>
+    Public Sub TisLinkIsAddedAndDeleted()
+        UseDatabase()
+        Sql("DELETE FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")
+        Try
+            Dim shown As New List(Of String)
+            WithScreen("NavRF021", Sub(f)
+                                       Type(f, "TbxTISID", "T01K")
+                                       Type(f, "TbxTISLink", "https://t01.example/tis")
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       Assert.Equal("UPDATE", Find(f, "BtnSave").Text)
+                                       Assert.Equal("https://t01.example/tis", CStr(Sql("SELECT TISI_LINK FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")))
+                                       Click(f, "BtnDelete")
+                                       shown.AddRange(Messages())
+                                       Assert.Equal("ADD", Find(f, "BtnSave").Text)
+                                   End Sub)
+            Assert.Equal({"Save Data Completed.", "Do You Want to Delete this Data ?", "Delete Data Completed."}, shown.ToArray())
+            Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")))
+        Finally
+            Sql("DELETE FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")
+        End Try
+    End Sub
+
+    ' Saving without the code is refused before anything is written.
+    <Fact>
+    Public Sub SaveWithoutCodeIsRefused()
+        UseDatabase()
+        Dim shown As String() = Nothing
+        WithScreen("NavRF004", Sub(f)
+                                   Type(f, "TbxMakerName", "T01 NO CODE")
+                                   Click(f, "BtnSave")
+                                   shown = Messages()
+                               End Sub)
+        Assert.Equal({"Please Fill [Maker Code] Before Save."}, shown)
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_MAKER WHERE MAKER_NAME = 'T01 NO CODE'")))
+    End Sub
+End Class
