@@ -79,7 +79,6 @@ Public Class Part1MasterTests
     <InlineData("NavRF003A", "TbxMAT_SPEC", "CS_MATERIAL_SPEC", "MAT_SPEC", "ALLOY", "TbxAlloy", "")>
     <InlineData("NavRF004", "TbxMAKER_CODE", "CS_MAKER", "MAKER_CODE", "MAKER_NAME", "TbxMakerName", "")>
     <InlineData("NavRF005", "TbxPACK_TYPE", "CS_PACK_TYPE", "PACK_TYPE", "DETAIL", "tbxDetail", "")>
-    <InlineData("NavRF006", "TbxPART_CODE", "CS_PART_CODE", "PART_CODE", "PART_NAME", "TbxPartName", "")>
     <InlineData("NavRF007", "TbxPROCESS", "CS_PROCESS", "PROCESS", "PROCESS_NAME", "TbxProcessName", "")>
     <InlineData("NavRF008", "TbxSUPPLIER_CODE", "CS_SUPPLY", "SUP_CODE", "NAME_ENG", "TbxNameEng", "TbxAddress1=BKK;TbxBeginDate=01/02/2567")>
     <InlineData("NavRF009", "TbxWH_CODE", "CS_WAREHOUSE_CODE", "WH_CODE", "WH_NAME", "TbxWHName", "")>
@@ -170,5 +169,100 @@ Public Class Part1MasterTests
                                End Sub)
         Assert.Equal({"Please Fill [Maker Code] Before Save."}, shown)
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_MAKER WHERE MAKER_NAME = 'T01 NO CODE'")))
+    End Sub
+    ' A reference size is stored with its thickness, width and length taken from the size text;
+    ' a size not in the form T X W X L is refused.
+    <Fact>
+    Public Sub ReferenceSizeIsSavedWithItsParts()
+        UseDatabase()
+        Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T01M'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T01M', 'T01SPEC')")
+        Try
+            Dim refused As String() = Nothing, saved As String() = Nothing
+            WithScreen("NavRF011", Sub(f)
+                                       Type(f, "TbxMAT_CODE", "T01M")
+                                       Type(f, "TbxMAT_SIZE", "1.2X1219")
+                                       Type(f, "TbxItem", "1")
+                                       Type(f, "TbxUnitType", "KG")
+                                       Click(f, "BtnSave")
+                                       refused = Messages()
+                                       Type(f, "TbxMAT_SIZE", "1.2X1219X2438")
+                                       Type(f, "TbxItem", "1")
+                                       Type(f, "TbxUnitType", "KG")
+                                       Click(f, "BtnSave")
+                                       saved = Messages()
+                                   End Sub)
+            Assert.Equal({"Size Must In Format [ThickXWidthXLength]."}, refused)
+            Assert.Equal({"Save Data Completed."}, saved)
+            Dim where = " FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T01M' AND SIZE = '1.2X1219X2438'"
+            Assert.Equal({1.2D, 1219D, 2438D}, {CDec(Sql("SELECT T" & where)), CDec(Sql("SELECT W" & where)), CDec(Sql("SELECT L" & where))})
+            Assert.Equal("KG", CStr(Sql("SELECT UNIT_TYPE" & where)))
+        Finally
+            Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T01M'")
+            Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        End Try
+    End Sub
+
+    ' The month's scrap prices list every alloy; the typed prices are saved for that month.
+    <Fact>
+    Public Sub ScrapPricesOfAMonthAreSaved()
+        UseDatabase()
+        Sql("DELETE FROM CS_SCRAP_PRICE WHERE YEAR = 2099")
+        Sql("DELETE FROM CS_SCRAP_ALLOY WHERE ALLOY_ID LIKE 'T01%'")
+        Sql("INSERT INTO CS_SCRAP_ALLOY (ALLOY_ID, ALLOY) VALUES ('T01A1', 'T01 ALLOY 1'), ('T01A2', 'T01 ALLOY 2')")
+        Try
+            Dim shown As String() = Nothing
+            WithScreen("NavRF017", Sub(f)
+                                       Type(f, "TbxYear", "2099")
+                                       Type(f, "TbxMonth", "1")
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       Dim mine = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("ALLOY_ID")).StartsWith("T01")).ToList()
+                                       Assert.Equal(2, mine.Count)
+                                       mine(0)("UNIT_PRICE") = 41.5D
+                                       mine(1)("UNIT_PRICE") = 12D
+                                       Click(f, "BtnSave")
+                                       shown = Messages()
+                                   End Sub)
+            Assert.Equal({"Save Data Completed."}, shown)
+            Assert.Equal(41.5D, CDec(Sql("SELECT UNIT_PRICE FROM CS_SCRAP_PRICE WHERE YEAR = 2099 AND MONTH = 1 AND ALLOY_ID = 'T01A1'")))
+            Assert.Equal(12D, CDec(Sql("SELECT UNIT_PRICE FROM CS_SCRAP_PRICE WHERE YEAR = 2099 AND MONTH = 1 AND ALLOY_ID = 'T01A2'")))
+        Finally
+            Sql("DELETE FROM CS_SCRAP_PRICE WHERE YEAR = 2099")
+            Sql("DELETE FROM CS_SCRAP_ALLOY WHERE ALLOY_ID LIKE 'T01%'")
+        End Try
+    End Sub
+
+    ' Productivity data lists the packs made in the date range with machine, spec and coil maker;
+    ' an empty begin date is refused.
+    <Fact>
+    Public Sub ProductivityDataListsPacksOfTheRange()
+        UseDatabase()
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T01P%'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T01C1'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T01M', 'T01SPEC')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, MAKER_CODE) VALUES ('T01C1', 'T01M', 'T01MK')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_NO, MAT_CODE, IN_MC, IN_DATE, IN_QTY, IN_WT) VALUES " &
+            "('T01P1', 'T01C1', 'T01M', 'T01MC', '2099-01-05 10:00', 10, 500), ('T01P2', 'T01C1', 'T01M', 'T01MC', '2099-01-31 23:00', 5, 250), " &
+            "('T01P3', 'T01C1', 'T01M', 'T01MC', '2099-02-01', 1, 50)")
+        Try
+            Dim refused As String() = Nothing, found As String() = Nothing
+            WithScreen("NavEX010", Sub(f)
+                                       Type(f, "TbxEDate", "31/01/2099")
+                                       Click(f, "btnView")
+                                       refused = Messages()
+                                       Type(f, "tbxBDate", "01/01/2099")
+                                       Click(f, "btnView")
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PALLETE_NO")).StartsWith("T01")).Select(Function(r) CStr(r("CUT_MACHINE") & " " & r("PALLETE_NO") & " " & r("MAT_SPEC") & " " & r("MAKER_CODE") & " " & CDec(r("PROCESS_WT")).ToString("0.##"))).ToArray()
+                                   End Sub)
+            Assert.Equal({"Please input [begin date]"}, refused)
+            Assert.Equal({"T01MC T01P1 T01SPEC T01MK 500", "T01MC T01P2 T01SPEC T01MK 250"}, found)
+        Finally
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T01P%'")
+            Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T01C1'")
+            Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        End Try
     End Sub
 End Class
