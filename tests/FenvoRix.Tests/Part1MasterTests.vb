@@ -265,4 +265,23 @@ Public Class Part1MasterTests
             Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
         End Try
     End Sub
+    ' The master reports open from their links and VIEW REPORT shows the report on the viewer.
+    <Theory>
+    <InlineData("NavRFR001", "RFR001_Report")>
+    <InlineData("NavRFR002", "RFR002_Report")>
+    <InlineData("NavRFR003", "RFR003_Report")>
+    <InlineData("NavRFR003A", "RFR003A_Report")>
+    Public Sub MasterReportIsViewed(link As String, report As String)
+        UseDatabase()
+        Dim page As String = Nothing, shown As String() = Nothing
+        WithScreen(link, Sub(f)
+                             Messages()
+                             Click(f, "BtnViewReport")
+                             shown = Messages()
+                             page = Find(f, "CrystalReportViewer1").Text
+                         End Sub)
+        Assert.Empty(shown)
+        Assert.Contains(report, page)
+        Assert.Contains("Database: LORROZA_FACTORY", page)
+    End Sub
 End Class
