@@ -284,4 +284,29 @@ Public Class Part1MasterTests
         Assert.Contains(report, page)
         Assert.Contains("Database: LORROZA_FACTORY", page)
     End Sub
+    ' EXPORT PART CODE lists the part codes in use with their material spec; a cancelled part is
+    ' left out.
+    <Fact>
+    Public Sub PartCodeExportListsPartsInUse()
+        UseDatabase()
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T01M', 'T01SPEC')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME) VALUES ('T01PART1', 'T01M', 'T01 BRACKET')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME, CANCEL_FLAG) VALUES ('T01PART2', 'T01M', 'T01 OLD', '*')")
+        Try
+            Dim found As String() = Nothing, shown As String() = Nothing
+            WithScreen("NavEX006", Sub(f)
+                                       Click(f, "btnView")
+                                       shown = Messages()
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PART_CODE")).StartsWith("T01")).Select(Function(r) CStr(r("PART_CODE") & " " & r("CUST_CODE") & " " & r("MAT_SPEC") & " " & r("PART_NAME"))).ToArray()
+                                   End Sub)
+            Assert.Empty(shown)
+            Assert.Equal({"T01PART1 T01 T01SPEC T01 BRACKET"}, found)
+        Finally
+            Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01%'")
+            Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        End Try
+    End Sub
 End Class
