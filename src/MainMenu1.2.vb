@@ -73,23 +73,23 @@ Partial Public Class MainMenu1
                 ' A NULL column reads as DBNull, whose ToString is an empty string, so a NULL also
                 ' hides the tab.
                 If Not reader("MASTER").ToString = "*" Then
-                    Me.XtraTabPage1.Hide()
+                    Me.XtraTabPage1.PageVisible = False
                 End If
 
                 If Not reader("INVENT").ToString = "*" Then
-                    Me.XtraTabPage2.Hide()
+                    Me.XtraTabPage2.PageVisible = False
                 End If
 
                 If Not reader("PRODUCT").ToString = "*" Then
-                    Me.XtraTabPage3.Hide()
+                    Me.XtraTabPage3.PageVisible = False
                 End If
 
                 If Not reader("SALES").ToString = "*" Then
-                    Me.XtraTabPage4.Hide()
+                    Me.XtraTabPage4.PageVisible = False
                 End If
 
                 If Not reader("INVENT_CHECK").ToString = "*" Then
-                    Me.XtraTabPage5.Hide()
+                    Me.XtraTabPage5.PageVisible = False
                 End If
             End If
 

@@ -309,4 +309,26 @@ Public Class Part1MasterTests
             Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
         End Try
     End Sub
+    ' On a tab change the menu hides the tabs the user's group has no right to (CS_USER_GROUP).
+    <Fact>
+    Public Sub TabChangeHidesTabsWithoutGroupRight()
+        UseDatabase()
+        Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
+        Sql("INSERT INTO CS_USER_GROUP ([GROUP], DESCRIPTION, MASTER, INVENT, PRODUCT, SALES, INVENT_CHECK) VALUES ('901', 'T01 STOCK ONLY', NULL, '*', NULL, '*', '*')")
+        Dim before = FenvoRix.Configuration.Group
+        FenvoRix.Configuration.Group = "901"
+        Dim pages As DevExpress.XtraTab.XtraTabPage() = Nothing
+        Try
+            Ui.Run(Sub()
+                       Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                       pages = {menu.XtraTabPage1, menu.XtraTabPage2, menu.XtraTabPage3, menu.XtraTabPage4, menu.XtraTabPage5}
+                       menu.XtraTabControl1.SelectedTabPage = If(menu.XtraTabControl1.SelectedTabPage Is menu.XtraTabPage2, menu.XtraTabPage4, menu.XtraTabPage2)
+                   End Sub)
+            Assert.Equal({False, True, False, True, True}, Ui.Get(Function() pages.Select(Function(p) p.PageVisible).ToArray()))
+        Finally
+            FenvoRix.Configuration.Group = before
+            Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
+            If pages IsNot Nothing Then Ui.Run(Sub() Array.ForEach(pages, Sub(p) p.PageVisible = True))
+        End Try
+    End Sub
 End Class
