@@ -1,0 +1,334 @@
+' The master-data screens of part 1 (RF001-RF021), each opened from its MainMenu1 link and driven
+' as a user does: type the code, leave the box, fill the fields, ADD, DELETE (cancel) and RE-USE,
+' through the RF*_PROC00n procedures of db/p01-master.sql. Needs MariaDB with db/ loaded, the SQL
+' Server replacement on 127.0.0.1:1433 and a display (xvfb-run). Test keys start with T01.
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part1MasterTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T01USER"
+        FenvoRix.Configuration.LoginLevel = "1"
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Return New SqlCommand(text, conn).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ' Types a value and leaves the box, as a user tabbing on.
+    Private Shared Sub Type(f As Form, name As String, value As String)
+        Dim c = Find(f, name)
+        c.Text = value
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Messages() As String()
+        SyncLock Ui.Messages
+            Dim m = Ui.Messages.ToArray()
+            Ui.Messages.Clear()
+            Return m
+        End SyncLock
+    End Function
+
+    ' Clicks the screen's MainMenu1 link, runs the job on the open screen and closes it; the link is
+    ' off while the screen is open and on again after it closed.
+    Private Shared Sub WithScreen(linkName As String, job As Action(Of Form))
+        Messages()
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                   Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                   Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+                   Call New NavBarItemLink(link).PerformClick()
+                   Dim screen = Application.OpenForms.Cast(Of Form)().Except(before).Single()
+                   Assert.False(link.Enabled)
+                   Try
+                       job(screen)
+                   Finally
+                       screen.Close()
+                   End Try
+                   Assert.True(link.Enabled)
+               End Sub)
+    End Sub
+
+    ' ADD stores the record, DELETE marks it cancelled, RE-USE takes the mark off; each time the
+    ' screen reloads the row and its button captions follow.
+    <Theory>
+    <InlineData("NavRF001", "TbxMC_CODE", "CS_MACHINE_CODE", "MC_CODE", "MC_NAME", "TbxMCName", "")>
+    <InlineData("NavRF002", "TbxCUST_CODE", "CS_CUSTOMER", "CUST_CODE", "CUST_NAME", "TbxFullName", "TbxAbbrName=T01;TbxOfficeAddr=BKK;TbxFactoryAddr=AYT;TbxCredit=30;TbxDeliveryPlace1=GATE 1")>
+    <InlineData("NavRF003", "TbxMAT_CODE", "CS_MATERIAL", "MAT_CODE", "MAT_ABV", "CboAbbr", "CboMatSpec=T01SPEC;TbxThickness=1.2")>
+    <InlineData("NavRF003A", "TbxMAT_SPEC", "CS_MATERIAL_SPEC", "MAT_SPEC", "ALLOY", "TbxAlloy", "")>
+    <InlineData("NavRF004", "TbxMAKER_CODE", "CS_MAKER", "MAKER_CODE", "MAKER_NAME", "TbxMakerName", "")>
+    <InlineData("NavRF005", "TbxPACK_TYPE", "CS_PACK_TYPE", "PACK_TYPE", "DETAIL", "tbxDetail", "")>
+    <InlineData("NavRF007", "TbxPROCESS", "CS_PROCESS", "PROCESS", "PROCESS_NAME", "TbxProcessName", "")>
+    <InlineData("NavRF008", "TbxSUPPLIER_CODE", "CS_SUPPLY", "SUP_CODE", "NAME_ENG", "TbxNameEng", "TbxAddress1=BKK;TbxBeginDate=01/02/2567")>
+    <InlineData("NavRF009", "TbxWH_CODE", "CS_WAREHOUSE_CODE", "WH_CODE", "WH_NAME", "TbxWHName", "")>
+    <InlineData("NavRF010", "TbxDELIVERY_CODE", "CS_DELIVERY_PLACE", "DELI_PLACE_CODE", "DELI_PLACE_NAME", "TbxDeliPlaceName", "TbxCustCode=T01C")>
+    <InlineData("NavRF012", "TbxST_AREA", "CS_STOCK_AREA", "ST_AREA", "AREA_NAME", "TbxAreaName", "")>
+    <InlineData("NavRF019", "TbxQPoint", "CS_Q_POINT", "Q_POINT", "REMARKS", "tbxRemark", "")>
+    <InlineData("NavRF020", "TbxLimitSample", "CS_LIMIT_SAMPLE", "LIMIT_SAMPLE", "REMARKS", "tbxRemark", "")>
+    Public Sub MasterIsAddedCancelledAndReused(link As String, keyBox As String, table As String, keyCol As String, col As String, box As String, extra As String)
+        UseDatabase()
+        Dim where = " FROM " & table & " WHERE " & keyCol & " = 'T01K'"
+        Sql("DELETE" & where)
+        Lookups(True)
+        Try
+            Dim shown As New List(Of String)
+            WithScreen(link, Sub(f)
+                                 Type(f, keyBox, "T01K")
+                                 Assert.Equal("ADD", Find(f, "BtnSave").Text)
+                                 Type(f, box, "T01 VALUE")
+                                 For Each pair In extra.Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
+                                     Type(f, pair.Split("="c)(0), pair.Split("="c)(1))
+                                 Next
+                                 Click(f, "BtnSave")
+                                 shown.AddRange(Messages())
+                                 Assert.Equal("UPDATE", Find(f, "BtnSave").Text)
+                                 Assert.Equal("T01 VALUE", CStr(Sql("SELECT " & col & where)))
+                                 Assert.Equal("T01USER", CStr(Sql("SELECT USER_ID" & where)))
+                                 Click(f, "BtnDelete")
+                                 shown.AddRange(Messages())
+                                 Assert.Equal("*", CStr(Sql("SELECT CANCEL_FLAG" & where)))
+                                 Assert.Equal("RE-USE", Find(f, "BtnDelete").Text)
+                                 Click(f, "BtnDelete")
+                                 shown.AddRange(Messages())
+                                 Assert.IsType(Of DBNull)(Sql("SELECT CANCEL_FLAG" & where))
+                             End Sub)
+            Assert.Equal({"Save Data Completed.", "Delete Data Completed.", "Recover Data Completed."}, shown.Where(Function(m) Not m.StartsWith("Do You")).ToArray())
+        Finally
+            Sql("DELETE" & where)
+            Lookups(False)
+        End Try
+    End Sub
+
+    ' The lists the screens fill on opening (delivery types, part symbols) and the customer a
+    ' delivery place belongs to.
+    Private Shared Sub Lookups(add As Boolean)
+        Sql("DELETE FROM CS_DELIVERY WHERE DEL_CODE = 'T01D'")
+        Sql("DELETE FROM CS_PART_SYMBOL WHERE SYMBOL_ID = 'T01S'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T01C'")
+        If Not add Then Return
+        Sql("INSERT INTO CS_DELIVERY (DEL_CODE, DEL_DESC_THAI) VALUES ('T01D', 'T01 TRUCK')")
+        Sql("INSERT INTO CS_PART_SYMBOL (SYMBOL_ID, DESCRIPT) VALUES ('T01S', 'T01 SYMBOL')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T01C', 'T01 CUSTOMER')")
+    End Sub
+
+    ' A TIS id is saved with its link and logo; DELETE removes it, and the screen goes back to ADD.
+    <Fact>
+    Public Sub TisLinkIsAddedAndDeleted()
+        UseDatabase()
+        Sql("DELETE FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")
+        Try
+            Dim shown As New List(Of String)
+            WithScreen("NavRF021", Sub(f)
+                                       Type(f, "TbxTISID", "T01K")
+                                       Type(f, "TbxTISLink", "https://t01.example/tis")
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       Assert.Equal("UPDATE", Find(f, "BtnSave").Text)
+                                       Assert.Equal("https://t01.example/tis", CStr(Sql("SELECT TISI_LINK FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")))
+                                       Click(f, "BtnDelete")
+                                       shown.AddRange(Messages())
+                                       Assert.Equal("ADD", Find(f, "BtnSave").Text)
+                                   End Sub)
+            Assert.Equal({"Save Data Completed.", "Do You Want to Delete this Data ?", "Delete Data Completed."}, shown.ToArray())
+            Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")))
+        Finally
+            Sql("DELETE FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")
+        End Try
+    End Sub
+
+    ' Saving without the code is refused before anything is written.
+    <Fact>
+    Public Sub SaveWithoutCodeIsRefused()
+        UseDatabase()
+        Dim shown As String() = Nothing
+        WithScreen("NavRF004", Sub(f)
+                                   Type(f, "TbxMakerName", "T01 NO CODE")
+                                   Click(f, "BtnSave")
+                                   shown = Messages()
+                               End Sub)
+        Assert.Equal({"Please Fill [Maker Code] Before Save."}, shown)
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_MAKER WHERE MAKER_NAME = 'T01 NO CODE'")))
+    End Sub
+    ' A reference size is stored with its thickness, width and length taken from the size text;
+    ' a size not in the form T X W X L is refused.
+    <Fact>
+    Public Sub ReferenceSizeIsSavedWithItsParts()
+        UseDatabase()
+        Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T01M'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T01M', 'T01SPEC')")
+        Try
+            Dim refused As String() = Nothing, saved As String() = Nothing
+            WithScreen("NavRF011", Sub(f)
+                                       Type(f, "TbxMAT_CODE", "T01M")
+                                       Type(f, "TbxMAT_SIZE", "1.2X1219")
+                                       Type(f, "TbxItem", "1")
+                                       Type(f, "TbxUnitType", "KG")
+                                       Click(f, "BtnSave")
+                                       refused = Messages()
+                                       Type(f, "TbxMAT_SIZE", "1.2X1219X2438")
+                                       Type(f, "TbxItem", "1")
+                                       Type(f, "TbxUnitType", "KG")
+                                       Click(f, "BtnSave")
+                                       saved = Messages()
+                                   End Sub)
+            Assert.Equal({"Size Must In Format [ThickXWidthXLength]."}, refused)
+            Assert.Equal({"Save Data Completed."}, saved)
+            Dim where = " FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T01M' AND SIZE = '1.2X1219X2438'"
+            Assert.Equal({1.2D, 1219D, 2438D}, {CDec(Sql("SELECT T" & where)), CDec(Sql("SELECT W" & where)), CDec(Sql("SELECT L" & where))})
+            Assert.Equal("KG", CStr(Sql("SELECT UNIT_TYPE" & where)))
+        Finally
+            Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T01M'")
+            Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        End Try
+    End Sub
+
+    ' The month's scrap prices list every alloy; the typed prices are saved for that month.
+    <Fact>
+    Public Sub ScrapPricesOfAMonthAreSaved()
+        UseDatabase()
+        Sql("DELETE FROM CS_SCRAP_PRICE WHERE YEAR = 2099")
+        Sql("DELETE FROM CS_SCRAP_ALLOY WHERE ALLOY_ID LIKE 'T01%'")
+        Sql("INSERT INTO CS_SCRAP_ALLOY (ALLOY_ID, ALLOY) VALUES ('T01A1', 'T01 ALLOY 1'), ('T01A2', 'T01 ALLOY 2')")
+        Try
+            Dim shown As String() = Nothing
+            WithScreen("NavRF017", Sub(f)
+                                       Type(f, "TbxYear", "2099")
+                                       Type(f, "TbxMonth", "1")
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       Dim mine = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("ALLOY_ID")).StartsWith("T01")).ToList()
+                                       Assert.Equal(2, mine.Count)
+                                       mine(0)("UNIT_PRICE") = 41.5D
+                                       mine(1)("UNIT_PRICE") = 12D
+                                       Click(f, "BtnSave")
+                                       shown = Messages()
+                                   End Sub)
+            Assert.Equal({"Save Data Completed."}, shown)
+            Assert.Equal(41.5D, CDec(Sql("SELECT UNIT_PRICE FROM CS_SCRAP_PRICE WHERE YEAR = 2099 AND MONTH = 1 AND ALLOY_ID = 'T01A1'")))
+            Assert.Equal(12D, CDec(Sql("SELECT UNIT_PRICE FROM CS_SCRAP_PRICE WHERE YEAR = 2099 AND MONTH = 1 AND ALLOY_ID = 'T01A2'")))
+        Finally
+            Sql("DELETE FROM CS_SCRAP_PRICE WHERE YEAR = 2099")
+            Sql("DELETE FROM CS_SCRAP_ALLOY WHERE ALLOY_ID LIKE 'T01%'")
+        End Try
+    End Sub
+
+    ' Productivity data lists the packs made in the date range with machine, spec and coil maker;
+    ' an empty begin date is refused.
+    <Fact>
+    Public Sub ProductivityDataListsPacksOfTheRange()
+        UseDatabase()
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T01P%'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T01C1'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T01M', 'T01SPEC')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, MAKER_CODE) VALUES ('T01C1', 'T01M', 'T01MK')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_NO, MAT_CODE, IN_MC, IN_DATE, IN_QTY, IN_WT) VALUES " &
+            "('T01P1', 'T01C1', 'T01M', 'T01MC', '2099-01-05 10:00', 10, 500), ('T01P2', 'T01C1', 'T01M', 'T01MC', '2099-01-31 23:00', 5, 250), " &
+            "('T01P3', 'T01C1', 'T01M', 'T01MC', '2099-02-01', 1, 50)")
+        Try
+            Dim refused As String() = Nothing, found As String() = Nothing
+            WithScreen("NavEX010", Sub(f)
+                                       Type(f, "TbxEDate", "31/01/2099")
+                                       Click(f, "btnView")
+                                       refused = Messages()
+                                       Type(f, "tbxBDate", "01/01/2099")
+                                       Click(f, "btnView")
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PALLETE_NO")).StartsWith("T01")).Select(Function(r) CStr(r("CUT_MACHINE") & " " & r("PALLETE_NO") & " " & r("MAT_SPEC") & " " & r("MAKER_CODE") & " " & CDec(r("PROCESS_WT")).ToString("0.##"))).ToArray()
+                                   End Sub)
+            Assert.Equal({"Please input [begin date]"}, refused)
+            Assert.Equal({"T01MC T01P1 T01SPEC T01MK 500", "T01MC T01P2 T01SPEC T01MK 250"}, found)
+        Finally
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T01P%'")
+            Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T01C1'")
+            Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        End Try
+    End Sub
+    ' The master reports open from their links and VIEW REPORT shows the report on the viewer.
+    <Theory>
+    <InlineData("NavRFR001", "RFR001_Report")>
+    <InlineData("NavRFR002", "RFR002_Report")>
+    <InlineData("NavRFR003", "RFR003_Report")>
+    <InlineData("NavRFR003A", "RFR003A_Report")>
+    Public Sub MasterReportIsViewed(link As String, report As String)
+        UseDatabase()
+        Dim page As String = Nothing, shown As String() = Nothing
+        WithScreen(link, Sub(f)
+                             Messages()
+                             Click(f, "BtnViewReport")
+                             shown = Messages()
+                             page = Find(f, "CrystalReportViewer1").Text
+                         End Sub)
+        Assert.Empty(shown)
+        Assert.Contains(report, page)
+        Assert.Contains("Database: LORROZA_FACTORY", page)
+    End Sub
+    ' EXPORT PART CODE lists the part codes in use with their material spec; a cancelled part is
+    ' left out.
+    <Fact>
+    Public Sub PartCodeExportListsPartsInUse()
+        UseDatabase()
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T01M', 'T01SPEC')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME) VALUES ('T01PART1', 'T01M', 'T01 BRACKET')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME, CANCEL_FLAG) VALUES ('T01PART2', 'T01M', 'T01 OLD', '*')")
+        Try
+            Dim found As String() = Nothing, shown As String() = Nothing
+            WithScreen("NavEX006", Sub(f)
+                                       Click(f, "btnView")
+                                       shown = Messages()
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PART_CODE")).StartsWith("T01")).Select(Function(r) CStr(r("PART_CODE") & " " & r("CUST_CODE") & " " & r("MAT_SPEC") & " " & r("PART_NAME"))).ToArray()
+                                   End Sub)
+            Assert.Empty(shown)
+            Assert.Equal({"T01PART1 T01 T01SPEC T01 BRACKET"}, found)
+        Finally
+            Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01%'")
+            Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
+        End Try
+    End Sub
+    ' On a tab change the menu hides the tabs the user's group has no right to (CS_USER_GROUP).
+    <Fact>
+    Public Sub TabChangeHidesTabsWithoutGroupRight()
+        UseDatabase()
+        Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
+        Sql("INSERT INTO CS_USER_GROUP ([GROUP], DESCRIPTION, MASTER, INVENT, PRODUCT, SALES, INVENT_CHECK) VALUES ('901', 'T01 STOCK ONLY', NULL, '*', NULL, '*', '*')")
+        Dim before = FenvoRix.Configuration.Group
+        FenvoRix.Configuration.Group = "901"
+        Dim pages As DevExpress.XtraTab.XtraTabPage() = Nothing
+        Try
+            Ui.Run(Sub()
+                       Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                       pages = {menu.XtraTabPage1, menu.XtraTabPage2, menu.XtraTabPage3, menu.XtraTabPage4, menu.XtraTabPage5}
+                       menu.XtraTabControl1.SelectedTabPage = If(menu.XtraTabControl1.SelectedTabPage Is menu.XtraTabPage2, menu.XtraTabPage4, menu.XtraTabPage2)
+                   End Sub)
+            Assert.Equal({False, True, False, True, True}, Ui.Get(Function() pages.Select(Function(p) p.PageVisible).ToArray()))
+        Finally
+            FenvoRix.Configuration.Group = before
+            Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
+            If pages IsNot Nothing Then Ui.Run(Sub() Array.ForEach(pages, Sub(p) p.PageVisible = True))
+        End Try
+    End Sub
+End Class
