@@ -1,0 +1,310 @@
+' Part 2: purchase orders, rate booking, inventory book and the stock and P/O lists, each job done once
+' from its MainMenu1 link as a user does it (type, leave the box, click), and the rules they rest on.
+' They need MariaDB with db/ loaded (db/p02-purchase.sql for the procedures), the SQL Server
+' replacement on 127.0.0.1:1433 and a display (xvfb-run). Test rows use keys starting with T02 (the
+' inventory book uses the year 2091) and are removed before and after.
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part2PurchaseTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T02USER"
+        SyncLock Ui.Messages
+            Ui.Messages.Clear()
+        End SyncLock
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Return New SqlCommand(text, conn).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Cleanup()
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO IN (SELECT PO_NO FROM CS_PO WHERE SUP_CODE = 'T02SUP' OR PO_NO LIKE 'T02%')")
+        Sql("DELETE FROM CS_PO WHERE SUP_CODE = 'T02SUP' OR PO_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_CHECK_USER WHERE USER_ID = 'T02CHK'")
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T02SUP'")
+        Sql("DELETE FROM CS_APPROVE_USER WHERE USER_ID = 'T02APP'")
+        Sql("DELETE FROM CS_BOOKING_NO WHERE BOOK_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_BOOK_PO WHERE BOOK_PO LIKE 'T02%'")
+        Sql("DELETE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_INVENTORY_BOOK WHERE YEAR(BDATE) = 2091")
+        Sql("DELETE FROM CS_PROCESS_LOCK WHERE YEAR = 2091")
+    End Sub
+
+    ' A control or component of the form by its name (WithEvents fields are properties in VB).
+    Private Shared Function Field(f As Form, name As String) As Object
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim p = f.GetType().GetProperty(name, flags)
+        If p IsNot Nothing Then Return p.GetValue(f)
+        Return f.GetType().GetField(name, flags).GetValue(f)
+    End Function
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return DirectCast(Field(f, name), Control)
+    End Function
+
+    Private Shared Sub Type(f As Form, name As String, value As String)
+        Dim c = Find(f, name)
+        c.Text = value
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Messages() As String
+        SyncLock Ui.Messages
+            Dim s = String.Join(" | ", Ui.Messages)
+            Ui.Messages.Clear()
+            Return s
+        End SyncLock
+    End Function
+
+    ' Opens the screen from its MainMenu1 link, as a click on the menu does.
+    Private Shared Function OpenFromMenu(Of T As Form)(nav As String) As T
+        Return Ui.Get(Function()
+                          ' A screen left open by a failed test would keep its link disabled.
+                          For Each old In Application.OpenForms.OfType(Of T)().ToList()
+                              old.Close()
+                          Next
+                          Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                          Dim item = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(nav, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                          Call New NavBarItemLink(item).PerformClick()
+                          Return Application.OpenForms.OfType(Of T)().Last()
+                      End Function)
+    End Function
+
+    ' Fills the P/O header and two lines the way the user does, ready for Save.
+    Private Shared Sub FillOrder(f As FenvoRix.CSPO)
+        Type(f, "TbxOrderDate", "14/12/2026")
+        Type(f, "CboDeliveryDate", "Top/01/27")
+        Type(f, "CboSupplierCode", "T02SUP")
+        Type(f, "CbbDeliveryPlace", "CIF BANGKOK")
+        DirectCast(Find(f, "CboCheckBy"), ComboBox).SelectedValue = "T02CHK"
+        DirectCast(Find(f, "CboApproveBy"), ComboBox).SelectedValue = "T02APP"
+        DirectCast(Find(f, "LueID"), DevExpress.XtraEditors.LookUpEdit).EditValue = "NONE"
+        Dim dt = DirectCast(Field(f, "DataTable1"), DataTable)
+        dt.Rows.Add(dt.NewRow())
+        dt.Rows.Add(dt.NewRow())
+        For i = 0 To 1
+            dt.Rows(i)("MILL_NO") = "T02MILL"
+            dt.Rows(i)("SPEC") = "SPCC"
+            dt.Rows(i)("MAT_CODE") = "T02MAT"
+            dt.Rows(i)("SIZE") = If(i = 0, "1.2X1219XCOIL", "2.0X914XCOIL")
+            dt.Rows(i)("QTY") = 2 + i
+            dt.Rows(i)("WT") = 10000 + i * 5000
+            dt.Rows(i)("UNIT_PRICE") = 800
+            dt.Rows(i)("AMOUNT") = (10000 + i * 5000) * 0.8
+        Next
+    End Sub
+
+    Private Shared Sub SeedUsers()
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG, DOMESTIC, VAT) VALUES ('T02SUP', 'T02 STEEL MILL', 'F', 0)")
+        Sql("INSERT INTO CS_CHECK_USER (USER_ID, NAME, DISABLE_FLAG) VALUES ('T02CHK', 'T02 CHECKER', 'N')")
+        Sql("INSERT INTO CS_APPROVE_USER (USER_ID, NAME, DISABLE_FLAG) VALUES ('T02APP', 'T02 APPROVER', 'N')")
+    End Sub
+
+    ' A new P/O with two lines is saved under the next number of the PO series; its lines come back
+    ' when the number is typed again.
+    <Fact>
+    Public Sub CSPO_SavesNewOrderWithTwoLinesAndLoadsItBack()
+        UseDatabase()
+        Cleanup()
+        SeedUsers()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Ui.Run(Sub()
+                   FillOrder(f)
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim po = Ui.Get(Function() Find(f, "TbxPONo").Text)
+        Assert.StartsWith("PO2612", po)
+        Assert.Equal(2L, CLng(Sql("SELECT COUNT(*) FROM CS_PO_ITEM WHERE PO_NO = '" & po & "'")))
+        Assert.Equal("Top/01/27", CStr(Sql("SELECT DELI_DATE FROM CS_PO WHERE PO_NO = '" & po & "'")))
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", po)
+               End Sub)
+        Assert.Equal(2, Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count))
+        Assert.Equal("T02SUP", Ui.Get(Function() Find(f, "CboSupplierCode").Text))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' Without a supplier the order is not saved.
+    <Fact>
+    Public Sub CSPO_RefusesOrderWithoutSupplier()
+        UseDatabase()
+        Cleanup()
+        SeedUsers()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Ui.Run(Sub()
+                   FillOrder(f)
+                   Type(f, "CboSupplierCode", "")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [Supplier Code] before Add.", Messages())
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_PO WHERE CUST_PO_NO IS NULL AND PO_REF_NO IS NULL AND USER_ID = 'T02USER'")))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' A P/O with no coil received is cancelled; one with a received coil is refused.
+    <Fact>
+    Public Sub CSPO_CancelsOrderUnlessCoilReceived()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, VAT, TOTAL) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 0, 100), ('T02PO2', 'T02SUP', '2026-12-14', '1', 0, 100)")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, MAT_CODE, SIZE) VALUES ('T02PO1', 1, 'T02MAT', '1.2X1219XCOIL'), ('T02PO2', 1, 'T02MAT', '1.2X1219XCOIL')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_WT, REMAIN_WT) VALUES ('T02MC1', 'T02PO2', '1', 'T02MAT', '1.2X1219XCOIL', 5000, 5000)")
+        SeedUsers()
+        Ui.MessageAnswer = DialogResult.Yes
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T02PO1")
+                   Click(f, "BtnCancel")
+               End Sub)
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal("*", CStr(Sql("SELECT CANCEL_FLAG FROM CS_PO WHERE PO_NO = 'T02PO1'")))
+        Assert.Equal("*", CStr(Sql("SELECT CANCEL_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1'")))
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T02PO2")
+                   Click(f, "BtnCancel")
+               End Sub)
+        Assert.Contains("This P/O was already Received. Cannot Cancel.", Messages())
+        Assert.IsType(Of DBNull)(Sql("SELECT CANCEL_FLAG FROM CS_PO WHERE PO_NO = 'T02PO2'"))
+        Ui.MessageAnswer = DialogResult.OK
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' A booking number is saved, found again by its number, and deleted.
+    <Fact>
+    Public Sub CSBN_SavesAndDeletesBookingNo()
+        UseDatabase()
+        Cleanup()
+        Dim f = OpenFromMenu(Of FenvoRix.CSBN)("NavCSBN")
+        Ui.Run(Sub()
+                   Type(f, "TbxBank", "T02 BANK")
+                   Type(f, "TbxBookNo", "T02BK1")
+                   Type(f, "TbxAmount", "50000")
+                   Type(f, "TbxBankRate", "33.25")
+                   Type(f, "CboType", "USD")
+                   Type(f, "TbxMonth", "12")
+                   Type(f, "TbxYear", "2026")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Save Data Completed.", Messages())
+        Assert.Equal(33.25D, CDec(Sql("SELECT BOOK_RATE FROM CS_BOOKING_NO WHERE BOOK_NO = 'T02BK1'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub() Click(f, "BtnDel"))
+        Ui.MessageAnswer = DialogResult.OK
+        Assert.Contains("Delete Data Completed.", Messages())
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_BOOKING_NO WHERE BOOK_NO = 'T02BK1'")))
+        Ui.Run(Sub()
+                   Type(f, "TbxBank", "")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [BANK NAME] Before Save.", Messages())
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' The month's book: a coil brought forward, a coil in during the month; the month is then locked,
+    ' and the balance check of CSINC shows the book with no difference to the stock.
+    <Fact>
+    Public Sub CSINB_BooksMonthLocksItAndCSINCShowsBalance()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, MAT_CODE, MAT_SPEC, T, COMMODITY, IN_DATE, IN_WT, REMAIN_WT) VALUES " &
+            "('T02MC1', 'T02PO1', 'T02MAT', 'T02SPEC', 1.2, 'S', '2091-02-10', 5000, 5000), ('T02MC2', 'T02PO1', 'T02MAT', 'T02SPEC', 1.2, 'S', '2091-03-05', 3000, 3000)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSINB)("NavCS_INB")
+        Ui.Run(Sub()
+                   Type(f, "TbxBDate", "01/03/2091")
+                   Type(f, "TbxEDate", "31/03/2091")
+                   Click(f, "BtnProcess")
+               End Sub)
+        Assert.Contains("Process Complete", Messages())
+        Assert.Equal("*", CStr(Sql("SELECT LOCK_FLAG FROM CS_PROCESS_LOCK WHERE YEAR = 2091 AND MONTH = 3")))
+        Assert.Equal(8000D, CDec(Sql("SELECT BAL_WT FROM CS_INVENTORY_BOOK WHERE BOOK_TYPE = 'MC' AND SPEC = 'T02SPEC' AND YEAR(BDATE) = 2091")))
+        Ui.Run(Sub() f.Close())
+
+        Dim c = OpenFromMenu(Of FenvoRix.CSINC)("NavCSINC")
+        Ui.Run(Sub()
+                   Type(c, "TbxBDate", "01/03/2091")
+                   Type(c, "TbxEDate", "31/03/2091")
+                   Click(c, "BtnSearch")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim row = Ui.Get(Function() DirectCast(Field(c, "DataTable1"), DataTable).Select("SPEC = 'T02SPEC'").Single())
+        Assert.Equal(5000D, CDec(row("BF_WT")))
+        Assert.Equal(3000D, CDec(row("IN_WT")))
+        Assert.Equal(0D, CDec(row("BALANCE")))
+        Ui.Run(Sub() c.Close())
+        Cleanup()
+    End Sub
+
+    ' The stock list shows the coils in stock and leaves out a coil gone out.
+    <Fact>
+    Public Sub MTST_ListsMotherCoilsInStock()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, MAT_CODE, SIZE, IN_DATE, IN_WT, REMAIN_WT, REMAIN_QTY, OUT_FLAG) VALUES " &
+            "('T02MC1', 'T02PO1', 'T02MAT', '1.2X1219XCOIL', '2026-12-01', 5000, 5000, 1, NULL), ('T02MC2', 'T02PO1', 'T02MAT', '1.2X1219XCOIL', '2026-12-01', 3000, 3000, 1, NULL), " &
+            "('T02MC3', 'T02PO1', 'T02MAT', '1.2X1219XCOIL', '2026-12-01', 3000, 0, 0, '*')")
+        Dim f = OpenFromMenu(Of FenvoRix.MTST)("NavMTST")
+        Ui.Run(Sub()
+                   DirectCast(Find(f, "ChkMC"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                   DirectCast(Find(f, "RdoFG"), DevExpress.XtraEditors.RadioGroup).EditValue = "N"
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim rows = Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Select("PALLETE_NO LIKE 'T02%'", "PALLETE_NO"))
+        Assert.Equal({"T02MC1", "T02MC2"}, rows.Select(Function(r) CStr(r("PALLETE_NO"))).ToArray())
+        Assert.Equal(2026, CInt(rows(0)("IN_YEAR")))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' The P/O list of a period shows each line with what was received and the balance; no from date
+    ' is refused.
+    <Fact>
+    Public Sub CSRM45_ListsOrderLinesWithBalance()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE) VALUES ('T02PO1', 'T02SUP', '2091-05-02', '1')")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, MAT_CODE, SIZE, PO_QTY, PO_WT, PRICE, PO_AMT) VALUES ('T02PO1', 1, 'T02MAT', '1.2X1219XCOIL', 3, 15000, 800, 12000), ('T02PO1', 2, 'T02MAT', '2.0X914XCOIL', 1, 4000, 800, 3200)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_WT) VALUES ('T02MC1', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', 1, 5000, 5000)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSRM45)("NavCSRM45")
+        Ui.Run(Sub()
+                   Type(f, "TbxFromDate", "01/05/2091")
+                   Type(f, "TbxToDate", "31/05/2091")
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim rows = Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Select("PO_NO = 'T02PO1'", "PO_ITEM"))
+        Assert.Equal(2, rows.Length)
+        Assert.Equal(10000D, CDec(rows(0)("BALANCE_WT")))
+        Assert.Equal(2, CInt(rows(0)("BALANCE_QTY")))
+        Assert.Equal(12000D, CDec(rows(0)("AMT_USD")))
+        Ui.Run(Sub()
+                   Type(f, "TbxFromDate", "")
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Contains("PLEASE INPUT FROM DATE", Messages())
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+End Class
