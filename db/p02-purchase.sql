@@ -1,7 +1,7 @@
 -- Stored procedures of part 2: purchase orders (CSPO, CSPO2, CSPOAP, CSPO_CLOSE, CSPO_SALE_CLOSE, RF013),
 -- rate booking (CSBN, CSBP, CSBI, CSBR01), the inventory book (CSINB, CSINC), the PO balance report
 -- (CSRM45) and the stock list (MTST). Named and parameterised as the screens call them (without '@').
--- Values come as text from the screens: a blank number or date is taken as NULL (NULLIF(x, '')).
+-- Values come as text from the screens: a blank number or date is taken as NULL (NUM_TEXT(x)).
 -- Tables in 20-purchase.sql, 30-stock.sql and 10-master.sql; what they lack is added here.
 
 -- CSPO/CSPO2 send the delivery date as the combo text ('Top/05/26') and read it back as text.
@@ -28,6 +28,11 @@ INSERT IGNORE INTO CS_SEQUENCE_CONFIG (SEQUENCE_NAME, SYMBOL1, PERIOD_FORMAT, DI
 
 DELIMITER //
 
+-- A number as the screen's text holds it: '' is NULL, and the thousands commas of a numeric mask
+-- ('9,000.00') go.
+CREATE OR REPLACE FUNCTION NUM_TEXT(p VARCHAR(255)) RETURNS VARCHAR(255) DETERMINISTIC
+  RETURN NULLIF(REPLACE(TRIM(p), ',', ''), '') //
+
 -- ---------------------------------------------------------------- purchase orders
 -- Header of a purchase order. A blank number takes the next of series PO_NO; a given one is updated.
 -- The lines are written again by CSPO_DETAIL from the grid positions, so the old lines go here.
@@ -44,19 +49,19 @@ CREATE OR REPLACE PROCEDURE CSPO_HEADER(IN p_po_no VARCHAR(50), IN p_BOOK_TYPE V
 BEGIN
   SET p_OUT_PO_NO = NULLIF(TRIM(p_po_no), '');
   IF p_OUT_PO_NO IS NULL THEN
-    CALL UTIL_NEXT_SEQ('PO_NO', IFNULL(NULLIF(p_order_date, ''), NOW()), p_OUT_PO_NO);
+    CALL UTIL_NEXT_SEQ('PO_NO', IFNULL(NUM_TEXT(p_order_date), NOW()), p_OUT_PO_NO);
   END IF;
   SET p_OUT_CUST_PO = IFNULL(p_cust_po_no, '');
   INSERT INTO CS_PO (PO_NO, BOOK_TYPE, BOOK_PO, BOOK_INV, CUST_PO_NO, ORDER_DATE, DELI_DATE, PO_REF_NO, DELI_PLACE,
       SUP_CODE, CURRENCY_TYPE, LAMINATE, MAX_COIL_WT, CUST_CODE, CONSIGNEE, REMARKS, SHIPPING_MARK, CHECKED_BY,
       APPROVE_BY, SUBTOTAL, VAT, TOTAL, PAYMONTH, PAYYEAR, SHIPMONTH, SHIPYEAR, T_TOLERANCE_PLUS, T_TOLERANCE_MINUS,
       PO_ID, HV, LME, EX_RATE, RM, CER_OF_ORIGIN, COMMODITY_NAME, USER_ID)
-    VALUES (p_OUT_PO_NO, p_BOOK_TYPE, NULLIF(p_BOOK_PO, ''), NULLIF(p_BOOK_INV, ''), p_cust_po_no, NULLIF(p_order_date, ''),
-      p_deli_date, p_po_ref_no, p_deli_place, p_sup_code, p_currency_type, p_laminate, NULLIF(p_max_coil_wt, ''),
-      p_cust_code, p_consignee, p_remarks, p_shipping_mark, p_checked_by, p_approve_by, NULLIF(p_subtotal, ''),
-      NULLIF(p_vat, ''), NULLIF(p_total, ''), NULLIF(p_paymonth, ''), NULLIF(p_payyear, ''), NULLIF(p_SHIPMONTH, ''),
-      NULLIF(p_SHIPYEAR, ''), NULLIF(p_T_TOLERANCE_PLUS, ''), NULLIF(p_T_TOLERANCE_MINUS, ''), p_PO_ID, p_HV, p_LME,
-      NULLIF(p_EX_RATE, ''), p_RM, p_CER_OF_ORIGIN, p_commodity_name, p_user_id)
+    VALUES (p_OUT_PO_NO, p_BOOK_TYPE, NUM_TEXT(p_BOOK_PO), NUM_TEXT(p_BOOK_INV), p_cust_po_no, NUM_TEXT(p_order_date),
+      p_deli_date, p_po_ref_no, p_deli_place, p_sup_code, p_currency_type, p_laminate, NUM_TEXT(p_max_coil_wt),
+      p_cust_code, p_consignee, p_remarks, p_shipping_mark, p_checked_by, p_approve_by, NUM_TEXT(p_subtotal),
+      NUM_TEXT(p_vat), NUM_TEXT(p_total), NUM_TEXT(p_paymonth), NUM_TEXT(p_payyear), NUM_TEXT(p_SHIPMONTH),
+      NUM_TEXT(p_SHIPYEAR), NUM_TEXT(p_T_TOLERANCE_PLUS), NUM_TEXT(p_T_TOLERANCE_MINUS), p_PO_ID, p_HV, p_LME,
+      NUM_TEXT(p_EX_RATE), p_RM, p_CER_OF_ORIGIN, p_commodity_name, p_user_id)
     ON DUPLICATE KEY UPDATE BOOK_TYPE = VALUES(BOOK_TYPE), BOOK_PO = VALUES(BOOK_PO), BOOK_INV = VALUES(BOOK_INV),
       CUST_PO_NO = VALUES(CUST_PO_NO), ORDER_DATE = VALUES(ORDER_DATE), DELI_DATE = VALUES(DELI_DATE),
       PO_REF_NO = VALUES(PO_REF_NO), DELI_PLACE = VALUES(DELI_PLACE), SUP_CODE = VALUES(SUP_CODE),
@@ -78,8 +83,8 @@ CREATE OR REPLACE PROCEDURE CSPO_DETAIL(IN p_po_no VARCHAR(50), IN p_item VARCHA
     IN p_heat_no_01 VARCHAR(50), IN p_jis_01 VARCHAR(100), IN p_user_id VARCHAR(50))
 BEGIN
   REPLACE INTO CS_PO_ITEM (PO_NO, ITEM, MILL, SPEC, MAT_CODE, SIZE, PO_QTY, PO_WT, PRICE, PO_AMT, AMT_TYPE, HEAT_NO, JIS, USER_ID)
-    VALUES (p_po_no, p_item, p_mill_01, p_spec_no_01, p_mat_code_01, p_size_01, NULLIF(p_po_qty_01, ''),
-      NULLIF(p_po_wt_01, ''), NULLIF(p_price_01, ''), NULLIF(p_po_amt_01, ''), p_amt_type_01, p_heat_no_01, p_jis_01, p_user_id);
+    VALUES (p_po_no, p_item, p_mill_01, p_spec_no_01, p_mat_code_01, p_size_01, NUM_TEXT(p_po_qty_01),
+      NUM_TEXT(p_po_wt_01), NUM_TEXT(p_price_01), NUM_TEXT(p_po_amt_01), p_amt_type_01, p_heat_no_01, p_jis_01, p_user_id);
 END //
 
 -- Header of a purchase order, second form (the line carries commodity, supplier PO, customer, ex-rate...).
@@ -92,15 +97,15 @@ CREATE OR REPLACE PROCEDURE CSPO2_HEADER(IN p_po_no VARCHAR(50), IN p_BOOK_TYPE 
 BEGIN
   SET p_OUT_PO_NO = NULLIF(TRIM(p_po_no), '');
   IF p_OUT_PO_NO IS NULL THEN
-    CALL UTIL_NEXT_SEQ('PO_NO', IFNULL(NULLIF(p_order_date, ''), NOW()), p_OUT_PO_NO);
+    CALL UTIL_NEXT_SEQ('PO_NO', IFNULL(NUM_TEXT(p_order_date), NOW()), p_OUT_PO_NO);
   END IF;
   SET p_OUT_CUST_PO = IFNULL(p_cust_po_no, '');
   INSERT INTO CS_PO (PO_NO, BOOK_TYPE, BOOK_PO, BOOK_INV, CUST_PO_NO, ORDER_DATE, DELI_DATE, DELI_PLACE, SUP_CODE,
       CURRENCY_TYPE, CHECKED_BY, APPROVE_BY, SUBTOTAL, VAT, TOTAL, PAYMONTH, PAYYEAR, SHIPMONTH, SHIPYEAR, USER_ID)
-    VALUES (p_OUT_PO_NO, p_BOOK_TYPE, NULLIF(p_BOOK_PO, ''), NULLIF(p_BOOK_INV, ''), p_cust_po_no, NULLIF(p_order_date, ''),
-      p_deli_date, p_deli_place, p_sup_code, p_currency_type, p_checked_by, p_approve_by, NULLIF(p_subtotal, ''),
-      NULLIF(p_vat, ''), NULLIF(p_total, ''), NULLIF(p_paymonth, ''), NULLIF(p_payyear, ''), NULLIF(p_SHIPMONTH, ''),
-      NULLIF(p_SHIPYEAR, ''), p_user_id)
+    VALUES (p_OUT_PO_NO, p_BOOK_TYPE, NUM_TEXT(p_BOOK_PO), NUM_TEXT(p_BOOK_INV), p_cust_po_no, NUM_TEXT(p_order_date),
+      p_deli_date, p_deli_place, p_sup_code, p_currency_type, p_checked_by, p_approve_by, NUM_TEXT(p_subtotal),
+      NUM_TEXT(p_vat), NUM_TEXT(p_total), NUM_TEXT(p_paymonth), NUM_TEXT(p_payyear), NUM_TEXT(p_SHIPMONTH),
+      NUM_TEXT(p_SHIPYEAR), p_user_id)
     ON DUPLICATE KEY UPDATE BOOK_TYPE = VALUES(BOOK_TYPE), BOOK_PO = VALUES(BOOK_PO), BOOK_INV = VALUES(BOOK_INV),
       CUST_PO_NO = VALUES(CUST_PO_NO), ORDER_DATE = VALUES(ORDER_DATE), DELI_DATE = VALUES(DELI_DATE),
       DELI_PLACE = VALUES(DELI_PLACE), SUP_CODE = VALUES(SUP_CODE), CURRENCY_TYPE = VALUES(CURRENCY_TYPE),
@@ -120,9 +125,9 @@ CREATE OR REPLACE PROCEDURE CSPO2_DETAIL(IN p_po_no VARCHAR(50), IN p_item VARCH
 BEGIN
   REPLACE INTO CS_PO_ITEM (PO_NO, ITEM, MILL, SPEC, MAT_CODE, SIZE, PO_QTY, PO_WT, PRICE, PO_AMT, AMT_TYPE, HEAT_NO, JIS,
       COMMODITY_NAME, SUP_PO_NO, CUST_CODE, PO_ID, LME, EX_RATE, REMARK, T_TOLERANCE_PLUS, T_TOLERANCE_MINUS, USER_ID)
-    VALUES (p_po_no, p_item, p_mill, p_spec_no, p_mat_code, p_size, NULLIF(p_po_qty, ''), NULLIF(p_po_wt, ''),
-      NULLIF(p_price, ''), NULLIF(p_po_amt, ''), p_amt_type, p_heat_no, p_jis, p_commodity_name, p_sup_po_no,
-      p_cust_code, p_po_id, p_lme, NULLIF(p_ex_rate, ''), p_remark, p_t_tolerance_plus, p_t_tolerance_minus, p_user_id);
+    VALUES (p_po_no, p_item, p_mill, p_spec_no, p_mat_code, p_size, NUM_TEXT(p_po_qty), NUM_TEXT(p_po_wt),
+      NUM_TEXT(p_price), NUM_TEXT(p_po_amt), p_amt_type, p_heat_no, p_jis, p_commodity_name, p_sup_po_no,
+      p_cust_code, p_po_id, p_lme, NUM_TEXT(p_ex_rate), p_remark, p_t_tolerance_plus, p_t_tolerance_minus, p_user_id);
 END //
 
 -- Cancels an order and its lines (the screen refuses one with received coils).
@@ -171,14 +176,14 @@ BEGIN
       DELIVERY_QTY, DELIVERY_WT, DELIVERY_DATE, SELLER_RATE, CURRENCY_TYPE, STOCK_RATE, SPOT_AMT, SPOT_RATE,
       BOOK_AMT1, BOOK_RATE1, BOOK_AMT2, BOOK_RATE2, BOOK_AMT3, BOOK_RATE3, BOOK_AMT4, BOOK_RATE4, BOOK_AMT5, BOOK_RATE5,
       IMPORT_DUTY, CUSTOM_CLEARANCE, TOTAL_PURCHASE, VAT, DUMPING, CLOSE_FLAG, USER_ID)
-    VALUES (p_INVOICE_NO, NULLIF(p_INVOICE_DATE, ''), NULLIF(p_PAYMENT_DATE, ''), p_PO_NO, p_PO_ITEM, p_MAT_CODE, p_SIZE,
-      NULLIF(p_DELIVERY_QTY, ''), NULLIF(p_DELIVERY_WT, ''), NULLIF(p_DELIVERY_DATE, ''), NULLIF(p_SELLER_RATE, ''),
-      p_CURRENCY_TYPE, NULLIF(p_STOCK_RATE, ''), NULLIF(p_SPOT_AMT, ''), NULLIF(p_SPOT_RATE, ''),
-      NULLIF(p_BOOK_AMT1, ''), NULLIF(p_BOOK_RATE1, ''), NULLIF(p_BOOK_AMT2, ''), NULLIF(p_BOOK_RATE2, ''),
-      NULLIF(p_BOOK_AMT3, ''), NULLIF(p_BOOK_RATE3, ''), NULLIF(p_BOOK_AMT4, ''), NULLIF(p_BOOK_RATE4, ''),
-      NULLIF(p_BOOK_AMT5, ''), NULLIF(p_BOOK_RATE5, ''), NULLIF(p_IMPORT_DUTY, ''), p_CUSTOM_CLEARANCE,
-      NULLIF(p_TOTAL_PURCHASE, ''), NULLIF(p_VAT, ''), p_DUMPING, NULLIF(p_CLOSE_FLAG, ''), p_USER_ID);
-  UPDATE CS_PO_ITEM SET CLOSE_FLAG = NULLIF(p_CLOSE_FLAG, '')
+    VALUES (p_INVOICE_NO, NUM_TEXT(p_INVOICE_DATE), NUM_TEXT(p_PAYMENT_DATE), p_PO_NO, p_PO_ITEM, p_MAT_CODE, p_SIZE,
+      NUM_TEXT(p_DELIVERY_QTY), NUM_TEXT(p_DELIVERY_WT), NUM_TEXT(p_DELIVERY_DATE), NUM_TEXT(p_SELLER_RATE),
+      p_CURRENCY_TYPE, NUM_TEXT(p_STOCK_RATE), NUM_TEXT(p_SPOT_AMT), NUM_TEXT(p_SPOT_RATE),
+      NUM_TEXT(p_BOOK_AMT1), NUM_TEXT(p_BOOK_RATE1), NUM_TEXT(p_BOOK_AMT2), NUM_TEXT(p_BOOK_RATE2),
+      NUM_TEXT(p_BOOK_AMT3), NUM_TEXT(p_BOOK_RATE3), NUM_TEXT(p_BOOK_AMT4), NUM_TEXT(p_BOOK_RATE4),
+      NUM_TEXT(p_BOOK_AMT5), NUM_TEXT(p_BOOK_RATE5), NUM_TEXT(p_IMPORT_DUTY), p_CUSTOM_CLEARANCE,
+      NUM_TEXT(p_TOTAL_PURCHASE), NUM_TEXT(p_VAT), p_DUMPING, NUM_TEXT(p_CLOSE_FLAG), p_USER_ID);
+  UPDATE CS_PO_ITEM SET CLOSE_FLAG = NUM_TEXT(p_CLOSE_FLAG)
    WHERE PO_NO = p_PO_NO AND MAT_CODE = p_MAT_CODE AND SIZE = p_SIZE;
 END //
 
@@ -186,7 +191,7 @@ END //
 CREATE OR REPLACE PROCEDURE CSPO_SALE_CLOSE_SET_FLAG(IN p_PO_NO VARCHAR(100), IN p_CLOSE_FLAG VARCHAR(100),
     IN p_USER_ID VARCHAR(50))
 BEGIN
-  UPDATE CS_PO_ITEM SET SALE_CLOSE_FLAG = NULLIF(p_CLOSE_FLAG, ''), USER_ID = p_USER_ID WHERE PO_NO = p_PO_NO;
+  UPDATE CS_PO_ITEM SET SALE_CLOSE_FLAG = NUM_TEXT(p_CLOSE_FLAG), USER_ID = p_USER_ID WHERE PO_NO = p_PO_NO;
 END //
 
 -- RF013: an invoice number changes on the received coils (CONTRACT_NO) and on the P/O costs.
@@ -195,7 +200,7 @@ CREATE OR REPLACE PROCEDURE CSPO_CHANGE_INVOICE(IN p_INVOICE_NO VARCHAR(50), IN 
 BEGIN
   UPDATE CS_MOTHER_COIL SET CONTRACT_NO = p_NEW_INVOICE_NO, USER_ID = p_USER_ID, UPDATE_TIME = NOW()
    WHERE CONTRACT_NO = p_INVOICE_NO;
-  UPDATE CS_PO_ITEM_PURCHASE SET INVOICE_NO = p_NEW_INVOICE_NO, INVOICE_DATE = IFNULL(NULLIF(p_INVOICE_DATE, ''), INVOICE_DATE),
+  UPDATE CS_PO_ITEM_PURCHASE SET INVOICE_NO = p_NEW_INVOICE_NO, INVOICE_DATE = IFNULL(NUM_TEXT(p_INVOICE_DATE), INVOICE_DATE),
          USER_ID = p_USER_ID
    WHERE INVOICE_NO = p_INVOICE_NO;
 END //
@@ -208,8 +213,8 @@ CREATE OR REPLACE PROCEDURE CS_BOOKING_SAVE(IN p_BANK VARCHAR(100), IN p_BOOK_NO
 BEGIN
   DELETE FROM CS_BOOKING_NO WHERE BOOK_NO = p_BOOK_NO;
   INSERT INTO CS_BOOKING_NO (BANK, BOOK_NO, AMOUNT, BOOK_RATE, CURRENCY_TYPE, MONTH, YEAR, USER_ID)
-    VALUES (p_BANK, p_BOOK_NO, NULLIF(p_AMOUNT, ''), NULLIF(p_BOOK_RATE, ''), p_CUR_TYPE, NULLIF(p_MONTH, ''),
-      NULLIF(p_YEAR, ''), p_USER_ID);
+    VALUES (p_BANK, p_BOOK_NO, NUM_TEXT(p_AMOUNT), NUM_TEXT(p_BOOK_RATE), p_CUR_TYPE, NUM_TEXT(p_MONTH),
+      NUM_TEXT(p_YEAR), p_USER_ID);
 END //
 
 CREATE OR REPLACE PROCEDURE CS_BOOKING_DEL(IN p_BOOK_NO VARCHAR(50), IN p_USER_ID VARCHAR(50))
@@ -225,8 +230,8 @@ BEGIN
   DELETE FROM CS_BOOK_PO WHERE BOOK_PO = p_BOOK_PO AND BOOK_NO = p_book_no;
   INSERT INTO CS_BOOK_PO (BOOK_ID, BOOK_PO, BOOK_DATE, PAYMENT_MONTH, PAYMENT_YEAR, CURRENCY_TYPE, EXC_RATE, AMOUNT,
       BOOK_AMOUNT, BOOK_NO, USER_ID, UPDATE_TIME)
-    VALUES (CONCAT(p_BOOK_PO, '-', p_book_no), p_BOOK_PO, NULLIF(p_book_date, ''), NULLIF(p_payment_month, ''),
-      NULLIF(p_payment_year, ''), p_cur_type, NULLIF(p_exc_rate, ''), NULLIF(p_amount, ''), NULLIF(p_book_amount, ''),
+    VALUES (CONCAT(p_BOOK_PO, '-', p_book_no), p_BOOK_PO, NUM_TEXT(p_book_date), NUM_TEXT(p_payment_month),
+      NUM_TEXT(p_payment_year), p_cur_type, NUM_TEXT(p_exc_rate), NUM_TEXT(p_amount), NUM_TEXT(p_book_amount),
       p_book_no, p_USER_ID, NOW());
 END //
 
@@ -243,9 +248,9 @@ BEGIN
   DELETE FROM CS_BOOK_INV WHERE BOOK_PO = p_BOOK_PO AND BOOK_INV = p_BOOK_INV AND BOOK_NO = p_book_no;
   INSERT INTO CS_BOOK_INV (BOOK_ID, BOOK_PO, BOOK_INV, BOOK_DATE, PAYMENT_MONTH, PAYMENT_YEAR, CURRENCY_TYPE,
       EXC_RATE, BOOK_AMOUNT, BOOK_NO, USER_ID, UPDATE_TIME)
-    VALUES (CONCAT(p_BOOK_INV, '-', p_book_no), p_BOOK_PO, p_BOOK_INV, NULLIF(p_book_date, ''),
-      NULLIF(p_payment_month, ''), NULLIF(p_payment_year, ''), p_cur_type,
-      (SELECT MAX(BOOK_RATE) FROM CS_BOOKING_NO WHERE BOOK_NO = p_book_no), NULLIF(p_book_amount, ''), p_book_no,
+    VALUES (CONCAT(p_BOOK_INV, '-', p_book_no), p_BOOK_PO, p_BOOK_INV, NUM_TEXT(p_book_date),
+      NUM_TEXT(p_payment_month), NUM_TEXT(p_payment_year), p_cur_type,
+      (SELECT MAX(BOOK_RATE) FROM CS_BOOKING_NO WHERE BOOK_NO = p_book_no), NUM_TEXT(p_book_amount), p_book_no,
       p_USER_ID, NOW());
 END //
 
@@ -262,8 +267,8 @@ CREATE OR REPLACE PROCEDURE CS_BR01_BOOK_PO_SAVE(IN PO_NO VARCHAR(100), IN BOOK_
 BEGIN
   INSERT INTO CS_BOOK_PO (BOOK_PO, BOOK_NO, BOOK_DATE, EXC_RATE, CURRENCY_TYPE, AMOUNT, BOOK_AMOUNT, PAYMENT_MONTH,
       PAYMENT_YEAR, USER_ID, UPDATE_TIME)
-    VALUES (PO_NO, BOOK_NO, NULLIF(BOOK_DATE, ''), NULLIF(EXC_RATE, ''), CURRENCY_TYPE, NULLIF(REPLACE(TOTAL_AMT, ',', ''), ''),
-      NULLIF(BOOK_AMT, ''), NULLIF(PAY_MONTH, ''), NULLIF(PAY_YEAR, ''), USER_ID, NOW());
+    VALUES (PO_NO, BOOK_NO, NUM_TEXT(BOOK_DATE), NUM_TEXT(EXC_RATE), CURRENCY_TYPE, NUM_TEXT(TOTAL_AMT),
+      NUM_TEXT(BOOK_AMT), NUM_TEXT(PAY_MONTH), NUM_TEXT(PAY_YEAR), USER_ID, NOW());
 END //
 
 CREATE OR REPLACE PROCEDURE CS_BR01_BOOK_INV_SAVE(IN PO_NO VARCHAR(100), IN BOOK_NO VARCHAR(255), IN INVOICE_NO VARCHAR(255),
@@ -272,8 +277,8 @@ CREATE OR REPLACE PROCEDURE CS_BR01_BOOK_INV_SAVE(IN PO_NO VARCHAR(100), IN BOOK
 BEGIN
   INSERT INTO CS_BOOK_INV (BOOK_PO, BOOK_NO, BOOK_INV, BOOK_DATE, CURRENCY_TYPE, BOOK_AMOUNT, PAYMENT_MONTH, PAYMENT_YEAR,
       EXC_RATE, USER_ID, UPDATE_TIME)
-    VALUES (PO_NO, BOOK_NO, INVOICE_NO, NULLIF(BOOK_DATE, ''), CURRENCY_TYPE, NULLIF(BOOK_AMT, ''), NULLIF(PAY_MONTH, ''),
-      NULLIF(PAY_YEAR, ''), NULLIF(EXC_RATE, ''), USER_ID, NOW());
+    VALUES (PO_NO, BOOK_NO, INVOICE_NO, NUM_TEXT(BOOK_DATE), CURRENCY_TYPE, NUM_TEXT(BOOK_AMT), NUM_TEXT(PAY_MONTH),
+      NUM_TEXT(PAY_YEAR), NUM_TEXT(EXC_RATE), USER_ID, NOW());
 END //
 
 CREATE OR REPLACE PROCEDURE CS_BR01_DELIVERY_SAVE(IN PO_NO VARCHAR(100), IN DELIVERY_MONTH VARCHAR(255),
@@ -281,8 +286,8 @@ CREATE OR REPLACE PROCEDURE CS_BR01_DELIVERY_SAVE(IN PO_NO VARCHAR(100), IN DELI
     IN PAY_YEAR VARCHAR(255), IN ACTUAL_AMT VARCHAR(255), IN USER_ID VARCHAR(50))
 BEGIN
   INSERT INTO CS_PO_DELIVERY (PO_NO, DELIVERY_MONTH, DELIVERY_YEAR, QTY, WT, PAY_MONTH, PAY_YEAR, ACTUAL_AMT, USER_ID, UPDATE_TIME)
-    VALUES (PO_NO, NULLIF(DELIVERY_MONTH, ''), NULLIF(DELIVERY_YEAR, ''), NULLIF(QTY, ''), NULLIF(WT, ''),
-      NULLIF(PAY_MONTH, ''), NULLIF(PAY_YEAR, ''), NULLIF(ACTUAL_AMT, ''), USER_ID, NOW());
+    VALUES (PO_NO, NUM_TEXT(DELIVERY_MONTH), NUM_TEXT(DELIVERY_YEAR), NUM_TEXT(QTY), NUM_TEXT(WT),
+      NUM_TEXT(PAY_MONTH), NUM_TEXT(PAY_YEAR), NUM_TEXT(ACTUAL_AMT), USER_ID, NOW());
 END //
 
 -- CSBR01 month plan: one grid row is a P/O with its P/O booking and its invoice booking for the pay month.
@@ -291,12 +296,12 @@ CREATE OR REPLACE PROCEDURE CSBR01_SAVE(IN PAY_YEAR VARCHAR(10), IN PAY_MONTH VA
     IN BOOK_PO_AMT VARCHAR(255), IN PO_BOOK_NO VARCHAR(255), IN INVOICE_NO VARCHAR(255), IN INV_BOOK_DATE VARCHAR(255),
     IN BOOK_INV_AMT VARCHAR(255), IN INV_BOOK_NO VARCHAR(255), IN USER_ID VARCHAR(50))
 BEGIN
-  IF NULLIF(PO_BOOK_NO, '') IS NOT NULL THEN
+  IF NUM_TEXT(PO_BOOK_NO) IS NOT NULL THEN
     DELETE FROM CS_BOOK_PO WHERE BOOK_PO = PO_NO AND BOOK_NO = PO_BOOK_NO;
     CALL CS_BR01_BOOK_PO_SAVE(PO_NO, PO_BOOK_NO, PO_BOOK_DATE, EXC_RATE, CURRENCY_TYPE, TOTAL_AMT, BOOK_PO_AMT,
       PAY_MONTH, PAY_YEAR, USER_ID);
   END IF;
-  IF NULLIF(INV_BOOK_NO, '') IS NOT NULL THEN
+  IF NUM_TEXT(INV_BOOK_NO) IS NOT NULL THEN
     DELETE FROM CS_BOOK_INV WHERE BOOK_PO = PO_NO AND BOOK_INV = INVOICE_NO AND BOOK_NO = INV_BOOK_NO;
     CALL CS_BR01_BOOK_INV_SAVE(PO_NO, INV_BOOK_NO, INVOICE_NO, INV_BOOK_DATE, CURRENCY_TYPE, BOOK_INV_AMT,
       PAY_MONTH, PAY_YEAR, EXC_RATE, USER_ID);
@@ -364,7 +369,7 @@ CREATE OR REPLACE PROCEDURE UNLOCK_SAVE(IN LOCK_YEAR VARCHAR(10), IN LOCK_MONTH 
 BEGIN
   DELETE FROM CS_PROCESS_LOCK WHERE YEAR = CAST(LOCK_YEAR AS UNSIGNED) AND MONTH = LOCK_MONTH;
   INSERT INTO CS_PROCESS_LOCK (YEAR, MONTH, LOCK_YEAR, LOCK_MONTH, LOCK_FLAG, USER_ID, UPDATE_TIME)
-    VALUES (CAST(LOCK_YEAR AS UNSIGNED), LOCK_MONTH, CAST(LOCK_YEAR AS UNSIGNED), LOCK_MONTH, NULLIF(LOCK_FLAG, ''), USER_ID, NOW());
+    VALUES (CAST(LOCK_YEAR AS UNSIGNED), LOCK_MONTH, CAST(LOCK_YEAR AS UNSIGNED), LOCK_MONTH, NUM_TEXT(LOCK_FLAG), USER_ID, NOW());
 END //
 
 -- ---------------------------------------------------------------- reports
