@@ -39,6 +39,7 @@ Public Class Part2PurchaseTests
         Sql("DELETE FROM CS_APPROVE_USER WHERE USER_ID = 'T02APP'")
         Sql("DELETE FROM CS_BOOKING_NO WHERE BOOK_NO LIKE 'T02%'")
         Sql("DELETE FROM CS_BOOK_PO WHERE BOOK_PO LIKE 'T02%'")
+        Sql("DELETE FROM CS_BOOK_INV WHERE BOOK_PO LIKE 'T02%'")
         Sql("DELETE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO LIKE 'T02%'")
         Sql("DELETE FROM CS_INVENTORY_BOOK WHERE YEAR(BDATE) = 2091")
         Sql("DELETE FROM CS_PROCESS_LOCK WHERE YEAR = 2091")
@@ -438,6 +439,86 @@ Public Class Part2PurchaseTests
         Assert.Equal("*", CStr(Sql("SELECT SALE_CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1'")))
         Ui.Run(Sub() Click(f, "BtnView"))
         Assert.Equal("*", Ui.Get(Function() CStr(DirectCast(Field(f, "DataTable1"), DataTable).Select("PO_NO = 'T02PO1'").Single()("SALE_CLOSE_FLAG"))))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' An invoice of a P/O is booked against a booking number, shown again when the invoice is typed,
+    ' and cancelled; an invoice no coil came with is refused.
+    <Fact>
+    Public Sub CSBI_BooksInvoiceAndCancelsIt()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_BOOKING_NO (BANK, BOOK_NO, BOOK_RATE, AMOUNT, CURRENCY_TYPE, MONTH, YEAR) VALUES ('T02 BANK', 'T02BK1', 33.5, 50000, 'USD', 1, 2027)")
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, TOTAL) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 10000)")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, MAT_CODE, SIZE, PO_QTY, PO_WT, PRICE, PO_AMT) VALUES ('T02PO1', 1, 'T02MAT', '1.2X1219XCOIL', 1, 12500, 800, 10000)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, CONTRACT_NO, IN_QTY, IN_WT, REMAIN_WT) VALUES ('T02MC1', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', 'T02INV1', 1, 5000, 5000)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSBI)("NavCSBI")
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T02PO1")
+                   Type(f, "TbxInvoice", "T02INV9")
+               End Sub)
+        Assert.Contains("This [Invoice No.] not Found.", Messages())
+        Ui.Run(Sub()
+                   Type(f, "TbxInvoice", "T02INV1")
+                   Type(f, "TbxBookDate", "14/12/2026")
+                   Type(f, "TbxPaymentMonth", "1")
+                   Type(f, "TbxPaymentYear", "2027")
+                   Type(f, "CboType", "USD")
+                   Type(f, "TbxAmount", "4,000.00")
+                   Type(f, "TbxBookNo", "T02BK1")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal(4000D, CDec(Sql("SELECT BOOK_AMOUNT FROM CS_BOOK_INV WHERE BOOK_PO = 'T02PO1' AND BOOK_INV = 'T02INV1' AND BOOK_NO = 'T02BK1'")))
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T02PO1")
+                   Type(f, "TbxInvoice", "T02INV1")
+               End Sub)
+        Assert.Equal("T02BK1", Ui.Get(Function() Find(f, "TbxBookNo").Text))
+        Assert.Equal("14/12/2026", Ui.Get(Function() Find(f, "TbxBookDate").Text))
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_BOOK_INV WHERE BOOK_PO = 'T02PO1'")))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' The costs of a received invoice are saved per P/O line and the closed line is closed on the
+    ' P/O; no payment date is refused.
+    <Fact>
+    Public Sub CSPO_CLOSE_SavesInvoiceCostsAndClosesLine()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE) VALUES ('T02PO1', 'T02SUP', '2026-12-14')")
+        Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, MAT_CODE, SPEC, SIZE, PO_QTY, PO_WT, PRICE, PO_AMT) VALUES ('T02PO1', 1, 'T02MAT', 'SPCC', '1.2X1219XCOIL', 2, 10000, 800, 8000), ('T02PO1', 2, 'T02MAT', 'SPCC', '2.0X914XCOIL', 1, 4000, 800, 3200)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, CONTRACT_NO, IN_FLAG, IN_QTY, IN_WT, REMAIN_WT) VALUES " &
+            "('T02MC1', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', 'T02INV1', '*', 1, 5000, 5000), ('T02MC2', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', 'T02INV1', '*', 1, 5000, 5000), " &
+            "('T02MC3', 'T02PO1', '2', 'T02MAT', '2.0X914XCOIL', 'T02INV1', '*', 1, 4000, 4000)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO_CLOSE)("NavCSPO_CLOSE")
+        Ui.Run(Sub()
+                   Type(f, "TbxInvoiceNo", "T02INV1")
+                   Type(f, "TbxInvoiceDate", "10/12/2026")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [Payment Date] before Save.", Messages())
+        Ui.Run(Sub()
+                   Type(f, "TbxInvoiceDate", "10/12/2026")
+                   Type(f, "TbxPaymentDate", "10/01/2027")
+                   Dim dt = DirectCast(Field(f, "DataTable1"), DataTable)
+                   Assert.Equal(2, dt.Rows.Count)
+                   For Each r As DataRow In dt.Rows
+                       r("SELLER_RATE") = 33.1
+                       r("CURRENCY_TYPE") = "1"
+                   Next
+                   dt.Select("SIZE = '1.2X1219XCOIL'").Single()("CLOSE_FLAG") = "*"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal(10000D, CDec(Sql("SELECT DELIVERY_WT FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '1.2X1219XCOIL' AND INVOICE_NO = 'T02INV1'")))
+        Assert.Equal(33.1D, CDec(Sql("SELECT SELLER_RATE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '2.0X914XCOIL'")))
+        Assert.Equal("*", CStr(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 1")))
+        Assert.IsType(Of DBNull)(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 2"))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
