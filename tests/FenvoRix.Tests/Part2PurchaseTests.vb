@@ -522,4 +522,39 @@ Public Class Part2PurchaseTests
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
+
+    ' The second P/O screen saves a new order whose lines carry their own supplier P/O, customer and
+    ' tolerances.
+    <Fact>
+    Public Sub CSPO2_SavesNewOrderWithLineDetails()
+        UseDatabase()
+        Cleanup()
+        SeedUsers()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO2)("NavCSPO2")
+        Ui.Run(Sub()
+                   Type(f, "TbxOrderDate", "14/12/2026")
+                   Type(f, "CboDeliveryDate", "Mid/02/27")
+                   Type(f, "CboSupplierCode", "T02SUP")
+                   Type(f, "CbbDeliveryPlace", "CIF BANGKOK")
+                   DirectCast(Find(f, "CboCheckBy"), ComboBox).SelectedValue = "T02CHK"
+                   DirectCast(Find(f, "CboApproveBy"), ComboBox).SelectedValue = "T02APP"
+                   Dim dt = DirectCast(Field(f, "DataTable1"), DataTable)
+                   For i = 0 To 1
+                       Dim r = dt.NewRow()
+                       r("MILL_NO") = "T02MILL" : r("SPEC") = "SPCC" : r("MAT_CODE") = "T02MAT"
+                       r("SIZE") = If(i = 0, "1.2X1219XCOIL", "2.0X914XCOIL")
+                       r("QTY") = 1 : r("WT") = 5000 : r("UNIT_PRICE") = 800 : r("AMOUNT") = 4000
+                       r("SUP_PO_NO") = "T02SPO" & i : r("CUST_CODE") = "T02CUS" : r("T_TOLERANCE_PLUS") = 0.05 : r("T_TOLERANCE_MINUS") = 0.03
+                       dt.Rows.Add(r)
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim po = Ui.Get(Function() Find(f, "TbxPONo").Text)
+        Assert.StartsWith("PO2612", po)
+        Assert.Equal("T02SPO1", CStr(Sql("SELECT SUP_PO_NO FROM CS_PO_ITEM WHERE PO_NO = '" & po & "' AND ITEM = 2")))
+        Assert.Equal(0.05D, CDec(Sql("SELECT T_TOLERANCE_PLUS FROM CS_PO_ITEM WHERE PO_NO = '" & po & "' AND ITEM = 1")))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
 End Class
