@@ -557,4 +557,51 @@ Public Class Part2PurchaseTests
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
+
+    ' The bookings of a P/O typed into the grid are saved; a booking number twice is refused. The
+    ' delivery plan is saved the same way.
+    <Fact>
+    Public Sub CSBR01_SavesBookingsAndDeliveryPlanOfOrder()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, TOTAL) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 10000)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSBR01)("NavCSBR01")
+        Ui.Run(Sub()
+                   ' The P/O page of the screen.
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   Type(f, "TbxPONO", "T02PO1")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal("USD", Ui.Get(Function() Find(f, "CboCurrencyType").Text))
+        Ui.Run(Sub()
+                   Dim dt = DirectCast(Field(f, "DataTable3"), DataTable)
+                   For i = 1 To 2
+                       Dim r = dt.NewRow()
+                       r("BOOK_NO") = "T02BK1" : r("BOOK_DATE") = "14/12/2026" : r("EXC_RATE") = 33 + i
+                       r("BOOK_AMOUNT") = 4000 : r("PAYMENT_MONTH") = 1 : r("PAYMENT_YEAR") = 2027
+                       dt.Rows.Add(r)
+                   Next
+                   Click(f, "BtnSaveBookingRate")
+               End Sub)
+        Assert.Contains("กรอก BOOK NO ซ้ำ", Messages())
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "DataTable3"), DataTable).Rows(1)("BOOK_NO") = "T02BK2"
+                   Click(f, "BtnSaveBookingRate")
+               End Sub)
+        Assert.Contains("ทั้งสิ้น 2แถว", Messages())
+        Assert.Equal(35D, CDec(Sql("SELECT EXC_RATE FROM CS_BOOK_PO WHERE BOOK_PO = 'T02PO1' AND BOOK_NO = 'T02BK2' AND CURRENCY_TYPE = '1'")))
+        Ui.Run(Sub()
+                   Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
+                   Dim r = dt.NewRow()
+                   r("DELIVERY_MONTH") = 2 : r("DELIVERY_YEAR") = 2027 : r("QTY") = 2 : r("WT") = 10000
+                   r("PAY_MONTH") = 3 : r("PAY_YEAR") = 2027
+                   dt.Rows.Add(r)
+                   Click(f, "BtnSaveDelivery")
+               End Sub)
+        Assert.Contains("ทั้งสิ้น 1แถว", Messages())
+        Assert.Equal(10000D, CDec(Sql("SELECT WT FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1' AND DELIVERY_MONTH = 2")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1'")
+        Cleanup()
+    End Sub
 End Class
