@@ -604,4 +604,43 @@ Public Class Part2PurchaseTests
         Sql("DELETE FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1'")
         Cleanup()
     End Sub
+
+    ' A report screen with a parameter grid: a missing required value is refused, then the page
+    ' shows the report with the typed values.
+    Private Shared Sub ViewReport(f As Form, values As String(), expectRefusal As String, expectOnPage As String())
+        Dim grid = Ui.Get(Function() DirectCast(DirectCast(f.Controls.Find("GridParameter", True)(0), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView))
+        Dim viewer = Ui.Get(Function() f.Controls.Find("CrystalReportViewer1", True)(0))
+        Dim view = Ui.Get(Function() DirectCast(f.Controls.Find("BtnViewReport", True)(0), IButtonControl))
+        Messages()
+        Ui.Run(Sub()
+                   grid.SetRowCellValue(0, "Default", values(0))
+                   view.PerformClick()
+               End Sub)
+        Assert.Contains(expectRefusal, Messages())
+        Assert.Equal("", Ui.Get(Function() viewer.Text))
+        Ui.Run(Sub()
+                   For i = 1 To values.Length - 1
+                       grid.SetRowCellValue(i, "Default", values(i))
+                   Next
+                   view.PerformClick()
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim page As String = Ui.Get(Function() viewer.Text)
+        For Each t In expectOnPage
+            Assert.Contains(t, page)
+        Next
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub CSBB_ViewsBookBalanceOfMonth()
+        UseDatabase()
+        ViewReport(OpenFromMenu(Of FenvoRix.CSBB)("NavCSBB"), {"12", "2026"}, "Year", {"CSBB_REPORT", "_MONTH = 12", "_YEAR = 2026"})
+    End Sub
+
+    <Fact>
+    Public Sub CSRM23_ViewsCargoCostOfPeriod()
+        UseDatabase()
+        ViewReport(OpenFromMenu(Of FenvoRix.CSRM23)("NavCSRM23"), {"01122026", "31122026", ""}, "End Date", {"CSRM23_Report", "BDate = 2026-12-01", "EDate = 2026-12-31"})
+    End Sub
 End Class
