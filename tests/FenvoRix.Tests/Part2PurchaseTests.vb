@@ -643,4 +643,33 @@ Public Class Part2PurchaseTests
         UseDatabase()
         ViewReport(OpenFromMenu(Of FenvoRix.CSRM23)("NavCSRM23"), {"01122026", "31122026", ""}, "End Date", {"CSRM23_Report", "BDate = 2026-12-01", "EDate = 2026-12-31"})
     End Sub
+
+    ' The printed P/O opens for any order, but print and export only for an approved one.
+    <Fact>
+    Public Sub CSPO_PrintsOnlyApprovedOrder()
+        UseDatabase()
+        Cleanup()
+        SeedUsers()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, VAT, TOTAL, APPROVE_FLAG) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 0, 100, '*'), ('T02PO2', 'T02SUP', '2026-12-14', '1', 0, 100, NULL)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Dim mini As Object = Ui.Get(Function() Field(f, "ReportViewerMini1"))
+        Dim viewer As Object = Nothing
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T02PO2")
+                   ' The page of the printed P/O is in front.
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   Click(f, "BtnView")
+                   viewer = mini.GetType().GetProperty("CrystalReportViewer1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(mini)
+               End Sub)
+        Assert.False(Ui.Get(Function() CBool(viewer.ShowPrintButton)))
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T02PO1")
+                   Click(f, "BtnView")
+                   viewer = mini.GetType().GetProperty("CrystalReportViewer1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(mini)
+               End Sub)
+        Assert.Contains("This [PO No.] was already Approved. Unable to Edit.", Messages())
+        Assert.True(Ui.Get(Function() CBool(viewer.ShowPrintButton) AndAlso CBool(viewer.ShowExportButton)))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
 End Class
