@@ -672,4 +672,30 @@ Public Class Part2PurchaseTests
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
+
+    ' The month locks of a year are shown as ticks and saved again as the user ticks them.
+    <Fact>
+    Public Sub CSINB_LocksAndUnlocksMonthsOfYear()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PROCESS_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES (2091, 3, '*'), (2091, 4, NULL)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSINB)("NavCS_INB")
+        Ui.Run(Sub()
+                   Dim years = DirectCast(Find(f, "CbxYEAR"), DevExpress.XtraEditors.ComboBoxEdit)
+                   years.SelectedIndex = years.Properties.Items.IndexOf("2091")
+               End Sub)
+        Assert.True(Ui.Get(Function() DirectCast(Find(f, "chkMAR"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Assert.False(Ui.Get(Function() DirectCast(Find(f, "chkAPR"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Ui.Run(Sub()
+                   DirectCast(Find(f, "chkMAR"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                   DirectCast(Find(f, "chkJAN"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                   Click(f, "btnSAVE")
+               End Sub)
+        Assert.Contains("Save Data Completed.", Messages())
+        Assert.Equal("*", CStr(Sql("SELECT LOCK_FLAG FROM CS_PROCESS_LOCK WHERE YEAR = 2091 AND MONTH = 1")))
+        Assert.IsType(Of DBNull)(Sql("SELECT LOCK_FLAG FROM CS_PROCESS_LOCK WHERE YEAR = 2091 AND MONTH = 3"))
+        Assert.Equal(12L, CLng(Sql("SELECT COUNT(*) FROM CS_PROCESS_LOCK WHERE YEAR = 2091")))
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
 End Class
