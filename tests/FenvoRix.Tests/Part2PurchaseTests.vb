@@ -310,7 +310,8 @@ Public Class Part2PurchaseTests
         Cleanup()
     End Sub
 
-    ' The approver sees an order within his limit, approves it, and the P/O can then be printed.
+    ' The approver sees an order within his limit (not one over it), approves it, and takes the
+    ' approval back.
     <Fact>
     Public Sub CSPOAP_ApprovesOrderWithinLimit()
         UseDatabase()
@@ -340,6 +341,11 @@ Public Class Part2PurchaseTests
         Assert.Equal("*", CStr(Sql("SELECT APPROVE_FLAG FROM CS_PO WHERE PO_NO = 'T02PO1'")))
         Assert.Equal("T02USER", CStr(Sql("SELECT APPROVE_USER_ID FROM CS_PO WHERE PO_NO = 'T02PO1'")))
         Assert.Equal("T02 APPROVER", Ui.Get(Function() Find(f, "TbxApproveBy").Text))
+        ' The approval is taken back.
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Equal("", Messages())
+        Assert.IsType(Of DBNull)(Sql("SELECT APPROVE_FLAG FROM CS_PO WHERE PO_NO = 'T02PO1'"))
+        Assert.True(Ui.Get(Function() Find(f, "BtnApprove").Visible))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
