@@ -704,4 +704,16 @@ Public Class Part2PurchaseTests
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
+
+    <Fact>
+    Public Sub PO_BALANCE_Report_ViewsBalanceOfOrdersFromCSRPO1()
+        UseDatabase()
+        ViewReport(OpenFromMenu(Of FenvoRix.CSRPO1)("NavCSRPO1"), {"01122026", "31122026", "T02PO1"}, "End Date", {"PO_BALANCE_Report", "DateFrom = 2026-12-01", "DateTo = 2026-12-31", "PoNo = T02PO1"})
+    End Sub
+
+    <Fact>
+    Public Sub CUST_PO_BALANCE_Report_ViewsBalanceOfCustomerOrdersFromCSRPO2()
+        UseDatabase()
+        ViewReport(OpenFromMenu(Of FenvoRix.CSRPO2)("NavCSRPO2"), {"01122026", "31122026", "1"}, "End Date", {"CUST_PO_BALANCE_Report", "DateFrom = 2026-12-01", "CloseFlag = 1"})
+    End Sub
 End Class
