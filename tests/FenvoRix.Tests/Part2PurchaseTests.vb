@@ -224,7 +224,7 @@ Public Class Part2PurchaseTests
         Cleanup()
     End Sub
 
-    ' The month's book: a coil brought forward, a coil in during the month; the month is then locked,
+    ' The month's book: coils brought forward, one in and one out during the month; the month is then locked,
     ' and the balance check of CSINC shows the book with no difference to the stock.
     <Fact>
     Public Sub CSINB_BooksMonthLocksItAndCSINCShowsBalance()
@@ -232,9 +232,16 @@ Public Class Part2PurchaseTests
         Cleanup()
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, MAT_CODE, MAT_SPEC, T, COMMODITY, IN_DATE, IN_WT, REMAIN_WT) VALUES " &
             "('T02MC1', 'T02PO1', 'T02MAT', 'T02SPEC', 1.2, 'S', '2091-02-10', 5000, 5000), ('T02MC2', 'T02PO1', 'T02MAT', 'T02SPEC', 1.2, 'S', '2091-03-05', 3000, 3000)")
+        ' Brought forward and cut up during the month.
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, MAT_CODE, MAT_SPEC, T, COMMODITY, IN_DATE, IN_WT, REMAIN_WT, OUT_FLAG, OUT_DATE) VALUES " &
+            "('T02MC3', 'T02PO1', 'T02MAT', 'T02SPEC', 1.2, 'S', '2091-02-11', 2000, 0, '*', '2091-03-20')")
         Dim f = OpenFromMenu(Of FenvoRix.CSINB)("NavCS_INB")
         Ui.Run(Sub()
                    Type(f, "TbxBDate", "01/03/2091")
+                   Click(f, "BtnProcess")
+               End Sub)
+        Assert.Contains("Please Fill [End Date] before Save.", Messages())
+        Ui.Run(Sub()
                    Type(f, "TbxEDate", "31/03/2091")
                    Click(f, "BtnProcess")
                End Sub)
@@ -251,9 +258,15 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Equal("", Messages())
         Dim row = Ui.Get(Function() DirectCast(Field(c, "DataTable1"), DataTable).Select("SPEC = 'T02SPEC'").Single())
-        Assert.Equal(5000D, CDec(row("BF_WT")))
+        Assert.Equal(7000D, CDec(row("BF_WT")))
         Assert.Equal(3000D, CDec(row("IN_WT")))
+        Assert.Equal(2000D, CDec(row("OUT_WT")))
         Assert.Equal(0D, CDec(row("BALANCE")))
+        Ui.Run(Sub()
+                   Type(c, "TbxBDate", "")
+                   Click(c, "BtnSearch")
+               End Sub)
+        Assert.Contains("Please Fill [Input BDate] before Check.", Messages())
         Ui.Run(Sub() c.Close())
         Cleanup()
     End Sub
