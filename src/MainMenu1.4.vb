@@ -639,4 +639,44 @@ Partial Public Class MainMenu1
         NavCSCHSTK6.Enabled = False
     End Sub
 
+    Private Sub NavTALTAFEN01_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavTALTAFEN01.LinkClicked
+        Dim FRM As New TALTAFEN01
+        FRM.Show()
+    End Sub
+
+    Private Sub NavTALTAFEN03_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavTALTAFEN03.LinkClicked
+        Dim FRM As New TALTAFEN03
+        FRM.Show()
+    End Sub
+
+    Private Sub NavAddMat_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavAddMat.LinkClicked
+        Dim FRM As New TALTAFEN05
+        FRM.Show()
+    End Sub
+
+    Private Sub NavAddFG_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavAddFG.LinkClicked
+        Dim FRM As New TALTAFEN06
+        FRM.Show()
+    End Sub
+
+    Private Sub NavAdjMat_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavAdjMat.LinkClicked
+        Dim FRM As New TALTAFEN07
+        FRM.Show()
+    End Sub
+
+    Private Sub NavAdjFG_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavAdjFG.LinkClicked
+        Dim FRM As New TALTAFEN08
+        FRM.Show()
+    End Sub
+
+    Private Sub NavDelMat_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavDelMat.LinkClicked
+        Dim FRM As New TALTAFEN09
+        FRM.Show()
+    End Sub
+
+    Private Sub NavDelFG_LinkClicked(ByVal sender As System.Object, ByVal e As DevExpress.XtraNavBar.NavBarLinkEventArgs) Handles NavDelFG.LinkClicked
+        Dim FRM As New TALTAFEN10
+        FRM.Show()
+    End Sub
+
 End Class
