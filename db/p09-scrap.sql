@@ -1,6 +1,7 @@
 -- Stored procedures of part 9 (scrap, quality claims, plating and outsourcing): scrap down (CSSD),
--- scrap sale and scrap return sale (CSSA, CSSAR) with CS_TRANFER_CANCEL as they call it.
--- Named and parameterised as the screens call them (without '@').
+-- scrap sale and scrap return sale (CSSA, CSSAR). Named and parameterised as the screens call them
+-- (without '@'). CSSA and CSSAR cancel a pallet with CS_TRANFER_CANCEL of p03-receiving.sql (CSMT's),
+-- which puts a pack taken out here back in stock from its CS_MAT_TRANFER_ITEM line.
 
 ALTER TABLE CS_SCRAP_DOWN
   ADD COLUMN IF NOT EXISTS `SD_DATE` DATETIME NULL,
@@ -125,32 +126,6 @@ BEGIN
     IF P_CUTSTOCK = 'CUT' THEN
       CALL P09_STOCK_OUT(P_PROCESS_NO, P_PROCESS_DATE, P_MAT_NO, 'SALE SCRAP', P_USER_ID);
     END IF;
-  END IF;
-END //
-
--- Cancels one pallet of a transfer (P_PACK_NO) or, with no pallet, the whole process: with P_CUTSTOCK 'CUT'
--- the pallets go back in stock; their lines are removed and a process left with none is flagged cancelled.
-CREATE OR REPLACE PROCEDURE CS_TRANFER_CANCEL(IN P_PROCESS_NO VARCHAR(50), IN P_PACK_NO VARCHAR(50),
-    IN P_CUTSTOCK VARCHAR(100), IN P_USER_ID VARCHAR(50))
-BEGIN
-  DECLARE v_pack VARCHAR(50);
-  DECLARE done INT DEFAULT 0;
-  DECLARE cur CURSOR FOR SELECT PACK_NO FROM CS_MAT_TRANFER_ITEM
-    WHERE PROCESS_NO = P_PROCESS_NO AND (NULLIF(P_PACK_NO, '') IS NULL OR PACK_NO = P_PACK_NO);
-  DECLARE CONTINUE HANDLER FOR NOT FOUND SET done = 1;
-  OPEN cur;
-  l: LOOP
-    FETCH cur INTO v_pack;
-    IF done THEN LEAVE l; END IF;
-    IF P_CUTSTOCK = 'CUT' THEN
-      CALL P09_STOCK_BACK(P_PROCESS_NO, v_pack, P_USER_ID);
-    END IF;
-  END LOOP;
-  CLOSE cur;
-  DELETE FROM CS_MAT_TRANFER_ITEM
-   WHERE PROCESS_NO = P_PROCESS_NO AND (NULLIF(P_PACK_NO, '') IS NULL OR PACK_NO = P_PACK_NO);
-  IF NOT EXISTS (SELECT 1 FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = P_PROCESS_NO) THEN
-    UPDATE CS_MAT_TRANFER SET CANCEL_FLAG = '*', USER_ID = P_USER_ID WHERE PROCESS_NO = P_PROCESS_NO;
   END IF;
 END //
 

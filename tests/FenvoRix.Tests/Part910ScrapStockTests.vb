@@ -1,0 +1,295 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+Imports DevExpress.XtraGrid.Views.Grid
+
+' Part 9 and 10 jobs (scrap down, scrap sale, stock check, adjust out, stock area backup), each screen
+' opened by its MainMenu1 link and driven as a user does. Needs MariaDB with db/ loaded (p09-scrap.sql,
+' p10-stockcheck.sql), the SQL Server replacement on 127.0.0.1:1433 and a display. Test rows use T09.
+<Collection("Configuration")>
+Public Class Part910ScrapStockTests
+
+    Private Shared Sub Connect()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix-p0910-" & Guid.NewGuid.ToString("N") & ".ini")
+        File.WriteAllText(path, "[LOCAL]" & vbLf & "DESCRIPTION=Test" & vbLf & "DATASOURCE=127.0.0.1" & vbLf & _
+                          "DATABASE=LORROZA_FACTORY" & vbLf & "USER=sa" & vbLf & "PASSWORD=YOUR_DB_PASSWORD" & vbLf)
+        Try
+            FenvoRix.Configuration.ConfigLoader(path)
+        Finally
+            File.Delete(path)
+        End Try
+        FenvoRix.Configuration.LoginUser = "T09USER"
+    End Sub
+
+    Private Shared Function Sql(text As String, ParamArray args As Object()) As DataTable
+        Using conn As New SqlConnection(FenvoRix.Configuration.GetSqlConnString())
+            Dim cmd As SqlCommand = conn.CreateCommand
+            cmd.CommandText = text
+            For i As Integer = 0 To args.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(args(i)), args(i + 1))
+            Next
+            Dim dt As New DataTable
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                dt.Load(r)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    Private Shared Function Value(text As String, ParamArray args As Object()) As String
+        Dim dt = Sql(text, args)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0).ToString())
+    End Function
+
+    ' Removes the T09 rows, then puts in a material, a customer, two packs (2 pcs / 1.5 t) and a coil.
+    Private Shared Sub Seed()
+        Cleanup()
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T09M', 'T09SPEC')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T09C', 'T09 CUSTOMER')")
+        For Each p In {"T09P1", "T09P2"}
+            Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_DATE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, ST_AREA) " & _
+                "VALUES (@p, 'T09M', '1X2X3', '2020-01-01', 2, 1.5, 2, 1.5, 'T09A')", "@p", p)
+        Next
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_DATE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, ST_AREA) " & _
+            "VALUES ('T09C1', 'T09M', '1X2XCOIL', '2020-01-01', 1, 1000, 1, 1000, 'T09A')")
+    End Sub
+
+    Private Shared Sub Cleanup()
+        Sql("DELETE FROM CS_MAT_TRANFER WHERE CUST_CODE = 'T09C'")
+        Sql("DELETE FROM CS_MAT_TRANFER_ITEM WHERE PACK_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_SCRAP_DOWN WHERE REMARK = 'T09'")
+        Sql("DELETE FROM CS_ADJUST_OUT WHERE REMARK = 'T09'")
+        Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T09C'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T09M'")
+    End Sub
+
+    ' Clicks the MainMenu1 link, runs the job on the screen, closes it; returns the messages shown.
+    Private Shared Function WithScreen(Of T As Form)(linkName As String, job As Action(Of T)) As String()
+        SyncLock Ui.Messages
+            Ui.Messages.Clear()
+        End SyncLock
+        Ui.Run(Sub()
+                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                   Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                   Call New NavBarItemLink(link).PerformClick()
+                   Dim screen = Application.OpenForms.OfType(Of T)().Single()
+                   Try
+                       job(screen)
+                   Finally
+                       screen.Close()
+                   End Try
+               End Sub)
+        SyncLock Ui.Messages
+            Return Ui.Messages.ToArray()
+        End SyncLock
+    End Function
+
+    Private Shared Function Field(f As Form, name As String) As Object
+        Dim fi = f.GetType().GetField("_" & name, BindingFlags.Instance Or BindingFlags.NonPublic)
+        If fi Is Nothing Then fi = f.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Return fi.GetValue(f)
+    End Function
+
+    Private Shared Sub TypeIn(f As Form, box As String, text As String)
+        Dim c = DirectCast(Field(f, box), Control)
+        c.Text = text
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, button As String)
+        DirectCast(Field(f, button), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Rows(f As Form, Optional name As String = "DataTable1") As DataTable
+        Return DirectCast(Field(f, name), DataTable)
+    End Function
+
+    ' Scrap down: a pack and a coil are added and saved under a new SDyymm999 number and leave the stock;
+    ' Del. on the saved pack puts it back.
+    <Fact>
+    Public Sub CSSD_ScrapDownTakesPackAndCoilOutAndDelPutsPackBack()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSD)("NavCSSD", Sub(f)
+                                                                   TypeIn(f, "TbxRemark", "T09")
+                                                                   TypeIn(f, "TbxPackNo", "T09P1") : Click(f, "SimpleButton6")
+                                                                   TypeIn(f, "TbxPackNo", "T09C1") : Click(f, "SimpleButton6")
+                                                                   Assert.Equal(2, Rows(f).Rows.Count)
+                                                                   Click(f, "BtnSave")
+                                                                   no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                   Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1' AND OUT_NO = @n", "@n", no))
+                                                                   Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'"))
+                                                                   Assert.Equal(no, Value("SELECT OUT_NO FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO = 'T09C1'"))
+                                                                   Dim view = DirectCast(DirectCast(Field(f, "GridControl2"), DevExpress.XtraGrid.GridControl).MainView, GridView)
+                                                                   view.FocusedRowHandle = 0
+                                                                   Click(f, "SimpleButton4")
+                                                               End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Matches("^SD\d{7}$", no)
+            Assert.Equal("", Value("SELECT IFNULL(OUT_FLAG, '') FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+            Assert.Equal(2D, CDec(Value("SELECT REMAIN_QTY FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'")))
+            Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' A pack number that is not in stock is refused when it is typed.
+    <Fact>
+    Public Sub CSSD_UnknownPackIsRefused()
+        Connect()
+        Seed()
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSSD)("NavCSSD", Sub(f) TypeIn(f, "TbxPackNo", "T09NONE"))
+            Assert.Contains("This Pallete No. Not Found", msgs)
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Adjust out: two packs saved under a new Ayymm999 number go out of stock; the number loads them back.
+    <Fact>
+    Public Sub CSCHSTK3_AdjustOutSavesAndLoadsByNumber()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSCHSTK3)("NavCSCHSTK3", Sub(f)
+                                                                           TypeIn(f, "TbxRemark", "T09")
+                                                                           TypeIn(f, "TbxPackNo", "T09P1") : Click(f, "SimpleButton6")
+                                                                           TypeIn(f, "TbxPackNo", "T09P2") : Click(f, "SimpleButton6")
+                                                                           Click(f, "BtnSave")
+                                                                           no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                           Click(f, "BtnClear")
+                                                                           TypeIn(f, "TbxProcessNo", no)
+                                                                           Assert.Equal(2, Rows(f).Rows.Count)
+                                                                       End Sub)
+            Assert.Matches("^A\d{7}$", no)
+            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_FLAG = '*' AND OUT_NO = @n", "@n", no))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Scrap sale: a pallet sold to a customer gets a SCRyymm999 number and leaves the stock; Cancel puts
+    ' it back and removes its lines.
+    <Fact>
+    Public Sub CSSA_ScrapSaleSavesAndCancelPutsPalletBack()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSA)("NavCSSA", Sub(f)
+                                                                   TypeIn(f, "TbxCustCode", "T09C")
+                                                                   TypeIn(f, "TbxPalette", "T09P1") : Click(f, "SimpleButton6")
+                                                                   TypeIn(f, "TbxPalette", "T09P2") : Click(f, "SimpleButton6")
+                                                                   Click(f, "BtnSave")
+                                                                   no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                   Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_NO = @n", "@n", no))
+                                                                   Click(f, "BtnCancel")
+                                                               End Sub)
+            Assert.Matches("^SCR\d{7}$", no)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_FLAG IS NOT NULL"))
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = @n", "@n", no))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Saving a scrap sale without a customer is refused.
+    <Fact>
+    Public Sub CSSA_SaveWithoutCustomerIsRefused()
+        Connect()
+        Seed()
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSSA)("NavCSSA", Sub(f) Click(f, "BtnSave"))
+            Assert.Contains("Please Fill [Cust Code] before Add.", msgs)
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Stock check: a count added by hand is imported, the stock frozen and the counted area written back;
+    ' CSCHSTK2 then shows the qty mismatch and the uncounted pack as lost.
+    <Fact>
+    Public Sub CSCHSTK1_CountFreezeUpdateArea_And_CSCHSTK2_Lists()
+        Connect()
+        Seed()
+        Dim answer = Ui.MessageAnswer
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim msgs = WithScreen(Of FenvoRix.CSCHSTK1)("NavCSCHSTK1", Sub(f)
+                                                                           TypeIn(f, "TbxManMCFGNo", "T09P1")
+                                                                           TypeIn(f, "TbxManQty", "1")
+                                                                           TypeIn(f, "TbxManWt", "0.75")
+                                                                           TypeIn(f, "CboManSTArea", "T09B")
+                                                                           Click(f, "BtnManAdd")
+                                                                           Click(f, "BtnImport")
+                                                                           Click(f, "BtnProcess")
+                                                                           Click(f, "BtnUpdate")
+                                                                       End Sub)
+            Assert.Contains("Import Completed.", msgs)
+            Assert.Contains("Prepare MC/FG Data Completed.", msgs)
+            Assert.Equal("T09B", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2'"))
+
+            Dim lost As DataTable = Nothing, mismatch As DataTable = Nothing
+            WithScreen(Of FenvoRix.CSCHSTK2)("NavCSCHSTK2", Sub(f)
+                                                                Dim mode = DirectCast(Field(f, "RdoMode"), Object)
+                                                                mode.SelectedIndex = 2
+                                                                lost = Rows(f, "DataTable3").Copy()
+                                                                mode.SelectedIndex = 3
+                                                                mismatch = Rows(f, "DataTable4").Copy()
+                                                            End Sub)
+            Assert.Contains("T09P2", lost.Rows.Cast(Of DataRow)().Select(Function(r) r("MAT_NO_PACK_NO").ToString()))
+            Assert.DoesNotContain("T09P1", lost.Rows.Cast(Of DataRow)().Select(Function(r) r("MAT_NO_PACK_NO").ToString()))
+            Dim m = mismatch.Rows.Cast(Of DataRow)().Single(Function(r) r("MAT_NO_PACK_NO").ToString() = "T09P1")
+            Assert.Equal(1D, CDec(m("QTY")))
+            Assert.Equal(0.75D, CDec(m("WT")))
+        Finally
+            Ui.MessageAnswer = answer
+            Cleanup()
+        End Try
+    End Sub
+
+    ' TALTAFEN01 opens from its link; Backup keeps the stock areas and Restore puts them back.
+    <Fact>
+    Public Sub TALTAFEN01_BackupAndRestoreStockArea()
+        Connect()
+        Seed()
+        Try
+            Sql("UPDATE CS_LOV_MASTER SET VALUE = 'n' WHERE PARAM = 'update'")
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN01)("NavTALTAFEN01", Sub(f)
+                                                                               Click(f, "btnUpdate")
+                                                                               Sql("UPDATE CS_FINISH_GOODS SET ST_AREA = 'T09X' WHERE PACK_NO = 'T09P1'")
+                                                                               Click(f, "btnRestore")
+                                                                           End Sub)
+            Assert.Contains("Backup Successed", msgs)
+            Assert.Contains("Restore Successed", msgs)
+            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' The other stock tools open from their MainMenu1 links.
+    <Fact>
+    Public Sub TaltafenLinksOpenTheirScreens()
+        Connect()
+        WithScreen(Of FenvoRix.TALTAFEN03)("NavTALTAFEN03", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN05)("NavAddMat", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN06)("NavAddFG", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN07)("NavAdjMat", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN08)("NavAdjFG", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN09)("NavDelMat", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN10)("NavDelFG", Sub(f) Assert.True(f.Visible))
+    End Sub
+
+End Class
