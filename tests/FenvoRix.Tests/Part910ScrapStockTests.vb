@@ -292,4 +292,93 @@ Public Class Part910ScrapStockTests
         WithScreen(Of FenvoRix.TALTAFEN10)("NavDelFG", Sub(f) Assert.True(f.Visible))
     End Sub
 
+    Private Shared ReadOnly Today As String = Date.Now.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+
+    ' NCP report: header and one item line are saved under a new NCP number; Close then closes it.
+    <Fact>
+    Public Sub CSNCP1_SavesReportWithItemAndCloses()
+        Connect()
+        Dim no As String = Nothing
+        Sql("DELETE FROM CS_NCP_USER WHERE ID = 'T09USER'")
+        Sql("INSERT INTO CS_NCP_USER (ID, ENABLE) VALUES ('T09USER', 'Y')")
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
+                                                                       DirectCast(Field(f, "TbxCustCode"), Control).Text = "T09C"
+                                                                       DirectCast(Field(f, "TbxNCPDATE"), Control).Text = Today
+                                                                       DirectCast(Field(f, "CboTYPE"), Control).Text = "IN PROCESS"
+                                                                       DirectCast(Field(f, "CboLINE"), Control).Text = "T09L"
+                                                                       Dim dt = Rows(f)
+                                                                       Dim r = dt.NewRow()
+                                                                       r("ITEM") = 1 : r("PACK_NO") = "T09P1" : r("MAKER_CODE") = "T09MK" : r("QTY") = 2 : r("WT") = 1.5
+                                                                       dt.Rows.Add(r)
+                                                                       Click(f, "BtnSave")
+                                                                       no = DirectCast(Field(f, "TbxNCPNO"), Control).Text
+                                                                       DirectCast(Field(f, "BtnClose"), Control).Text = "CLOSE"
+                                                                       DirectCast(Field(f, "tbxCloseDate"), Control).Text = Today
+                                                                       Click(f, "BtnClose")
+                                                                   End Sub)
+            Assert.Matches("^NCP\d{7}$", no)
+            Assert.Equal("T09MK", Value("SELECT MAKER_CODE FROM CS_NCP_ITEM WHERE NCP_NO = @n AND PACK_NO = 'T09P1'", "@n", no))
+            Assert.Equal("*", Value("SELECT CLOSE_FLAG FROM CS_NCP_HEADER WHERE NCP_NO = @n", "@n", no))
+        Finally
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = @n", "@n", If(no, ""))
+            Sql("DELETE FROM CS_NCP_HEADER WHERE CUST_CODE = 'T09C'")
+            Sql("DELETE FROM CS_NCP_USER WHERE ID = 'T09USER'")
+        End Try
+    End Sub
+
+    ' An NCP without a customer is refused.
+    <Fact>
+    Public Sub CSNCP1_SaveWithoutCustomerIsRefused()
+        Connect()
+        Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f) Click(f, "BtnSave"))
+        Assert.Contains("กรุณากรอก Cust Code ก่อนสั่งบันทึก", msgs)
+    End Sub
+
+    ' Supplier claim: saved under a new SCF number with its NCP line, listed by CSRM62_EXCEL, then cancelled.
+    <Fact>
+    Public Sub CSNSC_SavesClaimListsInExcelAndCancels()
+        Connect()
+        Dim no As String = Nothing
+        Dim answer = Ui.MessageAnswer
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
+                                                                     DirectCast(Field(f, "TbxSCFDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "tbxSupplier"), Control).Text = "T09 SUPPLIER"
+                                                                     DirectCast(Field(f, "tbxAUnitPrice"), Control).Text = "100"
+                                                                     Dim dt = Rows(f)
+                                                                     Dim r = dt.NewRow()
+                                                                     r("NCP_NO") = "T09NCP" : r("NCP_DATE") = Today : r("COIL_NO") = "T09C1" : r("QTY") = 1 : r("WT") = 2.5 : r("CLAIM_FLAG") = True
+                                                                     dt.Rows.Add(r)
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxSCFNo"), Control).Text
+                                                                 End Sub)
+            Assert.Matches("^SCF\d{7}$", no)
+            Assert.Equal("*", Value("SELECT CLAIM_FLAG FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n AND NCP_NO = 'T09NCP'", "@n", no))
+
+            Dim listed As DataTable = Nothing
+            WithScreen(Of FenvoRix.CSRM62_EXCEL)("NavCSRM62", Sub(f)
+                                                                       DirectCast(Field(f, "TbxBDATE"), Control).Text = Today
+                                                                       DirectCast(Field(f, "TbxEDATE"), Control).Text = Today
+                                                                       DirectCast(Field(f, "RdoNeccessalry"), Object).EditValue = "NECCESSARY"
+                                                                       Click(f, "BtnSearch")
+                                                                       listed = Rows(f).Copy()
+                                                                   End Sub)
+            Assert.Contains(no, listed.Rows.Cast(Of DataRow)().Select(Function(r) r("SCF_NO").ToString()))
+
+            msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
+                                                                 TypeIn(f, "TbxSCFNo", no)
+                                                                 DirectCast(Field(f, "tbxCancelReason"), Control).Text = "T09 reason"
+                                                                 Click(f, "BtnDelete")
+                                                             End Sub)
+            Assert.Contains("Data Cancelled.", msgs)
+            Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = @n", "@n", no))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE NCP_NO = 'T09NCP'")
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SUPPLIER_NAME = 'T09 SUPPLIER'")
+        End Try
+    End Sub
+
 End Class
