@@ -381,4 +381,53 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' Plating PO: one coil saved under a new PP number with its line amount (cost per kg x weight), then cancelled.
+    <Fact>
+    Public Sub CSP31_SavesPlatingOrderAndCancels()
+        Connect()
+        Seed()
+        Dim no As String = Nothing
+        Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG) VALUES ('T09S', 'T09 SUPPLIER')")
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim msgs = WithScreen(Of FenvoRix.CSP31)("NavCSP31", Sub(f)
+                                                                     DirectCast(Field(f, "TbxOrderDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "lueCustomer"), Object).EditValue = "T09C"
+                                                                     DirectCast(Field(f, "LueSupplier"), Object).EditValue = "T09S"
+                                                                     DirectCast(Field(f, "CboVat"), Control).Text = "7"
+                                                                     Dim dt = Rows(f)
+                                                                     Dim r = dt.NewRow()
+                                                                     r("ITEM") = 1 : r("MAT_NO") = "T09C1" : r("MAT_CODE") = "T09M" : r("QTY") = 1 : r("WT") = 1000
+                                                                     r("COST_PER_KGS") = 2.5 : r("COST") = 2500 : r("RCV_FLAG") = "FALSE"
+                                                                     dt.Rows.Add(r)
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxPPONO"), Control).Text
+                                                                     Click(f, "BtnCancel")
+                                                                 End Sub)
+            Assert.Matches("^PP\d{7}$", no)
+            Assert.Equal(2500D, CDec(Value("SELECT COST_AMOUNT FROM CS_PLATING_ITEM WHERE PPO_NO = @n AND MAT_NO = 'T09C1'", "@n", no)))
+            Assert.Equal(175D, CDec(Value("SELECT VAT_AMT FROM CS_PLATING_ORDER WHERE PPO_NO = @n", "@n", no)))
+            Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = @n", "@n", no))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_PLATING_ITEM WHERE MAT_NO = 'T09C1'")
+            Sql("DELETE FROM CS_PLATING_ORDER WHERE CUST_CODE = 'T09C'")
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+            Cleanup()
+        End Try
+    End Sub
+
+    ' A plating PO without a customer is refused.
+    <Fact>
+    Public Sub CSP31_SaveWithoutCustomerIsRefused()
+        Connect()
+        Dim msgs = WithScreen(Of FenvoRix.CSP31)("NavCSP31", Sub(f)
+                                                                 DirectCast(Field(f, "TbxOrderDate"), Control).Text = Today
+                                                                 Click(f, "BtnSave")
+                                                             End Sub)
+        Assert.Contains("Please input Customer before save", msgs)
+    End Sub
+
 End Class
