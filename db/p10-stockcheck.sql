@@ -226,3 +226,110 @@ BEGIN
 END //
 
 DELIMITER ;
+
+DELIMITER //
+
+-- CSCHSTK6: counted numbers not on the book and not yet entered as a coil (IN_NO is the counted number).
+CREATE OR REPLACE PROCEDURE CSCHSTK6_LOAD_DATA()
+BEGIN
+  SELECT C.MAT_NO, SUM(CAST(LEFT(C.SCAN_DATA, 4) AS DECIMAL(18,4))) QTY,
+         SUM(CAST(SUBSTRING(C.SCAN_DATA, 5, 7) AS DECIMAL(18,4)) / 1000) WT, MAX(C.ST_AREA) ST_AREA, FALSE SELECTED,
+         'MC' TYPE, NULL INVOICE_NO, NULL IN_DATE, NULL MAT_CODE, NULL SIZE, C.MAT_NO IN_NO
+    FROM CS_CHECKSTOCK C
+   WHERE NOT EXISTS (SELECT 1 FROM CS_MOTHER_COIL_CHECKSTOCK S WHERE S.MAT_NO = C.MAT_NO AND S.OUT_FLAG IS NULL)
+     AND NOT EXISTS (SELECT 1 FROM CS_FINISH_GOODS_CHECKSTOCK S WHERE S.PACK_NO = C.MAT_NO AND S.OUT_FLAG IS NULL)
+     AND NOT EXISTS (SELECT 1 FROM CS_MOTHER_COIL_CHECKSTOCK_BOI S WHERE S.MAT_NO = C.MAT_NO AND S.OUT_FLAG IS NULL)
+     AND NOT EXISTS (SELECT 1 FROM CS_FINISH_GOODS_CHECKSTOCK_BOI S WHERE S.PACK_NO = C.MAT_NO AND S.OUT_FLAG IS NULL)
+     AND NOT EXISTS (SELECT 1 FROM CS_MOTHER_COIL M WHERE M.IN_NO = C.MAT_NO OR M.MAT_NO = C.MAT_NO)
+   GROUP BY C.MAT_NO ORDER BY C.MAT_NO;
+END //
+
+-- Writes the coil of CSCHSTK6 (in_type 11) into CS_MOTHER_COIL of schema p_schema: a new MAT_NO from
+-- SEQ_MC_MATNO when p_mat_no is null, else the given coil is updated. The given values are copied into
+-- a temporary row first so that one statement, run in the chosen schema, can read them.
+CREATE OR REPLACE PROCEDURE P10_CSCHSTK6_WRITE(IN p_schema VARCHAR(100), IN p_mat_no VARCHAR(50), IN p_inputdate VARCHAR(200), IN p_checkstock_mat_no VARCHAR(200), IN p_po_no VARCHAR(200), IN p_lot_no VARCHAR(200), IN p_SUB_LOT_NO VARCHAR(200), IN p_order_no VARCHAR(200), IN p_contract_no VARCHAR(200), IN p_lc_no VARCHAR(200), IN p_maker_code VARCHAR(200), IN p_wl_date VARCHAR(200), IN p_mat_code VARCHAR(200), IN p_size_T VARCHAR(200), IN p_size_W VARCHAR(200), IN p_size_L VARCHAR(200), IN p_consign_flag VARCHAR(200), IN p_vssl_name VARCHAR(200), IN p_cert_no VARCHAR(200), IN p_cert_date VARCHAR(200), IN p_unit_price_thb VARCHAR(200), IN p_unit_price_usd VARCHAR(200), IN p_jis_no VARCHAR(200), IN p_import_type VARCHAR(200), IN p_user_id VARCHAR(200), IN p_coil_no01 VARCHAR(200), IN p_mat_no01 VARCHAR(200), IN p_heat_no01 VARCHAR(200), IN p_od01 VARCHAR(200), IN p_id01 VARCHAR(200), IN p_cust_code VARCHAR(200), IN p_in_qty01 VARCHAR(200), IN p_in_wt01 VARCHAR(200), IN p_st_area VARCHAR(200), IN p_grade01 VARCHAR(200), IN p_hrb01 VARCHAR(200), IN p_commodity VARCHAR(200),
+    OUT p_OUT_MAT_NO VARCHAR(255))
+BEGIN
+  SET p_OUT_MAT_NO = NULLIF(p_mat_no, '');
+  IF p_OUT_MAT_NO IS NULL THEN
+    CALL SEQ_MC_MATNO(LEFT(p_mat_code, 1), NULLIF(p_consign_flag, ''), IFNULL(NULLIF(p_inputdate, ''), NOW()), p_OUT_MAT_NO);
+  END IF;
+  CREATE OR REPLACE TEMPORARY TABLE P10_COIL AS SELECT * FROM CS_MOTHER_COIL LIMIT 0;
+  INSERT INTO P10_COIL SET MAT_NO = p_OUT_MAT_NO,
+    IN_DATE = NULLIF(p_inputdate, ''),
+    IN_NO = p_checkstock_mat_no,
+    LOT_NO = p_lot_no,
+    SUB_LOT_NO = p_SUB_LOT_NO,
+    ORDER_NO = p_order_no,
+    CONTRACT_NO = p_contract_no,
+    LC_NO = p_lc_no,
+    MAKER_CODE = p_maker_code,
+    WL_DATE = NULLIF(p_wl_date, ''),
+    MAT_CODE = p_mat_code,
+    T = NULLIF(p_size_T, ''),
+    W = NULLIF(p_size_W, ''),
+    L = p_size_L,
+    SIZE = CONCAT(p_size_T, 'X', p_size_W, 'X', IF(IFNULL(p_size_L, '') IN ('', '0'), 'COIL', p_size_L)),
+    CONSIGN_FLAG = NULLIF(p_consign_flag, ''),
+    VSSL_NAME = p_vssl_name,
+    CERT_NO = p_cert_no,
+    CERT_DATE = NULLIF(p_cert_date, ''),
+    UNIT_PRICE_THB = NULLIF(p_unit_price_thb, ''),
+    UNIT_PRICE_USD = NULLIF(p_unit_price_usd, ''),
+    JIS_NO = p_jis_no,
+    IMPORT_TYPE = p_import_type,
+    COIL_NO = p_coil_no01,
+    HEAT_NO = p_heat_no01,
+    OD = NULLIF(p_od01, ''),
+    ID = NULLIF(p_id01, ''),
+    CUST_CODE = p_cust_code,
+    IN_QTY = NULLIF(p_in_qty01, ''),
+    IN_WT = NULLIF(p_in_wt01, ''),
+    REMAIN_QTY = NULLIF(p_in_qty01, ''),
+    REMAIN_WT = NULLIF(p_in_wt01, ''),
+    ST_AREA = p_st_area,
+    GRADE = p_grade01,
+    HRB = p_hrb01,
+    COMMODITY = p_commodity,
+    IN_TYPE = '11',
+    USER_ID = p_user_id,
+    UPDATE_TIME = NOW();
+  IF NULLIF(p_mat_no, '') IS NOT NULL THEN
+    EXECUTE IMMEDIATE CONCAT('DELETE FROM `', p_schema, '`.CS_MOTHER_COIL WHERE MAT_NO = ?') USING p_OUT_MAT_NO;
+  END IF;
+  EXECUTE IMMEDIATE CONCAT('INSERT INTO `', p_schema, '`.CS_MOTHER_COIL SELECT * FROM P10_COIL');
+  DROP TEMPORARY TABLE P10_COIL;
+END //
+
+CREATE OR REPLACE PROCEDURE CSCHSTK6_INPUT(IN p_inputdate VARCHAR(200), IN p_checkstock_mat_no VARCHAR(200), IN p_po_no VARCHAR(200), IN p_lot_no VARCHAR(200), IN p_SUB_LOT_NO VARCHAR(200), IN p_order_no VARCHAR(200), IN p_contract_no VARCHAR(200), IN p_lc_no VARCHAR(200), IN p_maker_code VARCHAR(200), IN p_wl_date VARCHAR(200), IN p_mat_code VARCHAR(200), IN p_size_T VARCHAR(200), IN p_size_W VARCHAR(200), IN p_size_L VARCHAR(200), IN p_consign_flag VARCHAR(200), IN p_vssl_name VARCHAR(200), IN p_cert_no VARCHAR(200), IN p_cert_date VARCHAR(200), IN p_unit_price_thb VARCHAR(200), IN p_unit_price_usd VARCHAR(200), IN p_jis_no VARCHAR(200), IN p_import_type VARCHAR(200), IN p_user_id VARCHAR(200), IN p_coil_no01 VARCHAR(200), IN p_mat_no01 VARCHAR(200), IN p_heat_no01 VARCHAR(200), IN p_od01 VARCHAR(200), IN p_id01 VARCHAR(200), IN p_cust_code VARCHAR(200), IN p_in_qty01 VARCHAR(200), IN p_in_wt01 VARCHAR(200), IN p_st_area VARCHAR(200), IN p_grade01 VARCHAR(200), IN p_hrb01 VARCHAR(200), IN p_commodity VARCHAR(200), OUT p_OUT_MAT_NO VARCHAR(255))
+BEGIN
+  CALL P10_CSCHSTK6_WRITE(DATABASE(), NULL, p_inputdate, p_checkstock_mat_no, p_po_no, p_lot_no, p_SUB_LOT_NO, p_order_no, p_contract_no, p_lc_no, p_maker_code, p_wl_date, p_mat_code, p_size_T, p_size_W, p_size_L, p_consign_flag, p_vssl_name, p_cert_no, p_cert_date, p_unit_price_thb, p_unit_price_usd, p_jis_no, p_import_type, p_user_id, p_coil_no01, p_mat_no01, p_heat_no01, p_od01, p_id01, p_cust_code, p_in_qty01, p_in_wt01, p_st_area, p_grade01, p_hrb01, p_commodity, p_OUT_MAT_NO);
+END //
+
+CREATE OR REPLACE PROCEDURE CSCHSTK6_INPUT_BOI(IN p_inputdate VARCHAR(200), IN p_checkstock_mat_no VARCHAR(200), IN p_po_no VARCHAR(200), IN p_lot_no VARCHAR(200), IN p_SUB_LOT_NO VARCHAR(200), IN p_order_no VARCHAR(200), IN p_contract_no VARCHAR(200), IN p_lc_no VARCHAR(200), IN p_maker_code VARCHAR(200), IN p_wl_date VARCHAR(200), IN p_mat_code VARCHAR(200), IN p_size_T VARCHAR(200), IN p_size_W VARCHAR(200), IN p_size_L VARCHAR(200), IN p_consign_flag VARCHAR(200), IN p_vssl_name VARCHAR(200), IN p_cert_no VARCHAR(200), IN p_cert_date VARCHAR(200), IN p_unit_price_thb VARCHAR(200), IN p_unit_price_usd VARCHAR(200), IN p_jis_no VARCHAR(200), IN p_import_type VARCHAR(200), IN p_user_id VARCHAR(200), IN p_coil_no01 VARCHAR(200), IN p_mat_no01 VARCHAR(200), IN p_heat_no01 VARCHAR(200), IN p_od01 VARCHAR(200), IN p_id01 VARCHAR(200), IN p_cust_code VARCHAR(200), IN p_in_qty01 VARCHAR(200), IN p_in_wt01 VARCHAR(200), IN p_st_area VARCHAR(200), IN p_grade01 VARCHAR(200), IN p_hrb01 VARCHAR(200), IN p_commodity VARCHAR(200), OUT p_OUT_MAT_NO VARCHAR(255))
+BEGIN
+  CALL P10_CSCHSTK6_WRITE(CONCAT(DATABASE(), '_BOI'), NULL, p_inputdate, p_checkstock_mat_no, p_po_no, p_lot_no, p_SUB_LOT_NO, p_order_no, p_contract_no, p_lc_no, p_maker_code, p_wl_date, p_mat_code, p_size_T, p_size_W, p_size_L, p_consign_flag, p_vssl_name, p_cert_no, p_cert_date, p_unit_price_thb, p_unit_price_usd, p_jis_no, p_import_type, p_user_id, p_coil_no01, p_mat_no01, p_heat_no01, p_od01, p_id01, p_cust_code, p_in_qty01, p_in_wt01, p_st_area, p_grade01, p_hrb01, p_commodity, p_OUT_MAT_NO);
+END //
+
+CREATE OR REPLACE PROCEDURE CSCHSTK6_UPDATE(IN p_mat_no VARCHAR(50), IN p_inputdate VARCHAR(200), IN p_checkstock_mat_no VARCHAR(200), IN p_po_no VARCHAR(200), IN p_lot_no VARCHAR(200), IN p_SUB_LOT_NO VARCHAR(200), IN p_order_no VARCHAR(200), IN p_contract_no VARCHAR(200), IN p_lc_no VARCHAR(200), IN p_maker_code VARCHAR(200), IN p_wl_date VARCHAR(200), IN p_mat_code VARCHAR(200), IN p_size_T VARCHAR(200), IN p_size_W VARCHAR(200), IN p_size_L VARCHAR(200), IN p_consign_flag VARCHAR(200), IN p_vssl_name VARCHAR(200), IN p_cert_no VARCHAR(200), IN p_cert_date VARCHAR(200), IN p_unit_price_thb VARCHAR(200), IN p_unit_price_usd VARCHAR(200), IN p_jis_no VARCHAR(200), IN p_import_type VARCHAR(200), IN p_user_id VARCHAR(200), IN p_coil_no01 VARCHAR(200), IN p_mat_no01 VARCHAR(200), IN p_heat_no01 VARCHAR(200), IN p_od01 VARCHAR(200), IN p_id01 VARCHAR(200), IN p_cust_code VARCHAR(200), IN p_in_qty01 VARCHAR(200), IN p_in_wt01 VARCHAR(200), IN p_st_area VARCHAR(200), IN p_grade01 VARCHAR(200), IN p_hrb01 VARCHAR(200), IN p_commodity VARCHAR(200), OUT p_OUT_MAT_NO VARCHAR(255))
+BEGIN
+  CALL P10_CSCHSTK6_WRITE(DATABASE(), p_mat_no, p_inputdate, p_checkstock_mat_no, p_po_no, p_lot_no, p_SUB_LOT_NO, p_order_no, p_contract_no, p_lc_no, p_maker_code, p_wl_date, p_mat_code, p_size_T, p_size_W, p_size_L, p_consign_flag, p_vssl_name, p_cert_no, p_cert_date, p_unit_price_thb, p_unit_price_usd, p_jis_no, p_import_type, p_user_id, p_coil_no01, p_mat_no01, p_heat_no01, p_od01, p_id01, p_cust_code, p_in_qty01, p_in_wt01, p_st_area, p_grade01, p_hrb01, p_commodity, p_OUT_MAT_NO);
+END //
+
+CREATE OR REPLACE PROCEDURE CSCHSTK6_UPDATE_BOI(IN p_mat_no VARCHAR(50), IN p_inputdate VARCHAR(200), IN p_checkstock_mat_no VARCHAR(200), IN p_po_no VARCHAR(200), IN p_lot_no VARCHAR(200), IN p_SUB_LOT_NO VARCHAR(200), IN p_order_no VARCHAR(200), IN p_contract_no VARCHAR(200), IN p_lc_no VARCHAR(200), IN p_maker_code VARCHAR(200), IN p_wl_date VARCHAR(200), IN p_mat_code VARCHAR(200), IN p_size_T VARCHAR(200), IN p_size_W VARCHAR(200), IN p_size_L VARCHAR(200), IN p_consign_flag VARCHAR(200), IN p_vssl_name VARCHAR(200), IN p_cert_no VARCHAR(200), IN p_cert_date VARCHAR(200), IN p_unit_price_thb VARCHAR(200), IN p_unit_price_usd VARCHAR(200), IN p_jis_no VARCHAR(200), IN p_import_type VARCHAR(200), IN p_user_id VARCHAR(200), IN p_coil_no01 VARCHAR(200), IN p_mat_no01 VARCHAR(200), IN p_heat_no01 VARCHAR(200), IN p_od01 VARCHAR(200), IN p_id01 VARCHAR(200), IN p_cust_code VARCHAR(200), IN p_in_qty01 VARCHAR(200), IN p_in_wt01 VARCHAR(200), IN p_st_area VARCHAR(200), IN p_grade01 VARCHAR(200), IN p_hrb01 VARCHAR(200), IN p_commodity VARCHAR(200), OUT p_OUT_MAT_NO VARCHAR(255))
+BEGIN
+  CALL P10_CSCHSTK6_WRITE(CONCAT(DATABASE(), '_BOI'), p_mat_no, p_inputdate, p_checkstock_mat_no, p_po_no, p_lot_no, p_SUB_LOT_NO, p_order_no, p_contract_no, p_lc_no, p_maker_code, p_wl_date, p_mat_code, p_size_T, p_size_W, p_size_L, p_consign_flag, p_vssl_name, p_cert_no, p_cert_date, p_unit_price_thb, p_unit_price_usd, p_jis_no, p_import_type, p_user_id, p_coil_no01, p_mat_no01, p_heat_no01, p_od01, p_id01, p_cust_code, p_in_qty01, p_in_wt01, p_st_area, p_grade01, p_hrb01, p_commodity, p_OUT_MAT_NO);
+END //
+
+-- Removes the coil CSCHSTK6 entered for a counted number (in_type 11), from this database and its _BOI one.
+CREATE OR REPLACE PROCEDURE CSCHSTK6_DELETE(IN p_checkstock_mat_no VARCHAR(50), IN p_user_id VARCHAR(50))
+BEGIN
+  DELETE FROM CS_MOTHER_COIL WHERE IN_NO = p_checkstock_mat_no AND IN_TYPE = '11';
+  IF EXISTS (SELECT 1 FROM information_schema.TABLES WHERE TABLE_SCHEMA = CONCAT(DATABASE(), '_BOI')
+             AND TABLE_NAME IN ('CS_MOTHER_COIL', 'cs_mother_coil')) THEN
+    EXECUTE IMMEDIATE CONCAT('DELETE FROM `', DATABASE(), '_BOI`.CS_MOTHER_COIL WHERE IN_NO = ? AND IN_TYPE = ''11''')
+      USING p_checkstock_mat_no;
+  END IF;
+END //
+
+DELIMITER ;
