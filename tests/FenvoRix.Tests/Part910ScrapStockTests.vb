@@ -430,4 +430,32 @@ Public Class Part910ScrapStockTests
         Assert.Contains("Please input Customer before save", msgs)
     End Sub
 
+    ' CSCHSTK9: the coils brought in by the stock check (in type 11) of a month, spec and thickness are listed
+    ' and Update sets their unit price.
+    <Fact>
+    Public Sub CSCHSTK9_ListsStockCheckCoilsAndSetsPrice()
+        Connect()
+        Seed()
+        Try
+            Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, IN_TYPE, IN_DATE, T, CONTRACT_NO, IN_QTY, IN_WT) " & _
+                "VALUES ('T09K1', 'T09M', '11', NOW(), 1.2, 'T09INV', 1, 800)")
+            Dim found As Integer = -1
+            WithScreen(Of FenvoRix.CSCHSTK9)("NavBarItem9", Sub(f)
+                                                                DirectCast(Field(f, "TbxYear"), Control).Text = Date.Now.Year.ToString()
+                                                                DirectCast(Field(f, "TbxMonth"), Control).Text = Date.Now.Month.ToString()
+                                                                DirectCast(Field(f, "GTbxSpec"), Control).Text = "T09SPEC"
+                                                                DirectCast(Field(f, "TbxThick"), Control).Text = "1.2"
+                                                                Click(f, "BtnGetData")
+                                                                found = Rows(f).Rows.Count
+                                                                DirectCast(Field(f, "TbxPriceBath"), Control).Text = "55"
+                                                                Click(f, "BtnUpdate")
+                                                            End Sub)
+            Assert.Equal(1, found)
+            Assert.Equal(55D, CDec(Value("SELECT UNIT_PRICE_THB FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09K1'")))
+            Assert.Null(Value("SELECT UNIT_PRICE_THB FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1' AND UNIT_PRICE_THB IS NOT NULL"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
 End Class
