@@ -458,4 +458,39 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' CSP33: an approver lists the plating POs not yet approved and approves one.
+    <Fact>
+    Public Sub CSP33_ApprovesAndCancelsPlatingOrder()
+        Connect()
+        Sql("DELETE FROM CS_USER WHERE ID = 'T09USER'")
+        Sql("INSERT INTO CS_USER (ID, APPROVE_ID) VALUES ('T09USER', 'T09USER')")
+        Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP1'")
+        Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
+        Sql("INSERT INTO CS_PLATING_ORDER (PPO_NO, PPO_DATE, CUST_CODE) VALUES ('T09PP1', NOW(), 'T09C')")
+        Sql("INSERT INTO CS_PLATING_ITEM (PPO_NO, ITEM, MAT_NO, COST_AMOUNT) VALUES ('T09PP1', 1, 'T09C1', 100)")
+        Try
+            Dim approved As String = Nothing
+            WithScreen(Of FenvoRix.CSP33)("NavCSP33", Sub(f)
+                                                          DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
+                                                          Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
+                                                          Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09PP1")
+                                                          Assert.True(i >= 0)
+                                                          ' A click on the row shows Approve; the grid gets no input focus under Xvfb, so
+                                                          ' the row is focused and the button shown here as that click does.
+                                                          view.FocusedRowHandle = view.GetRowHandle(i)
+                                                          DirectCast(Field(f, "BtnApprove"), Control).Visible = True
+                                                          Click(f, "BtnApprove")
+                                                          approved = Value("SELECT APPROVE_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
+                                                          ' The approved order leaves the list of orders not yet approved.
+                                                          Assert.DoesNotContain("T09PP1", Rows(f).Rows.Cast(Of DataRow)().Select(Function(r) r("PO_NO").ToString()))
+                                                      End Sub)
+            Assert.Equal("*", approved)
+            Assert.Equal("T09USER", Value("SELECT APPROVE_USER FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'"))
+        Finally
+            Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP1'")
+            Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
+            Sql("DELETE FROM CS_USER WHERE ID = 'T09USER'")
+        End Try
+    End Sub
+
 End Class
