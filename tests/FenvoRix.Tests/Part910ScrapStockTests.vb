@@ -493,4 +493,30 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' Scrap return sale: a pallet gets an RTNyymm999 number and leaves the stock; the number loads it back.
+    <Fact>
+    Public Sub CSSAR_ReturnSaleSavesAndLoadsByNumber()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim loaded As Integer = 0
+            Dim msgs = WithScreen(Of FenvoRix.CSSAR)("NavCSSAR", Sub(f)
+                                                                     TypeIn(f, "TbxCustCode", "T09C")
+                                                                     TypeIn(f, "TbxPalette", "T09P2") : Click(f, "SimpleButton6")
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                     Click(f, "BtnClear")
+                                                                     TypeIn(f, "TbxProcessNo", no)
+                                                                     loaded = Rows(f).Rows.Count
+                                                                 End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Matches("^RTN\d{7}$", no)
+            Assert.Equal(1, loaded)
+            Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2' AND OUT_NO = @n", "@n", no))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
 End Class
