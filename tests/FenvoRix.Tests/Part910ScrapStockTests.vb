@@ -519,4 +519,47 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' Outsource PO: the cut lines of an order sheet job are searched and added, and saved under a new OP number.
+    <Fact>
+    Public Sub CSP34_SearchesJobLinesAndSavesOutsourceOrder()
+        Connect()
+        Seed()
+        Sql("DELETE FROM CS_ORDER_SHEET_CUT_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG) VALUES ('T09S', 'T09 SUPPLIER')")
+        For i As Integer = 1 To 2
+            Sql("INSERT INTO CS_ORDER_SHEET_CUT_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, SIZE, SIZE_T, SIZE_W, SIZE_L, GAIN_PC, GAIN_WT) " & _
+                "VALUES ('T09OS', '1', @i, '1X100X200', 1, 100, 200, 10, 0.5)", "@i", i)
+        Next
+        Dim no As String = Nothing
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSP34)("NavCSP34", Sub(f)
+                                                                     DirectCast(Field(f, "PopupSearch"), Object).ShowPopup()
+                                                                     DirectCast(Field(f, "tbxOrderSheetNo"), Control).Text = "T09OS"
+                                                                     DirectCast(Field(f, "tbxJobNo"), Control).Text = "1"
+                                                                     Click(f, "btnSearch")
+                                                                     Assert.Equal(2, Rows(f, "DataTable2").Rows.Count)
+                                                                     Click(f, "BtnAddPackSMTL")
+                                                                     DirectCast(Field(f, "TbxOrderDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "lueCustomer"), Object).EditValue = "T09C"
+                                                                     DirectCast(Field(f, "LueSupplier"), Object).EditValue = "T09S"
+                                                                     DirectCast(Field(f, "CboVat"), Control).Text = "7"
+                                                                     For Each r As DataRow In Rows(f).Rows
+                                                                         r("AMOUNT") = 100
+                                                                     Next
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxPPONO"), Control).Text
+                                                                 End Sub)
+            Assert.Matches("^OP\d{7}$", no)
+            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_PO_OUTSOURCE_ITEM WHERE PO_NO = @n AND ORDER_SHEET_NO = 'T09OS'", "@n", no))
+            Assert.Equal(14D, CDec(Value("SELECT VAT_AMT FROM CS_PO_OUTSOURCE WHERE PO_NO = @n", "@n", no)))
+        Finally
+            Sql("DELETE FROM CS_PO_OUTSOURCE_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
+            Sql("DELETE FROM CS_PO_OUTSOURCE WHERE CUST_CODE = 'T09C'")
+            Sql("DELETE FROM CS_ORDER_SHEET_CUT_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+            Cleanup()
+        End Try
+    End Sub
+
 End Class
