@@ -562,4 +562,16 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' The stock check reports open from their MainMenu1 links in CHPYR01, each with its own report.
+    <Fact>
+    Public Sub CHPYR01_ReportLinksOpenTheirReports()
+        Connect()
+        For Each link In {"NavPHR01", "NavPHR02", "NavPHR03", "NavPHR05", "NavPHR07"}
+            Dim title As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CHPYR01)(link, Sub(f) title = f.Text)
+            Assert.Matches("^CHPYR0\d$", title)
+            Assert.Empty(msgs)
+        Next
+    End Sub
+
 End Class
