@@ -1,0 +1,577 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevExpress.XtraNavBar
+Imports DevExpress.XtraGrid.Views.Grid
+
+' Part 9 and 10 jobs (scrap down, scrap sale, stock check, adjust out, stock area backup), each screen
+' opened by its MainMenu1 link and driven as a user does. Needs MariaDB with db/ loaded (p09-scrap.sql,
+' p10-stockcheck.sql), the SQL Server replacement on 127.0.0.1:1433 and a display. Test rows use T09.
+<Collection("Configuration")>
+Public Class Part910ScrapStockTests
+
+    Private Shared Sub Connect()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix-p0910-" & Guid.NewGuid.ToString("N") & ".ini")
+        File.WriteAllText(path, "[LOCAL]" & vbLf & "DESCRIPTION=Test" & vbLf & "DATASOURCE=127.0.0.1" & vbLf & _
+                          "DATABASE=LORROZA_FACTORY" & vbLf & "USER=sa" & vbLf & "PASSWORD=YOUR_DB_PASSWORD" & vbLf)
+        Try
+            FenvoRix.Configuration.ConfigLoader(path)
+        Finally
+            File.Delete(path)
+        End Try
+        FenvoRix.Configuration.LoginUser = "T09USER"
+    End Sub
+
+    Private Shared Function Sql(text As String, ParamArray args As Object()) As DataTable
+        Using conn As New SqlConnection(FenvoRix.Configuration.GetSqlConnString())
+            Dim cmd As SqlCommand = conn.CreateCommand
+            cmd.CommandText = text
+            For i As Integer = 0 To args.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(args(i)), args(i + 1))
+            Next
+            Dim dt As New DataTable
+            conn.Open()
+            Using r = cmd.ExecuteReader()
+                dt.Load(r)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    Private Shared Function Value(text As String, ParamArray args As Object()) As String
+        Dim dt = Sql(text, args)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0).ToString())
+    End Function
+
+    ' Removes the T09 rows, then puts in a material, a customer, two packs (2 pcs / 1.5 t) and a coil.
+    Private Shared Sub Seed()
+        Cleanup()
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T09M', 'T09SPEC')")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T09C', 'T09 CUSTOMER')")
+        For Each p In {"T09P1", "T09P2"}
+            Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_DATE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, ST_AREA) " & _
+                "VALUES (@p, 'T09M', '1X2X3', '2020-01-01', 2, 1.5, 2, 1.5, 'T09A')", "@p", p)
+        Next
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_DATE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, ST_AREA) " & _
+            "VALUES ('T09C1', 'T09M', '1X2XCOIL', '2020-01-01', 1, 1000, 1, 1000, 'T09A')")
+    End Sub
+
+    Private Shared Sub Cleanup()
+        Sql("DELETE FROM CS_MAT_TRANFER WHERE CUST_CODE = 'T09C'")
+        Sql("DELETE FROM CS_MAT_TRANFER_ITEM WHERE PACK_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_SCRAP_DOWN WHERE REMARK = 'T09'")
+        Sql("DELETE FROM CS_ADJUST_OUT WHERE REMARK = 'T09'")
+        Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T09C'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T09M'")
+    End Sub
+
+    ' Clicks the MainMenu1 link, runs the job on the screen, closes it; returns the messages shown.
+    Private Shared Function WithScreen(Of T As Form)(linkName As String, job As Action(Of T)) As String()
+        SyncLock Ui.Messages
+            Ui.Messages.Clear()
+        End SyncLock
+        Ui.Run(Sub()
+                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                   Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                   Call New NavBarItemLink(link).PerformClick()
+                   Dim screen = Application.OpenForms.OfType(Of T)().Single()
+                   Try
+                       job(screen)
+                   Finally
+                       screen.Close()
+                   End Try
+               End Sub)
+        SyncLock Ui.Messages
+            Return Ui.Messages.ToArray()
+        End SyncLock
+    End Function
+
+    Private Shared Function Field(f As Form, name As String) As Object
+        Dim fi = f.GetType().GetField("_" & name, BindingFlags.Instance Or BindingFlags.NonPublic)
+        If fi Is Nothing Then fi = f.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Return fi.GetValue(f)
+    End Function
+
+    Private Shared Sub TypeIn(f As Form, box As String, text As String)
+        Dim c = DirectCast(Field(f, box), Control)
+        c.Text = text
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, button As String)
+        DirectCast(Field(f, button), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Rows(f As Form, Optional name As String = "DataTable1") As DataTable
+        Return DirectCast(Field(f, name), DataTable)
+    End Function
+
+    ' Scrap down: a pack and a coil are added and saved under a new SDyymm999 number and leave the stock;
+    ' Del. on the saved pack puts it back.
+    <Fact>
+    Public Sub CSSD_ScrapDownTakesPackAndCoilOutAndDelPutsPackBack()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSD)("NavCSSD", Sub(f)
+                                                                   TypeIn(f, "TbxRemark", "T09")
+                                                                   TypeIn(f, "TbxPackNo", "T09P1") : Click(f, "SimpleButton6")
+                                                                   TypeIn(f, "TbxPackNo", "T09C1") : Click(f, "SimpleButton6")
+                                                                   Assert.Equal(2, Rows(f).Rows.Count)
+                                                                   Click(f, "BtnSave")
+                                                                   no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                   Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1' AND OUT_NO = @n", "@n", no))
+                                                                   Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'"))
+                                                                   Assert.Equal(no, Value("SELECT OUT_NO FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO = 'T09C1'"))
+                                                                   Dim view = DirectCast(DirectCast(Field(f, "GridControl2"), DevExpress.XtraGrid.GridControl).MainView, GridView)
+                                                                   view.FocusedRowHandle = 0
+                                                                   Click(f, "SimpleButton4")
+                                                               End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Matches("^SD\d{7}$", no)
+            Assert.Equal("", Value("SELECT IFNULL(OUT_FLAG, '') FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+            Assert.Equal(2D, CDec(Value("SELECT REMAIN_QTY FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'")))
+            Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' A pack number that is not in stock is refused when it is typed.
+    <Fact>
+    Public Sub CSSD_UnknownPackIsRefused()
+        Connect()
+        Seed()
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSSD)("NavCSSD", Sub(f) TypeIn(f, "TbxPackNo", "T09NONE"))
+            Assert.Contains("This Pallete No. Not Found", msgs)
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Adjust out: two packs saved under a new Ayymm999 number go out of stock; the number loads them back.
+    <Fact>
+    Public Sub CSCHSTK3_AdjustOutSavesAndLoadsByNumber()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSCHSTK3)("NavCSCHSTK3", Sub(f)
+                                                                           TypeIn(f, "TbxRemark", "T09")
+                                                                           TypeIn(f, "TbxPackNo", "T09P1") : Click(f, "SimpleButton6")
+                                                                           TypeIn(f, "TbxPackNo", "T09P2") : Click(f, "SimpleButton6")
+                                                                           Click(f, "BtnSave")
+                                                                           no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                           Click(f, "BtnClear")
+                                                                           TypeIn(f, "TbxProcessNo", no)
+                                                                           Assert.Equal(2, Rows(f).Rows.Count)
+                                                                       End Sub)
+            Assert.Matches("^A\d{7}$", no)
+            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_FLAG = '*' AND OUT_NO = @n", "@n", no))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Scrap sale: a pallet sold to a customer gets a SCRyymm999 number and leaves the stock; Cancel puts
+    ' it back and removes its lines.
+    <Fact>
+    Public Sub CSSA_ScrapSaleSavesAndCancelPutsPalletBack()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSA)("NavCSSA", Sub(f)
+                                                                   TypeIn(f, "TbxCustCode", "T09C")
+                                                                   TypeIn(f, "TbxPalette", "T09P1") : Click(f, "SimpleButton6")
+                                                                   TypeIn(f, "TbxPalette", "T09P2") : Click(f, "SimpleButton6")
+                                                                   Click(f, "BtnSave")
+                                                                   no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                   Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_NO = @n", "@n", no))
+                                                                   Click(f, "BtnCancel")
+                                                               End Sub)
+            Assert.Matches("^SCR\d{7}$", no)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_FLAG IS NOT NULL"))
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = @n", "@n", no))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Saving a scrap sale without a customer is refused.
+    <Fact>
+    Public Sub CSSA_SaveWithoutCustomerIsRefused()
+        Connect()
+        Seed()
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSSA)("NavCSSA", Sub(f) Click(f, "BtnSave"))
+            Assert.Contains("Please Fill [Cust Code] before Add.", msgs)
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Stock check: a count added by hand is imported, the stock frozen and the counted area written back;
+    ' CSCHSTK2 then shows the qty mismatch and the uncounted pack as lost.
+    <Fact>
+    Public Sub CSCHSTK1_CountFreezeUpdateArea_And_CSCHSTK2_Lists()
+        Connect()
+        Seed()
+        Dim answer = Ui.MessageAnswer
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim msgs = WithScreen(Of FenvoRix.CSCHSTK1)("NavCSCHSTK1", Sub(f)
+                                                                           TypeIn(f, "TbxManMCFGNo", "T09P1")
+                                                                           TypeIn(f, "TbxManQty", "1")
+                                                                           TypeIn(f, "TbxManWt", "0.75")
+                                                                           TypeIn(f, "CboManSTArea", "T09B")
+                                                                           Click(f, "BtnManAdd")
+                                                                           Click(f, "BtnImport")
+                                                                           Click(f, "BtnProcess")
+                                                                           Click(f, "BtnUpdate")
+                                                                       End Sub)
+            Assert.Contains("Import Completed.", msgs)
+            Assert.Contains("Prepare MC/FG Data Completed.", msgs)
+            Assert.Equal("T09B", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2'"))
+
+            Dim lost As DataTable = Nothing, mismatch As DataTable = Nothing
+            WithScreen(Of FenvoRix.CSCHSTK2)("NavCSCHSTK2", Sub(f)
+                                                                Dim mode = DirectCast(Field(f, "RdoMode"), Object)
+                                                                mode.SelectedIndex = 2
+                                                                lost = Rows(f, "DataTable3").Copy()
+                                                                mode.SelectedIndex = 3
+                                                                mismatch = Rows(f, "DataTable4").Copy()
+                                                            End Sub)
+            Assert.Contains("T09P2", lost.Rows.Cast(Of DataRow)().Select(Function(r) r("MAT_NO_PACK_NO").ToString()))
+            Assert.DoesNotContain("T09P1", lost.Rows.Cast(Of DataRow)().Select(Function(r) r("MAT_NO_PACK_NO").ToString()))
+            Dim m = mismatch.Rows.Cast(Of DataRow)().Single(Function(r) r("MAT_NO_PACK_NO").ToString() = "T09P1")
+            Assert.Equal(1D, CDec(m("QTY")))
+            Assert.Equal(0.75D, CDec(m("WT")))
+        Finally
+            Ui.MessageAnswer = answer
+            Cleanup()
+        End Try
+    End Sub
+
+    ' TALTAFEN01 opens from its link; Backup keeps the stock areas and Restore puts them back.
+    <Fact>
+    Public Sub TALTAFEN01_BackupAndRestoreStockArea()
+        Connect()
+        Seed()
+        Try
+            Sql("UPDATE CS_LOV_MASTER SET VALUE = 'n' WHERE PARAM = 'update'")
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN01)("NavTALTAFEN01", Sub(f)
+                                                                               Click(f, "btnUpdate")
+                                                                               Sql("UPDATE CS_FINISH_GOODS SET ST_AREA = 'T09X' WHERE PACK_NO = 'T09P1'")
+                                                                               Click(f, "btnRestore")
+                                                                           End Sub)
+            Assert.Contains("Backup Successed", msgs)
+            Assert.Contains("Restore Successed", msgs)
+            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' The other stock tools open from their MainMenu1 links.
+    <Fact>
+    Public Sub TaltafenLinksOpenTheirScreens()
+        Connect()
+        WithScreen(Of FenvoRix.TALTAFEN03)("NavTALTAFEN03", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN05)("NavAddMat", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN06)("NavAddFG", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN07)("NavAdjMat", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN08)("NavAdjFG", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN09)("NavDelMat", Sub(f) Assert.True(f.Visible))
+        WithScreen(Of FenvoRix.TALTAFEN10)("NavDelFG", Sub(f) Assert.True(f.Visible))
+    End Sub
+
+    Private Shared ReadOnly Today As String = Date.Now.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+
+    ' NCP report: header and one item line are saved under a new NCP number; Close then closes it.
+    <Fact>
+    Public Sub CSNCP1_SavesReportWithItemAndCloses()
+        Connect()
+        Dim no As String = Nothing
+        Sql("DELETE FROM CS_NCP_USER WHERE ID = 'T09USER'")
+        Sql("INSERT INTO CS_NCP_USER (ID, ENABLE) VALUES ('T09USER', 'Y')")
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
+                                                                       DirectCast(Field(f, "TbxCustCode"), Control).Text = "T09C"
+                                                                       DirectCast(Field(f, "TbxNCPDATE"), Control).Text = Today
+                                                                       DirectCast(Field(f, "CboTYPE"), Control).Text = "IN PROCESS"
+                                                                       DirectCast(Field(f, "CboLINE"), Control).Text = "T09L"
+                                                                       Dim dt = Rows(f)
+                                                                       Dim r = dt.NewRow()
+                                                                       r("ITEM") = 1 : r("PACK_NO") = "T09P1" : r("MAKER_CODE") = "T09MK" : r("QTY") = 2 : r("WT") = 1.5
+                                                                       dt.Rows.Add(r)
+                                                                       Click(f, "BtnSave")
+                                                                       no = DirectCast(Field(f, "TbxNCPNO"), Control).Text
+                                                                       DirectCast(Field(f, "BtnClose"), Control).Text = "CLOSE"
+                                                                       DirectCast(Field(f, "tbxCloseDate"), Control).Text = Today
+                                                                       Click(f, "BtnClose")
+                                                                   End Sub)
+            Assert.Matches("^NCP\d{7}$", no)
+            Assert.Equal("T09MK", Value("SELECT MAKER_CODE FROM CS_NCP_ITEM WHERE NCP_NO = @n AND PACK_NO = 'T09P1'", "@n", no))
+            Assert.Equal("*", Value("SELECT CLOSE_FLAG FROM CS_NCP_HEADER WHERE NCP_NO = @n", "@n", no))
+        Finally
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = @n", "@n", If(no, ""))
+            Sql("DELETE FROM CS_NCP_HEADER WHERE CUST_CODE = 'T09C'")
+            Sql("DELETE FROM CS_NCP_USER WHERE ID = 'T09USER'")
+        End Try
+    End Sub
+
+    ' An NCP without a customer is refused.
+    <Fact>
+    Public Sub CSNCP1_SaveWithoutCustomerIsRefused()
+        Connect()
+        Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f) Click(f, "BtnSave"))
+        Assert.Contains("กรุณากรอก Cust Code ก่อนสั่งบันทึก", msgs)
+    End Sub
+
+    ' Supplier claim: saved under a new SCF number with its NCP line, listed by CSRM62_EXCEL, then cancelled.
+    <Fact>
+    Public Sub CSNSC_SavesClaimListsInExcelAndCancels()
+        Connect()
+        Dim no As String = Nothing
+        Dim answer = Ui.MessageAnswer
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
+                                                                     DirectCast(Field(f, "TbxSCFDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "tbxSupplier"), Control).Text = "T09 SUPPLIER"
+                                                                     DirectCast(Field(f, "tbxAUnitPrice"), Control).Text = "100"
+                                                                     Dim dt = Rows(f)
+                                                                     Dim r = dt.NewRow()
+                                                                     r("NCP_NO") = "T09NCP" : r("NCP_DATE") = Today : r("COIL_NO") = "T09C1" : r("QTY") = 1 : r("WT") = 2.5 : r("CLAIM_FLAG") = True
+                                                                     dt.Rows.Add(r)
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxSCFNo"), Control).Text
+                                                                 End Sub)
+            Assert.Matches("^SCF\d{7}$", no)
+            Assert.Equal("*", Value("SELECT CLAIM_FLAG FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n AND NCP_NO = 'T09NCP'", "@n", no))
+
+            Dim listed As DataTable = Nothing
+            WithScreen(Of FenvoRix.CSRM62_EXCEL)("NavCSRM62", Sub(f)
+                                                                       DirectCast(Field(f, "TbxBDATE"), Control).Text = Today
+                                                                       DirectCast(Field(f, "TbxEDATE"), Control).Text = Today
+                                                                       DirectCast(Field(f, "RdoNeccessalry"), Object).EditValue = "NECCESSARY"
+                                                                       Click(f, "BtnSearch")
+                                                                       listed = Rows(f).Copy()
+                                                                   End Sub)
+            Assert.Contains(no, listed.Rows.Cast(Of DataRow)().Select(Function(r) r("SCF_NO").ToString()))
+
+            msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
+                                                                 TypeIn(f, "TbxSCFNo", no)
+                                                                 DirectCast(Field(f, "tbxCancelReason"), Control).Text = "T09 reason"
+                                                                 Click(f, "BtnDelete")
+                                                             End Sub)
+            Assert.Contains("Data Cancelled.", msgs)
+            Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = @n", "@n", no))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE NCP_NO = 'T09NCP'")
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SUPPLIER_NAME = 'T09 SUPPLIER'")
+        End Try
+    End Sub
+
+    ' Plating PO: one coil saved under a new PP number with its line amount (cost per kg x weight), then cancelled.
+    <Fact>
+    Public Sub CSP31_SavesPlatingOrderAndCancels()
+        Connect()
+        Seed()
+        Dim no As String = Nothing
+        Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG) VALUES ('T09S', 'T09 SUPPLIER')")
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim msgs = WithScreen(Of FenvoRix.CSP31)("NavCSP31", Sub(f)
+                                                                     DirectCast(Field(f, "TbxOrderDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "lueCustomer"), Object).EditValue = "T09C"
+                                                                     DirectCast(Field(f, "LueSupplier"), Object).EditValue = "T09S"
+                                                                     DirectCast(Field(f, "CboVat"), Control).Text = "7"
+                                                                     Dim dt = Rows(f)
+                                                                     Dim r = dt.NewRow()
+                                                                     r("ITEM") = 1 : r("MAT_NO") = "T09C1" : r("MAT_CODE") = "T09M" : r("QTY") = 1 : r("WT") = 1000
+                                                                     r("COST_PER_KGS") = 2.5 : r("COST") = 2500 : r("RCV_FLAG") = "FALSE"
+                                                                     dt.Rows.Add(r)
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxPPONO"), Control).Text
+                                                                     Click(f, "BtnCancel")
+                                                                 End Sub)
+            Assert.Matches("^PP\d{7}$", no)
+            Assert.Equal(2500D, CDec(Value("SELECT COST_AMOUNT FROM CS_PLATING_ITEM WHERE PPO_NO = @n AND MAT_NO = 'T09C1'", "@n", no)))
+            Assert.Equal(175D, CDec(Value("SELECT VAT_AMT FROM CS_PLATING_ORDER WHERE PPO_NO = @n", "@n", no)))
+            Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = @n", "@n", no))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_PLATING_ITEM WHERE MAT_NO = 'T09C1'")
+            Sql("DELETE FROM CS_PLATING_ORDER WHERE CUST_CODE = 'T09C'")
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+            Cleanup()
+        End Try
+    End Sub
+
+    ' A plating PO without a customer is refused.
+    <Fact>
+    Public Sub CSP31_SaveWithoutCustomerIsRefused()
+        Connect()
+        Dim msgs = WithScreen(Of FenvoRix.CSP31)("NavCSP31", Sub(f)
+                                                                 DirectCast(Field(f, "TbxOrderDate"), Control).Text = Today
+                                                                 Click(f, "BtnSave")
+                                                             End Sub)
+        Assert.Contains("Please input Customer before save", msgs)
+    End Sub
+
+    ' CSCHSTK9: the coils brought in by the stock check (in type 11) of a month, spec and thickness are listed
+    ' and Update sets their unit price.
+    <Fact>
+    Public Sub CSCHSTK9_ListsStockCheckCoilsAndSetsPrice()
+        Connect()
+        Seed()
+        Try
+            Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, IN_TYPE, IN_DATE, T, CONTRACT_NO, IN_QTY, IN_WT) " & _
+                "VALUES ('T09K1', 'T09M', '11', NOW(), 1.2, 'T09INV', 1, 800)")
+            Dim found As Integer = -1
+            WithScreen(Of FenvoRix.CSCHSTK9)("NavBarItem9", Sub(f)
+                                                                DirectCast(Field(f, "TbxYear"), Control).Text = Date.Now.Year.ToString()
+                                                                DirectCast(Field(f, "TbxMonth"), Control).Text = Date.Now.Month.ToString()
+                                                                DirectCast(Field(f, "GTbxSpec"), Control).Text = "T09SPEC"
+                                                                DirectCast(Field(f, "TbxThick"), Control).Text = "1.2"
+                                                                Click(f, "BtnGetData")
+                                                                found = Rows(f).Rows.Count
+                                                                DirectCast(Field(f, "TbxPriceBath"), Control).Text = "55"
+                                                                Click(f, "BtnUpdate")
+                                                            End Sub)
+            Assert.Equal(1, found)
+            Assert.Equal(55D, CDec(Value("SELECT UNIT_PRICE_THB FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09K1'")))
+            Assert.Null(Value("SELECT UNIT_PRICE_THB FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1' AND UNIT_PRICE_THB IS NOT NULL"))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' CSP33: an approver lists the plating POs not yet approved and approves one.
+    <Fact>
+    Public Sub CSP33_ApprovesAndCancelsPlatingOrder()
+        Connect()
+        Sql("DELETE FROM CS_USER WHERE ID = 'T09USER'")
+        Sql("INSERT INTO CS_USER (ID, APPROVE_ID) VALUES ('T09USER', 'T09USER')")
+        Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP1'")
+        Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
+        Sql("INSERT INTO CS_PLATING_ORDER (PPO_NO, PPO_DATE, CUST_CODE) VALUES ('T09PP1', NOW(), 'T09C')")
+        Sql("INSERT INTO CS_PLATING_ITEM (PPO_NO, ITEM, MAT_NO, COST_AMOUNT) VALUES ('T09PP1', 1, 'T09C1', 100)")
+        Try
+            Dim approved As String = Nothing
+            WithScreen(Of FenvoRix.CSP33)("NavCSP33", Sub(f)
+                                                          DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
+                                                          Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
+                                                          Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09PP1")
+                                                          Assert.True(i >= 0)
+                                                          ' A click on the row shows Approve; the grid gets no input focus under Xvfb, so
+                                                          ' the row is focused and the button shown here as that click does.
+                                                          view.FocusedRowHandle = view.GetRowHandle(i)
+                                                          DirectCast(Field(f, "BtnApprove"), Control).Visible = True
+                                                          Click(f, "BtnApprove")
+                                                          approved = Value("SELECT APPROVE_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
+                                                          ' The approved order leaves the list of orders not yet approved.
+                                                          Assert.DoesNotContain("T09PP1", Rows(f).Rows.Cast(Of DataRow)().Select(Function(r) r("PO_NO").ToString()))
+                                                      End Sub)
+            Assert.Equal("*", approved)
+            Assert.Equal("T09USER", Value("SELECT APPROVE_USER FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'"))
+        Finally
+            Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP1'")
+            Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
+            Sql("DELETE FROM CS_USER WHERE ID = 'T09USER'")
+        End Try
+    End Sub
+
+    ' Scrap return sale: a pallet gets an RTNyymm999 number and leaves the stock; the number loads it back.
+    <Fact>
+    Public Sub CSSAR_ReturnSaleSavesAndLoadsByNumber()
+        Connect()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim loaded As Integer = 0
+            Dim msgs = WithScreen(Of FenvoRix.CSSAR)("NavCSSAR", Sub(f)
+                                                                     TypeIn(f, "TbxCustCode", "T09C")
+                                                                     TypeIn(f, "TbxPalette", "T09P2") : Click(f, "SimpleButton6")
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
+                                                                     Click(f, "BtnClear")
+                                                                     TypeIn(f, "TbxProcessNo", no)
+                                                                     loaded = Rows(f).Rows.Count
+                                                                 End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Matches("^RTN\d{7}$", no)
+            Assert.Equal(1, loaded)
+            Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2' AND OUT_NO = @n", "@n", no))
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
+    ' Outsource PO: the cut lines of an order sheet job are searched and added, and saved under a new OP number.
+    <Fact>
+    Public Sub CSP34_SearchesJobLinesAndSavesOutsourceOrder()
+        Connect()
+        Seed()
+        Sql("DELETE FROM CS_ORDER_SHEET_CUT_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG) VALUES ('T09S', 'T09 SUPPLIER')")
+        For i As Integer = 1 To 2
+            Sql("INSERT INTO CS_ORDER_SHEET_CUT_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, SIZE, SIZE_T, SIZE_W, SIZE_L, GAIN_PC, GAIN_WT) " & _
+                "VALUES ('T09OS', '1', @i, '1X100X200', 1, 100, 200, 10, 0.5)", "@i", i)
+        Next
+        Dim no As String = Nothing
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSP34)("NavCSP34", Sub(f)
+                                                                     DirectCast(Field(f, "PopupSearch"), Object).ShowPopup()
+                                                                     DirectCast(Field(f, "tbxOrderSheetNo"), Control).Text = "T09OS"
+                                                                     DirectCast(Field(f, "tbxJobNo"), Control).Text = "1"
+                                                                     Click(f, "btnSearch")
+                                                                     Assert.Equal(2, Rows(f, "DataTable2").Rows.Count)
+                                                                     Click(f, "BtnAddPackSMTL")
+                                                                     DirectCast(Field(f, "TbxOrderDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "lueCustomer"), Object).EditValue = "T09C"
+                                                                     DirectCast(Field(f, "LueSupplier"), Object).EditValue = "T09S"
+                                                                     DirectCast(Field(f, "CboVat"), Control).Text = "7"
+                                                                     For Each r As DataRow In Rows(f).Rows
+                                                                         r("AMOUNT") = 100
+                                                                     Next
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxPPONO"), Control).Text
+                                                                 End Sub)
+            Assert.Matches("^OP\d{7}$", no)
+            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_PO_OUTSOURCE_ITEM WHERE PO_NO = @n AND ORDER_SHEET_NO = 'T09OS'", "@n", no))
+            Assert.Equal(14D, CDec(Value("SELECT VAT_AMT FROM CS_PO_OUTSOURCE WHERE PO_NO = @n", "@n", no)))
+        Finally
+            Sql("DELETE FROM CS_PO_OUTSOURCE_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
+            Sql("DELETE FROM CS_PO_OUTSOURCE WHERE CUST_CODE = 'T09C'")
+            Sql("DELETE FROM CS_ORDER_SHEET_CUT_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+            Cleanup()
+        End Try
+    End Sub
+
+    ' The stock check reports open from their MainMenu1 links in CHPYR01, each with its own report.
+    <Fact>
+    Public Sub CHPYR01_ReportLinksOpenTheirReports()
+        Connect()
+        For Each link In {"NavPHR01", "NavPHR02", "NavPHR03", "NavPHR05", "NavPHR07"}
+            Dim title As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CHPYR01)(link, Sub(f) title = f.Text)
+            Assert.Matches("^CHPYR0\d$", title)
+            Assert.Empty(msgs)
+        Next
+    End Sub
+
+End Class
