@@ -541,12 +541,12 @@ Partial Public Class CSPM
         calActualTime()
     End Sub
 
-    Private Sub TbxPS1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TbxPS1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxPS1.Leave
         TbxPackingTime.Text = calTime(TbxPS1.Text, TbxPF1.Text)
         calActualTime()
     End Sub
 
-    Private Sub TbxPF1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TbxPF1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxPF1.Leave
         TbxPackingTime.Text = calTime(TbxPS1.Text, TbxPF1.Text)
         calActualTime()
     End Sub

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class CSRM58_EXCEL
     Inherits System.Windows.Forms.Form
 
-    Private Sub CSRM58_EXCEL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSRM58_EXCEL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The connection string must be set before InitControl, because both lookup boxes are
         ' handed this same connection.
         sqlconn.ConnectionString = GetSqlConnString()
@@ -18,7 +18,7 @@ Partial Public Class CSRM58_EXCEL
         GTbxPartCode.InitControl(sqlconn, "part_code", openSQL, idSQL, New DevExpress.XtraEditors.Mask.MaskProperties(), True)
     End Sub
 
-    Private Sub CSRM58_EXCEL_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub CSRM58_EXCEL_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Re-enables the main menu entry so this screen can be opened again once it closes.
         MainMenu1.NavCSRM58.Enabled = True
     End Sub
