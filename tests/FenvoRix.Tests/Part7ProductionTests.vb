@@ -1,0 +1,331 @@
+' Part 7 jobs driven as a user does them: the productivity record (CSPM), its export (CSPM_EXCEL2),
+' the measurement and plan/actual exports (CSRM58_EXCEL, CSRM63_EXCEL), the coil label (CSR030D) and
+' the fix screens PF001/PF010. Needs MariaDB with db/ loaded, the SQL Server replacement on
+' 127.0.0.1:1433 and a display (xvfb-run). Test rows use keys starting with T07 and are removed.
+Imports System.Reflection
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraNavBar
+
+<Collection("Configuration")>
+Public Class Part7ProductionTests
+
+    Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
+
+    Private Shared Sub UseDatabase()
+        FenvoRix.Configuration.CFDataSource = "127.0.0.1"
+        FenvoRix.Configuration.CFDatabase = "LORROZA_FACTORY"
+        FenvoRix.Configuration.CFUser = "sa"
+        GetType(FenvoRix.Configuration).GetField("CFPassword", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(Nothing, "YOUR_DB_PASSWORD")
+        FenvoRix.Configuration.LoginUser = "T07USER"
+    End Sub
+
+    Private Shared Function Sql(text As String) As Object
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Return New SqlCommand(text, conn).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub RemoveRows()
+        For Each t In {"CS_ORDER_SHEET", "CS_CUTTING_ORDER", "CS_PLANNING_MANAGEMENT", "CS_FINISH_GOODS", "CS_PLANNING_MESUREMENT"}
+            Sql("DELETE FROM " & t & " WHERE ORDER_SHEET_NO LIKE 'T07%'")
+        Next
+        Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T07%'")
+    End Sub
+
+    Private Shared Function Find(f As Form, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    Private Shared Sub Type(f As Form, name As String, value As String)
+        Dim c = Find(f, name)
+        c.Text = value
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
+    Private Shared Function Cell(f As Form, row As Integer, column As String) As String
+        Return Ui.Get(Function() DirectCast(DirectCast(Find(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView).GetRowCellValue(row, column).ToString)
+    End Function
+
+    Private Shared Function Rows(f As Form) As Integer
+        Return Ui.Get(Function() DirectCast(DirectCast(Find(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView).RowCount)
+    End Function
+
+    Private Shared Function Messages() As String
+        SyncLock Ui.Messages
+            Return String.Join("|", Ui.Messages)
+        End SyncLock
+    End Function
+
+    ' Opens a screen from its MainMenu1 link, as a user does; returns the screen and the link.
+    Private Shared Function OpenFromMenu(Of T As Form)(navName As String, ByRef nav As NavBarItem) As T
+        Dim item As NavBarItem = Nothing
+        Dim f As T = Nothing
+        Ui.Run(Sub()
+                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                   item = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(navName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                   Call New NavBarItemLink(item).PerformClick()
+                   f = Application.OpenForms.OfType(Of T)().Last()
+               End Sub)
+        nav = item
+        SyncLock Ui.Messages
+            Ui.Messages.Clear()
+        End SyncLock
+        Return f
+    End Function
+
+    ' A job's machine times are saved, come back when the job is entered again, and Cancel removes them.
+    <Fact>
+    Public Sub CSPM_SaveReloadAndCancel()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, MAT_SPEC, SIZE) VALUES ('T07OS1', '1', 'T07SPEC', '1X100XC')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSPM)("NavCSPM", nav)
+        Assert.False(Ui.Get(Function() nav.Enabled))
+        Ui.Run(Sub()
+                   Type(f, "TbxOrderSheetNo", "T07OS1")
+                   Type(f, "CboJobNo", "1")
+                   Find(f, "CboCutMachine").Text = "T07M"
+                   Type(f, "TbxSS1", "8:00")
+                   Type(f, "TbxSF1", "8:30")
+                   Type(f, "TbxRS1", "8:30")
+                   Type(f, "TbxRF1", "10:00")
+                   Type(f, "TbxPS1", "10:00")
+                   Type(f, "TbxPF1", "10:20")
+               End Sub)
+        ' Packing counts into the actual time: 0:30 + 1:30 + 0:20.
+        Assert.Equal("0:20", Ui.Get(Function() Find(f, "TbxPackingTime").Text))
+        Assert.Equal("2:20", Ui.Get(Function() Find(f, "TbxActualTime").Text))
+        Ui.Run(Sub() Click(f, "BtnSave"))
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal("140", Sql("SELECT MINUTE FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1' AND JOB_NO = '1'"))
+        Assert.Equal("T07SPEC", Sql("SELECT MAT_SPEC FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1' AND JOB_NO = '1'"))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxOrderSheetNo", "T07OS1")
+                   Type(f, "CboJobNo", "1")
+               End Sub)
+        Assert.Equal("T07M", Ui.Get(Function() Find(f, "CboCutMachine").Text))
+        Assert.Equal("0:30", Ui.Get(Function() Find(f, "TbxSettingTime").Text))
+        Assert.Equal("10:20", Ui.Get(Function() Find(f, "TbxPF1").Text))
+        Assert.True(Ui.Get(Function() Find(f, "BtnCancel").Enabled))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1'")))
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        RemoveRows()
+    End Sub
+
+    ' Save needs the machine; nothing is written without it.
+    <Fact>
+    Public Sub CSPM_SaveWithoutMachineIsRefused()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO) VALUES ('T07OS1', '1')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSPM)("NavCSPM", nav)
+        Ui.Run(Sub()
+                   Type(f, "TbxOrderSheetNo", "T07OS1")
+                   Type(f, "CboJobNo", "1")
+                   Find(f, "CboCutMachine").Text = ""
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [Machine] before Save.", Messages())
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1'")))
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
+    End Sub
+
+    ' The productivity export lists a job cut in the period with its good and scrap weight and minutes.
+    <Fact>
+    Public Sub CSPM_EXCEL2_SearchListsJobsCutInThePeriod()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, ACTUAL_CUT_DATE, PALLETE_NO, CUT_MACHINE, SIZE) VALUES ('T07OS2', '1', '2026-01-15', 'T07MC1', 'T07M', '1X100')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, IN_TYPE, IN_QTY, IN_WT) VALUES ('T07PK1', 'T07OS2', '1', '01', 2, 900)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, IN_TYPE, IN_QTY, IN_WT) VALUES ('T07PK2', 'T07OS2', '1', '16', 1, 50)")
+        Sql("INSERT INTO CS_PLANNING_MANAGEMENT (ORDER_SHEET_NO, JOB_NO, SETTING_TIME, MINUTE, SHIFT) VALUES ('T07OS2', '1', '1:30', '120', 'A')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSPM_EXCEL2)("NavCSPM_EXCEL2", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxBDATE").Text = "15/01/2026"
+                   Find(f, "TbxEDATE").Text = "15/01/2026"
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal(1, Rows(f))
+        Assert.Equal("T07OS2", Cell(f, 0, "ORDER_SHEET_NO"))
+        Assert.Equal(900D, CDec(Cell(f, 0, "FG_WT")))
+        Assert.Equal(50D, CDec(Cell(f, 0, "SCRAP_WT")))
+        Assert.Equal("90", Cell(f, 0, "SETTING_MINUTE"))
+        Assert.Equal("A", Cell(f, 0, "SHIFT"))
+        ' A blank date is refused.
+        Ui.Run(Sub()
+                   Find(f, "TbxBDATE").Text = ""
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Contains("Please input Date.", Messages())
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
+    End Sub
+
+    ' The measurement export opens from the menu (its Load sets the connection), filters by part code
+    ' and re-enables its link on close.
+    <Fact>
+    Public Sub CSRM58_EXCEL_SearchByPartCode()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_PLANNING_MESUREMENT (ORDER_SHEET_NO, JOB_NO, ITEM, PACK_NO, PART_CODE, CUST_CODE, ACTUAL_CUT_DATE, W1) VALUES ('T07OS3', '1', 1, 'T07PK3', 'T07PART', 'T07C', '2026-01-15', '99.9')")
+        Sql("INSERT INTO CS_PLANNING_MESUREMENT (ORDER_SHEET_NO, JOB_NO, ITEM, PACK_NO, PART_CODE, CUST_CODE, ACTUAL_CUT_DATE) VALUES ('T07OS3', '1', 2, 'T07PK4', 'T07OTHER', 'T07C', '2026-01-15')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSRM58_EXCEL)("NavCSRM58", nav)
+        Assert.False(Ui.Get(Function() nav.Enabled))
+        Ui.Run(Sub()
+                   Find(f, "TbxBDATE").Text = "15/01/2026"
+                   Find(f, "TbxEDATE").Text = "15/01/2026"
+                   Find(f, "GTbxPartCode").Text = "T07PART"
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal(1, Rows(f))
+        Assert.Equal("T07PK3", Cell(f, 0, "PAKC_NO"))
+        Assert.Equal("99.9", Cell(f, 0, "W1"))
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        RemoveRows()
+    End Sub
+
+    ' Plan against actual: the good packs of the item's size against its planned weight.
+    <Fact>
+    Public Sub CSRM63_EXCEL_ShowsPlanAgainstActualWeight()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, ACTUAL_CUT_DATE, PALLETE_NO, CUT_MACHINE, SIZE, WT) VALUES ('T07OS4', '1', '2026-01-15', 'T07MC1', 'T07M', '1X100', 1000)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, IN_TYPE, SIZE, IN_WT) VALUES ('T07PK5', 'T07OS4', '1', '01', '1X100', 950)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, IN_TYPE, SIZE, IN_WT) VALUES ('T07PK6', 'T07OS4', '1', '16', '1X100', 30)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSRM63_EXCEL)("NavCSRM63_Excel", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxBDATE").Text = "15/01/2026"
+                   Find(f, "TbxEDATE").Text = "15/01/2026"
+                   Click(f, "btnView")
+               End Sub)
+        Assert.Equal(1, Rows(f))
+        Assert.Equal(1000D, CDec(Cell(f, 0, "PLAN_WT")))
+        Assert.Equal(950D, CDec(Cell(f, 0, "ACTUAL_WT")))
+        Assert.Equal(-50D, CDec(Cell(f, 0, "DIFF_WT")))
+        Assert.Equal(-5D, CDec(Cell(f, 0, "DIFF_PERCENT")))
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
+    End Sub
+
+    ' The coil label previews one page per slit coil of the job's packs.
+    <Fact>
+    Public Sub CSR030D_CoilLabelPreviewHasAPagePerCoil()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, SIZE) VALUES ('T07PK7', 'T07OS5', '1', '1X50XC')")
+        Sql("INSERT INTO CS_COIL_DETAIL (COIL_NO, PACK_NO, QTY, WT) VALUES ('T07PK7-1', 'T07PK7', 1, 0.5)")
+        Sql("INSERT INTO CS_COIL_DETAIL (COIL_NO, PACK_NO, QTY, WT) VALUES ('T07PK7-2', 'T07PK7', 1, 0.5)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSR030D)("NavCSR030D", nav)
+        Dim preview As String = Nothing
+        Dim clicked As Boolean = False
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(shown)
+                      ' The screen itself is seen first on every tick, so the preview is looked for among all forms.
+                      Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
+                      If p IsNot Nothing Then
+                          preview = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                          p.Close()
+                      ElseIf Not clicked Then
+                          Ui.WhenShown(Of Form)(onShown)
+                      End If
+                  End Sub
+        Ui.WhenShown(Of Form)(onShown)
+        Ui.Run(Sub()
+                   Find(f, "TbxOrderSheetNo").Text = "T07OS5"
+                   Find(f, "TbxJobNo").Text = "1"
+                   Click(f, "BtnPreview")
+                   clicked = True
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal("Print Preview - CSR030D_COIL_LABEL Page 1 of 2", preview)
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
+    End Sub
+
+    ' PF001 writes the fixed heat number of a coil; an empty coil number is refused.
+    <Fact>
+    Public Sub PF001_FixesHeatNoAndRefusesEmptyCoil()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, HEAT_NO, REMARK) VALUES ('T07MC2', 'OLDHEAT', 'OLD')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF001)("NavPF001", nav)
+        Ui.Run(Sub()
+                   Type(f, "TbxMAT_NO", "T07MC2")
+               End Sub)
+        Assert.Equal("OLDHEAT", Ui.Get(Function() Find(f, "TbxHeatNo").Text))
+        Ui.Run(Sub()
+                   Find(f, "TbxHeatNo").Text = "T07HEAT"
+                   Find(f, "TbxRemark").Text = ""
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Save Data Completed.", Messages())
+        Assert.Equal("T07HEAT", Sql("SELECT HEAT_NO FROM CS_MOTHER_COIL WHERE MAT_NO = 'T07MC2'"))
+        Assert.Equal(DBNull.Value, Sql("SELECT REMARK FROM CS_MOTHER_COIL WHERE MAT_NO = 'T07MC2'"))
+        Assert.Equal("T07USER", Sql("SELECT USER_ID FROM CS_MOTHER_COIL WHERE MAT_NO = 'T07MC2'"))
+        Ui.Run(Sub()
+                   Find(f, "TbxMAT_NO").Text = ""
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [MC Code] Before Save.", Messages())
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
+    End Sub
+
+    ' PF010 shows a temp material and lists all of them for export.
+    <Fact>
+    Public Sub PF010_LoadsTempMaterialAndRefreshesList()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, REMAIN_QTY, REMAIN_WT, IN_FLAG) VALUES ('T07TM1', 'T07OS6', '1', 'T07MAT', 1, 250, '*')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF010)("NavPF010", nav)
+        Ui.Run(Sub() Type(f, "TbxTempMAT_NO", "T07TM1"))
+        Assert.Equal("", Messages())
+        Assert.Equal("T07OS6", Ui.Get(Function() Find(f, "TbxOrderSheetNo").Text))
+        Assert.True(Ui.Get(Function() DirectCast(Find(f, "ChkINFlag"), DevExpress.XtraEditors.CheckEdit).Checked))
+        ' The list is on the second tab.
+        Ui.Run(Sub()
+                   f.XtraTabControl1.SelectedTabPage = f.XtraTabPage2
+                   Click(f, "BtnRefresh")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim found = Ui.Get(Function()
+                               ' The search box holds a grid of the same name, so the screen's own is taken.
+                               Dim v = DirectCast(f.GridControl1.MainView, GridView)
+                               For i = 0 To v.RowCount - 1
+                                   If v.GetRowCellValue(i, "TEMP_MAT_NO").ToString = "T07TM1" Then Return v.GetRowCellValue(i, "ORDER_STATUS").ToString
+                               Next
+                               Return Nothing
+                           End Function)
+        Assert.Equal("ACTIVE", found)
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
+    End Sub
+End Class
