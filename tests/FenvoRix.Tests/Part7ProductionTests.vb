@@ -33,6 +33,7 @@ Public Class Part7ProductionTests
         Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T07%'")
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T07%'")
         Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T07%'")
+        Sql("DELETE FROM LORROZA_FACTORY_BOI.dbo.CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T07%'")
     End Sub
 
     Private Shared Function Find(f As Form, name As String) As Control
@@ -86,6 +87,8 @@ Public Class Part7ProductionTests
         UseDatabase()
         RemoveRows()
         Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, MAT_SPEC, SIZE) VALUES ('T07OS1', '1', 'T07SPEC', '1X100XC')")
+        ' A sheet number not starting with OS has its weights read from the BOI database.
+        Sql("INSERT INTO LORROZA_FACTORY_BOI.dbo.CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, BEFORE_WT) VALUES ('T07OS1', '1', 1000)")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.CSPM)("NavCSPM", nav)
         Assert.False(Ui.Get(Function() nav.Enabled))
@@ -100,6 +103,8 @@ Public Class Part7ProductionTests
                    Type(f, "TbxPS1", "10:00")
                    Type(f, "TbxPF1", "10:20")
                End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal("1000", Ui.Get(Function() Find(f, "TbxCoilWt").Text).Split("."c)(0))
         ' Packing counts into the actual time: 0:30 + 1:30 + 0:20.
         Assert.Equal("0:20", Ui.Get(Function() Find(f, "TbxPackingTime").Text))
         Assert.Equal("2:20", Ui.Get(Function() Find(f, "TbxActualTime").Text))
@@ -135,6 +140,7 @@ Public Class Part7ProductionTests
         UseDatabase()
         RemoveRows()
         Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO) VALUES ('T07OS1', '1')")
+        Sql("INSERT INTO LORROZA_FACTORY_BOI.dbo.CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, BEFORE_WT) VALUES ('T07OS1', '1', 1000)")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.CSPM)("NavCSPM", nav)
         Ui.Run(Sub()
@@ -242,28 +248,12 @@ Public Class Part7ProductionTests
         Sql("INSERT INTO CS_COIL_DETAIL (COIL_NO, PACK_NO, QTY, WT) VALUES ('T07PK7-2', 'T07PK7', 1, 0.5)")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.CSR030D)("NavCSR030D", nav)
-        Dim preview As String = Nothing
-        Dim clicked As Boolean = False
-        Dim onShown As Action(Of Form) = Nothing
-        onShown = Sub(shown)
-                      ' The screen itself is seen first on every tick, so the preview is looked for among all forms.
-                      Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
-                      If p IsNot Nothing Then
-                          preview = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
-                          p.Close()
-                      ElseIf Not clicked Then
-                          Ui.WhenShown(Of Form)(onShown)
-                      End If
-                  End Sub
-        Ui.WhenShown(Of Form)(onShown)
         Ui.Run(Sub()
                    Find(f, "TbxOrderSheetNo").Text = "T07OS5"
                    Find(f, "TbxJobNo").Text = "1"
-                   Click(f, "BtnPreview")
-                   clicked = True
                End Sub)
+        Assert.Equal("Print Preview - CSR030D_COIL_LABEL Page 1 of 2", Preview(f, "BtnPreview"))
         Assert.Equal("", Messages())
-        Assert.Equal("Print Preview - CSR030D_COIL_LABEL Page 1 of 2", preview)
         Ui.Run(Sub() f.Close())
         RemoveRows()
     End Sub
@@ -327,5 +317,127 @@ Public Class Part7ProductionTests
         Assert.Equal("ACTIVE", found)
         Ui.Run(Sub() f.Close())
         RemoveRows()
+    End Sub
+
+    ' Clicks the button and returns the preview's title and page label; the preview is closed.
+    Private Shared Function Preview(f As Form, button As String) As String
+        Dim text As String = Nothing
+        Dim clicked As Boolean = False
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(shown)
+                      ' The screen itself is seen first on every tick, so the preview is looked for among all forms.
+                      Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
+                      If p IsNot Nothing Then
+                          text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                          p.Close()
+                      ElseIf Not clicked Then
+                          Ui.WhenShown(Of Form)(onShown)
+                      End If
+                  End Sub
+        Ui.WhenShown(Of Form)(onShown)
+        Ui.Run(Sub()
+                   Click(f, button)
+                   clicked = True
+                   ' A preview shown without waiting (ShowPreview) is still open here.
+                   Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
+                   If p IsNot Nothing Then
+                       text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                       p.Close()
+                   End If
+               End Sub)
+        Return text
+    End Function
+
+    ' The pack label previews one page per pack of the range; a range with no pack previews nothing.
+    <Fact>
+    Public Sub CSR030B_PackLabelPreviewHasAPagePerPackOfTheRange()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) SELECT 'T07MAT', 'T07SPEC' FROM CS_USER WHERE NOT EXISTS (SELECT 1 FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT') LIMIT 1")
+        For Each pk In {"T07PK1", "T07PK2", "T07PK3"}
+            Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, SIZE, REMAIN_QTY, REMAIN_WT, IN_TYPE) VALUES ('" & pk & "', 'T07OS7', '1', 'T07MAT', '1X100X200', 5, 1.25, '01')")
+        Next
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSR030B)("NavCSR030B", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxPackNoFrom").Text = "T07PK1"
+                   Find(f, "TbxPackNoTo").Text = "T07PK2"
+               End Sub)
+        ' The PREVIEW of the pack range is the 2D label (the plain one is hidden on the screen).
+        Assert.Equal("Print Preview - CSR030B_PACK_LABEL_2D Page 1 of 2", Preview(f, "BtnPreview2D"))
+        Assert.Equal("", Messages())
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        RemoveRows()
+    End Sub
+
+    ' The temporary FG label previews the good packs of the job, not its scrap.
+    <Fact>
+    Public Sub CSR030F_TempFGLabelLeavesScrapOut()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) SELECT 'T07MAT', 'T07SPEC' FROM CS_USER WHERE NOT EXISTS (SELECT 1 FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT') LIMIT 1")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, IN_TYPE) VALUES ('T07PK1', 'T07OS8', '1', 'T07MAT', '01')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, IN_TYPE) VALUES ('T07PK2', 'T07OS8', '1', 'T07MAT', '16')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSR030F)("NavCSR030F", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxOrderSheetNo").Text = "T07OS8"
+                   Find(f, "TbxJobNo").Text = "1"
+               End Sub)
+        Assert.Equal("Print Preview - CSR030F_TEMP_FG_LABEL Page 1 of 1", Preview(f, "BtnPreview"))
+        Assert.Equal("", Messages())
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        RemoveRows()
+    End Sub
+
+    ' PF005 writes the fixed order no and part code of a pack.
+    <Fact>
+    Public Sub PF005_FixesPackOrderAndPartCode()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, ORDER_NO, PART_CODE) VALUES ('T07PK9', 'T07OS9', '1', 'OLDPO', 'OLDPART')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF005)("NavPF005", nav)
+        Ui.Run(Sub() Type(f, "TbxPACK_NO", "T07PK9"))
+        Assert.Equal("OLDPO", Ui.Get(Function() Find(f, "TbxOrderNo").Text))
+        Ui.Run(Sub()
+                   Find(f, "TbxOrderNo").Text = "T07PO"
+                   Find(f, "TbxPartCode").Text = "T07PART"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal("T07PO", Sql("SELECT ORDER_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T07PK9'"))
+        Assert.Equal("T07PART", Sql("SELECT PART_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T07PK9'"))
+        Assert.Equal("T07PO", Ui.Get(Function() Find(f, "TbxOrderNo").Text))
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
+    End Sub
+
+    ' PF006 fixes the remark of an internal D/O in its own column.
+    <Fact>
+    Public Sub PF006_FixesInternalDORemark()
+        UseDatabase()
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'")
+        Sql("INSERT INTO CS_INTERNAL_DO (DO_NO, REMARK1, CONTRACT_NO) VALUES ('T07DO1', 'OLD', 'T07CT')")
+        Dim f = Ui.Get(Function()
+                           Dim s As New FenvoRix.PF006()
+                           s.Show()
+                           Return s
+                       End Function)
+        Ui.Run(Sub()
+                   f.RdoDOType.SelectedIndex = 1
+                   Type(f, "TbxDO_NO", "T07DO1")
+               End Sub)
+        Assert.Equal("OLD", Ui.Get(Function() Find(f, "TbxRemark").Text))
+        Ui.Run(Sub()
+                   Find(f, "TbxRemark").Text = "T07 NEW"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal("T07 NEW", Sql("SELECT REMARK1 FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'"))
+        Assert.Equal("T07CT", Sql("SELECT CONTRACT_NO FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'"))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'")
     End Sub
 End Class
