@@ -440,4 +440,53 @@ Public Class Part7ProductionTests
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'")
     End Sub
+
+    ' The pack export of CSPM_EXCEL lists the good and scrap packs of a job cut in the period.
+    <Fact>
+    Public Sub CSPM_EXCEL_SearchListsPacksOfJobsCut()
+        UseDatabase()
+        RemoveRows()
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC = 'T07SPEC'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T07MAT', 'T07SPEC')")
+        Sql("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC, ALLOY_ABV) VALUES ('T07SPEC', 'T7')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE) VALUES ('T07MC1', 'T07MAT', '1X1000XC')")
+        Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, ACTUAL_CUT_DATE, PALLETE_NO, CUT_MACHINE) VALUES ('T07OS2', '1', '2026-01-15', 'T07MC1', 'T07M')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, IN_TYPE, IN_MC, IN_QTY, IN_WT) VALUES ('T07PK1', 'T07OS2', '1', '01', 'T07M', 2, 900)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, IN_TYPE, IN_MC, IN_QTY, IN_WT) VALUES ('T07PK2', 'T07OS2', '1', '16', 'T07M', 1, 50)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSPM_EXCEL)("NavCSPM_Excel", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxBDATE").Text = "15/01/2026"
+                   Find(f, "TbxEDATE").Text = "15/01/2026"
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal(2, Rows(f))
+        ' Each pack fills either its good or its scrap weight; the order of the two is not fixed.
+        Dim good = If(Cell(f, 0, "PACK_NO") = "T07PK1", 0, 1)
+        Assert.Equal(900D, CDec(Cell(f, good, "IN_WT")))
+        Assert.Equal(0D, CDec(Cell(f, good, "SCRAP_WT")))
+        Assert.Equal(50D, CDec(Cell(f, 1 - good, "SCRAP_WT")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC = 'T07SPEC'")
+        RemoveRows()
+    End Sub
+
+    ' The look-up screens PF002-PF009 open from the menu and look a number up without an error.
+    <Theory>
+    <InlineData("NavPF002", "TbxMAT_NO")>
+    <InlineData("NavPF004", "TbxPLANNING_NO")>
+    <InlineData("NavPF008", "TbxPROCESS_NO")>
+    <InlineData("NavPF009", "TbxPROCESS_NO")>
+    Public Sub PF_LookUpScreensSearchWithoutError(navName As String, box As String)
+        UseDatabase()
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of Form)(navName, nav)
+        Ui.Run(Sub() Type(f, box, "T07NONE"))
+        Assert.Equal("", Messages())
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+    End Sub
 End Class
