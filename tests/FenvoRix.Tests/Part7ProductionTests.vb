@@ -336,8 +336,11 @@ Public Class Part7ProductionTests
                   End Sub
         Ui.WhenShown(Of Form)(onShown)
         Ui.Run(Sub()
-                   Click(f, button)
-                   clicked = True
+                   Try
+                       Click(f, button)
+                   Finally
+                       clicked = True
+                   End Try
                    ' A preview shown without waiting (ShowPreview) is still open here.
                    Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
                    If p IsNot Nothing Then
@@ -488,5 +491,43 @@ Public Class Part7ProductionTests
         Assert.Equal("", Messages())
         Ui.Run(Sub() f.Close())
         Assert.True(Ui.Get(Function() nav.Enabled))
+    End Sub
+
+    ' CSR038 shows its Crystal report for the typed coil number in its mini viewer.
+    <Fact>
+    Public Sub CSR038_ViewReportShowsTheCoilParameter()
+        UseDatabase()
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSR038)("NavCSR038", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxMatNo").Text = " T07MC1 "
+                   Click(f, "BtnViewReport")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim page As String = Ui.Get(Function() Find(f, "CrystalReportViewer1").Text)
+        Assert.Contains("CSR038_Report", page)
+        Assert.Contains("MAT_NO = T07MC1", page)
+        Assert.Contains("Database: LORROZA_FACTORY", page)
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+    End Sub
+
+    ' CSR030C previews a temp label per temp material of the job.
+    <Fact>
+    Public Sub CSR030C_TempLabelPreviewHasAPagePerTempMaterial()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, REMAIN_QTY, REMAIN_WT) VALUES ('T07TM1', 'T07OS6', '1', 1, 250)")
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, REMAIN_QTY, REMAIN_WT) VALUES ('T07TM2', 'T07OS6', '1', 1, 200)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSR030C)("NavCSR030C", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxOrderSheetNo").Text = "T07OS6"
+                   Find(f, "TbxJobNo").Text = "1"
+               End Sub)
+        Assert.Equal("Print Preview - CSR030C_TEMP_LABEL Page 1 of 2", Preview(f, "BtnPreview2"))
+        Assert.Equal("", Messages())
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
     End Sub
 End Class
