@@ -253,6 +253,8 @@ Public Class Part7ProductionTests
                    Find(f, "TbxJobNo").Text = "1"
                End Sub)
         Assert.Equal("Print Preview - CSR030D_COIL_LABEL Page 1 of 2", Preview(f, "BtnPreview"))
+        ' The 2D label encodes each coil's BARCODE.
+        Assert.Equal("Print Preview - CSR030D_COIL_LABEL_2D Page 1 of 2", Preview(f, "Btn2D"))
         Assert.Equal("", Messages())
         Ui.Run(Sub() f.Close())
         RemoveRows()
