@@ -1,6 +1,6 @@
 -- Masters: materials, customers, suppliers, codes, and who may approve.
 -- Columns as the program's SQL, grids and readers use them; types follow that use (dates DATETIME,
--- quantities, weights and prices DECIMAL(18,4), codes VARCHAR, flags VARCHAR(10) holding '*' or NULL).
+-- quantities INT (counts of pieces), weights and prices DECIMAL(18,4), codes VARCHAR, flags VARCHAR(10) holding '*' or NULL).
 
 CREATE TABLE IF NOT EXISTS CS_APPROVE_USER (
   `DISABLE_FLAG` VARCHAR(10) NULL,

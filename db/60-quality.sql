@@ -1,6 +1,6 @@
 -- Quality: non-conforming product reports.
 -- Columns as the program's SQL, grids and readers use them; types follow that use (dates DATETIME,
--- quantities, weights and prices DECIMAL(18,4), codes VARCHAR, flags VARCHAR(10) holding '*' or NULL).
+-- quantities INT (counts of pieces), weights and prices DECIMAL(18,4), codes VARCHAR, flags VARCHAR(10) holding '*' or NULL).
 
 CREATE TABLE IF NOT EXISTS CS_NCP (
   `CUST_CODE` VARCHAR(50) NULL,
@@ -18,7 +18,7 @@ CREATE TABLE IF NOT EXISTS CS_NCP (
   `PD_INCHARGE` VARCHAR(100) NULL,
   `PHOTO` LONGBLOB NULL,
   `PROBLEM_DESC` VARCHAR(500) NULL,
-  `QTY` DECIMAL(18,4) NULL,
+  `QTY` INT NULL,
   `SIZE` VARCHAR(200) NULL,
   `SUPPLIER_PO_NO` VARCHAR(50) NULL,
   `WT` DECIMAL(18,4) NULL
@@ -61,7 +61,7 @@ CREATE TABLE IF NOT EXISTS CS_NCP_ITEM (
   `ORDER_SHEET_NO` VARCHAR(50) NULL,
   `PACK_NO` VARCHAR(50) NULL,
   `PROBLEM` VARCHAR(500) NULL,
-  `QTY` DECIMAL(18,4) NULL,
+  `QTY` INT NULL,
   `SIZE` VARCHAR(200) NULL,
   `STATUS` VARCHAR(100) NULL,
   `WT` DECIMAL(18,4) NULL,

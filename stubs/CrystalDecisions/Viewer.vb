@@ -37,19 +37,19 @@ Namespace CrystalDecisions.Windows.Forms
 
         Public Property ShowPrintButton As Boolean
             Get
-                Return _print.Visible
+                Return _print.Available
             End Get
             Set(ByVal value As Boolean)
-                _print.Visible = value
+                _print.Available = value
             End Set
         End Property
 
         Public Property ShowExportButton As Boolean
             Get
-                Return _export.Visible
+                Return _export.Available
             End Get
             Set(ByVal value As Boolean)
-                _export.Visible = value
+                _export.Available = value
             End Set
         End Property
 

@@ -119,7 +119,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function GetDisplayText(value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             If DisplayFormat.FormatType <> FormatType.None AndAlso DisplayFormat.FormatString <> "" Then Return DisplayFormat.GetDisplayText(value)
-            If Mask.IsNumeric Then
+            If Mask.IsNumeric AndAlso Mask.UseMaskAsDisplayFormat Then
                 Dim d As Decimal?
                 If TypeOf value Is String Then
                     d = Mask.ParseNumber(CStr(value))

@@ -143,6 +143,8 @@ Namespace DevExpress.XtraTab
                 Dim wanted = _pages.Where(Function(p) p.PageVisible).ToList()
                 For Each p In _pages
                     p.Owner = Me
+                    ' A hidden page is out of the control tree; its bound lists still need a binding context.
+                    If Not p.PageVisible AndAlso p.BindingContext Is Nothing Then p.BindingContext = New BindingContext()
                 Next
                 Dim same = MyBase.TabPages.Count = wanted.Count
                 If same Then

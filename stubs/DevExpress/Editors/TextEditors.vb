@@ -219,14 +219,18 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function GetEditText(value As Object) As String
             Dim p = Properties
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
-            If p.Mask.IsNumeric Then Return p.GetDisplayText(value)
+            If p.Mask.IsNumeric Then
+                Dim d = ToDecimal(value)
+                Return If(d.HasValue, p.Mask.FormatNumber(d.Value), "")
+            End If
             If p.EditFormat.FormatType <> FormatType.None AndAlso p.EditFormat.FormatString <> "" Then Return p.EditFormat.GetDisplayText(value)
             Return Convert.ToString(value, CultureInfo.CurrentCulture)
         End Function
 
         Protected Overrides Function GetDisplayText(value As Object) As String
             Dim p = Properties
-            If p.Mask.IsNumeric AndAlso p.DisplayFormat.FormatType = FormatType.None Then
+            ' The mask formats the text shown out of the editor only where UseMaskAsDisplayFormat says so.
+            If p.Mask.IsNumeric AndAlso p.Mask.UseMaskAsDisplayFormat AndAlso p.DisplayFormat.FormatType = FormatType.None Then
                 If value Is Nothing OrElse IsDBNull(value) Then Return ""
                 Dim d = ToDecimal(value)
                 If d.HasValue Then Return p.Mask.FormatNumber(d.Value)
