@@ -26,19 +26,11 @@ Public Class Part1MasterTests
         End Using
     End Function
 
-    Private Shared Function Find(f As Form, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     ' Types a value and leaves the box, as a user tabbing on.
     Private Shared Sub Type(f As Form, name As String, value As String)
         Dim c = Find(f, name)
         c.Text = value
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Click(f As Form, name As String)
-        DirectCast(Find(f, name), IButtonControl).PerformClick()
     End Sub
 
     Private Shared Function Messages() As String()

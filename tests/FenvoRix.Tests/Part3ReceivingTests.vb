@@ -47,18 +47,10 @@ Public Class Part3ReceivingTests
         Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T03C', 'T03 customer')")
     End Sub
 
-    Private Shared Function Find(f As Form, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     Private Shared Sub Type(f As Form, name As String, value As String)
         Dim c = Find(f, name)
         c.Text = value
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Click(f As Form, name As String)
-        DirectCast(Find(f, name), IButtonControl).PerformClick()
     End Sub
 
     Private Shared Function Grid(f As Form, name As String) As GridView

@@ -36,18 +36,10 @@ Public Class Part7ProductionTests
         Sql("DELETE FROM LORROZA_FACTORY_BOI.dbo.CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T07%'")
     End Sub
 
-    Private Shared Function Find(f As Form, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     Private Shared Sub Type(f As Form, name As String, value As String)
         Dim c = Find(f, name)
         c.Text = value
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Click(f As Form, name As String)
-        DirectCast(Find(f, name), IButtonControl).PerformClick()
     End Sub
 
     Private Shared Function Cell(f As Form, row As Integer, column As String) As String

@@ -65,20 +65,12 @@ Public Class Part8DeliveryTests
         End Using
     End Function
 
-    Private Shared Function Find(f As Form, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     ' Focus moves into the box first, so the box the user leaves runs its Leave handler then, as it would.
     Private Shared Sub Type(f As Form, name As String, value As String)
         Dim c = Find(f, name)
         c.Focus()
         c.Text = value
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Click(f As Form, name As String)
-        DirectCast(Find(f, name), IButtonControl).PerformClick()
     End Sub
 
     Private Shared Function Messages() As String

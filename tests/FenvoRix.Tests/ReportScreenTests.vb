@@ -12,10 +12,6 @@ Public Class ReportScreenTests
         Return DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
     End Function
 
-    Private Shared Function Find(f As Form, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
     <Fact>
     Public Sub ScreenFromMenuRefusesEmptyRequiredParameterAndShowsValuesOnItsPage()
         FenvoRix.Configuration.CFDataSource = "127.0.0.1"

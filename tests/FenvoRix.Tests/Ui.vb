@@ -114,6 +114,16 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>The control of a form with that name, wherever it sits.</summary>
+    Public Function Find(f As Form, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Clicks the button of a form with that name, as the user does.</summary>
+    Public Sub Click(f As Form, name As String)
+        DirectCast(Find(f, name), IButtonControl).PerformClick()
+    End Sub
+
     ''' <summary>Waits until the condition holds on the UI thread, or fails after the timeout.</summary>
     Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20)
         Dim until = DateTime.Now.AddSeconds(seconds)
