@@ -10,7 +10,12 @@ bash stubs/SqlServer/start-sqlserver.sh || exit 1
 RUNNER=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 passed=0; failed=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
-  out=$(timeout 1500 xvfb-run -a mono "$RUNNER" "$dll" -noshadow -parallel none 2>&1); echo "$out"
+  out=$(timeout 600 xvfb-run -a mono "$RUNNER" "$dll" -noshadow -parallel none 2>&1); rc=$?
+  if [ $rc -eq 124 ]; then
+    echo "$out"; echo "$dll: no end after 600 s; run again once"
+    out=$(timeout 600 xvfb-run -a mono "$RUNNER" "$dll" -noshadow -parallel none 2>&1)
+  fi
+  echo "$out"
   line=$(echo "$out" | grep -E '^\s+[^ ]+\s+Total: ' | tail -1)
   t=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); f=$(echo "$line" | sed -E 's/.*Failed: ([0-9]+).*/\1/')
   e=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
