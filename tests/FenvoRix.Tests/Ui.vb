@@ -84,6 +84,19 @@ Public Module Ui
         End SyncLock
     End Sub
 
+    ''' <summary>Once Mono's file dialog shows, types the file name into it and clicks Save (or Open).</summary>
+    Public Sub AnswerFileDialog(fileName As String)
+        Dim hidden = BindingFlags.Instance Or BindingFlags.NonPublic
+        SyncLock Pending
+            Pending.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic),
+                Sub(f)
+                    Dim dialog = f.GetType().GetField("owner", hidden).GetValue(f)
+                    DirectCast(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = fileName
+                    DirectCast(GetType(FileDialog).GetField("openSaveButton", hidden).GetValue(dialog), Button).PerformClick()
+                End Sub))
+        End SyncLock
+    End Sub
+
     ''' <summary>The program's default instance of a form (My.Forms), as its screens reach it.</summary>
     Public Function DefaultForm(Of T As Form)() As T
         Dim project = GetType(T).Assembly.GetType("FenvoRix.My.MyProject")
