@@ -1,6 +1,6 @@
 ' Part 7 jobs driven as a user does them: the productivity record (CSPM), its export (CSPM_EXCEL2),
-' the measurement and plan/actual exports (CSRM58_EXCEL, CSRM63_EXCEL), the coil label (CSR030D) and
-' the fix screens PF001/PF010. Needs MariaDB with db/ loaded, the SQL Server replacement on
+' the measurement and plan/actual exports (CSRM58_EXCEL, CSRM63_EXCEL), the label screens (CSR030B-F)
+' and the transaction-data screens PF001-PF010 (PF003/PF006/PF007 from the old MainMenu). Needs MariaDB with db/ loaded, the SQL Server replacement on
 ' 127.0.0.1:1433 and a display (xvfb-run). Test rows use keys starting with T07 and are removed.
 Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
@@ -27,7 +27,7 @@ Public Class Part7ProductionTests
     End Function
 
     Private Shared Sub RemoveRows()
-        For Each t In {"CS_ORDER_SHEET", "CS_CUTTING_ORDER", "CS_PLANNING_MANAGEMENT", "CS_FINISH_GOODS", "CS_PLANNING_MESUREMENT"}
+        For Each t In {"CS_ORDER_SHEET", "CS_CUTTING_ORDER", "CS_PLANNING_MANAGEMENT", "CS_FINISH_GOODS", "CS_PLANNING_MESUREMENT", "CS_PLANNING"}
             Sql("DELETE FROM " & t & " WHERE ORDER_SHEET_NO LIKE 'T07%'")
         Next
         Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T07%'")
@@ -56,13 +56,13 @@ Public Class Part7ProductionTests
         End SyncLock
     End Function
 
-    ' Opens a screen from its MainMenu1 link, as a user does; returns the screen and the link.
-    Private Shared Function OpenFromMenu(Of T As Form)(navName As String, ByRef nav As NavBarItem) As T
+    ' Opens a screen from its MainMenu1 link (or the old MainMenu's), as a user does; returns the screen and the link.
+    Private Shared Function OpenFromMenu(Of T As Form)(navName As String, ByRef nav As NavBarItem, Optional oldMenu As Boolean = False) As T
         Dim item As NavBarItem = Nothing
         Dim f As T = Nothing
         Ui.Run(Sub()
-                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
-                   item = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(navName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                   Dim menu As Form = If(oldMenu, CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form), Ui.DefaultForm(Of FenvoRix.MainMenu1)())
+                   item = DirectCast(menu.GetType().GetProperty(navName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
                    Call New NavBarItemLink(item).PerformClick()
                    f = Application.OpenForms.OfType(Of T)().Last()
                End Sub)
@@ -71,6 +71,22 @@ Public Class Part7ProductionTests
             Ui.Messages.Clear()
         End SyncLock
         Return f
+    End Function
+
+    ' Exports through the button, the save dialog answered with a new file; returns the file's cells.
+    Private Shared Function Export(f As Form, button As String) As String()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "T07-" & Guid.NewGuid.ToString("N") & ".xls")
+        Ui.AnswerFileDialog(path)
+        Ui.Run(Sub() Click(f, button))
+        Assert.Contains("Export Completed.", Messages())
+        Try
+            Using s = IO.File.OpenRead(path)
+                Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(s).GetSheetAt(0)
+                Return (From r In Enumerable.Range(0, sheet.LastRowNum + 1) Let row = sheet.GetRow(r) Where row IsNot Nothing From c In row.Cells Select text = c.ToString()).ToArray()
+            End Using
+        Finally
+            IO.File.Delete(path)
+        End Try
     End Function
 
     ' A job's machine times are saved, come back when the job is entered again, and Cancel removes them.
@@ -94,15 +110,19 @@ Public Class Part7ProductionTests
                    Type(f, "TbxRF1", "10:00")
                    Type(f, "TbxPS1", "10:00")
                    Type(f, "TbxPF1", "10:20")
+                   ' A breakdown over midnight ends on the next day.
+                   Type(f, "TbxBS1", "23:50")
+                   Type(f, "TbxBF1", "0:10")
                End Sub)
         Assert.Equal("", Messages())
         Assert.Equal("1000", Ui.Get(Function() Find(f, "TbxCoilWt").Text).Split("."c)(0))
-        ' Packing counts into the actual time: 0:30 + 1:30 + 0:20.
+        ' Breakdown and packing count into the actual time: 0:30 + 1:30 + 0:20 + 0:20.
         Assert.Equal("0:20", Ui.Get(Function() Find(f, "TbxPackingTime").Text))
-        Assert.Equal("2:20", Ui.Get(Function() Find(f, "TbxActualTime").Text))
+        Assert.Equal("0:20", Ui.Get(Function() Find(f, "TbxBreakDownTime").Text))
+        Assert.Equal("2:40", Ui.Get(Function() Find(f, "TbxActualTime").Text))
         Ui.Run(Sub() Click(f, "BtnSave"))
         Assert.Contains("Data Save Completed.", Messages())
-        Assert.Equal("140", Sql("SELECT MINUTE FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1' AND JOB_NO = '1'"))
+        Assert.Equal("160", Sql("SELECT MINUTE FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1' AND JOB_NO = '1'"))
         Assert.Equal("T07SPEC", Sql("SELECT MAT_SPEC FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1' AND JOB_NO = '1'"))
         Ui.Run(Sub()
                    Click(f, "BtnClear")
@@ -111,6 +131,7 @@ Public Class Part7ProductionTests
                End Sub)
         Assert.Equal("T07M", Ui.Get(Function() Find(f, "CboCutMachine").Text))
         Assert.Equal("0:30", Ui.Get(Function() Find(f, "TbxSettingTime").Text))
+        Assert.Equal("0:20", Ui.Get(Function() Find(f, "TbxBreakDownTime").Text))
         Assert.Equal("10:20", Ui.Get(Function() Find(f, "TbxPF1").Text))
         Assert.True(Ui.Get(Function() Find(f, "BtnCancel").Enabled))
         Ui.MessageAnswer = DialogResult.Yes
@@ -170,6 +191,7 @@ Public Class Part7ProductionTests
         Assert.Equal(50D, CDec(Cell(f, 0, "SCRAP_WT")))
         Assert.Equal("90", Cell(f, 0, "SETTING_MINUTE"))
         Assert.Equal("A", Cell(f, 0, "SHIFT"))
+        Assert.Contains("T07OS2", Export(f, "BtnExport"))
         ' A blank date is refused.
         Ui.Run(Sub()
                    Find(f, "TbxBDATE").Text = ""
@@ -226,6 +248,9 @@ Public Class Part7ProductionTests
         Assert.Equal(950D, CDec(Cell(f, 0, "ACTUAL_WT")))
         Assert.Equal(-50D, CDec(Cell(f, 0, "DIFF_WT")))
         Assert.Equal(-5D, CDec(Cell(f, 0, "DIFF_PERCENT")))
+        Dim cells = Export(f, "BtnToExcel")
+        Assert.Contains("T07OS4", cells)
+        Assert.Contains("950", cells)
         Ui.Run(Sub() f.Close())
         RemoveRows()
     End Sub
@@ -247,6 +272,7 @@ Public Class Part7ProductionTests
         Assert.Equal("Print Preview - CSR030D_COIL_LABEL Page 1 of 2", Preview(f, "BtnPreview"))
         ' The 2D label encodes each coil's BARCODE.
         Assert.Equal("Print Preview - CSR030D_COIL_LABEL_2D Page 1 of 2", Preview(f, "Btn2D"))
+        Assert.Equal("Print Preview - CSR030D_COIL_LABEL_NEW Page 1 of 2", Preview(f, "BtnPreview2"))
         Assert.Equal("", Messages())
         Ui.Run(Sub() f.Close())
         RemoveRows()
@@ -309,6 +335,7 @@ Public Class Part7ProductionTests
                                Return Nothing
                            End Function)
         Assert.Equal("ACTIVE", found)
+        Assert.Contains("T07TM1", Export(f, "BtnExportToExcel"))
         Ui.Run(Sub() f.Close())
         RemoveRows()
     End Sub
@@ -369,6 +396,37 @@ Public Class Part7ProductionTests
         RemoveRows()
     End Sub
 
+    ' The other pack labels: A4 by pack range (four labels to a page), plain and barcode-only by customer
+    ' (packs still in stock) and barcode-only by pack range (shipped packs too).
+    <Fact>
+    Public Sub CSR030B_OtherPackLabelsPreviewTheirPacks()
+        UseDatabase()
+        RemoveRows()
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T07MAT', 'T07SPEC')")
+        For Each pk In {"T07PK1", "T07PK2", "T07PK3", "T07PK4", "T07PK5"}
+            Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, CUST_CODE, SIZE, REMAIN_QTY, REMAIN_WT, IN_TYPE, OUT_FLAG) VALUES ('" & pk & "', 'T07OS7', '1', 'T07MAT', 'T07C', '1X100X200', 5, 1.25, '01', " & If(pk = "T07PK5", "'*'", "NULL") & ")")
+        Next
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSR030B)("NavCSR030B", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxPackNoFrom").Text = "T07PK1"
+                   Find(f, "TbxPackNoTo").Text = "T07PK5"
+                   Find(f, "TbxCustCode").Text = "T07C"
+                   Find(f, "TbxPackNoFrom3").Text = "T07PK4"
+                   Find(f, "TbxPackNoTo3").Text = "T07PK5"
+                   Find(f, "TbxCustCode4").Text = "T07C"
+               End Sub)
+        Assert.Equal("Print Preview - CSR030B_PACK_LABEL_A4 Page 1 of 2", Preview(f, "BtnPreview1A4"))
+        Assert.Equal("Print Preview - CSR030B_PACK_LABEL Page 1 of 4", Preview(f, "BtnPreview2"))
+        Assert.Equal("Print Preview - CSR030B_PACK_LABEL_BARCODE_ONLY Page 1 of 2", Preview(f, "BtnPreview3"))
+        Assert.Equal("Print Preview - CSR030B_PACK_LABEL_BARCODE_ONLY Page 1 of 4", Preview(f, "BtnPreview4"))
+        Assert.Equal("", Messages())
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        RemoveRows()
+    End Sub
+
     ' The temporary FG label previews the good packs of the job, not its scrap.
     <Fact>
     Public Sub CSR030F_TempFGLabelLeavesScrapOut()
@@ -384,6 +442,7 @@ Public Class Part7ProductionTests
                    Find(f, "TbxJobNo").Text = "1"
                End Sub)
         Assert.Equal("Print Preview - CSR030F_TEMP_FG_LABEL Page 1 of 1", Preview(f, "BtnPreview"))
+        Assert.Equal("Print Preview - CSR030F_TEMP_FG_LABEL_MINI Page 1 of 1", Preview(f, "BtnPreview2"))
         Assert.Equal("", Messages())
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
@@ -465,6 +524,9 @@ Public Class Part7ProductionTests
         Assert.Equal(900D, CDec(Cell(f, good, "IN_WT")))
         Assert.Equal(0D, CDec(Cell(f, good, "SCRAP_WT")))
         Assert.Equal(50D, CDec(Cell(f, 1 - good, "SCRAP_WT")))
+        Dim cells = Export(f, "BtnExport")
+        Assert.Contains("T07PK1", cells)
+        Assert.Contains("T07PK2", cells)
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
         Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC = 'T07SPEC'")
@@ -520,6 +582,12 @@ Public Class Part7ProductionTests
                    Find(f, "TbxJobNo").Text = "1"
                End Sub)
         Assert.Equal("Print Preview - CSR030C_TEMP_LABEL Page 1 of 2", Preview(f, "BtnPreview2"))
+        ' By temp material range: one bound given.
+        Ui.Run(Sub()
+                   Find(f, "TbxTmNoFrom").Text = "T07TM2"
+                   Find(f, "TbxTmNoTo").Text = "T07TM2"
+               End Sub)
+        Assert.Equal("Print Preview - CSR030C_TEMP_LABEL Page 1 of 1", Preview(f, "BtnPreview1"))
         Assert.Equal("", Messages())
         Ui.Run(Sub() f.Close())
         RemoveRows()
@@ -559,5 +627,82 @@ Public Class Part7ProductionTests
         IO.File.Delete(path)
         Ui.Run(Sub() f.Close())
         RemoveRows()
+    End Sub
+
+    ' PF003 (old menu) shows a cutting order chosen as number-item/total; a number without item and
+    ' total shows the error and no order.
+    <Fact>
+    Public Sub PF003_ShowsCuttingOrderOfNumberItemTotal()
+        UseDatabase()
+        RemoveRows()
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T07PART'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T07MAT', 'T07SPEC')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE) VALUES ('T07PART', 'T07MAT')")
+        Sql("INSERT INTO CS_PLANNING (PLANNING_NO, ORDER_SHEET_NO, CUST_CODE, MAT_NO, PART_CODE) VALUES ('T07CN1', 'T07OS10', 'T07C', 'T07MC1', 'T07PART')")
+        Sql("INSERT INTO CS_CUTTING_ORDER (CUTTING_NO, ITEM_PROCESS, TOTAL_PROCESS, ORDER_SHEET_NO, JOB_NO, CUT_FLAG, CUT_DATE, SIZE, QTY) VALUES ('T07CN1', '1', 2, 'T07OS10', '1', '*', '2026-01-15', '1X100XC', 3)")
+        Sql("INSERT INTO CS_CUTTING_ORDER (CUTTING_NO, ITEM_PROCESS, TOTAL_PROCESS, ORDER_SHEET_NO, JOB_NO, SIZE, QTY) VALUES ('T07CN1', '2', 2, 'T07OS10', '2', '1X50XC', 6)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF003)("NavPF003", nav, True)
+        Assert.False(Ui.Get(Function() nav.Enabled))
+        Ui.Run(Sub() Type(f, "TbxCUTTING_NO", "T07CN1-1/2"))
+        Assert.Equal("", Messages())
+        Assert.Equal("T07C", Ui.Get(Function() Find(f, "TbxCustCode").Text))
+        Assert.Equal("T07SPEC", Ui.Get(Function() Find(f, "TbxMatSpec").Text))
+        Assert.Equal("1X100XC", Ui.Get(Function() Find(f, "TbxSize").Text))
+        Assert.Equal("15/01/2026", Ui.Get(Function() Find(f, "TbxCutDate").Text))
+        Assert.True(Ui.Get(Function() DirectCast(Find(f, "ChkCutFlag"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Ui.Run(Sub() Type(f, "TbxCUTTING_NO", "T07CN1-2/2"))
+        Assert.Equal("1X50XC", Ui.Get(Function() Find(f, "TbxSize").Text))
+        Assert.False(Ui.Get(Function() DirectCast(Find(f, "ChkCutFlag"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Ui.Run(Sub() Type(f, "TbxCUTTING_NO", "T07CN1"))
+        Assert.NotEqual("", Messages())
+        Assert.Equal("", Ui.Get(Function() Find(f, "TbxSize").Text))
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T07PART'")
+        RemoveRows()
+    End Sub
+
+    ' PF007 (old menu) lists the items of a D/O and shows the chosen one, from the customer or the
+    ' internal D/O tables; an unknown D/O shows nothing.
+    <Fact>
+    Public Sub PF007_ShowsDOItemsOfBothTypes()
+        UseDatabase()
+        Dim clean = Sub()
+                        For Each t In {"CS_DO", "CS_DO_ITEM", "CS_INTERNAL_DO", "CS_INTERNAL_DO_ITEM"}
+                            Sql("DELETE FROM " & t & " WHERE DO_NO LIKE 'T07%'")
+                        Next
+                    End Sub
+        clean()
+        Sql("INSERT INTO CS_DO (DO_NO, DO_TYPE, CUST_CODE, DO_DATE, DO_FLAG) VALUES ('T07DO1', '1', 'T07C', '2026-01-15', '*')")
+        Sql("INSERT INTO CS_DO_ITEM (DO_NO, ITEM, PACK_NO, SIZE, DO_QTY, DO_WT) VALUES ('T07DO1', 1, 'T07PK1', '1X100', 2, 500), ('T07DO1', 2, 'T07PK2', '1X200', 1, 300)")
+        Sql("INSERT INTO CS_INTERNAL_DO (DO_NO, DO_TYPE, CUST_CODE, DO_DATE) VALUES ('T07DO2', '2', 'T07C2', '2026-01-16')")
+        Sql("INSERT INTO CS_INTERNAL_DO_ITEM (DO_NO, ITEM, PACK_NO, DO_QTY) VALUES ('T07DO2', 1, 'T07PK3', 4)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF007)("NavPF007", nav, True)
+        Ui.Run(Sub() Type(f, "TbxDO_NO", "T07DO1"))
+        Assert.Equal("", Messages())
+        Assert.Equal(2, Ui.Get(Function() f.CboItemNo.Properties.Items.Count))
+        Assert.Equal("T07PK1", Ui.Get(Function() Find(f, "TbxPackNo").Text))
+        Assert.Equal("15/01/2026", Ui.Get(Function() Find(f, "TbxDODate").Text))
+        Assert.True(Ui.Get(Function() DirectCast(Find(f, "ChkDOFlag"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Ui.Run(Sub() f.CboItemNo.SelectedIndex = 1)
+        Assert.Equal("T07PK2", Ui.Get(Function() Find(f, "TbxPackNo").Text))
+        Assert.Equal("300", Ui.Get(Function() Find(f, "TbxDOWt").Text).Split("."c)(0))
+        Ui.Run(Sub()
+                   f.RdoDOType.SelectedIndex = 1
+                   Type(f, "TbxDO_NO", "T07DO2")
+               End Sub)
+        Assert.Equal("T07PK3", Ui.Get(Function() Find(f, "TbxPackNo").Text))
+        Assert.Equal("T07C2", Ui.Get(Function() Find(f, "TbxCustCode").Text))
+        Ui.Run(Sub() Type(f, "TbxDO_NO", "T07NONE"))
+        Assert.Equal("", Messages())
+        Assert.Equal(0, Ui.Get(Function() f.CboItemNo.Properties.Items.Count))
+        Assert.Equal("", Ui.Get(Function() Find(f, "TbxPackNo").Text))
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        clean()
     End Sub
 End Class
