@@ -1,7 +1,8 @@
-' Part 7 jobs driven as a user does them: the productivity record (CSPM), its export (CSPM_EXCEL2),
-' the measurement and plan/actual exports (CSRM58_EXCEL, CSRM63_EXCEL), the label screens (CSR030B-F)
-' and the transaction-data screens PF001-PF010 (PF003/PF006/PF007 from the old MainMenu). Needs MariaDB with db/ loaded, the SQL Server replacement on
-' 127.0.0.1:1433 and a display (xvfb-run). Test rows use keys starting with T07 and are removed.
+' Part 7 jobs driven as a user does them: the productivity record (CSPM), its exports (CSPM_EXCEL,
+' CSPM_EXCEL2), the measurement and plan/actual exports (CSRM58_EXCEL, CSRM63_EXCEL), the label
+' screens (CSR030B-F) and the transaction-data screens PF001-PF010 (PF003/PF006/PF007 from the old
+' MainMenu). Needs MariaDB with db/ loaded, the SQL Server replacement on 127.0.0.1:1433 and a
+' display (xvfb-run). Test rows use keys starting with T07 and are removed.
 Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraNavBar
@@ -471,17 +472,14 @@ Public Class Part7ProductionTests
         RemoveRows()
     End Sub
 
-    ' PF006 fixes the remark of an internal D/O in its own column.
+    ' PF006 (old menu) fixes the remark of an internal D/O in its own column.
     <Fact>
     Public Sub PF006_FixesInternalDORemark()
         UseDatabase()
         Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'")
         Sql("INSERT INTO CS_INTERNAL_DO (DO_NO, REMARK1, CONTRACT_NO) VALUES ('T07DO1', 'OLD', 'T07CT')")
-        Dim f = Ui.Get(Function()
-                           Dim s As New FenvoRix.PF006()
-                           s.Show()
-                           Return s
-                       End Function)
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF006)("NavPF006", nav, True)
         Ui.Run(Sub()
                    f.RdoDOType.SelectedIndex = 1
                    Type(f, "TbxDO_NO", "T07DO1")
@@ -494,6 +492,7 @@ Public Class Part7ProductionTests
         Assert.Equal("T07 NEW", Sql("SELECT REMARK1 FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'"))
         Assert.Equal("T07CT", Sql("SELECT CONTRACT_NO FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'"))
         Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
         Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'")
     End Sub
 
@@ -533,20 +532,147 @@ Public Class Part7ProductionTests
         RemoveRows()
     End Sub
 
-    ' The look-up screens PF002-PF009 open from the menu and look a number up without an error.
-    <Theory>
-    <InlineData("NavPF002", "TbxMAT_NO")>
-    <InlineData("NavPF004", "TbxPLANNING_NO")>
-    <InlineData("NavPF008", "TbxPROCESS_NO")>
-    <InlineData("NavPF009", "TbxPROCESS_NO")>
-    Public Sub PF_LookUpScreensSearchWithoutError(navName As String, box As String)
+    ' PF002 lists the items of a mother coil and shows the chosen one; an unknown coil lists none.
+    <Fact>
+    Public Sub PF002_ShowsMotherCoilItems()
         UseDatabase()
+        RemoveRows()
+        Sql("DELETE FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T07MAT', 'T07SPEC')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE) VALUES ('T07MC3', 'T07MAT', '1X1000XC')")
+        Sql("INSERT INTO CS_MOTHER_COIL_ITEM (MAT_NO, ITEM, IN_DATE, IN_WT) VALUES ('T07MC3', 1, '2026-01-15', 1000)")
+        Sql("INSERT INTO CS_MOTHER_COIL_ITEM (MAT_NO, ITEM, OUT_FLAG, OUT_WT) VALUES ('T07MC3', 2, '*', 400)")
         Dim nav As NavBarItem = Nothing
-        Dim f = OpenFromMenu(Of Form)(navName, nav)
-        Ui.Run(Sub() Type(f, box, "T07NONE"))
+        Dim f = OpenFromMenu(Of FenvoRix.PF002)("NavPF002", nav)
+        Ui.Run(Sub() Type(f, "TbxMAT_NO", "T07MC3"))
         Assert.Equal("", Messages())
+        Assert.Equal(2, Ui.Get(Function() f.CboItemNo.Properties.Items.Count))
+        Assert.Equal("15/01/2026", Ui.Get(Function() Find(f, "TbxInDate").Text))
+        Assert.Equal("T07SPEC", Ui.Get(Function() Find(f, "TbxMatSpec").Text))
+        Assert.False(Ui.Get(Function() DirectCast(Find(f, "ChkOutFlag"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Ui.Run(Sub() f.CboItemNo.SelectedIndex = 1)
+        Assert.True(Ui.Get(Function() DirectCast(Find(f, "ChkOutFlag"), DevExpress.XtraEditors.CheckEdit).Checked))
+        Assert.Equal("400", Ui.Get(Function() Find(f, "TbxOutWt").Text).Split("."c)(0))
+        Ui.Run(Sub() Type(f, "TbxMAT_NO", "T07NONE"))
+        Assert.Equal(0, Ui.Get(Function() f.CboItemNo.Properties.Items.Count))
+        Assert.Equal("", Ui.Get(Function() Find(f, "TbxMatSpec").Text))
         Ui.Run(Sub() f.Close())
         Assert.True(Ui.Get(Function() nav.Enabled))
+        Sql("DELETE FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        RemoveRows()
+    End Sub
+
+    ' PF004 shows a planning with its part's material and its packs by item.
+    <Fact>
+    Public Sub PF004_ShowsPlanningWithItsPacks()
+        UseDatabase()
+        RemoveRows()
+        Sql("DELETE FROM CS_PLANNING_PACK_DETAIL WHERE PLANNING_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T07PART'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T07MAT', 'T07SPEC')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PACK_TYPE) VALUES ('T07PART', 'T07MAT', 'SKID')")
+        Sql("INSERT INTO CS_PLANNING (PLANNING_NO, ORDER_SHEET_NO, PLAN_DATE, CUST_CODE, PART_CODE, SIZE) VALUES ('T07PL1', 'T07OS11', '2026-01-15', 'T07C', 'T07PART', '1X100XC')")
+        Sql("INSERT INTO CS_PLANNING_PACK_DETAIL (PLANNING_NO, ITEM, PACK_NO, QTY, WT) VALUES ('T07PL1', 1, 'T07PK1', 2, 500), ('T07PL1', 2, 'T07PK2', 1, 250)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF004)("NavPF004", nav)
+        Ui.Run(Sub() Type(f, "TbxPLANNING_NO", "T07PL1"))
+        Assert.Equal("", Messages())
+        Assert.Equal("15/01/2026", Ui.Get(Function() Find(f, "TbxPlanDate").Text))
+        Assert.Equal("T07SPEC", Ui.Get(Function() Find(f, "TbxMatSpec").Text))
+        Assert.Equal("SKID", Ui.Get(Function() Find(f, "TbxPackType").Text))
+        Assert.Equal("T07PK1", Ui.Get(Function() Find(f, "TbxPack1").Text))
+        Assert.Equal("T07PK2", Ui.Get(Function() Find(f, "TbxPack2").Text))
+        Assert.Equal("", Ui.Get(Function() Find(f, "TbxPack3").Text))
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        Sql("DELETE FROM CS_PLANNING_PACK_DETAIL WHERE PLANNING_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T07PART'")
+        RemoveRows()
+    End Sub
+
+    ' PF008 shows a process of each kind from its own table, with the coil's material.
+    <Fact>
+    Public Sub PF008_ShowsEachKindOfProcess()
+        UseDatabase()
+        RemoveRows()
+        Dim kinds = {"CS_SPLITTED_PACK", "CS_CLAIM", "CS_TRANSFER", "CS_SCRAP", "CS_EXTERNAL_CUT", "CS_RECUT"}
+        Dim types = {"4", "5", "5", "5", "8", "6"}
+        Dim clean = Sub()
+                        For Each t In kinds
+                            Sql("DELETE FROM " & t & " WHERE PROCESS_NO LIKE 'T07%'")
+                        Next
+                        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
+                    End Sub
+        clean()
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T07MAT', 'T07SPEC')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE) VALUES ('T07MC1', 'T07MAT')")
+        For i = 0 To 5
+            ' External cut and recut take the material from the coil.
+            Sql("INSERT INTO " & kinds(i) & " (PROCESS_NO, PROCESS_TYPE, PROCESS_DATE, COIL_NO, CUST_CODE" & If(i < 4, ", MAT_CODE", "") & ") VALUES ('T07PR" & i & "', '" & types(i) & "', '2026-01-15', 'T07MC1', 'T07C'" & If(i < 4, ", 'T07MAT'", "") & ")")
+        Next
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF008)("NavPF008", nav)
+        For i = 0 To 5
+            Dim kind = i
+            Ui.Run(Sub()
+                       f.RdoProcessType.SelectedIndex = kind
+                       Type(f, "TbxPROCESS_NO", "T07PR" & kind)
+                   End Sub)
+            Assert.Equal("", Messages())
+            Assert.Equal("T07MC1", Ui.Get(Function() Find(f, "TbxCoilNo").Text))
+            Assert.Equal("T07SPEC", Ui.Get(Function() Find(f, "TbxMatSpec").Text))
+            Assert.Equal("15/01/2026", Ui.Get(Function() Find(f, "TbxProcessDate").Text))
+        Next
+        ' A number of another kind is not found.
+        Ui.Run(Sub() Type(f, "TbxPROCESS_NO", "T07PR0"))
+        Assert.Equal("", Ui.Get(Function() Find(f, "TbxCoilNo").Text))
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        clean()
+        RemoveRows()
+    End Sub
+
+    ' PF009 lists the items of a spec/size change and shows the chosen one.
+    <Fact>
+    Public Sub PF009_ShowsSpecChangeItems()
+        UseDatabase()
+        Sql("DELETE FROM CS_CHG_SPEC_SIZE_FG WHERE PROCESS_NO LIKE 'T07%'")
+        Sql("INSERT INTO CS_CHG_SPEC_SIZE_FG (PROCESS_NO, ITEM, PROCESS_DATE, PACK_NO, OLD_SIZE, NEW_SIZE) VALUES ('T07PR9', 1, '2026-01-15', 'T07PK1', '1X100', '1X90'), ('T07PR9', 2, '2026-01-15', 'T07PK2', '1X200', '1X190')")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.PF009)("NavPF009", nav)
+        Ui.Run(Sub() Type(f, "TbxPROCESS_NO", "T07PR9"))
+        Assert.Equal("", Messages())
+        Assert.Equal(2, Ui.Get(Function() f.CboItemNo.Properties.Items.Count))
+        Assert.Equal("T07PK1", Ui.Get(Function() Find(f, "TbxPackNo").Text))
+        Assert.Equal("1X90", Ui.Get(Function() Find(f, "TbxNewSize").Text))
+        Ui.Run(Sub() f.CboItemNo.SelectedIndex = 1)
+        Assert.Equal("T07PK2", Ui.Get(Function() Find(f, "TbxPackNo").Text))
+        Assert.Equal("1X200", Ui.Get(Function() Find(f, "TbxOldSize").Text))
+        Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
+        Sql("DELETE FROM CS_CHG_SPEC_SIZE_FG WHERE PROCESS_NO LIKE 'T07%'")
+    End Sub
+
+    ' CSR030E's A4 button prints the temp labels of the job on A4 sheets.
+    <Fact>
+    Public Sub CSR030E_A4PreviewsTheTempLabelsOfTheJob()
+        UseDatabase()
+        RemoveRows()
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, REMAIN_QTY, REMAIN_WT) VALUES ('T07TM1', 'T07OS6', '1', 1, 250), ('T07TM2', 'T07OS6', '1', 1, 200), ('T07TM3', 'T07OS6', '2', 1, 100)")
+        Dim nav As NavBarItem = Nothing
+        Dim f = OpenFromMenu(Of FenvoRix.CSR030E)("NavCSR030E", nav)
+        Ui.Run(Sub()
+                   Find(f, "TbxOrderSheetNo").Text = "T07OS6"
+                   Find(f, "TbxJobNo").Text = "1"
+               End Sub)
+        Assert.Equal("Print Preview - CSR030C_TEMP_LABEL_A4 Page 1 of 1", Preview(f, "BtnPreviewA4"))
+        Assert.Equal("", Messages())
+        Ui.Run(Sub() f.Close())
+        RemoveRows()
     End Sub
 
     ' CSR038 shows its Crystal report for the typed coil number in its mini viewer.
