@@ -450,16 +450,19 @@ Public Class Part7ProductionTests
         RemoveRows()
     End Sub
 
-    ' PF005 writes the fixed order no and part code of a pack.
+    ' PF005 shows a pack with its coils and writes its fixed order no and part code; no pack no is refused.
     <Fact>
     Public Sub PF005_FixesPackOrderAndPartCode()
         UseDatabase()
         RemoveRows()
         Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, ORDER_NO, PART_CODE) VALUES ('T07PK9', 'T07OS9', '1', 'OLDPO', 'OLDPART')")
+        Sql("INSERT INTO CS_COIL_DETAIL (COIL_NO, PACK_NO, QTY, WT) VALUES ('T07PK9-1', 'T07PK9', 1, 0.5), ('T07PK9-2', 'T07PK9', 1, 0.5)")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.PF005)("NavPF005", nav)
         Ui.Run(Sub() Type(f, "TbxPACK_NO", "T07PK9"))
         Assert.Equal("OLDPO", Ui.Get(Function() Find(f, "TbxOrderNo").Text))
+        ' The search box holds a grid of the same name, so the screen's own is taken.
+        Assert.Equal(2, Ui.Get(Function() DirectCast(f.GridControl1.MainView, GridView).RowCount))
         Ui.Run(Sub()
                    Find(f, "TbxOrderNo").Text = "T07PO"
                    Find(f, "TbxPartCode").Text = "T07PART"
@@ -468,18 +471,42 @@ Public Class Part7ProductionTests
         Assert.Equal("T07PO", Sql("SELECT ORDER_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T07PK9'"))
         Assert.Equal("T07PART", Sql("SELECT PART_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T07PK9'"))
         Assert.Equal("T07PO", Ui.Get(Function() Find(f, "TbxOrderNo").Text))
+        Assert.Contains("Save Data Completed.", Messages())
+        Ui.Run(Sub()
+                   Find(f, "TbxPACK_NO").Text = ""
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [Pack No.] Before Save.", Messages())
         Ui.Run(Sub() f.Close())
+        Assert.True(Ui.Get(Function() nav.Enabled))
         RemoveRows()
     End Sub
 
-    ' PF006 (old menu) fixes the remark of an internal D/O in its own column.
+    ' PF006 (old menu) fixes the header of a customer D/O, its date kept through the dd/mm/yyyy box, and
+    ' the remark of an internal D/O in its own column; no D/O no is refused.
     <Fact>
-    Public Sub PF006_FixesInternalDORemark()
+    Public Sub PF006_FixesDOHeaderOfBothTypes()
         UseDatabase()
-        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'")
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_DO WHERE DO_NO LIKE 'T07%'")
+        Sql("INSERT INTO CS_DO (DO_NO, DO_DATE, REMARKS, SEND_REM) VALUES ('T07DO3', '2026-01-15', 'OLD', 'OLDSEND')")
         Sql("INSERT INTO CS_INTERNAL_DO (DO_NO, REMARK1, CONTRACT_NO) VALUES ('T07DO1', 'OLD', 'T07CT')")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.PF006)("NavPF006", nav, True)
+        Ui.Run(Sub()
+                   f.RdoDOType.SelectedIndex = 0
+                   Type(f, "TbxDO_NO", "T07DO3")
+               End Sub)
+        Assert.Equal("OLDSEND", Ui.Get(Function() Find(f, "TbxSendRem").Text))
+        Assert.Equal("15/01/2026", Ui.Get(Function() Find(f, "TbxDODate").Text))
+        Ui.Run(Sub()
+                   Find(f, "TbxSendRem").Text = "T07 SEND"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Save Data Completed.", Messages())
+        Assert.Equal("T07 SEND", Sql("SELECT SEND_REM FROM CS_DO WHERE DO_NO = 'T07DO3'"))
+        Assert.Equal("OLD", Sql("SELECT REMARKS FROM CS_DO WHERE DO_NO = 'T07DO3'"))
+        Assert.Equal(New Date(2026, 1, 15), CDate(Sql("SELECT DO_DATE FROM CS_DO WHERE DO_NO = 'T07DO3'")))
         Ui.Run(Sub()
                    f.RdoDOType.SelectedIndex = 1
                    Type(f, "TbxDO_NO", "T07DO1")
@@ -491,12 +518,19 @@ Public Class Part7ProductionTests
                End Sub)
         Assert.Equal("T07 NEW", Sql("SELECT REMARK1 FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'"))
         Assert.Equal("T07CT", Sql("SELECT CONTRACT_NO FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'"))
+        Ui.Run(Sub()
+                   Find(f, "TbxDO_NO").Text = ""
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [D/O No.] Before Save.", Messages())
         Ui.Run(Sub() f.Close())
         Assert.True(Ui.Get(Function() nav.Enabled))
-        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'T07DO1'")
+        Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO LIKE 'T07%'")
+        Sql("DELETE FROM CS_DO WHERE DO_NO LIKE 'T07%'")
     End Sub
 
-    ' The pack export of CSPM_EXCEL lists the good and scrap packs of a job cut in the period.
+    ' The pack export of CSPM_EXCEL lists the good and scrap packs of a job cut in the period and writes
+    ' them to the chosen file; a blank date is refused.
     <Fact>
     Public Sub CSPM_EXCEL_SearchListsPacksOfJobsCut()
         UseDatabase()
@@ -526,6 +560,12 @@ Public Class Part7ProductionTests
         Dim cells = Export(f, "BtnExport")
         Assert.Contains("T07PK1", cells)
         Assert.Contains("T07PK2", cells)
+        ' A blank date is refused.
+        Ui.Run(Sub()
+                   Find(f, "TbxEDATE").Text = ""
+                   Click(f, "BtnSearch")
+               End Sub)
+        Assert.Contains("Please input Date.", Messages())
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T07MAT'")
         Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC = 'T07SPEC'")
