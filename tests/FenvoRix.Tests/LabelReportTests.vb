@@ -6,8 +6,8 @@ Imports DevExpress.XtraReports.UI
 ' A label report filled by its screen's own query, as a user prints it: [CSR030] opened from
 ' MainMenu1, a coil's MAT NO typed as the range, PREVIEW 2D clicked. The preview of
 ' CSR030_MAT_LABEL_2D must show that coil's values, its DataMatrix picture and, at the BOI branch,
-' the BOI mark; the same for CSR030B_PACK_LABEL_2D from [CSR030B]. Needs MariaDB with db/ loaded, the SQL Server replacement on 127.0.0.1:1433, and a
-' display.
+' the BOI mark; the same for CSR030B_PACK_LABEL_2D from [CSR030B]. Needs MariaDB with db/ loaded,
+' the SQL Server replacement on 127.0.0.1:1433, and a display.
 <Collection("Configuration")>
 Public Class LabelReportTests
 
