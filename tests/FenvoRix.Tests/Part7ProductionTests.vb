@@ -35,6 +35,7 @@ Public Class Part7ProductionTests
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T07%'")
         Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T07%'")
         Sql("DELETE FROM LORROZA_FACTORY_BOI.dbo.CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T07%'")
+        Sql("DELETE FROM LORROZA_FACTORY_BOI.dbo.CS_FINISH_GOODS WHERE ORDER_SHEET_NO LIKE 'T07%'")
     End Sub
 
     Private Shared Sub Type(f As Form, name As String, value As String)
@@ -98,6 +99,9 @@ Public Class Part7ProductionTests
         Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, MAT_SPEC, SIZE) VALUES ('T07OS1', '1', 'T07SPEC', '1X100XC')")
         ' A sheet number not starting with OS has its weights read from the BOI database.
         Sql("INSERT INTO LORROZA_FACTORY_BOI.dbo.CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, BEFORE_WT) VALUES ('T07OS1', '1', 1000)")
+        ' Defects are the job's packs in store 01C3; scrap is its SCR and RTN packs, named from the sheet.
+        Sql("INSERT INTO LORROZA_FACTORY_BOI.dbo.CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, WH_CODE, IN_WT) VALUES " &
+            "('T07DF1', 'T07OS1', '1', '01C3', 30), ('SCR7OS1-1', 'T07OS1', '1', '01', 20), ('RTN7OS1-1', 'T07OS1', '1', '01', 5)")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.CSPM)("NavCSPM", nav)
         Assert.False(Ui.Get(Function() nav.Enabled))
@@ -117,6 +121,8 @@ Public Class Part7ProductionTests
                End Sub)
         Assert.Equal("", Messages())
         Assert.Equal("1000", Ui.Get(Function() Find(f, "TbxCoilWt").Text).Split("."c)(0))
+        Assert.Equal("30", Ui.Get(Function() Find(f, "TbxDefectWeight").Text).Split("."c)(0))
+        Assert.Equal("25", Ui.Get(Function() Find(f, "tbxScrapWeight").Text).Split("."c)(0))
         ' Breakdown and packing count into the actual time: 0:30 + 1:30 + 0:20 + 0:20.
         Assert.Equal("0:20", Ui.Get(Function() Find(f, "TbxPackingTime").Text))
         Assert.Equal("0:20", Ui.Get(Function() Find(f, "TbxBreakDownTime").Text))
