@@ -154,24 +154,32 @@ Public Class Part7ProductionTests
         RemoveRows()
     End Sub
 
-    ' Save needs the machine; nothing is written without it.
+    ' An unknown order sheet is refused; a sheet starting with OS is read from this database; Save
+    ' needs the machine and nothing is written without it.
     <Fact>
-    Public Sub CSPM_SaveWithoutMachineIsRefused()
+    Public Sub CSPM_UnknownSheetAndSaveWithoutMachineAreRefused()
         UseDatabase()
         RemoveRows()
-        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO) VALUES ('T07OS1', '1')")
-        Sql("INSERT INTO LORROZA_FACTORY_BOI.dbo.CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, BEFORE_WT) VALUES ('T07OS1', '1', 1000)")
+        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = 'OST07A'")
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, BEFORE_WT) VALUES ('OST07A', '1', 800)")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.CSPM)("NavCSPM", nav)
+        Ui.Run(Sub() Type(f, "TbxOrderSheetNo", "T07NONE"))
+        Assert.Contains("This [Order Sheet No.]not Found.", Messages())
+        Assert.Equal(0, Ui.Get(Function() DirectCast(Find(f, "CboJobNo"), DevExpress.XtraEditors.ComboBoxEdit).Properties.Items.Count))
         Ui.Run(Sub()
-                   Type(f, "TbxOrderSheetNo", "T07OS1")
+                   Type(f, "TbxOrderSheetNo", "OST07A")
                    Type(f, "CboJobNo", "1")
+               End Sub)
+        Assert.Equal("800", Ui.Get(Function() Find(f, "TbxCoilWt").Text).Split("."c)(0))
+        Ui.Run(Sub()
                    Find(f, "CboCutMachine").Text = ""
                    Click(f, "BtnSave")
                End Sub)
         Assert.Contains("Please Fill [Machine] before Save.", Messages())
-        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'T07OS1'")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_PLANNING_MANAGEMENT WHERE ORDER_SHEET_NO = 'OST07A'")))
         Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = 'OST07A'")
         RemoveRows()
     End Sub
 
