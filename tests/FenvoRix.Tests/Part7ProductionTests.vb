@@ -779,32 +779,14 @@ Public Class Part7ProductionTests
         UseDatabase()
         RemoveRows()
         Sql("INSERT INTO CS_PLANNING_MESUREMENT (ORDER_SHEET_NO, JOB_NO, ITEM, PACK_NO, PART_CODE, ACTUAL_CUT_DATE) VALUES ('T07OS3', '1', 1, 'T07PK3', 'T07PART', '2026-01-15')")
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "T07-" & Guid.NewGuid.ToString("N") & ".xls")
         Dim nav As NavBarItem = Nothing
         Dim f = OpenFromMenu(Of FenvoRix.CSRM58_EXCEL)("NavCSRM58", nav)
         Ui.Run(Sub()
                    Find(f, "TbxBDATE").Text = "15/01/2026"
                    Find(f, "TbxEDATE").Text = "15/01/2026"
                    Click(f, "BtnSearch")
-                   f.SaveFileDialog1.FileName = path
                End Sub)
-        ' The save dialog is answered with its own Save button, the file name already in it.
-        Dim onShown As Action(Of Form) = Nothing
-        onShown = Sub(shown)
-                      Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().FullName.Contains("DialogForm") AndAlso o.Visible)
-                      If d Is Nothing Then
-                          Ui.WhenShown(Of Form)(onShown)
-                      ElseIf d.AcceptButton IsNot Nothing Then
-                          d.AcceptButton.PerformClick()
-                      Else
-                          d.DialogResult = DialogResult.Cancel
-                      End If
-                  End Sub
-        Ui.WhenShown(Of Form)(onShown)
-        Ui.Run(Sub() Click(f, "BtnExport"))
-        Assert.Contains("Export Completed.", Messages())
-        Assert.True(IO.File.Exists(path))
-        IO.File.Delete(path)
+        Assert.Contains("T07PK3", Export(f, "BtnExport"))
         Ui.Run(Sub() f.Close())
         RemoveRows()
     End Sub
