@@ -182,7 +182,7 @@ Partial Class CSP24
         Me.RdoType.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
         Me.RdoType.Properties.Appearance.Options.UseBackColor = True
         Me.RdoType.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
-        Me.RdoType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("1", "1 F/G"), New DevExpress.XtraEditors.Controls.RadioGroupItem("2", "2 M/C")})
+        Me.RdoType.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("1", "1 M/C"), New DevExpress.XtraEditors.Controls.RadioGroupItem("2", "2 F/G")})
         Me.RdoType.Size = New System.Drawing.Size(153, 31)
         Me.RdoType.TabIndex = 27
         '

@@ -56,6 +56,7 @@ Public Class Part8DeliveryTests
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T08M'")
         Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T08W'")
         Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T08C'")
+        Sql("DELETE FROM CS_DIRECT_DELI WHERE USER_ID = 'T08USER'")
     End Sub
 
     Private Shared Function Sql(text As String) As Object
@@ -88,6 +89,29 @@ Public Class Part8DeliveryTests
                           Call New NavBarItemLink(nav).PerformClick()
                           Assert.False(nav.Enabled)
                           Return Application.OpenForms.OfType(Of T)().Single()
+                      End Function)
+    End Function
+
+    ' Clicks the screen's own button of that name (its report viewer has a BtnView and a BtnClear too).
+    Private Shared Sub ClickOwn(f As Form, name As String)
+        DirectCast(f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), IButtonControl).PerformClick()
+    End Sub
+
+    ' Brings the tab page of the screen's report to the front, as the user does, clicks its view button
+    ' and goes back to the first page.
+    Private Shared Sub View(f As Form, page As String, button As String)
+        Dim tabs = DirectCast(Find(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl)
+        tabs.SelectedTabPage = DirectCast(Find(f, page), DevExpress.XtraTab.XtraTabPage)
+        ClickOwn(f, button)
+        tabs.SelectedTabPageIndex = 0
+    End Sub
+
+    ' What the screen's report viewer shows: the report's name, then each parameter as "name = value".
+    Private Shared Function Shown(f As Form, viewer As String) As String
+        Return Ui.Get(Function()
+                          Dim mini = Find(f, viewer)
+                          Dim v = DirectCast(mini.GetType().GetProperty("CrystalReportViewer1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(mini), Control)
+                          Return v.Text
                       End Function)
     End Function
 
@@ -273,8 +297,57 @@ Public Class Part8DeliveryTests
         Assert.Equal("", Messages())
         Dim packs = Ui.Get(Function() f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("PACK_NO").ToString()).OrderBy(Function(x) x).ToArray())
         Assert.Equal({"T08P001", "T08P002"}, packs)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T08CSSM001.xls")
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Ui.Run(Sub() Click(f, "BtnExcel"))
+        Assert.Equal("Export Completed.", Messages())
+        Assert.True(IO.File.ReadAllBytes(file).Length > 0)
     End Sub
-    ' CSCPO: a customer P/O of two lines is saved under a new number.
+
+    ' CSP29: without a from date the view is refused; the average scrap of a period is exported.
+    <Fact>
+    Public Sub CSP29_ExportsAverageScrap()
+        Dim f = OpenFrom(Of FenvoRix.CSP29)(Menu1(), "NavCSP29")
+        Messages()
+        Ui.Run(Sub() Click(f, "BtnView"))
+        Assert.Equal("PLEASE INPUT FROM DATE", Messages())
+        Ui.Run(Sub()
+                   Find(f, "TbxFromDate").Text = FenvoRix.DateFunction.THDateNow()
+                   Find(f, "TbxToDate").Text = FenvoRix.DateFunction.THDateNow()
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T08CSP29.xls")
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Ui.Run(Sub() Click(f, "BtnExcel"))
+        Assert.Equal("Export Completed.", Messages())
+        Assert.True(IO.File.ReadAllBytes(file).Length > 0)
+    End Sub
+
+    ' CSP30: the D/O master sheet of today lists the customer's D/O and prints it as a preview.
+    <Fact>
+    Public Sub CSP30_ListsAndPrintsDoMasterSheet()
+        Dim doNo = MakeDo("T08P001", "T08P002")
+        Dim f = OpenFrom(Of FenvoRix.CSP30)(Menu1(), "NavCSP30")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "TbxCustCode").Text = "T08C"
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal(doNo & " 2", Ui.Get(Function() f.DataTable1.Rows(0)("DO_NO").ToString() & " " & f.DataTable1.Rows(0)("ITEMS").ToString()))
+        Dim preview = Ui.Get(Function()
+                                 Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+                                 Click(f, "BtnPrint")
+                                 Return Application.OpenForms.Cast(Of Form)().Except(before).Single()
+                             End Function)
+        Assert.Equal("LinkPreviewForm", preview.GetType().Name)
+        Ui.Run(Sub() preview.Close())
+    End Sub
+    ' CSCPO: a customer P/O of two lines is saved under a new number and found again by it; an
+    ' unknown customer is refused.
     <Fact>
     Public Sub CSCPO_SavesCustomerPOWithTwoLines()
         Sql("INSERT INTO CS_PART_CODE (PART_CODE, PART_NO, MAT_CODE, LAST_SIZE) VALUES ('T08PC1', 'T08PN1', 'T08M', '1X100X200')")
@@ -307,8 +380,17 @@ Public Class Part8DeliveryTests
         Dim no = Ui.Get(Function() Find(f, "TbxCUST_PO_NO").Text)
         Assert.StartsWith("CPO", no)
         Assert.Equal(30, CInt(Sql("SELECT SUM(QTY) FROM CS_CUST_PO_ITEM WHERE CUST_PO_NO = '" & no & "' AND PART_CODE = 'T08PC1' AND AMOUNT = 10000")))
+        Ui.Run(Sub()
+                   ClickOwn(f, "BtnClear")
+                   Type(f, "TbxCUST_PO_NO", no)
+               End Sub)
+        Assert.Equal(2, Ui.Get(Function() f.DataTable1.Rows.Count))
+        Assert.Equal("T08REF", Ui.Get(Function() Find(f, "TbxCustPoRefNo").Text))
+        Ui.Run(Sub() Type(f, "TbxCustCode", "T08NONE"))
+        Assert.Equal("This Customer not Found.", Messages())
     End Sub
-    ' CSSMTM: a temporary D/O notes two pallets without taking them out of stock.
+    ' CSSMTM: a temporary D/O notes two pallets without taking them out of stock; it is viewed (and
+    ' the list of a period), reloaded by its number and cancelled.
     <Fact>
     Public Sub CSSMTM_SavesTemporaryDoWithoutMovingStock()
         Dim f = OpenFrom(Of FenvoRix.CSSMTM)(Menu1(), "NavCSSMTM")
@@ -326,9 +408,27 @@ Public Class Part8DeliveryTests
         Assert.StartsWith("TT", no)
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_DO_TEMP_ITEM WHERE DO_NO = '" & no & "'")))
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG = '*' AND PACK_NO LIKE 'T08P%'")))
+        Ui.Run(Sub() View(f, "XtraTabPage2", "BtnView"))
+        Assert.Contains("doNoTo = " & no, Shown(f, "ReportViewerMini1"))
+        Ui.Run(Sub()
+                   Find(f, "TbxFromDate").Text = FenvoRix.DateFunction.THDateNow()
+                   Find(f, "TbxToDate").Text = FenvoRix.DateFunction.THDateNow()
+                   View(f, "XtraTabPage3", "BtnView2")
+               End Sub)
+        Assert.Contains("BDATE = " & Date.Today.ToString("yyyy"), Shown(f, "ReportViewerMini2"))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   ClickOwn(f, "BtnClear")
+                   Type(f, "TbxDONo", no)
+               End Sub)
+        Assert.Equal(2, Ui.Get(Function() f.DataTable1.Rows.Count))
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO_TEMP WHERE DO_NO = '" & no & "'"))
     End Sub
 
-    ' CSSMDO3: a D/O of a mother coil takes the coil out of stock; the D/O reloads with it.
+    ' CSSMDO3: a D/O of a mother coil takes the coil out of stock; the D/O reloads with it, and its
+    ' cancel puts the coil back.
     <Fact>
     Public Sub CSSMDO3_SavesCoilDeliveryAndReloadsIt()
         Dim f = OpenFrom(Of FenvoRix.CSSMDO3)(Menu1(), "NavCSSMDO3")
@@ -347,9 +447,15 @@ Public Class Part8DeliveryTests
                    Type(f, "TbxDONo", no)
                End Sub)
         Assert.Equal("T08MAT1", Ui.Get(Function() f.DataTable1.Rows(0)("PALLETE_NO").ToString()))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO WHERE DO_NO = '" & no & "'"))
+        Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
 
-    ' CSSMTF1: a transfer of a mother coil (internal D/O type 1) is saved; a coil already out is not found.
+    ' CSSMTF1: a transfer of a mother coil (internal D/O type 1) is saved; a coil already out is not
+    ' found; the transfer, looked up again, is cancelled and the coil is back.
     <Fact>
     Public Sub CSSMTF1_TransfersCoilOnce()
         Dim f = OpenFrom(Of FenvoRix.CSSMTF1)(Menu1(), "NavCSSMTF1")
@@ -369,8 +475,16 @@ Public Class Part8DeliveryTests
                    Type(f, "GTbxMatNo", "T08MAT1")
                End Sub)
         Assert.Contains("not Found", Messages())
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   Type(f, "TbxTransferNo", no)
+                   Click(f, "BtnCancel")
+               End Sub)
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
-    ' CSPD: a coil is delivered directly: it becomes a pack of the process, already out, and the coil is used up.
+    ' CSPD: a coil is delivered directly: it becomes a pack of the process, already out, and the coil is
+    ' used up; the delivery is viewed, then cancelled: the pack is gone and the coil back.
     <Fact>
     Public Sub CSPD_DeliversCoilDirectly()
         Sql("UPDATE CS_MOTHER_COIL SET P_REMAIN_WT = REMAIN_WT, COMMODITY = 'T08' WHERE MAT_NO = 'T08MAT1'")
@@ -389,13 +503,29 @@ Public Class Part8DeliveryTests
         Assert.Equal(3000, CInt(Sql("SELECT OUT_WT FROM CS_FINISH_GOODS WHERE IN_NO = '" & no & "' AND OUT_FLAG = '*' AND MAT_NO = 'T08MAT1'")))
         Assert.Equal(0, CInt(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
         Assert.Equal(no, CStr(Sql("SELECT OUT_NO FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO = 'T08MAT1'")))
+        Ui.Run(Sub() View(f, "XtraTabPage2", "BtnView"))
+        Assert.Contains("INNo = " & no, Shown(f, "ReportViewerMini1"))
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Equal("Data Cancel Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DIRECT_DELI WHERE PROCESS_NO = '" & no & "'"))
+        Assert.Equal(3000, CInt(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & no & "'")))
     End Sub
-    ' CSP08D (code written after CSP08): a truck-charge D/O of two packs is saved under the number typed,
-    ' with the packs' warehouse; without a customer it is refused.
+    ' CSP08 and CSP08D (its code written after CSP08): a D/O of two packs is saved under the number
+    ' typed, with the packs' warehouse; without a customer it is refused.
+    <Fact>
+    Public Sub CSP08_SavesDoOfTwoPacksAndRefusesWithoutCustomer()
+        PackDo(Of FenvoRix.CSP08)("NavCSP08")
+    End Sub
+
     <Fact>
     Public Sub CSP08D_SavesDoOfTwoPacksAndRefusesWithoutCustomer()
+        PackDo(Of FenvoRix.CSP08D)("NavCSP08D")
+    End Sub
+
+    Private Sub PackDo(Of T As Form)(link As String)
         Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T08W', 'T08 WH')")
-        Dim f = OpenFrom(Of FenvoRix.CSP08D)(Menu1(), "NavCSP08D")
+        Dim f = OpenFrom(Of T)(Menu1(), link)
         Messages()
         Ui.Run(Sub()
                    Type(f, "TbxDONo", "T08DO1")
@@ -477,40 +607,65 @@ Public Class Part8DeliveryTests
         Assert.Contains("Data Cancelled.", Messages())
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08OLD1'")))
     End Sub
-    ' CSP24: a coil transfer (internal D/O type 1, as CSSMTF1 saves it) is posted with a delivery date
-    ' later than its D/O date, in the same month.
+    ' CSP24: each transfer is found under the type a user picks for it, M/C for a coil transfer
+    ' (CSSMTF1) and F/G for a pallet transfer (CSSMTF2); the coil transfer is posted with a delivery
+    ' date later than its D/O date, in the same month, and the posting is undone.
     <Fact>
-    Public Sub CSP24_PostsInternalDo()
-        Dim no As String
+    Public Sub CSP24_FindsTransfersByTypeAndPostsThem()
         Dim doDate = If(Date.Today.Day = 1, Date.Today, Date.Today.AddDays(-1))
-        Using conn As New SqlConnection(ConnText)
-            conn.Open()
-            Dim h As New SqlCommand("CS_IDO2_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
-            h.Parameters.AddWithValue("@P_DO_DATE", doDate)
-            h.Parameters.AddWithValue("@P_CUST_CODE", "T08C")
-            h.Parameters.AddWithValue("@P_USER_ID", "T08USER")
-            h.Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
-            h.ExecuteNonQuery()
-            no = CStr(h.Parameters("@P_OUT_DO_NO").Value)
-            Dim d As New SqlCommand("CS_IDO2_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
-            d.Parameters.AddWithValue("@P_DO_NO", no)
-            d.Parameters.AddWithValue("@P_ITEM", "1")
-            d.Parameters.AddWithValue("@P_MAT_NO", "T08MAT1")
-            d.Parameters.AddWithValue("@P_USER_ID", "T08USER")
-            d.ExecuteNonQuery()
-        End Using
+        Dim transfer = Function(kind As String, item As String, key As String, value As String) As String
+                           Using conn As New SqlConnection(ConnText)
+                               conn.Open()
+                               Dim h As New SqlCommand("CS_" & kind & "_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
+                               h.Parameters.AddWithValue("@P_DO_DATE", doDate)
+                               h.Parameters.AddWithValue("@P_CUST_CODE", "T08C")
+                               h.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+                               h.Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
+                               h.ExecuteNonQuery()
+                               Dim no = CStr(h.Parameters("@P_OUT_DO_NO").Value)
+                               Dim d As New SqlCommand("CS_" & kind & "_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
+                               d.Parameters.AddWithValue("@P_DO_NO", no)
+                               d.Parameters.AddWithValue("@P_ITEM", item)
+                               d.Parameters.AddWithValue(key, value)
+                               d.Parameters.AddWithValue("@P_USER_ID", "T08USER")
+                               d.ExecuteNonQuery()
+                               Return no
+                           End Using
+                       End Function
+        Dim coils = transfer("IDO2", "1", "@P_MAT_NO", "T08MAT1")
+        Dim packs = transfer("IDO", "1", "@P_PACK_NO", "T08P001")
         Dim f = OpenFrom(Of FenvoRix.CSP24)(Menu1(), "NavCSP24")
+        Dim pick = Sub(caption As String)
+                       Dim r = DirectCast(Find(f, "RdoType"), DevExpress.XtraEditors.RadioGroup)
+                       r.SelectedIndex = Enumerable.Range(0, r.Properties.Items.Count).Single(Function(i) r.Properties.Items(i).Description.Contains(caption))
+                   End Sub
         Messages()
         Ui.Run(Sub()
-                   Type(f, "TbxDONo", no)
+                   pick("F/G")
+                   Type(f, "TbxDONo", packs)
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal("T08P001", Ui.Get(Function() f.DataTable1.Rows(0)("PACK_NO").ToString()))
+        Ui.Run(Sub()
+                   pick("M/C")
+                   Type(f, "TbxDONo", coils)
                    Type(f, "TbxDeliveryDate", doDate.AddDays(1).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
                    Click(f, "BtnSave")
                End Sub)
-        Assert.Contains("Data Save Completed.", Messages())
-        Assert.Equal("*", Sql("SELECT DO_FLAG FROM CS_INTERNAL_DO WHERE DO_NO = '" & no & "'"))
+        Assert.Equal("Data Save Completed.", Messages())
+        Assert.Equal("*", Sql("SELECT DO_FLAG FROM CS_INTERNAL_DO WHERE DO_NO = '" & coils & "'"))
         Assert.False(IsDBNull(Sql("SELECT OUT_DATE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", coils)
+                   Click(f, "BtnCancel")
+               End Sub)
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_INTERNAL_DO WHERE DO_NO = '" & coils & "'")))
+        Assert.True(IsDBNull(Sql("SELECT OUT_DATE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
-    ' CSSMDO4: a special-case D/O (type 3) of lines as typed; a line naming a pack takes its weight out of it.
+    ' CSSMDO4: a special-case D/O (type 3) of lines as typed; a line naming a pack takes its weight out
+    ' of it, and gets it back when the D/O, looked up again, is cancelled. The D/O is viewed.
     <Fact>
     Public Sub CSSMDO4_SavesSpecialDoOfTypedLines()
         Dim f = OpenFrom(Of FenvoRix.CSSMDO4)(Menu1(), "NavCSSMDO4")
@@ -530,9 +685,19 @@ Public Class Part8DeliveryTests
         Assert.Equal("3", CStr(Sql("SELECT DO_TYPE FROM CS_DO WHERE DO_NO = '" & no & "'")))
         Assert.Equal(400, CInt(Sql("SELECT SUM(DO_WT) FROM CS_DO_ITEM WHERE DO_NO = '" & no & "'")))
         Assert.Equal(300, CInt(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P001'")))
+        Ui.Run(Sub() View(f, "XtraTabPage2", "BtnView"))
+        Assert.Contains("doNoTo = " & no, Shown(f, "ReportViewerMini1"))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", no)
+                   Click(f, "BtnCancel")
+               End Sub)
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO WHERE DO_NO = '" & no & "'"))
+        Assert.Equal(500, CInt(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P001'")))
     End Sub
 
-    ' CSSMDO2: a subcon D/O of consigned pallets is saved as consigned.
+    ' CSSMDO2: a subcon D/O of consigned pallets is saved as consigned, viewed and cancelled.
     <Fact>
     Public Sub CSSMDO2_SavesSubconDo()
         Sql("UPDATE CS_FINISH_GOODS SET CONSIGN_FLAG = '*' WHERE PACK_NO LIKE 'T08P%'")
@@ -550,6 +715,13 @@ Public Class Part8DeliveryTests
         Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
         Assert.Equal("*", Sql("SELECT CONSIGN_FLAG FROM CS_DO WHERE DO_NO = '" & no & "'"))
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_NO = '" & no & "'")))
+        Ui.Run(Sub() View(f, "XtraTabPage2", "BtnView"))
+        Assert.Contains("doNoTo = " & no, Shown(f, "ReportViewerMini1"))
+        Ui.MessageAnswer = DialogResult.Yes
+        Ui.Run(Sub() Click(f, "BtnCancel"))
+        Assert.Contains("Data Cancelled.", Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO WHERE DO_NO = '" & no & "'"))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG IS NULL AND PACK_NO LIKE 'T08P%'")))
     End Sub
     ' CSSMDO: a D/O is made from a temporary D/O (number + Enter) and viewed; the temporary D/O cannot be issued twice.
     <Fact>
@@ -585,13 +757,14 @@ Public Class Part8DeliveryTests
         Ui.Run(Sub()
                    enter()
                    Click(f, "BtnSave")
-                   Click(f, "BtnView")
+                   View(f, "XtraTabPage2", "BtnView")
                End Sub)
         Assert.Equal("Data Save Completed.", Messages())
         Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_NO = '" & no & "'")))
+        Assert.Contains("doNoTo = " & no, Shown(f, "ReportViewerMini1"))
         Ui.Run(Sub()
-                   Click(f, "BtnClear")
+                   ClickOwn(f, "BtnClear")
                    enter()
                End Sub)
         Assert.Contains("already issued D/O " & no, Messages())
