@@ -265,12 +265,15 @@ Public Class Part8DeliveryTests
         Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P001'")))
     End Sub
 
-    ' CSP28 (old menu): the focused line is taken off the D/O and its pallet is back in stock.
+    ' CSP28 (old menu): an unknown D/O is not found; the focused line is taken off the D/O and its
+    ' pallet is back in stock.
     <Fact>
     Public Sub CSP28_DeletesFocusedLineOfDo()
         Dim doNo = MakeDo("T08P001", "T08P002")
         Dim f = OpenFrom(Of FenvoRix.CSP28)(Ui.Get(Function() CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form)), "NavCSP28")
         Messages()
+        Ui.Run(Sub() Type(f, "TbxDONo", "T08NONE"))
+        Assert.Equal("This [D/O No.] not Found.", Messages())
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Run(Sub()
                    Type(f, "TbxDONo", doNo)
@@ -427,8 +430,8 @@ Public Class Part8DeliveryTests
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO_TEMP WHERE DO_NO = '" & no & "'"))
     End Sub
 
-    ' CSSMDO3: a D/O of a mother coil takes the coil out of stock; the D/O reloads with it, and its
-    ' cancel puts the coil back.
+    ' CSSMDO3: a D/O of a mother coil takes the coil out of stock; the D/O reloads with it and is
+    ' viewed, and its cancel puts the coil back.
     <Fact>
     Public Sub CSSMDO3_SavesCoilDeliveryAndReloadsIt()
         Dim f = OpenFrom(Of FenvoRix.CSSMDO3)(Menu1(), "NavCSSMDO3")
@@ -447,6 +450,8 @@ Public Class Part8DeliveryTests
                    Type(f, "TbxDONo", no)
                End Sub)
         Assert.Equal("T08MAT1", Ui.Get(Function() f.DataTable1.Rows(0)("PALLETE_NO").ToString()))
+        Ui.Run(Sub() View(f, "XtraTabPage2", "BtnView"))
+        Assert.Contains("doNoTo = " & no, Shown(f, "ReportViewerMini1"))
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Run(Sub() Click(f, "BtnCancel"))
         Assert.Contains("Data Cancelled.", Messages())
@@ -484,13 +489,16 @@ Public Class Part8DeliveryTests
         Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
     ' CSPD: a coil is delivered directly: it becomes a pack of the process, already out, and the coil is
-    ' used up; the delivery is viewed, then cancelled: the pack is gone and the coil back.
+    ' used up; the delivery is viewed, then cancelled: the pack is gone and the coil back. Nothing to
+    ' save is refused.
     <Fact>
     Public Sub CSPD_DeliversCoilDirectly()
         Sql("UPDATE CS_MOTHER_COIL SET P_REMAIN_WT = REMAIN_WT, COMMODITY = 'T08' WHERE MAT_NO = 'T08MAT1'")
         Sql("INSERT INTO CS_MOTHER_COIL_ITEM (MAT_NO, ITEM) VALUES ('T08MAT1', 1)")
         Dim f = OpenFrom(Of FenvoRix.CSPD)(Menu1(), "NavCSPD")
         Messages()
+        Ui.Run(Sub() Click(f, "BtnSave"))
+        Assert.Equal("Please Fill [Mat Code] before Save.", Messages())
         Ui.Run(Sub()
                    Type(f, "TextBoxSearchPFRF1", "T08MAT1")
                    Type(f, "TbxOrderNo", "T08PO1")
@@ -570,8 +578,8 @@ Public Class Part8DeliveryTests
         Assert.Contains("Data Deleted.", Messages())
         Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
     End Sub
-    ' CSSMDO_OT and CSSMDO2_OT (subcon), old menu: a D/O of old stock makes its pack, already out; the
-    ' cancel removes it again.
+    ' CSSMDO_OT and CSSMDO2_OT (subcon), old menu: a D/O of old stock makes its pack, already out, and
+    ' is viewed; the cancel removes the pack again.
     <Fact>
     Public Sub CSSMDO_OT_SavesOldStockDoAndCancelsIt()
         OldStockDo(Of FenvoRix.CSSMDO_OT)("NavCSSMDO_OT", "")
@@ -602,6 +610,8 @@ Public Class Part8DeliveryTests
         Assert.Equal("5", CStr(Sql("SELECT DO_TYPE FROM CS_DO WHERE DO_NO = '" & no & "'")))
         Assert.Equal(100, CInt(Sql("SELECT OUT_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08OLD1' AND OUT_NO = '" & no & "'")))
         Assert.Equal(consign, CStr(Sql("SELECT IFNULL(CONSIGN_FLAG, '') FROM CS_DO WHERE DO_NO = '" & no & "'")))
+        Ui.Run(Sub() View(f, "XtraTabPage2", "BtnView"))
+        Assert.Contains("doNoTo = " & no, Shown(f, "ReportViewerMini1"))
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Run(Sub() Click(f, "BtnCancel"))
         Assert.Contains("Data Cancelled.", Messages())
