@@ -520,7 +520,7 @@ Public Class Part8DeliveryTests
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & no & "'")))
     End Sub
     ' CSP08 and CSP08D (its code written after CSP08): a D/O of two packs is saved under the number
-    ' typed, with the packs' warehouse; without a customer it is refused.
+    ' typed, with the packs' warehouse, and found again by it; without a customer it is refused.
     <Fact>
     Public Sub CSP08_SavesDoOfTwoPacksAndRefusesWithoutCustomer()
         PackDo(Of FenvoRix.CSP08)("NavCSP08")
@@ -553,6 +553,11 @@ Public Class Part8DeliveryTests
         Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", Messages())
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_DO_ITEM WHERE DO_NO = 'T08DO1'")))
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE WH_CODE = 'T08W' AND OUT_NO = 'T08DO1'")))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxDONo", "T08DO1")
+               End Sub)
+        Assert.Equal(2, Ui.Get(Function() DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable).Rows.Count))
     End Sub
 
     ' CSP14 (old menu link, joined here): a consigned D/O is posted with its delivery date and the posting deleted.
