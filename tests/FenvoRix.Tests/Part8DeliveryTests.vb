@@ -143,13 +143,26 @@ Public Class Part8DeliveryTests
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG IS NULL AND REMAIN_WT = 500 AND PACK_NO LIKE 'T08P%'")))
     End Sub
 
-    ' CSSMDO refuses a save without a customer P/O.
+    ' CSSMDO refuses a save without a customer P/O, for a customer on credit without a credit line,
+    ' and for one whose credit has expired.
     <Fact>
-    Public Sub CSSMDO_RefusesSaveWithoutCustomerPO()
+    Public Sub CSSMDO_RefusesSaveWithoutCustomerPOOrCredit()
         Dim f = OpenFrom(Of FenvoRix.CSSMDO)(Menu1(), "NavCSSMDO")
         Messages()
         Ui.Run(Sub() Click(f, "BtnSave"))
         Assert.Contains("Please Fill [Cust P/O No.] before Save.", Messages())
+        Sql("UPDATE CS_CUSTOMER SET CREDIT_LINE = 0 WHERE CUST_CODE = 'T08C'")
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Must define Customer's credit line before issue D/O.", Messages())
+        Sql("UPDATE CS_CUSTOMER SET CREDIT_LINE = 1000000, CREDIT_EXPIRE_DATE = DATEADD(DAY, -1, GETDATE()) WHERE CUST_CODE = 'T08C'")
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("เกิน credit expire date", Messages())
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_DO WHERE CUST_CODE = 'T08C'")))
     End Sub
     ' A D/O of the given pallets made as CSSMDO makes it; returns its number.
