@@ -299,11 +299,17 @@ Public Class Part8DeliveryTests
         Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P002'")))
     End Sub
 
-    ' CSSM001 (its Load now runs): the sale report lists the coil and its two pallets.
+    ' CSSM001 (its Load now runs): without a begin date the view is refused; the sale report lists the
+    ' coil and its two pallets and is exported.
     <Fact>
     Public Sub CSSM001_ViewsSaleReportOfCustomer()
         Dim f = OpenFrom(Of FenvoRix.CSSM001)(Menu1(), "NavCSSM001")
         Messages()
+        Ui.Run(Sub()
+                   Find(f, "TbxBDate").Text = ""
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("PLEASE INPUT BEGIN DATE", Messages())
         Ui.Run(Sub()
                    Find(f, "TbxBDate").Text = Date.Today.AddDays(-5).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
                    Find(f, "TbxEndDate").Text = FenvoRix.DateFunction.THDateNow()
