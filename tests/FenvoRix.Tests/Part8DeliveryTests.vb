@@ -199,13 +199,18 @@ Public Class Part8DeliveryTests
         Assert.Contains("not in stock", ex.Message)
     End Sub
 
-    ' CSSMTF2: a transfer (internal D/O) of two pallets is saved, then cancelled.
+    ' CSSMTF2: an unknown pallet is not found; a transfer (internal D/O) of two pallets is saved, then
+    ' cancelled.
     <Fact>
     Public Sub CSSMTF2_TransfersTwoPalletsAndCancels()
         Dim f = OpenFrom(Of FenvoRix.CSSMTF2)(Menu1(), "NavCSSMTF2")
         Messages()
         Ui.Run(Sub()
                    Type(f, "TbxCustCode", "T08C")
+                   Type(f, "GTbxPalleteNo", "T08NONE")
+               End Sub)
+        Assert.Contains("This [Pallete No.] not Found.", Messages())
+        Ui.Run(Sub()
                    For Each p In {"T08P001", "T08P002"}
                        Type(f, "GTbxPalleteNo", p)
                        Click(f, "BtnAdd")
@@ -412,7 +417,8 @@ Public Class Part8DeliveryTests
         Assert.Equal("This Customer not Found.", Messages())
     End Sub
     ' CSSMTM: a temporary D/O notes two pallets without taking them out of stock; it is viewed (and
-    ' the list of a period), reloaded by its number and cancelled.
+    ' the list of a period); its pallets cannot go on a second one; it is reloaded by its number and
+    ' cancelled.
     <Fact>
     Public Sub CSSMTM_SavesTemporaryDoWithoutMovingStock()
         Dim f = OpenFrom(Of FenvoRix.CSSMTM)(Menu1(), "NavCSSMTM")
@@ -438,6 +444,12 @@ Public Class Part8DeliveryTests
                    View(f, "XtraTabPage3", "BtnView2")
                End Sub)
         Assert.Contains("BDATE = " & Date.Today.ToString("yyyy"), Shown(f, "ReportViewerMini2"))
+        Ui.Run(Sub()
+                   ClickOwn(f, "BtnClear")
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   Type(f, "GTbxPalleteNo", "T08P001")
+               End Sub)
+        Assert.Contains("Already issued Temp DO No. ['" & no & "']", Messages())
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Run(Sub()
                    ClickOwn(f, "BtnClear")
@@ -449,7 +461,7 @@ Public Class Part8DeliveryTests
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO_TEMP WHERE DO_NO = '" & no & "'"))
     End Sub
 
-    ' CSSMDO3: a D/O of a mother coil takes the coil out of stock; the D/O reloads with it and is
+    ' CSSMDO3: an unknown coil is not found; a D/O of a mother coil takes the coil out of stock; the D/O reloads with it and is
     ' viewed, and its cancel puts the coil back.
     <Fact>
     Public Sub CSSMDO3_SavesCoilDeliveryAndReloadsIt()
@@ -457,6 +469,10 @@ Public Class Part8DeliveryTests
         Messages()
         Ui.Run(Sub()
                    Type(f, "TbxCustPoNo", "T08PO1")
+                   Type(f, "GTbxPalleteNo", "T08NONE")
+               End Sub)
+        Assert.Contains("This [Mat No.] not Found.", Messages())
+        Ui.Run(Sub()
                    Type(f, "GTbxPalleteNo", "T08MAT1")
                    Click(f, "BtnAdd")
                    Click(f, "BtnSave")
@@ -602,7 +618,7 @@ Public Class Part8DeliveryTests
         Assert.Contains("Data Deleted.", Messages())
         Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
     End Sub
-    ' CSSMDO_OT and CSSMDO2_OT (subcon), old menu: a D/O of old stock makes its pack, already out, and
+    ' CSSMDO_OT and CSSMDO2_OT (subcon), old menu: a D/O without lines is refused; a D/O of old stock makes its pack, already out, and
     ' is viewed; the cancel removes the pack again.
     <Fact>
     Public Sub CSSMDO_OT_SavesOldStockDoAndCancelsIt()
@@ -619,6 +635,10 @@ Public Class Part8DeliveryTests
         Messages()
         Ui.Run(Sub()
                    Type(f, "TbxCustPoNo", "T08PO1")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Please Fill [Data in Table] before Save.", Messages())
+        Ui.Run(Sub()
                    Type(f, "GTbxPalleteNo", "T08OLD1")
                    Type(f, "GTbxMatNo", "T08MATOLD")
                    Type(f, "GTbxSpec", "T08SPEC")
@@ -698,12 +718,14 @@ Public Class Part8DeliveryTests
         Assert.True(IsDBNull(Sql("SELECT DO_FLAG FROM CS_INTERNAL_DO WHERE DO_NO = '" & coils & "'")))
         Assert.True(IsDBNull(Sql("SELECT OUT_DATE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
-    ' CSSMDO4: a special-case D/O (type 3) of lines as typed; a line naming a pack takes its weight out
+    ' CSSMDO4: no customer is refused; a special-case D/O (type 3) of lines as typed; a line naming a pack takes its weight out
     ' of it, and gets it back when the D/O, looked up again, is cancelled. The D/O is viewed.
     <Fact>
     Public Sub CSSMDO4_SavesSpecialDoOfTypedLines()
         Dim f = OpenFrom(Of FenvoRix.CSSMDO4)(Menu1(), "NavCSSMDO4")
         Messages()
+        Ui.Run(Sub() Click(f, "BtnSave"))
+        Assert.Equal("Please Fill [Customer] before Save.", Messages())
         Ui.Run(Sub()
                    Type(f, "TbxCustCode", "T08C")
                    For Each p In {"T08SP1", "T08P001"}
@@ -731,14 +753,19 @@ Public Class Part8DeliveryTests
         Assert.Equal(500, CInt(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P001'")))
     End Sub
 
-    ' CSSMDO2: a subcon D/O of consigned pallets is saved as consigned, viewed and cancelled.
+    ' CSSMDO2: a pallet not consigned is refused; a subcon D/O of consigned pallets is saved as
+    ' consigned, viewed and cancelled.
     <Fact>
     Public Sub CSSMDO2_SavesSubconDo()
-        Sql("UPDATE CS_FINISH_GOODS SET CONSIGN_FLAG = '*' WHERE PACK_NO LIKE 'T08P%'")
         Dim f = OpenFrom(Of FenvoRix.CSSMDO2)(Menu1(), "NavCSSMDO2")
         Messages()
         Ui.Run(Sub()
                    Type(f, "TbxCustPoNo", "T08PO1")
+                   Type(f, "GTbxPalleteNo", "T08P001")
+               End Sub)
+        Assert.Contains("This [Pallete No.] is not for SUBCON.", Messages())
+        Sql("UPDATE CS_FINISH_GOODS SET CONSIGN_FLAG = '*' WHERE PACK_NO LIKE 'T08P%'")
+        Ui.Run(Sub()
                    For Each p In {"T08P001", "T08P002"}
                        Type(f, "GTbxPalleteNo", p)
                        Click(f, "BtnAdd")
