@@ -663,7 +663,7 @@ Public Class Part8DeliveryTests
     End Sub
     ' CSP24: each transfer is found under the type a user picks for it, M/C for a coil transfer
     ' (CSSMTF1) and F/G for a pallet transfer (CSSMTF2); the coil transfer is posted with a delivery
-    ' date later than its D/O date, in the same month, and the posting is undone.
+    ' date later than its D/O date (not on it), in the same month, and the posting is undone.
     <Fact>
     Public Sub CSP24_FindsTransfersByTypeAndPostsThem()
         Dim doDate = If(Date.Today.Day = 1, Date.Today, Date.Today.AddDays(-1))
@@ -703,6 +703,11 @@ Public Class Part8DeliveryTests
         Ui.Run(Sub()
                    pick("M/C")
                    Type(f, "TbxDONo", coils)
+                   Type(f, "TbxDeliveryDate", doDate.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal("Delivery Date Must Newer than D/O Date.", Messages())
+        Ui.Run(Sub()
                    Type(f, "TbxDeliveryDate", doDate.AddDays(1).ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture))
                    Click(f, "BtnSave")
                End Sub)
