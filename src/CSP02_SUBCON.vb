@@ -122,7 +122,7 @@ Public Class CSP02_SUBCON
                 ElseIf DR("in_qty").ToString.Trim <> DataTable3.Rows(i).Item("in_qty").ToString.Trim Then
                     MsgBox("Please Check [QTY] in Mat No. ['" & DataTable3.Rows(i).Item("mat_no") & "'] before Save.")
                     Return False
-                ElseIf DR("in_wt").ToString.Trim <> DataTable3.Rows(i).Item("in_wt").ToString.Trim Then
+                ElseIf Val(DR("in_wt").ToString) <> Val(DataTable3.Rows(i).Item("in_wt").ToString) Then
                     MsgBox("Please Check [WT] in Mat No. ['" & DataTable3.Rows(i).Item("mat_no") & "'] before Save.")
                     Return False
                 End If

@@ -217,12 +217,16 @@ Public Class Part3ReceivingTests
     End Sub
 
     ' CSP02: the lot of a P/O shows its received and pending coils; a ticked coil without its in date
-    ' is refused; a received coil that is unticked is saved as not received. (A ticked coil with its
-    ' date cannot be saved under the DevExpress stand-in: see the part's report, tbxYear.)
+    ' is refused; a ticked coil with its date, spec, quantity and weight is received into its area, and
+    ' a received coil that is unticked is saved as not received, in the same save.
     <Fact>
-    Public Sub CSP02_UntickedCoilIsNoLongerReceived()
+    Public Sub CSP02_ReceivesTickedCoilAndUnreceivesUntickedOne()
         SetUp()
         Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
+        Sql("INSERT INTO CS_YEAR ([YEAR]) VALUES (2031)")
+        Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T03W', 'T03 wh')")
         Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, SPEC, SIZE) VALUES ('T03PO', 1, 'T03SPEC', '1X100XCOIL')")
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, P_REMAIN_QTY, P_REMAIN_WT, IN_FLAG, IN_DATE, ST_AREA) VALUES " &
             "('T03MC1', 'T03PO', '1', 'T03M', '1X100XCOIL', 1, 500, 1, 500, NULL, NULL, NULL), ('T03MC2', 'T03PO', '1', 'T03M', '1X100XCOIL', 1, 400, 1, 400, '*', '2031-01-05', 'T03A')")
@@ -234,19 +238,58 @@ Public Class Part3ReceivingTests
                End Sub)
         Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
         Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl2").RowCount))
-        Dim table = Function(name As String) DirectCast(GetType(FenvoRix.CSP02).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
         Ui.Run(Sub()
-                   table("DataTable2").Rows(0).Item("IN_FLAG") = "*"
+                   Dim pending = Grid(f, "GridControl2")
+                   pending.SetRowCellValue(0, "IN_FLAG", "*")
                    Click(f, "BtnSave")
-                   table("DataTable2").Rows(0).Item("IN_FLAG") = DBNull.Value
-                   table("DataTable1").Rows(0).Item("IN_FLAG") = DBNull.Value
+                   For Each cell In {"IN_DATE=05/02/2031", "MAT_SPEC=T03SPEC", "IN_QTY=1", "IN_WT=500", "ST_AREA=T03B", "WH_CODE=T03W"}
+                       pending.SetRowCellValue(0, cell.Split("="c)(0), cell.Split("="c)(1))
+                   Next
+                   Grid(f, "GridControl1").SetRowCellValue(0, "IN_FLAG", DBNull.Value)
                    Click(f, "BtnSave")
                End Sub)
         Assert.Equal({"Please Fill [Actual IN Date] in Table before Save.", "Data Save Completed."}, Messages())
+        Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Assert.Equal("05/02/2031 T03B T03W", Sql("SELECT CONVERT(varchar(30), IN_DATE, 103) + ' ' + ST_AREA + ' ' + WH_CODE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
         Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC2'"))
-        Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Assert.Equal("T03MC1", Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "MAT_NO").ToString))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
+        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
+        CleanUp()
+    End Sub
+
+    ' CSP02_SUBCON: a customer coil of an I number is received with its date, area and warehouse once its
+    ' re-keyed weight matches; a weight that does not match is refused.
+    <Fact>
+    Public Sub CSP02_SUBCON_ReceivesTickedCoil()
+        SetUp()
+        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
+        Sql("INSERT INTO CS_YEAR ([YEAR]) VALUES (2031)")
+        Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T03W', 'T03 wh')")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, CUST_CODE, SIZE, IN_QTY, IN_WT, P_REMAIN_QTY, P_REMAIN_WT) VALUES " &
+            "('T03MC1', 'T03IN', '1', 'T03M', 'T03C', '1X100XCOIL', 1, 500, 1, 500)")
+        Dim f = FromMenu(Of FenvoRix.CSP02_SUBCON)("NavCSP02_SUBCON")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxInNo", "T03IN")
+                   Type(f, "CboLotNo", "1")
+                   Dim pending = Grid(f, "GridControl2")
+                   For Each cell In {"IN_FLAG=*", "IN_DATE=05/02/2031", "MAT_SPEC=T03SPEC", "IN_QTY=1", "IN_WT=499", "ST_AREA=T03B", "WH_CODE=T03W"}
+                       pending.SetRowCellValue(0, cell.Split("="c)(0), cell.Split("="c)(1))
+                   Next
+                   Click(f, "BtnSave")
+                   pending.SetRowCellValue(0, "IN_WT", "500")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Check [WT] in Mat No. ['T03MC1'] before Save.", "Data Save Completed."}, Messages())
+        Assert.Equal("* 05/02/2031 T03B T03W", Sql("SELECT IN_FLAG + ' ' + CONVERT(varchar(30), IN_DATE, 103) + ' ' + ST_AREA + ' ' + WH_CODE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
+        Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
         CleanUp()
     End Sub
 
