@@ -283,8 +283,9 @@ BEGIN
 END //
 
 -- ---------------------------------------------------------------- CSP03_1 / CSP03_3: claim and scrap receiving
--- A pack taken back from a D/O: a CS_CLAIM (PROCESS_TYPE 5, Cyymm999) or CS_SCRAP (Syymm999) row and a new
--- FG pack (IN_NO = the process) with the new qty/wt. Returns OUT_PROCESS_NO as a row.
+-- A pack taken back from a D/O: a CS_CLAIM (Cyymm999) or CS_SCRAP (Syymm999) row, PROCESS_TYPE 5 (as the
+-- screens and PF008 look them up), and a new FG pack numbered as the process (the screens and PF008 show the
+-- process number as the new pack; IN_NO = the process) with the new qty/wt. Returns OUT_PROCESS_NO as a row.
 CREATE OR REPLACE PROCEDURE P03_TAKE_BACK(IN p_kind VARCHAR(10), IN p_process_date VARCHAR(30), IN p_ref_no VARCHAR(100),
     IN p_do_no VARCHAR(50), IN p_do_date VARCHAR(30), IN p_old_pack VARCHAR(50), IN p_old_qty VARCHAR(30),
     IN p_old_wt VARCHAR(30), IN p_qty VARCHAR(30), IN p_wt VARCHAR(30), IN p_grade VARCHAR(20),
@@ -295,12 +296,13 @@ BEGIN
   DECLARE v_date DATETIME DEFAULT IFNULL(NULLIF(p_process_date, ''), NOW());
   DECLARE v_no VARCHAR(20);
   DECLARE v_pack VARCHAR(20);
-  DECLARE v_size VARCHAR(100) DEFAULT CONCAT_WS('X', NULLIF(p_size_T, ''), NULLIF(p_size_W, ''), NULLIF(p_size_L, ''));
+  -- T and W come from DECIMAL columns ("1.0000"): the size text takes them as plain numbers ("1X100X200").
+  DECLARE v_size VARCHAR(100) DEFAULT CONCAT_WS('X', 0 + NULLIF(p_size_T, ''), 0 + NULLIF(p_size_W, ''), NULLIF(p_size_L, ''));
   IF p_kind = 'SCRAP' THEN
     CALL P03_NEXT_NO('SCRAP_RECEIVE_NO', 'S', v_date, v_no);
     INSERT INTO CS_SCRAP (PROCESS_NO, PROCESS_TYPE, PROCESS_DATE, REF_NO, DO_NO, DO_DATE, OLD_PACK, OLD_QTY, OLD_WT,
         QTY, WT, GRADE, CUST_CODE, MAT_CODE, SIZE, COIL_NO, CONSIGN_FLAG, REMARK, USER_ID, UPDATE_TIME)
-      VALUES (v_no, '6', v_date, p_ref_no, p_do_no, NULLIF(p_do_date, ''), p_old_pack, NULLIF(p_old_qty, ''),
+      VALUES (v_no, '5', v_date, p_ref_no, p_do_no, NULLIF(p_do_date, ''), p_old_pack, NULLIF(p_old_qty, ''),
         NULLIF(p_old_wt, ''), NULLIF(p_qty, ''), NULLIF(p_wt, ''), p_grade, p_cust_code, p_mat_code, v_size,
         p_coil_no, p_consign_flag, p_remark, p_user_id, NOW());
   ELSE
@@ -311,7 +313,7 @@ BEGIN
         NULLIF(p_old_wt, ''), NULLIF(p_qty, ''), NULLIF(p_wt, ''), p_grade, p_cust_code, p_mat_code, v_size,
         p_coil_no, p_consign_flag, p_remark, p_user_id, NOW());
   END IF;
-  CALL SEQ_PPD_PACKNO(v_date, v_pack);
+  SET v_pack = v_no;
   INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_NO, IN_NO, IN_TYPE, IN_FLAG, IN_DATE, GRADE, CUST_CODE, MAT_CODE,
       T, W, L, SIZE, COIL_NO, CONSIGN_FLAG, ST_AREA, WH_CODE, REMARK, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT,
       P_REMAIN_QTY, P_REMAIN_WT, USER_ID, UPDATE_TIME)

@@ -32,7 +32,12 @@ Public Class Part3ReceivingTests
         Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03%' OR MAT_NO LIKE 'T03%'")
         Sql("DELETE FROM CS_MAT_TRANFER_ITEM WHERE PACK_NO LIKE 'T03%'")
         Sql("DELETE FROM CS_MAT_TRANFER WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO IN (SELECT PROCESS_NO FROM CS_CLAIM WHERE CUST_CODE = 'T03C' UNION SELECT PROCESS_NO FROM CS_SCRAP WHERE CUST_CODE = 'T03C' UNION SELECT PROCESS_NO FROM CS_TRANSFER WHERE REF_NO = 'T03REF')")
         Sql("DELETE FROM CS_CLAIM WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_SCRAP WHERE CUST_CODE = 'T03C'")
+        Sql("DELETE FROM CS_TRANSFER WHERE REF_NO = 'T03REF'")
+        Sql("DELETE FROM CS_DO WHERE DO_NO = 'T03D1'")
+        Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T03M'")
         Sql("DELETE FROM CS_CHG_SPEC_SIZE_FG WHERE USER_ID = 'T03USER'")
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA LIKE 'T03%'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03M'")
@@ -57,11 +62,11 @@ Public Class Part3ReceivingTests
         Return DirectCast(DirectCast(Find(f, name), DevExpress.XtraGrid.GridControl).MainView, GridView)
     End Function
 
-    ' Opens a screen from its MainMenu1 link, as the user does.
-    Private Shared Function FromMenu(Of T As Form)(link As String) As T
+    ' Opens a screen from its MainMenu1 link (or the old MainMenu's), as the user does.
+    Private Shared Function FromMenu(Of T As Form)(link As String, Optional oldMenu As Boolean = False) As T
         Return Ui.Get(Function()
-                          Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
-                          Dim nav = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(link, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                          Dim menu = If(oldMenu, CType(Ui.DefaultForm(Of FenvoRix.MainMenu)(), Form), Ui.DefaultForm(Of FenvoRix.MainMenu1)())
+                          Dim nav = DirectCast(menu.GetType().GetProperty(link, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
                           Call New NavBarItemLink(nav).PerformClick()
                           Return Application.OpenForms.OfType(Of T)().Last()
                       End Function)
@@ -556,97 +561,131 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
-    ' Claim (CSP03_1) and scrap (CSP03_3) receiving return the new process number as a row; its new pack
-    ' is the one CSP03_1's own cancel check finds (FG.IN_NO = the claim, remain = new qty/wt); undo
-    ' cancels both.
+    ' CSP03_1 (hidden link of MainMenu1): part of a pack of a D/O comes back as a new pack numbered as the new
+    ' C process; a save without the old pack is refused; the process reloads and Cancel takes it back out.
     <Fact>
-    Public Sub ClaimAndScrapReceiving_NewPackAndUndo()
+    Public Sub CSP03_1_ClaimedPackComesBackAndCancels()
         SetUp()
-        Using conn As New SqlConnection(ConnText)
-            conn.Open()
-            For Each kind In {"CSP03_1", "CSP03_3"}
-                Dim c As New SqlCommand(kind & "_PROC001", conn) With {.CommandType = CommandType.StoredProcedure}
-                c.Parameters.AddWithValue("@p_process_date", "2031-04-05")
-                c.Parameters.AddWithValue("@p_old_pack", "T03PK1")
-                c.Parameters.AddWithValue("@p_qty", "3")
-                c.Parameters.AddWithValue("@p_wt", "60")
-                c.Parameters.AddWithValue("@p_cust_code", "T03C")
-                c.Parameters.AddWithValue("@p_mat_code", "T03M")
-                c.Parameters.AddWithValue("@p_user_id", "T03USER")
-                Dim processNo As String
-                Using r = c.ExecuteReader()
-                    Assert.True(r.Read())
-                    processNo = r("OUT_PROCESS_NO").ToString
-                End Using
-                Assert.Matches(If(kind = "CSP03_1", "^C\d{7}$", "^S\d{7}$"), processNo)
-                Assert.Equal(60D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND MAT_NO = 'T03PK1'")))
-                If kind = "CSP03_1" Then
-                    Assert.Equal("ALLOW", Sql("SELECT CASE COUNT(*) WHEN 1 THEN 'ALLOW' ELSE 'DENY' END FROM CS_FINISH_GOODS FG, CS_CLAIM CM " &
-                        "WHERE FG.IN_NO = CM.PROCESS_NO AND CM.PROCESS_NO = '" & processNo & "' AND OUT_FLAG IS NULL AND OUT_NO IS NULL " &
-                        "AND FG.REMAIN_QTY = CM.NEW_QTY AND FG.REMAIN_WT = CM.NEW_WT"))
-                End If
-                Dim u As New SqlCommand(kind & "_PROC002", conn) With {.CommandType = CommandType.StoredProcedure}
-                u.Parameters.AddWithValue("@p_process_no", processNo)
-                u.Parameters.AddWithValue("@p_user_id", "T03USER")
-                u.ExecuteNonQuery()
-                Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'"))
-                Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM " & If(kind = "CSP03_1", "CS_CLAIM", "CS_SCRAP") & " WHERE PROCESS_NO = '" & processNo & "'"))
-                Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")
-            Next
-        End Using
-        Sql("DELETE FROM CS_SCRAP WHERE CUST_CODE = 'T03C'")
+        Sql("INSERT INTO CS_DO (DO_NO, DO_DATE, CUST_CODE, DO_FLAG, DO_TYPE) VALUES ('T03D1', '2031-02-03', 'T03C', '*', '1')")
+        Sql("INSERT INTO CS_MAT_REF_SIZE (MAT_CODE, T, W, L, SIZE) VALUES ('T03M', 1, 100, '200', '1X100X200')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, CUST_CODE, T, SIZE, COIL_NO, OUT_QTY, OUT_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', 'T03C', 1, '1X100X200', 'T03MC1', 5, 100, 0, 0)")
+        Dim f = FromMenu(Of FenvoRix.CSP03_1)("NavCSP03_1")
+        Messages()
+        Ui.Run(Sub()
+                   Click(f, "BtnSave")
+                   Type(f, "TbxDONo", "T03D1")
+                   Type(f, "TbxOldPacking", "T03PK1")
+                   Find(f, "TbxNewQty").Text = "3"
+                   Find(f, "TbxNewWt").Text = "60"
+                   Type(f, "TbxSize_Width", "100")
+                   Type(f, "TbxSize_Length", "200")
+                   Find(f, "CboStockArea").Text = "T03A"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill Old Packing Before Save.", "Save Data Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^C\d{7}$", processNo)
+        Assert.Equal(processNo, Ui.Get(Function() Find(f, "TbxNewPacking").Text))
+        Assert.Equal("T03PK1 1X100X200 T03A", Sql("SELECT MAT_NO + ' ' + SIZE + ' ' + ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "' AND IN_NO = '" & processNo & "'"))
+        Assert.Equal(60D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Click(f, "BtnClear")
+                       Type(f, "TbxProcessNo", processNo)
+                   End Sub)
+            Assert.Equal("T03PK1", Ui.Get(Function() Find(f, "TbxOldPacking").Text))
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Equal({"Do You Want to Delete this Data ?", "Delete Data Completed."}, Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "'"))
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_CLAIM WHERE PROCESS_NO = '" & processNo & "'"))
+        Ui.Run(Sub() f.Close())
         CleanUp()
     End Sub
 
-    ' Subcon receiving (CSP01_SUBCON): the first coil of a save takes a new I number, which the screen sends
-    ' back with the next coil; both coils are under it. Transfer receiving (CSP03_2): a TX number and its
-    ' packs number-ITEM in stock.
+    ' CSP03_3 (old MainMenu): Save opens only on a loaded scrap receipt; saving it again gives a new S process
+    ' and pack with the new weight (a weight above the old one is refused); the new one cancels.
     <Fact>
-    Public Sub SubconAndTransferReceiving_NumberTheDocumentOnce()
+    Public Sub CSP03_3_ScrapReceivingSavesAndCancels()
         SetUp()
-        Dim inNo As String = Nothing
-        Using conn As New SqlConnection(ConnText)
-            conn.Open()
-            For Each coil In {"T03COIL1", "T03COIL2"}
-                Dim d As New SqlCommand("CSP01_SUBCON_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
-                d.Parameters.AddWithValue("@p_inputdate", "2031-03-04")
-                d.Parameters.AddWithValue("@p_in_no", If(inNo, CObj(DBNull.Value)))
-                d.Parameters.AddWithValue("@p_lot_no", "1")
-                d.Parameters.AddWithValue("@p_mat_code", "T03M")
-                d.Parameters.AddWithValue("@p_cust_code", "T03C")
-                d.Parameters.AddWithValue("@p_coil_no01", coil)
-                d.Parameters.AddWithValue("@p_in_wt01", "500")
-                d.Parameters.Add("@p_OUT_MAT_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
-                d.Parameters.Add("@p_OUT_IN_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
-                d.ExecuteNonQuery()
-                inNo = CStr(d.Parameters("@p_OUT_IN_NO").Value)
-            Next
-            Assert.Matches("^I3103\d{3}$", inNo)
-            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "' AND CUST_CODE = 'T03C'")))
-            Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "'")
+        Sql("INSERT INTO CS_DO (DO_NO, DO_DATE, CUST_CODE, DO_FLAG, DO_TYPE) VALUES ('T03D1', '2031-02-03', 'T03C', '*', '1')")
+        Sql("INSERT INTO CS_SCRAP (PROCESS_NO, PROCESS_TYPE, PROCESS_DATE, DO_NO, DO_DATE, OLD_PACK, OLD_QTY, OLD_WT, QTY, WT, GRADE, CUST_CODE, MAT_CODE, SIZE) " &
+            "VALUES ('T03S1', '5', '2031-02-04', 'T03D1', '2031-02-03', 'T03PK1', 5, 100, 5, 100, 'S', 'T03C', 'T03M', '1X100X200')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, IN_NO, MAT_CODE, CUST_CODE, T, W, L, SIZE, ST_AREA, WH_CODE, REMAIN_QTY, REMAIN_WT) VALUES ('T03S1', 'T03S1', 'T03M', 'T03C', 1, 100, 200, '1X100X200', 'T03A', '01CC', 5, 100)")
+        Dim f = FromMenu(Of FenvoRix.CSP03_3)("NavCSP03_3", oldMenu:=True)
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxProcessNo", "T03S1")
+                   Find(f, "TbxNewWt").Text = "120"
+                   Click(f, "BtnSave")
+                   Find(f, "TbxNewWt").Text = "80"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"New Wt Must Less Than or Equal to Wt Qty.", "Save Data Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^S\d{7}$", processNo)
+        Assert.Equal(80D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "' AND IN_NO = '" & processNo & "'")))
+        Ui.MessageAnswer = DialogResult.Yes
+        Try
+            Ui.Run(Sub()
+                       Click(f, "BtnClear")
+                       Type(f, "TbxProcessNo", processNo)
+                       Click(f, "BtnCancel")
+                   End Sub)
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+        End Try
+        Assert.Equal({"Do You Want to Delete this Data ?", "Delete Data Completed."}, Messages())
+        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_SCRAP WHERE PROCESS_NO = '" & processNo & "'"))
+        Assert.Equal(0D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "'")))
+        Ui.Run(Sub() f.Close())
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03S1'")
+        CleanUp()
+    End Sub
 
-            Dim h As New SqlCommand("CSP03_2_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
-            h.Parameters.AddWithValue("@p_process_date", "2031-03-04")
-            h.Parameters.AddWithValue("@p_remark", "T03")
-            h.Parameters.Add("@p_OUT_TRANSFER_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
-            h.ExecuteNonQuery()
-            Dim txNo = CStr(h.Parameters("@p_OUT_TRANSFER_NO").Value)
-            Assert.Matches("^TX3103\d{3}$", txNo)
-            Dim p As New SqlCommand("CSP03_2_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
-            p.Parameters.AddWithValue("@p_process_NO", txNo)
-            p.Parameters.AddWithValue("@P_PACK_NO", txNo & "-1")
-            p.Parameters.AddWithValue("@P_MAT_CODE", "T03M")
-            p.Parameters.AddWithValue("@p_size_T", 1.2D)
-            p.Parameters.AddWithValue("@p_size_W", 1219D)
-            p.Parameters.AddWithValue("@p_size_L", 2438D)
-            p.Parameters.AddWithValue("@P_CUST_CODE", "T03C")
-            p.Parameters.AddWithValue("@P_WT", "700")
-            p.ExecuteNonQuery()
-            Assert.Equal("1.2X1219X2438", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'"))
-            Assert.Equal(700D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'")))
-            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & txNo & "-1'")
-            Sql("DELETE FROM CS_TRANSFER WHERE PROCESS_NO = '" & txNo & "'")
-        End Using
+    ' CSP03_2 (hidden link of MainMenu1): two packs come into stock under a new TX number, numbered
+    ' process-ITEM; a save without the ref. no. is refused; the number reloads its packs. (The cursor
+    ' starts in the process number box: leaving it clears the table.)
+    <Fact>
+    Public Sub CSP03_2_TransferredPacksComeIntoStock()
+        SetUp()
+        Sql("INSERT INTO CS_MAT_REF_SIZE (MAT_CODE, SIZE) VALUES ('T03M', '1.2X1219X2438'), ('T03M', '1X100XCOIL')")
+        Dim f = FromMenu(Of FenvoRix.CSP03_2)("NavCSP03_2")
+        Messages()
+        Ui.Run(Sub()
+                   Find(f, "GTbxSpec").Focus()
+                   For Each size In {"1.2X1219X2438", "1X100XCOIL"}
+                       Type(f, "GTbxSpec", "T03SPEC")
+                       Type(f, "GTbxMatCode", "T03M")
+                       Find(f, "GTbxSize").Text = size
+                       Find(f, "GTbxCustomer").Text = "T03C"
+                       Find(f, "GTbxQty").Text = "2"
+                       Find(f, "GTbxWt").Text = "700"
+                       Find(f, "GTbxSTArea").Text = "T03A"
+                       Click(f, "BtnAdd")
+                   Next
+                   Click(f, "BtnSave")
+                   Find(f, "TbxRefNo").Text = "T03REF"
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Ref. No.] before Save.", "Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxPrecessNo").Text)
+        Assert.Matches("^TX\d{7}$", processNo)
+        Assert.Equal("1.2X1219X2438", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "-1' AND ST_AREA = 'T03A' AND CUST_CODE = 'T03C'"))
+        Assert.Equal("1X100XCOIL", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "-2'"))
+        Assert.Equal(1400D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxPrecessNo", processNo)
+               End Sub)
+        Assert.Empty(Messages())
+        ' (Its lookup boxes hold grids named GridControl1 too: the screen's own view is read.)
+        Assert.Equal(2, Ui.Get(Function() DirectCast(GetType(FenvoRix.CSP03_2).GetProperty("GridView1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), GridView).RowCount))
+        Assert.Equal("T03REF", Ui.Get(Function() Find(f, "TbxRefNo").Text))
+        Ui.Run(Sub() f.Close())
         CleanUp()
     End Sub
 
