@@ -572,8 +572,8 @@ Public Class CSMTC
     End Sub
 
     ''' <summary>
-    ''' Cancels the whole transfer. Afterwards the form is cleared whether or not the cancel
-    ''' succeeded.
+    ''' Cancels the pallet of the focused row (CS_TRANFER_CANCEL takes one pack). Afterwards the form
+    ''' is cleared whether or not the cancel succeeded.
     ''' </summary>
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
         If (TbxProcessNo.Text.Trim = "") Then
@@ -594,7 +594,7 @@ Public Class CSMTC
             sqlcmd.CommandType = CommandType.StoredProcedure
             sqlcmd.CommandText = "[CS_TRANFER_CANCEL]"
             sqlcmd.Parameters.AddWithValue("@P_PROCESS_NO", IIf(TbxProcessNo.Text.Trim = "", System.DBNull.Value, TbxProcessNo.Text.Trim))
-            sqlcmd.Parameters.AddWithValue("@P_PACK_NO", System.DBNull.Value)
+            sqlcmd.Parameters.AddWithValue("@P_PACK_NO", (GridView1.GetFocusedRowCellValue("MAT_NO")).ToString)
             sqlcmd.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
             sqlcmd.Parameters.AddWithValue("@P_USER_ID", Configuration.LoginUser)
 

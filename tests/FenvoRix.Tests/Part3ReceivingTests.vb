@@ -72,6 +72,18 @@ Public Class Part3ReceivingTests
                       End Function)
     End Function
 
+    ' Prints from the screen's Report page (View), goes back to the first page and returns the page the
+    ' viewer showed (report and parameters).
+    Private Shared Function Printed(f As Form) As String
+        Return Ui.Get(Function()
+                          Dim tabs = DirectCast(Find(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl)
+                          tabs.SelectedTabPage = DirectCast(Find(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                          Click(f, "BtnView")
+                          tabs.SelectedTabPage = DirectCast(Find(f, "XtraTabPage1"), DevExpress.XtraTab.XtraTabPage)
+                          Return Find(f, "CrystalReportViewer1").Text
+                      End Function)
+    End Function
+
     Private Shared Function Messages() As String()
         SyncLock Ui.Messages
             Dim all = Ui.Messages.ToArray()
@@ -126,7 +138,7 @@ Public Class Part3ReceivingTests
     End Sub
 
     ' A pallet and a coil are transferred under a new TR number and leave stock; Del. on the pallet
-    ' brings it back with its quantity and weight.
+    ' brings it back with its quantity and weight; the number reloads what is left and prints.
     <Fact>
     Public Sub CSMT_TransferTakesStockOutAndDelBringsItBack()
         SetUp()
@@ -162,45 +174,52 @@ Public Class Part3ReceivingTests
         Assert.Equal(DBNull.Value, Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
         Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'")))
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = '" & processNo & "'")))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxProcessNo", processNo)
+               End Sub)
+        Assert.Equal("T03MC1", Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "MAT_NO").ToString))
+        Assert.Contains("ProcessNo = " & processNo, Printed(f))
         Ui.Run(Sub() f.Close())
         CleanUp()
     End Sub
 
-    ' CSMTC: Del. takes one pallet out of a saved cut-stock transfer; the (hidden) Cancel button's
-    ' handler cancels the whole transfer: it sent the number 22 as the pack before, so nothing came back.
+    ' CSMTC: two pallets of cut stock are transferred under a new TC number (without the customer the
+    ' pallet is refused) and the transfer prints; the (hidden) Cancel button's handler cancels the pallet
+    ' of the focused row (it sent the number 22 as the pack before, so nothing came back); the number
+    ' reloads the other pallet and Del. takes it out.
     <Fact>
-    Public Sub CSMTC_DelReturnsOnePalletAndCancelReturnsTheRest()
+    Public Sub CSMTC_TransfersPrintsAndCancelsPallets()
         SetUp()
         Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100), ('T03PK2', 'T03M', '1X100X200', 2, 40, 2, 40)")
-        Dim processNo As String
-        Using conn As New SqlConnection(ConnText)
-            conn.Open()
-            Dim h As New SqlCommand("CS_TRANFER_CUTSTOCK_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
-            h.Parameters.AddWithValue("@P_CUST_CODE", "T03C")
-            h.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
-            h.Parameters.Add("@P_OUT_PROCESS_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
-            h.ExecuteNonQuery()
-            processNo = CStr(h.Parameters("@P_OUT_PROCESS_NO").Value)
-            For Each pack In {"T03PK1", "T03PK2"}
-                Dim d As New SqlCommand("CS_TRANFER_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
-                d.Parameters.AddWithValue("@P_PROCESS_NO", processNo)
-                d.Parameters.AddWithValue("@P_ITEM", If(pack = "T03PK1", "1", "2"))
-                d.Parameters.AddWithValue("@P_MAT_NO", pack)
-                d.Parameters.AddWithValue("@P_MAT_CODE", "T03M")
-                d.Parameters.AddWithValue("@P_QTY", If(pack = "T03PK1", "5", "2"))
-                d.Parameters.AddWithValue("@P_WT", If(pack = "T03PK1", "100", "40"))
-                d.Parameters.AddWithValue("@P_CUTSTOCK", "CUT")
-                d.ExecuteNonQuery()
-            Next
-        End Using
-        Assert.Matches("^TC\d{7}$", processNo)
         Dim f = FromMenu(Of FenvoRix.CSMTC)("NavCSMTC")
         Messages()
-        Ui.Run(Sub() Type(f, "TbxProcessNo", processNo))
-        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Ui.Run(Sub()
+                   Type(f, "TbxPalette", "T03PK1")
+                   Click(f, "SimpleButton6")
+                   Type(f, "TbxCustCode", "T03C")
+                   For Each pack In {"T03PK1", "T03PK2"}
+                       Type(f, "TbxPalette", pack)
+                       Click(f, "SimpleButton6")
+                   Next
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Please Fill [Cust Code] before Add.", "Data Save Completed."}, Messages())
+        Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
+        Assert.Matches("^TC\d{7}$", processNo)
+        Assert.Contains("ProcessNo = " & processNo, Printed(f))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_NO = '" & processNo & "'")))
+        Ui.Run(Sub()
+                   Grid(f, "GridControl1").FocusedRowHandle = 1
+                   GetType(FenvoRix.CSMTC).GetMethod("BtnCancel_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty})
+               End Sub)
+        Assert.Equal({"Data Cancel Completed."}, Messages())
+        Assert.Equal("T03PK1", Sql("SELECT PACK_NO FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_FLAG IS NOT NULL"))
+        Assert.Equal(40D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK2'")))
         Ui.MessageAnswer = DialogResult.Yes
         Try
             Ui.Run(Sub()
+                       Type(f, "TbxProcessNo", processNo)
                        Grid(f, "GridControl1").FocusedRowHandle = 0
                        Click(f, "SimpleButton4")
                    End Sub)
@@ -208,15 +227,8 @@ Public Class Part3ReceivingTests
             Ui.MessageAnswer = DialogResult.OK
         End Try
         Assert.Contains("Data Cancel Completed.", Messages())
-        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_FLAG IS NOT NULL")))
-        Ui.Run(Sub()
-                   Find(f, "TbxProcessNo").Text = processNo
-                   GetType(FenvoRix.CSMTC).GetMethod("BtnCancel_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty})
-               End Sub)
-        Assert.Contains("Data Cancel Completed.", Messages())
-        Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_MAT_TRANFER WHERE PROCESS_NO = '" & processNo & "'"))
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T03PK%' AND OUT_FLAG IS NOT NULL")))
-        Assert.Equal(40D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK2'")))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = '" & processNo & "'")))
         Ui.Run(Sub() f.Close())
         CleanUp()
     End Sub
