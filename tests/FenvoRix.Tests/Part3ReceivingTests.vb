@@ -84,6 +84,20 @@ Public Class Part3ReceivingTests
                       End Function)
     End Function
 
+    ' Clicks the button and returns the caption and page count of the report preview it opens (closed at once).
+    Private Shared Function Previewed(f As Form, button As String) As String
+        Dim preview As String = Nothing
+        Dim onShown As Action(Of Form) = Sub(p)
+                                             preview = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                                             p.Close()
+                                         End Sub
+        Dim kind = GetType(DevExpress.XtraReports.UI.XtraReport).Assembly.GetType("DevExpress.XtraReports.UI.ReportPreviewForm")
+        GetType(Ui).GetMethod("WhenShown").MakeGenericMethod(kind).Invoke(Nothing, {onShown})
+        Ui.Run(Sub() Click(f, button))
+        Ui.WaitFor(Function() preview IsNot Nothing)
+        Return preview
+    End Function
+
     Private Shared Function Messages() As String()
         SyncLock Ui.Messages
             Dim all = Ui.Messages.ToArray()
@@ -311,7 +325,8 @@ Public Class Part3ReceivingTests
     End Sub
 
     ' CS_CLAIM: a pack of a D/O comes back as a new pack under a new NC number; reloading the number
-    ' shows it, and Cancel takes the whole return back out of stock.
+    ' shows it, the return prints and its pack label previews, and Cancel takes the whole return back
+    ' out of stock.
     <Fact>
     Public Sub CS_CLAIM_ReturnedPackComesBackAsNewPack()
         SetUp()
@@ -341,6 +356,10 @@ Public Class Part3ReceivingTests
                End Sub)
         Assert.Equal("T03D1", Ui.Get(Function() Find(f, "TbxDoNo").Text))
         Assert.Equal(newPack, Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "NEW_PACK").ToString))
+        Assert.Contains("ProcessNo = " & processNo, Printed(f))
+        Ui.Run(Sub() DirectCast(Find(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Find(f, "XtraTabPage3"), DevExpress.XtraTab.XtraTabPage))
+        Assert.Equal("Print Preview - CSR030B_PACK_LABEL Page 1 of 1", Previewed(f, "BtnPreview1"))
+        Ui.Run(Sub() DirectCast(Find(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Find(f, "XtraTabPage1"), DevExpress.XtraTab.XtraTabPage))
         Ui.MessageAnswer = DialogResult.Yes
         Try
             Ui.Run(Sub() Click(f, "BtnCancel"))
@@ -514,40 +533,33 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
-    ' CSR030: the labels of a range of coil numbers open in the preview.
+    ' CSR030: the labels of a range of coil numbers (label and A4 sheet, and the 2D label), of a P/O and
+    ' of a customer's coils still in stock open in the preview, one label a page.
     <Fact>
-    Public Sub CSR030_PreviewsLabelsOfCoilRange()
+    Public Sub CSR030_PreviewsLabelsOfCoils()
         SetUp()
-        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, REMAIN_QTY, REMAIN_WT) VALUES ('T03MC1', 'T03M', '1X100XCOIL', 1, 500), ('T03MC2', 'T03M', '1X100XCOIL', 1, 400), ('T03MC3', 'T03M', '1X100XCOIL', 1, 300)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, CUST_CODE, MAT_CODE, SIZE, REMAIN_QTY, REMAIN_WT, OUT_FLAG) VALUES ('T03MC1', 'T03PO', 'T03C', 'T03M', '1X100XCOIL', 1, 500, NULL), " &
+            "('T03MC2', 'T03PO', 'T03C', 'T03M', '1X100XCOIL', 1, 400, '*'), ('T03MC3', 'T03PO', 'T03C', 'T03M', '1X100XCOIL', 1, 300, NULL)")
         Dim f = FromMenu(Of FenvoRix.CSR030)("NavCSR030")
         Messages()
-        ' The helper hands a watch to one open form a tick, in the order the forms opened: one watch
-        ' for each open form, so that the preview (opened last) gets one; the others are handed back.
-        Dim preview As String = Nothing
-        Dim onShown As Action(Of Form) = Nothing
-        onShown = Sub(p)
-                      If p.GetType().Name = "ReportPreviewForm" Then
-                          preview = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
-                          p.Close()
-                      ElseIf preview Is Nothing Then
-                          Ui.WhenShown(Of Form)(onShown)
-                      End If
-                  End Sub
-        For i = 0 To Ui.Get(Function() Application.OpenForms.Count)
-            Ui.WhenShown(Of Form)(onShown)
-        Next
         Ui.Run(Sub()
                    Find(f, "TbxMatNoFrom").Text = "T03MC1"
                    Find(f, "TbxMatNoTo").Text = "T03MC2"
-                   Click(f, "BtnPreview1")
+                   Find(f, "TbxPoNo").Text = "T03PO"
+                   Find(f, "TbxCustCode").Text = "T03C"
                End Sub)
+        Assert.Equal("Print Preview - CSR030_MAT_LABEL Page 1 of 2", Previewed(f, "BtnPreview1"))
+        Assert.Equal("Print Preview - CSR030_MAT_LABEL_A4 Page 1 of 1", Previewed(f, "BtnPreview1A4"))
+        Assert.Equal("Print Preview - CSR030_MAT_LABEL_2D Page 1 of 2", Previewed(f, "BtnPreview2D"))
+        Assert.Equal("Print Preview - CSR030_MAT_LABEL Page 1 of 3", Previewed(f, "BtnPreview2"))
+        Assert.Equal("Print Preview - CSR030_MAT_LABEL Page 1 of 2", Previewed(f, "BtnPreview3"))
         Assert.Empty(Messages())
-        Assert.Equal("Print Preview - CSR030_MAT_LABEL Page 1 of 2", preview)
         Ui.Run(Sub() f.Close())
         CleanUp()
     End Sub
 
-    ' CSRM19_EXCEL: the coils received in a period on P/Os with a customer P/O are listed; no dates is refused.
+    ' CSRM19_EXCEL: the coils received in a period on P/Os with a customer P/O are listed and exported; no
+    ' dates is refused.
     <Fact>
     Public Sub CSRM19_EXCEL_ListsCoilsReceivedInPeriod()
         SetUp()
@@ -568,6 +580,12 @@ Public Class Part3ReceivingTests
         Assert.Equal(1, Ui.Get(Function() view.RowCount))
         Assert.Equal("T03MC1", Ui.Get(Function() view.GetRowCellValue(0, "MAT_NO").ToString))
         Assert.Equal("10/06/2031", Ui.Get(Function() view.GetRowCellValue(0, "IN_DATE").ToString))
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T03CSRM19.xls")
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Ui.Run(Sub() Click(f, "BtnExport"))
+        Assert.Equal({"Export Completed."}, Messages())
+        Assert.Contains("T03MC1", Text.Encoding.GetEncoding(28591).GetString(IO.File.ReadAllBytes(file)))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
         CleanUp()
