@@ -38,6 +38,7 @@ Public Class Part3ReceivingTests
         Sql("DELETE FROM CS_TRANSFER WHERE REF_NO = 'T03REF'")
         Sql("DELETE FROM CS_DO WHERE DO_NO = 'T03D1'")
         Sql("DELETE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = 'T03M'")
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T03K'")
         Sql("DELETE FROM CS_CHG_SPEC_SIZE_FG WHERE USER_ID = 'T03USER'")
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA LIKE 'T03%'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03M'")
@@ -58,9 +59,19 @@ Public Class Part3ReceivingTests
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ' The screen's own grid (its lookup boxes may hold grids of the same name).
     Private Shared Function Grid(f As Form, name As String) As GridView
-        Return DirectCast(DirectCast(Find(f, name), DevExpress.XtraGrid.GridControl).MainView, GridView)
+        Return DirectCast(DirectCast(f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DevExpress.XtraGrid.GridControl).MainView, GridView)
     End Function
+
+    ' Clicks a row of the screen's grid, as the user does.
+    Private Shared Sub ClickRow(f As Form, name As String, row As Integer)
+        Dim view = Grid(f, name)
+        Dim host = view.GridControl.Controls(0).Controls.OfType(Of DataGridView)().First()
+        host.Focus()
+        view.FocusedRowHandle = row
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(host, {EventArgs.Empty})
+    End Sub
 
     ' Opens a screen from its MainMenu1 link (or the old MainMenu's), as the user does.
     Private Shared Function FromMenu(Of T As Form)(link As String, Optional oldMenu As Boolean = False) As T
@@ -409,7 +420,8 @@ Public Class Part3ReceivingTests
     End Sub
 
     ' CSP26: two sizes cut outside from a coil delivered on an internal D/O come back as two packs under
-    ' a new E number.
+    ' a new E number; the number reloads them for viewing, with Cancel open (the source has no handler
+    ' for CANCEL or CLEAR).
     <Fact>
     Public Sub CSP26_ExternalCutSizesComeBackAsPacks()
         SetUp()
@@ -446,6 +458,9 @@ Public Class Part3ReceivingTests
         Assert.Matches("^E\d{7}$", processNo)
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "' AND IN_TYPE = '8' AND MAT_NO = 'T03MC1' AND CUST_CODE = 'T03C'")))
         Assert.Equal(300D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
+        Ui.Run(Sub() Type(f, "TbxProcessNo", processNo))
+        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Assert.Equal("T03INV SAVE True", Ui.Get(Function() Find(f, "TbxInvoiceNo").Text & " " & Find(f, "BtnSave").Text & " " & Find(f, "BtnCancel").Enabled))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_EXTERNAL_CUT WHERE PROCESS_NO = '" & processNo & "'")
         Sql("DELETE FROM CS_INTERNAL_DO WHERE DO_NO = 'IT03D1'")
@@ -493,7 +508,7 @@ Public Class Part3ReceivingTests
     End Sub
 
     ' CSP01: two coils of the first sub-lot of an approved P/O lot are saved with new coil numbers; a row
-    ' without its coil number is refused.
+    ' without its coil number is refused; the lot reloads, one coil is deleted from it, and it prints.
     <Fact>
     Public Sub CSP01_SavesCoilsOfLot()
         SetUp()
@@ -503,6 +518,7 @@ Public Class Part3ReceivingTests
         Sql("INSERT INTO CS_PO (PO_NO, APPROVE_FLAG, CUST_PO_NO) VALUES ('T03PO', '*', 'T03CPO')")
         Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, MAT_CODE, SPEC, SIZE, MILL) VALUES ('T03PO', 1, 'T03M', 'T03SPEC', '1X100XCOIL', 'T03K')")
         Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES (903, 'T03 import')")
+        Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T03K', 'T03 maker')")
         Dim f = FromMenu(Of FenvoRix.CSP01)("NavCSP01")
         Messages()
         Ui.Run(Sub()
@@ -526,6 +542,19 @@ Public Class Part3ReceivingTests
         Assert.Equal({"Data Save Completed.", "Please Fill [Coil No.] before Add."}, Messages())
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO' AND LOT_NO = '1' AND SUB_LOT_NO = '1' AND MAT_CODE = 'T03M' AND IN_WT = 500 AND IN_FLAG IS NULL")))
         Assert.Matches("^\d{8}$", CStr(Sql("SELECT MIN(MAT_NO) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO'")))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Find(f, "TbxPONo").Text = "T03PO"
+                   Find(f, "LueLotNo").Focus()
+                   Find(f, "LueLotNo").Text = "1"
+                   ClickRow(f, "GridControl1", 0)
+                   Click(f, "BtnDel")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal({"Data Save Completed."}, Messages())
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO' AND CANCEL_FLAG IS NULL")))
+        Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Assert.Contains("PoNo = T03PO", Printed(f))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_PO WHERE PO_NO = 'T03PO'")
         Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
@@ -712,8 +741,7 @@ Public Class Part3ReceivingTests
                    Type(f, "TbxPrecessNo", processNo)
                End Sub)
         Assert.Empty(Messages())
-        ' (Its lookup boxes hold grids named GridControl1 too: the screen's own view is read.)
-        Assert.Equal(2, Ui.Get(Function() DirectCast(GetType(FenvoRix.CSP03_2).GetProperty("GridView1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), GridView).RowCount))
+        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
         Assert.Equal("T03REF", Ui.Get(Function() Find(f, "TbxRefNo").Text))
         Ui.Run(Sub() f.Close())
         CleanUp()
