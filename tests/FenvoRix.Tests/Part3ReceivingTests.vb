@@ -386,8 +386,8 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
-    ' CSP13: a pallet gets a new spec, mat code and size under a new process number (the cursor starts
-    ' in the pallet box: leaving the process number box clears the screen).
+    ' CSP13: a pallet gets a new spec, mat code and size under a new process number, which reloads it (the
+    ' cursor starts in the pallet box: leaving the process number box clears the screen).
     <Fact>
     Public Sub CSP13_ChangesSpecCodeAndSizeOfPallet()
         SetUp()
@@ -414,6 +414,11 @@ Public Class Part3ReceivingTests
         Assert.Equal("T03N", Sql("SELECT NEW_MAT FROM CS_CHG_SPEC_SIZE_FG WHERE PROCESS_NO = '" & processNo & "' AND PACK_NO = 'T03PK1'"))
         Assert.Equal("T03N", Sql("SELECT MAT_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
         Assert.Equal("1X100X300", Sql("SELECT SIZE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03PK1'"))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Type(f, "TbxProcessNo", processNo)
+               End Sub)
+        Assert.Equal("T03PK1", Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "PACK_NO").ToString))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T03N'")
         CleanUp()
@@ -471,7 +476,7 @@ Public Class Part3ReceivingTests
     End Sub
 
     ' CSP01_SUBCON: two customer-owned coils of a new lot are saved under a new I number; a save without
-    ' the order number is refused.
+    ' the order number is refused; the number and lot reload them, and the lot prints.
     <Fact>
     Public Sub CSP01_SUBCON_SavesCoilsUnderNewInNumber()
         SetUp()
@@ -501,6 +506,15 @@ Public Class Part3ReceivingTests
         Dim inNo As String = Ui.Get(Function() Find(f, "TbxInNo").Text)
         Assert.Matches("^I\d{7}$", inNo)
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "' AND CUST_CODE = 'T03C' AND MAT_CODE = 'T03M'")))
+        Ui.Run(Sub()
+                   Click(f, "BtnClear")
+                   Find(f, "TbxInNo").Text = inNo
+                   Find(f, "CboLotNo").Focus()
+                   Find(f, "CboLotNo").Text = "1"
+                   Find(f, "GTbxCoilNo").Focus()
+               End Sub)
+        Assert.Equal(2, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Assert.Contains("contractNo = T03CT", Printed(f))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = '" & inNo & "'")
         Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 903")
