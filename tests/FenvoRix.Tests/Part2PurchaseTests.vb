@@ -271,6 +271,19 @@ Public Class Part2PurchaseTests
         Cleanup()
     End Sub
 
+    ' Answers the file dialog that the button opens with a new .xls file and returns the file's
+    ' text, after the message the export shows.
+    Private Shared Function ExportedText(f As Form, button As String, expectMessage As String) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T02" & f.Name & ".xls")
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Ui.Run(Sub() Click(f, button))
+        Assert.Equal(expectMessage, Messages())
+        Dim content = System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file))
+        IO.File.Delete(file)
+        Return content
+    End Function
+
     ' The stock list shows the coils in stock and leaves out a coil gone out.
     <Fact>
     Public Sub MTST_ListsMotherCoilsInStock()
@@ -320,6 +333,7 @@ Public Class Part2PurchaseTests
         Assert.Equal(10000D, CDec(rows(0)("BALANCE_WT")))
         Assert.Equal(2, CInt(rows(0)("BALANCE_QTY")))
         Assert.Equal(12000D, CDec(rows(0)("AMT_USD")))
+        Assert.Contains("T02PO1", ExportedText(f, "BtnExcel", "Export Completed."))
         Ui.Run(Sub()
                    Type(f, "TbxFromDate", "")
                    Click(f, "BtnView")
@@ -464,6 +478,21 @@ Public Class Part2PurchaseTests
         Assert.Equal("*", CStr(Sql("SELECT SALE_CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1'")))
         Ui.Run(Sub() Click(f, "BtnView"))
         Assert.Equal("*", Ui.Get(Function() CStr(DirectCast(Field(f, "DataTable1"), DataTable).Select("PO_NO = 'T02PO1'").Single()("SALE_CLOSE_FLAG"))))
+        ' The P/O view of the month: ticked, only lines still open; unticked, the closed line too,
+        ' which goes to Excel.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   DirectCast(Find(f, "ChkClose"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                   Click(f, "BtnViewPOClose")
+               End Sub)
+        Messages()
+        Assert.Empty(Ui.Get(Function() DirectCast(Field(f, "DataTable2"), DataTable).Select("PO_NO = 'T02PO1'")))
+        Ui.Run(Sub()
+                   DirectCast(Find(f, "ChkClose"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                   Click(f, "BtnViewPOClose")
+               End Sub)
+        Assert.Equal("*", Ui.Get(Function() CStr(DirectCast(Field(f, "DataTable2"), DataTable).Select("PO_NO = 'T02PO1'").Single()("CLOSE_FLAG"))))
+        Assert.Contains("T02CPO", ExportedText(f, "BtnExcel", "Export Completed."))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
@@ -535,15 +564,33 @@ Public Class Part2PurchaseTests
                    For Each r As DataRow In dt.Rows
                        r("SELLER_RATE") = 33.1
                        r("CURRENCY_TYPE") = "1"
+                       r("BOOK_RATE1") = 33
                    Next
                    dt.Select("SIZE = '1.2X1219XCOIL'").Single()("CLOSE_FLAG") = "*"
+                   ' Cal. Avg. spreads the booked amount and the duty by delivered weight (10000 : 4000).
+                   Type(f, "TbxCalBookAmount", "14000")
+                   Type(f, "TbxCalImprtDuty", "1400")
+                   Click(f, "BtnCalAvg")
+                   Dim first = dt.Select("SIZE = '1.2X1219XCOIL'").Single()
+                   Assert.Equal({10000D, 1000D, 330000D, 33.1D}, {CDec(first("BOOK_AMT1")), CDec(first("IMPORT_DUTY")), CDec(first("TOTAL_PURCHASE")), CDec(first("STOCK_RATE"))})
+                   Assert.Equal(4000D, CDec(dt.Select("SIZE = '2.0X914XCOIL'").Single()("BOOK_AMT1")))
                    Click(f, "BtnSave")
                End Sub)
         Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal(33.1D, CDec(Sql("SELECT STOCK_RATE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '1.2X1219XCOIL'")))
+        Assert.Equal(400D, CDec(Sql("SELECT IMPORT_DUTY FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '2.0X914XCOIL'")))
         Assert.Equal(10000D, CDec(Sql("SELECT DELIVERY_WT FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '1.2X1219XCOIL' AND INVOICE_NO = 'T02INV1'")))
         Assert.Equal(33.1D, CDec(Sql("SELECT SELLER_RATE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '2.0X914XCOIL'")))
         Assert.Equal("*", CStr(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 1")))
         Assert.IsType(Of DBNull)(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 2"))
+        ' The closed P/O lines (box unticked) list the closed line only, and go to Excel.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "TabPage3"), DevExpress.XtraTab.XtraTabPage)
+                   DirectCast(Find(f, "ChkClose"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                   Click(f, "BtnViewPOClose")
+               End Sub)
+        Assert.Equal({"1"}, Ui.Get(Function() DirectCast(Field(f, "DataTable2"), DataTable).Select("PO_NO = 'T02PO1'").Select(Function(r) r("ITEM").ToString()).ToArray()))
+        Assert.Contains("T02PO1", ExportedText(f, "BtnExcel", "Export Completed."))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
@@ -667,6 +714,28 @@ Public Class Part2PurchaseTests
     Public Sub CSRM23_ViewsCargoCostOfPeriod()
         UseDatabase()
         ViewReport(OpenFromMenu(Of FenvoRix.CSRM23)("NavCSRM23"), {"01122026", "31122026", ""}, "End Date", {"CSRM23_Report", "BDate = 2026-12-01", "EDate = 2026-12-31"})
+    End Sub
+
+    ' To Excel writes the invoice costs of the period typed in the parameter grid, not others.
+    <Fact>
+    Public Sub CSRM23_ExportsInvoiceCostsOfPeriod()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE) VALUES ('T02PO1', 'T02SUP', '2091-05-02')")
+        Sql("INSERT INTO CS_PO_ITEM_PURCHASE (INVOICE_NO, PO_NO, PO_ITEM, MAT_CODE, SIZE, INVOICE_DATE, DELIVERY_QTY, DELIVERY_WT, TOTAL_PURCHASE) VALUES " &
+            "('T02INV1', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', '2091-05-10', 1, 5000, 165000), ('T02INV2', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', '2091-07-01', 1, 5000, 165000)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSRM23)("NavCSRM23")
+        Ui.Run(Sub()
+                   Dim grid = DirectCast(DirectCast(Find(f, "GridParameter"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                   grid.SetRowCellValue(0, "Default", "01052091")
+                   grid.SetRowCellValue(1, "Default", "31052091")
+                   grid.SetRowCellValue(2, "Default", "")
+               End Sub)
+        Dim text = ExportedText(f, "SimpleButton1", "")
+        Assert.Contains("T02INV1", text)
+        Assert.DoesNotContain("T02INV2", text)
+        Ui.Run(Sub() f.Close())
+        Cleanup()
     End Sub
 
     ' The printed P/O opens for any order, but print and export only for an approved one.
