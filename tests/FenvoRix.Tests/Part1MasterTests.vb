@@ -149,6 +149,49 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
+    ' A part code is saved as SD by LORROZA (ticking CSN ticks LORROZA), then as SD by the customer,
+    ' which is refused until the customer's document number is filled; the boxes exclude each other
+    ' and come back from the saved part.
+    <Fact>
+    Public Sub PartCodeIsSavedWithItsSdOwner()
+        UseDatabase()
+        Dim where = " FROM CS_PART_CODE WHERE PART_CODE = 'T01RF6'"
+        Sql("DELETE" & where)
+        Try
+            Dim shown As New List(Of String), boxes As New List(Of String)
+            Dim ticks = Function(f As Form) String.Join(" ", {"ChkCSN", "ChkLORROZA", "ChkSDCustomer"}.Select(Function(n) If(DirectCast(Find(f, n), DevExpress.XtraEditors.CheckEdit).Checked, n, "-")))
+            ' A click on a box takes the focus to it, away from the part code box.
+            Dim tick = Sub(f As Form, name As String, value As Boolean)
+                           Find(f, name).Focus()
+                           DirectCast(Find(f, name), DevExpress.XtraEditors.CheckEdit).Checked = value
+                       End Sub
+            WithScreen("NavRF006", Sub(f)
+                                       Type(f, "TbxPART_CODE", "T01RF6")
+                                       tick(f, "ChkCSN", True)
+                                       Type(f, "TbxPartName", "T01 BRACKET")
+                                       boxes.Add(ticks(f))
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       boxes.Add(CStr(Sql("SELECT SD_BY" & where)))
+                                       tick(f, "ChkSDCustomer", True)
+                                       boxes.Add(ticks(f))
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       Type(f, "tbxSDCustomer", "T01DOC")
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       tick(f, "ChkCSN", False)
+                                       Type(f, "TbxPART_CODE", "T01RF6")
+                                       boxes.Add(ticks(f))
+                                   End Sub)
+            Assert.Equal({"Save Data Completed.", "Please Fill [Customer Document No.] Before Save.", "Save Data Completed."}, shown.ToArray())
+            Assert.Equal({"ChkCSN ChkLORROZA -", "LORROZA", "ChkCSN - ChkSDCustomer", "- - ChkSDCustomer"}, boxes.ToArray())
+            Assert.Equal({"CUSTOMER", "T01DOC", "T01 BRACKET"}, {CStr(Sql("SELECT SD_BY" & where)), CStr(Sql("SELECT SD_CUSTOMER_NO" & where)), CStr(Sql("SELECT PART_NAME" & where))})
+        Finally
+            Sql("DELETE" & where)
+        End Try
+    End Sub
+
     ' Saving without the code is refused before anything is written.
     <Fact>
     Public Sub SaveWithoutCodeIsRefused()
@@ -301,9 +344,45 @@ Public Class Part1MasterTests
             Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
         End Try
     End Sub
-    ' On a tab change the menu hides the tabs the user's group has no right to (CS_USER_GROUP).
-    <Fact>
-    Public Sub TabChangeHidesTabsWithoutGroupRight()
+    ' Each help link starts its own guide, by its bare name from the working directory, where the
+    ' program keeps the placeholder PDFs. No PDF viewer is run: in a scratch working directory the
+    ' guide is a script that notes its own name when it is started.
+    <Theory>
+    <InlineData("NavMatDesc", "MAT-NO DESCRIPTION.pdf")>
+    <InlineData("NavFGDesc", "FG DESCRIPTION.pdf")>
+    <InlineData("NavTMDesc", "TM DESCRIPTION.pdf")>
+    Public Sub HelpLinkStartsItsGuide(linkName As String, guide As String)
+        Assert.True(IO.File.Exists(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(FenvoRix.MainMenu1).Assembly.Location), guide)))
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "T01HELP")
+        IO.Directory.CreateDirectory(dir)
+        Dim noted = IO.Path.Combine(dir, "started.txt")
+        IO.File.Delete(noted)
+        IO.File.WriteAllText(IO.Path.Combine(dir, guide), "#!/bin/sh" & vbLf & "basename ""$0"" > """ & noted & """" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x """ & IO.Path.Combine(dir, guide) & """") With {.UseShellExecute = False}).WaitForExit()
+        Dim before = Environment.CurrentDirectory
+        Messages()
+        Try
+            Environment.CurrentDirectory = dir
+            Ui.Run(Sub()
+                       Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                       Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                       Call New NavBarItemLink(link).PerformClick()
+                   End Sub)
+            Ui.WaitFor(Function() IO.File.Exists(noted) AndAlso IO.File.ReadAllText(noted).Trim() <> "")
+            Assert.Equal(guide, IO.File.ReadAllText(noted).Trim())
+            Assert.Empty(Messages())
+        Finally
+            Environment.CurrentDirectory = before
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    ' On a tab change the menu (the current one and the old one) hides the tabs the user's group has
+    ' no right to (CS_USER_GROUP).
+    <Theory>
+    <InlineData(GetType(FenvoRix.MainMenu1))>
+    <InlineData(GetType(FenvoRix.MainMenu))>
+    Public Sub TabChangeHidesTabsWithoutGroupRight(menuType As Type)
         UseDatabase()
         Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
         Sql("INSERT INTO CS_USER_GROUP ([GROUP], DESCRIPTION, MASTER, INVENT, PRODUCT, SALES, INVENT_CHECK) VALUES ('901', 'T01 STOCK ONLY', NULL, '*', NULL, '*', '*')")
@@ -312,9 +391,11 @@ Public Class Part1MasterTests
         Dim pages As DevExpress.XtraTab.XtraTabPage() = Nothing
         Try
             Ui.Run(Sub()
-                       Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
-                       pages = {menu.XtraTabPage1, menu.XtraTabPage2, menu.XtraTabPage3, menu.XtraTabPage4, menu.XtraTabPage5}
-                       menu.XtraTabControl1.SelectedTabPage = If(menu.XtraTabControl1.SelectedTabPage Is menu.XtraTabPage2, menu.XtraTabPage4, menu.XtraTabPage2)
+                       Dim menu = GetType(Ui).GetMethod("DefaultForm").MakeGenericMethod(menuType).Invoke(Nothing, Nothing)
+                       Dim member = Function(name As String) menuType.GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu)
+                       pages = Enumerable.Range(1, 5).Select(Function(i) DirectCast(member("XtraTabPage" & i), DevExpress.XtraTab.XtraTabPage)).ToArray()
+                       Dim tabs = DirectCast(member("XtraTabControl1"), DevExpress.XtraTab.XtraTabControl)
+                       tabs.SelectedTabPage = If(tabs.SelectedTabPage Is pages(1), pages(3), pages(1))
                    End Sub)
             Assert.Equal({False, True, False, True, True}, Ui.Get(Function() pages.Select(Function(p) p.PageVisible).ToArray()))
         Finally
