@@ -210,6 +210,20 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("Save Data Completed.", Messages())
         Assert.Equal(33.25D, CDec(Sql("SELECT BOOK_RATE FROM CS_BOOKING_NO WHERE BOOK_NO = 'T02BK1'")))
+        ' The booking list of a month (second page) shows it; no month is refused.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   Type(f, "TbxYearReport", "2026")
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("Please Fill [MONTH] View Report.", Messages())
+        Ui.Run(Sub()
+                   Type(f, "TbxMonthReport", "12")
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal(50000D, Ui.Get(Function() CDec(DirectCast(Field(f, "DataTable1"), DataTable).Select("BOOK_NO = 'T02BK1'").Single()("AMOUNT"))))
+        Ui.Run(Sub() DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage1"), DevExpress.XtraTab.XtraTabPage))
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Run(Sub() Click(f, "BtnDel"))
         Ui.MessageAnswer = DialogResult.OK
@@ -662,6 +676,22 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("ทั้งสิ้น 2แถว", Messages())
         Assert.Equal(35D, CDec(Sql("SELECT EXC_RATE FROM CS_BOOK_PO WHERE BOOK_PO = 'T02PO1' AND BOOK_NO = 'T02BK2' AND CURRENCY_TYPE = '1'")))
+        ' An invoice booking is refused without its invoice number, then saved.
+        Ui.Run(Sub()
+                   Dim dt = DirectCast(Field(f, "DataTable4"), DataTable)
+                   Dim r = dt.NewRow()
+                   r("BOOK_NO") = "T02BK3" : r("BOOK_DATE") = "15/12/2026" : r("EXC_RATE") = 34.5
+                   r("BOOK_AMOUNT") = 3000 : r("PAYMENT_MONTH") = 1 : r("PAYMENT_YEAR") = 2027
+                   dt.Rows.Add(r)
+                   Click(f, "BtnSaveInvoice")
+               End Sub)
+        Assert.Equal("กรุณากรอก [INVOICE NO] ในตารางให้ครบถ้วน", Messages())
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "DataTable4"), DataTable).Rows(0)("INVOICE_NO") = "T02INV1"
+                   Click(f, "BtnSaveInvoice")
+               End Sub)
+        Assert.Contains("ทั้งสิ้น 1แถว", Messages())
+        Assert.Equal(3000D, CDec(Sql("SELECT BOOK_AMOUNT FROM CS_BOOK_INV WHERE BOOK_PO = 'T02PO1' AND BOOK_NO = 'T02BK3' AND BOOK_INV = 'T02INV1'")))
         Ui.Run(Sub()
                    Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
                    Dim r = dt.NewRow()
@@ -674,6 +704,34 @@ Public Class Part2PurchaseTests
         Assert.Equal(10000D, CDec(Sql("SELECT WT FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1' AND DELIVERY_MONTH = 2")))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1'")
+        Cleanup()
+    End Sub
+
+    ' The P/Os paid in a month are listed with what is booked on them and what is left unbooked,
+    ' and go to Excel; no month is refused.
+    <Fact>
+    Public Sub CSBR01_ListsOrdersOfPayMonthWithUnbookedAmount()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, TOTAL, PAYMONTH, PAYYEAR) VALUES ('T02PO1', 'T02SUP', '2091-03-14', '1', 10000, 5, 2091), ('T02PO2', 'T02SUP', '2091-03-14', '3', 500000, 5, 2091)")
+        Sql("INSERT INTO CS_BOOK_PO (BOOK_PO, BOOK_NO, CURRENCY_TYPE, BOOK_AMOUNT, EXC_RATE) VALUES ('T02PO1', 'T02BK1', '1', 4000, 33)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSBR01)("NavCSBR01")
+        Ui.Run(Sub()
+                   Type(f, "TbxYear", "2091")
+                   Type(f, "CboType", "USD")
+                   Click(f, "TbxGetData")
+               End Sub)
+        Assert.Equal("PLEASE INPUT MONTH", Messages())
+        Ui.Run(Sub()
+                   Type(f, "TbxMonth", "5")
+                   Click(f, "TbxGetData")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim rows = Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Select("PO_NO LIKE 'T02%'"))
+        Assert.Equal({"T02PO1 10000 4000"}, rows.Select(Function(r) r("PO_NO") & " " & CDec(r("TOTAL")).ToString("0") & " " & CDec(r("BOOK_PO_AMT")).ToString("0")).ToArray())
+        Assert.Equal({10000D, 6000D}, Ui.Get(Function() {CDec(Find(f, "TbxPOTOTAL").Text), CDec(Find(f, "TbxUNBOOK").Text)}))
+        Assert.Contains("T02PO1", ExportedText(f, "BtnToExcel", "Export Completed."))
+        Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
 
