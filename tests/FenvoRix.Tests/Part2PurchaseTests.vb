@@ -77,15 +77,19 @@ Public Class Part2PurchaseTests
 
     ' Opens the screen from its MainMenu1 link, as a click on the menu does.
     Private Shared Function OpenFromMenu(Of T As Form)(nav As String) As T
+        Return DirectCast(OpenFromMenu(GetType(T), nav), T)
+    End Function
+
+    Private Shared Function OpenFromMenu(screen As Type, nav As String) As Form
         Return Ui.Get(Function()
                           ' A screen left open by a failed test would keep its link disabled.
-                          For Each old In Application.OpenForms.OfType(Of T)().ToList()
+                          For Each old In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType() Is screen).ToList()
                               old.Close()
                           Next
                           Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
                           Dim item = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(nav, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
                           Call New NavBarItemLink(item).PerformClick()
-                          Return Application.OpenForms.OfType(Of T)().Last()
+                          Return Application.OpenForms.Cast(Of Form)().Last(Function(o) o.GetType() Is screen)
                       End Function)
     End Function
 
@@ -164,8 +168,10 @@ Public Class Part2PurchaseTests
     End Sub
 
     ' A P/O with no coil received is cancelled; one with a received coil is refused.
-    <Fact>
-    Public Sub CSPO_CancelsOrderUnlessCoilReceived()
+    <Theory>
+    <InlineData(GetType(FenvoRix.CSPO), "NavCSPO")>
+    <InlineData(GetType(FenvoRix.CSPO2), "NavCSPO2")>
+    Public Sub CSPO_CancelsOrderUnlessCoilReceived(screen As Type, nav As String)
         UseDatabase()
         Cleanup()
         Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, VAT, TOTAL) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 0, 100), ('T02PO2', 'T02SUP', '2026-12-14', '1', 0, 100)")
@@ -173,7 +179,7 @@ Public Class Part2PurchaseTests
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_WT, REMAIN_WT) VALUES ('T02MC1', 'T02PO2', '1', 'T02MAT', '1.2X1219XCOIL', 5000, 5000)")
         SeedUsers()
         Ui.MessageAnswer = DialogResult.Yes
-        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Dim f = OpenFromMenu(screen, nav)
         Ui.Run(Sub()
                    Type(f, "TbxPONo", "T02PO1")
                    Click(f, "BtnCancel")
@@ -597,6 +603,15 @@ Public Class Part2PurchaseTests
         Assert.Equal(33.1D, CDec(Sql("SELECT SELLER_RATE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '2.0X914XCOIL'")))
         Assert.Equal("*", CStr(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 1")))
         Assert.IsType(Of DBNull)(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 2"))
+        ' The report of the invoice of the focused line, on the second page.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   Click(f, "BtnView")
+               End Sub)
+        Dim mini As Object = Ui.Get(Function() Field(f, "ReportViewerMini1"))
+        Dim page = Ui.Get(Function() CStr(mini.GetType().GetProperty("CrystalReportViewer1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(mini).Text))
+        Assert.Contains("CS_MAT_PO_Report", page)
+        Assert.Contains("INVOICE_NO = T02INV1", page)
         ' The closed P/O lines (box unticked) list the closed line only, and go to Excel.
         Ui.Run(Sub()
                    DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "TabPage3"), DevExpress.XtraTab.XtraTabPage)
@@ -796,14 +811,17 @@ Public Class Part2PurchaseTests
         Cleanup()
     End Sub
 
-    ' The printed P/O opens for any order, but print and export only for an approved one.
-    <Fact>
-    Public Sub CSPO_PrintsOnlyApprovedOrder()
+    ' The printed P/O (both P/O screens) opens for any order, but print and export only for an
+    ' approved one; the booking report shows the P/O's bookings.
+    <Theory>
+    <InlineData(GetType(FenvoRix.CSPO), "NavCSPO", "CSPO_01_Report")>
+    <InlineData(GetType(FenvoRix.CSPO2), "NavCSPO2", "CSPO_02_Report")>
+    Public Sub CSPO_PrintsOnlyApprovedOrder(screen As Type, nav As String, report As String)
         UseDatabase()
         Cleanup()
         SeedUsers()
         Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, VAT, TOTAL, APPROVE_FLAG) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 0, 100, '*'), ('T02PO2', 'T02SUP', '2026-12-14', '1', 0, 100, NULL)")
-        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Dim f = OpenFromMenu(screen, nav)
         Dim mini As Object = Ui.Get(Function() Field(f, "ReportViewerMini1"))
         Dim viewer As Object = Nothing
         Ui.Run(Sub()
@@ -821,6 +839,16 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("This [PO No.] was already Approved. Unable to Edit.", Messages())
         Assert.True(Ui.Get(Function() CBool(viewer.ShowPrintButton) AndAlso CBool(viewer.ShowExportButton)))
+        Assert.Contains(report, Ui.Get(Function() CStr(viewer.Text)))
+        ' The booking report of the P/O, on the third page.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage3"), DevExpress.XtraTab.XtraTabPage)
+                   Click(f, "BtnViewBookReport")
+               End Sub)
+        Dim books As Object = Ui.Get(Function() Field(f, "ReportViewerMini2"))
+        Dim page = Ui.Get(Function() CStr(books.GetType().GetProperty("CrystalReportViewer1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(books).Text))
+        Assert.Contains("CSRM46_Report", page)
+        Assert.Contains("PO_NO = T02PO1", page)
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
