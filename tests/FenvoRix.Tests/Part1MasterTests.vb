@@ -41,6 +41,18 @@ Public Class Part1MasterTests
         End SyncLock
     End Function
 
+    ' Clicks the export button, answers its file dialog with a new .xls file and returns the file's
+    ' text.
+    Private Shared Function ExportText(f As Form, button As String) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T01" & f.Name & ".xls")
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Click(f, button)
+        Dim content = System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file))
+        IO.File.Delete(file)
+        Return content
+    End Function
+
     ' Clicks the screen's MainMenu1 link, runs the job on the open screen and closes it; the link is
     ' off while the screen is open and on again after it closed.
     Private Shared Sub WithScreen(linkName As String, job As Action(Of Form))
@@ -122,6 +134,28 @@ Public Class Part1MasterTests
         Sql("INSERT INTO CS_DELIVERY (DEL_CODE, DEL_DESC_THAI) VALUES ('T01D', 'T01 TRUCK')")
         Sql("INSERT INTO CS_PART_SYMBOL (SYMBOL_ID, DESCRIPT) VALUES ('T01S', 'T01 SYMBOL')")
         Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T01C', 'T01 CUSTOMER')")
+    End Sub
+
+    ' LIST shows every supplier and EXCEL writes the list.
+    <Fact>
+    Public Sub SupplierListIsShownAndExported()
+        UseDatabase()
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T01SUP'")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG, DOMESTIC) VALUES ('T01SUP', 'T01 STEEL', 'D')")
+        Try
+            Dim listed As String = Nothing, exported As String = Nothing
+            WithScreen("NavRF008", Sub(f)
+                                       Click(f, "BtnList")
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       listed = CStr(dt.Select("SUP_CODE = 'T01SUP'").Single()("NAME_ENG"))
+                                       exported = ExportText(f, "BtnExcel")
+                                   End Sub)
+            Assert.Equal("T01 STEEL", listed)
+            Assert.Contains("T01 STEEL", exported)
+            Assert.Equal({"Export Completed."}, Messages())
+        Finally
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T01SUP'")
+        End Try
     End Sub
 
     ' A TIS id is saved with its link and logo; DELETE removes it, and the screen goes back to ADD.
@@ -268,8 +302,8 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
-    ' Productivity data lists the packs made in the date range with machine, spec and coil maker;
-    ' an empty begin date is refused.
+    ' Productivity data lists the packs made in the date range with machine, spec and coil maker,
+    ' and writes them to Excel; an empty begin date is refused.
     <Fact>
     Public Sub ProductivityDataListsPacksOfTheRange()
         UseDatabase()
@@ -282,7 +316,7 @@ Public Class Part1MasterTests
             "('T01P1', 'T01C1', 'T01M', 'T01MC', '2099-01-05 10:00', 10, 500), ('T01P2', 'T01C1', 'T01M', 'T01MC', '2099-01-31 23:00', 5, 250), " &
             "('T01P3', 'T01C1', 'T01M', 'T01MC', '2099-02-01', 1, 50)")
         Try
-            Dim refused As String() = Nothing, found As String() = Nothing
+            Dim refused As String() = Nothing, found As String() = Nothing, shown As String() = Nothing, exported As String = Nothing
             WithScreen("NavEX010", Sub(f)
                                        Type(f, "TbxEDate", "31/01/2099")
                                        Click(f, "btnView")
@@ -291,9 +325,14 @@ Public Class Part1MasterTests
                                        Click(f, "btnView")
                                        Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
                                        found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PALLETE_NO")).StartsWith("T01")).Select(Function(r) CStr(r("CUT_MACHINE") & " " & r("PALLETE_NO") & " " & r("MAT_SPEC") & " " & r("MAKER_CODE") & " " & CDec(r("PROCESS_WT")).ToString("0.##"))).ToArray()
+                                       exported = ExportText(f, "BtnToExcel")
+                                       shown = Messages()
                                    End Sub)
             Assert.Equal({"Please input [begin date]"}, refused)
             Assert.Equal({"T01MC T01P1 T01SPEC T01MK 500", "T01MC T01P2 T01SPEC T01MK 250"}, found)
+            Assert.Equal({"Export Completed."}, shown)
+            Assert.Contains("T01P2", exported)
+            Assert.DoesNotContain("T01P3", exported)
         Finally
             Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T01P%'")
             Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T01C1'")
@@ -319,8 +358,8 @@ Public Class Part1MasterTests
         Assert.Contains(report, page)
         Assert.Contains("Database: LORROZA_FACTORY", page)
     End Sub
-    ' EXPORT PART CODE lists the part codes in use with their material spec; a cancelled part is
-    ' left out.
+    ' EXPORT PART CODE lists the part codes in use with their material spec, and writes them to
+    ' Excel; a cancelled part is left out.
     <Fact>
     Public Sub PartCodeExportListsPartsInUse()
         UseDatabase()
@@ -330,15 +369,19 @@ Public Class Part1MasterTests
         Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME) VALUES ('T01PART1', 'T01M', 'T01 BRACKET')")
         Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME, CANCEL_FLAG) VALUES ('T01PART2', 'T01M', 'T01 OLD', '*')")
         Try
-            Dim found As String() = Nothing, shown As String() = Nothing
+            Dim found As String() = Nothing, shown As String() = Nothing, exported As String = Nothing
             WithScreen("NavEX006", Sub(f)
                                        Click(f, "btnView")
                                        shown = Messages()
                                        Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
                                        found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PART_CODE")).StartsWith("T01")).Select(Function(r) CStr(r("PART_CODE") & " " & r("CUST_CODE") & " " & r("MAT_SPEC") & " " & r("PART_NAME"))).ToArray()
+                                       exported = ExportText(f, "BtnToExcel")
                                    End Sub)
             Assert.Empty(shown)
             Assert.Equal({"T01PART1 T01 T01SPEC T01 BRACKET"}, found)
+            Assert.Contains("T01PART1", exported)
+            Assert.DoesNotContain("T01PART2", exported)
+            Assert.Equal({"Export Completed."}, Messages())
         Finally
             Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01%'")
             Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
