@@ -226,6 +226,33 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
+    ' FIND LAST gives the customer's part code with the highest run number; an unknown customer is
+    ' pointed out.
+    <Fact>
+    Public Sub LastPartCodeOfCustomerIsFound()
+        UseDatabase()
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01-%'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T01'")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T01', 'T01 CUSTOMER')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE) VALUES ('T01-012-A'), ('T01-105-B'), ('T01-099-C')")
+        Try
+            Dim refused As String() = Nothing, found As String = Nothing
+            WithScreen("NavRF006", Sub(f)
+                                       Type(f, "TbxCustCode_Find", "T0X")
+                                       refused = Messages()
+                                       Type(f, "TbxCustCode_Find", "T01")
+                                       Click(f, "BtnFindLastPartCode")
+                                       found = Find(f, "TbxPartCode_Find").Text
+                                   End Sub)
+            Assert.Equal({"Cust Code is not in database."}, refused)
+            Assert.Equal("T01-105-B", found)
+            Assert.Empty(Messages())
+        Finally
+            Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01-%'")
+            Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T01'")
+        End Try
+    End Sub
+
     ' Saving without the code is refused before anything is written.
     <Fact>
     Public Sub SaveWithoutCodeIsRefused()
