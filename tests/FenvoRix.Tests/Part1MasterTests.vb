@@ -124,6 +124,53 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
+    ' The picture picked with the file box's browse button is saved with the record and shown again
+    ' when the code is typed; the clear button takes it off the screen. pictureAt: table.key.column.
+    <Theory>
+    <InlineData("NavRF005", "TbxPACK_TYPE", "CS_PACK_TYPE", "PACK_TYPE", "TbxImageFile", "PictureEdit1", "CS_PACK_TYPE.PACK_TYPE.PICTURE", "")>
+    <InlineData("NavRF019", "TbxQPoint", "CS_Q_POINT", "Q_POINT", "TbxImageFile", "PictureEdit1", "CS_Q_POINT.Q_POINT.PICTURE", "")>
+    <InlineData("NavRF020", "TbxLimitSample", "CS_LIMIT_SAMPLE", "LIMIT_SAMPLE", "TbxImageFile", "PictureEdit1", "CS_LIMIT_SAMPLE.LIMIT_SAMPLE.PICTURE", "")>
+    <InlineData("NavRF021", "TbxTISID", "CS_TISI_LINK", "TISI_ID", "TbxImageFileLogo", "PicLogo", "CS_LOGO.LOGO_ID.LOGO_IMG", "https://t01.example/tis")>
+    <InlineData("NavRF021", "TbxTISID", "CS_TISI_LINK", "TISI_ID", "TbxImageFileQRCode", "PicQRCode", "CS_TISI_LINK.TISI_ID.TISI_QR_CODE", "https://t01.example/tis")>
+    Public Sub PictureIsSavedWithTheRecord(link As String, keyBox As String, table As String, keyCol As String, fileBox As String, picture As String, pictureAt As String, tisLink As String)
+        UseDatabase()
+        Dim at = pictureAt.Split("."c)
+        Dim cleanup = {"DELETE FROM " & table & " WHERE " & keyCol & " = 'T01K'", "DELETE FROM " & at(0) & " WHERE " & at(1) & " = 'T01K'"}
+        Array.ForEach(cleanup, Sub(c) Sql(c))
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "T01PICTURE.png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.SetPixel(1, 1, Drawing.Color.Red)
+            bmp.Save(png, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Try
+            Dim shown As String() = Nothing, pictures As New List(Of Boolean)
+            WithScreen(link, Sub(f)
+                                 Dim box = DirectCast(Find(f, fileBox), DevExpress.XtraEditors.ButtonEdit)
+                                 Dim shows = Function() DirectCast(Find(f, picture), DevExpress.XtraEditors.PictureEdit).Image IsNot Nothing
+                                 Type(f, keyBox, "T01K")
+                                 If tisLink <> "" Then Type(f, "TbxTISLink", tisLink)
+                                 Ui.AnswerFileDialog(png)
+                                 box.PerformButtonClick(box.Properties.Buttons(0))
+                                 pictures.Add(shows())
+                                 Click(f, "BtnSave")
+                                 shown = Messages()
+                                 Type(f, keyBox, "T01K")
+                                 pictures.Add(shows())
+                                 box.PerformButtonClick(box.Properties.Buttons(1))
+                                 pictures.Add(shows())
+                             End Sub)
+            Assert.Equal({"Save Data Completed."}, shown)
+            Assert.Equal({True, True, False}, pictures.ToArray())
+            Dim stored = DirectCast(Sql("SELECT " & at(2) & " FROM " & at(0) & " WHERE " & at(1) & " = 'T01K'"), Byte())
+            Using ms As New IO.MemoryStream(stored), img = Drawing.Image.FromStream(ms)
+                Assert.Equal(4, img.Width)
+            End Using
+        Finally
+            Array.ForEach(cleanup, Sub(c) Sql(c))
+            IO.File.Delete(png)
+        End Try
+    End Sub
+
     ' The lists the screens fill on opening (delivery types, part symbols) and the customer a
     ' delivery place belongs to.
     Private Shared Sub Lookups(add As Boolean)
