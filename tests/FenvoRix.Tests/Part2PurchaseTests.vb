@@ -332,6 +332,39 @@ Public Class Part2PurchaseTests
         Cleanup()
     End Sub
 
+    ' The other kinds of stock: all finished goods, the customer's own (not cut here), the coils
+    ' already partly cut, and the temp material.
+    <Theory>
+    <InlineData("0", False, "T02FG1 T02FG2")>
+    <InlineData("1", False, "T02FG1")>
+    <InlineData("2", False, "T02MC1")>
+    <InlineData("N", True, "T02TM1")>
+    Public Sub MTST_ListsStockOfTheChosenKind(kind As String, temp As Boolean, expected As String)
+        UseDatabase()
+        Cleanup()
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T02%'")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, IN_WT, REMAIN_WT, REMAIN_QTY) VALUES ('T02MC1', 'T02MAT', 5000, 2000, 1), ('T02MC2', 'T02MAT', 3000, 3000, 1)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, IN_MC, IN_WT, REMAIN_WT, REMAIN_QTY) VALUES ('T02FG1', 'T02MAT', NULL, 500, 500, 10), ('T02FG2', 'T02MAT', 'T02MC', 400, 400, 8), ('T02FG3', 'T02MAT', 'T02MC', 400, 0, 0)")
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, MAT_CODE, REMAIN_WT, REMAIN_QTY) VALUES ('T02TM1', 'T02MAT', 800, 1), ('T02TM2', 'T02MAT', 0, 0)")
+        Try
+            Dim f = OpenFromMenu(Of FenvoRix.MTST)("NavMTST")
+            Ui.Run(Sub()
+                       DirectCast(Find(f, "ChkMC"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                       DirectCast(Find(f, "ChkTemp"), DevExpress.XtraEditors.CheckEdit).Checked = temp
+                       DirectCast(Find(f, "RdoFG"), DevExpress.XtraEditors.RadioGroup).EditValue = kind
+                       Click(f, "BtnSearch")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Assert.Equal(expected, Ui.Get(Function() String.Join(" ", DirectCast(Field(f, "DataTable1"), DataTable).Select("PALLETE_NO LIKE 'T02%'", "PALLETE_NO").Select(Function(r) CStr(r("PALLETE_NO"))))))
+            Ui.Run(Sub() f.Close())
+        Finally
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+            Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T02%'")
+            Cleanup()
+        End Try
+    End Sub
+
     ' The P/O list of a period shows each line with what was received and the balance; no from date
     ' is refused.
     <Fact>
