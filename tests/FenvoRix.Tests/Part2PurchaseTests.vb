@@ -657,6 +657,53 @@ Public Class Part2PurchaseTests
         Cleanup()
     End Sub
 
+    ' P/O lines are added from the line boxes (amount = weight x price, by KGS), a line without its
+    ' weight is refused, and deleting a line renumbers the others; the total follows.
+    <Fact>
+    Public Sub CSPO_AddsAndDeletesLinesFromTheLineBoxes()
+        UseDatabase()
+        Cleanup()
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T02MK'")
+        Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T02MK', 'T02 MILL')")
+        SeedUsers()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        ' The user clicks into the line boxes first (leaving the P/O number box, which clears the screen).
+        Dim addLine = Sub(size As String, wt As String)
+                          Find(f, "GtbxMill").Focus()
+                          Type(f, "GtbxMill", "T02MK")
+                          Type(f, "GTbxSpec", "SPCC")
+                          Type(f, "GTbxMatCode", "T02MAT")
+                          Type(f, "GTbxSize", size)
+                          Type(f, "GTbxQty", "2")
+                          Type(f, "GTbxUnitPrice", "0.8")
+                          Type(f, "GTbxWt", wt)
+                          Click(f, "BtnAdd")
+                      End Sub
+        Dim lines = Function() String.Join(" | ", DirectCast(Field(f, "DataTable1"), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("ITEM") & " " & r("SIZE") & " " & CDec(r("AMOUNT")).ToString("0")))
+        Try
+            Ui.Run(Sub() addLine("1.2X1219XCOIL", ""))
+            Assert.Equal("Please Fill [Wt] before Add.", Messages())
+            Ui.Run(Sub()
+                       Type(f, "GTbxWt", "10000")
+                       Click(f, "BtnAdd")
+                       addLine("2.0X914XCOIL", "5000")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Assert.Equal("1 1.2X1219XCOIL 8000 | 2 2.0X914XCOIL 4000", Ui.Get(lines))
+            Assert.Equal(12000D, Ui.Get(Function() CDec(DirectCast(Find(f, "TbxTotalAmount"), DevExpress.XtraEditors.TextEdit).EditValue)))
+            Ui.Run(Sub()
+                       DirectCast(DirectCast(Field(f, "GridView1"), Object), DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+                       Click(f, "BtnDel")
+                   End Sub)
+            Assert.Equal("1 2.0X914XCOIL 4000", Ui.Get(lines))
+            Assert.Equal(4000D, Ui.Get(Function() CDec(DirectCast(Find(f, "TbxTotalAmount"), DevExpress.XtraEditors.TextEdit).EditValue)))
+            Ui.Run(Sub() f.Close())
+        Finally
+            Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T02MK'")
+            Cleanup()
+        End Try
+    End Sub
+
     ' The second P/O screen saves a new order whose lines carry their own supplier P/O, customer and
     ' tolerances.
     <Fact>
