@@ -470,7 +470,7 @@ Public Class Part1MasterTests
     <InlineData("NavTMDesc", "TM DESCRIPTION.pdf")>
     Public Sub HelpLinkStartsItsGuide(linkName As String, guide As String)
         Assert.True(IO.File.Exists(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(FenvoRix.MainMenu1).Assembly.Location), guide)))
-        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "T01HELP")
+        Dim dir = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "T01HELP")
         IO.Directory.CreateDirectory(dir)
         Dim noted = IO.Path.Combine(dir, "started.txt")
         IO.File.Delete(noted)
