@@ -255,6 +255,11 @@ Public Class Part2PurchaseTests
         ' Brought forward and cut up during the month.
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, MAT_CODE, MAT_SPEC, T, COMMODITY, IN_DATE, IN_WT, REMAIN_WT, OUT_FLAG, OUT_DATE) VALUES " &
             "('T02MC3', 'T02PO1', 'T02MAT', 'T02SPEC', 1.2, 'S', '2091-02-11', 2000, 0, '*', '2091-03-20')")
+        ' A pack cut in the month, of a material of its own spec.
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T02FGM'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T02FGM', 'T02FGSPEC')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, T, COMMODITY, IN_DATE, IN_WT, REMAIN_WT) VALUES ('T02FG1', 'T02FGM', 1.2, 'S', '2091-03-06', 400, 400)")
         Dim f = OpenFromMenu(Of FenvoRix.CSINB)("NavCS_INB")
         Ui.Run(Sub()
                    Type(f, "TbxBDate", "01/03/2091")
@@ -282,12 +287,23 @@ Public Class Part2PurchaseTests
         Assert.Equal(3000D, CDec(row("IN_WT")))
         Assert.Equal(2000D, CDec(row("OUT_WT")))
         Assert.Equal(0D, CDec(row("BALANCE")))
+        ' The finished goods' book beside their stock.
+        Ui.Run(Sub()
+                   DirectCast(Find(c, "RadioGroup1"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 1
+                   Click(c, "BtnSearch")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim fg = Ui.Get(Function() DirectCast(Field(c, "DataTable1"), DataTable).Select("SPEC = 'T02FGSPEC'").Single())
+        Assert.Equal({400D, 400D, 0D}, {CDec(fg("IN_WT")), CDec(fg("BAL_WT")), CDec(fg("BALANCE"))})
+        Assert.Empty(Ui.Get(Function() DirectCast(Field(c, "DataTable1"), DataTable).Select("SPEC = 'T02SPEC'")))
         Ui.Run(Sub()
                    Type(c, "TbxBDate", "")
                    Click(c, "BtnSearch")
                End Sub)
         Assert.Contains("Please Fill [Input BDate] before Check.", Messages())
         Ui.Run(Sub() c.Close())
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T02FGM'")
         Cleanup()
     End Sub
 
