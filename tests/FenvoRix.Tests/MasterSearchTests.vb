@@ -180,7 +180,8 @@ Public Class MasterSearchTests
         Assert.Equal({"Update Price Completed."}, shown)
     End Sub
 
-    ' CANCEL INVOICE takes the invoiced mark off a D/O and removes its invoice lines.
+    ' CANCEL INVOICE takes the invoiced mark off a D/O and removes its invoice lines, but not while
+    ' the month of the D/O is locked.
     <Fact>
     Public Sub CancelInvoiceUnmarksDeliveryOrderAndRemovesInvoiceLines()
         Connect()
@@ -191,7 +192,7 @@ Public Class MasterSearchTests
         Sql("INSERT INTO CS_DO (DO_NO, DO_DATE, CUST_CODE, INV_FLAG) VALUES ('TRFQ18', '2024-02-01', 'C001', '*')")
         Sql("INSERT INTO CS_DO_ITEM (DO_NO, ITEM, PACK_NO, DO_QTY, DO_WT) VALUES ('TRFQ18', 1, 'TPK1', 1, 500)")
         Sql("INSERT INTO CS_INVOICE_ITEM (INV_NO, PACK_NO, PRC_TYPE, PRICE) VALUES ('TRFQ18', 'TPK1', 'KG', 25)")
-        Dim before As String = "", after As String = ""
+        Dim before As String = "", after As String = "", locked As String = ""
         Dim price As Decimal
         Dim shown As String() = Nothing
         Ui.MessageAnswer = DialogResult.Yes
@@ -203,6 +204,10 @@ Public Class MasterSearchTests
                                                                   GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {EventArgs.Empty})
                                                                   before = DirectCast(Field(screen, "TbxStatus"), Control).Text
                                                                   price = CDec(Rows(screen).Rows.Cast(Of DataRow)().Single()("PRICE"))
+                                                                  Sql("INSERT INTO CS_PROCESS_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES ('2024', '2', '*')")
+                                                                  Click(screen, "BtnCancel")
+                                                                  locked = CStr(Sql("SELECT INV_FLAG FROM CS_DO WHERE DO_NO = 'TRFQ18'").Rows(0)(0))
+                                                                  Sql("DELETE FROM CS_PROCESS_LOCK WHERE YEAR = '2024' AND MONTH = '2'")
                                                                   Click(screen, "BtnCancel")
                                                                   after = DirectCast(Field(screen, "TbxStatus"), Control).Text
                                                               End Sub)
@@ -210,10 +215,21 @@ Public Class MasterSearchTests
             Ui.MessageAnswer = DialogResult.OK
         End Try
         Assert.Equal("INVOICED", before)
+        Assert.Equal("*", locked)
         Assert.Equal(25D, price)
         Assert.True(IsDBNull(Sql("SELECT INV_FLAG FROM CS_DO WHERE DO_NO = 'TRFQ18'").Rows(0)(0)))
         Assert.Equal(0, Sql("SELECT * FROM CS_INVOICE_ITEM WHERE INV_NO = 'TRFQ18'").Rows.Count)
         Assert.Equal("NOT INVOICED", after)
-        Assert.Equal({"Do You Want to Cancel this Invoice ?", "Cancel Invoice Completed."}, shown)
+        Assert.Equal({"This month is locked.", "Do You Want to Cancel this Invoice ?", "Cancel Invoice Completed."}, shown)
+    End Sub
+
+    ' Each screen refuses its job while its key is empty.
+    <Fact>
+    Public Sub JobsWithoutTheirKeyAreRefused()
+        Connect()
+        Assert.Equal({"Please Fill [Search No.] before Search."}, WithScreen(Of FenvoRix.PFFIND)("NavPFFIND", Sub(screen) Click(screen, "BtnSearch")))
+        Assert.Equal({"Please Fill [Code / Name] before Search."}, WithScreen(Of FenvoRix.RFFIND)("NavRFFIND", Sub(screen) Click(screen, "BtnSearch")))
+        Assert.Equal({"Please Fill [Document No.] before Search."}, WithScreen(Of FenvoRix.SEFIND)("NavSEFIND", Sub(screen) Click(screen, "BtnSearch")))
+        Assert.Equal({"Please Get Data before Update."}, WithScreen(Of FenvoRix.CSSP)("NavCSSP", Sub(screen) Click(screen, "BtnUpdate")))
     End Sub
 End Class
