@@ -338,12 +338,7 @@ Public Class Part2PurchaseTests
         Dim rows = Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Select("PALLETE_NO LIKE 'T02%'", "PALLETE_NO"))
         Assert.Equal({"T02MC1", "T02MC2"}, rows.Select(Function(r) CStr(r("PALLETE_NO"))).ToArray())
         Assert.Equal(2026, CInt(rows(0)("IN_YEAR")))
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T02MTST.xls")
-        IO.File.Delete(file)
-        Ui.AnswerFileDialog(file)
-        Ui.Run(Sub() Click(f, "BtnExport"))
-        Assert.Equal("Export Completed.", Messages())
-        Assert.True(IO.File.ReadAllBytes(file).Length > 0)
+        Assert.Contains("T02MC2", ExportedText(f, "BtnExport", "Export Completed."))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
