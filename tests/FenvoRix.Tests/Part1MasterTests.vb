@@ -41,6 +41,18 @@ Public Class Part1MasterTests
         End SyncLock
     End Function
 
+    ' Clicks the export button, answers its file dialog with a new .xls file and returns the file's
+    ' text.
+    Private Shared Function ExportText(f As Form, button As String) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T01" & f.Name & ".xls")
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Click(f, button)
+        Dim content = System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file))
+        IO.File.Delete(file)
+        Return content
+    End Function
+
     ' Clicks the screen's MainMenu1 link, runs the job on the open screen and closes it; the link is
     ' off while the screen is open and on again after it closed.
     Private Shared Sub WithScreen(linkName As String, job As Action(Of Form))
@@ -112,6 +124,53 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
+    ' The picture picked with the file box's browse button is saved with the record and shown again
+    ' when the code is typed; the clear button takes it off the screen. pictureAt: table.key.column.
+    <Theory>
+    <InlineData("NavRF005", "TbxPACK_TYPE", "CS_PACK_TYPE", "PACK_TYPE", "TbxImageFile", "PictureEdit1", "CS_PACK_TYPE.PACK_TYPE.PICTURE", "")>
+    <InlineData("NavRF019", "TbxQPoint", "CS_Q_POINT", "Q_POINT", "TbxImageFile", "PictureEdit1", "CS_Q_POINT.Q_POINT.PICTURE", "")>
+    <InlineData("NavRF020", "TbxLimitSample", "CS_LIMIT_SAMPLE", "LIMIT_SAMPLE", "TbxImageFile", "PictureEdit1", "CS_LIMIT_SAMPLE.LIMIT_SAMPLE.PICTURE", "")>
+    <InlineData("NavRF021", "TbxTISID", "CS_TISI_LINK", "TISI_ID", "TbxImageFileLogo", "PicLogo", "CS_LOGO.LOGO_ID.LOGO_IMG", "https://t01.example/tis")>
+    <InlineData("NavRF021", "TbxTISID", "CS_TISI_LINK", "TISI_ID", "TbxImageFileQRCode", "PicQRCode", "CS_TISI_LINK.TISI_ID.TISI_QR_CODE", "https://t01.example/tis")>
+    Public Sub PictureIsSavedWithTheRecord(link As String, keyBox As String, table As String, keyCol As String, fileBox As String, picture As String, pictureAt As String, tisLink As String)
+        UseDatabase()
+        Dim at = pictureAt.Split("."c)
+        Dim cleanup = {"DELETE FROM " & table & " WHERE " & keyCol & " = 'T01K'", "DELETE FROM " & at(0) & " WHERE " & at(1) & " = 'T01K'"}
+        Array.ForEach(cleanup, Sub(c) Sql(c))
+        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "T01PICTURE.png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.SetPixel(1, 1, Drawing.Color.Red)
+            bmp.Save(png, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Try
+            Dim shown As String() = Nothing, pictures As New List(Of Boolean)
+            WithScreen(link, Sub(f)
+                                 Dim box = DirectCast(Find(f, fileBox), DevExpress.XtraEditors.ButtonEdit)
+                                 Dim shows = Function() DirectCast(Find(f, picture), DevExpress.XtraEditors.PictureEdit).Image IsNot Nothing
+                                 Type(f, keyBox, "T01K")
+                                 If tisLink <> "" Then Type(f, "TbxTISLink", tisLink)
+                                 Ui.AnswerFileDialog(png)
+                                 box.PerformButtonClick(box.Properties.Buttons(0))
+                                 pictures.Add(shows())
+                                 Click(f, "BtnSave")
+                                 shown = Messages()
+                                 Type(f, keyBox, "T01K")
+                                 pictures.Add(shows())
+                                 box.PerformButtonClick(box.Properties.Buttons(1))
+                                 pictures.Add(shows())
+                             End Sub)
+            Assert.Equal({"Save Data Completed."}, shown)
+            Assert.Equal({True, True, False}, pictures.ToArray())
+            Dim stored = DirectCast(Sql("SELECT " & at(2) & " FROM " & at(0) & " WHERE " & at(1) & " = 'T01K'"), Byte())
+            Using ms As New IO.MemoryStream(stored), img = Drawing.Image.FromStream(ms)
+                Assert.Equal(4, img.Width)
+            End Using
+        Finally
+            Array.ForEach(cleanup, Sub(c) Sql(c))
+            IO.File.Delete(png)
+        End Try
+    End Sub
+
     ' The lists the screens fill on opening (delivery types, part symbols) and the customer a
     ' delivery place belongs to.
     Private Shared Sub Lookups(add As Boolean)
@@ -122,6 +181,28 @@ Public Class Part1MasterTests
         Sql("INSERT INTO CS_DELIVERY (DEL_CODE, DEL_DESC_THAI) VALUES ('T01D', 'T01 TRUCK')")
         Sql("INSERT INTO CS_PART_SYMBOL (SYMBOL_ID, DESCRIPT) VALUES ('T01S', 'T01 SYMBOL')")
         Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T01C', 'T01 CUSTOMER')")
+    End Sub
+
+    ' LIST shows every supplier and EXCEL writes the list.
+    <Fact>
+    Public Sub SupplierListIsShownAndExported()
+        UseDatabase()
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T01SUP'")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG, DOMESTIC) VALUES ('T01SUP', 'T01 STEEL', 'D')")
+        Try
+            Dim listed As String = Nothing, exported As String = Nothing
+            WithScreen("NavRF008", Sub(f)
+                                       Click(f, "BtnList")
+                                       Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
+                                       listed = CStr(dt.Select("SUP_CODE = 'T01SUP'").Single()("NAME_ENG"))
+                                       exported = ExportText(f, "BtnExcel")
+                                   End Sub)
+            Assert.Equal("T01 STEEL", listed)
+            Assert.Contains("T01 STEEL", exported)
+            Assert.Equal({"Export Completed."}, Messages())
+        Finally
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T01SUP'")
+        End Try
     End Sub
 
     ' A TIS id is saved with its link and logo; DELETE removes it, and the screen goes back to ADD.
@@ -146,6 +227,76 @@ Public Class Part1MasterTests
             Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")))
         Finally
             Sql("DELETE FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'")
+        End Try
+    End Sub
+
+    ' A part code is saved as SD by LORROZA (ticking CSN ticks LORROZA), then as SD by the customer,
+    ' which is refused until the customer's document number is filled; the boxes exclude each other
+    ' and come back from the saved part.
+    <Fact>
+    Public Sub PartCodeIsSavedWithItsSdOwner()
+        UseDatabase()
+        Dim where = " FROM CS_PART_CODE WHERE PART_CODE = 'T01RF6'"
+        Sql("DELETE" & where)
+        Try
+            Dim shown As New List(Of String), boxes As New List(Of String)
+            Dim ticks = Function(f As Form) String.Join(" ", {"ChkCSN", "ChkLORROZA", "ChkSDCustomer"}.Select(Function(n) If(DirectCast(Find(f, n), DevExpress.XtraEditors.CheckEdit).Checked, n, "-")))
+            ' A click on a box takes the focus to it, away from the part code box.
+            Dim tick = Sub(f As Form, name As String, value As Boolean)
+                           Find(f, name).Focus()
+                           DirectCast(Find(f, name), DevExpress.XtraEditors.CheckEdit).Checked = value
+                       End Sub
+            WithScreen("NavRF006", Sub(f)
+                                       Type(f, "TbxPART_CODE", "T01RF6")
+                                       tick(f, "ChkCSN", True)
+                                       Type(f, "TbxPartName", "T01 BRACKET")
+                                       boxes.Add(ticks(f))
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       boxes.Add(CStr(Sql("SELECT SD_BY" & where)))
+                                       tick(f, "ChkSDCustomer", True)
+                                       boxes.Add(ticks(f))
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       Type(f, "tbxSDCustomer", "T01DOC")
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       tick(f, "ChkCSN", False)
+                                       Type(f, "TbxPART_CODE", "T01RF6")
+                                       boxes.Add(ticks(f))
+                                   End Sub)
+            Assert.Equal({"Save Data Completed.", "Please Fill [Customer Document No.] Before Save.", "Save Data Completed."}, shown.ToArray())
+            Assert.Equal({"ChkCSN ChkLORROZA -", "LORROZA", "ChkCSN - ChkSDCustomer", "- - ChkSDCustomer"}, boxes.ToArray())
+            Assert.Equal({"CUSTOMER", "T01DOC", "T01 BRACKET"}, {CStr(Sql("SELECT SD_BY" & where)), CStr(Sql("SELECT SD_CUSTOMER_NO" & where)), CStr(Sql("SELECT PART_NAME" & where))})
+        Finally
+            Sql("DELETE" & where)
+        End Try
+    End Sub
+
+    ' FIND LAST gives the customer's part code with the highest run number; an unknown customer is
+    ' pointed out.
+    <Fact>
+    Public Sub LastPartCodeOfCustomerIsFound()
+        UseDatabase()
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01-%'")
+        Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T01'")
+        Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T01', 'T01 CUSTOMER')")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE) VALUES ('T01-012-A'), ('T01-105-B'), ('T01-099-C')")
+        Try
+            Dim refused As String() = Nothing, found As String = Nothing
+            WithScreen("NavRF006", Sub(f)
+                                       Type(f, "TbxCustCode_Find", "T0X")
+                                       refused = Messages()
+                                       Type(f, "TbxCustCode_Find", "T01")
+                                       Click(f, "BtnFindLastPartCode")
+                                       found = Find(f, "TbxPartCode_Find").Text
+                                   End Sub)
+            Assert.Equal({"Cust Code is not in database."}, refused)
+            Assert.Equal("T01-105-B", found)
+            Assert.Empty(Messages())
+        Finally
+            Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01-%'")
+            Sql("DELETE FROM CS_CUSTOMER WHERE CUST_CODE = 'T01'")
         End Try
     End Sub
 
@@ -225,8 +376,8 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
-    ' Productivity data lists the packs made in the date range with machine, spec and coil maker;
-    ' an empty begin date is refused.
+    ' Productivity data lists the packs made in the date range with machine, spec and coil maker,
+    ' and writes them to Excel; an empty begin date is refused.
     <Fact>
     Public Sub ProductivityDataListsPacksOfTheRange()
         UseDatabase()
@@ -239,7 +390,7 @@ Public Class Part1MasterTests
             "('T01P1', 'T01C1', 'T01M', 'T01MC', '2099-01-05 10:00', 10, 500), ('T01P2', 'T01C1', 'T01M', 'T01MC', '2099-01-31 23:00', 5, 250), " &
             "('T01P3', 'T01C1', 'T01M', 'T01MC', '2099-02-01', 1, 50)")
         Try
-            Dim refused As String() = Nothing, found As String() = Nothing
+            Dim refused As String() = Nothing, found As String() = Nothing, shown As String() = Nothing, exported As String = Nothing
             WithScreen("NavEX010", Sub(f)
                                        Type(f, "TbxEDate", "31/01/2099")
                                        Click(f, "btnView")
@@ -248,9 +399,14 @@ Public Class Part1MasterTests
                                        Click(f, "btnView")
                                        Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
                                        found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PALLETE_NO")).StartsWith("T01")).Select(Function(r) CStr(r("CUT_MACHINE") & " " & r("PALLETE_NO") & " " & r("MAT_SPEC") & " " & r("MAKER_CODE") & " " & CDec(r("PROCESS_WT")).ToString("0.##"))).ToArray()
+                                       exported = ExportText(f, "BtnToExcel")
+                                       shown = Messages()
                                    End Sub)
             Assert.Equal({"Please input [begin date]"}, refused)
             Assert.Equal({"T01MC T01P1 T01SPEC T01MK 500", "T01MC T01P2 T01SPEC T01MK 250"}, found)
+            Assert.Equal({"Export Completed."}, shown)
+            Assert.Contains("T01P2", exported)
+            Assert.DoesNotContain("T01P3", exported)
         Finally
             Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T01P%'")
             Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T01C1'")
@@ -276,8 +432,8 @@ Public Class Part1MasterTests
         Assert.Contains(report, page)
         Assert.Contains("Database: LORROZA_FACTORY", page)
     End Sub
-    ' EXPORT PART CODE lists the part codes in use with their material spec; a cancelled part is
-    ' left out.
+    ' EXPORT PART CODE lists the part codes in use with their material spec, and writes them to
+    ' Excel; a cancelled part is left out.
     <Fact>
     Public Sub PartCodeExportListsPartsInUse()
         UseDatabase()
@@ -287,23 +443,63 @@ Public Class Part1MasterTests
         Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME) VALUES ('T01PART1', 'T01M', 'T01 BRACKET')")
         Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, PART_NAME, CANCEL_FLAG) VALUES ('T01PART2', 'T01M', 'T01 OLD', '*')")
         Try
-            Dim found As String() = Nothing, shown As String() = Nothing
+            Dim found As String() = Nothing, shown As String() = Nothing, exported As String = Nothing
             WithScreen("NavEX006", Sub(f)
                                        Click(f, "btnView")
                                        shown = Messages()
                                        Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
                                        found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PART_CODE")).StartsWith("T01")).Select(Function(r) CStr(r("PART_CODE") & " " & r("CUST_CODE") & " " & r("MAT_SPEC") & " " & r("PART_NAME"))).ToArray()
+                                       exported = ExportText(f, "BtnToExcel")
                                    End Sub)
             Assert.Empty(shown)
             Assert.Equal({"T01PART1 T01 T01SPEC T01 BRACKET"}, found)
+            Assert.Contains("T01PART1", exported)
+            Assert.DoesNotContain("T01PART2", exported)
+            Assert.Equal({"Export Completed."}, Messages())
         Finally
             Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE LIKE 'T01%'")
             Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'")
         End Try
     End Sub
-    ' On a tab change the menu hides the tabs the user's group has no right to (CS_USER_GROUP).
-    <Fact>
-    Public Sub TabChangeHidesTabsWithoutGroupRight()
+    ' Each help link starts its own guide, by its bare name from the working directory, where the
+    ' program keeps the placeholder PDFs. No PDF viewer is run: in a scratch working directory the
+    ' guide is a script that notes its own name when it is started.
+    <Theory>
+    <InlineData("NavMatDesc", "MAT-NO DESCRIPTION.pdf")>
+    <InlineData("NavFGDesc", "FG DESCRIPTION.pdf")>
+    <InlineData("NavTMDesc", "TM DESCRIPTION.pdf")>
+    Public Sub HelpLinkStartsItsGuide(linkName As String, guide As String)
+        Assert.True(IO.File.Exists(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(FenvoRix.MainMenu1).Assembly.Location), guide)))
+        Dim dir = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "T01HELP")
+        IO.Directory.CreateDirectory(dir)
+        Dim noted = IO.Path.Combine(dir, "started.txt")
+        IO.File.Delete(noted)
+        IO.File.WriteAllText(IO.Path.Combine(dir, guide), "#!/bin/sh" & vbLf & "basename ""$0"" > """ & noted & """" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x """ & IO.Path.Combine(dir, guide) & """") With {.UseShellExecute = False}).WaitForExit()
+        Dim before = Environment.CurrentDirectory
+        Messages()
+        Try
+            Environment.CurrentDirectory = dir
+            Ui.Run(Sub()
+                       Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                       Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+                       Call New NavBarItemLink(link).PerformClick()
+                   End Sub)
+            Ui.WaitFor(Function() IO.File.Exists(noted) AndAlso IO.File.ReadAllText(noted).Trim() <> "")
+            Assert.Equal(guide, IO.File.ReadAllText(noted).Trim())
+            Assert.Empty(Messages())
+        Finally
+            Environment.CurrentDirectory = before
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    ' On a tab change the menu (the current one and the old one) hides the tabs the user's group has
+    ' no right to (CS_USER_GROUP).
+    <Theory>
+    <InlineData(GetType(FenvoRix.MainMenu1))>
+    <InlineData(GetType(FenvoRix.MainMenu))>
+    Public Sub TabChangeHidesTabsWithoutGroupRight(menuType As Type)
         UseDatabase()
         Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
         Sql("INSERT INTO CS_USER_GROUP ([GROUP], DESCRIPTION, MASTER, INVENT, PRODUCT, SALES, INVENT_CHECK) VALUES ('901', 'T01 STOCK ONLY', NULL, '*', NULL, '*', '*')")
@@ -312,9 +508,11 @@ Public Class Part1MasterTests
         Dim pages As DevExpress.XtraTab.XtraTabPage() = Nothing
         Try
             Ui.Run(Sub()
-                       Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
-                       pages = {menu.XtraTabPage1, menu.XtraTabPage2, menu.XtraTabPage3, menu.XtraTabPage4, menu.XtraTabPage5}
-                       menu.XtraTabControl1.SelectedTabPage = If(menu.XtraTabControl1.SelectedTabPage Is menu.XtraTabPage2, menu.XtraTabPage4, menu.XtraTabPage2)
+                       Dim menu = GetType(Ui).GetMethod("DefaultForm").MakeGenericMethod(menuType).Invoke(Nothing, Nothing)
+                       Dim member = Function(name As String) menuType.GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu)
+                       pages = Enumerable.Range(1, 5).Select(Function(i) DirectCast(member("XtraTabPage" & i), DevExpress.XtraTab.XtraTabPage)).ToArray()
+                       Dim tabs = DirectCast(member("XtraTabControl1"), DevExpress.XtraTab.XtraTabControl)
+                       tabs.SelectedTabPage = If(tabs.SelectedTabPage Is pages(1), pages(3), pages(1))
                    End Sub)
             Assert.Equal({False, True, False, True, True}, Ui.Get(Function() pages.Select(Function(p) p.PageVisible).ToArray()))
         Finally

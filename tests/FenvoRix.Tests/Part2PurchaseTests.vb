@@ -77,15 +77,19 @@ Public Class Part2PurchaseTests
 
     ' Opens the screen from its MainMenu1 link, as a click on the menu does.
     Private Shared Function OpenFromMenu(Of T As Form)(nav As String) As T
+        Return DirectCast(OpenFromMenu(GetType(T), nav), T)
+    End Function
+
+    Private Shared Function OpenFromMenu(screen As Type, nav As String) As Form
         Return Ui.Get(Function()
                           ' A screen left open by a failed test would keep its link disabled.
-                          For Each old In Application.OpenForms.OfType(Of T)().ToList()
+                          For Each old In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType() Is screen).ToList()
                               old.Close()
                           Next
                           Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
                           Dim item = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(nav, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
                           Call New NavBarItemLink(item).PerformClick()
-                          Return Application.OpenForms.OfType(Of T)().Last()
+                          Return Application.OpenForms.Cast(Of Form)().Last(Function(o) o.GetType() Is screen)
                       End Function)
     End Function
 
@@ -164,8 +168,10 @@ Public Class Part2PurchaseTests
     End Sub
 
     ' A P/O with no coil received is cancelled; one with a received coil is refused.
-    <Fact>
-    Public Sub CSPO_CancelsOrderUnlessCoilReceived()
+    <Theory>
+    <InlineData(GetType(FenvoRix.CSPO), "NavCSPO")>
+    <InlineData(GetType(FenvoRix.CSPO2), "NavCSPO2")>
+    Public Sub CSPO_CancelsOrderUnlessCoilReceived(screen As Type, nav As String)
         UseDatabase()
         Cleanup()
         Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, VAT, TOTAL) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 0, 100), ('T02PO2', 'T02SUP', '2026-12-14', '1', 0, 100)")
@@ -173,7 +179,7 @@ Public Class Part2PurchaseTests
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_WT, REMAIN_WT) VALUES ('T02MC1', 'T02PO2', '1', 'T02MAT', '1.2X1219XCOIL', 5000, 5000)")
         SeedUsers()
         Ui.MessageAnswer = DialogResult.Yes
-        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Dim f = OpenFromMenu(screen, nav)
         Ui.Run(Sub()
                    Type(f, "TbxPONo", "T02PO1")
                    Click(f, "BtnCancel")
@@ -210,6 +216,20 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("Save Data Completed.", Messages())
         Assert.Equal(33.25D, CDec(Sql("SELECT BOOK_RATE FROM CS_BOOKING_NO WHERE BOOK_NO = 'T02BK1'")))
+        ' The booking list of a month (second page) shows it; no month is refused.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   Type(f, "TbxYearReport", "2026")
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("Please Fill [MONTH] View Report.", Messages())
+        Ui.Run(Sub()
+                   Type(f, "TbxMonthReport", "12")
+                   Click(f, "BtnView")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal(50000D, Ui.Get(Function() CDec(DirectCast(Field(f, "DataTable1"), DataTable).Select("BOOK_NO = 'T02BK1'").Single()("AMOUNT"))))
+        Ui.Run(Sub() DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage1"), DevExpress.XtraTab.XtraTabPage))
         Ui.MessageAnswer = DialogResult.Yes
         Ui.Run(Sub() Click(f, "BtnDel"))
         Ui.MessageAnswer = DialogResult.OK
@@ -235,6 +255,11 @@ Public Class Part2PurchaseTests
         ' Brought forward and cut up during the month.
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, MAT_CODE, MAT_SPEC, T, COMMODITY, IN_DATE, IN_WT, REMAIN_WT, OUT_FLAG, OUT_DATE) VALUES " &
             "('T02MC3', 'T02PO1', 'T02MAT', 'T02SPEC', 1.2, 'S', '2091-02-11', 2000, 0, '*', '2091-03-20')")
+        ' A pack cut in the month, of a material of its own spec.
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T02FGM'")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T02FGM', 'T02FGSPEC')")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, T, COMMODITY, IN_DATE, IN_WT, REMAIN_WT) VALUES ('T02FG1', 'T02FGM', 1.2, 'S', '2091-03-06', 400, 400)")
         Dim f = OpenFromMenu(Of FenvoRix.CSINB)("NavCS_INB")
         Ui.Run(Sub()
                    Type(f, "TbxBDate", "01/03/2091")
@@ -262,14 +287,38 @@ Public Class Part2PurchaseTests
         Assert.Equal(3000D, CDec(row("IN_WT")))
         Assert.Equal(2000D, CDec(row("OUT_WT")))
         Assert.Equal(0D, CDec(row("BALANCE")))
+        ' The finished goods' book beside their stock.
+        Ui.Run(Sub()
+                   DirectCast(Find(c, "RadioGroup1"), DevExpress.XtraEditors.RadioGroup).SelectedIndex = 1
+                   Click(c, "BtnSearch")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim fg = Ui.Get(Function() DirectCast(Field(c, "DataTable1"), DataTable).Select("SPEC = 'T02FGSPEC'").Single())
+        Assert.Equal({400D, 400D, 0D}, {CDec(fg("IN_WT")), CDec(fg("BAL_WT")), CDec(fg("BALANCE"))})
+        Assert.Empty(Ui.Get(Function() DirectCast(Field(c, "DataTable1"), DataTable).Select("SPEC = 'T02SPEC'")))
         Ui.Run(Sub()
                    Type(c, "TbxBDate", "")
                    Click(c, "BtnSearch")
                End Sub)
         Assert.Contains("Please Fill [Input BDate] before Check.", Messages())
         Ui.Run(Sub() c.Close())
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T02FGM'")
         Cleanup()
     End Sub
+
+    ' Answers the file dialog that the button opens with a new .xls file and returns the file's
+    ' text, after the message the export shows.
+    Private Shared Function ExportedText(f As Form, button As String, expectMessage As String) As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T02" & f.Name & ".xls")
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Ui.Run(Sub() Click(f, button))
+        Assert.Equal(expectMessage, Messages())
+        Dim content = System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file))
+        IO.File.Delete(file)
+        Return content
+    End Function
 
     ' The stock list shows the coils in stock and leaves out a coil gone out.
     <Fact>
@@ -289,14 +338,42 @@ Public Class Part2PurchaseTests
         Dim rows = Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Select("PALLETE_NO LIKE 'T02%'", "PALLETE_NO"))
         Assert.Equal({"T02MC1", "T02MC2"}, rows.Select(Function(r) CStr(r("PALLETE_NO"))).ToArray())
         Assert.Equal(2026, CInt(rows(0)("IN_YEAR")))
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T02MTST.xls")
-        IO.File.Delete(file)
-        Ui.AnswerFileDialog(file)
-        Ui.Run(Sub() Click(f, "BtnExport"))
-        Assert.Equal("Export Completed.", Messages())
-        Assert.True(IO.File.ReadAllBytes(file).Length > 0)
+        Assert.Contains("T02MC2", ExportedText(f, "BtnExport", "Export Completed."))
         Ui.Run(Sub() f.Close())
         Cleanup()
+    End Sub
+
+    ' The other kinds of stock: all finished goods, the customer's own (not cut here), the coils
+    ' already partly cut, and the temp material.
+    <Theory>
+    <InlineData("0", False, "T02FG1 T02FG2")>
+    <InlineData("1", False, "T02FG1")>
+    <InlineData("2", False, "T02MC1")>
+    <InlineData("N", True, "T02TM1")>
+    Public Sub MTST_ListsStockOfTheChosenKind(kind As String, temp As Boolean, expected As String)
+        UseDatabase()
+        Cleanup()
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+        Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T02%'")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, IN_WT, REMAIN_WT, REMAIN_QTY) VALUES ('T02MC1', 'T02MAT', 5000, 2000, 1), ('T02MC2', 'T02MAT', 3000, 3000, 1)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, IN_MC, IN_WT, REMAIN_WT, REMAIN_QTY) VALUES ('T02FG1', 'T02MAT', NULL, 500, 500, 10), ('T02FG2', 'T02MAT', 'T02MC', 400, 400, 8), ('T02FG3', 'T02MAT', 'T02MC', 400, 0, 0)")
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, MAT_CODE, REMAIN_WT, REMAIN_QTY) VALUES ('T02TM1', 'T02MAT', 800, 1), ('T02TM2', 'T02MAT', 0, 0)")
+        Try
+            Dim f = OpenFromMenu(Of FenvoRix.MTST)("NavMTST")
+            Ui.Run(Sub()
+                       DirectCast(Find(f, "ChkMC"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                       DirectCast(Find(f, "ChkTemp"), DevExpress.XtraEditors.CheckEdit).Checked = temp
+                       DirectCast(Find(f, "RdoFG"), DevExpress.XtraEditors.RadioGroup).EditValue = kind
+                       Click(f, "BtnSearch")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Assert.Equal(expected, Ui.Get(Function() String.Join(" ", DirectCast(Field(f, "DataTable1"), DataTable).Select("PALLETE_NO LIKE 'T02%'", "PALLETE_NO").Select(Function(r) CStr(r("PALLETE_NO"))))))
+            Ui.Run(Sub() f.Close())
+        Finally
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T02%'")
+            Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T02%'")
+            Cleanup()
+        End Try
     End Sub
 
     ' The P/O list of a period shows each line with what was received and the balance; no from date
@@ -320,6 +397,7 @@ Public Class Part2PurchaseTests
         Assert.Equal(10000D, CDec(rows(0)("BALANCE_WT")))
         Assert.Equal(2, CInt(rows(0)("BALANCE_QTY")))
         Assert.Equal(12000D, CDec(rows(0)("AMT_USD")))
+        Assert.Contains("T02PO1", ExportedText(f, "BtnExcel", "Export Completed."))
         Ui.Run(Sub()
                    Type(f, "TbxFromDate", "")
                    Click(f, "BtnView")
@@ -464,6 +542,21 @@ Public Class Part2PurchaseTests
         Assert.Equal("*", CStr(Sql("SELECT SALE_CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1'")))
         Ui.Run(Sub() Click(f, "BtnView"))
         Assert.Equal("*", Ui.Get(Function() CStr(DirectCast(Field(f, "DataTable1"), DataTable).Select("PO_NO = 'T02PO1'").Single()("SALE_CLOSE_FLAG"))))
+        ' The P/O view of the month: ticked, only lines still open; unticked, the closed line too,
+        ' which goes to Excel.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   DirectCast(Find(f, "ChkClose"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                   Click(f, "BtnViewPOClose")
+               End Sub)
+        Messages()
+        Assert.Empty(Ui.Get(Function() DirectCast(Field(f, "DataTable2"), DataTable).Select("PO_NO = 'T02PO1'")))
+        Ui.Run(Sub()
+                   DirectCast(Find(f, "ChkClose"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                   Click(f, "BtnViewPOClose")
+               End Sub)
+        Assert.Equal("*", Ui.Get(Function() CStr(DirectCast(Field(f, "DataTable2"), DataTable).Select("PO_NO = 'T02PO1'").Single()("CLOSE_FLAG"))))
+        Assert.Contains("T02CPO", ExportedText(f, "BtnExcel", "Export Completed."))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
@@ -535,17 +628,91 @@ Public Class Part2PurchaseTests
                    For Each r As DataRow In dt.Rows
                        r("SELLER_RATE") = 33.1
                        r("CURRENCY_TYPE") = "1"
+                       r("BOOK_RATE1") = 33
                    Next
                    dt.Select("SIZE = '1.2X1219XCOIL'").Single()("CLOSE_FLAG") = "*"
+                   ' Cal. Avg. spreads the booked amount and the duty by delivered weight (10000 : 4000).
+                   Type(f, "TbxCalBookAmount", "14000")
+                   Type(f, "TbxCalImprtDuty", "1400")
+                   Click(f, "BtnCalAvg")
+                   Dim first = dt.Select("SIZE = '1.2X1219XCOIL'").Single()
+                   Assert.Equal({10000D, 1000D, 330000D, 33.1D}, {CDec(first("BOOK_AMT1")), CDec(first("IMPORT_DUTY")), CDec(first("TOTAL_PURCHASE")), CDec(first("STOCK_RATE"))})
+                   Assert.Equal(4000D, CDec(dt.Select("SIZE = '2.0X914XCOIL'").Single()("BOOK_AMT1")))
                    Click(f, "BtnSave")
                End Sub)
         Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal(33.1D, CDec(Sql("SELECT STOCK_RATE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '1.2X1219XCOIL'")))
+        Assert.Equal(400D, CDec(Sql("SELECT IMPORT_DUTY FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '2.0X914XCOIL'")))
         Assert.Equal(10000D, CDec(Sql("SELECT DELIVERY_WT FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '1.2X1219XCOIL' AND INVOICE_NO = 'T02INV1'")))
         Assert.Equal(33.1D, CDec(Sql("SELECT SELLER_RATE FROM CS_PO_ITEM_PURCHASE WHERE PO_NO = 'T02PO1' AND SIZE = '2.0X914XCOIL'")))
         Assert.Equal("*", CStr(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 1")))
         Assert.IsType(Of DBNull)(Sql("SELECT CLOSE_FLAG FROM CS_PO_ITEM WHERE PO_NO = 'T02PO1' AND ITEM = 2"))
+        ' The report of the invoice of the focused line, on the second page.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                   Click(f, "BtnView")
+               End Sub)
+        Dim mini As Object = Ui.Get(Function() Field(f, "ReportViewerMini1"))
+        Dim page = Ui.Get(Function() CStr(mini.GetType().GetProperty("CrystalReportViewer1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(mini).Text))
+        Assert.Contains("CS_MAT_PO_Report", page)
+        Assert.Contains("INVOICE_NO = T02INV1", page)
+        ' The closed P/O lines (box unticked) list the closed line only, and go to Excel.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "TabPage3"), DevExpress.XtraTab.XtraTabPage)
+                   DirectCast(Find(f, "ChkClose"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                   Click(f, "BtnViewPOClose")
+               End Sub)
+        Assert.Equal({"1"}, Ui.Get(Function() DirectCast(Field(f, "DataTable2"), DataTable).Select("PO_NO = 'T02PO1'").Select(Function(r) r("ITEM").ToString()).ToArray()))
+        Assert.Contains("T02PO1", ExportedText(f, "BtnExcel", "Export Completed."))
         Ui.Run(Sub() f.Close())
         Cleanup()
+    End Sub
+
+    ' P/O lines are added from the line boxes (amount = weight x price, by KGS), a line without its
+    ' weight is refused, and deleting a line renumbers the others; the total follows.
+    <Fact>
+    Public Sub CSPO_AddsAndDeletesLinesFromTheLineBoxes()
+        UseDatabase()
+        Cleanup()
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T02MK'")
+        Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T02MK', 'T02 MILL')")
+        SeedUsers()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        ' The user clicks into the line boxes first (leaving the P/O number box, which clears the screen).
+        Dim addLine = Sub(size As String, wt As String)
+                          Find(f, "GtbxMill").Focus()
+                          Type(f, "GtbxMill", "T02MK")
+                          Type(f, "GTbxSpec", "SPCC")
+                          Type(f, "GTbxMatCode", "T02MAT")
+                          Type(f, "GTbxSize", size)
+                          Type(f, "GTbxQty", "2")
+                          Type(f, "GTbxUnitPrice", "0.8")
+                          Type(f, "GTbxWt", wt)
+                          Click(f, "BtnAdd")
+                      End Sub
+        Dim lines = Function() String.Join(" | ", DirectCast(Field(f, "DataTable1"), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("ITEM") & " " & r("SIZE") & " " & CDec(r("AMOUNT")).ToString("0")))
+        Try
+            Ui.Run(Sub() addLine("1.2X1219XCOIL", ""))
+            Assert.Equal("Please Fill [Wt] before Add.", Messages())
+            Ui.Run(Sub()
+                       Type(f, "GTbxWt", "10000")
+                       Click(f, "BtnAdd")
+                       addLine("2.0X914XCOIL", "5000")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Assert.Equal("1 1.2X1219XCOIL 8000 | 2 2.0X914XCOIL 4000", Ui.Get(lines))
+            Assert.Equal(12000D, Ui.Get(Function() CDec(DirectCast(Find(f, "TbxTotalAmount"), DevExpress.XtraEditors.TextEdit).EditValue)))
+            Ui.Run(Sub()
+                       DirectCast(DirectCast(Field(f, "GridView1"), Object), DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+                       Click(f, "BtnDel")
+                   End Sub)
+            Assert.Equal("1 2.0X914XCOIL 4000", Ui.Get(lines))
+            Assert.Equal(4000D, Ui.Get(Function() CDec(DirectCast(Find(f, "TbxTotalAmount"), DevExpress.XtraEditors.TextEdit).EditValue)))
+            Ui.Run(Sub() f.Close())
+        Finally
+            Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T02MK'")
+            Cleanup()
+        End Try
     End Sub
 
     ' The second P/O screen saves a new order whose lines carry their own supplier P/O, customer and
@@ -615,6 +782,22 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("ทั้งสิ้น 2แถว", Messages())
         Assert.Equal(35D, CDec(Sql("SELECT EXC_RATE FROM CS_BOOK_PO WHERE BOOK_PO = 'T02PO1' AND BOOK_NO = 'T02BK2' AND CURRENCY_TYPE = '1'")))
+        ' An invoice booking is refused without its invoice number, then saved.
+        Ui.Run(Sub()
+                   Dim dt = DirectCast(Field(f, "DataTable4"), DataTable)
+                   Dim r = dt.NewRow()
+                   r("BOOK_NO") = "T02BK3" : r("BOOK_DATE") = "15/12/2026" : r("EXC_RATE") = 34.5
+                   r("BOOK_AMOUNT") = 3000 : r("PAYMENT_MONTH") = 1 : r("PAYMENT_YEAR") = 2027
+                   dt.Rows.Add(r)
+                   Click(f, "BtnSaveInvoice")
+               End Sub)
+        Assert.Equal("กรุณากรอก [INVOICE NO] ในตารางให้ครบถ้วน", Messages())
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "DataTable4"), DataTable).Rows(0)("INVOICE_NO") = "T02INV1"
+                   Click(f, "BtnSaveInvoice")
+               End Sub)
+        Assert.Contains("ทั้งสิ้น 1แถว", Messages())
+        Assert.Equal(3000D, CDec(Sql("SELECT BOOK_AMOUNT FROM CS_BOOK_INV WHERE BOOK_PO = 'T02PO1' AND BOOK_NO = 'T02BK3' AND BOOK_INV = 'T02INV1'")))
         Ui.Run(Sub()
                    Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
                    Dim r = dt.NewRow()
@@ -627,6 +810,34 @@ Public Class Part2PurchaseTests
         Assert.Equal(10000D, CDec(Sql("SELECT WT FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1' AND DELIVERY_MONTH = 2")))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1'")
+        Cleanup()
+    End Sub
+
+    ' The P/Os paid in a month are listed with what is booked on them and what is left unbooked,
+    ' and go to Excel; no month is refused.
+    <Fact>
+    Public Sub CSBR01_ListsOrdersOfPayMonthWithUnbookedAmount()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, TOTAL, PAYMONTH, PAYYEAR) VALUES ('T02PO1', 'T02SUP', '2091-03-14', '1', 10000, 5, 2091), ('T02PO2', 'T02SUP', '2091-03-14', '3', 500000, 5, 2091)")
+        Sql("INSERT INTO CS_BOOK_PO (BOOK_PO, BOOK_NO, CURRENCY_TYPE, BOOK_AMOUNT, EXC_RATE) VALUES ('T02PO1', 'T02BK1', '1', 4000, 33)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSBR01)("NavCSBR01")
+        Ui.Run(Sub()
+                   Type(f, "TbxYear", "2091")
+                   Type(f, "CboType", "USD")
+                   Click(f, "TbxGetData")
+               End Sub)
+        Assert.Equal("PLEASE INPUT MONTH", Messages())
+        Ui.Run(Sub()
+                   Type(f, "TbxMonth", "5")
+                   Click(f, "TbxGetData")
+               End Sub)
+        Assert.Equal("", Messages())
+        Dim rows = Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Select("PO_NO LIKE 'T02%'"))
+        Assert.Equal({"T02PO1 10000 4000"}, rows.Select(Function(r) r("PO_NO") & " " & CDec(r("TOTAL")).ToString("0") & " " & CDec(r("BOOK_PO_AMT")).ToString("0")).ToArray())
+        Assert.Equal({10000D, 6000D}, Ui.Get(Function() {CDec(Find(f, "TbxPOTOTAL").Text), CDec(Find(f, "TbxUNBOOK").Text)}))
+        Assert.Contains("T02PO1", ExportedText(f, "BtnToExcel", "Export Completed."))
+        Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
 
@@ -669,14 +880,39 @@ Public Class Part2PurchaseTests
         ViewReport(OpenFromMenu(Of FenvoRix.CSRM23)("NavCSRM23"), {"01122026", "31122026", ""}, "End Date", {"CSRM23_Report", "BDate = 2026-12-01", "EDate = 2026-12-31"})
     End Sub
 
-    ' The printed P/O opens for any order, but print and export only for an approved one.
+    ' To Excel writes the invoice costs of the period typed in the parameter grid, not others.
     <Fact>
-    Public Sub CSPO_PrintsOnlyApprovedOrder()
+    Public Sub CSRM23_ExportsInvoiceCostsOfPeriod()
+        UseDatabase()
+        Cleanup()
+        Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE) VALUES ('T02PO1', 'T02SUP', '2091-05-02')")
+        Sql("INSERT INTO CS_PO_ITEM_PURCHASE (INVOICE_NO, PO_NO, PO_ITEM, MAT_CODE, SIZE, INVOICE_DATE, DELIVERY_QTY, DELIVERY_WT, TOTAL_PURCHASE) VALUES " &
+            "('T02INV1', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', '2091-05-10', 1, 5000, 165000), ('T02INV2', 'T02PO1', '1', 'T02MAT', '1.2X1219XCOIL', '2091-07-01', 1, 5000, 165000)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSRM23)("NavCSRM23")
+        Ui.Run(Sub()
+                   Dim grid = DirectCast(DirectCast(Find(f, "GridParameter"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                   grid.SetRowCellValue(0, "Default", "01052091")
+                   grid.SetRowCellValue(1, "Default", "31052091")
+                   grid.SetRowCellValue(2, "Default", "")
+               End Sub)
+        Dim text = ExportedText(f, "SimpleButton1", "")
+        Assert.Contains("T02INV1", text)
+        Assert.DoesNotContain("T02INV2", text)
+        Ui.Run(Sub() f.Close())
+        Cleanup()
+    End Sub
+
+    ' The printed P/O (both P/O screens) opens for any order, but print and export only for an
+    ' approved one; the booking report shows the P/O's bookings.
+    <Theory>
+    <InlineData(GetType(FenvoRix.CSPO), "NavCSPO", "CSPO_01_Report")>
+    <InlineData(GetType(FenvoRix.CSPO2), "NavCSPO2", "CSPO_02_Report")>
+    Public Sub CSPO_PrintsOnlyApprovedOrder(screen As Type, nav As String, report As String)
         UseDatabase()
         Cleanup()
         SeedUsers()
         Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, VAT, TOTAL, APPROVE_FLAG) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 0, 100, '*'), ('T02PO2', 'T02SUP', '2026-12-14', '1', 0, 100, NULL)")
-        Dim f = OpenFromMenu(Of FenvoRix.CSPO)("NavCSPO")
+        Dim f = OpenFromMenu(screen, nav)
         Dim mini As Object = Ui.Get(Function() Field(f, "ReportViewerMini1"))
         Dim viewer As Object = Nothing
         Ui.Run(Sub()
@@ -694,6 +930,16 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("This [PO No.] was already Approved. Unable to Edit.", Messages())
         Assert.True(Ui.Get(Function() CBool(viewer.ShowPrintButton) AndAlso CBool(viewer.ShowExportButton)))
+        Assert.Contains(report, Ui.Get(Function() CStr(viewer.Text)))
+        ' The booking report of the P/O, on the third page.
+        Ui.Run(Sub()
+                   DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage3"), DevExpress.XtraTab.XtraTabPage)
+                   Click(f, "BtnViewBookReport")
+               End Sub)
+        Dim books As Object = Ui.Get(Function() Field(f, "ReportViewerMini2"))
+        Dim page = Ui.Get(Function() CStr(books.GetType().GetProperty("CrystalReportViewer1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(books).Text))
+        Assert.Contains("CSRM46_Report", page)
+        Assert.Contains("PO_NO = T02PO1", page)
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
