@@ -41,10 +41,10 @@ Public Class CHPYR01
     ''' These menu entries are enabled again once the report closes.
     ''' </summary>
     Private Sub FrmInventReport_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        MainMenu.NavPHR01.Enabled = True
-        MainMenu.NavPHR02.Enabled = True
-        MainMenu.NavPHR03.Enabled = True
-        MainMenu.NavPHR05.Enabled = True
-        MainMenu.NavPHR07.Enabled = True
+        MainMenu1.NavPHR01.Enabled = True
+        MainMenu1.NavPHR02.Enabled = True
+        MainMenu1.NavPHR03.Enabled = True
+        MainMenu1.NavPHR05.Enabled = True
+        MainMenu1.NavPHR07.Enabled = True
     End Sub
 End Class

@@ -74,9 +74,7 @@ Public Class Part910ScrapStockTests
             Ui.Messages.Clear()
         End SyncLock
         Ui.Run(Sub()
-                   Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
-                   Dim link = DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(linkName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
-                   Call New NavBarItemLink(link).PerformClick()
+                   Call New NavBarItemLink(MenuLink(linkName)).PerformClick()
                    Dim screen = Application.OpenForms.OfType(Of T)().Single()
                    Try
                        job(screen)
@@ -88,6 +86,26 @@ Public Class Part910ScrapStockTests
             Return Ui.Messages.ToArray()
         End SyncLock
     End Function
+
+    Private Shared Function MenuLink(name As String) As NavBarItem
+        Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+        Return DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
+    End Function
+
+    ' Answers the save dialog with a new file in the temp folder, clicks the button; returns the file's size.
+    Private Shared Function Export(f As Form, button As String, name As String) As Long
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name)
+        IO.File.Delete(file)
+        Ui.AnswerFileDialog(file)
+        Click(f, button)
+        Dim size = New IO.FileInfo(file).Length
+        IO.File.Delete(file)
+        Return size
+    End Function
+
+    Private Shared Sub PressEnter(f As Form, box As String)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, box), {New KeyEventArgs(Keys.Enter)})
+    End Sub
 
     Private Shared Function Field(f As Form, name As String) As Object
         Dim fi = f.GetType().GetField("_" & name, BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -562,16 +580,357 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' The stock check reports open from their MainMenu1 links in CHPYR01, each with its own report.
+    ' The stock check reports open from their MainMenu1 links in CHPYR01, each with its own report;
+    ' closing one gives its link back.
     <Fact>
     Public Sub CHPYR01_ReportLinksOpenTheirReports()
         Connect()
         For Each link In {"NavPHR01", "NavPHR02", "NavPHR03", "NavPHR05", "NavPHR07"}
             Dim title As String = Nothing
-            Dim msgs = WithScreen(Of FenvoRix.CHPYR01)(link, Sub(f) title = f.Text)
+            Dim msgs = WithScreen(Of FenvoRix.CHPYR01)(link, Sub(f)
+                                                                 title = f.Text
+                                                                 Assert.False(MenuLink(link).Enabled)
+                                                             End Sub)
             Assert.Matches("^CHPYR0\d$", title)
             Assert.Empty(msgs)
+            Assert.True(Ui.Get(Function() MenuLink(link).Enabled))
         Next
+    End Sub
+
+    ' CSCHSTK6: a counted number that is on no book is listed; without an order number it is refused,
+    ' then it is entered as a coil (in type 11), its weight updated, and the coil deleted again.
+    <Fact>
+    Public Sub CSCHSTK6_EntersCountedCoilUpdatesAndDeletes()
+        Connect()
+        Seed()
+        Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'")
+        Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T10K9'")
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T10MK'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 'T10'")
+        Sql("INSERT INTO CS_CHECKSTOCK (SCAN_DATA, MAT_NO, ST_AREA) VALUES ('00010001000T10K9', 'T10K9', 'T10A')")
+        Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T10MK', 'T10 MAKER')")
+        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES ('T10', 'T10 IMPORT')")
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim listed As Boolean, entered As Boolean, refused As String() = Nothing
+            Dim matNo As String = Nothing, weight As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSCHSTK6)("NavCSCHSTK6", Sub(f)
+                                                                           listed = Rows(f).Select("MAT_NO = 'T10K9'").Length = 1
+                                                                           DirectCast(Field(f, "TbxInputDate"), Control).Text = Today
+                                                                           TypeIn(f, "TbxMakerCode", "T10MK")
+                                                                           For Each box In {"TbxContractNo:T10CON", "TbxCheckStockMatNo:T10K9", "GTbxMillNo:T10HEAT",
+                                                                                            "GTbxSpec:T09SPEC", "GTbxMatCode:T09M", "GTbxSize:1.2X1219X0", "GTbxCoilNo:T10COIL",
+                                                                                            "GTbxOD:1500", "GTbxID:508", "GTbxCustomer:T09C", "GTbxQty:1", "GTbxWT:1000", "GTbxStArea:T10A"}
+                                                                               DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
+                                                                           Next
+                                                                           DirectCast(Field(f, "LueImportType"), Object).EditValue = "T10"
+                                                                           Click(f, "BtnInput")
+                                                                           SyncLock Ui.Messages
+                                                                               refused = Ui.Messages.ToArray()
+                                                                           End SyncLock
+                                                                           DirectCast(Field(f, "TbxOrderNo"), Control).Text = "T10ORD"
+                                                                           Click(f, "BtnInput")
+                                                                           matNo = DirectCast(Field(f, "GTbxMatNo"), Control).Text
+                                                                           entered = Rows(f, "DataTable2").Select("IN_NO = 'T10K9'").Length = 1 AndAlso Rows(f).Select("MAT_NO = 'T10K9'").Length = 0
+                                                                           ' A click on the coil's row loads it and shows Update and Del.; the grid gets no input
+                                                                           ' focus under Xvfb, so the row is focused and the buttons enabled here as that click does.
+                                                                           Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
+                                                                           view.FocusedRowHandle = view.GetRowHandle(Rows(f, "DataTable2").Rows.IndexOf(Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0)))
+                                                                           For Each b In {"BtnUpdate", "BtnDel"}
+                                                                               DirectCast(Field(f, b), Control).Visible = True
+                                                                               DirectCast(Field(f, b), Control).Enabled = True
+                                                                           Next
+                                                                           DirectCast(Field(f, "GTbxWT"), Control).Text = "900"
+                                                                           Click(f, "BtnUpdate")
+                                                                           weight = Value("SELECT IN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = @m", "@m", matNo)
+                                                                           view.FocusedRowHandle = view.GetRowHandle(Rows(f, "DataTable2").Rows.IndexOf(Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0)))
+                                                                           DirectCast(Field(f, "BtnDel"), Control).Enabled = True
+                                                                           Click(f, "BtnDel")
+                                                                       End Sub)
+            Assert.True(listed)
+            Assert.Equal({"Please Fill [Order No.] before Save."}, refused)
+            Assert.True(entered)
+            Assert.Contains("Data Update Completed.", msgs)
+            Assert.Equal(900D, CDec(weight))
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'"))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'")
+            Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T10K9'")
+            Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T10MK'")
+            Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 'T10'")
+            Cleanup()
+        End Try
+    End Sub
+
+    ' CSCHSTK1: without a file the XML view is refused; an XML count file chosen with Browse is read and
+    ' both its counts imported.
+    <Fact>
+    Public Sub CSCHSTK1_ImportsCountsFromXmlFile()
+        Connect()
+        Seed()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T09COUNT.xml")
+        IO.File.WriteAllText(file, "<NewDataSet>" & _
+            "<CS_CHECKSTOCK><SCAN_DATA>00020001500T09P1</SCAN_DATA><MAT_NO>T09P1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK>" & _
+            "<CS_CHECKSTOCK><SCAN_DATA>00011000000T09C1</SCAN_DATA><MAT_NO>T09C1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK></NewDataSet>")
+        Try
+            Dim read As Integer
+            Dim msgs = WithScreen(Of FenvoRix.CSCHSTK1)("NavCSCHSTK1", Sub(f)
+                                                                           Click(f, "BtnViewXML")
+                                                                           Dim browse = DirectCast(Field(f, "TbeBrowse"), DevExpress.XtraEditors.ButtonEdit)
+                                                                           Ui.AnswerFileDialog(file)
+                                                                           browse.PerformButtonClick(browse.Properties.Buttons(0))
+                                                                           Click(f, "BtnViewXML")
+                                                                           read = Rows(f, "DT_CheckStockXML").Rows.Count
+                                                                           Click(f, "BtnImport")
+                                                                       End Sub)
+            Assert.Equal({"Please select XML File first.", "Import Completed."}, msgs)
+            Assert.Equal(2, read)
+            Assert.Equal("T09B", Value("SELECT ST_AREA FROM CS_CHECKSTOCK WHERE MAT_NO = 'T09C1' AND SCAN_DATA = '00011000000T09C1'"))
+            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_CHECKSTOCK WHERE MAT_NO LIKE 'T09%' AND TAG = 'T09'"))
+        Finally
+            IO.File.Delete(file)
+            Cleanup()
+        End Try
+    End Sub
+
+    ' CSP32: the plating PO is loaded by its number; a line with an invoice but no new material code is
+    ' refused; received, the plated coil comes in under its new number and the coil sent out leaves the
+    ' stock; the receipt is printed; cancelled, the plated coil goes and the coil is back.
+    <Fact>
+    Public Sub CSP32_ReceivesPlatedCoilPrintsAndCancels()
+        Connect()
+        Seed()
+        Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP2'")
+        Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP2'")
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG) VALUES ('T09S', 'T09 SUPPLIER')")
+        Sql("INSERT INTO CS_PLATING_ORDER (PPO_NO, PPO_DATE, CUST_CODE, SUPPLIER_CODE) VALUES ('T09PP2', NOW(), 'T09C', 'T09S')")
+        Sql("INSERT INTO CS_PLATING_ITEM (PPO_NO, ITEM, MAT_NO, MAT_CODE, PO_QTY, PO_WT, COST_PER_KGS, COST_AMOUNT) VALUES ('T09PP2', 1, 'T09C1', 'T09M', 1, 1000, 2, 2000)")
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim loaded As Integer, page As String = Nothing, received As String = Nothing, outFlag As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSP32)("NavCSP32", Sub(f)
+                                                                     DirectCast(Field(f, "TbxPPONO"), Control).Text = "T09PP2"
+                                                                     PressEnter(f, "TbxPPONO")
+                                                                     loaded = Rows(f).Rows.Count
+                                                                     Dim r = Rows(f).Rows(0)
+                                                                     r("INV_NO") = "T09INV" : r("INV_DATE") = Today
+                                                                     Click(f, "BtnSave")
+                                                                     r("ACTUAL_IN_DATE") = Today : r("NEW_MAT_NO") = "T09C2" : r("NEW_MAT_CODE") = "T09M"
+                                                                     r("NEW_MAT_SPEC") = "T09SPEC" : r("T") = "1" : r("W") = "2" : r("L") = "0" : r("SIZE") = "1X2XCOIL"
+                                                                     r("QTY") = 1 : r("WT") = 990 : r("ST_AREA") = "T09A"
+                                                                     Click(f, "BtnSave")
+                                                                     received = Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C2' AND IN_NO = 'T09PP2'")
+                                                                     outFlag = Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'")
+                                                                     Click(f, "BtnView")
+                                                                     page = Ui.Find(f, "CrystalReportViewer1").Text
+                                                                     Rows(f).Rows(0)("SELECT") = True
+                                                                     Click(f, "BtnCancel")
+                                                                 End Sub)
+            Assert.Equal(1, loaded)
+            Assert.Equal({"Must Input New Mat Code", "Data Save Completed.", "Do You Want to Cancel this Data ?", "Data Cancelled."}, msgs)
+            Assert.Equal(990D, CDec(received))
+            Assert.Equal("*", outFlag)
+            Assert.Contains("CSRM59_Report", page)
+            Assert.Contains("PPO_NO = T09PP2", page)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C2'"))
+            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1' AND OUT_FLAG IS NULL")))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C2'")
+            Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP2'")
+            Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP2'")
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
+            Cleanup()
+        End Try
+    End Sub
+
+    ' CSP35: an approver approves an outsource PO of this month, then takes it back; it is listed again
+    ' among those not yet approved.
+    <Fact>
+    Public Sub CSP35_ApprovesAndCancelsOutsourceOrder()
+        Connect()
+        Sql("DELETE FROM CS_USER WHERE ID = 'T09USER'")
+        Sql("INSERT INTO CS_USER (ID, APPROVE_ID) VALUES ('T09USER', 'T09USER')")
+        Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
+        Sql("INSERT INTO CS_PO_OUTSOURCE (PO_NO, PO_DATE, CUST_CODE, TOTAL_AMT) VALUES ('T09OP1', NOW(), 'T09C', 100)")
+        Try
+            Dim approved As String = Nothing, listed As Boolean
+            WithScreen(Of FenvoRix.CSP35)("NavCSP35", Sub(f)
+                                                          Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
+                                                          Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09OP1")
+                                                          Assert.True(i >= 0)
+                                                          ' A click on the row shows Approve; the grid gets no input focus under Xvfb, so
+                                                          ' the row is focused and the button shown here as that click does.
+                                                          view.FocusedRowHandle = view.GetRowHandle(i)
+                                                          DirectCast(Field(f, "BtnApprove"), Control).Visible = True
+                                                          Click(f, "BtnApprove")
+                                                          approved = Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
+                                                          Click(f, "BtnCancel")
+                                                          DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
+                                                          listed = Rows(f).Select("PO_NO = 'T09OP1'").Length = 1
+                                                      End Sub)
+            Assert.Equal("*", approved)
+            Assert.True(listed)
+            Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1' AND APPROVE_FLAG IS NOT NULL"))
+        Finally
+            Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
+            Sql("DELETE FROM CS_USER WHERE ID = 'T09USER'")
+        End Try
+    End Sub
+
+    ' CSNCP: without a customer the report is refused; saved, it gets an NCP number, prints, and is deleted.
+    <Fact>
+    Public Sub CSNCP_SavesPrintsAndDeletesReport()
+        Connect()
+        Seed()
+        Dim answer = Ui.MessageAnswer
+        Dim no As String = Nothing
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim page As String = Nothing, saved As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSNCP)("NavCSNCP", Sub(f)
+                                                                     Click(f, "BtnSave")
+                                                                     TypeIn(f, "TbxCustCode", "T09C")
+                                                                     DirectCast(Field(f, "TbxNCPDATE"), Control).Text = Today
+                                                                     DirectCast(Field(f, "CboTYPE"), Control).Text = "IN PROCESS"
+                                                                     DirectCast(Field(f, "CboCauseby"), Control).Text = "T09"
+                                                                     DirectCast(Field(f, "CboLINE"), Control).Text = "T09L"
+                                                                     DirectCast(Field(f, "TbxPackNo"), Control).Text = "T09P1"
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxNCPNO"), Control).Text
+                                                                     saved = Value("SELECT PACK_NO FROM CS_NCP WHERE NCP_NO = @n AND CUST_CODE = 'T09C' AND NCP_TYPE = '1'", "@n", no)
+                                                                     Click(f, "BtnPrint")
+                                                                     page = Ui.Find(f, "CrystalReportViewer1").Text
+                                                                     ' Print shows the report's tab; the user goes back to the report's own tab.
+                                                                     DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage1"), DevExpress.XtraTab.XtraTabPage)
+                                                                     Click(f, "BtnDelete")
+                                                                 End Sub)
+            Assert.Equal("T09P1", saved)
+            Assert.Contains("NCPNO = " & no, page)
+            Assert.Equal("กรุณากรอก Cust Code ก่อนสั่งบันทึก", msgs(0))
+            Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", msgs)
+            Assert.Contains("ลบข้อมูลเรียบร้อยแล้ว", msgs)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_NCP WHERE NCP_NO = @n", "@n", no))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_NCP WHERE CUST_CODE = 'T09C'")
+            Cleanup()
+        End Try
+    End Sub
+
+    Private Const Day1 As String = "05/03/2093"
+
+    ' CSRM48_EXCEL: the NCP lines of the period are listed and exported.
+    <Fact>
+    Public Sub CSRM48_EXCEL_ListsAndExportsNcpLines()
+        Connect()
+        Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N1'")
+        Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N1'")
+        Sql("INSERT INTO CS_NCP_HEADER (NCP_NO, NCP_DATE, NCP_TYPE, CUST_CODE) VALUES ('T09N1', '2093-03-05', '1', 'T09C')")
+        Sql("INSERT INTO CS_NCP_ITEM (NCP_NO, ITEM, PACK_NO, QTY, WT, PROBLEM) VALUES ('T09N1', 1, 'T09P1', 2, 1.5, 'DENT'), ('T09N1', 2, 'T09P2', 1, 0.5, 'BURR')")
+        Try
+            Dim found As Integer, size As Long
+            Dim msgs = WithScreen(Of FenvoRix.CSRM48_EXCEL)("NavCSRM48_Excel", Sub(f)
+                                                                                   DirectCast(Field(f, "TbxBDATE"), Control).Text = Day1
+                                                                                   DirectCast(Field(f, "TbxEDATE"), Control).Text = Day1
+                                                                                   Click(f, "BtnSearch")
+                                                                                   found = Rows(f).Select("NCP_NO = 'T09N1'").Length
+                                                                                   size = Export(f, "BtnExport", "T09CSRM48.xls")
+                                                                               End Sub)
+            Assert.Equal({"Export Completed."}, msgs)
+            Assert.Equal(2, found)
+            Assert.True(size > 0)
+        Finally
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N1'")
+            Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N1'")
+        End Try
+    End Sub
+
+    ' CSRM60_EXCEL: without dates the search is refused; the plating PO lines of the period are listed and exported.
+    <Fact>
+    Public Sub CSRM60_EXCEL_ListsAndExportsPlatingLines()
+        Connect()
+        Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP3'")
+        Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP3'")
+        Sql("INSERT INTO CS_PLATING_ORDER (PPO_NO, PPO_DATE, CUST_CODE) VALUES ('T09PP3', '2093-03-05', 'T09C')")
+        Sql("INSERT INTO CS_PLATING_ITEM (PPO_NO, ITEM, MAT_NO, COST_AMOUNT) VALUES ('T09PP3', 1, 'T09C1', 100), ('T09PP3', 2, 'T09C2', 50)")
+        Try
+            Dim found As Integer, size As Long
+            Dim msgs = WithScreen(Of FenvoRix.CSRM60_EXCEL)("NavCSRM60_EXCEL", Sub(f)
+                                                                                   DirectCast(Field(f, "TbxBDATE"), Control).Text = ""
+                                                                                   Click(f, "BtnSearch")
+                                                                                   DirectCast(Field(f, "TbxBDATE"), Control).Text = Day1
+                                                                                   DirectCast(Field(f, "TbxEDATE"), Control).Text = Day1
+                                                                                   Click(f, "BtnSearch")
+                                                                                   found = Rows(f).Select("PPO_NO = 'T09PP3'").Length
+                                                                                   size = Export(f, "BtnExport", "T09CSRM60.xls")
+                                                                               End Sub)
+            Assert.Equal({"Please input Date.", "Export Completed."}, msgs)
+            Assert.Equal(2, found)
+            Assert.True(size > 0)
+        Finally
+            Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP3'")
+            Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP3'")
+        End Try
+    End Sub
+
+    ' CSP36_EXCEL: the outsource PO lines of the period are listed and exported.
+    <Fact>
+    Public Sub CSP36_EXCEL_ListsAndExportsOutsourceLines()
+        Connect()
+        Sql("DELETE FROM CS_PO_OUTSOURCE_ITEM WHERE PO_NO = 'T09OP2'")
+        Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP2'")
+        Sql("INSERT INTO CS_PO_OUTSOURCE (PO_NO, PO_DATE, CUST_CODE) VALUES ('T09OP2', '2093-03-05', 'T09C')")
+        Sql("INSERT INTO CS_PO_OUTSOURCE_ITEM (PO_NO, ITEM, ORDER_SHEET_NO, AMOUNT) VALUES ('T09OP2', 1, 'T09OS', 100), ('T09OP2', 2, 'T09OS', 50)")
+        Try
+            Dim found As Integer, size As Long
+            Dim msgs = WithScreen(Of FenvoRix.CSP36_EXCEL)("NavCSP36", Sub(f)
+                                                                           DirectCast(Field(f, "TbxBDATE"), Control).Text = Day1
+                                                                           DirectCast(Field(f, "TbxEDATE"), Control).Text = Day1
+                                                                           Click(f, "BtnSearch")
+                                                                           found = Rows(f).Select("PO_NO = 'T09OP2'").Length
+                                                                           size = Export(f, "BtnExport", "T09CSP36.xls")
+                                                                       End Sub)
+            Assert.Equal({"Export Completed."}, msgs)
+            Assert.Equal(2, found)
+            Assert.True(size > 0)
+        Finally
+            Sql("DELETE FROM CS_PO_OUTSOURCE_ITEM WHERE PO_NO = 'T09OP2'")
+            Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP2'")
+        End Try
+    End Sub
+
+    ' CSR086: without a from date the list is refused; the scrap of the period is listed with its ratio
+    ' to the coil it came from, and exported.
+    <Fact>
+    Public Sub CSR086_ListsAndExportsScrapOfPeriod()
+        Connect()
+        Seed()
+        Sql("DELETE FROM CS_SCRAP WHERE PROCESS_NO LIKE 'T09SC%'")
+        Sql("INSERT INTO CS_SCRAP (PROCESS_NO, PROCESS_DATE, COIL_NO, CUST_CODE, WT) VALUES ('T09SC1', '2093-03-05', 'T09C1', 'T09C', 50), ('T09SC2', '2093-03-05', 'T09C1', 'T09C', 20)")
+        Try
+            Dim ratio As Object = Nothing, found As Integer, size As Long
+            Dim msgs = WithScreen(Of FenvoRix.CSR086)("NavCSR086_EXCEL", Sub(f)
+                                                                             Click(f, "BtnView")
+                                                                             DirectCast(Field(f, "TbxFromDate"), Control).Text = Day1
+                                                                             DirectCast(Field(f, "TbxToDate"), Control).Text = Day1
+                                                                             Click(f, "BtnView")
+                                                                             found = Rows(f).Select("PACK_NO LIKE 'T09SC%'").Length
+                                                                             ratio = Rows(f).Select("PACK_NO = 'T09SC1'")(0)("SCRAP_RATIO")
+                                                                             size = Export(f, "BtnExcel", "T09CSR086.xls")
+                                                                         End Sub)
+            Assert.Equal({"PLEASE INPUT FROM DATE", "Export Completed."}, msgs)
+            Assert.Equal(2, found)
+            Assert.Equal(5D, CDec(ratio))
+            Assert.True(size > 0)
+        Finally
+            Sql("DELETE FROM CS_SCRAP WHERE PROCESS_NO LIKE 'T09SC%'")
+            Cleanup()
+        End Try
     End Sub
 
 End Class
