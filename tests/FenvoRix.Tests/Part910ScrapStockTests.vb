@@ -172,14 +172,16 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' Adjust out: two packs saved under a new Ayymm999 number go out of stock; the number loads them back.
+    ' Adjust out: an empty pallet number is refused; two packs saved under a new Ayymm999 number go out
+    ' of stock; the number loads them back and prints them.
     <Fact>
     Public Sub CSCHSTK3_AdjustOutSavesAndLoadsByNumber()
         Connect()
         Seed()
         Try
-            Dim no As String = Nothing
+            Dim no As String = Nothing, page As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSCHSTK3)("NavCSCHSTK3", Sub(f)
+                                                                           Click(f, "SimpleButton6")
                                                                            TypeIn(f, "TbxRemark", "T09")
                                                                            TypeIn(f, "TbxPackNo", "T09P1") : Click(f, "SimpleButton6")
                                                                            TypeIn(f, "TbxPackNo", "T09P2") : Click(f, "SimpleButton6")
@@ -188,8 +190,14 @@ Public Class Part910ScrapStockTests
                                                                            Click(f, "BtnClear")
                                                                            TypeIn(f, "TbxProcessNo", no)
                                                                            Assert.Equal(2, Rows(f).Rows.Count)
+                                                                           DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                                                                           Click(f, "BtnView")
+                                                                           page = Ui.Find(f, "CrystalReportViewer1").Text
                                                                        End Sub)
+            Assert.Equal("Please Fill [Pallet No.] before Add.", msgs(0))
             Assert.Matches("^A\d{7}$", no)
+            Assert.Contains("CSCHSTK3_Report", page)
+            Assert.Contains("InNo = " & no, page)
             Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_FLAG = '*' AND OUT_NO = @n", "@n", no))
         Finally
             Cleanup()

@@ -6,6 +6,7 @@ Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraNavBar
 
+<Collection("Configuration")>
 Public Class StockScreensTests
 
     Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
@@ -44,6 +45,15 @@ Public Class StockScreensTests
                       End Function)
     End Function
 
+    ' Opens the screen from its MainMenu1 link, as the user does.
+    Private Shared Function OpenFromMenu(Of T As Form)(link As String) As T
+        Return Ui.Get(Function()
+                          Dim menu = Ui.DefaultForm(Of FenvoRix.MainMenu1)()
+                          Call New NavBarItemLink(DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(link, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)).PerformClick()
+                          Return Application.OpenForms.OfType(Of T)().Single()
+                      End Function)
+    End Function
+
     Private Shared Sub ClearMessages()
         SyncLock Ui.Messages
             Ui.Messages.Clear()
@@ -69,13 +79,16 @@ Public Class StockScreensTests
         Ui.Run(Sub() f.Close())
     End Sub
 
-    ' A label barcode scanned in an area is split into qty, weight and number and stored as counted.
+    ' A count without an area is refused; a label barcode scanned in an area is split into qty, weight
+    ' and number and stored as counted.
     <Fact>
     Public Sub CSCHSTK4_ScannedLabelIsCountedInItsArea()
         UseDatabase()
         Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T11FG1'")
-        Dim f = Open(Of FenvoRix.CSCHSTK4)()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCHSTK4)("NavCSCHSTK4")
+        ClearMessages()
         Ui.Run(Sub()
+                   Click(f, "BtnAdd")
                    Find(f, "CboSTArea").Text = "T11A"
                    Type(f, "TbxScanData", "00020001500T11FG1")
                End Sub)
@@ -86,35 +99,52 @@ Public Class StockScreensTests
         Assert.Equal("T11A", Sql("SELECT ST_AREA FROM CS_CHECKSTOCK WHERE MAT_NO = 'T11FG1'"))
         Assert.Equal("00020001500T11FG1", Sql("SELECT SCAN_DATA FROM CS_CHECKSTOCK WHERE MAT_NO = 'T11FG1'"))
         Assert.Equal("T11FG1", Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "MAT_NO").ToString))
+        SyncLock Ui.Messages
+            Assert.Equal({"Please Select [ST Area] before Add."}, Ui.Messages.ToArray())
+        End SyncLock
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T11FG1'")
     End Sub
 
-    ' A pack that is out of stock comes back in stock under a new adjust-in number; deleting it from
-    ' the saved number sends it out again.
+    ' A pack still in stock is refused; a pack that is out of stock comes back in stock under a new
+    ' adjust-in number, which prints; deleting it from the saved number sends it out again.
     <Fact>
     Public Sub CSCHSTK5_AdjustInPutsPackBackAndDelTakesItOut()
         UseDatabase()
-        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T11PK1'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T11PK1', 'T11PK2')")
         Sql("DELETE FROM CS_ADJUST_IN_ITEM WHERE PACK_NO = 'T11PK1'")
         Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, OUT_FLAG, OUT_NO) " &
-            "VALUES ('T11PK1', 'T11M', '1X100X200', 5, 100, 0, 0, '*', 'A2601001')")
-        Dim f = Open(Of FenvoRix.CSCHSTK5)()
+            "VALUES ('T11PK1', 'T11M', '1X100X200', 5, 100, 0, 0, '*', 'A2601001'), ('T11PK2', 'T11M', '1X100X200', 5, 100, 5, 100, NULL, NULL)")
+        Dim f = OpenFromMenu(Of FenvoRix.CSCHSTK5)("NavCSCHSTK5")
         ClearMessages()
         Ui.Run(Sub()
+                   Type(f, "TbxPackNo", "T11PK2")
                    Type(f, "TbxPackNo", "T11PK1")
                    Click(f, "BtnAdd")
                    Click(f, "BtnSave")
                End Sub)
         Dim processNo As String = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
         Assert.Matches("^I\d{7}$", processNo)
+        SyncLock Ui.Messages
+            Assert.Equal({"This Pallete No. is in Stock.", "Data Save Completed."}, Ui.Messages.ToArray())
+        End SyncLock
+        Dim page As String = Ui.Get(Function()
+                                        DirectCast(Find(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Find(f, "XtraTabPage2"), DevExpress.XtraTab.XtraTabPage)
+                                        Click(f, "BtnView")
+                                        Return Find(f, "CrystalReportViewer1").Text
+                                    End Function)
+        Assert.Contains("CSCHSTK5_Report", page)
+        Assert.Contains("InNo = " & processNo, page)
         Assert.Equal(DBNull.Value, Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T11PK1'"))
         Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T11PK1'")))
-        Ui.Run(Sub() Click(f, "BtnDel"))
+        Ui.Run(Sub()
+                   DirectCast(Find(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Find(f, "XtraTabPage1"), DevExpress.XtraTab.XtraTabPage)
+                   Click(f, "BtnDel")
+               End Sub)
         Assert.Equal("*", Sql("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T11PK1'"))
         Assert.Equal("A2601001", Sql("SELECT OUT_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T11PK1'"))
         Ui.Run(Sub() f.Close())
-        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T11PK1'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T11PK1', 'T11PK2')")
     End Sub
 
     ' Average scrap per machine: 60 kg of scrap over 4000 kg used in two jobs is 30 kg a job, 1.5 %.
