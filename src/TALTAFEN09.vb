@@ -96,6 +96,7 @@ Public Class TALTAFEN09
 
         ChkCancelled.Checked = False
         btnCancel.Enabled = False
+        btnDelete.Enabled = False
     End Sub
     Private Sub InsertTmp()
         Dim SqlInsert As String
@@ -208,8 +209,9 @@ Public Class TALTAFEN09
                 TbxUserID.Text = reader("USER_ID").ToString
                 TbxUpdateTime.Text = reader("UPDATE_TIME").ToString
                 ChkCancelled.Checked = IIf(reader("CANCEL_FLAG").ToString = "*", True, False)
-                ' Cancel is enabled only while a found record is on screen.
+                ' Delete and Cancel are enabled only while a found record is on screen.
                 btnCancel.Enabled = True
+                btnDelete.Enabled = True
             Else
                 MessageBox.Show("Mat No Not Found")
                 btnCancel.Enabled = False

@@ -47,6 +47,8 @@ Public Class TALTAFEN10
         TbxUserID.Text = ""
         TbxUpdateTime.Text = ""
         ChkCancelled.Checked = False
+        BtnDELETE.Enabled = False
+        btnCancel.Enabled = False
     End Sub
 
 
@@ -127,6 +129,8 @@ Public Class TALTAFEN10
                 TbxUserID.Text = dr.Item("USER_ID").ToString
                 TbxUpdateTime.Text = dr.Item("UPDATE_TIME").ToString
                 ChkCancelled.Checked = IIf(dr.Item("CANCEL_FLAG").ToString = "*", True, False)
+                BtnDELETE.Enabled = True
+                btnCancel.Enabled = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -305,17 +305,179 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' The other stock tools open from their MainMenu1 links.
+    ' TALTAFEN03 (coils from an Excel sheet) opens from its MainMenu1 link.
     <Fact>
-    Public Sub TaltafenLinksOpenTheirScreens()
+    Public Sub TALTAFEN03_OpensFromItsLink()
         Connect()
         WithScreen(Of FenvoRix.TALTAFEN03)("NavTALTAFEN03", Sub(f) Assert.True(f.Visible))
-        WithScreen(Of FenvoRix.TALTAFEN05)("NavAddMat", Sub(f) Assert.True(f.Visible))
-        WithScreen(Of FenvoRix.TALTAFEN06)("NavAddFG", Sub(f) Assert.True(f.Visible))
-        WithScreen(Of FenvoRix.TALTAFEN07)("NavAdjMat", Sub(f) Assert.True(f.Visible))
-        WithScreen(Of FenvoRix.TALTAFEN08)("NavAdjFG", Sub(f) Assert.True(f.Visible))
-        WithScreen(Of FenvoRix.TALTAFEN09)("NavDelMat", Sub(f) Assert.True(f.Visible))
-        WithScreen(Of FenvoRix.TALTAFEN10)("NavDelFG", Sub(f) Assert.True(f.Visible))
+    End Sub
+
+    Private Shared Sub CleanTemp()
+        Sql("DELETE FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO LIKE 'T09%' OR MAT_NO IN (SELECT MAT_NO FROM CS_MOTHER_COIL WHERE MAT_CODE = 'T09M')")
+        Sql("DELETE FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO LIKE 'T09%' OR PACK_NO IN (SELECT PACK_NO FROM CS_FINISH_GOODS WHERE MAT_CODE = 'T09M')")
+        Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_CODE = 'T09M'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE MAT_CODE = 'T09M'")
+    End Sub
+
+    ' TALTAFEN05 (add material): a coil typed in is added under a new number and logged; an unknown
+    ' number is refused; Cancel on the added coil takes it out and marks its log row NO.
+    <Fact>
+    Public Sub TALTAFEN05_AddsCoilAndCancelsIt()
+        Connect()
+        CleanTemp()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN05)("NavAddMat", Sub(f)
+                                                                           TypeIn(f, "TbxMAT_NO", "T09NONE")
+                                                                           ' After a miss the user clears the number and leaves the empty box, which gives Add back.
+                                                                           Click(f, "BtnClear")
+                                                                           TypeIn(f, "TbxMAT_NO", "")
+                                                                           For Each box In {"TbxMatCode:T09M", "TbxSize:1X2XCOIL", "TbxInQty:1", "TbxOrderWt:800", "TbxStArea:T09A",
+                                                                                            "TbxRemainQty:1", "TbxRemainWt:800", "TbxUserID:T09USER"}
+                                                                               DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
+                                                                           Next
+                                                                           Click(f, "btnAdd")
+                                                                           no = DirectCast(Field(f, "TbxMAT_NO"), Control).Text
+                                                                           TypeIn(f, "TbxMAT_NO", no)
+                                                                           Click(f, "btnCancel")
+                                                                       End Sub)
+            Assert.Equal({"Mat No Not Found", "Add Data Completed", "Cancel Data Completed"}, msgs)
+            Assert.Equal(800D, CDec(Value("SELECT IN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = @n AND MAT_CODE = 'T09M' AND OUT_FLAG = '*'", "@n", no)))
+            Assert.Equal("NO", Value("SELECT STATUS FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = @n AND ACTION = 'ADD'", "@n", no))
+        Finally
+            CleanTemp()
+            Cleanup()
+        End Try
+    End Sub
+
+    ' TALTAFEN06 (add FG): a pack typed in is added under a new number and logged; Cancel on it takes it out.
+    <Fact>
+    Public Sub TALTAFEN06_AddsPackAndCancelsIt()
+        Connect()
+        CleanTemp()
+        Seed()
+        Try
+            Dim no As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN06)("NavAddFG", Sub(f)
+                                                                          For Each box In {"TbxMatCode:T09M", "TbxSize:1X2X3", "TbxInQty:2", "TbxInWt:1.5", "TbxStArea:T09A",
+                                                                                           "TbxRamainQty:2", "TbxRemainWt:1.5", "TbxCustCode:T09C", "TbxUserID:T09USER"}
+                                                                              DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
+                                                                          Next
+                                                                          Click(f, "BtnUpdate")
+                                                                          no = DirectCast(Field(f, "TbxPACK_NO"), Control).Text
+                                                                          TypeIn(f, "TbxPACK_NO", no)
+                                                                          Click(f, "btnCancel")
+                                                                      End Sub)
+            Assert.Equal({"Add Data Completed", "Cancel Data Completed"}, msgs)
+            Assert.Equal(1.5D, CDec(Value("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @n AND CUST_CODE = 'T09C' AND OUT_FLAG = '*'", "@n", no)))
+            Assert.Equal("NO", Value("SELECT STATUS FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n AND ACTION = 'ADD'", "@n", no))
+        Finally
+            CleanTemp()
+            Cleanup()
+        End Try
+    End Sub
+
+    ' TALTAFEN07 (adjust material): the coil's remaining weight is changed and the old values kept in its
+    ' log row; Cancel puts the old values back.
+    <Fact>
+    Public Sub TALTAFEN07_AdjustsCoilAndCancelPutsItBack()
+        Connect()
+        CleanTemp()
+        Seed()
+        Try
+            Dim adjusted As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN07)("NavAdjMat", Sub(f)
+                                                                           TypeIn(f, "TbxMAT_NO", "T09C1")
+                                                                           DirectCast(Field(f, "TbxRemainWt"), Control).Text = "500"
+                                                                           Click(f, "btnUpDate")
+                                                                           adjusted = Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'")
+                                                                           Click(f, "btnCancel")
+                                                                       End Sub)
+            Assert.Equal({"Save Data Completed.", "Save Data Completed."}, msgs)
+            Assert.Equal(500D, CDec(adjusted))
+            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = 'T09C1' AND ACTION = 'UPDATE'")))
+            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'")))
+        Finally
+            CleanTemp()
+            Cleanup()
+        End Try
+    End Sub
+
+    ' TALTAFEN08 (adjust FG): the pack's stock area is changed and the old values kept in its log row;
+    ' Cancel puts them back.
+    <Fact>
+    Public Sub TALTAFEN08_AdjustsPackAndCancelPutsItBack()
+        Connect()
+        CleanTemp()
+        Seed()
+        Try
+            Dim adjusted As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN08)("NavAdjFG", Sub(f)
+                                                                          TypeIn(f, "TbxPACK_NO", "T09P1")
+                                                                          DirectCast(Field(f, "TbxStArea"), Control).Text = "T09B"
+                                                                          Click(f, "BtnUpdate")
+                                                                          adjusted = Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'")
+                                                                          Click(f, "btnCANCEL")
+                                                                      End Sub)
+            Assert.Equal({"Save Data Completed.", "Save Data Completed."}, msgs)
+            Assert.Equal("T09B", adjusted)
+            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = 'T09P1'"))
+            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+        Finally
+            CleanTemp()
+            Cleanup()
+        End Try
+    End Sub
+
+    ' TALTAFEN09 (delete material): an unknown number is refused; Delete takes the coil out of stock and
+    ' logs it; Cancel puts it back.
+    <Fact>
+    Public Sub TALTAFEN09_DeletesCoilAndCancelPutsItBack()
+        Connect()
+        CleanTemp()
+        Seed()
+        Try
+            Dim deleted As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN09)("NavDelMat", Sub(f)
+                                                                           TypeIn(f, "TbxMAT_NO", "T09NONE")
+                                                                           TypeIn(f, "TbxMAT_NO", "T09C1")
+                                                                           Click(f, "btnDelete")
+                                                                           deleted = Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'")
+                                                                           Click(f, "btnCancel")
+                                                                       End Sub)
+            Assert.Equal({"Mat No Not Found", "Delete Completed.", "Cancel Completed."}, msgs)
+            Assert.Equal("*", deleted)
+            Assert.Equal("DELETE", Value("SELECT ACTION FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = 'T09C1'"))
+            Assert.Null(Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1' AND OUT_FLAG IS NOT NULL"))
+        Finally
+            CleanTemp()
+            Cleanup()
+        End Try
+    End Sub
+
+    ' TALTAFEN10 (delete FG): Delete takes the pack out of stock and logs it; Cancel puts it back.
+    <Fact>
+    Public Sub TALTAFEN10_DeletesPackAndCancelPutsItBack()
+        Connect()
+        CleanTemp()
+        Seed()
+        Try
+            Dim deleted As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN10)("NavDelFG", Sub(f)
+                                                                          TypeIn(f, "TbxPACK_NO", "T09P2")
+                                                                          Click(f, "BtnDELETE")
+                                                                          deleted = Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2'")
+                                                                          Click(f, "btnCancel")
+                                                                      End Sub)
+            Assert.Equal({"Delete Completed.", "Cancel Completed."}, msgs)
+            Assert.Equal("*", deleted)
+            Assert.Equal("DELETE", Value("SELECT ACTION FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = 'T09P2'"))
+            Assert.Null(Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2' AND OUT_FLAG IS NOT NULL"))
+        Finally
+            CleanTemp()
+            Cleanup()
+        End Try
     End Sub
 
     Private Shared ReadOnly Today As String = Date.Now.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
