@@ -103,6 +103,13 @@ Public Class Part910ScrapStockTests
         Return size
     End Function
 
+    ' Shows the print button's tab when it sits on one, clicks it; returns the page the report viewer shows.
+    Private Shared Function Print(f As Form, button As String, Optional tab As String = Nothing) As String
+        If tab IsNot Nothing Then DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, tab), DevExpress.XtraTab.XtraTabPage)
+        Click(f, button)
+        Return Ui.Find(f, "CrystalReportViewer1").Text
+    End Function
+
     Private Shared Sub PressEnter(f As Form, box As String)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, box), {New KeyEventArgs(Keys.Enter)})
     End Sub
@@ -134,6 +141,7 @@ Public Class Part910ScrapStockTests
         Connect()
         Seed()
         Try
+            Dim page As String = Nothing
             Dim no As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSSD)("NavCSSD", Sub(f)
                                                                    TypeIn(f, "TbxRemark", "T09")
@@ -148,9 +156,12 @@ Public Class Part910ScrapStockTests
                                                                    Dim view = DirectCast(DirectCast(Field(f, "GridControl2"), DevExpress.XtraGrid.GridControl).MainView, GridView)
                                                                    view.FocusedRowHandle = 0
                                                                    Click(f, "SimpleButton4")
+                                                                   page = Print(f, "BtnView", "XtraTabPage2")
                                                                End Sub)
             Assert.Contains("Data Save Completed.", msgs)
             Assert.Matches("^SD\d{7}$", no)
+            Assert.Contains("CSSDR_Report", page)
+            Assert.Contains("InNo = " & no, page)
             Assert.Equal("", Value("SELECT IFNULL(OUT_FLAG, '') FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
             Assert.Equal(2D, CDec(Value("SELECT REMAIN_QTY FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'")))
             Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'"))
@@ -211,6 +222,7 @@ Public Class Part910ScrapStockTests
         Connect()
         Seed()
         Try
+            Dim page As String = Nothing
             Dim no As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSSA)("NavCSSA", Sub(f)
                                                                    TypeIn(f, "TbxCustCode", "T09C")
@@ -219,9 +231,12 @@ Public Class Part910ScrapStockTests
                                                                    Click(f, "BtnSave")
                                                                    no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
                                                                    Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_NO = @n", "@n", no))
+                                                                   page = Print(f, "BtnView", "XtraTabPage2")
                                                                    Click(f, "BtnCancel")
                                                                End Sub)
             Assert.Matches("^SCR\d{7}$", no)
+            Assert.Contains("CSSA_Report", page)
+            Assert.Contains("ProcessNo = " & no, page)
             Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T09P%' AND OUT_FLAG IS NOT NULL"))
             Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MAT_TRANFER_ITEM WHERE PROCESS_NO = @n", "@n", no))
         Finally
@@ -266,19 +281,24 @@ Public Class Part910ScrapStockTests
             Assert.Equal("T09B", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
             Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2'"))
 
-            Dim lost As DataTable = Nothing, mismatch As DataTable = Nothing
+            Dim lost As DataTable = Nothing, mismatch As DataTable = Nothing, printed As Boolean
             WithScreen(Of FenvoRix.CSCHSTK2)("NavCSCHSTK2", Sub(f)
                                                                 Dim mode = DirectCast(Field(f, "RdoMode"), Object)
                                                                 mode.SelectedIndex = 2
                                                                 lost = Rows(f, "DataTable3").Copy()
                                                                 mode.SelectedIndex = 3
                                                                 mismatch = Rows(f, "DataTable4").Copy()
+                                                                Click(f, "BtnPrint")
+                                                                Dim preview = Application.OpenForms.Cast(Of Form)().Single(Function(x) x.GetType().Name = "LinkPreviewForm")
+                                                                printed = preview.Text = "Print Preview"
+                                                                preview.Close()
                                                             End Sub)
             Assert.Contains("T09P2", lost.Rows.Cast(Of DataRow)().Select(Function(r) r("MAT_NO_PACK_NO").ToString()))
             Assert.DoesNotContain("T09P1", lost.Rows.Cast(Of DataRow)().Select(Function(r) r("MAT_NO_PACK_NO").ToString()))
             Dim m = mismatch.Rows.Cast(Of DataRow)().Single(Function(r) r("MAT_NO_PACK_NO").ToString() = "T09P1")
             Assert.Equal(1D, CDec(m("QTY")))
             Assert.Equal(0.75D, CDec(m("WT")))
+            Assert.True(printed)
         Finally
             Ui.MessageAnswer = answer
             Cleanup()
@@ -490,6 +510,7 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_NCP_USER WHERE ID = 'T09USER'")
         Sql("INSERT INTO CS_NCP_USER (ID, ENABLE) VALUES ('T09USER', 'Y')")
         Try
+            Dim page As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
                                                                        DirectCast(Field(f, "TbxCustCode"), Control).Text = "T09C"
                                                                        DirectCast(Field(f, "TbxNCPDATE"), Control).Text = Today
@@ -504,8 +525,11 @@ Public Class Part910ScrapStockTests
                                                                        DirectCast(Field(f, "BtnClose"), Control).Text = "CLOSE"
                                                                        DirectCast(Field(f, "tbxCloseDate"), Control).Text = Today
                                                                        Click(f, "BtnClose")
+                                                                       page = Print(f, "BtnPrint")
                                                                    End Sub)
             Assert.Matches("^NCP\d{7}$", no)
+            Assert.Contains("CSRM47_Report", page)
+            Assert.Contains("NCPNO = " & no, page)
             Assert.Equal("T09MK", Value("SELECT MAKER_CODE FROM CS_NCP_ITEM WHERE NCP_NO = @n AND PACK_NO = 'T09P1'", "@n", no))
             Assert.Equal("*", Value("SELECT CLOSE_FLAG FROM CS_NCP_HEADER WHERE NCP_NO = @n", "@n", no))
         Finally
@@ -530,6 +554,7 @@ Public Class Part910ScrapStockTests
         Dim no As String = Nothing
         Dim answer = Ui.MessageAnswer
         Try
+            Dim page As String = Nothing, size As Long
             Ui.MessageAnswer = DialogResult.Yes
             Dim msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
                                                                      DirectCast(Field(f, "TbxSCFDate"), Control).Text = Today
@@ -541,8 +566,11 @@ Public Class Part910ScrapStockTests
                                                                      dt.Rows.Add(r)
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxSCFNo"), Control).Text
+                                                                     page = Print(f, "BtnPrint")
                                                                  End Sub)
             Assert.Matches("^SCF\d{7}$", no)
+            Assert.Contains("CSNSC_FORM_Report", page)
+            Assert.Contains("SCF_NO = " & no, page)
             Assert.Equal("*", Value("SELECT CLAIM_FLAG FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n AND NCP_NO = 'T09NCP'", "@n", no))
 
             Dim listed As DataTable = Nothing
@@ -552,8 +580,10 @@ Public Class Part910ScrapStockTests
                                                                        DirectCast(Field(f, "RdoNeccessalry"), Object).EditValue = "NECCESSARY"
                                                                        Click(f, "BtnSearch")
                                                                        listed = Rows(f).Copy()
+                                                                       size = Export(f, "BtnExport", "T09CSRM62.xls")
                                                                    End Sub)
             Assert.Contains(no, listed.Rows.Cast(Of DataRow)().Select(Function(r) r("SCF_NO").ToString()))
+            Assert.True(size > 0)
 
             msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
                                                                  TypeIn(f, "TbxSCFNo", no)
@@ -579,6 +609,7 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
         Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG) VALUES ('T09S', 'T09 SUPPLIER')")
         Try
+            Dim page As String = Nothing
             Ui.MessageAnswer = DialogResult.Yes
             Dim msgs = WithScreen(Of FenvoRix.CSP31)("NavCSP31", Sub(f)
                                                                      DirectCast(Field(f, "TbxOrderDate"), Control).Text = Today
@@ -592,9 +623,12 @@ Public Class Part910ScrapStockTests
                                                                      dt.Rows.Add(r)
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxPPONO"), Control).Text
+                                                                     page = Print(f, "BtnView")
                                                                      Click(f, "BtnCancel")
                                                                  End Sub)
             Assert.Matches("^PP\d{7}$", no)
+            Assert.Contains("CSRM58_PO_Report", page)
+            Assert.Contains("PPO_NO = " & no, page)
             Assert.Equal(2500D, CDec(Value("SELECT COST_AMOUNT FROM CS_PLATING_ITEM WHERE PPO_NO = @n AND MAT_NO = 'T09C1'", "@n", no)))
             Assert.Equal(175D, CDec(Value("SELECT VAT_AMT FROM CS_PLATING_ORDER WHERE PPO_NO = @n", "@n", no)))
             Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = @n", "@n", no))
@@ -687,6 +721,7 @@ Public Class Part910ScrapStockTests
         Connect()
         Seed()
         Try
+            Dim page As String = Nothing
             Dim no As String = Nothing
             Dim loaded As Integer = 0
             Dim msgs = WithScreen(Of FenvoRix.CSSAR)("NavCSSAR", Sub(f)
@@ -697,9 +732,12 @@ Public Class Part910ScrapStockTests
                                                                      Click(f, "BtnClear")
                                                                      TypeIn(f, "TbxProcessNo", no)
                                                                      loaded = Rows(f).Rows.Count
+                                                                     page = Print(f, "BtnView", "XtraTabPage2")
                                                                  End Sub)
             Assert.Contains("Data Save Completed.", msgs)
             Assert.Matches("^RTN\d{7}$", no)
+            Assert.Contains("CSSA_Report", page)
+            Assert.Contains("ProcessNo = " & no, page)
             Assert.Equal(1, loaded)
             Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2' AND OUT_NO = @n", "@n", no))
         Finally
@@ -721,6 +759,7 @@ Public Class Part910ScrapStockTests
         Next
         Dim no As String = Nothing
         Try
+            Dim page As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSP34)("NavCSP34", Sub(f)
                                                                      DirectCast(Field(f, "PopupSearch"), Object).ShowPopup()
                                                                      DirectCast(Field(f, "tbxOrderSheetNo"), Control).Text = "T09OS"
@@ -737,8 +776,11 @@ Public Class Part910ScrapStockTests
                                                                      Next
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxPPONO"), Control).Text
+                                                                     page = Print(f, "BtnView")
                                                                  End Sub)
             Assert.Matches("^OP\d{7}$", no)
+            Assert.Contains("CSRM62_Report", page)
+            Assert.Contains("PO_NO = " & no, page)
             Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_PO_OUTSOURCE_ITEM WHERE PO_NO = @n AND ORDER_SHEET_NO = 'T09OS'", "@n", no))
             Assert.Equal(14D, CDec(Value("SELECT VAT_AMT FROM CS_PO_OUTSOURCE WHERE PO_NO = @n", "@n", no)))
         Finally
