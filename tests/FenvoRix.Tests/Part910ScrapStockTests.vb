@@ -680,7 +680,7 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' CSP33: an approver lists the plating POs not yet approved and approves one.
+    ' CSP33: an approver lists the plating POs not yet approved, approves one and takes it back.
     <Fact>
     Public Sub CSP33_ApprovesAndCancelsPlatingOrder()
         Connect()
@@ -702,12 +702,17 @@ Public Class Part910ScrapStockTests
                                                           view.FocusedRowHandle = view.GetRowHandle(i)
                                                           DirectCast(Field(f, "BtnApprove"), Control).Visible = True
                                                           Click(f, "BtnApprove")
-                                                          approved = Value("SELECT APPROVE_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
+                                                          approved = Value("SELECT CONCAT(APPROVE_FLAG, APPROVE_USER) FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
                                                           ' The approved order leaves the list of orders not yet approved.
                                                           Assert.DoesNotContain("T09PP1", Rows(f).Rows.Cast(Of DataRow)().Select(Function(r) r("PO_NO").ToString()))
+                                                          ' This month's orders list it again; Cancel takes the approval back.
+                                                          DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
+                                                          view.FocusedRowHandle = view.GetRowHandle(Rows(f).Rows.IndexOf(Rows(f).Select("PO_NO = 'T09PP1'")(0)))
+                                                          DirectCast(Field(f, "BtnCancel"), Control).Visible = True
+                                                          Click(f, "BtnCancel")
                                                       End Sub)
-            Assert.Equal("*", approved)
-            Assert.Equal("T09USER", Value("SELECT APPROVE_USER FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'"))
+            Assert.Equal("*T09USER", approved)
+            Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1' AND APPROVE_FLAG IS NOT NULL"))
         Finally
             Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP1'")
             Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
@@ -745,7 +750,8 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' Outsource PO: the cut lines of an order sheet job are searched and added, and saved under a new OP number.
+    ' Outsource PO: the cut lines of an order sheet job are searched and added, saved under a new OP number,
+    ' printed and cancelled.
     <Fact>
     Public Sub CSP34_SearchesJobLinesAndSavesOutsourceOrder()
         Connect()
@@ -758,6 +764,7 @@ Public Class Part910ScrapStockTests
                 "VALUES ('T09OS', '1', @i, '1X100X200', 1, 100, 200, 10, 0.5)", "@i", i)
         Next
         Dim no As String = Nothing
+        Dim answer = Ui.MessageAnswer
         Try
             Dim page As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSP34)("NavCSP34", Sub(f)
@@ -777,13 +784,18 @@ Public Class Part910ScrapStockTests
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxPPONO"), Control).Text
                                                                      page = Print(f, "BtnView")
+                                                                     Ui.MessageAnswer = DialogResult.Yes
+                                                                     Click(f, "BtnCancel")
                                                                  End Sub)
             Assert.Matches("^OP\d{7}$", no)
             Assert.Contains("CSRM62_Report", page)
             Assert.Contains("PO_NO = " & no, page)
             Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_PO_OUTSOURCE_ITEM WHERE PO_NO = @n AND ORDER_SHEET_NO = 'T09OS'", "@n", no))
             Assert.Equal(14D, CDec(Value("SELECT VAT_AMT FROM CS_PO_OUTSOURCE WHERE PO_NO = @n", "@n", no)))
+            Assert.Contains("Data Cancelled.", msgs)
+            Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = @n", "@n", no))
         Finally
+            Ui.MessageAnswer = answer
             Sql("DELETE FROM CS_PO_OUTSOURCE_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
             Sql("DELETE FROM CS_PO_OUTSOURCE WHERE CUST_CODE = 'T09C'")
             Sql("DELETE FROM CS_ORDER_SHEET_CUT_ITEM WHERE ORDER_SHEET_NO = 'T09OS'")
@@ -994,16 +1006,21 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' CSNCP: without a customer the report is refused; saved, it gets an NCP number, prints, and is deleted.
+    ' CSNCP: without a customer the report is refused; saved with a photo, it gets an NCP number, prints,
+    ' and is deleted.
     <Fact>
     Public Sub CSNCP_SavesPrintsAndDeletesReport()
         Connect()
         Seed()
         Dim answer = Ui.MessageAnswer
         Dim no As String = Nothing
+        Dim photo = IO.Path.Combine(IO.Path.GetTempPath(), "T09PHOTO.png")
+        Using b As New Drawing.Bitmap(8, 8)
+            b.Save(photo, Drawing.Imaging.ImageFormat.Png)
+        End Using
         Try
             Ui.MessageAnswer = DialogResult.Yes
-            Dim page As String = Nothing, saved As String = Nothing
+            Dim page As String = Nothing, saved As String = Nothing, photoBytes As Integer
             Dim msgs = WithScreen(Of FenvoRix.CSNCP)("NavCSNCP", Sub(f)
                                                                      Click(f, "BtnSave")
                                                                      TypeIn(f, "TbxCustCode", "T09C")
@@ -1012,9 +1029,13 @@ Public Class Part910ScrapStockTests
                                                                      DirectCast(Field(f, "CboCauseby"), Control).Text = "T09"
                                                                      DirectCast(Field(f, "CboLINE"), Control).Text = "T09L"
                                                                      DirectCast(Field(f, "TbxPackNo"), Control).Text = "T09P1"
+                                                                     ' A photo is chosen with the image box's Open button.
+                                                                     Ui.AnswerFileDialog(photo)
+                                                                     DirectCast(DirectCast(Field(f, "ImageBox1"), Control).Controls.Find("BtnOpen", True)(0), IButtonControl).PerformClick()
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxNCPNO"), Control).Text
                                                                      saved = Value("SELECT PACK_NO FROM CS_NCP WHERE NCP_NO = @n AND CUST_CODE = 'T09C' AND NCP_TYPE = '1'", "@n", no)
+                                                                     photoBytes = CInt(Value("SELECT LENGTH(PHOTO) FROM CS_NCP WHERE NCP_NO = @n", "@n", no))
                                                                      Click(f, "BtnPrint")
                                                                      page = Ui.Find(f, "CrystalReportViewer1").Text
                                                                      ' Print shows the report's tab; the user goes back to the report's own tab.
@@ -1022,6 +1043,7 @@ Public Class Part910ScrapStockTests
                                                                      Click(f, "BtnDelete")
                                                                  End Sub)
             Assert.Equal("T09P1", saved)
+            Assert.True(photoBytes > 0)
             Assert.Contains("NCPNO = " & no, page)
             Assert.Equal("กรุณากรอก Cust Code ก่อนสั่งบันทึก", msgs(0))
             Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", msgs)
@@ -1029,6 +1051,7 @@ Public Class Part910ScrapStockTests
             Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_NCP WHERE NCP_NO = @n", "@n", no))
         Finally
             Ui.MessageAnswer = answer
+            IO.File.Delete(photo)
             Sql("DELETE FROM CS_NCP WHERE CUST_CODE = 'T09C'")
             Cleanup()
         End Try
