@@ -325,11 +325,35 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' TALTAFEN03 (coils from an Excel sheet) opens from its MainMenu1 link.
+    ' TALTAFEN03 (counts from a scanner file): Open without a file chosen is refused; a file of two counts
+    ' chosen with Browse is read and its counts saved in the stock check.
     <Fact>
-    Public Sub TALTAFEN03_OpensFromItsLink()
+    Public Sub TALTAFEN03_ReadsCountFileAndSavesCounts()
         Connect()
-        WithScreen(Of FenvoRix.TALTAFEN03)("NavTALTAFEN03", Sub(f) Assert.True(f.Visible))
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T09COUNT.txt")
+        IO.File.WriteAllText(file, "T09A-00020001500T09P1" & vbCrLf & "T09A-00011000000T09C1" & vbCrLf)
+        Sql("DELETE FROM CS_CHECK_STOCK WHERE MAT_NO LIKE 'T09%'")
+        Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
+        Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T09A', 'T09 AREA')")
+        Try
+            Dim read As Integer
+            Dim msgs = WithScreen(Of FenvoRix.TALTAFEN03)("NavTALTAFEN03", Sub(f)
+                                                                               Click(f, "btnOpen")
+                                                                               Ui.AnswerFileDialog(file)
+                                                                               Click(f, "btnBrowse")
+                                                                               Click(f, "btnOpen")
+                                                                               read = DirectCast(Field(f, "DBset"), DataSet).Tables("DB_Check").Rows.Count
+                                                                               Click(f, "btnAdd")
+                                                                           End Sub)
+            Assert.Equal({"This file already to add  or File not found.", "Save Data Completed."}, msgs)
+            Assert.Equal(2, read)
+            Assert.Equal("2 1.500 T09A", Value("SELECT CONCAT(REMAIN_QTY, ' ', FORMAT(REMAIN_WT, 3), ' ', ST_AREA) FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09P1'"))
+            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09C1'")))
+        Finally
+            IO.File.Delete(file)
+            Sql("DELETE FROM CS_CHECK_STOCK WHERE MAT_NO LIKE 'T09%'")
+            Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
+        End Try
     End Sub
 
     Private Shared Sub CleanTemp()
