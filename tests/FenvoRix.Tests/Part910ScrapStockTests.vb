@@ -943,6 +943,38 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' CSCHSTK1: the stock areas are written for the scanners to STAREA.xml in the folder chosen.
+    <Fact>
+    Public Sub CSCHSTK1_WritesStockAreaFileForScanners()
+        Connect()
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "T09AREA")
+        IO.Directory.CreateDirectory(dir)
+        Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
+        Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T09A', 'T09 AREA')")
+        Try
+            ' Mono's folder dialog is answered with the folder, as the user picks it and clicks OK.
+            Dim answer As Action(Of Form) = Nothing
+            answer = Sub(d)
+                         Dim owner = d.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)
+                         If owner Is Nothing OrElse TypeOf owner.GetValue(d) IsNot FolderBrowserDialog Then Ui.WhenShown(Of Form)(answer) : Return
+                         DirectCast(owner.GetValue(d), FolderBrowserDialog).SelectedPath = dir
+                         d.DialogResult = DialogResult.OK
+                     End Sub
+            Dim msgs = WithScreen(Of FenvoRix.CSCHSTK1)("NavCSCHSTK1", Sub(f)
+                                                                           Ui.WhenShown(Of Form)(answer)
+                                                                           Click(f, "BtnGenerateSTAreaXML")
+                                                                       End Sub)
+            ' The folder is then shown in Explorer, which this machine lacks: its error message follows.
+            Assert.Equal("File Generated Completed.", msgs(0))
+            Dim areas As New DataTable
+            areas.ReadXml(IO.Path.Combine(dir, "STAREA.xml"))
+            Assert.Contains("T09A", areas.Rows.Cast(Of DataRow)().Select(Function(r) r("ST_AREA").ToString()))
+        Finally
+            IO.Directory.Delete(dir, True)
+            Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
+        End Try
+    End Sub
+
     ' CSP32: the plating PO is loaded by its number; a line with an invoice but no new material code is
     ' refused; received, the plated coil comes in under its new number and the coil sent out leaves the
     ' stock; the receipt is printed; cancelled, the plated coil goes and the coil is back.
