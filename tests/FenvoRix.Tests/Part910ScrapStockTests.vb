@@ -828,6 +828,35 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' The part's report links open their report in a viewer, which shows it for the dates typed on VIEW REPORT.
+    <Fact>
+    Public Sub ReportLinksShowTheirReports()
+        Connect()
+        For Each link In {"NavCSRM48:CSRM48_Report", "NavCSRM60:CSRM60_Report", "NavCSR086:CSR086_Report", "NavCSCHSTK7:CSCHSTK7_Report", "NavCSCHSTK8:CSCHSTK8_Report"}
+            SyncLock Ui.Messages
+                Ui.Messages.Clear()
+            End SyncLock
+            Dim viewer = Ui.Get(Function()
+                                    Call New NavBarItemLink(MenuLink(link.Split(":"c)(0))).PerformClick()
+                                    Return Application.OpenForms.OfType(Of FenvoRix.ReportViewerForm)().Single()
+                                End Function)
+            Dim page = Ui.Get(Function()
+                                  ' The period's dates are typed into the parameter grid.
+                                  For Each p As DataRow In DirectCast(DirectCast(Ui.Find(viewer, "GridParameter"), DevExpress.XtraGrid.GridControl).DataSource, DataTable).Rows
+                                      If p("Param_id").ToString().EndsWith("DATE") Then p("Default") = "05032093"
+                                  Next
+                                  Ui.Click(viewer, "BtnViewReport")
+                                  Dim text = Ui.Find(viewer, "CrystalReportViewer1").Text
+                                  viewer.Close()
+                                  Return text
+                              End Function)
+            SyncLock Ui.Messages
+                Assert.Empty(Ui.Messages)
+            End SyncLock
+            Assert.Contains(link.Split(":"c)(1), page)
+        Next
+    End Sub
+
     ' The stock check reports open from their MainMenu1 links in CHPYR01, each with its own report;
     ' closing one gives its link back.
     <Fact>
