@@ -468,7 +468,9 @@ END //
 
 -- CSP32: receipt of one plated coil of a plating PO. The coil sent out leaves the stock and the plated one
 -- comes in as a new mother coil (NEW_MAT_NO, or the next number of its commodity when blank) with the new
--- material code; the PO line keeps what was received. Returns the new coil and the scrap number ('' when none).
+-- material code; the scrap of the plating, when it has a weight, comes in as a scrap pack (IN_TYPE '16', IN_NO
+-- the PO, as BtnScrapLabel lists them) under SCRAP_NO or the next pack number; the PO line keeps what was
+-- received. Returns the new coil and the scrap number ('' when none).
 CREATE OR REPLACE PROCEDURE CSP32_SAVE_ITEM(IN PPO_NO VARCHAR(50), IN ITEM INT, IN RCV_FLAG VARCHAR(10),
     IN INVOICE_NO VARCHAR(50), IN INVOICE_DATE DATETIME, IN ACTUAL_IN_DATE DATETIME, IN MAT_NO VARCHAR(50),
     IN NEW_MAT_NO VARCHAR(50), IN NEW_MAT_CODE VARCHAR(50), IN NEW_MAT_SPEC VARCHAR(200), IN T DECIMAL(18,4),
@@ -483,6 +485,18 @@ BEGIN
     CALL SEQ_MC_MATNO(LEFT(NEW_MAT_CODE, 1), NULL, IFNULL(ACTUAL_IN_DATE, NOW()), OUT_NEW_MAT_NO);
   END IF;
   SET OUT_SCRAP_NO = IFNULL(SCRAP_NO, '');
+  IF IFNULL(SCRAP_WT, 0) <> 0 THEN
+    IF OUT_SCRAP_NO = '' THEN
+      CALL SEQ_PPD_PACKNO(IFNULL(ACTUAL_IN_DATE, NOW()), OUT_SCRAP_NO);
+    END IF;
+    DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = OUT_SCRAP_NO AND IN_TYPE = '16';
+    INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_NO, COIL_NO, CUST_CODE, IN_DATE, IN_NO, IN_TYPE, MAT_CODE, IN_QTY, IN_WT,
+           REMAIN_QTY, REMAIN_WT, ST_AREA, WH_CODE, CONSIGN_FLAG, USER_ID, UPDATE_TIME)
+    SELECT OUT_SCRAP_NO, MC.MAT_NO, MC.COIL_NO, P.CUST_CODE, IFNULL(ACTUAL_IN_DATE, NOW()), PPO_NO, '16', NEW_MAT_CODE,
+           SCRAP_QTY, SCRAP_WT, SCRAP_QTY, SCRAP_WT, ST_AREA, WH_CODE, MC.CONSIGN_FLAG, USER_ID, NOW()
+      FROM CS_PLATING_ORDER P LEFT JOIN CS_MOTHER_COIL MC ON MC.MAT_NO = MAT_NO
+     WHERE P.PPO_NO = PPO_NO;
+  END IF;
   CREATE OR REPLACE TEMPORARY TABLE P09_COIL AS SELECT * FROM CS_MOTHER_COIL MC WHERE MC.MAT_NO = MAT_NO;
   UPDATE P09_COIL C SET C.MAT_NO = OUT_NEW_MAT_NO, C.MAT_CODE = NEW_MAT_CODE, C.MAT_SPEC = NEW_MAT_SPEC, C.T = T,
          C.W = W, C.L = L, C.SIZE = SIZE, C.ID = ID, C.OD = OD, C.IN_QTY = QTY, C.IN_WT = WT, C.REMAIN_QTY = QTY,
@@ -505,10 +519,13 @@ BEGIN
    WHERE I.PPO_NO = PPO_NO AND I.MAT_NO = MAT_NO;
 END //
 
--- CSP32: takes back the receipt of one line: the plated coil is removed and the coil sent out is in stock again.
+-- CSP32: takes back the receipt of one line: the plated coil and its scrap pack are removed and the coil sent
+-- out is in stock again.
 CREATE OR REPLACE PROCEDURE CSP32_CANCEL_ITEM(IN PPO_NO VARCHAR(50), IN ITEM VARCHAR(20), IN MAT_NO VARCHAR(50),
     IN USER_ID VARCHAR(50))
 BEGIN
+  DELETE FG FROM CS_FINISH_GOODS FG, CS_PLATING_ITEM I
+   WHERE I.PPO_NO = PPO_NO AND I.MAT_NO = MAT_NO AND FG.PACK_NO = I.SCRAP_NO AND FG.IN_NO = I.PPO_NO AND FG.IN_TYPE = '16';
   DELETE MC FROM CS_MOTHER_COIL MC, CS_PLATING_ITEM I
    WHERE I.PPO_NO = PPO_NO AND I.MAT_NO = MAT_NO AND MC.MAT_NO = I.NEW_MAT_NO AND MC.IN_NO = I.PPO_NO;
   UPDATE CS_MOTHER_COIL MC SET MC.OUT_FLAG = NULL, MC.OUT_DATE = NULL, MC.REMAIN_QTY = MC.IN_QTY,

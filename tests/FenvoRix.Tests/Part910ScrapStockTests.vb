@@ -110,6 +110,25 @@ Public Class Part910ScrapStockTests
         Return Ui.Find(f, "CrystalReportViewer1").Text
     End Function
 
+    ' Clicks a button that shows a report preview dialog; returns the preview's title and page label and closes it.
+    ' Other forms seen meanwhile put the watch back until the click has returned.
+    Private Shared Function Preview(f As Form, button As String) As String
+        Dim shown As String = Nothing, clicked As Boolean
+        Dim answer As Action(Of Form) = Nothing
+        answer = Sub(p)
+                     If p.GetType().Name = "ReportPreviewForm" Then
+                         shown = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                         p.Close()
+                     ElseIf Not clicked Then
+                         Ui.WhenShown(Of Form)(answer)
+                     End If
+                 End Sub
+        Ui.WhenShown(Of Form)(answer)
+        Click(f, button)
+        clicked = True
+        Return shown
+    End Function
+
     Private Shared Sub PressEnter(f As Form, box As String)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, box), {New KeyEventArgs(Keys.Enter)})
     End Sub
@@ -982,16 +1001,20 @@ Public Class Part910ScrapStockTests
         Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T09A', 'T09 AREA')")
         Try
             ' Mono's folder dialog is answered with the folder, as the user picks it and clicks OK.
-            Dim answer As Action(Of Form) = Nothing
+            Dim answer As Action(Of Form) = Nothing, clicked As Boolean
             answer = Sub(d)
                          Dim owner = d.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic)
-                         If owner Is Nothing OrElse TypeOf owner.GetValue(d) IsNot FolderBrowserDialog Then Ui.WhenShown(Of Form)(answer) : Return
+                         If owner Is Nothing OrElse TypeOf owner.GetValue(d) IsNot FolderBrowserDialog Then
+                             If Not clicked Then Ui.WhenShown(Of Form)(answer)
+                             Return
+                         End If
                          DirectCast(owner.GetValue(d), FolderBrowserDialog).SelectedPath = dir
                          d.DialogResult = DialogResult.OK
                      End Sub
             Dim msgs = WithScreen(Of FenvoRix.CSCHSTK1)("NavCSCHSTK1", Sub(f)
                                                                            Ui.WhenShown(Of Form)(answer)
                                                                            Click(f, "BtnGenerateSTAreaXML")
+                                                                           clicked = True
                                                                        End Sub)
             ' The folder is then shown in Explorer, which this machine lacks: its error message follows.
             Assert.Equal("File Generated Completed.", msgs(0))
@@ -1005,8 +1028,9 @@ Public Class Part910ScrapStockTests
     End Sub
 
     ' CSP32: the plating PO is loaded by its number; a line with an invoice but no new material code is
-    ' refused; received, the plated coil comes in under its new number and the coil sent out leaves the
-    ' stock; the receipt is printed; cancelled, the plated coil goes and the coil is back.
+    ' refused; received, the plated coil comes in under its new number, its scrap as a scrap pack (whose
+    ' label prints) and the coil sent out leaves the stock; the receipt is printed; cancelled, the plated
+    ' coil and the scrap pack go and the coil is back.
     <Fact>
     Public Sub CSP32_ReceivesPlatedCoilPrintsAndCancels()
         Connect()
@@ -1021,6 +1045,7 @@ Public Class Part910ScrapStockTests
         Try
             Ui.MessageAnswer = DialogResult.Yes
             Dim loaded As Integer, page As String = Nothing, received As String = Nothing, outFlag As String = Nothing
+            Dim scrapNo As String = Nothing, scrap As String = Nothing, label As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSP32)("NavCSP32", Sub(f)
                                                                      DirectCast(Field(f, "TbxPPONO"), Control).Text = "T09PP2"
                                                                      PressEnter(f, "TbxPPONO")
@@ -1030,10 +1055,13 @@ Public Class Part910ScrapStockTests
                                                                      Click(f, "BtnSave")
                                                                      r("ACTUAL_IN_DATE") = Today : r("NEW_MAT_NO") = "T09C2" : r("NEW_MAT_CODE") = "T09M"
                                                                      r("NEW_MAT_SPEC") = "T09SPEC" : r("T") = "1" : r("W") = "2" : r("L") = "0" : r("SIZE") = "1X2XCOIL"
-                                                                     r("QTY") = 1 : r("WT") = 990 : r("ST_AREA") = "T09A"
+                                                                     r("QTY") = 1 : r("WT") = 990 : r("ST_AREA") = "T09A" : r("SCRAP_QTY") = 1 : r("SCRAP_WT") = 10
                                                                      Click(f, "BtnSave")
                                                                      received = Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C2' AND IN_NO = 'T09PP2'")
                                                                      outFlag = Value("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'")
+                                                                     scrapNo = Rows(f).Rows(0)("SCRAP_NO").ToString()
+                                                                     scrap = Value("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @p AND IN_TYPE = '16' AND IN_NO = 'T09PP2'", "@p", scrapNo)
+                                                                     label = Preview(f, "BtnScrapLabel")
                                                                      Click(f, "BtnView")
                                                                      page = Ui.Find(f, "CrystalReportViewer1").Text
                                                                      Rows(f).Rows(0)("SELECT") = True
@@ -1043,6 +1071,9 @@ Public Class Part910ScrapStockTests
             Assert.Equal({"Must Input New Mat Code", "Data Save Completed.", "Do You Want to Cancel this Data ?", "Data Cancelled."}, msgs)
             Assert.Equal(990D, CDec(received))
             Assert.Equal("*", outFlag)
+            Assert.Equal(10D, CDec(scrap))
+            Assert.Equal("Print Preview - CSR030G_SCRAP_LABEL Page 1 of 1", label)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO = @p", "@p", scrapNo))
             Assert.Contains("CSRM59_Report", page)
             Assert.Contains("PPO_NO = T09PP2", page)
             Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C2'"))
@@ -1050,6 +1081,7 @@ Public Class Part910ScrapStockTests
         Finally
             Ui.MessageAnswer = answer
             Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C2'")
+            Sql("DELETE FROM CS_FINISH_GOODS WHERE IN_NO = 'T09PP2'")
             Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP2'")
             Sql("DELETE FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP2'")
             Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
