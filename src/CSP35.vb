@@ -233,8 +233,8 @@ Public Class CSP35
         ' come from the database.
         LoadPOList()
         FindGridRow(GridControl1, GridView1, "PO_NO", poNo)
-        TbxApproveBy.Text = GridView1.GetFocusedRowCellValue("APPROVE_NAME").ToString
-        TbxApproveTime.Text = GridView1.GetFocusedRowCellValue("APPROVE_TIME").ToString
+        TbxApproveBy.Text = Convert.ToString(GridView1.GetFocusedRowCellValue("APPROVE_NAME"))
+        TbxApproveTime.Text = Convert.ToString(GridView1.GetFocusedRowCellValue("APPROVE_TIME"))
 
         BtnApprove.Visible = False
         BtnCancel.Visible = True

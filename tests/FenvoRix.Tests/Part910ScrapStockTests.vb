@@ -763,7 +763,8 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' Scrap return sale: a pallet gets an RTNyymm999 number and leaves the stock; the number loads it back.
+    ' Scrap return sale: without a pallet it is refused; a pallet gets an RTNyymm999 number and leaves the
+    ' stock; the number loads it back and prints it; Cancel puts the pallet back.
     <Fact>
     Public Sub CSSAR_ReturnSaleSavesAndLoadsByNumber()
         Connect()
@@ -771,9 +772,10 @@ Public Class Part910ScrapStockTests
         Try
             Dim page As String = Nothing
             Dim no As String = Nothing
-            Dim loaded As Integer = 0
+            Dim loaded As Integer = 0, outNo As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSSAR)("NavCSSAR", Sub(f)
                                                                      TypeIn(f, "TbxCustCode", "T09C")
+                                                                     Click(f, "BtnSave")
                                                                      TypeIn(f, "TbxPalette", "T09P2") : Click(f, "SimpleButton6")
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxProcessNo"), Control).Text
@@ -781,13 +783,18 @@ Public Class Part910ScrapStockTests
                                                                      TypeIn(f, "TbxProcessNo", no)
                                                                      loaded = Rows(f).Rows.Count
                                                                      page = Print(f, "BtnView", "XtraTabPage2")
+                                                                     outNo = Value("SELECT OUT_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2' AND OUT_FLAG = '*'")
+                                                                     Click(f, "BtnCancel")
                                                                  End Sub)
+            Assert.Equal("Please Fill [Pallete No.] before Save.", msgs(0))
             Assert.Contains("Data Save Completed.", msgs)
+            Assert.Contains("Data Cancel Completed.", msgs)
             Assert.Matches("^RTN\d{7}$", no)
             Assert.Contains("CSSA_Report", page)
             Assert.Contains("ProcessNo = " & no, page)
             Assert.Equal(1, loaded)
-            Assert.Equal("*", Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2' AND OUT_NO = @n", "@n", no))
+            Assert.Equal(no, outNo)
+            Assert.Null(Value("SELECT OUT_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P2' AND OUT_FLAG IS NOT NULL"))
         Finally
             Cleanup()
         End Try
@@ -1089,8 +1096,8 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' CSP35: an approver approves an outsource PO of this month, then takes it back; it is listed again
-    ' among those not yet approved.
+    ' CSP35: an approver lists the outsource POs not yet approved, approves one (which leaves that list)
+    ' and takes it back from this month's list.
     <Fact>
     Public Sub CSP35_ApprovesAndCancelsOutsourceOrder()
         Connect()
@@ -1101,6 +1108,7 @@ Public Class Part910ScrapStockTests
         Try
             Dim approved As String = Nothing, listed As Boolean
             WithScreen(Of FenvoRix.CSP35)("NavCSP35", Sub(f)
+                                                          DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
                                                           Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
                                                           Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09OP1")
                                                           Assert.True(i >= 0)
@@ -1110,12 +1118,15 @@ Public Class Part910ScrapStockTests
                                                           DirectCast(Field(f, "BtnApprove"), Control).Visible = True
                                                           Click(f, "BtnApprove")
                                                           approved = Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
-                                                          Click(f, "BtnCancel")
-                                                          DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
                                                           listed = Rows(f).Select("PO_NO = 'T09OP1'").Length = 1
+                                                          ' This month's orders list it again; Cancel takes the approval back.
+                                                          DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
+                                                          view.FocusedRowHandle = view.GetRowHandle(Rows(f).Rows.IndexOf(Rows(f).Select("PO_NO = 'T09OP1'")(0)))
+                                                          DirectCast(Field(f, "BtnCancel"), Control).Visible = True
+                                                          Click(f, "BtnCancel")
                                                       End Sub)
             Assert.Equal("*", approved)
-            Assert.True(listed)
+            Assert.False(listed)
             Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1' AND APPROVE_FLAG IS NOT NULL"))
         Finally
             Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
