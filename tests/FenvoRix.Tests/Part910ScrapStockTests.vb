@@ -582,6 +582,49 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' CSNCP1: an NCP loads by its number with its lines; its delete is refused while a supplier claim holds
+    ' it, and goes through once the claim is cancelled.
+    <Fact>
+    Public Sub CSNCP1_LoadsByNumberAndDeletesOnlyUnclaimed()
+        Connect()
+        Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N2'")
+        Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N2'")
+        Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = 'T09SC'")
+        Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = 'T09SC'")
+        Sql("INSERT INTO CS_NCP_HEADER (NCP_NO, NCP_DATE, NCP_TYPE, CUST_CODE, LINE) VALUES ('T09N2', NOW(), '1', 'T09C', 'T09L')")
+        Sql("INSERT INTO CS_NCP_ITEM (NCP_NO, ITEM, PACK_NO, QTY, WT, MAKER_CODE) VALUES ('T09N2', 1, 'T09P1', 2, 1.5, 'T09MK'), ('T09N2', 2, 'T09P2', 1, 0.5, 'T09MK')")
+        Sql("INSERT INTO CS_SUPPLIER_CLAIM (SCF_NO, SCF_DATE, SUPPLIER_NAME) VALUES ('T09SC', NOW(), 'T09 SUPPLIER')")
+        Sql("INSERT INTO CS_SUPPLIER_CLAIM_ITEM (SCF_NO, ITEM, NCP_NO) VALUES ('T09SC', 1, 'T09N2')")
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim loaded As Integer, kept As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
+                                                                       TypeIn(f, "TbxNCPNO", "T09N2")
+                                                                       loaded = Rows(f).Rows.Count
+                                                                       ' A click on a line shows Delete; the grid gets no input focus under Xvfb, so the
+                                                                       ' button is shown here as that click does.
+                                                                       DirectCast(Field(f, "BtnDelete"), Control).Visible = True
+                                                                       Click(f, "BtnDelete")
+                                                                       kept = Value("SELECT NCP_NO FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N2'")
+                                                                       Sql("UPDATE CS_SUPPLIER_CLAIM SET CANCEL_FLAG = '*' WHERE SCF_NO = 'T09SC'")
+                                                                       Click(f, "BtnDelete")
+                                                                   End Sub)
+            Assert.Equal(2, loaded)
+            Assert.Equal("NCP No. is already issued Supplier Cliam No.T09SC", msgs(0))
+            Assert.Equal("T09N2", kept)
+            Assert.Contains("ลบข้อมูลเรียบร้อยแล้ว", msgs)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N2'"))
+            Assert.Null(Value("SELECT NCP_NO FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N2'"))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N2'")
+            Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N2'")
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = 'T09SC'")
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = 'T09SC'")
+        End Try
+    End Sub
+
     ' An NCP without a customer is refused.
     <Fact>
     Public Sub CSNCP1_SaveWithoutCustomerIsRefused()
