@@ -685,7 +685,8 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' Plating PO: one coil saved under a new PP number with its line amount (cost per kg x weight), then cancelled.
+    ' Plating PO: a coil found by spec and size is added and saved under a new PP number with its line amount,
+    ' printed, then cancelled.
     <Fact>
     Public Sub CSP31_SavesPlatingOrderAndCancels()
         Connect()
@@ -694,6 +695,7 @@ Public Class Part910ScrapStockTests
         Dim answer = Ui.MessageAnswer
         Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T09S'")
         Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG) VALUES ('T09S', 'T09 SUPPLIER')")
+        Sql("UPDATE CS_MOTHER_COIL SET IN_FLAG = '*' WHERE MAT_NO = 'T09C1'")
         Try
             Dim page As String = Nothing
             Ui.MessageAnswer = DialogResult.Yes
@@ -702,11 +704,15 @@ Public Class Part910ScrapStockTests
                                                                      DirectCast(Field(f, "lueCustomer"), Object).EditValue = "T09C"
                                                                      DirectCast(Field(f, "LueSupplier"), Object).EditValue = "T09S"
                                                                      DirectCast(Field(f, "CboVat"), Control).Text = "7"
-                                                                     Dim dt = Rows(f)
-                                                                     Dim r = dt.NewRow()
-                                                                     r("ITEM") = 1 : r("MAT_NO") = "T09C1" : r("MAT_CODE") = "T09M" : r("QTY") = 1 : r("WT") = 1000
-                                                                     r("COST_PER_KGS") = 2.5 : r("COST") = 2500 : r("RCV_FLAG") = "FALSE"
-                                                                     dt.Rows.Add(r)
+                                                                     ' The coil is found by spec and size in the search pop-up, ticked and added.
+                                                                     DirectCast(Field(f, "PopupSearch"), Object).ShowPopup()
+                                                                     DirectCast(Field(f, "LueMatSpec"), Object).EditValue = "T09SPEC"
+                                                                     DirectCast(Field(f, "tbxSearchSize"), Control).Text = "1X2"
+                                                                     Click(f, "btnSearch")
+                                                                     Rows(f, "DataTable2").Select("MAT_NO = 'T09C1'")(0)("CHOOSE") = "True"
+                                                                     Click(f, "BtnAddPackSMTL")
+                                                                     Dim r = Rows(f).Rows(0)
+                                                                     r("COST_PER_KGS") = 2.5 : r("COST") = 2500
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxPPONO"), Control).Text
                                                                      page = Print(f, "BtnView")
