@@ -545,7 +545,8 @@ Public Class Part910ScrapStockTests
 
     Private Shared ReadOnly Today As String = Date.Now.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
 
-    ' NCP report: header and one item line are saved under a new NCP number; Close then closes it.
+    ' NCP report: a line without a pallet is refused; the header and two lines added are saved under a new NCP
+    ' number; Close then closes it and it prints.
     <Fact>
     Public Sub CSNCP1_SavesReportWithItemAndCloses()
         Connect()
@@ -559,10 +560,15 @@ Public Class Part910ScrapStockTests
                                                                        DirectCast(Field(f, "TbxNCPDATE"), Control).Text = Today
                                                                        DirectCast(Field(f, "CboTYPE"), Control).Text = "IN PROCESS"
                                                                        DirectCast(Field(f, "CboLINE"), Control).Text = "T09L"
-                                                                       Dim dt = Rows(f)
-                                                                       Dim r = dt.NewRow()
-                                                                       r("ITEM") = 1 : r("PACK_NO") = "T09P1" : r("MAKER_CODE") = "T09MK" : r("QTY") = 2 : r("WT") = 1.5
-                                                                       dt.Rows.Add(r)
+                                                                       ' A line without a pallet is refused; two pallets are added as lines.
+                                                                       Click(f, "BtnAdd")
+                                                                       For Each pallet In {"T09P1", "T09P2"}
+                                                                           For Each box In {"GCboPalletNo:" & pallet, "GTbxWT:1.5", "GTbxQTY:2", "GTbxDetail:T09", "cboProblem:DENT",
+                                                                                            "CboCauseby:T09", "GTbxMaker:T09MK"}
+                                                                               DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
+                                                                           Next
+                                                                           Click(f, "BtnAdd")
+                                                                       Next
                                                                        Click(f, "BtnSave")
                                                                        no = DirectCast(Field(f, "TbxNCPNO"), Control).Text
                                                                        DirectCast(Field(f, "BtnClose"), Control).Text = "CLOSE"
@@ -573,7 +579,9 @@ Public Class Part910ScrapStockTests
             Assert.Matches("^NCP\d{7}$", no)
             Assert.Contains("CSRM47_Report", page)
             Assert.Contains("NCPNO = " & no, page)
+            Assert.Equal("กรุณากรอก PALLET NO", msgs(0))
             Assert.Equal("T09MK", Value("SELECT MAKER_CODE FROM CS_NCP_ITEM WHERE NCP_NO = @n AND PACK_NO = 'T09P1'", "@n", no))
+            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_NCP_ITEM WHERE NCP_NO = @n AND PACK_NO LIKE 'T09P%'", "@n", no))
             Assert.Equal("*", Value("SELECT CLOSE_FLAG FROM CS_NCP_HEADER WHERE NCP_NO = @n", "@n", no))
         Finally
             Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = @n", "@n", If(no, ""))
