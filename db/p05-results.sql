@@ -55,8 +55,46 @@ BEGIN
       IFNULL(NULLIF(v_in_no, ''), v_innodef), IFNULL(v_order_no, v_po), v_consign, v_cost, v_user, NOW())
     ON DUPLICATE KEY UPDATE COIL_NO = v_coil, PART_CODE = v_part, SIZE = v_size, IN_QTY = v_qty, IN_WT = v_wt,
       REMAIN_QTY = v_qty, REMAIN_WT = v_wt, ST_AREA = v_st, WH_CODE = v_wh, REMARK = v_remark,
-      COIL_DETAIL = v_coil_detail, IN_DATE = IFNULL(v_date, IN_DATE), IN_MC = v_mc, IN_FLAG = '*',
+      COIL_DETAIL = v_coil_detail, IN_DATE = IFNULL(v_date, IFNULL(IN_DATE, NOW())), IN_MC = v_mc, IN_FLAG = '*',
       COST_PER_KGS = v_cost, CANCEL_FLAG = NULL, USER_ID = v_user, UPDATE_TIME = NOW();
+END //
+
+-- The planned packs of a cutting or packing order are finish goods rows from the order on (not yet received:
+-- IN_FLAG null, the planned qty/wt as remain): the order screens print their temp F/G labels and the older
+-- result screens (CSCTR, CSPAR) list them from there. Called by CS_CUTTING_ORDER_DETAIL and
+-- CS_PACKING_ORDER_DETAIL, and by the result cancels to put the packs back as planned. Temp material (TM)
+-- packs are CS_TEMP_MATERIAL rows made with the order sheet.
+CREATE OR REPLACE PROCEDURE P05_ORDER_STOCK(IN v_os VARCHAR(50), IN v_job VARCHAR(50))
+BEGIN
+  DECLARE v_mat VARCHAR(50);
+  DECLARE v_cust VARCHAR(50);
+  DECLARE v_po VARCHAR(50);
+  DECLARE v_part VARCHAR(50);
+  DECLARE v_size VARCHAR(200);
+  DECLARE v_matcode VARCHAR(50);
+  DECLARE v_consign VARCHAR(10);
+  DECLARE v_inno VARCHAR(50);
+  SELECT MAX(PALLETE_NO), MAX(CUST_CODE), MAX(CUST_PO_NO), MAX(PART_CODE), MAX(SIZE) INTO v_mat, v_cust, v_po, v_part, v_size
+    FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND CANCEL_FLAG IS NULL;
+  SELECT MAX(M.MAT_CODE), MAX(M.CONSIGN_FLAG), MAX(M.IN_NO) INTO v_matcode, v_consign, v_inno FROM (
+      SELECT MAT_CODE, CONSIGN_FLAG, IN_NO FROM CS_MOTHER_COIL WHERE MAT_NO = v_mat
+      UNION ALL SELECT MAT_CODE, CONSIGN_FLAG, IN_NO FROM CS_FINISH_GOODS WHERE PACK_NO = v_mat
+      UNION ALL SELECT MAT_CODE, CONSIGN_FLAG, IN_NO FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO = v_mat) M;
+  INSERT IGNORE INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, MAT_NO, MAT_CODE, CUST_CODE, PART_CODE, SIZE,
+      IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, IN_NO, ORDER_NO, CONSIGN_FLAG, IN_TYPE, USER_ID, UPDATE_TIME)
+    SELECT I.PACK_NO, v_os, v_job, v_mat, v_matcode, v_cust, IFNULL(I.PART_CODE, v_part), IFNULL(I.SIZE, v_size),
+           I.QTY, I.WT, I.QTY, I.WT, v_inno, IFNULL(I.CUST_PO_NO, v_po), v_consign, I.KIND, I.USER_ID, NOW()
+      FROM (SELECT PACK_NO, PART_CODE, SIZE, QTY, WT, CUST_PO_NO, USER_ID, 'CUT' KIND FROM CS_CUTTING_ORDER_ITEM
+             WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND PACK_NO NOT LIKE '%TM%'
+            UNION ALL SELECT PACK_NO, NULL, NULL, QTY, WT, CUST_PO_NO, USER_ID, 'PACK' FROM CS_PACKING_ORDER_ITEM
+             WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND CANCEL_FLAG IS NULL) I
+     WHERE IFNULL(I.PACK_NO, '') <> '';
+END //
+
+-- The planned packs of a job not yet received go with their order (saved again or cancelled).
+CREATE OR REPLACE PROCEDURE P05_ORDER_STOCK_CLEAR(IN v_os VARCHAR(50), IN v_job VARCHAR(50))
+BEGIN
+  DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND IN_FLAG IS NULL AND OUT_NO IS NULL;
 END //
 
 -- Packs of a cutting/slitting job: the planned packs of CS_CUTTING_ORDER_ITEM with what was produced.
@@ -229,7 +267,8 @@ BEGIN
    WHERE ORDER_SHEET_NO = P_ORDERSHEET_NO AND JOB_NO = P_JOBNO;
 END //
 
--- Cancel of a result: its packs, defects and pieces go, the material comes back, the order is open again.
+-- Cancel of a result: its packs, defects and pieces go (the planned packs are back as the order made them),
+-- the material comes back, the order is open again.
 CREATE OR REPLACE PROCEDURE CS_CUTTING_RESULT_CANCEL(IN p_ORDER_SHEET_NO VARCHAR(50), IN p_SCRAP_NO VARCHAR(50),
     IN p_SCRAP_RETURN_NO VARCHAR(50), IN p_JOB_NO VARCHAR(50), IN p_PALLETE_NO VARCHAR(50), IN p_USE_QTY VARCHAR(50),
     IN p_MAT_USE_WT DECIMAL(18,4), IN p_SCRAP_KG VARCHAR(50), IN p_TOPEND_KG VARCHAR(50), IN p_USER_ID VARCHAR(50),
@@ -254,6 +293,7 @@ BEGIN
   DELETE FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = p_ORDER_SHEET_NO AND JOB_NO = p_JOB_NO AND IN_TYPE = 'CUT'
      AND IFNULL(USE_FLAG, '') = '';
   CALL P05_MAT_MOVE(p_PALLETE_NO, -IFNULL(v_qty, 0), -IFNULL(v_wt, 0), p_USER_ID);
+  CALL P05_ORDER_STOCK(p_ORDER_SHEET_NO, p_JOB_NO);
   UPDATE CS_CUTTING_ORDER SET IN_FLAG = NULL, ACTUAL_CUT_DATE = NULL, SCRAP_KG = NULL, TOPEND_KG = NULL,
          ACTUAL_SCRAP = NULL, TSCRAP_WT = NULL, TTOPEND_WT = NULL, TDEFECT_WT = NULL, SCRAP_FLAG = NULL,
          RESULT_BY = NULL, USER_ID = p_USER_ID, UPDATE_TIME = NOW()

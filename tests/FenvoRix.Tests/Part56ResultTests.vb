@@ -82,6 +82,47 @@ Public Class Part56ResultTests
                       End Function)
     End Function
 
+    ' Runs a stored procedure of the program with its named values, as a screen does.
+    Private Shared Sub Proc(name As String, ParamArray values As Object())
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim cmd As New SqlCommand(name, conn) With {.CommandType = CommandType.StoredProcedure}
+            For i = 0 To values.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(values(i)), values(i + 1))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ' Clicks a print button and gives back the rows of the label report its preview shows (closed again).
+    Private Shared Function PreviewRows(f As Form, button As String) As DataTable
+        Dim rpt As Object = Nothing
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(p)
+                      If p.GetType().Name = "ReportPreviewForm" Then
+                          rpt = p.GetType().GetField("_report", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(p)
+                          p.Close()
+                      ElseIf rpt Is Nothing Then
+                          Ui.WhenShown(Of Form)(onShown)
+                      End If
+                  End Sub
+        For i = 0 To Ui.Get(Function() Application.OpenForms.Count)
+            Ui.WhenShown(Of Form)(onShown)
+        Next
+        Ui.Run(Sub()
+                   ShowTabOf(Find(f, button))
+                   Click(f, button)
+               End Sub)
+        Ui.WaitFor(Function() rpt IsNot Nothing OrElse Messages() <> "")
+        Assert.Equal("", Messages())
+        Dim all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        If rpt.GetType().GetProperty("DataSet1", all) IsNot Nothing OrElse rpt.GetType().GetField("DataSet1", all) IsNot Nothing Then
+            Dim ds = DirectCast(Member(rpt, "DataSet1"), DataSet)
+            Return If(ds.Tables("Table"), ds.Tables(0))
+        End If
+        Return DirectCast(Member(rpt, "DataTable1"), DataTable)
+    End Function
+
     Private Shared Sub RemoveRows()
         Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T05%' OR PACK_NO LIKE '%T050001%'")
         Sql("DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' OR PACK_NO LIKE 'T05%'")
@@ -194,7 +235,7 @@ Public Class Part56ResultTests
             ClearMessages()
             Ui.Run(Sub() Click(f, "BtnCancel"))
             Assert.Contains("Data Cancelled.", Messages())
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_FLAG = '*'")))
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = '" & OS & "'")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
             Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
@@ -304,7 +345,7 @@ Public Class Part56ResultTests
             Ui.MessageAnswer = DialogResult.Yes
             ClearMessages()
             Ui.Run(Sub() Click(g, "BtnCancel"))
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*'")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
@@ -435,7 +476,7 @@ Public Class Part56ResultTests
 
             Ui.MessageAnswer = DialogResult.Yes
             Ui.Run(Sub() Click(f, "BtnCancel"))
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_FLAG = '*'")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
@@ -548,6 +589,119 @@ Public Class Part56ResultTests
             Assert.True(Ui.Get(Function() nav.Enabled))
         Finally
             Ui.Run(Sub() If Not f.IsDisposed Then f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' The older cutting result: the cutting order makes its planned packs (a finish goods pack, and the
+    ' order sheet's temp material), the screen lists them with the planned weights, saving receives them
+    ' as produced and uses the coil, the pack labels print, and cancel puts coil and planned pack back.
+    <Fact>
+    Public Sub CSCTR_SavePlannedPacks_PrintLabels_CancelGivesBack()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, MAT_NO, MAT_CODE, MAT_SPEC, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) " &
+            "VALUES ('T05TM2', '" & OS & "', '1', 'T05MC1', 'T05M', 'T05SPEC', '1.0X100X200', 'T05C', 2, 100, 2, 100)")
+        For Each p In {"T05P1", "T05TM2"}
+            Proc("CS_CUTTING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_DATE", DateTime.Today, "@p_PALLETE_NO", "T05MC1",
+                 "@p_ITEM", If(p = "T05P1", "1", "2"), "@p_PACK_NO", p, "@p_RESULT_TYPE", "CFG", "@p_CUST_PO_NO", "T05CPO", "@p_PART_CODE", "T05PART",
+                 "@p_SIZE", "1.0X100X200", "@p_QTY", "2", "@p_PC_WT", "50", "@p_WT", "100", "@p_USER_ID", "T05USER")
+        Next
+        Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1' AND IN_FLAG IS NULL")))
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
+        Try
+            ' The user types the order sheet, goes on to the job, then to the grid of packs.
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl2").Focus()
+                   End Sub)
+            Dim dt = DirectCast(Member(f, "DataTable_Packing"), DataTable)
+            Assert.Equal({"T05P1", "T05TM2"}, Ui.Get(Function() dt.Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).OrderBy(Function(x) x).ToArray()))
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("ACTUAL_WT") = 95
+                       Next
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+            Assert.Equal(95D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1' AND IN_FLAG = '*' AND ST_AREA = 'T05A'")))
+            Assert.Equal(95D, CDec(Sql("SELECT REMAIN_WT FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO = 'T05TM2'")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            ClearMessages()
+            Dim labels = PreviewRows(f, "BtnPreview1")
+            Assert.Equal("00020095000T05P1", labels.Rows.Cast(Of DataRow).Single()("BARCODE").ToString)
+            Assert.Equal(1, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1' AND IN_FLAG IS NULL")))
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' The older packing result: the packing order makes its two planned packs, the screen lists them,
+    ' saving receives them and uses the coil, the pack labels print, and cancel gives the coil back.
+    <Fact>
+    Public Sub CSPAR_SavePlannedPacks_PrintLabels_CancelGivesBack()
+        UseDatabase()
+        MakePackingJob()
+        Proc("CS_PACKING_ORDER_HEADER", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1", "@p_SPLIT_PACK", 2, "@p_USER_ID", "T05USER")
+        For Each p In {"T05Q1", "T05Q2"}
+            Proc("CS_PACKING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1",
+                 "@p_ITEM", p.Substring(4), "@p_PACK_NO", p, "@p_SPLIT_QTY", "2", "@p_SPLIT_WT", "200", "@p_CUST_PO_NO", "T05CPO", "@p_USER_ID", "T05USER")
+        Next
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR)("NavCSPAR")
+        Try
+            ' The user types the order sheet, goes on to the job, then to the grid of packs.
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "GridControl1").Focus()
+                   End Sub)
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Assert.Equal(400D, Ui.Get(Function() dt.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("ACTUAL_WT")))))
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("ACTUAL_WT") = 198
+                       Next
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*' AND REMAIN_WT = 198")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            ClearMessages()
+            Assert.Equal({"T05Q1", "T05Q2"}, PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).ToArray())
+            Assert.Equal(2, PreviewRows(f, "BtnPreview1A4").Rows.Count)
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
             RemoveRows()
         End Try
     End Sub
