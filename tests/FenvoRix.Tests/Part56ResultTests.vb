@@ -51,6 +51,10 @@ Public Class Part56ResultTests
         End While
     End Sub
 
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
     Private Shared Sub Enter(c As Control)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
     End Sub
@@ -96,6 +100,7 @@ Public Class Part56ResultTests
 
     ' Clicks a print button and gives back the rows of the label report its preview shows (closed again).
     Private Shared Function PreviewRows(f As Form, button As String) As DataTable
+        ClearMessages()
         Dim rpt As Object = Nothing
         Dim onShown As Action(Of Form) = Nothing
         onShown = Sub(p)
@@ -635,7 +640,6 @@ Public Class Part56ResultTests
             Assert.Equal(95D, CDec(Sql("SELECT REMAIN_WT FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO = 'T05TM2'")))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
 
-            ClearMessages()
             Dim labels = PreviewRows(f, "BtnPreview1")
             Assert.Equal("00020095000T05P1", labels.Rows.Cast(Of DataRow).Single()("BARCODE").ToString)
             Assert.Equal(1, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
@@ -689,7 +693,6 @@ Public Class Part56ResultTests
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*' AND REMAIN_WT = 198")))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
 
-            ClearMessages()
             Assert.Equal({"T05Q1", "T05Q2"}, PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).ToArray())
             Assert.Equal(2, PreviewRows(f, "BtnPreview1A4").Rows.Count)
 
@@ -701,6 +704,105 @@ Public Class Part56ResultTests
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Cutting result with a short pack: Make Defect turns the missing piece into a defect pack, top and
+    ' end pieces are kept as packs of their own, and the job's labels (pack A4, temp material, temp F/G,
+    ' coil, scrap and scrap-return) preview its rows.
+    <Fact>
+    Public Sub CSCTR2_DefectTopEndSaved_LabelVariantsPreviewTheJob()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            ClearMessages()
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = If(r("PACK_NO").ToString = "T05P1", 1, 2)
+                           r("TOTAL_WT") = If(r("PACK_NO").ToString = "T05P1", 50, 95)
+                       Next
+                       Click(f, "BtnMakeDefect")
+                       Find(f, "TbxTopEndKG").Text = "5"
+                       Find(f, "TbxTopWt").Text = "3"
+                       Find(f, "TbxEndWt").Text = "2"
+                       Find(f, "TbxScrapKGs").Text = "5"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND COIL_NO = 'T05P1' AND WH_CODE = '01C3'")))
+            Assert.Equal(3D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'TSCRT050001-1'")))
+            Assert.Equal(2D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'ESCRT050001-1'")))
+            Assert.Equal(5D, CDec(Sql("SELECT TTOPEND_WT FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
+
+            ' Finish goods of the job: the pack, the defect, the scrap, top and end pieces.
+            Assert.Equal(5, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
+            Assert.Equal(5, PreviewRows(f, "BtnPreview2MC").Rows.Count)
+            Assert.Equal(5, PreviewRows(f, "BtnPreview2A4").Rows.Count)
+            Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1MC").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
+            Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1A4").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
+            Assert.Equal("SCRT050001-1", PreviewRows(f, "BtnPreview4MC").Rows(0)("ORDER_SHEET_NO").ToString)
+            Assert.Equal("RTNT050001-1", PreviewRows(f, "BtnPreview5MC").Rows(0)("ORDER_SHEET_NO").ToString)
+            PreviewRows(f, "BtnPreview3MC")
+            PreviewRows(f, "SimpleButton1")
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Older cutting result with a short pack: Make Defect makes the defect pack, the scrap piece is kept,
+    ' and picking the defect moves part of its weight to the scrap (the two must add up as before).
+    <Fact>
+    Public Sub CSCTR_DefectSaved_ItsWeightMovedToScrap()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Proc("CS_CUTTING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_DATE", DateTime.Today, "@p_PALLETE_NO", "T05MC1",
+             "@p_ITEM", "1", "@p_PACK_NO", "T05P1", "@p_RESULT_TYPE", "CFG", "@p_CUST_PO_NO", "T05CPO", "@p_PART_CODE", "T05PART",
+             "@p_SIZE", "1.0X100X200", "@p_QTY", "2", "@p_PC_WT", "50", "@p_WT", "100", "@p_USER_ID", "T05USER")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl2").Focus()
+                       Dim r = DirectCast(Member(f, "DataTable_Packing"), DataTable).Rows(0)
+                       r("ST_AREA") = "T05A" : r("ACTUAL_PC") = 1 : r("ACTUAL_WT") = 50
+                       Click(f, "BtnMakeDefect")
+                       Find(f, "TbxScrap").Text = "SCRT050001-1"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Find(f, "TbxScrapKGs").Text = "5"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND WH_CODE = '01C3'")))
+            Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
+
+            ClearMessages()
+            Ui.Run(Sub()
+                       Dim grid = Find(f, "GridControl1")
+                       ShowTabOf(grid)
+                       Dim rows = Descendants(grid).OfType(Of DataGridView)().First()
+                       rows.Focus()
+                       GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(rows, {EventArgs.Empty})
+                       Find(f, "TbxDefectWT").Text = "40"
+                       Find(f, "TbxScrapWT").Text = "15"
+                       Click(f, "BtnSaveDefectWT")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(40D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101'")))
+            Assert.Equal(20D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
+            Assert.Equal(15D, CDec(Sql("SELECT SCRAP_KG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
+        Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
         End Try
