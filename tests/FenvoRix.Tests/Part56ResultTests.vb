@@ -663,12 +663,7 @@ Public Class Part56ResultTests
     <Fact>
     Public Sub CSPAR_SavePlannedPacks_PrintLabels_CancelGivesBack()
         UseDatabase()
-        MakePackingJob()
-        Proc("CS_PACKING_ORDER_HEADER", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1", "@p_SPLIT_PACK", 2, "@p_USER_ID", "T05USER")
-        For Each p In {"T05Q1", "T05Q2"}
-            Proc("CS_PACKING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1",
-                 "@p_ITEM", p.Substring(4), "@p_PACK_NO", p, "@p_SPLIT_QTY", "2", "@p_SPLIT_WT", "200", "@p_CUST_PO_NO", "T05CPO", "@p_USER_ID", "T05USER")
-        Next
+        MakePackingOrder()
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSPAR)("NavCSPAR")
         Try
@@ -803,6 +798,104 @@ Public Class Part56ResultTests
             Assert.Equal(20D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
             Assert.Equal(15D, CDec(Sql("SELECT SCRAP_KG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
         Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Packing job 2 with its packing order of two planned packs T05Q1, T05Q2 (2 pcs / 200 kg each).
+    Private Shared Sub MakePackingOrder()
+        MakePackingJob()
+        Proc("CS_PACKING_ORDER_HEADER", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1", "@p_SPLIT_PACK", 2, "@p_USER_ID", "T05USER")
+        For Each p In {"T05Q1", "T05Q2"}
+            Proc("CS_PACKING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1",
+                 "@p_ITEM", p.Substring(4), "@p_PACK_NO", p, "@p_SPLIT_QTY", "2", "@p_SPLIT_WT", "200", "@p_CUST_PO_NO", "T05CPO", "@p_USER_ID", "T05USER")
+        Next
+    End Sub
+
+    ' Packing result with a short pack: Make Defect turns the missing piece into a defect pack (01C3),
+    ' and the job's labels (pack 2D and A4, temp F/G, coil labels) preview its packs.
+    <Fact>
+    Public Sub CSPAR2_DefectSaved_LabelVariantsPreviewTheJob()
+        UseDatabase()
+        MakePackingOrder()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                   End Sub)
+            Ui.Run(Sub() Find(f, "GridControl1").Focus())
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = If(r("PACK_NO").ToString = "T05Q1", 1, 2)
+                           r("TOTAL_WT") = If(r("PACK_NO").ToString = "T05Q1", 100, 198)
+                       Next
+                       Click(f, "BtnMakeDefect")
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(1, CInt(Sql("SELECT IN_QTY FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-201' AND COIL_NO = 'T05Q1' AND WH_CODE = '01C3'")))
+            Assert.Equal(100D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05Q1' AND IN_FLAG = '*'")))
+
+            ' Finish goods of the job: the two packs and the defect.
+            Assert.Equal(3, PreviewRows(f, "BtnPreview1").Rows.Count)
+            Assert.Equal(3, PreviewRows(f, "BtnPreview1A4").Rows.Count)
+            Assert.Equal(3, PreviewRows(f, "BtnPreview2MC").Rows.Count)
+            Assert.Equal(3, PreviewRows(f, "BtnPreview2A4").Rows.Count)
+            PreviewRows(f, "BtnPreview3MC")
+            PreviewRows(f, "SimpleButton1")
+            PreviewRows(f, "BtnPrintCoilLabel2D")
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Packing order: once saved its planned packs print on the temp F/G labels (normal and A4), the
+    ' material and coil labels preview, and cancel marks the pack lines cancelled and removes the packs.
+    <Fact>
+    Public Sub CSPAO_LabelsPreviewPlannedPacks_CancelRemovesThem()
+        UseDatabase()
+        MakePackingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Try
+            ' The user types the order sheet and the job, then goes on to the number of packs.
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "SpnPack").Focus()
+                       DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 2
+                       Click(f, "BtnSetPack")
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG IS NULL AND REMAIN_QTY = 2")))
+
+            Dim labels = PreviewRows(f, "BtnPreview2")
+            Assert.Equal(2, labels.Rows.Count)
+            Assert.Equal("T05 CUSTOMER", labels.Rows(0)("CUST_NAME").ToString)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview2A4").Rows.Count)
+            PreviewRows(f, "BtnPreview1")
+            PreviewRows(f, "BtnPreview1A4")
+            PreviewRows(f, "BtnPreview3")
+            PreviewRows(f, "BtnPrintCoilLabel2D")
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND CANCEL_FLAG IS NULL")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
             Ui.Run(Sub() f.Close())
             RemoveRows()
         End Try
