@@ -901,4 +901,35 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' The older unplanned result screen prints the pack labels of a job received as unplanned (its Save
+    ' and Cancel stay disabled: the source enables them nowhere).
+    <Fact>
+    Public Sub CSCTR_UNP_PrintsLabelsOfUnplannedResult()
+        UseDatabase()
+        MakeCuttingJob()
+        Proc("CS_CUTTING_RESULT_SPECIAL_HEADER", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_PALLETE_NO", "T05MC1", "@p_MC_CODE", "T05MC",
+             "@p_USE_QTY", "4", "@p_USE_WT", "400", "@p_USER_ID", "T05USER")
+        For Each wt In {"150", "145"}
+            Proc("CS_CUTTING_RESULT_SPECIAL_FG", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_MC_CODE", "T05MC", "@p_PALLETE_NO", "T05MC1",
+                 "@p_CUST_CODE", "T05C", "@p_PART_CODE", "T05PART", "@p_CUST_PO_NO", "T05CPO", "@p_SIZE", "1.0X100X200",
+                 "@p_ACTUAL_PC", 2, "@p_ACTUAL_WT", wt, "@p_ST_AREA", "T05A", "@p_USER_ID", "T05USER")
+        Next
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP)("NavCSCTR_UNP")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            Dim labels = PreviewRows(f, "BtnPreview1")
+            Assert.Equal({145D, 150D}, labels.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("REMAIN_WT"))).OrderBy(Function(x) x).ToArray())
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
 End Class
