@@ -119,7 +119,7 @@ Public Class Part56ResultTests
                    Click(f, button)
                End Sub)
         Ui.WaitFor(Function() rpt IsNot Nothing OrElse Messages() <> "")
-        Assert.Equal("", Messages())
+        Assert.Equal(button & ": ", button & ": " & Messages())
         Dim all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
         If rpt.GetType().GetProperty("DataSet1", all) IsNot Nothing OrElse rpt.GetType().GetField("DataSet1", all) IsNot Nothing Then
             Dim ds = DirectCast(Member(rpt, "DataSet1"), DataSet)
@@ -446,7 +446,8 @@ Public Class Part56ResultTests
     End Sub
 
     ' Unplanned result: the screen loads its lists on opening, a finish goods row entered freely gets
-    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned; cancel undoes it.
+    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned, its labels
+    ' preview; cancel undoes it.
     <Fact>
     Public Sub CSCTR_UNP2_SaveFreePackAsUnplanned_CancelUndoesIt()
         UseDatabase()
@@ -472,12 +473,22 @@ Public Class Part56ResultTests
                        r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 3 : r("ACTUAL_WT") = 300 : r("ST_AREA") = "T05A"
                        r("TOTAL_QTY") = 3 : r("TOTAL_WT") = 300
                        fg.Rows.Add(r)
+                       Find(f, "TbxScrap").Text = "SCRT050001-1"
+                       Find(f, "TbxScrapWg").Text = "10"
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(300D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_FG'")))
             Assert.Equal("*", Sql("SELECT UNPLANNED_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal("16", Sql("SELECT IN_TYPE FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1' AND IN_WT = 10"))
+
+            ' Its labels: pack label 2D, coil labels (none: the pack is cut to length), scrap and scrap return.
+            Assert.Equal(300D, CDec(PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Single()("REMAIN_WT")))
+            PreviewRows(f, "BtnPreview3MC")
+            PreviewRows(f, "BtnPrintCoilLabel2D")
+            Assert.Equal("SCRT050001-1", PreviewRows(f, "BtnPreview4MC").Rows(0)("ORDER_SHEET_NO").ToString)
+            Assert.Equal("RTNT050001-1", PreviewRows(f, "BtnPreview5MC").Rows(0)("ORDER_SHEET_NO").ToString)
 
             Ui.MessageAnswer = DialogResult.Yes
             Ui.Run(Sub() Click(f, "BtnCancel"))
@@ -735,10 +746,11 @@ Public Class Part56ResultTests
             Assert.Equal(2D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'ESCRT050001-1'")))
             Assert.Equal(5D, CDec(Sql("SELECT TTOPEND_WT FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
 
-            ' Finish goods of the job: the pack, the defect, the scrap, top and end pieces.
-            Assert.Equal(5, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
-            Assert.Equal(5, PreviewRows(f, "BtnPreview2MC").Rows.Count)
-            Assert.Equal(5, PreviewRows(f, "BtnPreview2A4").Rows.Count)
+            ' Finish goods of the job: the pack, the defect, the scrap, top and end pieces; the temp F/G
+            ' labels and the pack labels leave out the scrap pieces (IN_TYPE 16).
+            Assert.Equal(2, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview2MC").Rows.Count)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview2A4").Rows.Count)
             Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1MC").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
             Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1A4").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
             Assert.Equal("SCRT050001-1", PreviewRows(f, "BtnPreview4MC").Rows(0)("ORDER_SHEET_NO").ToString)
