@@ -546,14 +546,21 @@ Public Class Part56ResultTests
                        Find(f, "TbxUseQty").Text = "2"
                        Find(f, "TbxUseWt").Text = "200"
                        Find(f, "TbxCutDate").Text = "02/05/2031"
-                       Dim packs = DirectCast(Member(f, "DataTable_Packing"), DataTable)
-                       Dim r = packs.NewRow()
-                       r("PACK_NO") = "T05S1" : r("MAT_CODE") = "T05M" : r("SIZE") = "1.0X100X200" : r("QTY") = 2 : r("WT") = 190 : r("ST_AREA") = "T05A"
-                       packs.Rows.Add(r)
+                       ' Two packs are entered in the pack fields and added; the coil's spec is already filled in.
+                       For Each p In {"T05S1", "T05S2"}
+                           Find(f, "GTbxPackNo").Text = p
+                           Find(f, "GTbxMatCode").Text = "T05M"
+                           Find(f, "GTbxSize").Text = "1.0X100X200"
+                           Find(f, "GTbxPartCode").Text = "T05PART"
+                           Find(f, "GTbxQty").Text = "1"
+                           Find(f, "GTbxWt").Text = "95"
+                           Find(f, "GTbxSTArea").Text = "T05A"
+                           Click(f, "BtnAdd")
+                       Next
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
-            Assert.Equal(190D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05S1' AND MAT_NO = 'T05MC1'")))
+            Assert.Equal(190D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05S1', 'T05S2') AND MAT_NO = 'T05MC1' AND ST_AREA = 'T05A'")))
             Assert.Equal(800D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.Run(Sub() f.Close())
@@ -941,6 +948,27 @@ Public Class Part56ResultTests
         Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
+        End Try
+    End Sub
+
+    ' Special result: an unknown coil is refused, and so is a pack added without its number.
+    <Fact>
+    Public Sub CSCTR_S_UnknownCoilAndPackWithoutNumberRefused()
+        UseDatabase()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_S)("NavCSCTRS")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxMatNo").Text = "T05NONE"
+                       Leave(Find(f, "TbxMatNo"))
+                       Find(f, "GTbxPackNo").Text = ""
+                       Click(f, "BtnAdd")
+                   End Sub)
+            Assert.Contains("This [MAT NO] not Found.", Messages())
+            Assert.Contains("Please Fill [Pack No] before Add.", Messages())
+            Assert.Equal(0, Ui.Get(Function() DirectCast(Member(f, "DataTable_Packing"), DataTable).Rows.Count))
+        Finally
+            Ui.Run(Sub() f.Close())
         End Try
     End Sub
 
