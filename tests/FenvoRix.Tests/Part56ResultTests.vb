@@ -972,4 +972,43 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Older cutting result: a job whose order has no planned packs is refused.
+    <Fact>
+    Public Sub CSCTR_JobWithoutPlannedPacksIsRefused()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl2").Focus()
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("There are no Cutting Order For This Job. Unable to Save Cutting Result.", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Older packing result: saving without a job is refused.
+    <Fact>
+    Public Sub CSPAR_SaveWithoutJobIsRefused()
+        UseDatabase()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR)("NavCSPAR")
+        Try
+            Ui.Run(Sub() Click(f, "BtnSave"))
+            Assert.Contains("Please Fill [Order Sheet No.] before Save.", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+        End Try
+    End Sub
+
 End Class
