@@ -99,7 +99,7 @@ Public Class Part56ResultTests
     End Sub
 
     ' Clicks a print button and gives back the rows of the label report its preview shows (closed again).
-    Private Shared Function PreviewRows(f As Form, button As String) As DataTable
+    Private Shared Function PreviewRows(f As Form, button As String, Optional press As Action = Nothing) As DataTable
         ClearMessages()
         Dim rpt As Object = Nothing
         Dim onShown As Action(Of Form) = Nothing
@@ -116,7 +116,7 @@ Public Class Part56ResultTests
         Next
         Ui.Run(Sub()
                    ShowTabOf(Find(f, button))
-                   Click(f, button)
+                   If press Is Nothing Then Click(f, button) Else press()
                End Sub)
         Ui.WaitFor(Function() rpt IsNot Nothing OrElse Messages() <> "")
         Assert.Equal(button & ": ", button & ": " & Messages())
@@ -235,6 +235,15 @@ Public Class Part56ResultTests
             Assert.Equal({"T05P1-1", "T05P1-2"}, labels.Rows.Cast(Of DataRow).Select(Function(r) r("COIL_NO").ToString).ToArray())
             Assert.Equal("00010047500T05P1-2", labels.Rows(1)("BARCODE").ToString)
             Assert.Equal("T05 CUSTOMER", labels.Rows(0)("CUST_NAME").ToString)
+
+            ' The print cell of pack T05P1 in the pack grid prints the labels of its two coils.
+            Dim packLabels = PreviewRows(f, "GridControl1", Sub()
+                                                                Dim rows = Descendants(Find(f, "GridControl1")).OfType(Of DataGridView)().First(Function(g) g.Columns.Contains("colPrint"))
+                                                                Dim col = rows.Columns("colPrint").Index
+                                                                Dim row = rows.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(col).Value) = "T05P1").Index
+                                                                GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(rows, {New DataGridViewCellEventArgs(col, row)})
+                                                            End Sub)
+            Assert.Equal({"T05P1-1", "T05P1-2"}, packLabels.Rows.Cast(Of DataRow).Select(Function(r) r("COIL_NO").ToString).ToArray())
 
             Ui.MessageAnswer = DialogResult.Yes
             ClearMessages()
