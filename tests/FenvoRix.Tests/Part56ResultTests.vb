@@ -577,8 +577,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Inspection sheet of a cut job: after the machine check, one row a planned pack is offered and
-    ' saved with its readings.
+    ' Inspection sheet of a cut job: after the machine check, one row a planned pack is offered,
+    ' saved with its readings and viewed.
     <Fact>
     Public Sub CSCTR2_InspectionSheetSaved()
         UseDatabase()
@@ -601,6 +601,16 @@ Public Class Part56ResultTests
             Assert.Contains("Inspection Save Completed.", Messages())
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
             Assert.Equal(1.01D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05P1'")))
+
+            ' The saved sheet is viewed (CSRM57, the sheet of a cut job).
+            ClearMessages()
+            Ui.Run(Sub()
+                       ShowTabOf(Find(f, "BtnViewInspectionSheet"))
+                       Click(f, "BtnViewInspectionSheet")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Dim viewer = Ui.Get(Function() Member(Member(f, "ReportViewerMini1"), "CrystalReportViewer1"))
+            Assert.IsType(Of FenvoRix.CSRM57_Report)(Ui.Get(Function() CallByName(viewer, "ReportSource", CallType.Get)))
         Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
