@@ -1030,4 +1030,39 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Coil inspection of a slit job: after the machine check, picking a cut length offers one row a
+    ' planned pack; the readings are saved.
+    <Fact>
+    Public Sub CSCTR2_CoilInspectionOfSlitJobSaved()
+        UseDatabase()
+        MakeCuttingJob()
+        If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '1'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('1', 'Slit')")
+        Sql("UPDATE CS_ORDER_SHEET SET JOB_TYPE = '1' WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")
+        Dim f = OpenCuttingJob()
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                       Leave(Find(f, "CboJobNo"))
+                       ShowTabOf(Find(f, "CboCutL"))
+                       Find(f, "CboCutL").Text = "0"
+                   End Sub)
+            Dim coils = DirectCast(Member(f, "DataTable4"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() coils.Rows.Count))
+            Ui.Run(Sub()
+                       coils.Rows(0)("T1") = 1.02
+                       coils.Rows(1)("W1") = 100.1
+                       ShowTabOf(Find(f, "BtnSaveInspection"))
+                       Click(f, "BtnSaveInspection")
+                   End Sub)
+            Assert.Contains("Inspection Save Completed.", Messages())
+            Assert.Equal(1.02D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05P1'")))
+            Assert.Equal(100.1D, CDec(Sql("SELECT W1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05TM2'")))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
 End Class
