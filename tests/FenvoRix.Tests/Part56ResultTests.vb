@@ -1065,4 +1065,47 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Unplanned result: the inspection sheet of the cut job offers one row a planned pack; it is saved
+    ' with its readings and viewed.
+    <Fact>
+    Public Sub CSCTR_UNP2_InspectionSheetSavedAndViewed()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "TbxMatNoCheck").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                       Enter(Find(f, "TbxMatNoCheck"))
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            Dim sheet = DirectCast(Member(f, "DataTable5"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() sheet.Rows.Count))
+            ClearMessages()
+            Ui.Run(Sub()
+                       sheet.Rows(1)("T1") = 0.99
+                       ShowTabOf(Find(f, "BtnSaveInspectionSheet"))
+                       Click(f, "BtnSaveInspectionSheet")
+                   End Sub)
+            Assert.Contains("Inspection Save Completed.", Messages())
+            Assert.Equal(0.99D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05TM2'")))
+
+            ClearMessages()
+            Ui.Run(Sub()
+                       ShowTabOf(Find(f, "BtnViewInspectionSheet"))
+                       Click(f, "BtnViewInspectionSheet")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Dim viewer = Ui.Get(Function() Member(Member(f, "ReportViewerMini2"), "CrystalReportViewer1"))
+            Assert.IsType(Of FenvoRix.CSRM57_Report)(Ui.Get(Function() CallByName(viewer, "ReportSource", CallType.Get)))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
 End Class
