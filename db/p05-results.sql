@@ -94,7 +94,8 @@ END //
 -- The planned packs of a job not yet received go with their order (saved again or cancelled).
 CREATE OR REPLACE PROCEDURE P05_ORDER_STOCK_CLEAR(IN v_os VARCHAR(50), IN v_job VARCHAR(50))
 BEGIN
-  DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND IN_FLAG IS NULL AND OUT_NO IS NULL;
+  DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND IN_FLAG IS NULL AND OUT_NO IS NULL
+     AND IN_TYPE IN ('CUT', 'PACK');
 END //
 
 -- Packs of a cutting/slitting job: the planned packs of CS_CUTTING_ORDER_ITEM with what was produced.

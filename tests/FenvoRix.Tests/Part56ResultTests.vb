@@ -1109,4 +1109,58 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Packing result: a pack without a stock area is refused before anything is written.
+    <Fact>
+    Public Sub CSPAR2_PackWithoutStockAreaIsRefused()
+        UseDatabase()
+        MakePackingOrder()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                   End Sub)
+            Ui.Run(Sub() Find(f, "GridControl1").Focus())
+            Ui.Run(Sub() Click(f, "BtnSave"))
+            Assert.Contains("[STOCK AREA]", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_PACKING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Unplanned result: a scrap number that is not the job's is refused before anything is written.
+    <Fact>
+    Public Sub CSCTR_UNP2_WrongScrapNumberIsRefused()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "TbxMatNoCheck").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                       Enter(Find(f, "TbxMatNoCheck"))
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxScrap").Text = "SCRT059999-1"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Please Check [Scrap No.] before Save.", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
 End Class
