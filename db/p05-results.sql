@@ -55,8 +55,47 @@ BEGIN
       IFNULL(NULLIF(v_in_no, ''), v_innodef), IFNULL(v_order_no, v_po), v_consign, v_cost, v_user, NOW())
     ON DUPLICATE KEY UPDATE COIL_NO = v_coil, PART_CODE = v_part, SIZE = v_size, IN_QTY = v_qty, IN_WT = v_wt,
       REMAIN_QTY = v_qty, REMAIN_WT = v_wt, ST_AREA = v_st, WH_CODE = v_wh, REMARK = v_remark,
-      COIL_DETAIL = v_coil_detail, IN_DATE = IFNULL(v_date, IN_DATE), IN_MC = v_mc, IN_FLAG = '*',
+      COIL_DETAIL = v_coil_detail, IN_DATE = IFNULL(v_date, IFNULL(IN_DATE, NOW())), IN_MC = v_mc, IN_FLAG = '*',
       COST_PER_KGS = v_cost, CANCEL_FLAG = NULL, USER_ID = v_user, UPDATE_TIME = NOW();
+END //
+
+-- The planned packs of a cutting or packing order are finish goods rows from the order on (not yet received:
+-- IN_FLAG null, the planned qty/wt as remain): the order screens print their temp F/G labels and the older
+-- result screens (CSCTR, CSPAR) list them from there. Called by CS_CUTTING_ORDER_DETAIL and
+-- CS_PACKING_ORDER_DETAIL, and by the result cancels to put the packs back as planned. Temp material (TM)
+-- packs are CS_TEMP_MATERIAL rows made with the order sheet.
+CREATE OR REPLACE PROCEDURE P05_ORDER_STOCK(IN v_os VARCHAR(50), IN v_job VARCHAR(50))
+BEGIN
+  DECLARE v_mat VARCHAR(50);
+  DECLARE v_cust VARCHAR(50);
+  DECLARE v_po VARCHAR(50);
+  DECLARE v_part VARCHAR(50);
+  DECLARE v_size VARCHAR(200);
+  DECLARE v_matcode VARCHAR(50);
+  DECLARE v_consign VARCHAR(10);
+  DECLARE v_inno VARCHAR(50);
+  SELECT MAX(PALLETE_NO), MAX(CUST_CODE), MAX(CUST_PO_NO), MAX(PART_CODE), MAX(SIZE) INTO v_mat, v_cust, v_po, v_part, v_size
+    FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND CANCEL_FLAG IS NULL;
+  SELECT MAX(M.MAT_CODE), MAX(M.CONSIGN_FLAG), MAX(M.IN_NO) INTO v_matcode, v_consign, v_inno FROM (
+      SELECT MAT_CODE, CONSIGN_FLAG, IN_NO FROM CS_MOTHER_COIL WHERE MAT_NO = v_mat
+      UNION ALL SELECT MAT_CODE, CONSIGN_FLAG, IN_NO FROM CS_FINISH_GOODS WHERE PACK_NO = v_mat
+      UNION ALL SELECT MAT_CODE, CONSIGN_FLAG, IN_NO FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO = v_mat) M;
+  INSERT IGNORE INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, MAT_NO, MAT_CODE, CUST_CODE, PART_CODE, SIZE,
+      IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, IN_NO, ORDER_NO, CONSIGN_FLAG, IN_TYPE, USER_ID, UPDATE_TIME)
+    SELECT I.PACK_NO, v_os, v_job, v_mat, v_matcode, v_cust, IFNULL(I.PART_CODE, v_part), IFNULL(I.SIZE, v_size),
+           I.QTY, I.WT, I.QTY, I.WT, v_inno, IFNULL(I.CUST_PO_NO, v_po), v_consign, I.KIND, I.USER_ID, NOW()
+      FROM (SELECT PACK_NO, PART_CODE, SIZE, QTY, WT, CUST_PO_NO, USER_ID, 'CUT' KIND FROM CS_CUTTING_ORDER_ITEM
+             WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND PACK_NO NOT LIKE '%TM%'
+            UNION ALL SELECT PACK_NO, NULL, NULL, QTY, WT, CUST_PO_NO, USER_ID, 'PACK' FROM CS_PACKING_ORDER_ITEM
+             WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND CANCEL_FLAG IS NULL) I
+     WHERE IFNULL(I.PACK_NO, '') <> '';
+END //
+
+-- The planned packs of a job not yet received go with their order (saved again or cancelled).
+CREATE OR REPLACE PROCEDURE P05_ORDER_STOCK_CLEAR(IN v_os VARCHAR(50), IN v_job VARCHAR(50))
+BEGIN
+  DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = v_os AND JOB_NO = v_job AND IN_FLAG IS NULL AND OUT_NO IS NULL
+     AND IN_TYPE IN ('CUT', 'PACK');
 END //
 
 -- Packs of a cutting/slitting job: the planned packs of CS_CUTTING_ORDER_ITEM with what was produced.
@@ -183,7 +222,8 @@ BEGIN
    WHERE ORDER_SHEET_NO = p_ORDER_SHEET_NO AND JOB_NO = p_JOB_NO;
 END //
 
--- A scrap (or scrap return) piece of the job as a pack of its own, also listed in CS_SCRAP.
+-- A scrap (or scrap return) piece of the job as a pack of its own (IN_TYPE '16', the scrap type the screens
+-- read), also listed in CS_SCRAP.
 CREATE OR REPLACE PROCEDURE CS_CUTTING_RESULT_SCRAP(IN p_ORDER_SHEET_NO VARCHAR(50), IN p_JOB_NO VARCHAR(50),
     IN p_COIL_NO VARCHAR(50), IN p_PALLETE_NO VARCHAR(50), IN p_QTY VARCHAR(50), IN p_WG VARCHAR(50),
     IN P_CUST_CODE VARCHAR(50), IN P_PO_NO VARCHAR(50), IN P_USER_ID VARCHAR(50))
@@ -193,7 +233,7 @@ BEGIN
   SELECT MAX(ACTUAL_CUT_DATE), MAX(CUT_MACHINE) INTO v_date, v_mc FROM CS_CUTTING_ORDER
    WHERE ORDER_SHEET_NO = p_ORDER_SHEET_NO AND JOB_NO = p_JOB_NO;
   CALL P05_FG_PUT(p_ORDER_SHEET_NO, p_JOB_NO, p_PALLETE_NO, p_COIL_NO, NULL, 'SCRAP', NULLIF(p_QTY, ''), NULLIF(p_WG, ''),
-    NULL, NULL, NULL, NULL, v_date, v_mc, NULL, P_CUST_CODE, P_PO_NO, NULL, 'SCRAP', P_USER_ID);
+    NULL, NULL, NULL, NULL, v_date, v_mc, NULL, P_CUST_CODE, P_PO_NO, NULL, '16', P_USER_ID);
   DELETE FROM CS_SCRAP WHERE REF_NO = p_PALLETE_NO;
   INSERT INTO CS_SCRAP (REF_NO, COIL_NO, CUST_CODE, PROCESS_NO, PROCESS_TYPE, PROCESS_DATE, QTY, WT, USER_ID, UPDATE_TIME)
     VALUES (p_PALLETE_NO, p_COIL_NO, P_CUST_CODE, CONCAT(p_ORDER_SHEET_NO, '-', p_JOB_NO), 'CUT', IFNULL(v_date, NOW()),
@@ -211,25 +251,30 @@ BEGIN
    WHERE ORDER_SHEET_NO = p_ORDER_SHEET_NO AND JOB_NO = p_JOB_NO;
 END //
 
--- Moves weight between a defect pack and the scrap piece of the job.
+-- Moves weight between a defect pack and the scrap of the job: the screen checks that the new defect and
+-- scrap weights add up to the old ones, so what the defect loses goes to the scrap piece (SCR...) and the
+-- job's scrap, and the scrap kg becomes the new scrap weight.
 CREATE OR REPLACE PROCEDURE CS_CUTTING_RESULT_DEFECT_CHANGE_SAVE(IN P_DEFECT_NO VARCHAR(50), IN P_ORDERSHEET_NO VARCHAR(50),
     IN P_JOBNO VARCHAR(50), IN P_DEFECT_WT DECIMAL(18,4), IN P_SCRAP_WT DECIMAL(18,4), IN P_USER_ID VARCHAR(50))
 BEGIN
+  DECLARE v_moved DECIMAL(18,4);
   IF NOT EXISTS (SELECT 1 FROM CS_FINISH_GOODS WHERE PACK_NO = P_DEFECT_NO AND ORDER_SHEET_NO = P_ORDERSHEET_NO AND JOB_NO = P_JOBNO) THEN
     SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'This Defect No. not Found.';
   END IF;
+  SELECT IFNULL(MAX(IN_WT), 0) - P_DEFECT_WT INTO v_moved FROM CS_FINISH_GOODS WHERE PACK_NO = P_DEFECT_NO;
   UPDATE CS_FINISH_GOODS SET IN_WT = P_DEFECT_WT, REMAIN_WT = P_DEFECT_WT, USER_ID = P_USER_ID, UPDATE_TIME = NOW()
    WHERE PACK_NO = P_DEFECT_NO;
-  UPDATE CS_FINISH_GOODS SET IN_WT = IFNULL(IN_WT, 0) + P_SCRAP_WT, REMAIN_WT = IFNULL(REMAIN_WT, 0) + P_SCRAP_WT,
+  UPDATE CS_FINISH_GOODS SET IN_WT = IFNULL(IN_WT, 0) + v_moved, REMAIN_WT = IFNULL(REMAIN_WT, 0) + v_moved,
          USER_ID = P_USER_ID, UPDATE_TIME = NOW()
    WHERE ORDER_SHEET_NO = P_ORDERSHEET_NO AND JOB_NO = P_JOBNO AND PACK_NO LIKE 'SCR%';
   UPDATE CS_CUTTING_ORDER SET TDEFECT_WT = (SELECT SUM(IN_WT) FROM CS_FINISH_GOODS
       WHERE ORDER_SHEET_NO = P_ORDERSHEET_NO AND JOB_NO = P_JOBNO AND WH_CODE = '01C3'),
-      TSCRAP_WT = IFNULL(TSCRAP_WT, 0) + P_SCRAP_WT
+      TSCRAP_WT = IFNULL(TSCRAP_WT, 0) + v_moved, SCRAP_KG = P_SCRAP_WT
    WHERE ORDER_SHEET_NO = P_ORDERSHEET_NO AND JOB_NO = P_JOBNO;
 END //
 
--- Cancel of a result: its packs, defects and pieces go, the material comes back, the order is open again.
+-- Cancel of a result: its packs, defects and pieces go (the planned packs are back as the order made them),
+-- the material comes back, the order is open again.
 CREATE OR REPLACE PROCEDURE CS_CUTTING_RESULT_CANCEL(IN p_ORDER_SHEET_NO VARCHAR(50), IN p_SCRAP_NO VARCHAR(50),
     IN p_SCRAP_RETURN_NO VARCHAR(50), IN p_JOB_NO VARCHAR(50), IN p_PALLETE_NO VARCHAR(50), IN p_USE_QTY VARCHAR(50),
     IN p_MAT_USE_WT DECIMAL(18,4), IN p_SCRAP_KG VARCHAR(50), IN p_TOPEND_KG VARCHAR(50), IN p_USER_ID VARCHAR(50),
@@ -254,6 +299,7 @@ BEGIN
   DELETE FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = p_ORDER_SHEET_NO AND JOB_NO = p_JOB_NO AND IN_TYPE = 'CUT'
      AND IFNULL(USE_FLAG, '') = '';
   CALL P05_MAT_MOVE(p_PALLETE_NO, -IFNULL(v_qty, 0), -IFNULL(v_wt, 0), p_USER_ID);
+  CALL P05_ORDER_STOCK(p_ORDER_SHEET_NO, p_JOB_NO);
   UPDATE CS_CUTTING_ORDER SET IN_FLAG = NULL, ACTUAL_CUT_DATE = NULL, SCRAP_KG = NULL, TOPEND_KG = NULL,
          ACTUAL_SCRAP = NULL, TSCRAP_WT = NULL, TTOPEND_WT = NULL, TDEFECT_WT = NULL, SCRAP_FLAG = NULL,
          RESULT_BY = NULL, USER_ID = p_USER_ID, UPDATE_TIME = NOW()

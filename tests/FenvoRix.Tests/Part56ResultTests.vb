@@ -1,7 +1,8 @@
-' Part 5 and 6: cutting results (CSCTR2), packing orders (CSPAO) and packing results (CSPAR2), each
-' job driven through the screen's controls against MariaDB through the SQL Server replacement.
-' Test rows use keys with T05 (order sheet OST050001, coil T05MC1, packs T05P..) and are removed
-' before and after each test.
+' Part 5 and 6: cutting results (CSCTR2, CSCTR, CSCTR_S), unplanned results (CSCTR_UNP2, CSCTR_UNP),
+' packing orders (CSPAO), packing results (CSPAR2, CSPAR) and the pack process (CSPP), each job driven
+' through the screen's controls against MariaDB through the SQL Server replacement.
+' Test rows use keys with T05 (order sheet OST050001, coil T05MC1, packs T05P.., T05Q.., T05S..,
+' T05TM2) and are removed before and after each test.
 Imports System.Reflection
 Imports DevExpress.XtraNavBar
 
@@ -51,6 +52,10 @@ Public Class Part56ResultTests
         End While
     End Sub
 
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
     Private Shared Sub Enter(c As Control)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
     End Sub
@@ -80,6 +85,48 @@ Public Class Part56ResultTests
                           Call New NavBarItemLink(nav).PerformClick()
                           Return Application.OpenForms.OfType(Of T)().Single()
                       End Function)
+    End Function
+
+    ' Runs a stored procedure of the program with its named values, as a screen does.
+    Private Shared Sub Proc(name As String, ParamArray values As Object())
+        Using conn As New SqlConnection(ConnText)
+            conn.Open()
+            Dim cmd As New SqlCommand(name, conn) With {.CommandType = CommandType.StoredProcedure}
+            For i = 0 To values.Length - 1 Step 2
+                cmd.Parameters.AddWithValue(CStr(values(i)), values(i + 1))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ' Clicks a print button and gives back the rows of the label report its preview shows (closed again).
+    Private Shared Function PreviewRows(f As Form, button As String, Optional press As Action = Nothing) As DataTable
+        ClearMessages()
+        Dim rpt As Object = Nothing
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(p)
+                      If p.GetType().Name = "ReportPreviewForm" Then
+                          rpt = p.GetType().GetField("_report", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(p)
+                          p.Close()
+                      ElseIf rpt Is Nothing Then
+                          Ui.WhenShown(Of Form)(onShown)
+                      End If
+                  End Sub
+        For i = 0 To Ui.Get(Function() Application.OpenForms.Count)
+            Ui.WhenShown(Of Form)(onShown)
+        Next
+        Ui.Run(Sub()
+                   ShowTabOf(Find(f, button))
+                   If press Is Nothing Then Click(f, button) Else press()
+               End Sub)
+        Ui.WaitFor(Function() rpt IsNot Nothing OrElse Messages() <> "")
+        Assert.Equal(button & ": ", button & ": " & Messages())
+        Dim all = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        If rpt.GetType().GetProperty("DataSet1", all) IsNot Nothing OrElse rpt.GetType().GetField("DataSet1", all) IsNot Nothing Then
+            Dim ds = DirectCast(Member(rpt, "DataSet1"), DataSet)
+            Return If(ds.Tables("Table"), ds.Tables(0))
+        End If
+        Return DirectCast(Member(rpt, "DataTable1"), DataTable)
     End Function
 
     Private Shared Sub RemoveRows()
@@ -190,11 +237,20 @@ Public Class Part56ResultTests
             Assert.Equal("00010047500T05P1-2", labels.Rows(1)("BARCODE").ToString)
             Assert.Equal("T05 CUSTOMER", labels.Rows(0)("CUST_NAME").ToString)
 
+            ' The print cell of pack T05P1 in the pack grid prints the labels of its two coils.
+            Dim packLabels = PreviewRows(f, "GridControl1", Sub()
+                                                                Dim rows = Descendants(Find(f, "GridControl1")).OfType(Of DataGridView)().First(Function(g) g.Columns.Contains("colPrint"))
+                                                                Dim col = rows.Columns("colPrint").Index
+                                                                Dim row = rows.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(col).Value) = "T05P1").Index
+                                                                GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(rows, {New DataGridViewCellEventArgs(col, row)})
+                                                            End Sub)
+            Assert.Equal({"T05P1-1", "T05P1-2"}, packLabels.Rows.Cast(Of DataRow).Select(Function(r) r("COIL_NO").ToString).ToArray())
+
             Ui.MessageAnswer = DialogResult.Yes
             ClearMessages()
             Ui.Run(Sub() Click(f, "BtnCancel"))
             Assert.Contains("Data Cancelled.", Messages())
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_FLAG = '*'")))
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = '" & OS & "'")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
             Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
@@ -304,7 +360,7 @@ Public Class Part56ResultTests
             Ui.MessageAnswer = DialogResult.Yes
             ClearMessages()
             Ui.Run(Sub() Click(g, "BtnCancel"))
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*'")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
@@ -400,7 +456,8 @@ Public Class Part56ResultTests
     End Sub
 
     ' Unplanned result: the screen loads its lists on opening, a finish goods row entered freely gets
-    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned; cancel undoes it.
+    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned, its labels
+    ' preview; cancel undoes it.
     <Fact>
     Public Sub CSCTR_UNP2_SaveFreePackAsUnplanned_CancelUndoesIt()
         UseDatabase()
@@ -426,16 +483,26 @@ Public Class Part56ResultTests
                        r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 3 : r("ACTUAL_WT") = 300 : r("ST_AREA") = "T05A"
                        r("TOTAL_QTY") = 3 : r("TOTAL_WT") = 300
                        fg.Rows.Add(r)
+                       Find(f, "TbxScrap").Text = "SCRT050001-1"
+                       Find(f, "TbxScrapWg").Text = "10"
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(300D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_FG'")))
             Assert.Equal("*", Sql("SELECT UNPLANNED_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal("16", Sql("SELECT IN_TYPE FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1' AND IN_WT = 10"))
+
+            ' Its labels: pack label 2D, coil labels (none: the pack is cut to length), scrap and scrap return.
+            Assert.Equal(300D, CDec(PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Single()("REMAIN_WT")))
+            PreviewRows(f, "BtnPreview3MC")
+            PreviewRows(f, "BtnPrintCoilLabel2D")
+            Assert.Equal("SCRT050001-1", PreviewRows(f, "BtnPreview4MC").Rows(0)("ORDER_SHEET_NO").ToString)
+            Assert.Equal("RTNT050001-1", PreviewRows(f, "BtnPreview5MC").Rows(0)("ORDER_SHEET_NO").ToString)
 
             Ui.MessageAnswer = DialogResult.Yes
             Ui.Run(Sub() Click(f, "BtnCancel"))
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_FLAG = '*'")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
@@ -489,14 +556,21 @@ Public Class Part56ResultTests
                        Find(f, "TbxUseQty").Text = "2"
                        Find(f, "TbxUseWt").Text = "200"
                        Find(f, "TbxCutDate").Text = "02/05/2031"
-                       Dim packs = DirectCast(Member(f, "DataTable_Packing"), DataTable)
-                       Dim r = packs.NewRow()
-                       r("PACK_NO") = "T05S1" : r("MAT_CODE") = "T05M" : r("SIZE") = "1.0X100X200" : r("QTY") = 2 : r("WT") = 190 : r("ST_AREA") = "T05A"
-                       packs.Rows.Add(r)
+                       ' Two packs are entered in the pack fields and added; the coil's spec is already filled in.
+                       For Each p In {"T05S1", "T05S2"}
+                           Find(f, "GTbxPackNo").Text = p
+                           Find(f, "GTbxMatCode").Text = "T05M"
+                           Find(f, "GTbxSize").Text = "1.0X100X200"
+                           Find(f, "GTbxPartCode").Text = "T05PART"
+                           Find(f, "GTbxQty").Text = "1"
+                           Find(f, "GTbxWt").Text = "95"
+                           Find(f, "GTbxSTArea").Text = "T05A"
+                           Click(f, "BtnAdd")
+                       Next
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
-            Assert.Equal(190D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05S1' AND MAT_NO = 'T05MC1'")))
+            Assert.Equal(190D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05S1', 'T05S2') AND MAT_NO = 'T05MC1' AND ST_AREA = 'T05A'")))
             Assert.Equal(800D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.Run(Sub() f.Close())
@@ -504,8 +578,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Inspection sheet of a cut job: after the machine check, one row a planned pack is offered and
-    ' saved with its readings.
+    ' Inspection sheet of a cut job: after the machine check, one row a planned pack is offered,
+    ' saved with its readings and viewed.
     <Fact>
     Public Sub CSCTR2_InspectionSheetSaved()
         UseDatabase()
@@ -528,6 +602,16 @@ Public Class Part56ResultTests
             Assert.Contains("Inspection Save Completed.", Messages())
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
             Assert.Equal(1.01D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05P1'")))
+
+            ' The saved sheet is viewed (CSRM57, the sheet of a cut job).
+            ClearMessages()
+            Ui.Run(Sub()
+                       ShowTabOf(Find(f, "BtnViewInspectionSheet"))
+                       Click(f, "BtnViewInspectionSheet")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Dim viewer = Ui.Get(Function() Member(Member(f, "ReportViewerMini1"), "CrystalReportViewer1"))
+            Assert.IsType(Of FenvoRix.CSRM57_Report)(Ui.Get(Function() CallByName(viewer, "ReportSource", CallType.Get)))
         Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
@@ -548,6 +632,533 @@ Public Class Part56ResultTests
             Assert.True(Ui.Get(Function() nav.Enabled))
         Finally
             Ui.Run(Sub() If Not f.IsDisposed Then f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' The older cutting result: the cutting order makes its planned packs (a finish goods pack, and the
+    ' order sheet's temp material), the screen lists them with the planned weights, saving receives them
+    ' as produced and uses the coil, the pack labels print, and cancel puts coil and planned pack back.
+    <Fact>
+    Public Sub CSCTR_SavePlannedPacks_PrintLabels_CancelGivesBack()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, MAT_NO, MAT_CODE, MAT_SPEC, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) " &
+            "VALUES ('T05TM2', '" & OS & "', '1', 'T05MC1', 'T05M', 'T05SPEC', '1.0X100X200', 'T05C', 2, 100, 2, 100)")
+        For Each p In {"T05P1", "T05TM2"}
+            Proc("CS_CUTTING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_DATE", DateTime.Today, "@p_PALLETE_NO", "T05MC1",
+                 "@p_ITEM", If(p = "T05P1", "1", "2"), "@p_PACK_NO", p, "@p_RESULT_TYPE", "CFG", "@p_CUST_PO_NO", "T05CPO", "@p_PART_CODE", "T05PART",
+                 "@p_SIZE", "1.0X100X200", "@p_QTY", "2", "@p_PC_WT", "50", "@p_WT", "100", "@p_USER_ID", "T05USER")
+        Next
+        Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1' AND IN_FLAG IS NULL")))
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
+        Try
+            ' The user types the order sheet, goes on to the job, then to the grid of packs.
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl2").Focus()
+                   End Sub)
+            Dim dt = DirectCast(Member(f, "DataTable_Packing"), DataTable)
+            Assert.Equal({"T05P1", "T05TM2"}, Ui.Get(Function() dt.Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).OrderBy(Function(x) x).ToArray()))
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("ACTUAL_WT") = 95
+                       Next
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+            Assert.Equal(95D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1' AND IN_FLAG = '*' AND ST_AREA = 'T05A'")))
+            Assert.Equal(95D, CDec(Sql("SELECT REMAIN_WT FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO = 'T05TM2'")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            Dim labels = PreviewRows(f, "BtnPreview1")
+            Assert.Equal("00020095000T05P1", labels.Rows.Cast(Of DataRow).Single()("BARCODE").ToString)
+            Assert.Equal(1, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal(100D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05P1' AND IN_FLAG IS NULL")))
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' The older packing result: the packing order makes its two planned packs, the screen lists them,
+    ' saving receives them and uses the coil, the pack labels print, and cancel gives the coil back.
+    <Fact>
+    Public Sub CSPAR_SavePlannedPacks_PrintLabels_CancelGivesBack()
+        UseDatabase()
+        MakePackingOrder()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR)("NavCSPAR")
+        Try
+            ' The user types the order sheet, goes on to the job, then to the grid of packs.
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "GridControl1").Focus()
+                   End Sub)
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Assert.Equal(400D, Ui.Get(Function() dt.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("ACTUAL_WT")))))
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("ACTUAL_WT") = 198
+                       Next
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*' AND REMAIN_WT = 198")))
+            Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+
+            Assert.Equal({"T05Q1", "T05Q2"}, PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).ToArray())
+            Assert.Equal(2, PreviewRows(f, "BtnPreview1A4").Rows.Count)
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Cutting result with a short pack: Make Defect turns the missing piece into a defect pack, top and
+    ' end pieces are kept as packs of their own, and the job's labels (pack A4, temp material, temp F/G,
+    ' coil, scrap and scrap-return) preview its rows.
+    <Fact>
+    Public Sub CSCTR2_DefectTopEndSaved_LabelVariantsPreviewTheJob()
+        UseDatabase()
+        MakeCuttingJob()
+        Dim f = OpenCuttingJob()
+        Try
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            ClearMessages()
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = If(r("PACK_NO").ToString = "T05P1", 1, 2)
+                           r("TOTAL_WT") = If(r("PACK_NO").ToString = "T05P1", 50, 95)
+                       Next
+                       Click(f, "BtnMakeDefect")
+                       Find(f, "TbxTopEndKG").Text = "5"
+                       Find(f, "TbxTopWt").Text = "3"
+                       Find(f, "TbxEndWt").Text = "2"
+                       Find(f, "TbxScrapKGs").Text = "5"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND COIL_NO = 'T05P1' AND WH_CODE = '01C3'")))
+            Assert.Equal(3D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'TSCRT050001-1'")))
+            Assert.Equal(2D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'ESCRT050001-1'")))
+            Assert.Equal(5D, CDec(Sql("SELECT TTOPEND_WT FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
+
+            ' Finish goods of the job: the pack, the defect, the scrap, top and end pieces; the temp F/G
+            ' labels and the pack labels leave out the scrap pieces (IN_TYPE 16).
+            Assert.Equal(2, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview2MC").Rows.Count)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview2A4").Rows.Count)
+            Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1MC").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
+            Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1A4").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
+            Assert.Equal("SCRT050001-1", PreviewRows(f, "BtnPreview4MC").Rows(0)("ORDER_SHEET_NO").ToString)
+            Assert.Equal("RTNT050001-1", PreviewRows(f, "BtnPreview5MC").Rows(0)("ORDER_SHEET_NO").ToString)
+            PreviewRows(f, "BtnPreview3MC")
+            PreviewRows(f, "SimpleButton1")
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Older cutting result with a short pack: Make Defect makes the defect pack, the scrap piece is kept,
+    ' and picking the defect moves part of its weight to the scrap (the two must add up as before).
+    <Fact>
+    Public Sub CSCTR_DefectSaved_ItsWeightMovedToScrap()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Proc("CS_CUTTING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_DATE", DateTime.Today, "@p_PALLETE_NO", "T05MC1",
+             "@p_ITEM", "1", "@p_PACK_NO", "T05P1", "@p_RESULT_TYPE", "CFG", "@p_CUST_PO_NO", "T05CPO", "@p_PART_CODE", "T05PART",
+             "@p_SIZE", "1.0X100X200", "@p_QTY", "2", "@p_PC_WT", "50", "@p_WT", "100", "@p_USER_ID", "T05USER")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl2").Focus()
+                       Dim r = DirectCast(Member(f, "DataTable_Packing"), DataTable).Rows(0)
+                       r("ST_AREA") = "T05A" : r("ACTUAL_PC") = 1 : r("ACTUAL_WT") = 50
+                       Click(f, "BtnMakeDefect")
+                       Find(f, "TbxScrap").Text = "SCRT050001-1"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Find(f, "TbxScrapKGs").Text = "5"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND WH_CODE = '01C3'")))
+            Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
+
+            ClearMessages()
+            Ui.Run(Sub()
+                       Dim grid = Find(f, "GridControl1")
+                       ShowTabOf(grid)
+                       Dim rows = Descendants(grid).OfType(Of DataGridView)().First()
+                       rows.Focus()
+                       GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(rows, {EventArgs.Empty})
+                       Find(f, "TbxDefectWT").Text = "40"
+                       Find(f, "TbxScrapWT").Text = "15"
+                       Click(f, "BtnSaveDefectWT")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(40D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101'")))
+            Assert.Equal(20D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
+            Assert.Equal(15D, CDec(Sql("SELECT SCRAP_KG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Packing job 2 with its packing order of two planned packs T05Q1, T05Q2 (2 pcs / 200 kg each).
+    Private Shared Sub MakePackingOrder()
+        MakePackingJob()
+        Proc("CS_PACKING_ORDER_HEADER", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1", "@p_SPLIT_PACK", 2, "@p_USER_ID", "T05USER")
+        For Each p In {"T05Q1", "T05Q2"}
+            Proc("CS_PACKING_ORDER_DETAIL", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "2", "@p_DATE", DBNull.Value, "@p_PALLETE_NO", "T05MC1",
+                 "@p_ITEM", p.Substring(4), "@p_PACK_NO", p, "@p_SPLIT_QTY", "2", "@p_SPLIT_WT", "200", "@p_CUST_PO_NO", "T05CPO", "@p_USER_ID", "T05USER")
+        Next
+    End Sub
+
+    ' Packing result with a short pack: Make Defect turns the missing piece into a defect pack (01C3),
+    ' and the job's labels (pack 2D and A4, temp F/G, coil labels) preview its packs.
+    <Fact>
+    Public Sub CSPAR2_DefectSaved_LabelVariantsPreviewTheJob()
+        UseDatabase()
+        MakePackingOrder()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                   End Sub)
+            Ui.Run(Sub() Find(f, "GridControl1").Focus())
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = If(r("PACK_NO").ToString = "T05Q1", 1, 2)
+                           r("TOTAL_WT") = If(r("PACK_NO").ToString = "T05Q1", 100, 198)
+                       Next
+                       Click(f, "BtnMakeDefect")
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(1, CInt(Sql("SELECT IN_QTY FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-201' AND COIL_NO = 'T05Q1' AND WH_CODE = '01C3'")))
+            Assert.Equal(100D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05Q1' AND IN_FLAG = '*'")))
+
+            ' Finish goods of the job: the two packs and the defect.
+            Assert.Equal(3, PreviewRows(f, "BtnPreview1").Rows.Count)
+            Assert.Equal(3, PreviewRows(f, "BtnPreview1A4").Rows.Count)
+            Assert.Equal(3, PreviewRows(f, "BtnPreview2MC").Rows.Count)
+            Assert.Equal(3, PreviewRows(f, "BtnPreview2A4").Rows.Count)
+            PreviewRows(f, "BtnPreview3MC")
+            PreviewRows(f, "SimpleButton1")
+            PreviewRows(f, "BtnPrintCoilLabel2D")
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Packing order: once saved its planned packs print on the temp F/G labels (normal and A4), the
+    ' material and coil labels preview, and cancel marks the pack lines cancelled and removes the packs.
+    <Fact>
+    Public Sub CSPAO_LabelsPreviewPlannedPacks_CancelRemovesThem()
+        UseDatabase()
+        MakePackingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Try
+            ' The user types the order sheet and the job, then goes on to the number of packs.
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "SpnPack").Focus()
+                       DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 2
+                       Click(f, "BtnSetPack")
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG IS NULL AND REMAIN_QTY = 2")))
+
+            Dim labels = PreviewRows(f, "BtnPreview2")
+            Assert.Equal(2, labels.Rows.Count)
+            Assert.Equal("T05 CUSTOMER", labels.Rows(0)("CUST_NAME").ToString)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview2A4").Rows.Count)
+            PreviewRows(f, "BtnPreview1")
+            PreviewRows(f, "BtnPreview1A4")
+            PreviewRows(f, "BtnPreview3")
+            PreviewRows(f, "BtnPrintCoilLabel2D")
+
+            Ui.MessageAnswer = DialogResult.Yes
+            ClearMessages()
+            Ui.Run(Sub() Click(f, "BtnCancel"))
+            Assert.Contains("Data Cancelled.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_PACKING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "' AND CANCEL_FLAG IS NULL")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "'")))
+        Finally
+            Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' The older unplanned result screen prints the pack labels of a job received as unplanned (its Save
+    ' and Cancel stay disabled: the source enables them nowhere).
+    <Fact>
+    Public Sub CSCTR_UNP_PrintsLabelsOfUnplannedResult()
+        UseDatabase()
+        MakeCuttingJob()
+        Proc("CS_CUTTING_RESULT_SPECIAL_HEADER", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_PALLETE_NO", "T05MC1", "@p_MC_CODE", "T05MC",
+             "@p_USE_QTY", "4", "@p_USE_WT", "400", "@p_USER_ID", "T05USER")
+        For Each wt In {"150", "145"}
+            Proc("CS_CUTTING_RESULT_SPECIAL_FG", "@p_ORDER_SHEET_NO", OS, "@p_JOB_NO", "1", "@p_MC_CODE", "T05MC", "@p_PALLETE_NO", "T05MC1",
+                 "@p_CUST_CODE", "T05C", "@p_PART_CODE", "T05PART", "@p_CUST_PO_NO", "T05CPO", "@p_SIZE", "1.0X100X200",
+                 "@p_ACTUAL_PC", 2, "@p_ACTUAL_WT", wt, "@p_ST_AREA", "T05A", "@p_USER_ID", "T05USER")
+        Next
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP)("NavCSCTR_UNP")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            Dim labels = PreviewRows(f, "BtnPreview1")
+            Assert.Equal({145D, 150D}, labels.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("REMAIN_WT"))).OrderBy(Function(x) x).ToArray())
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Special result: an unknown coil is refused, and so is a pack added without its number.
+    <Fact>
+    Public Sub CSCTR_S_UnknownCoilAndPackWithoutNumberRefused()
+        UseDatabase()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_S)("NavCSCTRS")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxMatNo").Text = "T05NONE"
+                       Leave(Find(f, "TbxMatNo"))
+                       Find(f, "GTbxPackNo").Text = ""
+                       Click(f, "BtnAdd")
+                   End Sub)
+            Assert.Contains("This [MAT NO] not Found.", Messages())
+            Assert.Contains("Please Fill [Pack No] before Add.", Messages())
+            Assert.Equal(0, Ui.Get(Function() DirectCast(Member(f, "DataTable_Packing"), DataTable).Rows.Count))
+        Finally
+            Ui.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    ' Older cutting result: a job whose order has no planned packs is refused.
+    <Fact>
+    Public Sub CSCTR_JobWithoutPlannedPacksIsRefused()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = '" & OS & "'")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "GridControl2").Focus()
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("There are no Cutting Order For This Job. Unable to Save Cutting Result.", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Older packing result: saving without a job is refused.
+    <Fact>
+    Public Sub CSPAR_SaveWithoutJobIsRefused()
+        UseDatabase()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR)("NavCSPAR")
+        Try
+            Ui.Run(Sub() Click(f, "BtnSave"))
+            Assert.Contains("Please Fill [Order Sheet No.] before Save.", Messages())
+        Finally
+            Ui.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    ' Coil inspection of a slit job: after the machine check, picking a cut length offers one row a
+    ' planned pack; the readings are saved.
+    <Fact>
+    Public Sub CSCTR2_CoilInspectionOfSlitJobSaved()
+        UseDatabase()
+        MakeCuttingJob()
+        If CInt(Sql("SELECT COUNT(*) FROM CS_JOB_TYPE WHERE TYPE_ID = '1'")) = 0 Then Sql("INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE) VALUES ('1', 'Slit')")
+        Sql("UPDATE CS_ORDER_SHEET SET JOB_TYPE = '1' WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")
+        Dim f = OpenCuttingJob()
+        Try
+            ClearMessages()
+            Ui.Run(Sub()
+                       ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                       Leave(Find(f, "CboJobNo"))
+                       ShowTabOf(Find(f, "CboCutL"))
+                       Find(f, "CboCutL").Text = "0"
+                   End Sub)
+            Dim coils = DirectCast(Member(f, "DataTable4"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() coils.Rows.Count))
+            Ui.Run(Sub()
+                       coils.Rows(0)("T1") = 1.02
+                       coils.Rows(1)("W1") = 100.1
+                       ShowTabOf(Find(f, "BtnSaveInspection"))
+                       Click(f, "BtnSaveInspection")
+                   End Sub)
+            Assert.Contains("Inspection Save Completed.", Messages())
+            Assert.Equal(1.02D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05P1'")))
+            Assert.Equal(100.1D, CDec(Sql("SELECT W1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05TM2'")))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Unplanned result: the inspection sheet of the cut job offers one row a planned pack; it is saved
+    ' with its readings and viewed.
+    <Fact>
+    Public Sub CSCTR_UNP2_InspectionSheetSavedAndViewed()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "TbxMatNoCheck").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                       Enter(Find(f, "TbxMatNoCheck"))
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            Dim sheet = DirectCast(Member(f, "DataTable5"), DataTable)
+            Assert.Equal(2, Ui.Get(Function() sheet.Rows.Count))
+            ClearMessages()
+            Ui.Run(Sub()
+                       sheet.Rows(1)("T1") = 0.99
+                       ShowTabOf(Find(f, "BtnSaveInspectionSheet"))
+                       Click(f, "BtnSaveInspectionSheet")
+                   End Sub)
+            Assert.Contains("Inspection Save Completed.", Messages())
+            Assert.Equal(0.99D, CDec(Sql("SELECT T1 FROM CS_PLANNING_MESUREMENT WHERE ORDER_SHEET_NO = '" & OS & "' AND PACK_NO = 'T05TM2'")))
+
+            ClearMessages()
+            Ui.Run(Sub()
+                       ShowTabOf(Find(f, "BtnViewInspectionSheet"))
+                       Click(f, "BtnViewInspectionSheet")
+                   End Sub)
+            Assert.Equal("", Messages())
+            Dim viewer = Ui.Get(Function() Member(Member(f, "ReportViewerMini2"), "CrystalReportViewer1"))
+            Assert.IsType(Of FenvoRix.CSRM57_Report)(Ui.Get(Function() CallByName(viewer, "ReportSource", CallType.Get)))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Packing result: a pack without a stock area is refused before anything is written.
+    <Fact>
+    Public Sub CSPAR2_PackWithoutStockAreaIsRefused()
+        UseDatabase()
+        MakePackingOrder()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                   End Sub)
+            Ui.Run(Sub() Find(f, "GridControl1").Focus())
+            Ui.Run(Sub() Click(f, "BtnSave"))
+            Assert.Contains("[STOCK AREA]", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_PACKING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Unplanned result: a scrap number that is not the job's is refused before anything is written.
+    <Fact>
+    Public Sub CSCTR_UNP2_WrongScrapNumberIsRefused()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "TbxMatNoCheck").Focus()
+                       Find(f, "CboJobNo").Text = "1"
+                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+                       Enter(Find(f, "TbxMatNoCheck"))
+                       Find(f, "GridControl_FG").Focus()
+                   End Sub)
+            ClearMessages()
+            Ui.Run(Sub()
+                       Find(f, "TbxScrap").Text = "SCRT059999-1"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Please Check [Scrap No.] before Save.", Messages())
+            Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
+        Finally
+            Ui.Run(Sub() f.Close())
             RemoveRows()
         End Try
     End Sub
