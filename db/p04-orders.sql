@@ -10,6 +10,16 @@ INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE)
     UNION ALL SELECT '6', 'Reroll' UNION ALL SELECT '9', 'Delivery by Date') T
   WHERE NOT EXISTS (SELECT 1 FROM CS_JOB_TYPE J WHERE J.TYPE_ID = T.TYPE_ID);
 
+-- Sale and delivery types of an order sheet (CSSMOS2/CSSMOS combos). CSSMOS2 selects sale type 4 by
+-- default (SelectedValue = 4, a number: TYPE_ID is INT); the delivery types are the two choices CSSOS
+-- offers for an order line ("Keep As Material", "Delivery to Others"), the first selected by default.
+INSERT INTO CS_SALE_TYPE (TYPE_ID, SALE_TYPE) SELECT 4, 'Sale' FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM CS_SALE_TYPE WHERE TYPE_ID = 4);
+INSERT INTO CS_DELIVERY_TYPE (TYPE_ID, DELIVERY_TYPE)
+  SELECT T.TYPE_ID, T.DELIVERY_TYPE FROM (SELECT '1' TYPE_ID, 'Keep As Material' DELIVERY_TYPE
+    UNION ALL SELECT '2', 'Delivery to Others') T
+  WHERE NOT EXISTS (SELECT 1 FROM CS_DELIVERY_TYPE D WHERE D.TYPE_ID = T.TYPE_ID);
+
 -- Number series of the order sheet ('OS' + yymm + 3 digits: CSCTO matches its characters 3-9 with a
 -- pack number's) and of the temporary material a slit item or a kept coil remain becomes.
 INSERT IGNORE INTO CS_SEQUENCE_CONFIG (SEQUENCE_NAME, SYMBOL1, PERIOD_FORMAT, DIGITS, LAST_SEQ, DESCRIPTION) VALUES

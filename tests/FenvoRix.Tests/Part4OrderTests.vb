@@ -41,10 +41,16 @@ Public Class Part4OrderTests
         Sql("DELETE FROM CS_PLANNING WHERE MC_CODE LIKE 'T04%' OR ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
+        For Each items In {"CS_ORDER_SHEET_CUT_ITEM", "CS_ORDER_SHEET_REROLL_ITEM", "CS_ORDER_SHEET_DELIDATE_ITEM", "CS_ORDER_SHEET_SLIT_ITEM"}
+            Sql("DELETE FROM " & items & " WHERE ORDER_SHEET_NO IN (SELECT ORDER_SHEET_NO FROM CS_ORDER_SHEET WHERE CUST_CODE = 'T04C')")
+        Next
         Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%' OR CUST_CODE = 'T04C'")
         Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE CUST_CODE = 'T04C'")
         Sql("DELETE FROM CS_TEMP_MATERIAL WHERE CUST_CODE = 'T04C'")
         Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE LIKE 'T04%'")
         Sql("DELETE FROM CS_MATERIAL_SPEC WHERE MAT_SPEC LIKE 'T04%'")
@@ -89,6 +95,14 @@ Public Class Part4OrderTests
         If leave Then GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ' Types a pallet number into a search box's own text box and leaves the box, as the user does (a
+    ' value set in code counts as already looked up).
+    Private Shared Sub TypePallet(f As Form, box As String, no As String)
+        Dim search = DirectCast(Field(f, box), Control)
+        search.Controls.Find("PopUpTextBox", True)(0).Text = no
+        GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(search, {EventArgs.Empty})
+    End Sub
+
     ' An order sheet job with a cutting order of two items, not yet planned.
     Private Shared Sub AddCuttingOrder(no As String)
         Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, CUST_CODE, CUST_PO_NO, PALLETE_NO, SIZE, MAT_SPEC, USE_WT, DELIVERY_DATE) " & _
@@ -97,12 +111,18 @@ Public Class Part4OrderTests
         Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, SIZE, QTY, WT) VALUES (@n, '1', 1, '1.0X600X1200', 10, 1000), (@n, '1', 2, '1.0X600X900', 5, 400)", "@n", no)
     End Sub
 
-    ' A slit job of order sheet T04OS2 on mother coil T04COIL, giving 10 pieces (8 delivered).
-    Private Shared Sub AddSlitJob()
+    ' Customer T04C and its mother coil T04COIL (received, one coil of 5000 kg, not yet planned).
+    Private Shared Sub AddCoil()
         Sql("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_NAME) VALUES ('T04C', 'T04 CUSTOMER')")
         Sql("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC) VALUES ('T04SPEC')")
         Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T04M', 'T04SPEC')")
-        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, T, W, L, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T04COIL', 'T04M', '1.0X1219XCOIL', 1, 1219, 0, 1, 5000, 1, 5000)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, T, W, L, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, IN_FLAG, P_REMAIN_QTY, P_REMAIN_WT) " & _
+            "VALUES ('T04COIL', 'T04M', '1.0X1219XCOIL', 1, 1219, 0, 1, 5000, 1, 5000, '*', 1, 5000)")
+    End Sub
+
+    ' A slit job of order sheet T04OS2 on mother coil T04COIL, giving 10 pieces (8 delivered).
+    Private Shared Sub AddSlitJob()
+        AddCoil()
         Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT) VALUES ('T04OS2', '1', '1', 'T04C', 'T04COIL', 1, 5000)")
         Sql("INSERT INTO CS_ORDER_SHEET_SLIT_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, RESULT_TYPE, TEMP_MAT_NO, SIZE, GAIN_PC, GAIN_WT, DELI_PC, DELI_WT) " & _
             "VALUES ('T04OS2', '1', 1, 'CFG', 'T04TM1', '1.0X600XCOIL', 10, 2400, 8, 1920)")
@@ -151,24 +171,109 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
+    ' The text the report viewer of a ReportViewerMini shows (the report and its parameters).
+    Private Shared Function Viewer(f As Form, mini As String) As String
+        Return DirectCast(Field(f, mini), Control).Controls.Find("CrystalReportViewer1", True)(0).Text
+    End Function
+
+    ' Cutting order: a cut job's order sheet is shown in both layouts (VIEW REPORT of each tab).
+    <Fact>
+    Public Sub CSCTO_ViewCutOrderReports()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT) VALUES ('T04OS4', '1', '2', 'T04C', 'T04COIL', 1, 5000)")
+            Dim pages As String() = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f)
+                TypeIn(f, "TbxOrderSheetNo", "T04OS4", True)
+                TypeIn(f, "CboJobNo", "1", True)
+                Assert.Equal("Cut", DirectCast(Field(f, "TbxJobType"), Control).Text)
+                Click(f, "BtnView")
+                Click(f, "BtnView2")
+                pages = {Viewer(f, "ReportViewerMini1"), Viewer(f, "ReportViewerMini2")}
+            End Sub)
+            Assert.Empty(msgs)
+            Assert.Contains("CSCTO_CUT_Report", pages(0))
+            Assert.Contains("CSCTO_CUT2_Report", pages(1))
+            For Each page In pages
+                Assert.Contains("ORDER_SHEET_NO = T04OS4", page)
+                Assert.Contains("JOB_NO = 1", page)
+            Next
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Clicks the button and returns the title and page label of the preview it opens (closed again).
+    Private Shared Function Preview(f As Form, button As String) As String
+        Dim text As String = Nothing
+        Dim clicked As Boolean = False
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(shown)
+                      ' Once the click has returned, the watch is spent (a later preview is another's).
+                      If clicked Then Return
+                      Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
+                      If p IsNot Nothing Then
+                          text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                          p.Close()
+                      Else
+                          Ui.WhenShown(Of Form)(onShown)
+                      End If
+                  End Sub
+        Ui.WhenShown(Of Form)(onShown)
+        Try
+            Click(f, button)
+        Finally
+            clicked = True
+        End Try
+        ' A preview shown without waiting (ShowPreview) is still open here.
+        Dim open = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
+        If open IsNot Nothing Then
+            text = open.Text & " " & open.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+            open.Close()
+        End If
+        Return text
+    End Function
+
+    ' Cutting order: the labels of a slit job preview its temporary material, its temporary F/G pack,
+    ' the pack's coil (normal and 2D) and the scrap and scrap-return labels of its coil.
+    <Fact>
+    Public Sub CSCTO_PreviewsLabelsOfJob()
+        Connect()
+        CleanUp()
+        Try
+            AddSlitJob()
+            Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE, PALLETE_NO) VALUES ('T04OS2', '1', 'T04MC', 'T04COIL')")
+            Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, MAT_SPEC, MAT_SIZE, REMAIN_QTY, REMAIN_WT, CUST_CODE) " & _
+                "VALUES ('T04TM1', 'T04OS2', '1', 'T04M', 'T04SPEC', '1.0X600XCOIL', 1, 2400, 'T04C')")
+            Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, CUST_CODE, SIZE, REMAIN_QTY, REMAIN_WT, IN_TYPE, COIL_NO) " & _
+                "VALUES ('T04PK1', 'T04OS2', '1', 'T04M', 'T04C', '1.0X600XCOIL', 1, 1920, '1', 'T04COIL')")
+            Sql("INSERT INTO CS_COIL_DETAIL (PACK_NO, COIL_NO, QTY, WT) VALUES ('T04PK1', 'T04CL1', 1, 1920)")
+            Dim shown As New List(Of String)
+            Dim msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f)
+                TypeIn(f, "TbxOrderSheetNo", "T04OS2", True)
+                TypeIn(f, "CboJobNo", "1", True)
+                For Each button In {"BtnPreview1", "BtnPreview1A4", "BtnPreview2", "BtnPreview2A4", "BtnPreview3", "BtnPrintCoilLabel2D", "SimpleButton1", "SimpleButton2"}
+                    shown.Add(Preview(f, button))
+                Next
+            End Sub)
+            Assert.Empty(msgs)
+            Assert.Equal({"CSR030C_TEMP_LABEL Page 1 of 1", "CSR030C_TEMP_LABEL_A4 Page 1 of 1", "CSR030F_TEMP_FG_LABEL Page 1 of 1",
+                          "CSR030F_TEMP_FG_LABEL_A4 Page 1 of 1", "CSR030D_COIL_LABEL Page 1 of 1", "CSR030D_COIL_LABEL_2D Page 1 of 1",
+                          "CSR030G_SCRAP_LABEL Page 1 of 1", "CSR030G_SCRAP_LABEL Page 1 of 1"},
+                         shown.Select(Function(t) If(t, "(none)").Replace("Print Preview - ", "")).ToArray())
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
     ' Cutting order: an unknown order sheet is refused.
     <Fact>
     Public Sub CSCTO_UnknownOrderSheetIsRefused()
         Connect()
         Dim msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f) TypeIn(f, "TbxOrderSheetNo", "T04NONE", True))
         Assert.Contains("This [Order Sheet No.]not Found.", msgs)
-    End Sub
-
-    ' The order sheet screen needs a sale type (4 is its default) and a delivery type; master rows
-    ' the schema does not seed. Test rows are named T04 and removed by DropTypes.
-    Private Shared Sub AddTypes()
-        If Sql("SELECT 1 FROM CS_SALE_TYPE WHERE TYPE_ID = '4'").Rows.Count = 0 Then Sql("INSERT INTO CS_SALE_TYPE (TYPE_ID, SALE_TYPE) VALUES ('4', 'T04 SALE')")
-        If Sql("SELECT 1 FROM CS_DELIVERY_TYPE").Rows.Count = 0 Then Sql("INSERT INTO CS_DELIVERY_TYPE (TYPE_ID, DELIVERY_TYPE) VALUES ('1', 'T04 DELIVERY')")
-    End Sub
-
-    Private Shared Sub DropTypes()
-        Sql("DELETE FROM CS_SALE_TYPE WHERE SALE_TYPE = 'T04 SALE'")
-        Sql("DELETE FROM CS_DELIVERY_TYPE WHERE DELIVERY_TYPE = 'T04 DELIVERY'")
     End Sub
 
     ' Order sheet: a slit job of one coil with one result item is added; the sheet gets its 'OS'
@@ -178,20 +283,16 @@ Public Class Part4OrderTests
         Connect()
         CleanUp()
         Try
-            AddSlitJob()
-            AddTypes()
-            Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = 'T04OS2'")
-            Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO = 'T04OS2'")
-            Sql("UPDATE CS_MOTHER_COIL SET IN_FLAG = '*', P_REMAIN_QTY = 1, P_REMAIN_WT = 5000 WHERE MAT_NO = 'T04COIL'")
+            AddCoil()
             Dim sheet As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
                 TypeIn(f, "TbxOrderCustCode", "T04C", True)
+                ' The screen opens on sale type 4 and the first delivery type. The job type is picked:
+                ' its default (SelectedValue = 1, a number) finds no text code under Mono.
+                Assert.Equal(4, DirectCast(Field(f, "CboSaleType"), ComboBox).SelectedValue)
+                Assert.Equal("1", DirectCast(Field(f, "CboDeliveryType"), ComboBox).SelectedValue)
                 DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = "1"
-                DirectCast(Field(f, "CboSaleType"), ComboBox).SelectedValue = "4"
-                ' Typed into the search box's own text box (a value set in code counts as already looked up).
-                Dim search = DirectCast(Field(f, "Slit_TbxPalleteNoSearch"), Control)
-                search.Controls.Find("PopUpTextBox", True)(0).Text = "T04COIL"
-                GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(search, {EventArgs.Empty})
+                TypePallet(f, "Slit_TbxPalleteNoSearch", "T04COIL")
                 TypeIn(f, "Slit_TbxUseQty", "1", True)
                 Dim item = Field(f, "SlitResultItem1")
                 CallByName(item, "ResultAs", CallType.Let, "NFG")
@@ -221,7 +322,6 @@ Public Class Part4OrderTests
             Assert.Equal(1D, CDec(Sql("SELECT P_REMAIN_QTY FROM CS_MOTHER_COIL WHERE MAT_NO = 'T04COIL'").Rows(0)(0)))
         Finally
             CleanUp()
-            DropTypes()
         End Try
     End Sub
 
@@ -229,12 +329,157 @@ Public Class Part4OrderTests
     <Fact>
     Public Sub CSSMOS2_AddWithoutCustomerIsRefused()
         Connect()
-        AddTypes()
+        Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f) Click(f, "BtnAdd"))
+        Assert.Contains("Please Fill [Customer] before Add.", msgs)
+    End Sub
+
+    ' Opens the order sheet screen, enters customer T04C and the job type (its tab shows), makes the
+    ' job's entries and adds the job; returns the new sheet's number.
+    Private Shared Function AddJob(jobType As String, entries As Action(Of Form)) As String
+        Dim sheet As String = Nothing
+        Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+            TypeIn(f, "TbxOrderCustCode", "T04C", True)
+            DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = jobType
+            entries(f)
+            Click(f, "BtnAdd")
+            sheet = DirectCast(Field(f, "TbxORDER_SHEET_NO"), Control).Text
+        End Sub)
+        Assert.Contains("Data Save Completed.", msgs)
+        Assert.StartsWith("OS", sheet)
+        Return sheet
+    End Function
+
+    Private Shared Function Job(sheet As String) As DataRow
+        Return Sql("SELECT * FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = @n AND JOB_NO = '1'", "@n", sheet).Rows(0)
+    End Function
+
+    Private Shared Function CoilRemainQty() As Decimal
+        Return CDec(Sql("SELECT P_REMAIN_QTY FROM CS_MOTHER_COIL WHERE MAT_NO = 'T04COIL'").Rows(0)(0))
+    End Function
+
+    ' Order sheet: a cut job of the coil with one result item kept to stock.
+    <Fact>
+    Public Sub CSSMOS2_AddCutJob()
+        Connect()
+        CleanUp()
         Try
-            Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f) Click(f, "BtnAdd"))
-            Assert.Contains("Please Fill [Customer] before Add.", msgs)
+            AddCoil()
+            Dim sheet = AddJob("2", Sub(f)
+                TypePallet(f, "Cut_TbxPalleteNo", "T04COIL")
+                TypeIn(f, "Cut_TbxUseQty", "1", True)
+                CallByName(Field(f, "CutResultItem1"), "ResultAs", CallType.Let, "NFG")
+            End Sub)
+            Dim row = Job(sheet)
+            Assert.Equal({"2", "4", "1", "T04COIL"}, {row("JOB_TYPE").ToString(), row("SALE_TYPE").ToString(), row("DELIVERY_TYPE").ToString(), row("PALLETE_NO").ToString()})
+            Assert.Equal("NFG", Sql("SELECT RESULT_TYPE FROM CS_ORDER_SHEET_CUT_ITEM WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
+            Assert.Equal(0D, CoilRemainQty())
         Finally
-            DropTypes()
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Order sheet: a reroll job of the coil with one result item kept to stock.
+    <Fact>
+    Public Sub CSSMOS2_AddRerollJob()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Dim sheet = AddJob("6", Sub(f)
+                TypePallet(f, "Reroll_TbxPalleteNo", "T04COIL")
+                TypeIn(f, "Reroll_TbxUseQty", "1", True)
+                CallByName(Field(f, "RerollResultItem1"), "ResultAs", CallType.Let, "NFG")
+            End Sub)
+            Assert.Equal("6", Job(sheet)("JOB_TYPE").ToString())
+            Assert.Equal("NFG", Sql("SELECT RESULT_TYPE FROM CS_ORDER_SHEET_REROLL_ITEM WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
+            Assert.Equal(0D, CoilRemainQty())
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Order sheet: a packing job of the coil kept in stock is added; picked in the grid, reversed and
+    ' updated with a remark, it is written again under its number and still takes the coil once.
+    <Fact>
+    Public Sub CSSMOS2_AddAndUpdatePackJob()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Dim sheet = AddJob("3", Sub(f)
+                TypePallet(f, "Pack_TbxPalleteNo", "T04COIL")
+                CallByName(Field(f, "Pack_ChkKeepStock"), "Checked", CallType.Let, True)
+                TypeIn(f, "Pack_TbxUseQty", "1", True)
+            End Sub)
+            Dim row = Job(sheet)
+            Assert.Equal({"3", "*", "5000"}, {row("JOB_TYPE").ToString(), row("KEEP_STOCK").ToString(), Val(row("USE_WT")).ToString()})
+            Assert.Equal(0D, CoilRemainQty())
+
+            Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                TypeIn(f, "TbxORDER_SHEET_NO", sheet, True)
+                ' The job is clicked in the grid (the grid has the focus).
+                f.Activate()
+                DirectCast(Field(f, "GridControl1"), Control).Focus()
+                Assert.True(CBool(CallByName(Field(f, "GridControl1"), "IsFocused", CallType.Get)))
+                GetType(DevExpress.XtraGrid.Views.Base.ColumnView).GetMethod("RaiseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, "GridView1"), {EventArgs.Empty})
+                Assert.Equal("3", DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue.ToString())
+                Click(f, "BtnReverse")
+                TypeIn(f, "Pack_TbxRemark", "T04 UPDATED")
+                Click(f, "BtnUpdateRow")
+            End Sub)
+            Assert.Contains("Data Save Completed.", msgs)
+            ' (The sale type is not checked: picking the job sets it by its text code, which Mono's combo
+            ' does not match with the numeric TYPE_ID, so it is sent empty.)
+            row = Job(sheet)
+            Assert.Equal({"3", "T04 UPDATED"}, {row("JOB_TYPE").ToString(), row("REMARK").ToString()})
+            Assert.Equal(0D, CoilRemainQty())
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Order sheet: a delivery-only job delivers the whole coil as it is.
+    <Fact>
+    Public Sub CSSMOS2_AddDeliveryOnlyJob()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Dim sheet = AddJob("4", Sub(f) TypePallet(f, "DeliOnly_TbxSearchMatFG", "T04COIL"))
+            Dim row = Job(sheet)
+            Assert.Equal({"4", "1", "5000", "0"}, {row("JOB_TYPE").ToString(), Val(row("USE_PC")).ToString(), Val(row("USE_WT")).ToString(), Val(row("REMAIN_QTY")).ToString()})
+            Assert.Equal(0D, CoilRemainQty())
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Order sheet: a delivery-by-date job delivers part of job 1 (a packing job) of the sheet on a date.
+    <Fact>
+    Public Sub CSSMOS2_AddDeliveryDateJob()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, SALE_TYPE, DELIVERY_TYPE, CUST_CODE, CUST_NAME, PALLETE_NO, USE_PC, USE_WT) " & _
+                "VALUES ('T04OS3', '1', '3', '4', '1', 'T04C', 'T04 CUSTOMER', 'T04COIL', 1, 5000)")
+            Dim size As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                TypeIn(f, "TbxORDER_SHEET_NO", "T04OS3", True)
+                DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = "9"
+                TypeIn(f, "DeliDate_JobNo", "1", True)
+                size = DirectCast(Field(f, "DeliDate_Size"), Control).Text
+                TypeIn(f, "DeliDate_DeliQty", "1")
+                TypeIn(f, "DeliDate_DeliDate", "05/01/2099")
+                Click(f, "BtnAdd")
+            End Sub)
+            Assert.Equal({"Data Save Completed."}, msgs)
+            Assert.Equal("1.0X1219XCOIL", size)
+            Dim item = Sql("SELECT FROM_JOB_NO, SIZE, DELI_QTY FROM CS_ORDER_SHEET_DELIDATE_ITEM WHERE ORDER_SHEET_NO = 'T04OS3' AND JOB_NO = '2'")
+            Assert.Equal({"1", "1.0X1219XCOIL", "1"}, {item.Rows(0)(0).ToString(), item.Rows(0)(1).ToString(), Val(item.Rows(0)(2)).ToString()})
+            Assert.Equal("9", Sql("SELECT JOB_TYPE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = 'T04OS3' AND JOB_NO = '2'").Rows(0)(0).ToString())
+        Finally
+            CleanUp()
         End Try
     End Sub
 

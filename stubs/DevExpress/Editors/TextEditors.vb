@@ -257,7 +257,8 @@ Namespace DevExpress.XtraEditors
             Dim p = Properties
             If p.Mask.IsNumeric Then
                 Dim d = p.Mask.ParseNumber(text)
-                If Not d.HasValue Then Return Nothing
+                ' A text no typing could give (set in code, e.g. a job type's name) stays the value, as shown.
+                If Not d.HasValue Then Return If(Not p.Mask.IsValidPrefix(text), text, Nothing)
                 Return ConvertLike(d.Value, _editValue)
             End If
             Return text
