@@ -418,38 +418,29 @@ Partial Public Class CSSOS
         TbxCUST_PO_NO.Focus()
     End Sub
 
-    ' The lines are saved through CS_ORDER_SHEET_DETAIL, as CSSMOS saves its lines: one per job of
-    ' the customer P/O, with the header's delivery date.
+    ' The lines are written back where TbxCUST_PO_NO_Leave reads them (CS_SALE_ORDER): the P/O's
+    ' lines are replaced by the grid's, in one transaction.
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If Not ValidatedSave() Then Exit Sub
         Try
             sqlconn.Open()
             Dim tran As SqlTransaction = sqlconn.BeginTransaction
+            Dim del As SqlCommand = sqlconn.CreateCommand
+            del.Transaction = tran
+            del.CommandText = "delete from CS_SALE_ORDER where CUST_PO_NO = @CUST_PO_NO"
+            del.Parameters.AddWithValue("@CUST_PO_NO", TbxCUST_PO_NO.Text.Trim())
+            del.ExecuteNonQuery()
             For Each r As DataRow In DataTable1.Rows
                 Dim cmd As SqlCommand = sqlconn.CreateCommand
                 cmd.Transaction = tran
-                cmd.CommandType = CommandType.StoredProcedure
-                cmd.CommandText = "[CS_ORDER_SHEET_DETAIL]"
+                cmd.CommandText = "insert into CS_SALE_ORDER (CUST_PO_NO, JOB_NO, DELIVERY_TIME, HAND_TO, PART_CODE, QTY, WT, PROCESS, DELIVERY, SCRAP, EYE, TRUCK, REMARK" & _
+                    ", MAT_PO_NO, MAT_LOT_NO, MAT_NO, MAT_SCRAP_RATIO, MAT_UNIT_PRICE, MAT_COST, SELL_PRICE) values (@CUST_PO_NO, @JOB_NO, @DELIVERY_TIME, @HAND_TO, @PART_CODE" & _
+                    ", @QTY, @WT, @PROCESS, @DELIVERY, @SCRAP, @EYE, @TRUCK, @REMARK, @PO_NO, @LOT_NO, @MAT_NO, @SCRAP_RATIO, @UNIT_PRICE, @MAT_COST, @SELL_PRICE)"
                 cmd.Parameters.AddWithValue("@CUST_PO_NO", TbxCUST_PO_NO.Text.Trim())
-                cmd.Parameters.AddWithValue("@PART_CODE", r("PART_CODE"))
                 cmd.Parameters.AddWithValue("@JOB_NO", r("JOBNO"))
-                cmd.Parameters.AddWithValue("@JOB_TYPE", r("PROCESS"))
-                cmd.Parameters.AddWithValue("@DELIVERY_TYPE", r("DELIVERY"))
-                cmd.Parameters.AddWithValue("@DELIVERY_TO", TbxHandTo.Text.Trim())
-                cmd.Parameters.AddWithValue("@DELIVERY_DATE", TbxDeliveryDate.Text.Trim())
-                cmd.Parameters.AddWithValue("@DELIVERY_TIME", r("DELIVERY_TIME"))
-                cmd.Parameters.AddWithValue("@EYE", r("EYE"))
-                cmd.Parameters.AddWithValue("@SCRAP_TO", r("SCRAP"))
-                cmd.Parameters.AddWithValue("@TRUCK_PRICE", r("TRUCK"))
-                cmd.Parameters.AddWithValue("@REMARK", r("REMARK"))
-                cmd.Parameters.AddWithValue("@MAT_NO", r("MAT_NO"))
-                cmd.Parameters.AddWithValue("@USE_PC", r("QTY"))
-                cmd.Parameters.AddWithValue("@USE_WT", r("WT"))
-                cmd.Parameters.AddWithValue("@MAT_COST", r("MAT_COST"))
-                cmd.Parameters.AddWithValue("@SCRAP_RATIO", r("SCRAP_RATIO"))
-                cmd.Parameters.AddWithValue("@SELL_PRICE", r("SELL_PRICE"))
-                cmd.Parameters.AddWithValue("@RAW_PROFIT", Val(r("SELL_PRICE").ToString()) - Val(r("MAT_COST").ToString()))
-                cmd.Parameters.AddWithValue("@USER_ID", LoginUser)
+                For Each col As String In New String() {"DELIVERY_TIME", "HAND_TO", "PART_CODE", "QTY", "WT", "PROCESS", "DELIVERY", "SCRAP", "EYE", "TRUCK", "REMARK", "PO_NO", "LOT_NO", "MAT_NO", "SCRAP_RATIO", "UNIT_PRICE", "MAT_COST", "SELL_PRICE"}
+                    cmd.Parameters.AddWithValue("@" & col, IIf(r(col).ToString().Trim() = "", DBNull.Value, r(col)))
+                Next
                 cmd.ExecuteNonQuery()
             Next
             tran.Commit()

@@ -44,7 +44,12 @@ Public Class Part4OrderTests
         For Each items In {"CS_ORDER_SHEET_CUT_ITEM", "CS_ORDER_SHEET_REROLL_ITEM", "CS_ORDER_SHEET_DELIDATE_ITEM", "CS_ORDER_SHEET_SLIT_ITEM"}
             Sql("DELETE FROM " & items & " WHERE ORDER_SHEET_NO IN (SELECT ORDER_SHEET_NO FROM CS_ORDER_SHEET WHERE CUST_CODE = 'T04C')")
         Next
-        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%' OR CUST_CODE = 'T04C'")
+        Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%' OR CUST_CODE = 'T04C' OR CUST_PO_NO = 'T04PO'")
+        Sql("DELETE FROM CS_SALE_ORDER WHERE CUST_PO_NO = 'T04PO'")
+        Sql("DELETE FROM CS_CUST_PO_ITEM WHERE CUST_PO_NO = 'T04PO'")
+        Sql("DELETE FROM CS_CUST_PO WHERE CUST_PO_NO = 'T04PO'")
+        Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T04PUR'")
+        Sql("DELETE FROM CS_PART_CODE WHERE PART_CODE = 'T04P'")
         Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE CUST_CODE = 'T04C'")
         Sql("DELETE FROM CS_TEMP_MATERIAL WHERE CUST_CODE = 'T04C'")
         Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
@@ -478,6 +483,128 @@ Public Class Part4OrderTests
             Dim item = Sql("SELECT FROM_JOB_NO, SIZE, DELI_QTY FROM CS_ORDER_SHEET_DELIDATE_ITEM WHERE ORDER_SHEET_NO = 'T04OS3' AND JOB_NO = '2'")
             Assert.Equal({"1", "1.0X1219XCOIL", "1"}, {item.Rows(0)(0).ToString(), item.Rows(0)(1).ToString(), Val(item.Rows(0)(2)).ToString()})
             Assert.Equal("9", Sql("SELECT JOB_TYPE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = 'T04OS3' AND JOB_NO = '2'").Rows(0)(0).ToString())
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Customer P/O T04PO of T04C, one item of part T04P (spec T04SPEC, size 1.0X600XCOIL, 30 a kg).
+    Private Shared Sub AddCustomerPO()
+        Sql("INSERT INTO CS_CUST_PO (CUST_PO_NO, CUST_CODE, DUE_DATE, PLACE_DELEVERY) VALUES ('T04PO', 'T04C', '2099-01-05', 'T04 PLACE')")
+        Sql("INSERT INTO CS_CUST_PO_ITEM (CUST_PO_NO, ITEM, PART_CODE, MAT_SPEC, SIZE, UNIT_PRICE) VALUES ('T04PO', 1, 'T04P', 'T04SPEC', '1.0X600XCOIL', 30)")
+        Sql("INSERT INTO CS_PART_CODE (PART_CODE, MAT_CODE, LAST_SIZE) VALUES ('T04P', 'T04M', '1.0X600XCOIL')")
+    End Sub
+
+    ' Old order sheet (CSSMOS): its link NavCSSOS is in no menu group, so no user reaches it; the test
+    ' clicks the link itself, which runs the link's handler. A line without a part is refused; two
+    ' lines of the customer P/O are added, the second updated, and saved; the P/O shows them again.
+    <Fact>
+    Public Sub CSSMOS_AddsUpdatesAndSavesLinesOfCustomerPO()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            AddCustomerPO()
+            Sql("UPDATE CS_MOTHER_COIL SET IN_NO = 'T04PUR' WHERE MAT_NO = 'T04COIL'")
+            Dim msgs = WithScreen(Of FenvoRix.CSSMOS)("NavCSSOS", Sub(f)
+                TypeIn(f, "TbxCUST_PO_NO", "T04PO", True)
+                Click(f, "BtnAdd")
+                TypeIn(f, "LuePartCode", "T04P", True)
+                Assert.Equal("1.0X600XCOIL", DirectCast(Field(f, "TbxSize"), Control).Text)
+                ' The default job type (SelectedValue = 3, a number) finds no text code under Mono: picked.
+                DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = "2"
+                TypeIn(f, "TbxDeliPC", "10")
+                TypeIn(f, "TbxDeliWT", "1000")
+                TypePallet(f, "TbxPalleteNoSearch", "T04COIL")
+                Assert.Equal("T04PUR", DirectCast(Field(f, "TbxPONo"), Control).Text)
+                TypeIn(f, "TbxUsePC", "1")
+                TypeIn(f, "TbxUseWT", "5000")
+                Click(f, "BtnAdd")
+                Click(f, "BtnAdd")
+                CallByName(Field(f, "GridView1"), "FocusedRowHandle", CallType.Let, 1)
+                TypeIn(f, "TbxRemark", "T04 LINE 2")
+                Click(f, "BtnUpdateRow")
+                Click(f, "BtnSave")
+            End Sub)
+            Assert.Equal({"Please Select [Item] before Add.", "Data Save Completed."}, msgs)
+            Dim lines = Sql("SELECT JOB_NO, JOB_TYPE, SALE_TYPE, DELIVERY_TYPE, MAT_NO, REMARK FROM CS_ORDER_SHEET WHERE CUST_PO_NO = 'T04PO' ORDER BY JOB_NO")
+            Assert.Equal(2, lines.Rows.Count)
+            Assert.Equal({"1", "2", "4", "1", "T04COIL", ""}, lines.Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray())
+            Assert.Equal("T04 LINE 2", lines.Rows(1)("REMARK").ToString())
+
+            Dim shown As Integer = -1
+            WithScreen(Of FenvoRix.CSSMOS)("NavCSSOS", Sub(f)
+                TypeIn(f, "TbxCUST_PO_NO", "T04PO", True)
+                shown = DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count
+            End Sub)
+            Assert.Equal(2, shown)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Order entry CSSOS: nothing in the program opens it (NavCSSOS opens CSSMOS), so the test shows it
+    ' itself. Two jobs of the customer P/O are entered with their coil (cost from its unit price);
+    ' a job number used twice is refused; saved, the P/O shows both again, and Clear empties the screen.
+    <Fact>
+    Public Sub CSSOS_EntersAndSavesJobsOfCustomerPO()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            AddCustomerPO()
+            Sql("UPDATE CS_MOTHER_COIL SET IN_NO = 'T04PUR', LOT_NO = '1', UNIT_PRICE_THB = 30 WHERE MAT_NO = 'T04COIL'")
+            Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, SPEC, SIZE) VALUES ('T04PUR', 1, 'T04SPEC', '1.0X600XCOIL')")
+            SyncLock Ui.Messages
+                Ui.Messages.Clear()
+            End SyncLock
+            Dim cost As String = Nothing, shown As Integer = -1, cleared As Integer = -1
+            Ui.Run(Sub()
+                       Dim f As New FenvoRix.CSSOS
+                       f.Show()
+                       Try
+                           ' The P/O is loaded as the focus moves on to the job number.
+                           TypeIn(f, "TbxCUST_PO_NO", "T04PO")
+                           DirectCast(Field(f, "TbxJobNo"), Control).Focus()
+                           TypeIn(f, "TbxJobNo", "1")
+                           TypeIn(f, "CboPartCode", "T04P", True)
+                           TypeIn(f, "CboProcess", "Process")
+                           TypeIn(f, "CboDelivery", "Keep As Material")
+                           TypeIn(f, "TbxQty", "1")
+                           TypeIn(f, "TbxWt", "1000", True)
+                           TypeIn(f, "TbxPONo", "T04PUR", True)
+                           TypeIn(f, "LueLotNo", "1", True)
+                           TypeIn(f, "CboMatNo", "T04COIL", True)
+                           TypeIn(f, "TbxSellPrice", "40000", True)
+                           cost = DirectCast(Field(f, "TbxMatCost"), Control).Text & "/" & DirectCast(Field(f, "TbxRawProfit"), Control).Text
+                           Click(f, "BtnAdd")
+                           Click(f, "BtnAdd")
+                           TypeIn(f, "TbxJobNo", "2")
+                           Click(f, "BtnAdd")
+                           Click(f, "BtnSave")
+                       Finally
+                           f.Close()
+                       End Try
+                       f = New FenvoRix.CSSOS
+                       f.Show()
+                       Try
+                           TypeIn(f, "TbxCUST_PO_NO", "T04PO", True)
+                           shown = DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count
+                           Click(f, "BtnClear")
+                           cleared = DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count
+                       Finally
+                           f.Close()
+                       End Try
+                   End Sub)
+            SyncLock Ui.Messages
+                Assert.Equal({"This [Job No.] Was Aready Use.", "Data Save Completed."}, Ui.Messages.ToArray())
+            End SyncLock
+            Assert.Equal("30000/10000", cost.Replace(",", "").Replace(".00", ""))
+            Dim lines = Sql("SELECT JOB_NO, PROCESS, DELIVERY, MAT_NO, MAT_LOT_NO, MAT_COST FROM CS_SALE_ORDER WHERE CUST_PO_NO = 'T04PO' ORDER BY JOB_NO")
+            Assert.Equal(2, lines.Rows.Count)
+            Assert.Equal({"1", "Process", "Keep As Material", "T04COIL", "1", "30000"}, lines.Rows(0).ItemArray.Select(Function(v) If(TypeOf v Is Decimal, Val(v).ToString(), v.ToString())).ToArray())
+            Assert.Equal(2, shown)
+            Assert.Equal(0, cleared)
         Finally
             CleanUp()
         End Try
