@@ -85,16 +85,16 @@ Public Class Part4OrderTests
         End SyncLock
     End Function
 
-    Private Shared Function Field(f As Form, name As String) As Object
+    Private Shared Function Field(f As Object, name As String) As Object
         Return f.GetType().GetField("_" & name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
     End Function
 
     ' OnClick rather than PerformClick: buttons on a closed popup (the plan search) are not visible.
-    Private Shared Sub Click(f As Form, button As String)
+    Private Shared Sub Click(f As Object, button As String)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, button), {EventArgs.Empty})
     End Sub
 
-    Private Shared Sub TypeIn(f As Form, box As String, text As String, Optional leave As Boolean = False)
+    Private Shared Sub TypeIn(f As Object, box As String, text As String, Optional leave As Boolean = False)
         Dim c = DirectCast(Field(f, box), Control)
         c.Text = text
         If leave Then GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
@@ -610,6 +610,61 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
+    ' Order sheet: the pallet search of the packing tab lists the customer's coils in stock by spec;
+    ' the row picked (Enter in the list) becomes the job's pallet, its remain shown.
+    <Fact>
+    Public Sub CSSMOS2_PalletSearchPicksCustomersCoil()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Sql("UPDATE CS_MOTHER_COIL SET CUST_CODE = 'T04C', IN_DATE = '2020-01-01' WHERE MAT_NO = 'T04COIL'")
+            Dim found As String() = Nothing, remain As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                TypeIn(f, "TbxOrderCustCode", "T04C", True)
+                DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = "3"
+                Dim search = Field(f, "Pack_TbxPalleteNo")
+                TypeIn(search, "TbxSpec", "T04SPEC")
+                Click(search, "BtnSearch")
+                Dim grid = DirectCast(Field(search, "GridControl1"), Control)
+                found = DirectCast(CallByName(grid, "DataSource", CallType.Get), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("PALLETE_NO").ToString()).ToArray()
+                ' The row clicked puts its pallet in the box; Enter takes it.
+                TypeIn(search, "PopUpTextBox", found(0))
+                GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New KeyEventArgs(Keys.Enter)})
+                remain = DirectCast(Field(f, "Pack_TbxMatRemainQty"), Control).Text
+            End Sub)
+            Assert.Empty(msgs)
+            Assert.Equal({"T04COIL"}, found)
+            Assert.Equal("1", remain)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    ' Order sheet: View shows the order sheet report (CSSMOS_Report) of all its jobs.
+    <Fact>
+    Public Sub CSSMOS2_ViewOrderSheet()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, SALE_TYPE, DELIVERY_TYPE, CUST_CODE, CUST_NAME, PALLETE_NO, USE_PC, USE_WT) " & _
+                "VALUES ('T04OS5', '1', '3', '4', '1', 'T04C', 'T04 CUSTOMER', 'T04COIL', 1, 2500), ('T04OS5', '2', '4', '4', '2', 'T04C', 'T04 CUSTOMER', 'T04COIL', 1, 2500)")
+            Dim page As String = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                TypeIn(f, "TbxORDER_SHEET_NO", "T04OS5", True)
+                Click(f, "BtnView")
+                page = Viewer(f, "ReportViewerMini1")
+            End Sub)
+            Assert.Empty(msgs)
+            For Each shown In {"CSSMOS_Report", "OdertSheetNo = T04OS5", "JobNoFrom = 1", "JobNoTo = 2"}
+                Assert.Contains(shown, page)
+            Next
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
     ' Plan: the search lists the unplanned cutting order with its item totals.
     <Fact>
     Public Sub CS_PLAN_SearchListsUnplannedCuttingOrder()
@@ -679,17 +734,45 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
-    ' Plan: View shows the plan report of machine, date and shift without an error.
+    ' Plan: View shows the plan report (JOB_PLANNING_report) of machine, date and shift.
     <Fact>
     Public Sub CS_PLAN_ViewReport()
         Connect()
+        Dim page As String = Nothing
         Dim msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
             TypeIn(f, "CboCutMachine", "T04MC")
             TypeIn(f, "CboShift", "D")
             TypeIn(f, "TbxPlanDate", "5/1/2099")
             Click(f, "BtnView")
+            page = Viewer(f, "ReportViewerMini1")
         End Sub)
         Assert.Empty(msgs)
+        For Each shown In {"JOB_PLANNING_report", "MC_CODE = T04MC", "SHIFT = D", "PLAN_DATE = 2099"}
+            Assert.Contains(shown, page)
+        Next
+    End Sub
+
+    ' Material requirement sheet (CS_MRS_Report, screen CSR001C, its MainMenu1 link hidden: the test
+    ' clicks it): the plan of machine, date and shift is shown; without a plan date it is refused.
+    <Fact>
+    Public Sub CS_MRS_ReportOfPlanIsShown()
+        Connect()
+        Dim pages As New List(Of String)
+        Dim msgs = WithScreen(Of FenvoRix.CSR001C)("NavCSR001C", Sub(f)
+            Dim grid = DirectCast(DirectCast(Ui.Find(f, "GridParameter"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            grid.SetRowCellValue(0, "Default", "T04MC")
+            grid.SetRowCellValue(2, "Default", "DAY")
+            Ui.Click(f, "BtnViewReport")
+            pages.Add(Ui.Find(f, "CrystalReportViewer1").Text)
+            grid.SetRowCellValue(1, "Default", "05012099")
+            Ui.Click(f, "BtnViewReport")
+            pages.Add(Ui.Find(f, "CrystalReportViewer1").Text)
+        End Sub)
+        Assert.Equal({" Require Field : Plan Date"}, msgs)
+        Assert.Equal("", pages(0))
+        For Each shown In {"CS_MRS_Report", "McCode = T04MC", "PlanDate = 2099-01-05", "Shift = DAY"}
+            Assert.Contains(shown, pages(1))
+        Next
     End Sub
 
     ' Plan: saving without a shift is refused and nothing is written.
