@@ -734,6 +734,55 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
+    ' Plan: a cutting order's job and a booked row are added, the booking moved up and both saved in
+    ' that order; the job is then refused on another plan of the date and leaves the search.
+    <Fact>
+    Public Sub CS_PLAN_PlansCuttingOrderJobOnceAndKeepsOrder()
+        Connect()
+        CleanUp()
+        Try
+            AddCuttingOrder("T04OS1")
+            Dim msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+                TypeIn(f, "CboCutMachine", "T04MC")
+                TypeIn(f, "CboShift", "D")
+                TypeIn(f, "TbxPlanDate", "5/1/2099")
+                TypeIn(f, "TbxOrderSheetNo", "T04OS1", True)
+                TypeIn(f, "CboJobNo", "1", True)
+                TypeIn(f, "TbxShift", "DAY")
+                TypeIn(f, "TbxPlanHours", "3")
+                Click(f, "BtnAdd")
+                TypeIn(f, "TbxOrderSheetNo", "")
+                TypeIn(f, "CboJobNo", "")
+                TypeIn(f, "TbxOrderSheetNoSpecial", "T04BOOK")
+                TypeIn(f, "TbxJobNoSpecial", "1")
+                TypeIn(f, "TbxPlanHours", "1")
+                Click(f, "BtnAdd")
+                CallByName(Field(f, "GridView1"), "FocusedRowHandle", CallType.Let, 1)
+                Click(f, "BtnMoveUp")
+                Click(f, "BtnSave")
+            End Sub)
+            Assert.Equal({"Data Save Completed."}, msgs)
+            Dim saved = Sql("SELECT ORDER_SHEET_NO, PALLETE_NO FROM CS_PLANNING WHERE MC_CODE = 'T04MC' ORDER BY ITEM")
+            Assert.Equal({"T04BOOK", "T04OS1"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToArray())
+
+            Dim rows As DataTable = Nothing
+            msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+                TypeIn(f, "CboCutMachine", "T04MC2")
+                TypeIn(f, "TbxPlanDate", "5/1/2099")
+                TypeIn(f, "TbxOrderSheetNo", "T04OS1", True)
+                TypeIn(f, "CboJobNo", "1", True)
+                TypeIn(f, "CboSearchMachine", "T04MC")
+                Click(f, "BtnSearch")
+                rows = DirectCast(Field(f, "DataTable8"), DataTable).Copy()
+            End Sub)
+            Assert.Single(msgs)
+            Assert.StartsWith("Order shet no. T04OS1 job no. 1 was already planned on T04MC", msgs(0))
+            Assert.Empty(rows.Select("ORDER_SHEET_NO = 'T04OS1'"))
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
     ' Plan: View shows the plan report (JOB_PLANNING_report) of machine, date and shift.
     <Fact>
     Public Sub CS_PLAN_ViewReport()
