@@ -2,9 +2,11 @@ Imports System.IO
 Imports System.Reflection
 Imports DevExpress.XtraNavBar
 
-' Part 4: production plan (CS_PLAN), cutting order (CSCTO) and make order sheet (CSSMOS2), each opened
-' by its link on MainMenu1 and driven as a user does. Needs MariaDB with db/ loaded, the SQL Server
-' replacement on 127.0.0.1:1433 and a display. Test rows use keys starting with T04 and are removed.
+' Part 4: production plan (CS_PLAN), cutting order (CSCTO), make order sheet (CSSMOS2) and the older
+' order sheets (CSSMOS, CSSOS), each opened by its link on MainMenu1 (CSSMOS: by its link's handler,
+' the link being in no group; CSSOS: shown by the test, nothing opens it) and driven as a user does.
+' Needs MariaDB with db/ loaded, the SQL Server replacement on 127.0.0.1:1433 and a display. Test rows
+' use keys starting with T04 and are removed.
 <Collection("Configuration")>
 Public Class Part4OrderTests
 
@@ -54,7 +56,7 @@ Public Class Part4OrderTests
         Sql("DELETE FROM CS_TEMP_MATERIAL WHERE CUST_CODE = 'T04C'")
         Sql("DELETE FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T04%'")
-        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T04%'")
+        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO LIKE 'T04%' OR ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_TEMP_MATERIAL WHERE TEMP_MAT_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_MOTHER_COIL WHERE MAT_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_MATERIAL WHERE MAT_CODE LIKE 'T04%'")
