@@ -621,6 +621,41 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
+    ' Order sheet: a job with an issued cutting order is not removed, nor a job whose temporary
+    ' material a later job uses (ORDER_SHEET_CHECK); both stay.
+    <Fact>
+    Public Sub CSSMOS2_IssuedOrUsedJobIsNotRemoved()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, SALE_TYPE, DELIVERY_TYPE, CUST_CODE, CUST_NAME, PALLETE_NO, USE_PC, USE_WT) " & _
+                "VALUES ('T04OS6', '1', '1', '4', '1', 'T04C', 'T04 CUSTOMER', 'T04COIL', 1, 5000), ('T04OS6', '2', '2', '4', '1', 'T04C', 'T04 CUSTOMER', 'T04TM6', 1, 2400)")
+            Sql("INSERT INTO CS_TEMP_MATERIAL (TEMP_MAT_NO, ORDER_SHEET_NO, JOB_NO, MAT_CODE, MAT_SPEC, MAT_SIZE, REMAIN_QTY, REMAIN_WT, CUST_CODE) " & _
+                "VALUES ('T04TM6', 'T04OS6', '1', 'T04M', 'T04SPEC', '1.0X600XCOIL', 1, 2400, 'T04C')")
+            Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE, PALLETE_NO) VALUES ('T04OS6', '2', 'T04MC', 'T04TM6')")
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim msgs As String()
+            Try
+                msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                    TypeIn(f, "TbxORDER_SHEET_NO", "T04OS6", True)
+                    For Each picked In {1, 0}
+                        CallByName(Field(f, "GridView1"), "FocusedRowHandle", CallType.Let, picked)
+                        TypeIn(f, "TbxJobNo", CStr(picked + 1))
+                        Click(f, "BtnDel")
+                    Next
+                End Sub)
+            Finally
+                Ui.MessageAnswer = DialogResult.OK
+            End Try
+            Assert.Equal({"This Job was already Issued CUTTING. Cannot EDIT or REMOVE.", "This Job Cannot Remove. (Material of this job is used by job 2)"},
+                         msgs.Where(Function(m) Not m.StartsWith("There's Temp Mat remain")).ToArray())
+            Assert.Equal(2, Sql("SELECT 1 FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = 'T04OS6'").Rows.Count)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
     ' Order sheet: the pallet search of the packing tab lists the customer's coils in stock by spec;
     ' the row picked (Enter in the list) becomes the job's pallet, its remain shown.
     <Fact>
