@@ -183,14 +183,16 @@ Public Class Part4OrderTests
         Return DirectCast(Field(f, mini), Control).Controls.Find("CrystalReportViewer1", True)(0).Text
     End Function
 
-    ' Cutting order of a cut job: its item (10 sheets to deliver) is set in two packs and saved; the
-    ' cutting order is shown in both layouts (VIEW REPORT of each tab).
+    ' Cutting order of a cut job: its item (10 sheets to deliver) is set in three packs, reset, set in
+    ' two, the second given the customer's P/O item, and saved; the cutting order is shown in both
+    ' layouts (VIEW REPORT of each tab).
     <Fact>
     Public Sub CSCTO_SaveAndViewCutCuttingOrder()
         Connect()
         CleanUp()
         Try
             AddCoil()
+            AddCustomerPO()
             Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT) VALUES ('T04OS4', '1', '2', 'T04C', 'T04COIL', 1, 5000)")
             Sql("INSERT INTO CS_ORDER_SHEET_CUT_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, RESULT_TYPE, SIZE, GAIN_PC, GAIN_WT, DELI_PC, DELI_WT) " & _
                 "VALUES ('T04OS4', '1', 1, 'CFG', '1.0X600X1200', 10, 600, 10, 600)")
@@ -200,16 +202,24 @@ Public Class Part4OrderTests
                 TypeIn(f, "CboJobNo", "1", True)
                 Assert.Equal("Cut", DirectCast(Field(f, "TbxJobType"), Control).Text)
                 TypeIn(f, "CboCutMachine", "T04MC")
+                CallByName(Field(f, "SpnPack"), "EditValue", CallType.Let, 3)
+                Click(f, "BtnSetPack")
+                Click(f, "BtnReset")
                 CallByName(Field(f, "SpnPack"), "EditValue", CallType.Let, 2)
                 Click(f, "BtnSetPack")
+                ' The second pack goes to the customer's P/O item.
+                CallByName(Field(f, "GridView2"), "FocusedRowHandle", CallType.Let, 1)
+                TypeIn(f, "CboCustPoNo", "T04PO", True)
+                TypeIn(f, "LuePartCode", "T04P")
+                Click(f, "BtnUpdateRow")
                 Click(f, "BtnSave")
                 Click(f, "BtnView")
                 Click(f, "BtnView2")
                 pages = {Viewer(f, "ReportViewerMini1"), Viewer(f, "ReportViewerMini2")}
             End Sub)
             Assert.Equal({"Data Save Completed."}, msgs)
-            Dim packs = Sql("SELECT QTY, WT FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = 'T04OS4' ORDER BY ITEM")
-            Assert.Equal({"5/300", "5/300"}, packs.Rows.Cast(Of DataRow)().Select(Function(r) Val(r(0)) & "/" & Val(r(1))).ToArray())
+            Dim packs = Sql("SELECT QTY, WT, CUST_PO_NO, PART_CODE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO = 'T04OS4' ORDER BY ITEM")
+            Assert.Equal({"5/300//", "5/300/T04PO/T04P"}, packs.Rows.Cast(Of DataRow)().Select(Function(r) Val(r(0)) & "/" & Val(r(1)) & "/" & r(2).ToString() & "/" & r(3).ToString()).ToArray())
             Assert.Contains("CSCTO_CUT_Report", pages(0))
             Assert.Contains("CSCTO_CUT2_Report", pages(1))
             For Each page In pages
