@@ -11,10 +11,10 @@ INSERT INTO CS_JOB_TYPE (TYPE_ID, JOB_TYPE)
   WHERE NOT EXISTS (SELECT 1 FROM CS_JOB_TYPE J WHERE J.TYPE_ID = T.TYPE_ID);
 
 -- Sale and delivery types of an order sheet (CSSMOS2/CSSMOS combos). CSSMOS2 selects sale type 4 by
--- default (SelectedValue = 4, a number: TYPE_ID is INT); the delivery types are the two choices CSSOS
+-- default; the delivery types are the two choices CSSOS
 -- offers for an order line ("Keep As Material", "Delivery to Others"), the first selected by default.
-INSERT INTO CS_SALE_TYPE (TYPE_ID, SALE_TYPE) SELECT 4, 'Sale' FROM DUAL
-  WHERE NOT EXISTS (SELECT 1 FROM CS_SALE_TYPE WHERE TYPE_ID = 4);
+INSERT INTO CS_SALE_TYPE (TYPE_ID, SALE_TYPE) SELECT '4', 'Sale' FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM CS_SALE_TYPE WHERE TYPE_ID = '4');
 INSERT INTO CS_DELIVERY_TYPE (TYPE_ID, DELIVERY_TYPE)
   SELECT T.TYPE_ID, T.DELIVERY_TYPE FROM (SELECT '1' TYPE_ID, 'Keep As Material' DELIVERY_TYPE
     UNION ALL SELECT '2', 'Delivery to Others') T

@@ -41,8 +41,8 @@ Partial Public Class CSSMOS
         ' Dropping the data source as well as the text leaves no part codes listed until a new
         ' source is set.
         LuePartCode.Properties.DataSource = Nothing
-        CboJobType.SelectedValue = 3
-        CboSaleType.SelectedValue = 4
+        CboJobType.SelectedValue = "3"
+        CboSaleType.SelectedValue = "4"
         CboDeliveryType.SelectedIndex = 0
         ClearPartCodeDetail()
         TbxGainPC.Text = ""

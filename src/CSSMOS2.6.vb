@@ -402,8 +402,8 @@ Partial Public Class CSSMOS2
 
         ' Setting SelectedValue raises SelectedIndexChanged only if the index actually changes, so
         ' the Slit tab is also shown directly below.
-        CboJobType.SelectedValue = 1
-        CboSaleType.SelectedValue = 4
+        CboJobType.SelectedValue = "1"
+        CboSaleType.SelectedValue = "4"
         XtabSlit.PageVisible = True
 
         XtraTabControl1.SelectedTabPage = XtabSlit

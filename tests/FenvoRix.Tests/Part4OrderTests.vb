@@ -313,11 +313,8 @@ Public Class Part4OrderTests
             Dim sheet As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
                 TypeIn(f, "TbxOrderCustCode", "T04C", True)
-                ' The screen opens on sale type 4 and the first delivery type. The job type is picked:
-                ' its default (SelectedValue = 1, a number) finds no text code under Mono.
-                Assert.Equal(4, DirectCast(Field(f, "CboSaleType"), ComboBox).SelectedValue)
-                Assert.Equal("1", DirectCast(Field(f, "CboDeliveryType"), ComboBox).SelectedValue)
-                DirectCast(Field(f, "CboJobType"), ComboBox).SelectedValue = "1"
+                ' The screen opens on the slit job, sale type 4 and the first delivery type.
+                Assert.Equal({"1", "4", "1"}, {"CboJobType", "CboSaleType", "CboDeliveryType"}.Select(Function(c) DirectCast(Field(f, c), ComboBox).SelectedValue).ToArray())
                 TypePallet(f, "Slit_TbxPalleteNoSearch", "T04COIL")
                 TypeIn(f, "Slit_TbxUseQty", "1", True)
                 Dim item = Field(f, "SlitResultItem1")
@@ -454,10 +451,8 @@ Public Class Part4OrderTests
                 Click(f, "BtnUpdateRow")
             End Sub)
             Assert.Contains("Data Save Completed.", msgs)
-            ' (The sale type is not checked: picking the job sets it by its text code, which Mono's combo
-            ' does not match with the numeric TYPE_ID, so it is sent empty.)
             row = Job(sheet)
-            Assert.Equal({"3", "T04 UPDATED"}, {row("JOB_TYPE").ToString(), row("REMARK").ToString()})
+            Assert.Equal({"3", "4", "T04 UPDATED"}, {row("JOB_TYPE").ToString(), row("SALE_TYPE").ToString(), row("REMARK").ToString()})
             Assert.Equal(0D, CoilRemainQty())
         Finally
             CleanUp()
