@@ -105,6 +105,8 @@ Public Class Part56ResultTests
         Dim rpt As Object = Nothing
         Dim onShown As Action(Of Form) = Nothing
         onShown = Sub(p)
+                      ' A watch left from a preview already taken lets a later one be.
+                      If rpt IsNot Nothing Then Return
                       If p.GetType().Name = "ReportPreviewForm" Then
                           rpt = p.GetType().GetField("_report", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(p)
                           p.Close()

@@ -361,12 +361,14 @@ Public Class Part7ProductionTests
         Dim clicked As Boolean = False
         Dim onShown As Action(Of Form) = Nothing
         onShown = Sub(shown)
+                      ' Once the click has returned, the watch is spent (a later preview is another's).
+                      If clicked Then Return
                       ' The screen itself is seen first on every tick, so the preview is looked for among all forms.
                       Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
                       If p IsNot Nothing Then
                           text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
                           p.Close()
-                      ElseIf Not clicked Then
+                      Else
                           Ui.WhenShown(Of Form)(onShown)
                       End If
                   End Sub

@@ -116,10 +116,11 @@ Public Class Part910ScrapStockTests
         Dim shown As String = Nothing, clicked As Boolean
         Dim answer As Action(Of Form) = Nothing
         answer = Sub(p)
+                     If clicked Then Return
                      If p.GetType().Name = "ReportPreviewForm" Then
                          shown = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
                          p.Close()
-                     ElseIf Not clicked Then
+                     Else
                          Ui.WhenShown(Of Form)(answer)
                      End If
                  End Sub

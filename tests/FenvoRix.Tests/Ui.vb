@@ -91,6 +91,15 @@ Public Module Ui
             Pending.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic),
                 Sub(f)
                     Dim dialog = f.GetType().GetField("owner", hidden).GetValue(f)
+                    ' The file list makes picture thumbnails on a thread of its own, which fails (and ends
+                    ' the process) if the dialog closes under it: stop it and let its last call through.
+                    Dim files = GetType(FileDialog).GetField("mwfFileView", hidden).GetValue(dialog)
+                    files.GetType().GetMethod("StopThumbnailCreation", hidden).Invoke(files, Nothing)
+                    Dim settled = DateTime.Now.AddMilliseconds(300)
+                    While DateTime.Now < settled
+                        Application.DoEvents()
+                        Thread.Sleep(10)
+                    End While
                     DirectCast(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = fileName
                     DirectCast(GetType(FileDialog).GetField("openSaveButton", hidden).GetValue(dialog), Button).PerformClick()
                 End Sub))
