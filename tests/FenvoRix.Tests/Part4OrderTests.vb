@@ -231,37 +231,6 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
-    ' Clicks the button and returns the title and page label of the preview it opens (closed again).
-    Private Shared Function Preview(f As Form, button As String) As String
-        Dim text As String = Nothing
-        Dim clicked As Boolean = False
-        Dim onShown As Action(Of Form) = Nothing
-        onShown = Sub(shown)
-                      ' Once the click has returned, the watch is spent (a later preview is another's).
-                      If clicked Then Return
-                      Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
-                      If p IsNot Nothing Then
-                          text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
-                          p.Close()
-                      Else
-                          Ui.WhenShown(Of Form)(onShown)
-                      End If
-                  End Sub
-        Ui.WhenShown(Of Form)(onShown)
-        Try
-            Click(f, button)
-        Finally
-            clicked = True
-        End Try
-        ' A preview shown without waiting (ShowPreview) is still open here.
-        Dim open = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
-        If open IsNot Nothing Then
-            text = open.Text & " " & open.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
-            open.Close()
-        End If
-        Return text
-    End Function
-
     ' Cutting order: the labels of a slit job preview its temporary material, its temporary F/G pack,
     ' the pack's coil (normal and 2D) and the scrap and scrap-return labels of its coil.
     <Fact>
@@ -281,7 +250,7 @@ Public Class Part4OrderTests
                 TypeIn(f, "TbxOrderSheetNo", "T04OS2", True)
                 TypeIn(f, "CboJobNo", "1", True)
                 For Each button In {"BtnPreview1", "BtnPreview1A4", "BtnPreview2", "BtnPreview2A4", "BtnPreview3", "BtnPrintCoilLabel2D", "SimpleButton1", "SimpleButton2"}
-                    shown.Add(Preview(f, button))
+                    shown.Add(Ui.Preview(Sub() Click(f, button)))
                 Next
             End Sub)
             Assert.Empty(msgs)

@@ -355,40 +355,6 @@ Public Class Part7ProductionTests
         RemoveRows()
     End Sub
 
-    ' Clicks the button and returns the preview's title and page label; the preview is closed.
-    Private Shared Function Preview(f As Form, button As String) As String
-        Dim text As String = Nothing
-        Dim clicked As Boolean = False
-        Dim onShown As Action(Of Form) = Nothing
-        onShown = Sub(shown)
-                      ' Once the click has returned, the watch is spent (a later preview is another's).
-                      If clicked Then Return
-                      ' The screen itself is seen first on every tick, so the preview is looked for among all forms.
-                      Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
-                      If p IsNot Nothing Then
-                          text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
-                          p.Close()
-                      Else
-                          Ui.WhenShown(Of Form)(onShown)
-                      End If
-                  End Sub
-        Ui.WhenShown(Of Form)(onShown)
-        Ui.Run(Sub()
-                   Try
-                       Click(f, button)
-                   Finally
-                       clicked = True
-                   End Try
-                   ' A preview shown without waiting (ShowPreview) is still open here.
-                   Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
-                   If p IsNot Nothing Then
-                       text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
-                       p.Close()
-                   End If
-               End Sub)
-        Return text
-    End Function
-
     ' The pack label previews one page per pack of the range; a range with no pack previews nothing.
     <Fact>
     Public Sub CSR030B_PackLabelPreviewHasAPagePerPackOfTheRange()

@@ -9,6 +9,7 @@ Imports System.Threading
 ''' </summary>
 Public Module Ui
     Private Started As Boolean
+    Private UiThread As Thread
     Private Stopping As Boolean
     Private ReadOnly Queue As New System.Collections.Concurrent.ConcurrentQueue(Of Action)
     Private ReadOnly Pending As New List(Of KeyValuePair(Of Type, Action(Of Form)))
@@ -42,6 +43,7 @@ Public Module Ui
                                     Thread.Sleep(10)
                                 Loop
                             End Sub)
+        UiThread = t
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
@@ -145,6 +147,43 @@ Public Module Ui
     Public Sub Click(f As Form, name As String)
         DirectCast(Find(f, name), IButtonControl).PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' Clicks a button that previews a label report, as the user does; gives back the preview's title
+    ''' and page label, and closes it. A preview shown modally is taken while it shows; one shown
+    ''' without waiting is still open after the click.
+    ''' </summary>
+    Public Function Preview(f As Form, button As String) As String
+        Return Preview(Sub() Click(f, button))
+    End Function
+
+    ''' <summary>The same, for a click made otherwise.</summary>
+    Public Function Preview(click As Action) As String
+        If Thread.CurrentThread IsNot UiThread Then Return [Get](Function() Preview(click))
+        Dim text As String = Nothing
+        Dim clicked As Boolean = False
+        Dim take = Function()
+                       Dim p = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = "ReportPreviewForm" AndAlso o.Visible)
+                       If p Is Nothing Then Return False
+                       text = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
+                       p.Close()
+                       Return True
+                   End Function
+        Dim onShown As Action(Of Form) = Nothing
+        onShown = Sub(shown)
+                      ' Once the click has returned, the watch is spent (a later preview is another's).
+                      If clicked Then Return
+                      If Not take() Then WhenShown(Of Form)(onShown)
+                  End Sub
+        WhenShown(Of Form)(onShown)
+        Try
+            click()
+        Finally
+            clicked = True
+        End Try
+        take()
+        Return text
+    End Function
 
     ''' <summary>Waits until the condition holds on the UI thread, or fails after the timeout.</summary>
     Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 20)
