@@ -41,18 +41,6 @@ Public Class Part1MasterTests
         End SyncLock
     End Function
 
-    ' Clicks the export button, answers its file dialog with a new .xls file and returns the file's
-    ' text.
-    Private Shared Function ExportText(f As Form, button As String) As String
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T01" & f.Name & ".xls")
-        IO.File.Delete(file)
-        Ui.AnswerFileDialog(file)
-        Click(f, button)
-        Dim content = System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file))
-        IO.File.Delete(file)
-        Return content
-    End Function
-
     ' Clicks the screen's MainMenu1 link, runs the job on the open screen and closes it; the link is
     ' off while the screen is open and on again after it closed.
     Private Shared Sub WithScreen(linkName As String, job As Action(Of Form))
@@ -195,7 +183,7 @@ Public Class Part1MasterTests
                                        Click(f, "BtnList")
                                        Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
                                        listed = CStr(dt.Select("SUP_CODE = 'T01SUP'").Single()("NAME_ENG"))
-                                       exported = ExportText(f, "BtnExcel")
+                                       exported = Ui.Exported(f, "BtnExcel")
                                    End Sub)
             Assert.Equal("T01 STEEL", listed)
             Assert.Contains("T01 STEEL", exported)
@@ -399,7 +387,7 @@ Public Class Part1MasterTests
                                        Click(f, "btnView")
                                        Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
                                        found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PALLETE_NO")).StartsWith("T01")).Select(Function(r) CStr(r("CUT_MACHINE") & " " & r("PALLETE_NO") & " " & r("MAT_SPEC") & " " & r("MAKER_CODE") & " " & CDec(r("PROCESS_WT")).ToString("0.##"))).ToArray()
-                                       exported = ExportText(f, "BtnToExcel")
+                                       exported = Ui.Exported(f, "BtnToExcel")
                                        shown = Messages()
                                    End Sub)
             Assert.Equal({"Please input [begin date]"}, refused)
@@ -449,7 +437,7 @@ Public Class Part1MasterTests
                                        shown = Messages()
                                        Dim dt = DirectCast(f.GetType().GetProperty("DataTable1", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(f), DataTable)
                                        found = dt.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("PART_CODE")).StartsWith("T01")).Select(Function(r) CStr(r("PART_CODE") & " " & r("CUST_CODE") & " " & r("MAT_SPEC") & " " & r("PART_NAME"))).ToArray()
-                                       exported = ExportText(f, "BtnToExcel")
+                                       exported = Ui.Exported(f, "BtnToExcel")
                                    End Sub)
             Assert.Empty(shown)
             Assert.Equal({"T01PART1 T01 T01SPEC T01 BRACKET"}, found)

@@ -310,13 +310,8 @@ Public Class Part2PurchaseTests
     ' Answers the file dialog that the button opens with a new .xls file and returns the file's
     ' text, after the message the export shows.
     Private Shared Function ExportedText(f As Form, button As String, expectMessage As String) As String
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T02" & f.Name & ".xls")
-        IO.File.Delete(file)
-        Ui.AnswerFileDialog(file)
-        Ui.Run(Sub() Click(f, button))
+        Dim content = Ui.Exported(f, button)
         Assert.Equal(expectMessage, Messages())
-        Dim content = System.Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(file))
-        IO.File.Delete(file)
         Return content
     End Function
 

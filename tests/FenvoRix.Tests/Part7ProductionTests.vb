@@ -76,19 +76,10 @@ Public Class Part7ProductionTests
     End Function
 
     ' Exports through the button, the save dialog answered with a new file; returns the file's cells.
-    Private Shared Function Export(f As Form, button As String) As String()
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "T07-" & Guid.NewGuid.ToString("N") & ".xls")
-        Ui.AnswerFileDialog(path)
-        Ui.Run(Sub() Click(f, button))
+    Private Shared Function Export(f As Form, button As String) As String
+        Dim cells = Ui.Exported(f, button)
         Assert.Contains("Export Completed.", Messages())
-        Try
-            Using s = IO.File.OpenRead(path)
-                Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(s).GetSheetAt(0)
-                Return (From r In Enumerable.Range(0, sheet.LastRowNum + 1) Let row = sheet.GetRow(r) Where row IsNot Nothing From c In row.Cells Select text = c.ToString()).ToArray()
-            End Using
-        Finally
-            IO.File.Delete(path)
-        End Try
+        Return cells
     End Function
 
     ' A job's machine times are saved, come back when the job is entered again, and Cancel removes them.

@@ -324,12 +324,8 @@ Public Class Part8DeliveryTests
         Assert.Equal("", Messages())
         Dim packs = Ui.Get(Function() f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("PACK_NO").ToString()).OrderBy(Function(x) x).ToArray())
         Assert.Equal({"T08P001", "T08P002"}, packs)
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T08CSSM001.xls")
-        IO.File.Delete(file)
-        Ui.AnswerFileDialog(file)
-        Ui.Run(Sub() Click(f, "BtnExcel"))
+        Assert.Contains("T08P002", Ui.Exported(f, "BtnExcel"))
         Assert.Equal("Export Completed.", Messages())
-        Assert.True(IO.File.ReadAllBytes(file).Length > 0)
     End Sub
 
     ' CSP29: without a from date the view is refused; the average scrap of a period is exported.
@@ -345,12 +341,8 @@ Public Class Part8DeliveryTests
                    Click(f, "BtnView")
                End Sub)
         Assert.Equal("", Messages())
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T08CSP29.xls")
-        IO.File.Delete(file)
-        Ui.AnswerFileDialog(file)
-        Ui.Run(Sub() Click(f, "BtnExcel"))
+        Assert.NotEmpty(Ui.Exported(f, "BtnExcel"))
         Assert.Equal("Export Completed.", Messages())
-        Assert.True(IO.File.ReadAllBytes(file).Length > 0)
     End Sub
 
     ' CSP30: the D/O master sheet of today lists the customer's D/O and prints it as a preview.

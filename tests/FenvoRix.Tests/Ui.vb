@@ -108,6 +108,30 @@ Public Module Ui
         End SyncLock
     End Sub
 
+    ''' <summary>
+    ''' Clicks an export button, answers its save dialog with a new file and gives back the text of the
+    ''' file's cells, a line each ("" when nothing was written); the file is removed again.
+    ''' </summary>
+    Public Function Exported(f As Form, button As String) As String
+        If Thread.CurrentThread IsNot UiThread Then Return [Get](Function() Exported(f, button))
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "export-" & Guid.NewGuid.ToString("N") & ".xls")
+        AnswerFileDialog(path)
+        Click(f, button)
+        ' An export refused before its dialog leaves no answer for a later one.
+        SyncLock Pending
+            Pending.RemoveAll(Function(p) p.Key Is GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic))
+        End SyncLock
+        If Not IO.File.Exists(path) Then Return ""
+        Try
+            Using s = IO.File.OpenRead(path)
+                Dim sheet = New NPOI.HSSF.UserModel.HSSFWorkbook(s).GetSheetAt(0)
+                Return String.Join(vbLf, From r In Enumerable.Range(0, sheet.LastRowNum + 1) Let row = sheet.GetRow(r) Where row IsNot Nothing From c In row.Cells Select text = c.ToString())
+            End Using
+        Finally
+            IO.File.Delete(path)
+        End Try
+    End Function
+
     ''' <summary>The program's default instance of a form (My.Forms), as its screens reach it.</summary>
     Public Function DefaultForm(Of T As Form)() As T
         Dim project = GetType(T).Assembly.GetType("FenvoRix.My.MyProject")
