@@ -246,7 +246,9 @@ END //
 
 -- Writes the coil of CSCHSTK6 (in_type 11) into CS_MOTHER_COIL of schema p_schema: a new MAT_NO from
 -- SEQ_MC_MATNO when p_mat_no is null, else the given coil is updated. The given values are copied into
--- a temporary row first so that one statement, run in the chosen schema, can read them.
+-- a temporary row first so that one statement, run in the chosen schema, can read them. The coil takes its
+-- material's spec, and a blank date or price is kept as SQL Server converts a blank ('' gives 1900-01-01
+-- and 0): a click on the coil's row reads them all back as text.
 CREATE OR REPLACE PROCEDURE P10_CSCHSTK6_WRITE(IN p_schema VARCHAR(100), IN p_mat_no VARCHAR(50), IN p_inputdate VARCHAR(200), IN p_checkstock_mat_no VARCHAR(200), IN p_po_no VARCHAR(200), IN p_lot_no VARCHAR(200), IN p_SUB_LOT_NO VARCHAR(200), IN p_order_no VARCHAR(200), IN p_contract_no VARCHAR(200), IN p_lc_no VARCHAR(200), IN p_maker_code VARCHAR(200), IN p_wl_date VARCHAR(200), IN p_mat_code VARCHAR(200), IN p_size_T VARCHAR(200), IN p_size_W VARCHAR(200), IN p_size_L VARCHAR(200), IN p_consign_flag VARCHAR(200), IN p_vssl_name VARCHAR(200), IN p_cert_no VARCHAR(200), IN p_cert_date VARCHAR(200), IN p_unit_price_thb VARCHAR(200), IN p_unit_price_usd VARCHAR(200), IN p_jis_no VARCHAR(200), IN p_import_type VARCHAR(200), IN p_user_id VARCHAR(200), IN p_coil_no01 VARCHAR(200), IN p_mat_no01 VARCHAR(200), IN p_heat_no01 VARCHAR(200), IN p_od01 VARCHAR(200), IN p_id01 VARCHAR(200), IN p_cust_code VARCHAR(200), IN p_in_qty01 VARCHAR(200), IN p_in_wt01 VARCHAR(200), IN p_st_area VARCHAR(200), IN p_grade01 VARCHAR(200), IN p_hrb01 VARCHAR(200), IN p_commodity VARCHAR(200),
     OUT p_OUT_MAT_NO VARCHAR(255))
 BEGIN
@@ -264,8 +266,9 @@ BEGIN
     CONTRACT_NO = p_contract_no,
     LC_NO = p_lc_no,
     MAKER_CODE = p_maker_code,
-    WL_DATE = NULLIF(p_wl_date, ''),
+    WL_DATE = IFNULL(NULLIF(p_wl_date, ''), '1900-01-01'),
     MAT_CODE = p_mat_code,
+    MAT_SPEC = (SELECT MAT_SPEC FROM CS_MATERIAL WHERE MAT_CODE = p_mat_code),
     T = NULLIF(p_size_T, ''),
     W = NULLIF(p_size_W, ''),
     L = p_size_L,
@@ -273,9 +276,9 @@ BEGIN
     CONSIGN_FLAG = NULLIF(p_consign_flag, ''),
     VSSL_NAME = p_vssl_name,
     CERT_NO = p_cert_no,
-    CERT_DATE = NULLIF(p_cert_date, ''),
-    UNIT_PRICE_THB = NULLIF(p_unit_price_thb, ''),
-    UNIT_PRICE_USD = NULLIF(p_unit_price_usd, ''),
+    CERT_DATE = IFNULL(NULLIF(p_cert_date, ''), '1900-01-01'),
+    UNIT_PRICE_THB = IFNULL(NULLIF(p_unit_price_thb, ''), 0),
+    UNIT_PRICE_USD = IFNULL(NULLIF(p_unit_price_usd, ''), 0),
     JIS_NO = p_jis_no,
     IMPORT_TYPE = p_import_type,
     COIL_NO = p_coil_no01,

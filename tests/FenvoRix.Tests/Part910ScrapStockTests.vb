@@ -150,6 +150,21 @@ Public Class Part910ScrapStockTests
         DirectCast(Field(f, button), IButtonControl).PerformClick()
     End Sub
 
+    ' A click on a grid row as the user does it: the grid takes the focus, the row's first cell becomes
+    ' current (the view's FocusedRowChanged) and the click reaches the view (its Click).
+    Private Shared Sub ClickRow(f As Form, grid As String, row As DataRow)
+        Dim view = DirectCast(DirectCast(Field(f, grid), DevExpress.XtraGrid.GridControl).MainView, GridView)
+        Dim cells = GridCells(DirectCast(Field(f, grid), Control))
+        cells.Focus()
+        cells.CurrentCell = cells.Rows(view.GetRowHandle(row.Table.Rows.IndexOf(row))).Cells(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cells, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function GridCells(c As Control) As DataGridView
+        If TypeOf c Is DataGridView Then Return DirectCast(c, DataGridView)
+        Return c.Controls.Cast(Of Control)().Select(Function(x) GridCells(x)).FirstOrDefault(Function(x) x IsNot Nothing)
+    End Function
+
     Private Shared Function Rows(f As Form, Optional name As String = "DataTable1") As DataTable
         Return DirectCast(Field(f, name), DataTable)
     End Function
@@ -792,27 +807,25 @@ Public Class Part910ScrapStockTests
         Sql("INSERT INTO CS_PLATING_ORDER (PPO_NO, PPO_DATE, CUST_CODE) VALUES ('T09PP1', NOW(), 'T09C')")
         Sql("INSERT INTO CS_PLATING_ITEM (PPO_NO, ITEM, MAT_NO, COST_AMOUNT) VALUES ('T09PP1', 1, 'T09C1', 100)")
         Try
-            Dim approved As String = Nothing
+            Dim approved As String = Nothing, page As String = Nothing, cancel As Boolean
             WithScreen(Of FenvoRix.CSP33)("NavCSP33", Sub(f)
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
-                                                          Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
-                                                          Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09PP1")
-                                                          Assert.True(i >= 0)
-                                                          ' A click on the row shows Approve; the grid gets no input focus under Xvfb, so
-                                                          ' the row is focused and the button shown here as that click does.
-                                                          view.FocusedRowHandle = view.GetRowHandle(i)
-                                                          DirectCast(Field(f, "BtnApprove"), Control).Visible = True
+                                                          ' A click on the row shows Approve and the order's page.
+                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09PP1'")(0))
+                                                          page = Ui.Find(f, "CrystalReportViewer1").Text
                                                           Click(f, "BtnApprove")
                                                           approved = Value("SELECT CONCAT(APPROVE_FLAG, APPROVE_USER) FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
                                                           ' The approved order leaves the list of orders not yet approved.
                                                           Assert.DoesNotContain("T09PP1", Rows(f).Rows.Cast(Of DataRow)().Select(Function(r) r("PO_NO").ToString()))
-                                                          ' This month's orders list it again; Cancel takes the approval back.
+                                                          ' This month's orders list it again; a click on it shows Cancel, which takes the approval back.
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
-                                                          view.FocusedRowHandle = view.GetRowHandle(Rows(f).Rows.IndexOf(Rows(f).Select("PO_NO = 'T09PP1'")(0)))
-                                                          DirectCast(Field(f, "BtnCancel"), Control).Visible = True
+                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09PP1'")(0))
+                                                          cancel = DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           Click(f, "BtnCancel")
                                                       End Sub)
+            Assert.Contains("PPO_NO = T09PP1", page)
             Assert.Equal("*T09USER", approved)
+            Assert.True(cancel)
             Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1' AND APPROVE_FLAG IS NOT NULL"))
         Finally
             Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP1'")
@@ -959,7 +972,7 @@ Public Class Part910ScrapStockTests
     End Sub
 
     ' CSCHSTK6: a counted number that is on no book is listed; without an order number it is refused,
-    ' then it is entered as a coil (in type 11), its weight updated, and the coil deleted again.
+    ' then it is entered as a coil (in type 11); a click on its row loads it, its weight is updated and the coil deleted again.
     <Fact>
     Public Sub CSCHSTK6_EntersCountedCoilUpdatesAndDeletes()
         Connect()
@@ -968,14 +981,14 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'")
         Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T10K9'")
         Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T10MK'")
-        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 'T10'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = '910'")
         Sql("INSERT INTO CS_CHECKSTOCK (SCAN_DATA, MAT_NO, ST_AREA) VALUES ('00010001000T10K9', 'T10K9', 'T10A')")
         Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T10MK', 'T10 MAKER')")
-        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES ('T10', 'T10 IMPORT')")
+        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES ('910', 'T10 IMPORT')")
         Try
             Ui.MessageAnswer = DialogResult.Yes
             Dim listed As Boolean, entered As Boolean, refused As String() = Nothing
-            Dim matNo As String = Nothing, weight As String = Nothing
+            Dim matNo As String = Nothing, weight As String = Nothing, loaded As Boolean
             Dim msgs = WithScreen(Of FenvoRix.CSCHSTK6)("NavCSCHSTK6", Sub(f)
                                                                            listed = Rows(f).Select("MAT_NO = 'T10K9'").Length = 1
                                                                            DirectCast(Field(f, "TbxInputDate"), Control).Text = Today
@@ -985,7 +998,7 @@ Public Class Part910ScrapStockTests
                                                                                             "GTbxOD:1500", "GTbxID:508", "GTbxCustomer:T09C", "GTbxQty:1", "GTbxWT:1000", "GTbxStArea:T10A"}
                                                                                DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
                                                                            Next
-                                                                           DirectCast(Field(f, "LueImportType"), Object).EditValue = "T10"
+                                                                           DirectCast(Field(f, "LueImportType"), Object).EditValue = "910"
                                                                            Click(f, "BtnInput")
                                                                            SyncLock Ui.Messages
                                                                                refused = Ui.Messages.ToArray()
@@ -994,24 +1007,19 @@ Public Class Part910ScrapStockTests
                                                                            Click(f, "BtnInput")
                                                                            matNo = DirectCast(Field(f, "GTbxMatNo"), Control).Text
                                                                            entered = Rows(f, "DataTable2").Select("IN_NO = 'T10K9'").Length = 1 AndAlso Rows(f).Select("MAT_NO = 'T10K9'").Length = 0
-                                                                           ' A click on the coil's row loads it and shows Update and Del.; the grid gets no input
-                                                                           ' focus under Xvfb, so the row is focused and the buttons enabled here as that click does.
-                                                                           Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
-                                                                           view.FocusedRowHandle = view.GetRowHandle(Rows(f, "DataTable2").Rows.IndexOf(Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0)))
-                                                                           For Each b In {"BtnUpdate", "BtnDel"}
-                                                                               DirectCast(Field(f, b), Control).Visible = True
-                                                                               DirectCast(Field(f, b), Control).Enabled = True
-                                                                           Next
+                                                                           ' A click on the coil's row loads it and shows Update and Del.
+                                                                           ClickRow(f, "GridControl1", Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0))
+                                                                           loaded = DirectCast(Field(f, "GTbxMatNo"), Control).Text = matNo AndAlso DirectCast(Field(f, "BtnUpdate"), Control).Visible
                                                                            DirectCast(Field(f, "GTbxWT"), Control).Text = "900"
                                                                            Click(f, "BtnUpdate")
                                                                            weight = Value("SELECT IN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = @m", "@m", matNo)
-                                                                           view.FocusedRowHandle = view.GetRowHandle(Rows(f, "DataTable2").Rows.IndexOf(Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0)))
-                                                                           DirectCast(Field(f, "BtnDel"), Control).Enabled = True
+                                                                           ClickRow(f, "GridControl1", Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0))
                                                                            Click(f, "BtnDel")
                                                                        End Sub)
             Assert.True(listed)
             Assert.Equal({"Please Fill [Order No.] before Save."}, refused)
             Assert.True(entered)
+            Assert.True(loaded)
             Assert.Contains("Data Update Completed.", msgs)
             Assert.Equal(900D, CDec(weight))
             Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'"))
@@ -1020,7 +1028,7 @@ Public Class Part910ScrapStockTests
             Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'")
             Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T10K9'")
             Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T10MK'")
-            Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 'T10'")
+            Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = '910'")
             Cleanup()
         End Try
     End Sub
@@ -1164,27 +1172,25 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
         Sql("INSERT INTO CS_PO_OUTSOURCE (PO_NO, PO_DATE, CUST_CODE, TOTAL_AMT) VALUES ('T09OP1', NOW(), 'T09C', 100)")
         Try
-            Dim approved As String = Nothing, listed As Boolean
+            Dim approved As String = Nothing, listed As Boolean, page As String = Nothing, cancel As Boolean
             WithScreen(Of FenvoRix.CSP35)("NavCSP35", Sub(f)
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
-                                                          Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
-                                                          Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09OP1")
-                                                          Assert.True(i >= 0)
-                                                          ' A click on the row shows Approve; the grid gets no input focus under Xvfb, so
-                                                          ' the row is focused and the button shown here as that click does.
-                                                          view.FocusedRowHandle = view.GetRowHandle(i)
-                                                          DirectCast(Field(f, "BtnApprove"), Control).Visible = True
+                                                          ' A click on the row shows Approve and the order's page.
+                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09OP1'")(0))
+                                                          page = Ui.Find(f, "CrystalReportViewer1").Text
                                                           Click(f, "BtnApprove")
                                                           approved = Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
                                                           listed = Rows(f).Select("PO_NO = 'T09OP1'").Length = 1
-                                                          ' This month's orders list it again; Cancel takes the approval back.
+                                                          ' This month's orders list it again; a click on it shows Cancel, which takes the approval back.
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
-                                                          view.FocusedRowHandle = view.GetRowHandle(Rows(f).Rows.IndexOf(Rows(f).Select("PO_NO = 'T09OP1'")(0)))
-                                                          DirectCast(Field(f, "BtnCancel"), Control).Visible = True
+                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09OP1'")(0))
+                                                          cancel = DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           Click(f, "BtnCancel")
                                                       End Sub)
+            Assert.Contains("PO_NO = T09OP1", page)
             Assert.Equal("*", approved)
             Assert.False(listed)
+            Assert.True(cancel)
             Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1' AND APPROVE_FLAG IS NOT NULL"))
         Finally
             Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
