@@ -150,13 +150,14 @@ Public Class Part910ScrapStockTests
         DirectCast(Field(f, button), IButtonControl).PerformClick()
     End Sub
 
-    ' A click on a grid row as the user does it: the grid takes the focus, the row's first cell becomes
-    ' current (the view's FocusedRowChanged) and the click reaches the view (its Click).
-    Private Shared Sub ClickRow(f As Form, grid As String, row As DataRow)
+    ' A click on the grid row whose column holds the value, as the user does it: the grid takes the focus,
+    ' the row's first cell becomes current (the view's FocusedRowChanged) and the click reaches the view (its Click).
+    Private Shared Sub ClickRow(f As Form, grid As String, column As String, value As String, Optional table As String = "DataTable1")
         Dim view = DirectCast(DirectCast(Field(f, grid), DevExpress.XtraGrid.GridControl).MainView, GridView)
+        Dim i = Rows(f, table).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r(column).ToString() = value)
         Dim cells = GridCells(DirectCast(Field(f, grid), Control))
         cells.Focus()
-        cells.CurrentCell = cells.Rows(view.GetRowHandle(row.Table.Rows.IndexOf(row))).Cells(0)
+        cells.CurrentCell = cells.Rows(view.GetRowHandle(i)).Cells(0)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cells, {EventArgs.Empty})
     End Sub
 
@@ -626,9 +627,8 @@ Public Class Part910ScrapStockTests
             Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
                                                                        TypeIn(f, "TbxNCPNO", "T09N2")
                                                                        loaded = Rows(f).Rows.Count
-                                                                       ' A click on a line shows Delete; the grid gets no input focus under Xvfb, so the
-                                                                       ' button is shown here as that click does.
-                                                                       DirectCast(Field(f, "BtnDelete"), Control).Visible = True
+                                                                       ' A click on a line shows Delete.
+                                                                       ClickRow(f, "GridControl1", "PACK_NO", "T09P1")
                                                                        Click(f, "BtnDelete")
                                                                        kept = Value("SELECT NCP_NO FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N2'")
                                                                        Sql("UPDATE CS_SUPPLIER_CLAIM SET CANCEL_FLAG = '*' WHERE SCF_NO = 'T09SC'")
@@ -646,6 +646,39 @@ Public Class Part910ScrapStockTests
             Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N2'")
             Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = 'T09SC'")
             Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = 'T09SC'")
+        End Try
+    End Sub
+
+    ' CSNCP1: a line clicked in a loaded NCP shows in the editors and Update writes them back to it; another
+    ' line clicked is removed with Del.; Save keeps the changed line alone, renumbered.
+    <Fact>
+    Public Sub CSNCP1_UpdatesAndRemovesLinesOfLoadedReport()
+        Connect()
+        Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N3'")
+        Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N3'")
+        Sql("INSERT INTO CS_NCP_HEADER (NCP_NO, NCP_DATE, NCP_TYPE, CUST_CODE, LINE) VALUES ('T09N3', NOW(), '1', 'T09C', 'T09L')")
+        Sql("INSERT INTO CS_NCP_ITEM (NCP_NO, ITEM, PACK_NO, QTY, WT, MAKER_CODE, DETAIL, PROBLEM, CAUSE_BY) " & _
+            "VALUES ('T09N3', 1, 'T09P1', 2, 1.5, 'T09MK', 'T09', 'DENT', 'T09'), ('T09N3', 2, 'T09P2', 1, 0.5, 'T09MK', 'T09', 'DENT', 'T09')")
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim shown As String = Nothing
+            WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
+                                                           TypeIn(f, "TbxNCPNO", "T09N3")
+                                                           ClickRow(f, "GridControl1", "PACK_NO", "T09P2")
+                                                           shown = DirectCast(Field(f, "GTbxWT"), Control).Text
+                                                           DirectCast(Field(f, "GTbxWT"), Control).Text = "0.4"
+                                                           Click(f, "BtnUpdateRow")
+                                                           ClickRow(f, "GridControl1", "PACK_NO", "T09P1")
+                                                           Click(f, "BtnDel")
+                                                           Click(f, "BtnSave")
+                                                       End Sub)
+            Assert.Equal(0.5D, CDec(shown))
+            Assert.Equal("1 T09P2 0.4000", Value("SELECT GROUP_CONCAT(CONCAT(ITEM, ' ', PACK_NO, ' ', WT)) FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N3'"))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N3'")
+            Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N3'")
         End Try
     End Sub
 
@@ -811,7 +844,7 @@ Public Class Part910ScrapStockTests
             WithScreen(Of FenvoRix.CSP33)("NavCSP33", Sub(f)
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
                                                           ' A click on the row shows Approve and the order's page.
-                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09PP1'")(0))
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09PP1")
                                                           page = Ui.Find(f, "CrystalReportViewer1").Text
                                                           Click(f, "BtnApprove")
                                                           approved = Value("SELECT CONCAT(APPROVE_FLAG, APPROVE_USER) FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
@@ -819,7 +852,7 @@ Public Class Part910ScrapStockTests
                                                           Assert.DoesNotContain("T09PP1", Rows(f).Rows.Cast(Of DataRow)().Select(Function(r) r("PO_NO").ToString()))
                                                           ' This month's orders list it again; a click on it shows Cancel, which takes the approval back.
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
-                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09PP1'")(0))
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09PP1")
                                                           cancel = DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           Click(f, "BtnCancel")
                                                       End Sub)
@@ -1008,12 +1041,12 @@ Public Class Part910ScrapStockTests
                                                                            matNo = DirectCast(Field(f, "GTbxMatNo"), Control).Text
                                                                            entered = Rows(f, "DataTable2").Select("IN_NO = 'T10K9'").Length = 1 AndAlso Rows(f).Select("MAT_NO = 'T10K9'").Length = 0
                                                                            ' A click on the coil's row loads it and shows Update and Del.
-                                                                           ClickRow(f, "GridControl1", Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0))
+                                                                           ClickRow(f, "GridControl1", "IN_NO", "T10K9", "DataTable2")
                                                                            loaded = DirectCast(Field(f, "GTbxMatNo"), Control).Text = matNo AndAlso DirectCast(Field(f, "BtnUpdate"), Control).Visible
                                                                            DirectCast(Field(f, "GTbxWT"), Control).Text = "900"
                                                                            Click(f, "BtnUpdate")
                                                                            weight = Value("SELECT IN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = @m", "@m", matNo)
-                                                                           ClickRow(f, "GridControl1", Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0))
+                                                                           ClickRow(f, "GridControl1", "IN_NO", "T10K9", "DataTable2")
                                                                            Click(f, "BtnDel")
                                                                        End Sub)
             Assert.True(listed)
@@ -1176,14 +1209,14 @@ Public Class Part910ScrapStockTests
             WithScreen(Of FenvoRix.CSP35)("NavCSP35", Sub(f)
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
                                                           ' A click on the row shows Approve and the order's page.
-                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09OP1'")(0))
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09OP1")
                                                           page = Ui.Find(f, "CrystalReportViewer1").Text
                                                           Click(f, "BtnApprove")
                                                           approved = Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
                                                           listed = Rows(f).Select("PO_NO = 'T09OP1'").Length = 1
                                                           ' This month's orders list it again; a click on it shows Cancel, which takes the approval back.
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
-                                                          ClickRow(f, "GridControl1", Rows(f).Select("PO_NO = 'T09OP1'")(0))
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09OP1")
                                                           cancel = DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           Click(f, "BtnCancel")
                                                       End Sub)
