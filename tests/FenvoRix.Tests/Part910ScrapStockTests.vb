@@ -362,7 +362,8 @@ Public Class Part910ScrapStockTests
     End Sub
 
     ' TALTAFEN03 (counts from a scanner file): Open without a file chosen is refused; a file of two counts
-    ' chosen with Browse is read and its counts saved in the stock check.
+    ' chosen with Browse is read and its counts saved in the stock check; a count changed in the grid is
+    ' stored by Update, and Clear Data empties the counts.
     <Fact>
     Public Sub TALTAFEN03_ReadsCountFileAndSavesCounts()
         Connect()
@@ -372,7 +373,7 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
         Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T09A', 'T09 AREA')")
         Try
-            Dim read As Integer
+            Dim read As Integer, shown As Integer = -1, saved As String = Nothing, coil As String = Nothing, updated As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN03)("NavTALTAFEN03", Sub(f)
                                                                                Click(f, "btnOpen")
                                                                                Ui.AnswerFileDialog(file)
@@ -380,11 +381,24 @@ Public Class Part910ScrapStockTests
                                                                                Click(f, "btnOpen")
                                                                                read = DirectCast(Field(f, "DBset"), DataSet).Tables("DB_Check").Rows.Count
                                                                                Click(f, "btnAdd")
+                                                                               saved = Value("SELECT CONCAT(REMAIN_QTY, ' ', FORMAT(REMAIN_WT, 3), ' ', ST_AREA) FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09P1'")
+                                                                               coil = Value("SELECT REMAIN_WT FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09C1'")
+                                                                               ' The pack's qty is typed over in the grid of saved counts.
+                                                                               Dim view = DirectCast(Field(f, "GridVDB"), GridView)
+                                                                               Dim counts = DirectCast(Field(f, "Chkset"), DataSet).Tables("Check_stock")
+                                                                               view.SetRowCellValue(view.GetRowHandle(counts.Rows.IndexOf(counts.Rows.Find("T09P1"))), "REMAIN_QTY", 3)
+                                                                               Click(f, "btnUpdate")
+                                                                               updated = Value("SELECT REMAIN_QTY FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09P1'")
+                                                                               Click(f, "btnClear")
+                                                                               shown = counts.Rows.Count
                                                                            End Sub)
-            Assert.Equal({"This file already to add  or File not found.", "Save Data Completed."}, msgs)
+            Assert.Equal({"This file already to add  or File not found.", "Save Data Completed.", "Update Complete"}, msgs)
             Assert.Equal(2, read)
-            Assert.Equal("2 1.500 T09A", Value("SELECT CONCAT(REMAIN_QTY, ' ', FORMAT(REMAIN_WT, 3), ' ', ST_AREA) FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09P1'"))
-            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09C1'")))
+            Assert.Equal("2 1.500 T09A", saved)
+            Assert.Equal(1000D, CDec(coil))
+            Assert.Equal(3D, CDec(updated))
+            Assert.Equal(0, shown)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_CHECK_STOCK"))
         Finally
             IO.File.Delete(file)
             Sql("DELETE FROM CS_CHECK_STOCK WHERE MAT_NO LIKE 'T09%'")
@@ -1067,7 +1081,7 @@ Public Class Part910ScrapStockTests
     End Sub
 
     ' CSCHSTK1: without a file the XML view is refused; an XML count file chosen with Browse is read and
-    ' both its counts imported.
+    ' both its counts imported; Clear DB empties the counts.
     <Fact>
     Public Sub CSCHSTK1_ImportsCountsFromXmlFile()
         Connect()
@@ -1076,8 +1090,9 @@ Public Class Part910ScrapStockTests
         IO.File.WriteAllText(file, "<NewDataSet>" & _
             "<CS_CHECKSTOCK><SCAN_DATA>00020001500T09P1</SCAN_DATA><MAT_NO>T09P1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK>" & _
             "<CS_CHECKSTOCK><SCAN_DATA>00011000000T09C1</SCAN_DATA><MAT_NO>T09C1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK></NewDataSet>")
+        Dim answer = Ui.MessageAnswer
         Try
-            Dim read As Integer
+            Dim read As Integer, shown As Integer = -1, area As String = Nothing, imported As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSCHSTK1)("NavCSCHSTK1", Sub(f)
                                                                            Click(f, "BtnViewXML")
                                                                            Dim browse = DirectCast(Field(f, "TbeBrowse"), DevExpress.XtraEditors.ButtonEdit)
@@ -1086,12 +1101,20 @@ Public Class Part910ScrapStockTests
                                                                            Click(f, "BtnViewXML")
                                                                            read = Rows(f, "DT_CheckStockXML").Rows.Count
                                                                            Click(f, "BtnImport")
+                                                                           area = Value("SELECT ST_AREA FROM CS_CHECKSTOCK WHERE MAT_NO = 'T09C1' AND SCAN_DATA = '00011000000T09C1'")
+                                                                           imported = Value("SELECT COUNT(*) FROM CS_CHECKSTOCK WHERE MAT_NO LIKE 'T09%' AND TAG = 'T09'")
+                                                                           Ui.MessageAnswer = DialogResult.Yes
+                                                                           Click(f, "BtnClearDB")
+                                                                           shown = Rows(f, "DT_CheckStock").Rows.Count
                                                                        End Sub)
-            Assert.Equal({"Please select XML File first.", "Import Completed."}, msgs)
+            Assert.Equal({"Please select XML File first.", "Import Completed.", "Do You Want to Clear Check Stock Data ?", "Clear Check Stock Data Completed."}, msgs)
             Assert.Equal(2, read)
-            Assert.Equal("T09B", Value("SELECT ST_AREA FROM CS_CHECKSTOCK WHERE MAT_NO = 'T09C1' AND SCAN_DATA = '00011000000T09C1'"))
-            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_CHECKSTOCK WHERE MAT_NO LIKE 'T09%' AND TAG = 'T09'"))
+            Assert.Equal("T09B", area)
+            Assert.Equal("2", imported)
+            Assert.Equal(0, shown)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_CHECKSTOCK"))
         Finally
+            Ui.MessageAnswer = answer
             IO.File.Delete(file)
             Cleanup()
         End Try
