@@ -704,31 +704,48 @@ Public Class Part910ScrapStockTests
         Assert.Contains("กรุณากรอก Cust Code ก่อนสั่งบันทึก", msgs)
     End Sub
 
-    ' Supplier claim: saved under a new SCF number with its NCP line, listed by CSRM62_EXCEL, then cancelled.
+    ' Supplier claim: an NCP found by its number brings its lines; one clicked is removed with Del., the other
+    ' ticked as claimed; saved under a new SCF number; Update then keeps the final amount agreed, dated today;
+    ' listed by CSRM62_EXCEL, then cancelled.
     <Fact>
     Public Sub CSNSC_SavesClaimListsInExcelAndCancels()
         Connect()
+        Seed()
         Dim no As String = Nothing
         Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N4'")
+        Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N4'")
+        Sql("INSERT INTO CS_NCP_HEADER (NCP_NO, NCP_DATE, NCP_TYPE, CUST_CODE, LINE) VALUES ('T09N4', NOW(), '1', 'T09C', 'T09L')")
+        Sql("INSERT INTO CS_NCP_ITEM (NCP_NO, ITEM, PACK_NO, COIL_NO, SIZE, QTY, WT, PROBLEM) " & _
+            "VALUES ('T09N4', 1, 'T09P1', 'T09C1', '1.2X100X200', 1, 2.5, 'DENT'), ('T09N4', 2, 'T09P2', 'T09C1', '1.2X100X200', 1, 0.5, 'DENT')")
         Try
-            Dim page As String = Nothing, size As Long
+            Dim page As String = Nothing, size As Long, found As Integer
             Ui.MessageAnswer = DialogResult.Yes
             Dim msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
                                                                      DirectCast(Field(f, "TbxSCFDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "TbxSearchNCPNo"), Control).Text = "T09N4"
+                                                                     PressEnter(f, "TbxSearchNCPNo")
+                                                                     found = Rows(f).Rows.Count
                                                                      DirectCast(Field(f, "tbxSupplier"), Control).Text = "T09 SUPPLIER"
-                                                                     DirectCast(Field(f, "tbxAUnitPrice"), Control).Text = "100"
-                                                                     Dim dt = Rows(f)
-                                                                     Dim r = dt.NewRow()
-                                                                     r("NCP_NO") = "T09NCP" : r("NCP_DATE") = Today : r("COIL_NO") = "T09C1" : r("QTY") = 1 : r("WT") = 2.5 : r("CLAIM_FLAG") = True
-                                                                     dt.Rows.Add(r)
+                                                                     TypeIn(f, "tbxAUnitPrice", "100")
+                                                                     ClickRow(f, "GridControl1", "COIL_NO", "T09P2")
+                                                                     Click(f, "BtnDel")
+                                                                     DirectCast(Field(f, "GridView1"), GridView).SetRowCellValue(0, "CLAIM_FLAG", True)
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxSCFNo"), Control).Text
-                                                                     page = Print(f, "BtnPrint")
+                                                                     ' On the Analysis && Corrective tab the final amount agreed is typed and updated.
+                                                                     DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage3"), DevExpress.XtraTab.XtraTabPage)
+                                                                     DirectCast(Field(f, "tbxFinalClaimAmount"), Control).Text = "120"
+                                                                     Click(f, "btnUpdate")
+                                                                     page = Print(f, "BtnPrint", "XtraTabPage1")
                                                                  End Sub)
+            Assert.Equal(2, found)
             Assert.Matches("^SCF\d{7}$", no)
             Assert.Contains("CSNSC_FORM_Report", page)
             Assert.Contains("SCF_NO = " & no, page)
-            Assert.Equal("*", Value("SELECT CLAIM_FLAG FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n AND NCP_NO = 'T09NCP'", "@n", no))
+            Assert.Equal("T09P1 *", Value("SELECT GROUP_CONCAT(CONCAT(COIL_NO, ' ', CLAIM_FLAG)) FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n", "@n", no))
+            Assert.Equal("250.00 2.50 120.00 " & Date.Now.ToString("yyyy-MM-dd"), Value("SELECT CONCAT(FORMAT(TOTAL_CLAIM_AMT, 2), ' ', FORMAT(FINAL_CLAIM_WT, 2), ' ', " & _
+                                                                            "FORMAT(FINAL_CLAIM_AMT, 2), ' ', DATE(FINAL_CLAIM_DATE)) FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = @n", "@n", no))
 
             Dim listed As DataTable = Nothing
             WithScreen(Of FenvoRix.CSRM62_EXCEL)("NavCSRM62", Sub(f)
@@ -751,8 +768,11 @@ Public Class Part910ScrapStockTests
             Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = @n", "@n", no))
         Finally
             Ui.MessageAnswer = answer
-            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE NCP_NO = 'T09NCP'")
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE NCP_NO = 'T09N4'")
             Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SUPPLIER_NAME = 'T09 SUPPLIER'")
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N4'")
+            Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N4'")
+            Cleanup()
         End Try
     End Sub
 
