@@ -150,6 +150,22 @@ Public Class Part910ScrapStockTests
         DirectCast(Field(f, button), IButtonControl).PerformClick()
     End Sub
 
+    ' A click on the grid row whose column holds the value, as the user does it: the grid takes the focus,
+    ' the row's first cell becomes current (the view's FocusedRowChanged) and the click reaches the view (its Click).
+    Private Shared Sub ClickRow(f As Form, grid As String, column As String, value As String, Optional table As String = "DataTable1")
+        Dim view = DirectCast(DirectCast(Field(f, grid), DevExpress.XtraGrid.GridControl).MainView, GridView)
+        Dim i = Rows(f, table).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r(column).ToString() = value)
+        Dim cells = GridCells(DirectCast(Field(f, grid), Control))
+        cells.Focus()
+        cells.CurrentCell = cells.Rows(view.GetRowHandle(i)).Cells(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(cells, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function GridCells(c As Control) As DataGridView
+        If TypeOf c Is DataGridView Then Return DirectCast(c, DataGridView)
+        Return c.Controls.Cast(Of Control)().Select(Function(x) GridCells(x)).FirstOrDefault(Function(x) x IsNot Nothing)
+    End Function
+
     Private Shared Function Rows(f As Form, Optional name As String = "DataTable1") As DataTable
         Return DirectCast(Field(f, name), DataTable)
     End Function
@@ -346,7 +362,8 @@ Public Class Part910ScrapStockTests
     End Sub
 
     ' TALTAFEN03 (counts from a scanner file): Open without a file chosen is refused; a file of two counts
-    ' chosen with Browse is read and its counts saved in the stock check.
+    ' chosen with Browse is read and its counts saved in the stock check; a count changed in the grid is
+    ' stored by Update, and Clear Data empties the counts.
     <Fact>
     Public Sub TALTAFEN03_ReadsCountFileAndSavesCounts()
         Connect()
@@ -356,7 +373,7 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
         Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T09A', 'T09 AREA')")
         Try
-            Dim read As Integer
+            Dim read As Integer, shown As Integer = -1, saved As String = Nothing, coil As String = Nothing, updated As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN03)("NavTALTAFEN03", Sub(f)
                                                                                Click(f, "btnOpen")
                                                                                Ui.AnswerFileDialog(file)
@@ -364,11 +381,24 @@ Public Class Part910ScrapStockTests
                                                                                Click(f, "btnOpen")
                                                                                read = DirectCast(Field(f, "DBset"), DataSet).Tables("DB_Check").Rows.Count
                                                                                Click(f, "btnAdd")
+                                                                               saved = Value("SELECT CONCAT(REMAIN_QTY, ' ', FORMAT(REMAIN_WT, 3), ' ', ST_AREA) FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09P1'")
+                                                                               coil = Value("SELECT REMAIN_WT FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09C1'")
+                                                                               ' The pack's qty is typed over in the grid of saved counts.
+                                                                               Dim view = DirectCast(Field(f, "GridVDB"), GridView)
+                                                                               Dim counts = DirectCast(Field(f, "Chkset"), DataSet).Tables("Check_stock")
+                                                                               view.SetRowCellValue(view.GetRowHandle(counts.Rows.IndexOf(counts.Rows.Find("T09P1"))), "REMAIN_QTY", 3)
+                                                                               Click(f, "btnUpdate")
+                                                                               updated = Value("SELECT REMAIN_QTY FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09P1'")
+                                                                               Click(f, "btnClear")
+                                                                               shown = counts.Rows.Count
                                                                            End Sub)
-            Assert.Equal({"This file already to add  or File not found.", "Save Data Completed."}, msgs)
+            Assert.Equal({"This file already to add  or File not found.", "Save Data Completed.", "Update Complete"}, msgs)
             Assert.Equal(2, read)
-            Assert.Equal("2 1.500 T09A", Value("SELECT CONCAT(REMAIN_QTY, ' ', FORMAT(REMAIN_WT, 3), ' ', ST_AREA) FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09P1'"))
-            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_CHECK_STOCK WHERE MAT_NO = 'T09C1'")))
+            Assert.Equal("2 1.500 T09A", saved)
+            Assert.Equal(1000D, CDec(coil))
+            Assert.Equal(3D, CDec(updated))
+            Assert.Equal(0, shown)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_CHECK_STOCK"))
         Finally
             IO.File.Delete(file)
             Sql("DELETE FROM CS_CHECK_STOCK WHERE MAT_NO LIKE 'T09%'")
@@ -611,9 +641,8 @@ Public Class Part910ScrapStockTests
             Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
                                                                        TypeIn(f, "TbxNCPNO", "T09N2")
                                                                        loaded = Rows(f).Rows.Count
-                                                                       ' A click on a line shows Delete; the grid gets no input focus under Xvfb, so the
-                                                                       ' button is shown here as that click does.
-                                                                       DirectCast(Field(f, "BtnDelete"), Control).Visible = True
+                                                                       ' A click on a line shows Delete.
+                                                                       ClickRow(f, "GridControl1", "PACK_NO", "T09P1")
                                                                        Click(f, "BtnDelete")
                                                                        kept = Value("SELECT NCP_NO FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N2'")
                                                                        Sql("UPDATE CS_SUPPLIER_CLAIM SET CANCEL_FLAG = '*' WHERE SCF_NO = 'T09SC'")
@@ -634,6 +663,39 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' CSNCP1: a line clicked in a loaded NCP shows in the editors and Update writes them back to it; another
+    ' line clicked is removed with Del.; Save keeps the changed line alone, renumbered.
+    <Fact>
+    Public Sub CSNCP1_UpdatesAndRemovesLinesOfLoadedReport()
+        Connect()
+        Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N3'")
+        Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N3'")
+        Sql("INSERT INTO CS_NCP_HEADER (NCP_NO, NCP_DATE, NCP_TYPE, CUST_CODE, LINE) VALUES ('T09N3', NOW(), '1', 'T09C', 'T09L')")
+        Sql("INSERT INTO CS_NCP_ITEM (NCP_NO, ITEM, PACK_NO, QTY, WT, MAKER_CODE, DETAIL, PROBLEM, CAUSE_BY) " & _
+            "VALUES ('T09N3', 1, 'T09P1', 2, 1.5, 'T09MK', 'T09', 'DENT', 'T09'), ('T09N3', 2, 'T09P2', 1, 0.5, 'T09MK', 'T09', 'DENT', 'T09')")
+        Try
+            Ui.MessageAnswer = DialogResult.Yes
+            Dim shown As String = Nothing
+            WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
+                                                           TypeIn(f, "TbxNCPNO", "T09N3")
+                                                           ClickRow(f, "GridControl1", "PACK_NO", "T09P2")
+                                                           shown = DirectCast(Field(f, "GTbxWT"), Control).Text
+                                                           DirectCast(Field(f, "GTbxWT"), Control).Text = "0.4"
+                                                           Click(f, "BtnUpdateRow")
+                                                           ClickRow(f, "GridControl1", "PACK_NO", "T09P1")
+                                                           Click(f, "BtnDel")
+                                                           Click(f, "BtnSave")
+                                                       End Sub)
+            Assert.Equal(0.5D, CDec(shown))
+            Assert.Equal("1 T09P2 0.4000", Value("SELECT GROUP_CONCAT(CONCAT(ITEM, ' ', PACK_NO, ' ', WT)) FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N3'"))
+        Finally
+            Ui.MessageAnswer = answer
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N3'")
+            Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N3'")
+        End Try
+    End Sub
+
     ' An NCP without a customer is refused.
     <Fact>
     Public Sub CSNCP1_SaveWithoutCustomerIsRefused()
@@ -642,31 +704,48 @@ Public Class Part910ScrapStockTests
         Assert.Contains("กรุณากรอก Cust Code ก่อนสั่งบันทึก", msgs)
     End Sub
 
-    ' Supplier claim: saved under a new SCF number with its NCP line, listed by CSRM62_EXCEL, then cancelled.
+    ' Supplier claim: an NCP found by its number brings its lines; one clicked is removed with Del., the other
+    ' ticked as claimed; saved under a new SCF number; Update then keeps the final amount agreed, dated today;
+    ' listed by CSRM62_EXCEL, then cancelled.
     <Fact>
     Public Sub CSNSC_SavesClaimListsInExcelAndCancels()
         Connect()
+        Seed()
         Dim no As String = Nothing
         Dim answer = Ui.MessageAnswer
+        Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N4'")
+        Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N4'")
+        Sql("INSERT INTO CS_NCP_HEADER (NCP_NO, NCP_DATE, NCP_TYPE, CUST_CODE, LINE) VALUES ('T09N4', NOW(), '1', 'T09C', 'T09L')")
+        Sql("INSERT INTO CS_NCP_ITEM (NCP_NO, ITEM, PACK_NO, COIL_NO, SIZE, QTY, WT, PROBLEM) " & _
+            "VALUES ('T09N4', 1, 'T09P1', 'T09C1', '1.2X100X200', 1, 2.5, 'DENT'), ('T09N4', 2, 'T09P2', 'T09C1', '1.2X100X200', 1, 0.5, 'DENT')")
         Try
-            Dim page As String = Nothing, size As Long
+            Dim page As String = Nothing, size As Long, found As Integer
             Ui.MessageAnswer = DialogResult.Yes
             Dim msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
                                                                      DirectCast(Field(f, "TbxSCFDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "TbxSearchNCPNo"), Control).Text = "T09N4"
+                                                                     PressEnter(f, "TbxSearchNCPNo")
+                                                                     found = Rows(f).Rows.Count
                                                                      DirectCast(Field(f, "tbxSupplier"), Control).Text = "T09 SUPPLIER"
-                                                                     DirectCast(Field(f, "tbxAUnitPrice"), Control).Text = "100"
-                                                                     Dim dt = Rows(f)
-                                                                     Dim r = dt.NewRow()
-                                                                     r("NCP_NO") = "T09NCP" : r("NCP_DATE") = Today : r("COIL_NO") = "T09C1" : r("QTY") = 1 : r("WT") = 2.5 : r("CLAIM_FLAG") = True
-                                                                     dt.Rows.Add(r)
+                                                                     TypeIn(f, "tbxAUnitPrice", "100")
+                                                                     ClickRow(f, "GridControl1", "COIL_NO", "T09P2")
+                                                                     Click(f, "BtnDel")
+                                                                     DirectCast(Field(f, "GridView1"), GridView).SetRowCellValue(0, "CLAIM_FLAG", True)
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxSCFNo"), Control).Text
-                                                                     page = Print(f, "BtnPrint")
+                                                                     ' On the Analysis && Corrective tab the final amount agreed is typed and updated.
+                                                                     DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, "XtraTabPage3"), DevExpress.XtraTab.XtraTabPage)
+                                                                     DirectCast(Field(f, "tbxFinalClaimAmount"), Control).Text = "120"
+                                                                     Click(f, "btnUpdate")
+                                                                     page = Print(f, "BtnPrint", "XtraTabPage1")
                                                                  End Sub)
+            Assert.Equal(2, found)
             Assert.Matches("^SCF\d{7}$", no)
             Assert.Contains("CSNSC_FORM_Report", page)
             Assert.Contains("SCF_NO = " & no, page)
-            Assert.Equal("*", Value("SELECT CLAIM_FLAG FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n AND NCP_NO = 'T09NCP'", "@n", no))
+            Assert.Equal("T09P1 *", Value("SELECT GROUP_CONCAT(CONCAT(COIL_NO, ' ', CLAIM_FLAG)) FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n", "@n", no))
+            Assert.Equal("250.00 2.50 120.00 " & Date.Now.ToString("yyyy-MM-dd"), Value("SELECT CONCAT(FORMAT(TOTAL_CLAIM_AMT, 2), ' ', FORMAT(FINAL_CLAIM_WT, 2), ' ', " & _
+                                                                            "FORMAT(FINAL_CLAIM_AMT, 2), ' ', DATE(FINAL_CLAIM_DATE)) FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = @n", "@n", no))
 
             Dim listed As DataTable = Nothing
             WithScreen(Of FenvoRix.CSRM62_EXCEL)("NavCSRM62", Sub(f)
@@ -689,8 +768,11 @@ Public Class Part910ScrapStockTests
             Assert.Equal("*", Value("SELECT CANCEL_FLAG FROM CS_SUPPLIER_CLAIM WHERE SCF_NO = @n", "@n", no))
         Finally
             Ui.MessageAnswer = answer
-            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE NCP_NO = 'T09NCP'")
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE NCP_NO = 'T09N4'")
             Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SUPPLIER_NAME = 'T09 SUPPLIER'")
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N4'")
+            Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N4'")
+            Cleanup()
         End Try
     End Sub
 
@@ -792,27 +874,25 @@ Public Class Part910ScrapStockTests
         Sql("INSERT INTO CS_PLATING_ORDER (PPO_NO, PPO_DATE, CUST_CODE) VALUES ('T09PP1', NOW(), 'T09C')")
         Sql("INSERT INTO CS_PLATING_ITEM (PPO_NO, ITEM, MAT_NO, COST_AMOUNT) VALUES ('T09PP1', 1, 'T09C1', 100)")
         Try
-            Dim approved As String = Nothing
+            Dim approved As String = Nothing, page As String = Nothing, cancel As Boolean
             WithScreen(Of FenvoRix.CSP33)("NavCSP33", Sub(f)
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
-                                                          Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
-                                                          Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09PP1")
-                                                          Assert.True(i >= 0)
-                                                          ' A click on the row shows Approve; the grid gets no input focus under Xvfb, so
-                                                          ' the row is focused and the button shown here as that click does.
-                                                          view.FocusedRowHandle = view.GetRowHandle(i)
-                                                          DirectCast(Field(f, "BtnApprove"), Control).Visible = True
+                                                          ' A click on the row shows Approve and the order's page.
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09PP1")
+                                                          page = Ui.Find(f, "CrystalReportViewer1").Text
                                                           Click(f, "BtnApprove")
                                                           approved = Value("SELECT CONCAT(APPROVE_FLAG, APPROVE_USER) FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1'")
                                                           ' The approved order leaves the list of orders not yet approved.
                                                           Assert.DoesNotContain("T09PP1", Rows(f).Rows.Cast(Of DataRow)().Select(Function(r) r("PO_NO").ToString()))
-                                                          ' This month's orders list it again; Cancel takes the approval back.
+                                                          ' This month's orders list it again; a click on it shows Cancel, which takes the approval back.
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
-                                                          view.FocusedRowHandle = view.GetRowHandle(Rows(f).Rows.IndexOf(Rows(f).Select("PO_NO = 'T09PP1'")(0)))
-                                                          DirectCast(Field(f, "BtnCancel"), Control).Visible = True
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09PP1")
+                                                          cancel = DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           Click(f, "BtnCancel")
                                                       End Sub)
+            Assert.Contains("PPO_NO = T09PP1", page)
             Assert.Equal("*T09USER", approved)
+            Assert.True(cancel)
             Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PLATING_ORDER WHERE PPO_NO = 'T09PP1' AND APPROVE_FLAG IS NOT NULL"))
         Finally
             Sql("DELETE FROM CS_PLATING_ITEM WHERE PPO_NO = 'T09PP1'")
@@ -959,7 +1039,7 @@ Public Class Part910ScrapStockTests
     End Sub
 
     ' CSCHSTK6: a counted number that is on no book is listed; without an order number it is refused,
-    ' then it is entered as a coil (in type 11), its weight updated, and the coil deleted again.
+    ' then it is entered as a coil (in type 11); a click on its row loads it, its weight is updated and the coil deleted again.
     <Fact>
     Public Sub CSCHSTK6_EntersCountedCoilUpdatesAndDeletes()
         Connect()
@@ -968,14 +1048,14 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'")
         Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T10K9'")
         Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T10MK'")
-        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 'T10'")
+        Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = '910'")
         Sql("INSERT INTO CS_CHECKSTOCK (SCAN_DATA, MAT_NO, ST_AREA) VALUES ('00010001000T10K9', 'T10K9', 'T10A')")
         Sql("INSERT INTO CS_MAKER (MAKER_CODE, MAKER_NAME) VALUES ('T10MK', 'T10 MAKER')")
-        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES ('T10', 'T10 IMPORT')")
+        Sql("INSERT INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES ('910', 'T10 IMPORT')")
         Try
             Ui.MessageAnswer = DialogResult.Yes
             Dim listed As Boolean, entered As Boolean, refused As String() = Nothing
-            Dim matNo As String = Nothing, weight As String = Nothing
+            Dim matNo As String = Nothing, weight As String = Nothing, loaded As Boolean
             Dim msgs = WithScreen(Of FenvoRix.CSCHSTK6)("NavCSCHSTK6", Sub(f)
                                                                            listed = Rows(f).Select("MAT_NO = 'T10K9'").Length = 1
                                                                            DirectCast(Field(f, "TbxInputDate"), Control).Text = Today
@@ -985,7 +1065,7 @@ Public Class Part910ScrapStockTests
                                                                                             "GTbxOD:1500", "GTbxID:508", "GTbxCustomer:T09C", "GTbxQty:1", "GTbxWT:1000", "GTbxStArea:T10A"}
                                                                                DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
                                                                            Next
-                                                                           DirectCast(Field(f, "LueImportType"), Object).EditValue = "T10"
+                                                                           DirectCast(Field(f, "LueImportType"), Object).EditValue = "910"
                                                                            Click(f, "BtnInput")
                                                                            SyncLock Ui.Messages
                                                                                refused = Ui.Messages.ToArray()
@@ -994,24 +1074,19 @@ Public Class Part910ScrapStockTests
                                                                            Click(f, "BtnInput")
                                                                            matNo = DirectCast(Field(f, "GTbxMatNo"), Control).Text
                                                                            entered = Rows(f, "DataTable2").Select("IN_NO = 'T10K9'").Length = 1 AndAlso Rows(f).Select("MAT_NO = 'T10K9'").Length = 0
-                                                                           ' A click on the coil's row loads it and shows Update and Del.; the grid gets no input
-                                                                           ' focus under Xvfb, so the row is focused and the buttons enabled here as that click does.
-                                                                           Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
-                                                                           view.FocusedRowHandle = view.GetRowHandle(Rows(f, "DataTable2").Rows.IndexOf(Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0)))
-                                                                           For Each b In {"BtnUpdate", "BtnDel"}
-                                                                               DirectCast(Field(f, b), Control).Visible = True
-                                                                               DirectCast(Field(f, b), Control).Enabled = True
-                                                                           Next
+                                                                           ' A click on the coil's row loads it and shows Update and Del.
+                                                                           ClickRow(f, "GridControl1", "IN_NO", "T10K9", "DataTable2")
+                                                                           loaded = DirectCast(Field(f, "GTbxMatNo"), Control).Text = matNo AndAlso DirectCast(Field(f, "BtnUpdate"), Control).Visible
                                                                            DirectCast(Field(f, "GTbxWT"), Control).Text = "900"
                                                                            Click(f, "BtnUpdate")
                                                                            weight = Value("SELECT IN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = @m", "@m", matNo)
-                                                                           view.FocusedRowHandle = view.GetRowHandle(Rows(f, "DataTable2").Rows.IndexOf(Rows(f, "DataTable2").Select("IN_NO = 'T10K9'")(0)))
-                                                                           DirectCast(Field(f, "BtnDel"), Control).Enabled = True
+                                                                           ClickRow(f, "GridControl1", "IN_NO", "T10K9", "DataTable2")
                                                                            Click(f, "BtnDel")
                                                                        End Sub)
             Assert.True(listed)
             Assert.Equal({"Please Fill [Order No.] before Save."}, refused)
             Assert.True(entered)
+            Assert.True(loaded)
             Assert.Contains("Data Update Completed.", msgs)
             Assert.Equal(900D, CDec(weight))
             Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'"))
@@ -1020,13 +1095,13 @@ Public Class Part910ScrapStockTests
             Sql("DELETE FROM CS_MOTHER_COIL WHERE IN_NO = 'T10K9'")
             Sql("DELETE FROM CS_CHECKSTOCK WHERE MAT_NO = 'T10K9'")
             Sql("DELETE FROM CS_MAKER WHERE MAKER_CODE = 'T10MK'")
-            Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = 'T10'")
+            Sql("DELETE FROM CS_IMPORT_TYPE WHERE IMPORT_TYPE = '910'")
             Cleanup()
         End Try
     End Sub
 
     ' CSCHSTK1: without a file the XML view is refused; an XML count file chosen with Browse is read and
-    ' both its counts imported.
+    ' both its counts imported; Clear DB empties the counts.
     <Fact>
     Public Sub CSCHSTK1_ImportsCountsFromXmlFile()
         Connect()
@@ -1035,8 +1110,9 @@ Public Class Part910ScrapStockTests
         IO.File.WriteAllText(file, "<NewDataSet>" & _
             "<CS_CHECKSTOCK><SCAN_DATA>00020001500T09P1</SCAN_DATA><MAT_NO>T09P1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK>" & _
             "<CS_CHECKSTOCK><SCAN_DATA>00011000000T09C1</SCAN_DATA><MAT_NO>T09C1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK></NewDataSet>")
+        Dim answer = Ui.MessageAnswer
         Try
-            Dim read As Integer
+            Dim read As Integer, shown As Integer = -1, area As String = Nothing, imported As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSCHSTK1)("NavCSCHSTK1", Sub(f)
                                                                            Click(f, "BtnViewXML")
                                                                            Dim browse = DirectCast(Field(f, "TbeBrowse"), DevExpress.XtraEditors.ButtonEdit)
@@ -1045,12 +1121,20 @@ Public Class Part910ScrapStockTests
                                                                            Click(f, "BtnViewXML")
                                                                            read = Rows(f, "DT_CheckStockXML").Rows.Count
                                                                            Click(f, "BtnImport")
+                                                                           area = Value("SELECT ST_AREA FROM CS_CHECKSTOCK WHERE MAT_NO = 'T09C1' AND SCAN_DATA = '00011000000T09C1'")
+                                                                           imported = Value("SELECT COUNT(*) FROM CS_CHECKSTOCK WHERE MAT_NO LIKE 'T09%' AND TAG = 'T09'")
+                                                                           Ui.MessageAnswer = DialogResult.Yes
+                                                                           Click(f, "BtnClearDB")
+                                                                           shown = Rows(f, "DT_CheckStock").Rows.Count
                                                                        End Sub)
-            Assert.Equal({"Please select XML File first.", "Import Completed."}, msgs)
+            Assert.Equal({"Please select XML File first.", "Import Completed.", "Do You Want to Clear Check Stock Data ?", "Clear Check Stock Data Completed."}, msgs)
             Assert.Equal(2, read)
-            Assert.Equal("T09B", Value("SELECT ST_AREA FROM CS_CHECKSTOCK WHERE MAT_NO = 'T09C1' AND SCAN_DATA = '00011000000T09C1'"))
-            Assert.Equal("2", Value("SELECT COUNT(*) FROM CS_CHECKSTOCK WHERE MAT_NO LIKE 'T09%' AND TAG = 'T09'"))
+            Assert.Equal("T09B", area)
+            Assert.Equal("2", imported)
+            Assert.Equal(0, shown)
+            Assert.Equal("0", Value("SELECT COUNT(*) FROM CS_CHECKSTOCK"))
         Finally
+            Ui.MessageAnswer = answer
             IO.File.Delete(file)
             Cleanup()
         End Try
@@ -1164,27 +1248,25 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
         Sql("INSERT INTO CS_PO_OUTSOURCE (PO_NO, PO_DATE, CUST_CODE, TOTAL_AMT) VALUES ('T09OP1', NOW(), 'T09C', 100)")
         Try
-            Dim approved As String = Nothing, listed As Boolean
+            Dim approved As String = Nothing, listed As Boolean, page As String = Nothing, cancel As Boolean
             WithScreen(Of FenvoRix.CSP35)("NavCSP35", Sub(f)
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
-                                                          Dim view = DirectCast(DirectCast(Field(f, "GridControl1"), DevExpress.XtraGrid.GridControl).MainView, GridView)
-                                                          Dim i = Rows(f).Rows.Cast(Of DataRow)().ToList().FindIndex(Function(r) r("PO_NO").ToString() = "T09OP1")
-                                                          Assert.True(i >= 0)
-                                                          ' A click on the row shows Approve; the grid gets no input focus under Xvfb, so
-                                                          ' the row is focused and the button shown here as that click does.
-                                                          view.FocusedRowHandle = view.GetRowHandle(i)
-                                                          DirectCast(Field(f, "BtnApprove"), Control).Visible = True
+                                                          ' A click on the row shows Approve and the order's page.
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09OP1")
+                                                          page = Ui.Find(f, "CrystalReportViewer1").Text
                                                           Click(f, "BtnApprove")
                                                           approved = Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
                                                           listed = Rows(f).Select("PO_NO = 'T09OP1'").Length = 1
-                                                          ' This month's orders list it again; Cancel takes the approval back.
+                                                          ' This month's orders list it again; a click on it shows Cancel, which takes the approval back.
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
-                                                          view.FocusedRowHandle = view.GetRowHandle(Rows(f).Rows.IndexOf(Rows(f).Select("PO_NO = 'T09OP1'")(0)))
-                                                          DirectCast(Field(f, "BtnCancel"), Control).Visible = True
+                                                          ClickRow(f, "GridControl1", "PO_NO", "T09OP1")
+                                                          cancel = DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           Click(f, "BtnCancel")
                                                       End Sub)
+            Assert.Contains("PO_NO = T09OP1", page)
             Assert.Equal("*", approved)
             Assert.False(listed)
+            Assert.True(cancel)
             Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1' AND APPROVE_FLAG IS NOT NULL"))
         Finally
             Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
