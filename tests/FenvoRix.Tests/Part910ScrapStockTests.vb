@@ -92,15 +92,9 @@ Public Class Part910ScrapStockTests
         Return DirectCast(GetType(FenvoRix.MainMenu1).GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu), NavBarItem)
     End Function
 
-    ' Answers the save dialog with a new file in the temp folder, clicks the button; returns the file's size.
-    Private Shared Function Export(f As Form, button As String, name As String) As Long
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), name)
-        IO.File.Delete(file)
-        Ui.AnswerFileDialog(file)
-        Click(f, button)
-        Dim size = New IO.FileInfo(file).Length
-        IO.File.Delete(file)
-        Return size
+    ' Exports through the button, the save dialog answered with a new file; returns the length of the file's text.
+    Private Shared Function Export(f As Form, button As String) As Long
+        Return Ui.Exported(f, button).Length
     End Function
 
     ' Shows the print button's tab when it sits on one, clicks it; returns the page the report viewer shows.
@@ -108,26 +102,6 @@ Public Class Part910ScrapStockTests
         If tab IsNot Nothing Then DirectCast(Field(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage = DirectCast(Field(f, tab), DevExpress.XtraTab.XtraTabPage)
         Click(f, button)
         Return Ui.Find(f, "CrystalReportViewer1").Text
-    End Function
-
-    ' Clicks a button that shows a report preview dialog; returns the preview's title and page label and closes it.
-    ' Other forms seen meanwhile put the watch back until the click has returned.
-    Private Shared Function Preview(f As Form, button As String) As String
-        Dim shown As String = Nothing, clicked As Boolean
-        Dim answer As Action(Of Form) = Nothing
-        answer = Sub(p)
-                     If clicked Then Return
-                     If p.GetType().Name = "ReportPreviewForm" Then
-                         shown = p.Text & " " & p.Controls.OfType(Of ToolStrip)().First().Items.OfType(Of ToolStripLabel)().First().Text
-                         p.Close()
-                     Else
-                         Ui.WhenShown(Of Form)(answer)
-                     End If
-                 End Sub
-        Ui.WhenShown(Of Form)(answer)
-        Click(f, button)
-        clicked = True
-        Return shown
     End Function
 
     Private Shared Sub PressEnter(f As Form, box As String)
@@ -754,7 +728,7 @@ Public Class Part910ScrapStockTests
                                                                        DirectCast(Field(f, "RdoNeccessalry"), Object).EditValue = "NECCESSARY"
                                                                        Click(f, "BtnSearch")
                                                                        listed = Rows(f).Copy()
-                                                                       size = Export(f, "BtnExport", "T09CSRM62.xls")
+                                                                       size = Export(f, "BtnExport")
                                                                    End Sub)
             Assert.Contains(no, listed.Rows.Cast(Of DataRow)().Select(Function(r) r("SCF_NO").ToString()))
             Assert.True(size > 0)
@@ -1342,7 +1316,7 @@ Public Class Part910ScrapStockTests
                                                                                    DirectCast(Field(f, "TbxEDATE"), Control).Text = Day1
                                                                                    Click(f, "BtnSearch")
                                                                                    found = Rows(f).Select("NCP_NO = 'T09N1'").Length
-                                                                                   size = Export(f, "BtnExport", "T09CSRM48.xls")
+                                                                                   size = Export(f, "BtnExport")
                                                                                End Sub)
             Assert.Equal({"Export Completed."}, msgs)
             Assert.Equal(2, found)
@@ -1370,7 +1344,7 @@ Public Class Part910ScrapStockTests
                                                                                    DirectCast(Field(f, "TbxEDATE"), Control).Text = Day1
                                                                                    Click(f, "BtnSearch")
                                                                                    found = Rows(f).Select("PPO_NO = 'T09PP3'").Length
-                                                                                   size = Export(f, "BtnExport", "T09CSRM60.xls")
+                                                                                   size = Export(f, "BtnExport")
                                                                                End Sub)
             Assert.Equal({"Please input Date.", "Export Completed."}, msgs)
             Assert.Equal(2, found)
@@ -1396,7 +1370,7 @@ Public Class Part910ScrapStockTests
                                                                            DirectCast(Field(f, "TbxEDATE"), Control).Text = Day1
                                                                            Click(f, "BtnSearch")
                                                                            found = Rows(f).Select("PO_NO = 'T09OP2'").Length
-                                                                           size = Export(f, "BtnExport", "T09CSP36.xls")
+                                                                           size = Export(f, "BtnExport")
                                                                        End Sub)
             Assert.Equal({"Export Completed."}, msgs)
             Assert.Equal(2, found)
@@ -1424,7 +1398,7 @@ Public Class Part910ScrapStockTests
                                                                              Click(f, "BtnView")
                                                                              found = Rows(f).Select("PACK_NO LIKE 'T09SC%'").Length
                                                                              ratio = Rows(f).Select("PACK_NO = 'T09SC1'")(0)("SCRAP_RATIO")
-                                                                             size = Export(f, "BtnExcel", "T09CSR086.xls")
+                                                                             size = Export(f, "BtnExcel")
                                                                          End Sub)
             Assert.Equal({"PLEASE INPUT FROM DATE", "Export Completed."}, msgs)
             Assert.Equal(2, found)
