@@ -391,26 +391,40 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Pack process: two packs of 2 pcs / 100 kg are merged into one pack of 4 pcs / 200 kg under a new
-    ' process number; cancel puts the two packs back in stock and removes the new one.
+    ' Pack process: the search finds the two packs of 2 pcs / 100 kg like the one entered, they are
+    ' merged into one pack of 4 pcs / 200 kg under a new process number, which opens again by its
+    ' number; cancel puts the two packs back in stock and removes the new one.
     <Fact>
-    Public Sub CSPP_MergeTwoPacksIntoOne_CancelGivesThemBack()
+    Public Sub CSPP_SearchedPacksMergedIntoOne_ReopenedAndCancelled()
         UseDatabase()
         MakeCuttingJob()
-        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES " &
-            "('T05F1', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100), ('T05F2', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, PART_CODE, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES " &
+            "('T05F1', 'T05M', 'T05PART', '1.0X100X200', 'T05C', 2, 100, 2, 100), ('T05F2', 'T05M', 'T05PART', '1.0X100X200', 'T05C', 2, 100, 2, 100)" &
+            ", ('T05F3', 'T05M', 'T05PART', '1.0X100X300', 'T05C', 2, 100, 2, 100)")
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSPP)("NavCSPP")
         Dim processNo As String = ""
+        Dim packs = Function(t As String) String.Join(",", DirectCast(Member(f, t), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("PACK_NO").ToString()))
         Try
             Ui.Run(Sub()
                        ' The user starts in the pallet box, leaving the process number box.
                        Find(f, "GTbxPalleteNo").Focus()
-                       For Each p In {"T05F1", "T05F2"}
+                       For Each p In {"T05F1", "T05F3"}
                            Find(f, "GTbxPalleteNo").Text = p
                            Leave(Find(f, "GTbxPalleteNo"))
                            Click(f, "BtnAdd")
                        Next
+                   End Sub)
+            ' A pallet of another size is refused; the search lists every open pallet like the one entered.
+            Assert.Contains("match to First Pallet No.", Messages())
+            Ui.Run(Sub()
+                       Find(f, "GTbxPalleteNo").Text = "T05F2"
+                       Leave(Find(f, "GTbxPalleteNo"))
+                       Click(f, "BtnSearchPallete")
+                   End Sub)
+            Assert.Equal("T05F1,T05F2", Ui.Get(Function() packs("DataTable_PreProcess")))
+            ClearMessages()
+            Ui.Run(Sub()
                        DirectCast(Find(f, "SpnMergePack"), DevExpress.XtraEditors.SpinEdit).EditValue = 1
                        Click(f, "BtnSetPack")
                        For Each r As DataRow In DirectCast(Member(f, "DataTable_PostProcess"), DataTable).Rows
@@ -424,6 +438,14 @@ Public Class Part56ResultTests
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05F1', 'T05F2') AND OUT_NO = '" & processNo & "' AND REMAIN_WT = 0")))
             Assert.Equal(200D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
 
+            ' The process is opened again by its number, then cancelled.
+            Ui.Run(Sub()
+                       Click(f, "BtnClear")
+                       Find(f, "TbxProcessNo").Text = processNo
+                       Leave(Find(f, "TbxProcessNo"))
+                   End Sub)
+            Assert.Equal("T05F1,T05F2", Ui.Get(Function() packs("DataTable_PreProcess")))
+            Assert.Equal(1, Ui.Get(Function() DirectCast(Member(f, "DataTable_PostProcess"), DataTable).Rows.Count))
             Ui.MessageAnswer = DialogResult.Yes
             Ui.Run(Sub() Click(f, "BtnCancel"))
             Assert.Contains("Data Cancelled.", Messages())
