@@ -565,7 +565,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Special result: packs entered freely for a mother coil become finish goods, and the coil is used.
+    ' Special result: packs entered freely for a mother coil (one changed in the grid) become finish
+    ' goods, and the coil is used.
     <Fact>
     Public Sub CSCTR_S_SavePacksOfCoil()
         UseDatabase()
@@ -591,10 +592,17 @@ Public Class Part56ResultTests
                            Find(f, "GTbxSTArea").Text = "T05A"
                            Click(f, "BtnAdd")
                        Next
+                       ' The first pack is chosen in the grid and given 105 kg.
+                       Dim rows = Descendants(Find(f, "GridControl1")).OfType(Of DataGridView)().First()
+                       rows.Focus()
+                       GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(rows, {EventArgs.Empty})
+                       Find(f, "GTbxWt").Text = "105"
+                       Click(f, "BtnUpdateRow")
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
-            Assert.Equal(190D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05S1', 'T05S2') AND MAT_NO = 'T05MC1' AND ST_AREA = 'T05A'")))
+            Assert.Equal(200D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05S1', 'T05S2') AND MAT_NO = 'T05MC1' AND ST_AREA = 'T05A'")))
+            Assert.Equal(105D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05S1'")))
             Assert.Equal(800D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.Run(Sub() f.Close())
