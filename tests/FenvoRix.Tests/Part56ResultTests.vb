@@ -283,10 +283,12 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' An unknown order sheet number is refused.
+    ' An unknown order sheet number is refused; the barcode of a job sheet (order sheet and job no.)
+    ' opens that job with its planned packs.
     <Fact>
-    Public Sub CSCTR2_UnknownOrderSheetIsRefused()
+    Public Sub CSCTR2_UnknownOrderSheetIsRefused_JobBarcodeOpensJob()
         UseDatabase()
+        MakeCuttingJob()
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
         Try
             ClearMessages()
@@ -295,8 +297,15 @@ Public Class Part56ResultTests
                        Enter(Find(f, "TbxOrderSheetNo"))
                    End Sub)
             Assert.Contains("not Found", Messages())
+            Ui.Run(Sub()
+                       Find(f, "TbxBarcode").Text = OS & "01"
+                       Enter(Find(f, "TbxBarcode"))
+                   End Sub)
+            Assert.Equal(OS & "/1", Ui.Get(Function() Find(f, "TbxOrderSheetNo").Text & "/" & Find(f, "CboJobNo").Text))
+            Assert.Equal(2, Ui.Get(Function() DirectCast(Member(f, "DataTable1"), DataTable).Rows.Count))
         Finally
             Ui.Run(Sub() f.Close())
+            RemoveRows()
         End Try
     End Sub
 
@@ -1141,7 +1150,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Packing result: a pack without a stock area is refused before anything is written.
+    ' Packing result, the job opened by its scanned barcode: a pack without a stock area is refused
+    ' before anything is written.
     <Fact>
     Public Sub CSPAR2_PackWithoutStockAreaIsRefused()
         UseDatabase()
@@ -1150,9 +1160,8 @@ Public Class Part56ResultTests
         Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
         Try
             Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Enter(Find(f, "TbxOrderSheetNo"))
-                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "TbxBarcode").Text = OS & "02"
+                       Enter(Find(f, "TbxBarcode"))
                    End Sub)
             Ui.Run(Sub() Find(f, "GridControl1").Focus())
             Ui.Run(Sub() Click(f, "BtnSave"))
