@@ -544,7 +544,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Machine check and knife setting of a job: the measured material and each knife row are kept.
+    ' Machine check and knife setting of a job: the measured material and each knife row are kept;
+    ' an incomplete knife row is refused first.
     <Fact>
     Public Sub CSCTR2_MachineAndKnifeCheckSaved()
         UseDatabase()
@@ -559,9 +560,17 @@ Public Class Part56ResultTests
                        Dim knife = DirectCast(Member(f, "DTKnifeSetting"), DataTable)
                        Dim r = knife.NewRow()
                        r("THICK") = 1 : r("WIDTH") = 100 : r("KNIFE_SIZE") = "K100" : r("SIZE_PLUS") = 0.1 : r("SIZE_MINUS") = 0.1
-                       r("CLEARANCE_CENTER") = "0.05" : r("CLEARANCE_SIDE") = "0.05" : r("FINGER") = "F1" : r("PROCESS") = "1" : r("KNIFE_SET") = "A"
+                       r("CLEARANCE_CENTER") = "0.05" : r("CLEARANCE_SIDE") = "0.05" : r("PROCESS") = "1" : r("KNIFE_SET") = "A"
                        knife.Rows.Add(r)
                        ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                   End Sub)
+            ' A knife row without its finger is refused, and nothing is saved.
+            Assert.Equal("Please complete Knife Setting before Save.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_CHECK_MC WHERE MAT_NO = 'T05MC1'")))
+            ClearMessages()
+            Ui.Run(Sub()
+                       DirectCast(Member(f, "DTKnifeSetting"), DataTable).Rows(0)("FINGER") = "F1"
                        Click(f, "BtnChkMCSave")
                    End Sub)
             Assert.Contains("Check MC Data Save Completed.", Messages())
