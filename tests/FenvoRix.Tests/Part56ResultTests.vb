@@ -793,7 +793,7 @@ Public Class Part56ResultTests
     End Sub
 
     ' Cutting result with a short pack: Make Defect turns the missing piece into a defect pack, top and
-    ' end pieces are kept as packs of their own, and the job's labels (pack A4, temp material, temp F/G,
+    ' end pieces are kept as packs of their own, and the job's labels (pack A4 and 2D, temp material, temp F/G,
     ' coil, scrap and scrap-return) preview its rows.
     <Fact>
     Public Sub CSCTR2_DefectTopEndSaved_LabelVariantsPreviewTheJob()
@@ -826,6 +826,7 @@ Public Class Part56ResultTests
             ' Finish goods of the job: the pack, the defect, the scrap, top and end pieces; the temp F/G
             ' labels and the pack labels leave out the scrap pieces (IN_TYPE 16).
             Assert.Equal(2, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview1").Rows.Count)
             Assert.Equal(2, PreviewRows(f, "BtnPreview2MC").Rows.Count)
             Assert.Equal(2, PreviewRows(f, "BtnPreview2A4").Rows.Count)
             Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1MC").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
