@@ -400,6 +400,36 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
+    ' Packing order of 4 pcs: more packs than pieces are cut back to 4, and a pack qty that brings the
+    ' total over the 4 pcs is set back to 0.
+    <Fact>
+    Public Sub CSPAO_PackCountAndQtyKeptWithinDeliveryQty()
+        UseDatabase()
+        MakePackingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "SpnPack").Focus()
+                       DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 7
+                       Find(f, "GridControl1").Focus()
+                       Click(f, "BtnSetPack")
+                       DirectCast(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "QTY", 2)
+                   End Sub)
+            Assert.Contains("Number of Split Pack Must not more than Remain Qty.", Messages())
+            Assert.Contains("Total Qty Must not More than DELI PC.", Messages())
+            Dim qty = Ui.Get(Function() String.Join(",", DirectCast(Member(f, "DataTable1"), DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("QTY").ToString)))
+            Assert.Equal("0,1,1,1", qty)
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
     ' Pack process: the search finds the two packs of 2 pcs / 100 kg like the one entered, they are
     ' merged into one pack of 4 pcs / 200 kg under a new process number, which opens again by its
     ' number; cancel puts the two packs back in stock and removes the new one.
