@@ -518,9 +518,9 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Unplanned result: the screen loads its lists on opening, a finish goods row entered freely gets
-    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned, its labels
-    ' preview; cancel undoes it.
+    ' Unplanned result: the screen loads its lists on opening, a finish goods row and a remaining coil
+    ' entered freely get new pack numbers, saving makes them and a defect pack from the coil and flags
+    ' the job unplanned, its labels preview; cancel undoes it.
     <Fact>
     Public Sub CSCTR_UNP2_SaveFreePackAsUnplanned_CancelUndoesIt()
         UseDatabase()
@@ -546,26 +546,38 @@ Public Class Part56ResultTests
                        r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 3 : r("ACTUAL_WT") = 300 : r("ST_AREA") = "T05A"
                        r("TOTAL_QTY") = 3 : r("TOTAL_WT") = 300
                        fg.Rows.Add(r)
+                       ' The coil that remains (its pack number is given on the new row) and a defect pack.
+                       Dim mat = DirectCast(Member(f, "DataTable_RemainMat"), DataTable)
+                       r = mat.NewRow()
+                       r("CUST_CODE") = "T05C" : r("SIZE") = "1.0X100XCOIL" : r("QTY") = 1 : r("WT") = 60 : r("ST_AREA") = "T05A"
+                       mat.Rows.Add(r)
+                       Dim def = DirectCast(Member(f, "DataTable_Defect"), DataTable)
+                       r = def.NewRow()
+                       r("PACK_NO") = "T05D1" : r("CUST_CODE") = "T05C" : r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 1 : r("ACTUAL_WT") = 30 : r("ST_AREA") = "T05A"
+                       def.Rows.Add(r)
                        Find(f, "TbxScrap").Text = "SCRT050001-1"
                        Find(f, "TbxScrapWg").Text = "10"
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(300D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_FG'")))
+            Assert.Equal(60D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_MAT' AND PACK_NO LIKE 'P%'")))
+            Assert.Equal("01C3", Sql("SELECT WH_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05D1' AND IN_WT = 30"))
             Assert.Equal("*", Sql("SELECT UNPLANNED_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
             Assert.Equal("16", Sql("SELECT IN_TYPE FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1' AND IN_WT = 10"))
 
-            ' Its labels: pack label 2D, coil labels (none: the pack is cut to length), scrap and scrap return.
-            Assert.Equal(300D, CDec(PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Single()("REMAIN_WT")))
-            PreviewRows(f, "BtnPreview3MC")
+            ' Its labels: pack label 2D (all three packs), coil label (the coil that remains), scrap and scrap return.
+            Assert.Equal("300,60,30", String.Join(",", PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Select(Function(x) CDec(x("REMAIN_WT")).ToString("0"))))
+            Dim coil = Sql("SELECT PACK_NO FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_TYPE = 'UNP_MAT'").ToString
+            Assert.Equal(coil, PreviewRows(f, "BtnPreview3MC").Rows.Cast(Of DataRow).Single()("PACK_NO").ToString)
             PreviewRows(f, "BtnPrintCoilLabel2D")
             Assert.Equal("SCRT050001-1", PreviewRows(f, "BtnPreview4MC").Rows(0)("ORDER_SHEET_NO").ToString)
             Assert.Equal("RTNT050001-1", PreviewRows(f, "BtnPreview5MC").Rows(0)("ORDER_SHEET_NO").ToString)
 
             Ui.MessageAnswer = DialogResult.Yes
             Ui.Run(Sub() Click(f, "BtnCancel"))
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_FLAG = '*'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND (IN_FLAG = '*' OR PACK_NO = 'T05D1' OR IN_TYPE = 'UNP_MAT')")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
