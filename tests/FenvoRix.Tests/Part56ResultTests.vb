@@ -263,18 +263,21 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' A pack row without a stock area is refused before anything is written.
+    ' The qty entered for a cut pack gives its weight from the piece weight; a pack row without a
+    ' stock area is refused before anything is written.
     <Fact>
-    Public Sub CSCTR2_SaveRefusesPackWithoutStockArea()
+    Public Sub CSCTR2_PackWtFollowsQty_SaveRefusesPackWithoutStockArea()
         UseDatabase()
         MakeCuttingJob()
         Dim f = OpenCuttingJob()
         Try
             ClearMessages()
             Ui.Run(Sub()
+                       DirectCast(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "TOTAL_QTY", 3)
                        Find(f, "TbxTopEndKG").Text = "0"
                        Click(f, "BtnSave")
                    End Sub)
+            Assert.Equal(150D, Ui.Get(Function() CDec(DirectCast(Member(f, "DataTable1"), DataTable).Rows(0)("TOTAL_WT"))))
             Assert.Contains("[STOCK AREA]", Messages())
             Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
         Finally
