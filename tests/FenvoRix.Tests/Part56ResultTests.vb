@@ -433,7 +433,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Pack process: the search finds the two packs of 2 pcs / 100 kg like the one entered, they are
+    ' Pack process: the search finds the two packs of 2 pcs / 100 kg like the one entered (one taken
+    ' off the list and found again), they are
     ' merged into one pack of 4 pcs / 200 kg under a new process number, which opens again by its
     ' number; cancel puts the two packs back in stock and removes the new one.
     <Fact>
@@ -465,8 +466,15 @@ Public Class Part56ResultTests
                        Click(f, "BtnSearchPallete")
                    End Sub)
             Assert.Equal("T05F1,T05F2", Ui.Get(Function() packs("DataTable_PreProcess")))
+            ' The first is taken off the list again (the other becomes item 1), and the search brings it back.
+            Ui.Run(Sub()
+                       DirectCast(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+                       Click(f, "BtnDel")
+                   End Sub)
+            Assert.Equal("T05F2/1", Ui.Get(Function() packs("DataTable_PreProcess") & "/" & DirectCast(Member(f, "DataTable_PreProcess"), DataTable).Rows(0)("ITEM").ToString))
             ClearMessages()
             Ui.Run(Sub()
+                       Click(f, "BtnSearchPallete")
                        DirectCast(Find(f, "SpnMergePack"), DevExpress.XtraEditors.SpinEdit).EditValue = 1
                        Click(f, "BtnSetPack")
                        For Each r As DataRow In DirectCast(Member(f, "DataTable_PostProcess"), DataTable).Rows
