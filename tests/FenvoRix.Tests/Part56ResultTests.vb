@@ -434,9 +434,9 @@ Public Class Part56ResultTests
     End Sub
 
     ' Pack process: the search finds the two packs of 2 pcs / 100 kg like the one entered (one taken
-    ' off the list and found again), they are
-    ' merged into one pack of 4 pcs / 200 kg under a new process number, which opens again by its
-    ' number; cancel puts the two packs back in stock and removes the new one.
+    ' off the list and found again), they are merged into one pack of 4 pcs / 200 kg under a new
+    ' process number, which opens again by its number; cancel puts the two packs back in stock and
+    ' removes the new one.
     <Fact>
     Public Sub CSPP_SearchedPacksMergedIntoOne_ReopenedAndCancelled()
         UseDatabase()
