@@ -846,8 +846,8 @@ Public Class Part56ResultTests
     End Sub
 
     ' Cutting result with a short pack: Make Defect turns the missing piece into a defect pack, top and
-    ' end pieces are kept as packs of their own, and the job's labels (pack A4 and 2D, temp material, temp F/G,
-    ' coil, scrap and scrap-return) preview its rows.
+    ' end pieces and the scrap returned are kept as packs of their own, and the job's labels (pack A4
+    ' and 2D, temp material, temp F/G, coil, scrap and scrap-return) preview its rows.
     <Fact>
     Public Sub CSCTR2_DefectTopEndSaved_LabelVariantsPreviewTheJob()
         UseDatabase()
@@ -868,9 +868,13 @@ Public Class Part56ResultTests
                        Find(f, "TbxEndWt").Text = "2"
                        Find(f, "TbxScrapKGs").Text = "5"
                        Find(f, "TbxScrapWg").Text = "10"
+                       DirectCast(Find(f, "ChkScrapReturn"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                       Find(f, "TbxScrapReturnQty").Text = "1"
+                       Find(f, "TbxScrapReturnWg").Text = "4"
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(4D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'RTNT050001-1'")))
             Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND COIL_NO = 'T05P1' AND WH_CODE = '01C3'")))
             Assert.Equal(3D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'TSCRT050001-1'")))
             Assert.Equal(2D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'ESCRT050001-1'")))
