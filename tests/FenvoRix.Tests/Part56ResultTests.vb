@@ -263,18 +263,21 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' A pack row without a stock area is refused before anything is written.
+    ' The qty entered for a cut pack gives its weight from the piece weight; a pack row without a
+    ' stock area is refused before anything is written.
     <Fact>
-    Public Sub CSCTR2_SaveRefusesPackWithoutStockArea()
+    Public Sub CSCTR2_PackWtFollowsQty_SaveRefusesPackWithoutStockArea()
         UseDatabase()
         MakeCuttingJob()
         Dim f = OpenCuttingJob()
         Try
             ClearMessages()
             Ui.Run(Sub()
+                       DirectCast(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "TOTAL_QTY", 3)
                        Find(f, "TbxTopEndKG").Text = "0"
                        Click(f, "BtnSave")
                    End Sub)
+            Assert.Equal(150D, Ui.Get(Function() CDec(DirectCast(Member(f, "DataTable1"), DataTable).Rows(0)("TOTAL_WT"))))
             Assert.Contains("[STOCK AREA]", Messages())
             Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
         Finally
@@ -283,10 +286,12 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' An unknown order sheet number is refused.
+    ' An unknown order sheet number is refused; the barcode of a job sheet (order sheet and job no.)
+    ' opens that job with its planned packs.
     <Fact>
-    Public Sub CSCTR2_UnknownOrderSheetIsRefused()
+    Public Sub CSCTR2_UnknownOrderSheetIsRefused_JobBarcodeOpensJob()
         UseDatabase()
+        MakeCuttingJob()
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
         Try
             ClearMessages()
@@ -295,8 +300,15 @@ Public Class Part56ResultTests
                        Enter(Find(f, "TbxOrderSheetNo"))
                    End Sub)
             Assert.Contains("not Found", Messages())
+            Ui.Run(Sub()
+                       Find(f, "TbxBarcode").Text = OS & "01"
+                       Enter(Find(f, "TbxBarcode"))
+                   End Sub)
+            Assert.Equal(OS & "/1", Ui.Get(Function() Find(f, "TbxOrderSheetNo").Text & "/" & Find(f, "CboJobNo").Text))
+            Assert.Equal(2, Ui.Get(Function() DirectCast(Member(f, "DataTable1"), DataTable).Rows.Count))
         Finally
             Ui.Run(Sub() f.Close())
+            RemoveRows()
         End Try
     End Sub
 
@@ -391,26 +403,78 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Pack process: two packs of 2 pcs / 100 kg are merged into one pack of 4 pcs / 200 kg under a new
-    ' process number; cancel puts the two packs back in stock and removes the new one.
+    ' Packing order of 4 pcs: more packs than pieces are cut back to 4, and a pack qty that brings the
+    ' total over the 4 pcs is set back to 0.
     <Fact>
-    Public Sub CSPP_MergeTwoPacksIntoOne_CancelGivesThemBack()
+    Public Sub CSPAO_PackCountAndQtyKeptWithinDeliveryQty()
+        UseDatabase()
+        MakePackingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Focus()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Find(f, "CboJobNo").Focus()
+                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "SpnPack").Focus()
+                       DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 7
+                       Find(f, "GridControl1").Focus()
+                       Click(f, "BtnSetPack")
+                       DirectCast(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).SetRowCellValue(0, "QTY", 2)
+                   End Sub)
+            Assert.Contains("Number of Split Pack Must not more than Remain Qty.", Messages())
+            Assert.Contains("Total Qty Must not More than DELI PC.", Messages())
+            Dim qty = Ui.Get(Function() String.Join(",", DirectCast(Member(f, "DataTable1"), DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("QTY").ToString)))
+            Assert.Equal("0,1,1,1", qty)
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Pack process: the search finds the two packs of 2 pcs / 100 kg like the one entered (one taken
+    ' off the list and found again), they are merged into one pack of 4 pcs / 200 kg under a new
+    ' process number, which opens again by its number; cancel puts the two packs back in stock and
+    ' removes the new one.
+    <Fact>
+    Public Sub CSPP_SearchedPacksMergedIntoOne_ReopenedAndCancelled()
         UseDatabase()
         MakeCuttingJob()
-        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES " &
-            "('T05F1', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100), ('T05F2', 'T05M', '1.0X100X200', 'T05C', 2, 100, 2, 100)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, PART_CODE, SIZE, CUST_CODE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES " &
+            "('T05F1', 'T05M', 'T05PART', '1.0X100X200', 'T05C', 2, 100, 2, 100), ('T05F2', 'T05M', 'T05PART', '1.0X100X200', 'T05C', 2, 100, 2, 100)" &
+            ", ('T05F3', 'T05M', 'T05PART', '1.0X100X300', 'T05C', 2, 100, 2, 100)")
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSPP)("NavCSPP")
         Dim processNo As String = ""
+        Dim packs = Function(t As String) String.Join(",", DirectCast(Member(f, t), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("PACK_NO").ToString()))
         Try
             Ui.Run(Sub()
                        ' The user starts in the pallet box, leaving the process number box.
                        Find(f, "GTbxPalleteNo").Focus()
-                       For Each p In {"T05F1", "T05F2"}
+                       For Each p In {"T05F1", "T05F3"}
                            Find(f, "GTbxPalleteNo").Text = p
                            Leave(Find(f, "GTbxPalleteNo"))
                            Click(f, "BtnAdd")
                        Next
+                   End Sub)
+            ' A pallet of another size is refused; the search lists every open pallet like the one entered.
+            Assert.Contains("match to First Pallet No.", Messages())
+            Ui.Run(Sub()
+                       Find(f, "GTbxPalleteNo").Text = "T05F2"
+                       Leave(Find(f, "GTbxPalleteNo"))
+                       Click(f, "BtnSearchPallete")
+                   End Sub)
+            Assert.Equal("T05F1,T05F2", Ui.Get(Function() packs("DataTable_PreProcess")))
+            ' The first is taken off the list again (the other becomes item 1), and the search brings it back.
+            Ui.Run(Sub()
+                       DirectCast(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = 0
+                       Click(f, "BtnDel")
+                   End Sub)
+            Assert.Equal("T05F2/1", Ui.Get(Function() packs("DataTable_PreProcess") & "/" & DirectCast(Member(f, "DataTable_PreProcess"), DataTable).Rows(0)("ITEM").ToString))
+            ClearMessages()
+            Ui.Run(Sub()
+                       Click(f, "BtnSearchPallete")
                        DirectCast(Find(f, "SpnMergePack"), DevExpress.XtraEditors.SpinEdit).EditValue = 1
                        Click(f, "BtnSetPack")
                        For Each r As DataRow In DirectCast(Member(f, "DataTable_PostProcess"), DataTable).Rows
@@ -424,6 +488,14 @@ Public Class Part56ResultTests
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05F1', 'T05F2') AND OUT_NO = '" & processNo & "' AND REMAIN_WT = 0")))
             Assert.Equal(200D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
 
+            ' The process is opened again by its number, then cancelled.
+            Ui.Run(Sub()
+                       Click(f, "BtnClear")
+                       Find(f, "TbxProcessNo").Text = processNo
+                       Leave(Find(f, "TbxProcessNo"))
+                   End Sub)
+            Assert.Equal("T05F1,T05F2", Ui.Get(Function() packs("DataTable_PreProcess")))
+            Assert.Equal(1, Ui.Get(Function() DirectCast(Member(f, "DataTable_PostProcess"), DataTable).Rows.Count))
             Ui.MessageAnswer = DialogResult.Yes
             Ui.Run(Sub() Click(f, "BtnCancel"))
             Assert.Contains("Data Cancelled.", Messages())
@@ -457,9 +529,9 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Unplanned result: the screen loads its lists on opening, a finish goods row entered freely gets
-    ' a new pack number, saving makes it a pack from the coil and flags the job unplanned, its labels
-    ' preview; cancel undoes it.
+    ' Unplanned result: the screen loads its lists on opening, a finish goods row and a remaining coil
+    ' entered freely get new pack numbers, saving makes them and a defect pack from the coil and flags
+    ' the job unplanned, its labels preview; cancel undoes it.
     <Fact>
     Public Sub CSCTR_UNP2_SaveFreePackAsUnplanned_CancelUndoesIt()
         UseDatabase()
@@ -485,26 +557,38 @@ Public Class Part56ResultTests
                        r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 3 : r("ACTUAL_WT") = 300 : r("ST_AREA") = "T05A"
                        r("TOTAL_QTY") = 3 : r("TOTAL_WT") = 300
                        fg.Rows.Add(r)
+                       ' The coil that remains (its pack number is given on the new row) and a defect pack.
+                       Dim mat = DirectCast(Member(f, "DataTable_RemainMat"), DataTable)
+                       r = mat.NewRow()
+                       r("CUST_CODE") = "T05C" : r("SIZE") = "1.0X100XCOIL" : r("QTY") = 1 : r("WT") = 60 : r("ST_AREA") = "T05A"
+                       mat.Rows.Add(r)
+                       Dim def = DirectCast(Member(f, "DataTable_Defect"), DataTable)
+                       r = def.NewRow()
+                       r("PACK_NO") = "T05D1" : r("CUST_CODE") = "T05C" : r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 1 : r("ACTUAL_WT") = 30 : r("ST_AREA") = "T05A"
+                       def.Rows.Add(r)
                        Find(f, "TbxScrap").Text = "SCRT050001-1"
                        Find(f, "TbxScrapWg").Text = "10"
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(300D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_FG'")))
+            Assert.Equal(60D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND IN_TYPE = 'UNP_MAT' AND PACK_NO LIKE 'P%'")))
+            Assert.Equal("01C3", Sql("SELECT WH_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05D1' AND IN_WT = 30"))
             Assert.Equal("*", Sql("SELECT UNPLANNED_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
             Assert.Equal("16", Sql("SELECT IN_TYPE FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1' AND IN_WT = 10"))
 
-            ' Its labels: pack label 2D, coil labels (none: the pack is cut to length), scrap and scrap return.
-            Assert.Equal(300D, CDec(PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Single()("REMAIN_WT")))
-            PreviewRows(f, "BtnPreview3MC")
+            ' Its labels: pack label 2D (all three packs), coil label (the coil that remains), scrap and scrap return.
+            Assert.Equal("300,60,30", String.Join(",", PreviewRows(f, "BtnPreview1").Rows.Cast(Of DataRow).Select(Function(x) CDec(x("REMAIN_WT")).ToString("0"))))
+            Dim coil = Sql("SELECT PACK_NO FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_TYPE = 'UNP_MAT'").ToString
+            Assert.Equal(coil, PreviewRows(f, "BtnPreview3MC").Rows.Cast(Of DataRow).Single()("PACK_NO").ToString)
             PreviewRows(f, "BtnPrintCoilLabel2D")
             Assert.Equal("SCRT050001-1", PreviewRows(f, "BtnPreview4MC").Rows(0)("ORDER_SHEET_NO").ToString)
             Assert.Equal("RTNT050001-1", PreviewRows(f, "BtnPreview5MC").Rows(0)("ORDER_SHEET_NO").ToString)
 
             Ui.MessageAnswer = DialogResult.Yes
             Ui.Run(Sub() Click(f, "BtnCancel"))
-            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND IN_FLAG = '*'")))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND (IN_FLAG = '*' OR PACK_NO = 'T05D1' OR IN_TYPE = 'UNP_MAT')")))
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
@@ -513,7 +597,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Machine check and knife setting of a job: the measured material and each knife row are kept.
+    ' Machine check and knife setting of a job: the measured material and each knife row are kept;
+    ' an incomplete knife row is refused first.
     <Fact>
     Public Sub CSCTR2_MachineAndKnifeCheckSaved()
         UseDatabase()
@@ -528,9 +613,17 @@ Public Class Part56ResultTests
                        Dim knife = DirectCast(Member(f, "DTKnifeSetting"), DataTable)
                        Dim r = knife.NewRow()
                        r("THICK") = 1 : r("WIDTH") = 100 : r("KNIFE_SIZE") = "K100" : r("SIZE_PLUS") = 0.1 : r("SIZE_MINUS") = 0.1
-                       r("CLEARANCE_CENTER") = "0.05" : r("CLEARANCE_SIDE") = "0.05" : r("FINGER") = "F1" : r("PROCESS") = "1" : r("KNIFE_SET") = "A"
+                       r("CLEARANCE_CENTER") = "0.05" : r("CLEARANCE_SIDE") = "0.05" : r("PROCESS") = "1" : r("KNIFE_SET") = "A"
                        knife.Rows.Add(r)
                        ShowTabOf(Find(f, "BtnChkMCSave"))
+                       Click(f, "BtnChkMCSave")
+                   End Sub)
+            ' A knife row without its finger is refused, and nothing is saved.
+            Assert.Equal("Please complete Knife Setting before Save.", Messages())
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_CHECK_MC WHERE MAT_NO = 'T05MC1'")))
+            ClearMessages()
+            Ui.Run(Sub()
+                       DirectCast(Member(f, "DTKnifeSetting"), DataTable).Rows(0)("FINGER") = "F1"
                        Click(f, "BtnChkMCSave")
                    End Sub)
             Assert.Contains("Check MC Data Save Completed.", Messages())
@@ -543,7 +636,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Special result: packs entered freely for a mother coil become finish goods, and the coil is used.
+    ' Special result: packs entered freely for a mother coil (one changed in the grid) become finish
+    ' goods, and the coil is used.
     <Fact>
     Public Sub CSCTR_S_SavePacksOfCoil()
         UseDatabase()
@@ -569,10 +663,17 @@ Public Class Part56ResultTests
                            Find(f, "GTbxSTArea").Text = "T05A"
                            Click(f, "BtnAdd")
                        Next
+                       ' The first pack is chosen in the grid and given 105 kg.
+                       Dim rows = Descendants(Find(f, "GridControl1")).OfType(Of DataGridView)().First()
+                       rows.Focus()
+                       GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(rows, {EventArgs.Empty})
+                       Find(f, "GTbxWt").Text = "105"
+                       Click(f, "BtnUpdateRow")
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
-            Assert.Equal(190D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05S1', 'T05S2') AND MAT_NO = 'T05MC1' AND ST_AREA = 'T05A'")))
+            Assert.Equal(200D, CDec(Sql("SELECT SUM(IN_WT) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05S1', 'T05S2') AND MAT_NO = 'T05MC1' AND ST_AREA = 'T05A'")))
+            Assert.Equal(105D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05S1'")))
             Assert.Equal(800D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.Run(Sub() f.Close())
@@ -745,8 +846,8 @@ Public Class Part56ResultTests
     End Sub
 
     ' Cutting result with a short pack: Make Defect turns the missing piece into a defect pack, top and
-    ' end pieces are kept as packs of their own, and the job's labels (pack A4, temp material, temp F/G,
-    ' coil, scrap and scrap-return) preview its rows.
+    ' end pieces and the scrap returned are kept as packs of their own, and the job's labels (pack A4
+    ' and 2D, temp material, temp F/G, coil, scrap and scrap-return) preview its rows.
     <Fact>
     Public Sub CSCTR2_DefectTopEndSaved_LabelVariantsPreviewTheJob()
         UseDatabase()
@@ -767,9 +868,13 @@ Public Class Part56ResultTests
                        Find(f, "TbxEndWt").Text = "2"
                        Find(f, "TbxScrapKGs").Text = "5"
                        Find(f, "TbxScrapWg").Text = "10"
+                       DirectCast(Find(f, "ChkScrapReturn"), DevExpress.XtraEditors.CheckEdit).Checked = True
+                       Find(f, "TbxScrapReturnQty").Text = "1"
+                       Find(f, "TbxScrapReturnWg").Text = "4"
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(4D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'RTNT050001-1'")))
             Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND COIL_NO = 'T05P1' AND WH_CODE = '01C3'")))
             Assert.Equal(3D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'TSCRT050001-1'")))
             Assert.Equal(2D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'ESCRT050001-1'")))
@@ -778,6 +883,7 @@ Public Class Part56ResultTests
             ' Finish goods of the job: the pack, the defect, the scrap, top and end pieces; the temp F/G
             ' labels and the pack labels leave out the scrap pieces (IN_TYPE 16).
             Assert.Equal(2, PreviewRows(f, "BtnPreviewLabelA4").Rows.Count)
+            Assert.Equal(2, PreviewRows(f, "BtnPreview1").Rows.Count)
             Assert.Equal(2, PreviewRows(f, "BtnPreview2MC").Rows.Count)
             Assert.Equal(2, PreviewRows(f, "BtnPreview2A4").Rows.Count)
             Assert.Equal("T05TM2", PreviewRows(f, "BtnPreview1MC").Rows.Cast(Of DataRow).Single()("TEMP_MAT_NO").ToString)
@@ -1111,7 +1217,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Packing result: a pack without a stock area is refused before anything is written.
+    ' Packing result, the job opened by its scanned barcode: a pack without a stock area is refused
+    ' before anything is written.
     <Fact>
     Public Sub CSPAR2_PackWithoutStockAreaIsRefused()
         UseDatabase()
@@ -1120,9 +1227,8 @@ Public Class Part56ResultTests
         Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
         Try
             Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Enter(Find(f, "TbxOrderSheetNo"))
-                       Find(f, "CboJobNo").Text = "2"
+                       Find(f, "TbxBarcode").Text = OS & "02"
+                       Enter(Find(f, "TbxBarcode"))
                    End Sub)
             Ui.Run(Sub() Find(f, "GridControl1").Focus())
             Ui.Run(Sub() Click(f, "BtnSave"))
