@@ -172,6 +172,27 @@ Public Class Part56ResultTests
             "('" & OS & "', '1', 1, 'T05P1', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO'), ('" & OS & "', '1', 2, 'T05TM2', 'T05PART', '1.0X100X200', 2, 100, 50, 'T05CPO')")
     End Sub
 
+    ' The user types the order sheet, goes on to the job, then to the next control: the focus moving
+    ' on runs the boxes' Leave.
+    Private Shared Sub TypeJob(f As Form, job As String, nextControl As String)
+        Find(f, "TbxOrderSheetNo").Focus()
+        Find(f, "TbxOrderSheetNo").Text = OS
+        Find(f, "CboJobNo").Focus()
+        Find(f, "CboJobNo").Text = job
+        Find(f, nextControl).Focus()
+    End Sub
+
+    ' Unplanned result: the order sheet and job 1 are entered and the coil's material label scanned.
+    Private Shared Sub ScanUnplannedCoil(f As Form)
+        Find(f, "TbxOrderSheetNo").Text = OS
+        Enter(Find(f, "TbxOrderSheetNo"))
+        Find(f, "TbxMatNoCheck").Focus()
+        Find(f, "CboJobNo").Text = "1"
+        Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
+        Enter(Find(f, "TbxMatNoCheck"))
+        Find(f, "GridControl_FG").Focus()
+    End Sub
+
     Private Shared Function OpenCuttingJob() As FenvoRix.CSCTR2
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
         Ui.Run(Sub()
@@ -413,11 +434,7 @@ Public Class Part56ResultTests
         Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
         Try
             Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Focus()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Find(f, "CboJobNo").Focus()
-                       Find(f, "CboJobNo").Text = "2"
-                       Find(f, "SpnPack").Focus()
+                       TypeJob(f, "2", "SpnPack")
                        DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 7
                        Find(f, "GridControl1").Focus()
                        Click(f, "BtnSetPack")
@@ -540,15 +557,7 @@ Public Class Part56ResultTests
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
         Try
             Assert.Contains("T05C", Ui.Get(Function() DirectCast(Member(f, "ResCustCode_MAT"), DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()))
-            Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Enter(Find(f, "TbxOrderSheetNo"))
-                       Find(f, "TbxMatNoCheck").Focus()
-                       Find(f, "CboJobNo").Text = "1"
-                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
-                       Enter(Find(f, "TbxMatNoCheck"))
-                       Find(f, "GridControl_FG").Focus()
-                   End Sub)
+            Ui.Run(Sub() ScanUnplannedCoil(f))
             Dim fg = DirectCast(Member(f, "DataTable_FG"), DataTable)
             ClearMessages()
             Ui.Run(Sub()
@@ -758,14 +767,7 @@ Public Class Part56ResultTests
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
         Try
-            ' The user types the order sheet, goes on to the job, then to the grid of packs.
-            Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Focus()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Find(f, "CboJobNo").Focus()
-                       Find(f, "CboJobNo").Text = "1"
-                       Find(f, "GridControl2").Focus()
-                   End Sub)
+            Ui.Run(Sub() TypeJob(f, "1", "GridControl2"))
             Dim dt = DirectCast(Member(f, "DataTable_Packing"), DataTable)
             Assert.Equal({"T05P1", "T05TM2"}, Ui.Get(Function() dt.Rows.Cast(Of DataRow).Select(Function(r) r("PACK_NO").ToString).OrderBy(Function(x) x).ToArray()))
             Ui.Run(Sub()
@@ -808,14 +810,7 @@ Public Class Part56ResultTests
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSPAR)("NavCSPAR")
         Try
-            ' The user types the order sheet, goes on to the job, then to the grid of packs.
-            Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Focus()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Find(f, "CboJobNo").Focus()
-                       Find(f, "CboJobNo").Text = "2"
-                       Find(f, "GridControl1").Focus()
-                   End Sub)
+            Ui.Run(Sub() TypeJob(f, "2", "GridControl1"))
             Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
             Assert.Equal(400D, Ui.Get(Function() dt.Rows.Cast(Of DataRow).Sum(Function(r) CDec(r("ACTUAL_WT")))))
             Ui.Run(Sub()
@@ -912,11 +907,7 @@ Public Class Part56ResultTests
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
         Try
             Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Focus()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Find(f, "CboJobNo").Focus()
-                       Find(f, "CboJobNo").Text = "1"
-                       Find(f, "GridControl2").Focus()
+                       TypeJob(f, "1", "GridControl2")
                        Dim r = DirectCast(Member(f, "DataTable_Packing"), DataTable).Rows(0)
                        r("ST_AREA") = "T05A" : r("ACTUAL_PC") = 1 : r("ACTUAL_WT") = 50
                        Click(f, "BtnMakeDefect")
@@ -1012,13 +1003,8 @@ Public Class Part56ResultTests
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSPAO)("NavCSPAO")
         Try
-            ' The user types the order sheet and the job, then goes on to the number of packs.
             Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Focus()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Find(f, "CboJobNo").Focus()
-                       Find(f, "CboJobNo").Text = "2"
-                       Find(f, "SpnPack").Focus()
+                       TypeJob(f, "2", "SpnPack")
                        DirectCast(Find(f, "SpnPack"), DevExpress.XtraEditors.SpinEdit).EditValue = 2
                        Click(f, "BtnSetPack")
                        Click(f, "BtnSave")
@@ -1064,13 +1050,7 @@ Public Class Part56ResultTests
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP)("NavCSCTR_UNP")
         Try
-            Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Focus()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Find(f, "CboJobNo").Focus()
-                       Find(f, "CboJobNo").Text = "1"
-                       Find(f, "GridControl_FG").Focus()
-                   End Sub)
+            Ui.Run(Sub() TypeJob(f, "1", "GridControl_FG"))
             Dim labels = PreviewRows(f, "BtnPreview1")
             Assert.Equal({145D, 150D}, labels.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("REMAIN_WT"))).OrderBy(Function(x) x).ToArray())
         Finally
@@ -1110,11 +1090,7 @@ Public Class Part56ResultTests
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
         Try
             Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Focus()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Find(f, "CboJobNo").Focus()
-                       Find(f, "CboJobNo").Text = "1"
-                       Find(f, "GridControl2").Focus()
+                       TypeJob(f, "1", "GridControl2")
                        Click(f, "BtnSave")
                    End Sub)
             Assert.Contains("There are no Cutting Order For This Job. Unable to Save Cutting Result.", Messages())
@@ -1183,15 +1159,7 @@ Public Class Part56ResultTests
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
         Try
-            Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Enter(Find(f, "TbxOrderSheetNo"))
-                       Find(f, "TbxMatNoCheck").Focus()
-                       Find(f, "CboJobNo").Text = "1"
-                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
-                       Enter(Find(f, "TbxMatNoCheck"))
-                       Find(f, "GridControl_FG").Focus()
-                   End Sub)
+            Ui.Run(Sub() ScanUnplannedCoil(f))
             Dim sheet = DirectCast(Member(f, "DataTable5"), DataTable)
             Assert.Equal(2, Ui.Get(Function() sheet.Rows.Count))
             ClearMessages()
@@ -1248,15 +1216,7 @@ Public Class Part56ResultTests
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
         Try
-            Ui.Run(Sub()
-                       Find(f, "TbxOrderSheetNo").Text = OS
-                       Enter(Find(f, "TbxOrderSheetNo"))
-                       Find(f, "TbxMatNoCheck").Focus()
-                       Find(f, "CboJobNo").Text = "1"
-                       Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
-                       Enter(Find(f, "TbxMatNoCheck"))
-                       Find(f, "GridControl_FG").Focus()
-                   End Sub)
+            Ui.Run(Sub() ScanUnplannedCoil(f))
             ClearMessages()
             Ui.Run(Sub()
                        Find(f, "TbxScrap").Text = "SCRT059999-1"
