@@ -125,7 +125,7 @@ Public Class Part1MasterTests
         Dim at = pictureAt.Split("."c)
         Dim cleanup = {"DELETE FROM " & table & " WHERE " & keyCol & " = 'T01K'", "DELETE FROM " & at(0) & " WHERE " & at(1) & " = 'T01K'"}
         Array.ForEach(cleanup, Sub(c) Sql(c))
-        Dim png = IO.Path.Combine(IO.Path.GetTempPath(), "T01PICTURE.png")
+        Dim png = IO.Path.Combine(Ui.Pictures, "T01PICTURE.png")
         Using bmp As New Drawing.Bitmap(4, 4)
             bmp.SetPixel(1, 1, Drawing.Color.Red)
             bmp.Save(png, Drawing.Imaging.ImageFormat.Png)

@@ -341,7 +341,7 @@ Public Class Part910ScrapStockTests
     <Fact>
     Public Sub TALTAFEN03_ReadsCountFileAndSavesCounts()
         Connect()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T09COUNT.txt")
+        Dim file = IO.Path.Combine(Ui.Files, "T09COUNT.txt")
         IO.File.WriteAllText(file, "T09A-00020001500T09P1" & vbCrLf & "T09A-00011000000T09C1" & vbCrLf)
         Sql("DELETE FROM CS_CHECK_STOCK WHERE MAT_NO LIKE 'T09%'")
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
@@ -1080,7 +1080,7 @@ Public Class Part910ScrapStockTests
     Public Sub CSCHSTK1_ImportsCountsFromXmlFile()
         Connect()
         Seed()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "T09COUNT.xml")
+        Dim file = IO.Path.Combine(Ui.Files, "T09COUNT.xml")
         IO.File.WriteAllText(file, "<NewDataSet>" & _
             "<CS_CHECKSTOCK><SCAN_DATA>00020001500T09P1</SCAN_DATA><MAT_NO>T09P1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK>" & _
             "<CS_CHECKSTOCK><SCAN_DATA>00011000000T09C1</SCAN_DATA><MAT_NO>T09C1</MAT_NO><ST_AREA>T09B</ST_AREA><TAG>T09</TAG></CS_CHECKSTOCK></NewDataSet>")
@@ -1118,7 +1118,7 @@ Public Class Part910ScrapStockTests
     <Fact>
     Public Sub CSCHSTK1_WritesStockAreaFileForScanners()
         Connect()
-        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "T09AREA")
+        Dim dir = IO.Path.Combine(Ui.Files, "T09AREA")
         IO.Directory.CreateDirectory(dir)
         Sql("DELETE FROM CS_STOCK_AREA WHERE ST_AREA = 'T09A'")
         Sql("INSERT INTO CS_STOCK_AREA (ST_AREA, AREA_NAME) VALUES ('T09A', 'T09 AREA')")
@@ -1256,7 +1256,7 @@ Public Class Part910ScrapStockTests
         Seed()
         Dim answer = Ui.MessageAnswer
         Dim no As String = Nothing
-        Dim photo = IO.Path.Combine(IO.Path.GetTempPath(), "T09PHOTO.png")
+        Dim photo = IO.Path.Combine(Ui.Pictures, "T09PHOTO.png")
         Using b As New Drawing.Bitmap(8, 8)
             b.Save(photo, Drawing.Imaging.ImageFormat.Png)
         End Using

@@ -16,6 +16,12 @@ Public Module Ui
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The button that closes the next message boxes.</summary>
     Public MessageAnswer As DialogResult = DialogResult.OK
+    ''' <summary>The folder of the files the tests give the file dialogs: a folder of few files, as the
+    ''' dialogs list the folder last used (Mono's list fails on a folder of thousands).</summary>
+    Public ReadOnly Files As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix.Tests")).FullName
+    ''' <summary>Pictures given to the dialogs, apart: a dialog listing a picture makes its thumbnail on a
+    ''' thread of its own, which ends the process when the dialog closes under it.</summary>
+    Public ReadOnly Pictures As String = IO.Directory.CreateDirectory(IO.Path.Combine(Files, "pictures")).FullName
 
     Private Sub Start()
         If Started Then Return
@@ -93,15 +99,6 @@ Public Module Ui
             Pending.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic),
                 Sub(f)
                     Dim dialog = f.GetType().GetField("owner", hidden).GetValue(f)
-                    ' The file list makes picture thumbnails on a thread of its own, which fails (and ends
-                    ' the process) if the dialog closes under it: stop it and let its last call through.
-                    Dim files = GetType(FileDialog).GetField("mwfFileView", hidden).GetValue(dialog)
-                    files.GetType().GetMethod("StopThumbnailCreation", hidden).Invoke(files, Nothing)
-                    Dim settled = DateTime.Now.AddMilliseconds(300)
-                    While DateTime.Now < settled
-                        Application.DoEvents()
-                        Thread.Sleep(10)
-                    End While
                     DirectCast(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = fileName
                     DirectCast(GetType(FileDialog).GetField("openSaveButton", hidden).GetValue(dialog), Button).PerformClick()
                 End Sub))
@@ -114,7 +111,7 @@ Public Module Ui
     ''' </summary>
     Public Function Exported(f As Form, button As String) As String
         If Thread.CurrentThread IsNot UiThread Then Return [Get](Function() Exported(f, button))
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "export-" & Guid.NewGuid.ToString("N") & ".xls")
+        Dim path = IO.Path.Combine(Files, "export-" & Guid.NewGuid.ToString("N") & ".xls")
         AnswerFileDialog(path)
         Click(f, button)
         ' An export refused before its dialog leaves no answer for a later one.
