@@ -4,6 +4,8 @@
 -- (CS_ORDER_SHEET.PALLETE_NO) down by the used qty/wt and creates the new packs in CS_FINISH_GOODS.
 
 ALTER TABLE CS_PACKING_ORDER ADD COLUMN IF NOT EXISTS `SCRAP_WT` DECIMAL(18,4) NULL;
+INSERT INTO CS_SEQUENCE_CONFIG (SEQUENCE_NAME, SYMBOL1, PERIOD_FORMAT, DIGITS, LAST_SEQ, DESCRIPTION)
+  VALUES ('PACK_PROCESS_NO', 'P', '%y%m', 3, 0, 'Pack process number (CSPP, PYYMM999)') ON DUPLICATE KEY UPDATE SYMBOL1 = 'P';
 
 DELIMITER //
 
@@ -392,14 +394,12 @@ END //
 
 -- Pack process (CSPP): packs are merged or split. Each pack taken in goes out under the process number
 -- (OUT_NO, its remain kept in OUT_QTY/OUT_WT); each new pack comes in under it (IN_NO), made like the
--- first pack taken in. A blank number takes the next one of series PACK_PROCESS_NO ('PP' + yymm + 3 digits).
+-- first pack taken in. A blank number takes the next one of series PACK_PROCESS_NO ('P' + yymm + 3 digits).
 CREATE OR REPLACE PROCEDURE CS_PACK_HEADER(IN P_PROCESS_NO VARCHAR(50), IN P_PROCESS_DATE VARCHAR(30), IN P_PALLET_NO VARCHAR(50),
     IN P_USER_ID VARCHAR(50), OUT P_OUT_PROCESS_NO VARCHAR(50))
 BEGIN
   SET P_OUT_PROCESS_NO = NULLIF(TRIM(P_PROCESS_NO), '');
   IF P_OUT_PROCESS_NO IS NULL THEN
-    INSERT IGNORE INTO CS_SEQUENCE_CONFIG (SEQUENCE_NAME, SYMBOL1, PERIOD_FORMAT, DIGITS, LAST_SEQ, DESCRIPTION)
-      VALUES ('PACK_PROCESS_NO', 'PP', '%y%m', 3, 0, 'Pack process number (CSPP)');
     CALL UTIL_NEXT_SEQ('PACK_PROCESS_NO', IFNULL(NULLIF(P_PROCESS_DATE, ''), NOW()), P_OUT_PROCESS_NO);
   END IF;
   IF NOT EXISTS (SELECT 1 FROM CS_FINISH_GOODS WHERE PACK_NO = P_PALLET_NO AND CANCEL_FLAG IS NULL AND OUT_FLAG IS NULL AND OUT_NO IS NULL) THEN

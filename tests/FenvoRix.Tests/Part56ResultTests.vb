@@ -501,7 +501,9 @@ Public Class Part56ResultTests
                    End Sub)
             Assert.Contains("Data Save Completed.", Messages())
             processNo = Ui.Get(Function() Find(f, "TbxProcessNo").Text)
-            Assert.Matches("^PP\d{7}$", processNo)
+            Assert.Matches("^P\d{7}$", processNo)
+            ' A plating P/O (PP + yymm + 3 digits) of the same month and counter took a pack out.
+            Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, OUT_FLAG, OUT_NO) VALUES ('T05F4', 'T05M', '*', 'PP" & processNo.Substring(processNo.Length - 7) & "')")
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO IN ('T05F1', 'T05F2') AND OUT_NO = '" & processNo & "' AND REMAIN_WT = 0")))
             Assert.Equal(200D, CDec(Sql("SELECT SUM(REMAIN_WT) FROM CS_FINISH_GOODS WHERE IN_NO = '" & processNo & "'")))
 

@@ -410,7 +410,7 @@ Public Class Part8DeliveryTests
     End Sub
     ' CSSMTM: a temporary D/O notes two pallets without taking them out of stock; it is viewed (and
     ' the list of a period); its pallets cannot go on a second one; it is reloaded by its number and
-    ' cancelled.
+    ' cancelled, which frees its pallets.
     <Fact>
     Public Sub CSSMTM_SavesTemporaryDoWithoutMovingStock()
         Dim f = OpenFrom(Of FenvoRix.CSSMTM)(Menu1(), "NavCSSMTM")
@@ -451,6 +451,12 @@ Public Class Part8DeliveryTests
         Ui.Run(Sub() Click(f, "BtnCancel"))
         Assert.Contains("Data Cancelled.", Messages())
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO_TEMP WHERE DO_NO = '" & no & "'"))
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   Type(f, "GTbxPalleteNo", "T08P001")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.NotEqual("", Ui.Get(Function() Find(f, "GTbxQty").Text))
     End Sub
 
     ' CSSMDO3: an unknown coil is not found; a D/O of a mother coil takes the coil out of stock; the D/O reloads with it and is
@@ -516,7 +522,7 @@ Public Class Part8DeliveryTests
         Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
     ' CSPD: a coil is delivered directly: it becomes a pack of the process, already out, and the coil is
-    ' used up; the delivery is viewed, then cancelled: the pack is gone and the coil back. Nothing to
+    ' used up and refused again; the delivery is viewed, then cancelled: the pack is gone and the coil back. Nothing to
     ' save is refused.
     <Fact>
     Public Sub CSPD_DeliversCoilDirectly()
@@ -538,6 +544,8 @@ Public Class Part8DeliveryTests
         Assert.Equal(3000, CInt(Sql("SELECT OUT_WT FROM CS_FINISH_GOODS WHERE IN_NO = '" & no & "' AND OUT_FLAG = '*' AND MAT_NO = 'T08MAT1'")))
         Assert.Equal(0, CInt(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
         Assert.Equal(no, CStr(Sql("SELECT OUT_NO FROM CS_MOTHER_COIL_ITEM WHERE MAT_NO = 'T08MAT1'")))
+        Ui.Run(Sub() Type(f, "TextBoxSearchPFRF1", "T08MAT1"))
+        Assert.Equal("This Mat No. use in Process '" & no & "'", Messages())
         Ui.Run(Sub() View(f, "XtraTabPage2", "BtnView"))
         Assert.Contains("INNo = " & no, Shown(f, "ReportViewerMini1"))
         Ui.Run(Sub() Click(f, "BtnCancel"))
@@ -545,6 +553,7 @@ Public Class Part8DeliveryTests
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DIRECT_DELI WHERE PROCESS_NO = '" & no & "'"))
         Assert.Equal(3000, CInt(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
         Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE IN_NO = '" & no & "'")))
+        Assert.True(IsDBNull(Sql("SELECT OUT_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T08MAT1'")))
     End Sub
     ' CSP08 and CSP08D (its code written after CSP08): a D/O of two packs is saved under the number
     ' typed, with the packs' warehouse, and found again by it; without a customer it is refused.

@@ -679,7 +679,7 @@ Public Class Part910ScrapStockTests
     End Sub
 
     ' Supplier claim: an NCP found by its number brings its lines; one clicked is removed with Del., the other
-    ' ticked as claimed; saved under a new SCF number; Update then keeps the final amount agreed, dated today;
+    ' ticked as claimed, with a photo; saved under a new SCF number; Update then keeps the final amount agreed, dated today;
     ' listed by CSRM62_EXCEL, then cancelled.
     <Fact>
     Public Sub CSNSC_SavesClaimListsInExcelAndCancels()
@@ -705,6 +705,7 @@ Public Class Part910ScrapStockTests
                                                                      ClickRow(f, "GridControl1", "COIL_NO", "T09P2")
                                                                      Click(f, "BtnDel")
                                                                      DirectCast(Field(f, "GridView1"), GridView).SetRowCellValue(0, "CLAIM_FLAG", True)
+                                                                     DirectCast(Field(f, "GridView1"), GridView).SetRowCellValue(0, "PHOTO_FLAG", True)
                                                                      Click(f, "BtnSave")
                                                                      no = DirectCast(Field(f, "TbxSCFNo"), Control).Text
                                                                      ' On the Analysis && Corrective tab the final amount agreed is typed and updated.
@@ -730,7 +731,7 @@ Public Class Part910ScrapStockTests
                                                                        listed = Rows(f).Copy()
                                                                        size = Export(f, "BtnExport")
                                                                    End Sub)
-            Assert.Contains(no, listed.Rows.Cast(Of DataRow)().Select(Function(r) r("SCF_NO").ToString()))
+            Assert.True(CBool(listed.Select("SCF_NO = '" & no & "'")(0)("PHOTO_FLAG")))
             Assert.True(size > 0)
 
             msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
@@ -1355,13 +1356,13 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' CSP36_EXCEL: the outsource PO lines of the period are listed and exported.
+    ' CSP36_EXCEL: the outsource PO lines of the period (of a cancelled PO here) are listed and exported.
     <Fact>
     Public Sub CSP36_EXCEL_ListsAndExportsOutsourceLines()
         Connect()
         Sql("DELETE FROM CS_PO_OUTSOURCE_ITEM WHERE PO_NO = 'T09OP2'")
         Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP2'")
-        Sql("INSERT INTO CS_PO_OUTSOURCE (PO_NO, PO_DATE, CUST_CODE) VALUES ('T09OP2', '2093-03-05', 'T09C')")
+        Sql("INSERT INTO CS_PO_OUTSOURCE (PO_NO, PO_DATE, CUST_CODE, CANCEL_FLAG) VALUES ('T09OP2', '2093-03-05', 'T09C', '*')")
         Sql("INSERT INTO CS_PO_OUTSOURCE_ITEM (PO_NO, ITEM, ORDER_SHEET_NO, AMOUNT) VALUES ('T09OP2', 1, 'T09OS', 100), ('T09OP2', 2, 'T09OS', 50)")
         Try
             Dim found As Integer, size As Long
@@ -1369,7 +1370,7 @@ Public Class Part910ScrapStockTests
                                                                            DirectCast(Field(f, "TbxBDATE"), Control).Text = Day1
                                                                            DirectCast(Field(f, "TbxEDATE"), Control).Text = Day1
                                                                            Click(f, "BtnSearch")
-                                                                           found = Rows(f).Select("PO_NO = 'T09OP2'").Length
+                                                                           found = Rows(f).Select("PO_NO = 'T09OP2' AND CANCEL_FLAG").Length
                                                                            size = Export(f, "BtnExport")
                                                                        End Sub)
             Assert.Equal({"Export Completed."}, msgs)
