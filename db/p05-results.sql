@@ -2,7 +2,7 @@
 -- Stored procedures named and parameterised as the screens call them (parameter names without '@').
 -- Stock moves: the result takes the job's material (CS_ORDER_SHEET.PALLETE_NO: a mother coil MAT_NO,
 -- a finish goods PACK_NO or a temp material TEMP_MAT_NO) down by the used qty/wt, and creates the
--- finish goods packs, defect packs (WH_CODE 01C3) and scrap/top/end/return packs in CS_FINISH_GOODS
+-- finish goods packs (WH_CODE 01GD unless given), defect packs (01C3) and scrap/top/end/return packs in CS_FINISH_GOODS
 -- with their coils in CS_COIL_DETAIL. Cancel takes them away again and gives the material back.
 
 ALTER TABLE CS_FINISH_GOODS ADD COLUMN IF NOT EXISTS `COST_PER_KGS` DECIMAL(18,4) NULL;
@@ -178,7 +178,7 @@ BEGIN
   ELSEIF IFNULL(p_ACTUAL_PC, 0) = 0 AND IFNULL(p_ACTUAL_WT, 0) = 0 THEN
     DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = p_PACK_NO AND OUT_NO IS NULL;
   ELSE
-    CALL P05_FG_PUT(v_os, v_job, p_PACK_NO, NULL, v_part, v_size, p_ACTUAL_PC, p_ACTUAL_WT, p_ST_AREA, p_WH_CODE,
+    CALL P05_FG_PUT(v_os, v_job, p_PACK_NO, NULL, v_part, v_size, p_ACTUAL_PC, p_ACTUAL_WT, p_ST_AREA, IFNULL(NULLIF(p_WH_CODE, ''), '01GD'),
       p_REMARK, p_COIL_DETAIL, NULLIF(p_ACTUAL_CUT_DATE, ''), P_MACHINE_CODE, p_COST_PER_KGS, NULL, NULL, v_po, 'CUT', p_USER_ID);
   END IF;
 END //
@@ -448,11 +448,11 @@ BEGIN
     CALL SEQ_PPD_PACKNO(IFNULL(NULLIF(p_OUT_DATE, ''), NOW()), v_pack);
   END IF;
   INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_NO, MAT_CODE, PART_CODE, SIZE, T, W, L, OD, ID, CONSIGN_FLAG, ORDER_NO, IN_NO,
-      CUST_CODE, IN_TYPE, IN_MC, IN_DATE, IN_FLAG, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, ST_AREA, REMARK, USER_ID, UPDATE_TIME)
+      CUST_CODE, IN_TYPE, IN_MC, IN_DATE, IN_FLAG, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, ST_AREA, WH_CODE, REMARK, USER_ID, UPDATE_TIME)
     SELECT v_pack, p_MAT_NO, p_MAT_CODE, p_PART_CODE, p_SIZE, NULLIF(p_T, '') + 0, NULLIF(p_W, '') + 0, p_L,
            NULLIF(p_OD, '') + 0, NULLIF(p_ID, '') + 0, IF(p_CONSIGN_FLAG IN ('*', 'True', '1'), '*', NULL), p_CUST_PO_NO,
            MAX(MC.IN_NO), MAX(MC.CUST_CODE), 'CUT', P_MACHINE_CODE, IFNULL(NULLIF(p_OUT_DATE, ''), NOW()), '*',
-           p_ACTUAL_PC, p_ACTUAL_WT, p_ACTUAL_PC, p_ACTUAL_WT, p_ST_AREA, p_REMARK, p_USER_ID, NOW()
+           p_ACTUAL_PC, p_ACTUAL_WT, p_ACTUAL_PC, p_ACTUAL_WT, p_ST_AREA, '01GD', p_REMARK, p_USER_ID, NOW()
       FROM (SELECT 1) X LEFT JOIN CS_MOTHER_COIL MC ON MC.MAT_NO = p_MAT_NO;
 END //
 

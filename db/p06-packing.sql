@@ -121,7 +121,7 @@ BEGIN
   IF IFNULL(p_ACTUAL_PC, 0) = 0 AND IFNULL(p_ACTUAL_WT, 0) = 0 THEN
     DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = p_PACK_NO AND OUT_NO IS NULL;
   ELSE
-    CALL P05_FG_PUT(v_os, v_job, p_PACK_NO, NULL, p_PART_CODE, v_size, p_ACTUAL_PC, p_ACTUAL_WT, p_ST_AREA, p_WH_CODE,
+    CALL P05_FG_PUT(v_os, v_job, p_PACK_NO, NULL, p_PART_CODE, v_size, p_ACTUAL_PC, p_ACTUAL_WT, p_ST_AREA, IFNULL(NULLIF(p_WH_CODE, ''), '01GD'),
       p_REMARK, p_COIL_DETAIL, v_date, 'PACK', NULL, NULL, NULL, p_ORDER_NO, 'PACK', p_USER_ID);
   END IF;
 END //
@@ -198,7 +198,7 @@ BEGIN
 END //
 
 -- Unplanned cutting results (CSCTR_UNP2, CSCTR_UNP): the packs are entered freely. Finish goods packs
--- (IN_TYPE UNP_FG), the material that remains (UNP_MAT) and defects (DEFECT, warehouse 01C3) all go to
+-- (IN_TYPE UNP_FG), the material that remains (UNP_MAT; both warehouse 01GD) and defects (DEFECT, 01C3) all go to
 -- CS_FINISH_GOODS under the job; the cutting order is received as unplanned (UNPLANNED_FLAG '*').
 
 -- The next pack number for a new row of the screen (series PPD_PACKNO).
@@ -223,7 +223,7 @@ BEGIN
     CALL CS_CUTTING_RESULT_SPECIAL2_GEN_PACK(p_ACTUAL_CUT_DATE, p_USER_ID, p_OUT_PACK_NO);
   END IF;
   CALL P05_FG_PUT(p_ORDER_SHEET_NO, p_JOB_NO, p_OUT_PACK_NO, NULL, p_PART_CODE, p_SIZE, p_ACTUAL_PC, NULLIF(p_ACTUAL_WT, ''),
-    p_ST_AREA, IF(v_type = 'DEFECT', '01C3', NULL), p_REMARK, p_COIL_DETAIL, NULLIF(p_ACTUAL_CUT_DATE, ''), p_MC_CODE, NULL,
+    p_ST_AREA, IF(v_type = 'DEFECT', '01C3', '01GD'), p_REMARK, p_COIL_DETAIL, NULLIF(p_ACTUAL_CUT_DATE, ''), p_MC_CODE, NULL,
     p_CUST_CODE, NULL, NULLIF(p_CUST_PO_NO, ''), v_type, p_USER_ID);
   UPDATE CS_FINISH_GOODS SET IN_TYPE = v_type, OD = NULLIF(p_OD, '') + 0, ID = NULLIF(p_ID, '') + 0,
          T = NULLIF(p_SIZE_T, '') + 0, W = NULLIF(p_SIZE_W, '') + 0, L = NULLIF(p_SIZE_L, '')

@@ -745,12 +745,13 @@ Public Class Part2PurchaseTests
         Cleanup()
     End Sub
 
-    ' The bookings of a P/O typed into the grid are saved; a booking number twice is refused. The
-    ' delivery plan is saved the same way.
+    ' The bookings of a P/O typed into the grid are saved (and open in CSBP in their currency); a
+    ' booking number twice is refused. The delivery plan is saved the same way.
     <Fact>
     Public Sub CSBR01_SavesBookingsAndDeliveryPlanOfOrder()
         UseDatabase()
         Cleanup()
+        Sql("INSERT INTO CS_BOOKING_NO (BANK, BOOK_NO, BOOK_RATE, CURRENCY_TYPE) VALUES ('T02 BANK', 'T02BK1', 34, 'USD')")
         Sql("INSERT INTO CS_PO (PO_NO, SUP_CODE, ORDER_DATE, CURRENCY_TYPE, TOTAL) VALUES ('T02PO1', 'T02SUP', '2026-12-14', '1', 10000)")
         Dim f = OpenFromMenu(Of FenvoRix.CSBR01)("NavCSBR01")
         Ui.Run(Sub()
@@ -776,7 +777,7 @@ Public Class Part2PurchaseTests
                    Click(f, "BtnSaveBookingRate")
                End Sub)
         Assert.Contains("ทั้งสิ้น 2แถว", Messages())
-        Assert.Equal(35D, CDec(Sql("SELECT EXC_RATE FROM CS_BOOK_PO WHERE BOOK_PO = 'T02PO1' AND BOOK_NO = 'T02BK2' AND CURRENCY_TYPE = '1'")))
+        Assert.Equal(35D, CDec(Sql("SELECT EXC_RATE FROM CS_BOOK_PO WHERE BOOK_PO = 'T02PO1' AND BOOK_ID = 'T02PO1-T02BK2' AND CURRENCY_TYPE = 'USD'")))
         ' An invoice booking is refused without its invoice number, then saved.
         Ui.Run(Sub()
                    Dim dt = DirectCast(Field(f, "DataTable4"), DataTable)
@@ -792,7 +793,7 @@ Public Class Part2PurchaseTests
                    Click(f, "BtnSaveInvoice")
                End Sub)
         Assert.Contains("ทั้งสิ้น 1แถว", Messages())
-        Assert.Equal(3000D, CDec(Sql("SELECT BOOK_AMOUNT FROM CS_BOOK_INV WHERE BOOK_PO = 'T02PO1' AND BOOK_NO = 'T02BK3' AND BOOK_INV = 'T02INV1'")))
+        Assert.Equal(3000D, CDec(Sql("SELECT BOOK_AMOUNT FROM CS_BOOK_INV WHERE BOOK_PO = 'T02PO1' AND BOOK_ID = 'T02INV1-T02BK3' AND CURRENCY_TYPE = 'USD'")))
         Ui.Run(Sub()
                    Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
                    Dim r = dt.NewRow()
@@ -804,6 +805,14 @@ Public Class Part2PurchaseTests
         Assert.Contains("ทั้งสิ้น 1แถว", Messages())
         Assert.Equal(10000D, CDec(Sql("SELECT WT FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1' AND DELIVERY_MONTH = 2")))
         Ui.Run(Sub() f.Close())
+        Dim bp = OpenFromMenu(Of FenvoRix.CSBP)("NavCSBP")
+        Ui.Run(Sub()
+                   Type(bp, "TbxPONo", "T02PO1")
+                   Type(bp, "TbxBookNo", "T02BK1")
+               End Sub)
+        Assert.Equal("", Messages())
+        Assert.Equal("USD", Ui.Get(Function() Find(bp, "CboType").Text))
+        Ui.Run(Sub() bp.Close())
         Sql("DELETE FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1'")
         Cleanup()
     End Sub

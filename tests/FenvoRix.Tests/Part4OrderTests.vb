@@ -110,10 +110,11 @@ Public Class Part4OrderTests
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(search, {EventArgs.Empty})
     End Sub
 
-    ' An order sheet job with a cutting order of two items, not yet planned.
+    ' An order sheet job on coil T04COIL with a cutting order of two items, not yet planned.
     Private Shared Sub AddCuttingOrder(no As String)
-        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, CUST_CODE, CUST_PO_NO, PALLETE_NO, SIZE, MAT_SPEC, USE_WT, DELIVERY_DATE) " & _
-            "VALUES (@n, '1', 'T04C', 'T04PO', 'T04PAL', '1.0X1219XC', 'SPCC', 5000, '2099-01-05')", "@n", no)
+        AddCoil()
+        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, CUST_CODE, CUST_PO_NO, PALLETE_NO, USE_WT, DELIVERY_DATE) " & _
+            "VALUES (@n, '1', 'T04C', 'T04PO', 'T04COIL', 5000, '2099-01-05')", "@n", no)
         Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE) VALUES (@n, '1', 'T04MC')", "@n", no)
         Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, SIZE, QTY, WT) VALUES (@n, '1', 1, '1.0X600X1200', 10, 1000), (@n, '1', 2, '1.0X600X900', 5, 400)", "@n", no)
     End Sub
@@ -685,7 +686,8 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
-    ' Plan: the search lists the unplanned cutting order with its item totals.
+    ' Plan: the search by material spec lists the unplanned cutting order with its coil's size and
+    ' spec and its item totals.
     <Fact>
     Public Sub CS_PLAN_SearchListsUnplannedCuttingOrder()
         Connect()
@@ -695,11 +697,13 @@ Public Class Part4OrderTests
             Dim rows As DataTable = Nothing
             WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
                                                            TypeIn(f, "CboSearchMachine", "T04MC")
+                                                           CallByName(Field(f, "LueMatSpec"), "EditValue", CallType.Let, "T04SPEC")
                                                            Click(f, "BtnSearch")
                                                            rows = DirectCast(Field(f, "DataTable8"), DataTable).Copy()
                                                        End Sub)
             Dim found = rows.Select("ORDER_SHEET_NO = 'T04OS1'")
             Assert.Equal(1, found.Length)
+            Assert.Equal("1.0X1219XCOIL T04SPEC", found(0)("MAT_SIZE") & " " & found(0)("MAT_SPEC"))
             Assert.Equal(15D, CDec(found(0)("CUT_QTY")))
             Assert.Equal(1400D, CDec(found(0)("CUT_WT")))
         Finally

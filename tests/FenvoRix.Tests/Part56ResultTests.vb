@@ -1034,8 +1034,8 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' The older unplanned result screen prints the pack labels of a job received as unplanned (its Save
-    ' and Cancel stay disabled: the source enables them nowhere).
+    ' The older unplanned result screen lists and prints the pack labels of a job received as unplanned
+    ' (its Save and Cancel stay disabled: the source enables them nowhere).
     <Fact>
     Public Sub CSCTR_UNP_PrintsLabelsOfUnplannedResult()
         UseDatabase()
@@ -1051,6 +1051,7 @@ Public Class Part56ResultTests
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP)("NavCSCTR_UNP")
         Try
             Ui.Run(Sub() TypeJob(f, "1", "GridControl_FG"))
+            Assert.Equal(2, Ui.Get(Function() DirectCast(Member(f, "DataTable_FG"), DataTable).Rows.Count))
             Dim labels = PreviewRows(f, "BtnPreview1")
             Assert.Equal({145D, 150D}, labels.Rows.Cast(Of DataRow).Select(Function(r) CDec(r("REMAIN_WT"))).OrderBy(Function(x) x).ToArray())
         Finally
