@@ -72,11 +72,11 @@ Partial Public Class MainMenu
             If dr.Read Then 'ดูทุกfeild
                 ' A NULL column reads as an empty string here, so it hides the tab just like any
                 ' value other than "*".
-                If dr("MASTER").ToString <> "*" Then Me.XtraTabPage1.PageVisible = False
-                If dr("INVENT").ToString <> "*" Then Me.XtraTabPage2.PageVisible = False
-                If dr("PRODUCT").ToString <> "*" Then Me.XtraTabPage3.PageVisible = False
-                If dr("SALES").ToString <> "*" Then Me.XtraTabPage4.PageVisible = False
-                If dr("INVENT_CHECK").ToString <> "*" Then Me.XtraTabPage5.PageVisible = False
+                If dr("MASTER").ToString <> "*" Then Me.XtraTabPage1.Hide()
+                If dr("INVENT").ToString <> "*" Then Me.XtraTabPage2.Hide()
+                If dr("PRODUCT").ToString <> "*" Then Me.XtraTabPage3.Hide()
+                If dr("SALES").ToString <> "*" Then Me.XtraTabPage4.Hide()
+                If dr("INVENT_CHECK").ToString <> "*" Then Me.XtraTabPage5.Hide()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)

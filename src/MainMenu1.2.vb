@@ -73,23 +73,23 @@ Partial Public Class MainMenu1
                 ' A NULL column reads as DBNull, whose ToString is an empty string, so a NULL also
                 ' hides the tab.
                 If Not reader("MASTER").ToString = "*" Then
-                    Me.XtraTabPage1.PageVisible = False
+                    Me.XtraTabPage1.Hide()
                 End If
 
                 If Not reader("INVENT").ToString = "*" Then
-                    Me.XtraTabPage2.PageVisible = False
+                    Me.XtraTabPage2.Hide()
                 End If
 
                 If Not reader("PRODUCT").ToString = "*" Then
-                    Me.XtraTabPage3.PageVisible = False
+                    Me.XtraTabPage3.Hide()
                 End If
 
                 If Not reader("SALES").ToString = "*" Then
-                    Me.XtraTabPage4.PageVisible = False
+                    Me.XtraTabPage4.Hide()
                 End If
 
                 If Not reader("INVENT_CHECK").ToString = "*" Then
-                    Me.XtraTabPage5.PageVisible = False
+                    Me.XtraTabPage5.Hide()
                 End If
             End If
 

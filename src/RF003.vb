@@ -1,9 +1,9 @@
 Imports System.Data.SqlClient
 Public Class RF003
     ''' <summary>
-    ''' While True, cboTISid_SelectedIndexChanged exits at once. Only the Leave handler sets it,
-    ''' around LoadDetail, so loading a record does not run a second TIS lookup over the values just
-    ''' read from CS_MATERIAL.
+    ''' While True, cboTISid_SelectedIndexChanged exits at once. The KeyChange and Leave handlers
+    ''' set it around LoadDetail, so loading a record does not run a second TIS lookup over the
+    ''' values just read from CS_MATERIAL.
     ''' </summary>
     Dim Loading As Boolean = False
     Private Function ImageFromStream(DataStream) As Image
@@ -294,7 +294,9 @@ Public Class RF003
         If TbxMAT_CODE.Text.Trim = "" Then
             Exit Sub
         End If
+        Loading = True
         LoadDetail()
+        Loading = False
     End Sub
 
     Private Sub TbxMAT_CODE_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxMAT_CODE.Leave

@@ -16,7 +16,7 @@ Partial Class RF006
         Me.tbxSDCustomer = New DevExpress.XtraEditors.TextEdit
         Me.ChkSDCustomer = New DevExpress.XtraEditors.CheckEdit
         Me.ChkCSN = New DevExpress.XtraEditors.CheckEdit
-        Me.ChkLORROZA = New DevExpress.XtraEditors.CheckEdit
+        Me.ChkLORROZA = Me.ChkCSN
         Me.Label68 = New System.Windows.Forms.Label
         Me.CboMatCode = New DevExpress.XtraEditors.ComboBoxEdit
         Me.ChkQ2 = New DevExpress.XtraEditors.CheckEdit
@@ -218,7 +218,6 @@ Partial Class RF006
         CType(Me.tbxSDCustomer.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChkSDCustomer.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChkCSN.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ChkLORROZA.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.CboMatCode.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChkQ2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ChkQ1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -402,7 +401,6 @@ Partial Class RF006
         Me.PanelControl3.Controls.Add(Me.tbxSDCustomer)
         Me.PanelControl3.Controls.Add(Me.ChkSDCustomer)
         Me.PanelControl3.Controls.Add(Me.ChkCSN)
-        Me.PanelControl3.Controls.Add(Me.ChkLORROZA)
         Me.PanelControl3.Controls.Add(Me.Label68)
         Me.PanelControl3.Controls.Add(Me.CboMatCode)
         Me.PanelControl3.Controls.Add(Me.ChkQ2)
@@ -482,14 +480,6 @@ Partial Class RF006
         Me.ChkCSN.Properties.Caption = "CSN"
         Me.ChkCSN.Size = New System.Drawing.Size(48, 19)
         Me.ChkCSN.TabIndex = 26
-        '
-        'ChkLORROZA
-        '
-        Me.ChkLORROZA.Location = New System.Drawing.Point(590, 109)
-        Me.ChkLORROZA.Name = "ChkLORROZA"
-        Me.ChkLORROZA.Properties.Caption = "LORROZA"
-        Me.ChkLORROZA.Size = New System.Drawing.Size(85, 19)
-        Me.ChkLORROZA.TabIndex = 28
         '
         'Label68
         '
@@ -2461,7 +2451,6 @@ Partial Class RF006
         CType(Me.tbxSDCustomer.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ChkSDCustomer.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ChkCSN.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ChkLORROZA.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CboMatCode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ChkQ2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ChkQ1.Properties, System.ComponentModel.ISupportInitialize).EndInit()

@@ -348,13 +348,6 @@ Partial Public Class RF006
         End If
     End Sub
 
-    Private Sub ChkCSN_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkCSN.CheckedChanged
-        ' CSN is the factory's former name: ticking it means SD by LORROZA.
-        If ChkCSN.Checked Then
-            ChkLORROZA.Checked = True
-        End If
-    End Sub
-
     Private Sub ChkSDCustomer_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkSDCustomer.CheckedChanged
         If ChkSDCustomer.Checked Then
             ChkLORROZA.Checked = False

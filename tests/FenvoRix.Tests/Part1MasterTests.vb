@@ -218,9 +218,9 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
-    ' A part code is saved as SD by LORROZA (ticking CSN ticks LORROZA), then as SD by the customer,
-    ' which is refused until the customer's document number is filled; the boxes exclude each other
-    ' and come back from the saved part.
+    ' A part code is saved as SD by LORROZA (the CSN box) and without an SD owner, then as SD by the
+    ' customer, which is refused until the customer's document number is filled; the boxes exclude
+    ' each other, CLEAR unticks them and a reloaded part ticks its saved one.
     <Fact>
     Public Sub PartCodeIsSavedWithItsSdOwner()
         UseDatabase()
@@ -228,7 +228,7 @@ Public Class Part1MasterTests
         Sql("DELETE" & where)
         Try
             Dim shown As New List(Of String), boxes As New List(Of String)
-            Dim ticks = Function(f As Form) String.Join(" ", {"ChkCSN", "ChkLORROZA", "ChkSDCustomer"}.Select(Function(n) If(DirectCast(Find(f, n), DevExpress.XtraEditors.CheckEdit).Checked, n, "-")))
+            Dim ticks = Function(f As Form) String.Join(" ", {"ChkCSN", "ChkSDCustomer"}.Select(Function(n) If(DirectCast(Find(f, n), DevExpress.XtraEditors.CheckEdit).Checked, n, "-")))
             ' A click on a box takes the focus to it, away from the part code box.
             Dim tick = Sub(f As Form, name As String, value As Boolean)
                            Find(f, name).Focus()
@@ -238,10 +238,18 @@ Public Class Part1MasterTests
                                        Type(f, "TbxPART_CODE", "T01RF6")
                                        tick(f, "ChkCSN", True)
                                        Type(f, "TbxPartName", "T01 BRACKET")
-                                       boxes.Add(ticks(f))
                                        Click(f, "BtnSave")
                                        shown.AddRange(Messages())
                                        boxes.Add(CStr(Sql("SELECT SD_BY" & where)))
+                                       Click(f, "BtnClear")
+                                       boxes.Add(ticks(f))
+                                       Type(f, "TbxPART_CODE", "T01RF6")
+                                       boxes.Add(ticks(f))
+                                       tick(f, "ChkCSN", False)
+                                       Click(f, "BtnSave")
+                                       shown.AddRange(Messages())
+                                       boxes.Add(CStr(Sql("SELECT SD_BY" & where)))
+                                       tick(f, "ChkCSN", True)
                                        tick(f, "ChkSDCustomer", True)
                                        boxes.Add(ticks(f))
                                        Click(f, "BtnSave")
@@ -249,15 +257,40 @@ Public Class Part1MasterTests
                                        Type(f, "tbxSDCustomer", "T01DOC")
                                        Click(f, "BtnSave")
                                        shown.AddRange(Messages())
-                                       tick(f, "ChkCSN", False)
+                                       Click(f, "BtnClear")
                                        Type(f, "TbxPART_CODE", "T01RF6")
                                        boxes.Add(ticks(f))
                                    End Sub)
-            Assert.Equal({"Save Data Completed.", "Please Fill [Customer Document No.] Before Save.", "Save Data Completed."}, shown.ToArray())
-            Assert.Equal({"ChkCSN ChkLORROZA -", "LORROZA", "ChkCSN - ChkSDCustomer", "- - ChkSDCustomer"}, boxes.ToArray())
+            Assert.Equal({"Save Data Completed.", "Save Data Completed.", "Please Fill [Customer Document No.] Before Save.", "Save Data Completed."}, shown.ToArray())
+            Assert.Equal({"LORROZA", "- -", "ChkCSN -", "", "- ChkSDCustomer", "- ChkSDCustomer"}, boxes.ToArray())
             Assert.Equal({"CUSTOMER", "T01DOC", "T01 BRACKET"}, {CStr(Sql("SELECT SD_BY" & where)), CStr(Sql("SELECT SD_CUSTOMER_NO" & where)), CStr(Sql("SELECT PART_NAME" & where))})
         Finally
             Sql("DELETE" & where)
+        End Try
+    End Sub
+
+    ' A material code picked from the search list loads whole: the record with its TIS id, logos
+    ' and UPDATE, without a message.
+    <Fact>
+    Public Sub MaterialPickedFromListIsLoaded()
+        UseDatabase()
+        Dim cleanup = {"DELETE FROM CS_MATERIAL WHERE MAT_CODE = 'T01M'", "DELETE FROM CS_TISI_LINK WHERE TISI_ID = 'T01K'"}
+        Array.ForEach(cleanup, Sub(c) Sql(c))
+        Sql("INSERT INTO CS_TISI_LINK (TISI_ID) VALUES ('T01K')")
+        Sql("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC, TISI_LOGO, LOGO_ID1, LOGO_ID2) VALUES ('T01M', 'T01SPEC', 'T01K', '*', 'RoHs')")
+        Try
+            Dim loaded As String = Nothing
+            WithScreen("NavRF003", Sub(f)
+                                       Dim box = DirectCast(Find(f, "TbxMAT_CODE"), FenvoRix.TextBoxSearchPFRF)
+                                       box.Text = "T01M"
+                                       box.ShowList()
+                                       box.PickRow(0)
+                                       loaded = String.Join(" ", {"BtnSave", "cboTISid", "ChkISO", "ChkRoHS"}.Select(Function(n) If(TypeOf Find(f, n) Is DevExpress.XtraEditors.CheckEdit, CStr(DirectCast(Find(f, n), DevExpress.XtraEditors.CheckEdit).Checked), Find(f, n).Text)))
+                                   End Sub)
+            Assert.Equal("UPDATE T01K True True", loaded)
+            Assert.Empty(Messages())
+        Finally
+            Array.ForEach(cleanup, Sub(c) Sql(c))
         End Try
     End Sub
 
@@ -482,31 +515,42 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
-    ' On a tab change the menu (the current one and the old one) hides the tabs the user's group has
-    ' no right to (CS_USER_GROUP).
+    ' A user whose group (CS_USER_GROUP) has no right to a tab logs in and clicks it first: the tab
+    ' shows nothing, in the menu and in the old one; a tab of the group's rights shows.
     <Theory>
     <InlineData(GetType(FenvoRix.MainMenu1))>
     <InlineData(GetType(FenvoRix.MainMenu))>
-    Public Sub TabChangeHidesTabsWithoutGroupRight(menuType As Type)
+    Public Sub ForbiddenTabShowsNothing(menuType As Type)
         UseDatabase()
-        Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
+        Dim cleanup = {"DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'", "DELETE FROM CS_USER WHERE [ID] = 'T01STOCK'"}
+        Array.ForEach(cleanup, Sub(c) Sql(c))
         Sql("INSERT INTO CS_USER_GROUP ([GROUP], DESCRIPTION, MASTER, INVENT, PRODUCT, SALES, INVENT_CHECK) VALUES ('901', 'T01 STOCK ONLY', NULL, '*', NULL, '*', '*')")
+        Sql("INSERT INTO CS_USER ([ID], [PASSWORD], [NAME], [LEVEL], [GROUP]) VALUES ('T01STOCK', 'T01', 'T01 STOCK', '1', '901')")
         Dim before = FenvoRix.Configuration.Group
-        FenvoRix.Configuration.Group = "901"
-        Dim pages As DevExpress.XtraTab.XtraTabPage() = Nothing
+        Messages()
         Try
-            Ui.Run(Sub()
-                       Dim menu = GetType(Ui).GetMethod("DefaultForm").MakeGenericMethod(menuType).Invoke(Nothing, Nothing)
-                       Dim member = Function(name As String) menuType.GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(menu)
-                       pages = Enumerable.Range(1, 5).Select(Function(i) DirectCast(member("XtraTabPage" & i), DevExpress.XtraTab.XtraTabPage)).ToArray()
-                       Dim tabs = DirectCast(member("XtraTabControl1"), DevExpress.XtraTab.XtraTabControl)
-                       tabs.SelectedTabPage = If(tabs.SelectedTabPage Is pages(1), pages(3), pages(1))
-                   End Sub)
-            Assert.Equal({False, True, False, True, True}, Ui.Get(Function() pages.Select(Function(p) p.PageVisible).ToArray()))
+            Ui.WhenShown(Of FenvoRix.LoginForm)(Sub(f)
+                                                    f.TbxUserID.Text = "T01STOCK"
+                                                    f.TbxPassword.Text = "T01"
+                                                    f.BtnOK.PerformClick()
+                                                End Sub)
+            Dim seen = Ui.Get(Function()
+                                  Dim menu = DirectCast(Activator.CreateInstance(menuType), Form)
+                                  menu.Show()
+                                  Dim tabs = DirectCast(Find(menu, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl)
+                                  Dim click = Function(page As String)
+                                                  tabs.SelectedTabPage = DirectCast(Find(menu, page), DevExpress.XtraTab.XtraTabPage)
+                                                  Return tabs.SelectedTabPage.Name & " " & tabs.SelectedTabPage.Visible
+                                              End Function
+                                  Dim result = {click("XtraTabPage3"), click("XtraTabPage2")}
+                                  menu.Close()
+                                  Return result
+                              End Function)
+            Assert.Equal({"XtraTabPage3 False", "XtraTabPage2 True"}, seen)
+            Assert.Empty(Messages())
         Finally
             FenvoRix.Configuration.Group = before
-            Sql("DELETE FROM CS_USER_GROUP WHERE [GROUP] = '901'")
-            If pages IsNot Nothing Then Ui.Run(Sub() Array.ForEach(pages, Sub(p) p.PageVisible = True))
+            Array.ForEach(cleanup, Sub(c) Sql(c))
         End Try
     End Sub
 End Class
