@@ -285,7 +285,8 @@ Public Class Part1MasterTests
                                        box.Text = "T01M"
                                        box.ShowList()
                                        box.PickRow(0)
-                                       loaded = String.Join(" ", {"BtnSave", "cboTISid", "ChkISO", "ChkRoHS"}.Select(Function(n) If(TypeOf Find(f, n) Is DevExpress.XtraEditors.CheckEdit, CStr(DirectCast(Find(f, n), DevExpress.XtraEditors.CheckEdit).Checked), Find(f, n).Text)))
+                                       Dim ticked = Function(n As String) DirectCast(Find(f, n), DevExpress.XtraEditors.CheckEdit).Checked
+                                       loaded = String.Join(" ", Find(f, "BtnSave").Text, Find(f, "cboTISid").Text, ticked("ChkISO"), ticked("ChkRoHS"))
                                    End Sub)
             Assert.Equal("UPDATE T01K True True", loaded)
             Assert.Empty(Messages())
