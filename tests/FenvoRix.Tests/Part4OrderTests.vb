@@ -43,7 +43,7 @@ Public Class Part4OrderTests
         Sql("DELETE FROM CS_PLANNING WHERE MC_CODE LIKE 'T04%' OR ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO LIKE 'T04%'")
         Sql("DELETE FROM CS_CUTTING_ORDER_ITEM WHERE ORDER_SHEET_NO LIKE 'T04%'")
-        For Each items In {"CS_ORDER_SHEET_CUT_ITEM", "CS_ORDER_SHEET_REROLL_ITEM", "CS_ORDER_SHEET_DELIDATE_ITEM", "CS_ORDER_SHEET_SLIT_ITEM"}
+        For Each items In {"CS_CUTTING_ORDER", "CS_CUTTING_ORDER_ITEM", "CS_ORDER_SHEET_CUT_ITEM", "CS_ORDER_SHEET_REROLL_ITEM", "CS_ORDER_SHEET_DELIDATE_ITEM", "CS_ORDER_SHEET_SLIT_ITEM"}
             Sql("DELETE FROM " & items & " WHERE ORDER_SHEET_NO IN (SELECT ORDER_SHEET_NO FROM CS_ORDER_SHEET WHERE CUST_CODE = 'T04C')")
         Next
         Sql("DELETE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO LIKE 'T04%' OR CUST_CODE = 'T04C' OR CUST_PO_NO = 'T04PO'")
@@ -110,14 +110,13 @@ Public Class Part4OrderTests
         GetType(Control).GetMethod("OnLeave", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(search, {EventArgs.Empty})
     End Sub
 
-    ' An order sheet job on coil T04COIL with a cutting order of two items, not yet planned.
-    Private Shared Sub AddCuttingOrder(no As String)
-        AddCoil()
-        Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, CUST_CODE, CUST_PO_NO, PALLETE_NO, USE_WT, DELIVERY_DATE) " & _
-            "VALUES (@n, '1', 'T04C', 'T04PO', 'T04COIL', 5000, '2099-01-05')", "@n", no)
+    ' The cut job of coil T04COIL (AddCutJob) with a cutting order of two items, not yet planned; returns its sheet.
+    Private Shared Function AddCuttingOrder() As String
+        Dim no = AddCutJob()
         Sql("INSERT INTO CS_CUTTING_ORDER (ORDER_SHEET_NO, JOB_NO, CUT_MACHINE) VALUES (@n, '1', 'T04MC')", "@n", no)
         Sql("INSERT INTO CS_CUTTING_ORDER_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, SIZE, QTY, WT) VALUES (@n, '1', 1, '1.0X600X1200', 10, 1000), (@n, '1', 2, '1.0X600X900', 5, 400)", "@n", no)
-    End Sub
+        Return no
+    End Function
 
     ' Customer T04C and its mother coil T04COIL (received, one coil of 5000 kg, not yet planned).
     Private Shared Sub AddCoil()
@@ -350,18 +349,23 @@ Public Class Part4OrderTests
         Return CDec(Sql("SELECT P_REMAIN_QTY FROM CS_MOTHER_COIL WHERE MAT_NO = 'T04COIL'").Rows(0)(0))
     End Function
 
+    ' Customer T04C's coil T04COIL and a cut job of it with one result item kept to stock; returns the sheet.
+    Private Shared Function AddCutJob() As String
+        AddCoil()
+        Return AddJob("2", Sub(f)
+            TypePallet(f, "Cut_TbxPalleteNo", "T04COIL")
+            TypeIn(f, "Cut_TbxUseQty", "1", True)
+            CallByName(Field(f, "CutResultItem1"), "ResultAs", CallType.Let, "NFG")
+        End Sub)
+    End Function
+
     ' Order sheet: a cut job of the coil with one result item kept to stock.
     <Fact>
     Public Sub CSSMOS2_AddCutJob()
         Connect()
         CleanUp()
         Try
-            AddCoil()
-            Dim sheet = AddJob("2", Sub(f)
-                TypePallet(f, "Cut_TbxPalleteNo", "T04COIL")
-                TypeIn(f, "Cut_TbxUseQty", "1", True)
-                CallByName(Field(f, "CutResultItem1"), "ResultAs", CallType.Let, "NFG")
-            End Sub)
+            Dim sheet = AddCutJob()
             Dim row = Job(sheet)
             Assert.Equal({"2", "4", "1", "T04COIL"}, {row("JOB_TYPE").ToString(), row("SALE_TYPE").ToString(), row("DELIVERY_TYPE").ToString(), row("PALLETE_NO").ToString()})
             Assert.Equal("NFG", Sql("SELECT RESULT_TYPE FROM CS_ORDER_SHEET_CUT_ITEM WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
@@ -693,7 +697,7 @@ Public Class Part4OrderTests
         Connect()
         CleanUp()
         Try
-            AddCuttingOrder("T04OS1")
+            Dim no = AddCuttingOrder()
             Dim rows As DataTable = Nothing
             WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
                                                            TypeIn(f, "CboSearchMachine", "T04MC")
@@ -701,7 +705,7 @@ Public Class Part4OrderTests
                                                            Click(f, "BtnSearch")
                                                            rows = DirectCast(Field(f, "DataTable8"), DataTable).Copy()
                                                        End Sub)
-            Dim found = rows.Select("ORDER_SHEET_NO = 'T04OS1'")
+            Dim found = rows.Select("ORDER_SHEET_NO = '" & no & "'")
             Assert.Equal(1, found.Length)
             Assert.Equal("1.0X1219XCOIL T04SPEC", found(0)("MAT_SIZE") & " " & found(0)("MAT_SPEC"))
             Assert.Equal(15D, CDec(found(0)("CUT_QTY")))
@@ -765,12 +769,12 @@ Public Class Part4OrderTests
         Connect()
         CleanUp()
         Try
-            AddCuttingOrder("T04OS1")
+            Dim no = AddCuttingOrder()
             Dim msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
                 TypeIn(f, "CboCutMachine", "T04MC")
                 TypeIn(f, "CboShift", "D")
                 TypeIn(f, "TbxPlanDate", "5/1/2099")
-                TypeIn(f, "TbxOrderSheetNo", "T04OS1", True)
+                TypeIn(f, "TbxOrderSheetNo", no, True)
                 TypeIn(f, "CboJobNo", "1", True)
                 TypeIn(f, "TbxShift", "DAY")
                 TypeIn(f, "TbxPlanHours", "3")
@@ -787,21 +791,21 @@ Public Class Part4OrderTests
             End Sub)
             Assert.Equal({"Data Save Completed."}, msgs)
             Dim saved = Sql("SELECT ORDER_SHEET_NO, PALLETE_NO FROM CS_PLANNING WHERE MC_CODE = 'T04MC' ORDER BY ITEM")
-            Assert.Equal({"T04BOOK", "T04OS1"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToArray())
+            Assert.Equal({"T04BOOK", no}, saved.Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToArray())
 
             Dim rows As DataTable = Nothing
             msgs = WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
                 TypeIn(f, "CboCutMachine", "T04MC2")
                 TypeIn(f, "TbxPlanDate", "5/1/2099")
-                TypeIn(f, "TbxOrderSheetNo", "T04OS1", True)
+                TypeIn(f, "TbxOrderSheetNo", no, True)
                 TypeIn(f, "CboJobNo", "1", True)
                 TypeIn(f, "CboSearchMachine", "T04MC")
                 Click(f, "BtnSearch")
                 rows = DirectCast(Field(f, "DataTable8"), DataTable).Copy()
             End Sub)
             Assert.Single(msgs)
-            Assert.StartsWith("Order shet no. T04OS1 job no. 1 was already planned on T04MC", msgs(0))
-            Assert.Empty(rows.Select("ORDER_SHEET_NO = 'T04OS1'"))
+            Assert.StartsWith("Order shet no. " & no & " job no. 1 was already planned on T04MC", msgs(0))
+            Assert.Empty(rows.Select("ORDER_SHEET_NO = '" & no & "'"))
         Finally
             CleanUp()
         End Try
