@@ -173,7 +173,7 @@ END //
 
 -- The job row's material columns from its pallet (a mother coil, a finish goods pack or a temporary
 -- material) and the pallet's material, as CS_PLAN and CSSMOS2 read them: its number, size, spec and
--- maker (the pallet's mother coil's); the weight is what the job uses (CS_PLAN's MAT_WT).
+-- maker (the pallet's mother coil's).
 CREATE OR REPLACE PROCEDURE CS_ORDER_SHEET_PALLETE_MAT(IN p_ORDER_SHEET_NO VARCHAR(50), IN p_JOB_NO INT)
 BEGIN
   UPDATE CS_ORDER_SHEET O JOIN (SELECT MC.MAT_NO PALLETE_NO, MC.SIZE, M.MAT_SPEC, MC.MAKER_CODE FROM CS_MOTHER_COIL MC
@@ -182,7 +182,7 @@ BEGIN
         LEFT JOIN CS_MATERIAL M ON M.MAT_CODE = FG.MAT_CODE LEFT JOIN CS_MOTHER_COIL MC ON MC.MAT_NO = FG.COIL_NO
       UNION ALL SELECT TM.TEMP_MAT_NO, TM.MAT_SIZE, TM.MAT_SPEC, MC.MAKER_CODE FROM CS_TEMP_MATERIAL TM
         LEFT JOIN CS_MOTHER_COIL MC ON MC.MAT_NO = TM.COIL_NO) P ON P.PALLETE_NO = O.PALLETE_NO
-     SET O.MAT_NO = O.PALLETE_NO, O.SIZE = P.SIZE, O.MAT_SPEC = P.MAT_SPEC, O.MAKER_CODE = P.MAKER_CODE, O.MAT_WT = O.USE_WT
+     SET O.MAT_NO = O.PALLETE_NO, O.SIZE = P.SIZE, O.MAT_SPEC = P.MAT_SPEC, O.MAKER_CODE = P.MAKER_CODE
    WHERE O.ORDER_SHEET_NO = p_ORDER_SHEET_NO AND O.JOB_NO = p_JOB_NO;
 END //
 
