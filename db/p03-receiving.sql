@@ -601,3 +601,11 @@ DELIMITER ;
 -- CSP02 and CSP02_SUBCON (its only readers) compare CS_YEAR.YEAR as text with the 4-digit year of a date:
 -- a whole number, not DECIMAL(18,4) ("2026.0000").
 ALTER TABLE CS_YEAR MODIFY COLUMN `YEAR` INT NULL;
+-- Its first row is the year CSP02 and CSP02_SUBCON take in dates in: the year of the first load.
+INSERT INTO CS_YEAR (`YEAR`) SELECT YEAR(CURDATE()) FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM CS_YEAR);
+-- Import types of CSP01 and CSP01_SUBCON (the first selected on opening; CSCHSTK6 reads the type as
+-- a number): '2' is CSN SUB-CONTRACT, which only a consigned coil may take, so '1' is the plain one.
+INSERT IGNORE INTO CS_IMPORT_TYPE (IMPORT_TYPE, IMPORT_DESC) VALUES ('1', 'NORMAL'), ('2', 'CSN SUB-CONTRACT');
+-- CSP01's indirect customers.
+INSERT INTO CS_INDIRECT_CUSTOMER (CUST_CODE, CUST_NAME) SELECT '1', 'INDIRECT CUSTOMER' FROM DUAL
+  WHERE NOT EXISTS (SELECT 1 FROM CS_INDIRECT_CUSTOMER WHERE CUST_CODE = '1');

@@ -112,6 +112,17 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
+    ' On a database just made by db/, the screens that select the first entry of a list no screen
+    ' writes open: delivery types (RF002), checkers and approvers (CSPO), import types (CSP01_SUBCON).
+    <Theory>
+    <InlineData("NavRF002")>
+    <InlineData("NavCSPO")>
+    <InlineData("NavCSP01_SUBCON")>
+    Public Sub ScreenOpensOnTheSeededLists(link As String)
+        UseDatabase()
+        WithScreen(link, Sub(f) Assert.True(f.Visible))
+    End Sub
+
     ' The picture picked with the file box's browse button is saved with the record and shown again
     ' when the code is typed; the clear button takes it off the screen. pictureAt: table.key.column.
     <Theory>
