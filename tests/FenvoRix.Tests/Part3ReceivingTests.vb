@@ -265,9 +265,8 @@ Public Class Part3ReceivingTests
     Public Sub CSP02_ReceivesTickedCoilAndUnreceivesUntickedOne()
         SetUp()
         Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
-        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
         Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
-        Sql("INSERT INTO CS_YEAR ([YEAR]) VALUES (2031)")
+        Dim y = CStr(Sql("SELECT [YEAR] FROM CS_YEAR"))
         Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T03W', 'T03 wh')")
         Sql("INSERT INTO CS_PO_ITEM (PO_NO, ITEM, SPEC, SIZE) VALUES ('T03PO', 1, 'T03SPEC', '1X100XCOIL')")
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, P_REMAIN_QTY, P_REMAIN_WT, IN_FLAG, IN_DATE, ST_AREA) VALUES " &
@@ -284,7 +283,7 @@ Public Class Part3ReceivingTests
                    Dim pending = Grid(f, "GridControl2")
                    pending.SetRowCellValue(0, "IN_FLAG", "*")
                    Click(f, "BtnSave")
-                   For Each cell In {"IN_DATE=05/02/2031", "MAT_SPEC=T03SPEC", "IN_QTY=1", "IN_WT=500", "ST_AREA=T03B", "WH_CODE=T03W"}
+                   For Each cell In {"IN_DATE=05/02/" & y, "MAT_SPEC=T03SPEC", "IN_QTY=1", "IN_WT=500", "ST_AREA=T03B", "WH_CODE=T03W"}
                        pending.SetRowCellValue(0, cell.Split("="c)(0), cell.Split("="c)(1))
                    Next
                    Grid(f, "GridControl1").SetRowCellValue(0, "IN_FLAG", DBNull.Value)
@@ -292,12 +291,11 @@ Public Class Part3ReceivingTests
                End Sub)
         Assert.Equal({"Please Fill [Actual IN Date] in Table before Save.", "Data Save Completed."}, Messages())
         Assert.Equal("*", Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
-        Assert.Equal("05/02/2031 T03B T03W", Sql("SELECT CONVERT(varchar(30), IN_DATE, 103) + ' ' + ST_AREA + ' ' + WH_CODE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Assert.Equal("05/02/" & y & " T03B T03W", Sql("SELECT CONVERT(varchar(30), IN_DATE, 103) + ' ' + ST_AREA + ' ' + WH_CODE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
         Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC2'"))
         Assert.Equal("T03MC1", Ui.Get(Function() Grid(f, "GridControl1").GetRowCellValue(0, "MAT_NO").ToString))
         Ui.Run(Sub() f.Close())
         Sql("DELETE FROM CS_PO_ITEM WHERE PO_NO = 'T03PO'")
-        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
         Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
         CleanUp()
     End Sub
@@ -307,9 +305,8 @@ Public Class Part3ReceivingTests
     <Fact>
     Public Sub CSP02_SUBCON_ReceivesTickedCoil()
         SetUp()
-        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
         Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
-        Sql("INSERT INTO CS_YEAR ([YEAR]) VALUES (2031)")
+        Dim y = CStr(Sql("SELECT [YEAR] FROM CS_YEAR"))
         Sql("INSERT INTO CS_WAREHOUSE_CODE (WH_CODE, WH_NAME) VALUES ('T03W', 'T03 wh')")
         Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, IN_NO, LOT_NO, MAT_CODE, CUST_CODE, SIZE, IN_QTY, IN_WT, P_REMAIN_QTY, P_REMAIN_WT) VALUES " &
             "('T03MC1', 'T03IN', '1', 'T03M', 'T03C', '1X100XCOIL', 1, 500, 1, 500)")
@@ -319,7 +316,7 @@ Public Class Part3ReceivingTests
                    Type(f, "TbxInNo", "T03IN")
                    Type(f, "CboLotNo", "1")
                    Dim pending = Grid(f, "GridControl2")
-                   For Each cell In {"IN_FLAG=*", "IN_DATE=05/02/2031", "MAT_SPEC=T03SPEC", "IN_QTY=1", "IN_WT=499", "ST_AREA=T03B", "WH_CODE=T03W"}
+                   For Each cell In {"IN_FLAG=*", "IN_DATE=05/02/" & y, "MAT_SPEC=T03SPEC", "IN_QTY=1", "IN_WT=499", "ST_AREA=T03B", "WH_CODE=T03W"}
                        pending.SetRowCellValue(0, cell.Split("="c)(0), cell.Split("="c)(1))
                    Next
                    Click(f, "BtnSave")
@@ -327,10 +324,9 @@ Public Class Part3ReceivingTests
                    Click(f, "BtnSave")
                End Sub)
         Assert.Equal({"Please Check [WT] in Mat No. ['T03MC1'] before Save.", "Data Save Completed."}, Messages())
-        Assert.Equal("* 05/02/2031 T03B T03W", Sql("SELECT IN_FLAG + ' ' + CONVERT(varchar(30), IN_DATE, 103) + ' ' + ST_AREA + ' ' + WH_CODE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
+        Assert.Equal("* 05/02/" & y & " T03B T03W", Sql("SELECT IN_FLAG + ' ' + CONVERT(varchar(30), IN_DATE, 103) + ' ' + ST_AREA + ' ' + WH_CODE FROM CS_MOTHER_COIL WHERE MAT_NO = 'T03MC1'"))
         Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
         Ui.Run(Sub() f.Close())
-        Sql("DELETE FROM CS_YEAR WHERE [YEAR] = 2031")
         Sql("DELETE FROM CS_WAREHOUSE_CODE WHERE WH_CODE = 'T03W'")
         CleanUp()
     End Sub
