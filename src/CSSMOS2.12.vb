@@ -297,7 +297,7 @@ Partial Public Class CSSMOS2
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
-        If GridControl1.IsFocused Then
+        If GridControl1.IsFocused AndAlso sqlconn.State = ConnectionState.Closed Then
             If (e.FocusedRowHandle <> -999999) Then
                 LoadDetailFromGrid()
             End If

@@ -374,8 +374,8 @@ Partial Public Class CSSOS
 #End Region
 
     Private Sub GridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.Click, GridView1.FocusedRowChanged
-        ' Clicks are handled only while the grid control has focus.
-        If Not GridControl1.IsFocused Then Exit Sub
+        ' Clicks and row changes count only while the grid has focus and no fill holds the connection (a fill focuses its first row).
+        If Not GridControl1.IsFocused OrElse sqlconn.State <> ConnectionState.Closed Then Exit Sub
         If DataTable1.Rows.Count > 0 Then
             TbxJobNo.Text = GridView1.GetFocusedRowCellValue("JOBNO").ToString()
             CboProcess.Text = GridView1.GetFocusedRowCellValue("PROCESS").ToString()

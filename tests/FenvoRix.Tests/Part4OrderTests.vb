@@ -408,9 +408,10 @@ Public Class Part4OrderTests
             Assert.Equal(0D, CoilRemainQty())
 
             Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
-                TypeIn(f, "TbxORDER_SHEET_NO", sheet, True)
-                ' The job is clicked in the grid (the grid has the focus).
+                ' The sheet number is typed, then the job clicked in the grid (the sheet loads as the grid takes the focus).
                 f.Activate()
+                DirectCast(Field(f, "TbxORDER_SHEET_NO"), Control).Focus()
+                TypeIn(f, "TbxORDER_SHEET_NO", sheet)
                 DirectCast(Field(f, "GridControl1"), Control).Focus()
                 Assert.True(CBool(CallByName(Field(f, "GridControl1"), "IsFocused", CallType.Get)))
                 GetType(DevExpress.XtraGrid.Views.Base.ColumnView).GetMethod("RaiseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, "GridView1"), {EventArgs.Empty})
@@ -419,7 +420,7 @@ Public Class Part4OrderTests
                 TypeIn(f, "Pack_TbxRemark", "T04 UPDATED")
                 Click(f, "BtnUpdateRow")
             End Sub)
-            Assert.Contains("Data Save Completed.", msgs)
+            Assert.Equal({"Data Save Completed."}, msgs)
             row = Job(sheet)
             Assert.Equal({"3", "4", "T04 UPDATED"}, {row("JOB_TYPE").ToString(), row("SALE_TYPE").ToString(), row("REMARK").ToString()})
             Assert.Equal(0D, CoilRemainQty())
@@ -573,7 +574,11 @@ Public Class Part4OrderTests
                        f = New FenvoRix.CSSOS
                        f.Show()
                        Try
-                           TypeIn(f, "TbxCUST_PO_NO", "T04PO", True)
+                           ' The P/O is typed and the job grid clicked: the P/O loads as the grid takes the focus.
+                           f.Activate()
+                           DirectCast(Field(f, "TbxCUST_PO_NO"), Control).Focus()
+                           TypeIn(f, "TbxCUST_PO_NO", "T04PO")
+                           DirectCast(Field(f, "GridControl1"), Control).Focus()
                            shown = DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count
                            Click(f, "BtnClear")
                            cleared = DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count
