@@ -193,6 +193,18 @@ Public Class Part56ResultTests
         Find(f, "GridControl_FG").Focus()
     End Sub
 
+    ' A row entered in a grid as the user does: its navigator's Append, the cells filled, its End Edit.
+    Private Shared Sub AppendRow(f As Form, grid As String, ParamArray cells As Object())
+        Dim g = DirectCast(Find(f, grid), DevExpress.XtraGrid.GridControl)
+        Dim nav As Object = g.EmbeddedNavigator
+        ShowTabOf(g)
+        nav.Items("Append").PerformClick()
+        For i = 0 To cells.Length - 1 Step 2
+            DirectCast(g.MainView, DevExpress.XtraGrid.Views.Base.ColumnView).SetFocusedRowCellValue(CStr(cells(i)), cells(i + 1))
+        Next
+        nav.Items("EndEdit").PerformClick()
+    End Sub
+
     Private Shared Function OpenCuttingJob() As FenvoRix.CSCTR2
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR2)("NavCSCTR2")
         Ui.Run(Sub()
@@ -558,23 +570,13 @@ Public Class Part56ResultTests
         Try
             Assert.Contains("T05C", Ui.Get(Function() DirectCast(Member(f, "ResCustCode_MAT"), DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()))
             Ui.Run(Sub() ScanUnplannedCoil(f))
-            Dim fg = DirectCast(Member(f, "DataTable_FG"), DataTable)
             ClearMessages()
             Ui.Run(Sub()
-                       Dim r = fg.NewRow()
-                       r("CUST_CODE") = "T05C" : r("PART_CODE") = "T05PART" : r("CUST_PO_NO") = "T05CPO"
-                       r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 3 : r("ACTUAL_WT") = 300 : r("ST_AREA") = "T05A"
-                       r("TOTAL_QTY") = 3 : r("TOTAL_WT") = 300
-                       fg.Rows.Add(r)
+                       AppendRow(f, "GridControl_FG", "CUST_CODE", "T05C", "PART_CODE", "T05PART", "CUST_PO_NO", "T05CPO", "SIZE", "1.0X100X200",
+                                 "ACTUAL_PC", 3, "ACTUAL_WT", 300, "ST_AREA", "T05A", "TOTAL_QTY", 3, "TOTAL_WT", 300)
                        ' The coil that remains (its pack number is given on the new row) and a defect pack.
-                       Dim mat = DirectCast(Member(f, "DataTable_RemainMat"), DataTable)
-                       r = mat.NewRow()
-                       r("CUST_CODE") = "T05C" : r("SIZE") = "1.0X100XCOIL" : r("QTY") = 1 : r("WT") = 60 : r("ST_AREA") = "T05A"
-                       mat.Rows.Add(r)
-                       Dim def = DirectCast(Member(f, "DataTable_Defect"), DataTable)
-                       r = def.NewRow()
-                       r("PACK_NO") = "T05D1" : r("CUST_CODE") = "T05C" : r("SIZE") = "1.0X100X200" : r("ACTUAL_PC") = 1 : r("ACTUAL_WT") = 30 : r("ST_AREA") = "T05A"
-                       def.Rows.Add(r)
+                       AppendRow(f, "GridControl_MAT", "CUST_CODE", "T05C", "SIZE", "1.0X100XCOIL", "QTY", 1, "WT", 60, "ST_AREA", "T05A")
+                       AppendRow(f, "GridControl_DEF", "PACK_NO", "T05D1", "CUST_CODE", "T05C", "SIZE", "1.0X100X200", "ACTUAL_PC", 1, "ACTUAL_WT", 30, "ST_AREA", "T05A")
                        Find(f, "TbxScrap").Text = "SCRT050001-1"
                        Find(f, "TbxScrapWg").Text = "10"
                        Click(f, "BtnSave")

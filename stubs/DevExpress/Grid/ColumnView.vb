@@ -471,15 +471,36 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return XGC.InvalidRowHandle
         End Function
 
-        ''' <summary>Adds a row to the bound table and focuses it.</summary>
+        ''' <summary>Commits a pending new row, then adds a new row at the end of the view and focuses it. The new row
+        ''' stays pending (not in the table) until it is committed: another row focused, UpdateCurrentRow, another AddNewRow.</summary>
         Public Sub AddNewRow()
             Dim dv = TryCast(List(), DataView)
-            If dv Is Nothing Then Return
-            Dim drv = dv.AddNew()
-            drv.EndEdit()
-            For h = 0 To dv.Count - 1
-                If dv(h).Row Is drv.Row Then FocusedRowHandle = h : Exit For
-            Next
+            If dv Is Nothing OrElse Not UpdateCurrentRow() Then Return
+            dv.AddNew()
+            FocusedRowHandle = dv.Count - 1
+        End Sub
+
+        ''' <summary>The new row that AddNewRow left pending (the view's last row), else Nothing.</summary>
+        Private Function PendingRow() As DataRowView
+            Dim r = TryCast(GetRow(RowCount - 1), DataRowView)
+            Return If(r IsNot Nothing AndAlso r.IsNew, r, Nothing)
+        End Function
+
+        ''' <summary>Adds the pending new row to the table; False, with the error shown, when the table refuses it.</summary>
+        Friend Function EndNewRow() As Boolean
+            Try
+                If PendingRow() IsNot Nothing Then PendingRow().EndEdit()
+                Return True
+            Catch ex As DataException
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
+            End Try
+        End Function
+
+        ''' <summary>Discards the pending new row.</summary>
+        Public Sub CancelUpdateCurrentRow()
+            HideEditor()
+            If PendingRow() IsNot Nothing Then PendingRow().CancelEdit()
         End Sub
 
         Public Sub DeleteRow(rowHandle As Integer)
@@ -586,7 +607,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
         Public Overridable Function UpdateCurrentRow() As Boolean
-            Return PostEditor()
+            Return PostEditor() AndAlso EndNewRow()
         End Function
 
         ''' <summary>The in-place editor control while a cell is edited, else Nothing.</summary>

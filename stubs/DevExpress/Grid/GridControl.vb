@@ -169,6 +169,7 @@ Namespace DevExpress.XtraGrid
                 dh.Dock = DockStyle.Fill
                 If dh.Parent IsNot _split.Panel2 Then _split.Panel2.Controls.Add(dh)
             End If
+            If UseEmbeddedNavigator AndAlso EmbeddedNavigator.Parent IsNot Me Then EmbeddedNavigator.Build(Me) : Controls.Add(EmbeddedNavigator)
             ResumeLayout()
         End Sub
 
@@ -289,11 +290,33 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
-    ''' <summary>Embedded navigator settings (stored; the navigator is not drawn).</summary>
+    ''' <summary>The embedded navigator (UseEmbeddedNavigator): a strip under the grid with a button for each of the
+    ''' editing buttons the program leaves visible, acting on the grid's focused view; it takes no focus from the grid.</summary>
     Public Class ControlNavigator
-        Public Property Name As String = ""
+        Inherits ToolStrip
         Public Property TextStringFormat As String = ""
         Public ReadOnly Property Buttons As New NavigatorButtons
+
+        Public Sub New()
+            MyBase.New(New ToolStripItem() {})
+            Dock = DockStyle.Bottom
+            GripStyle = ToolStripGripStyle.Hidden
+        End Sub
+
+        Friend Sub Build(grid As GridControl)
+            Items.Clear()
+            AddButton(grid, Buttons.Append, "Append", "+", Sub(v) v.AddNewRow())
+            AddButton(grid, Buttons.Remove, "Remove", "-", Sub(v) v.DeleteRow(v.FocusedRowHandle))
+            AddButton(grid, Buttons.EndEdit, "EndEdit", ChrW(&H221A), Sub(v) v.UpdateCurrentRow())
+            AddButton(grid, Buttons.CancelEdit, "CancelEdit", ChrW(&HD7), Sub(v) v.CancelUpdateCurrentRow())
+        End Sub
+
+        Private Sub AddButton(grid As GridControl, button As NavigatorButton, name As String, text As String, act As Action(Of Views.Base.ColumnView))
+            If Not button.Visible Then Return
+            Dim b As New ToolStripButton(text) With {.Name = name, .ToolTipText = name}
+            AddHandler b.Click, Sub() If TypeOf grid.FocusedView Is Views.Base.ColumnView Then act(CType(grid.FocusedView, Views.Base.ColumnView))
+            Items.Add(b)
+        End Sub
     End Class
 
     Public Class NavigatorButton

@@ -685,12 +685,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides Sub OnRowValidating(e As DataGridViewCellCancelEventArgs)
             MyBase.OnRowValidating(e)
-            If Not _rowEdited OrElse Syncing Then Return
+            If Syncing Then Return
+            Dim edited = _rowEdited, err As String = ""
             _rowEdited = False
-            Dim err As String = ""
-            If Not _view.RaiseValidateRow(e.RowIndex, err) Then
+            If edited AndAlso Not _view.RaiseValidateRow(e.RowIndex, err) Then
                 e.Cancel = True
                 MessageBox.Show(If(String.IsNullOrEmpty(err), "Invalid row", err), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ElseIf Not _view.EndNewRow() Then
+                ' The row is left: a new row still pending goes into the table, or the focus stays on it.
+                e.Cancel = True
             End If
         End Sub
 
