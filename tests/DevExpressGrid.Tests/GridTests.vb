@@ -1,6 +1,7 @@
 ' Tests of the DevExpress grid stand-in (stubs/DevExpress/Grid): row handles under sorting, footer sums, .xls export.
 Imports System.Data
 Imports System.IO
+Imports System.Windows.Forms
 Imports DevExpress.Data
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Columns
@@ -82,6 +83,26 @@ Public Class GridTests
         ' an edit straight into the table counts as well
         CType(grid.DataSource, DataSet).Tables("Table1").Rows(2)("QTY") = 0D
         Assert.Equal(1002D, CDec(qty.SummaryItem.SummaryValue))
+    End Sub
+
+    ' A row appended stays out of the table while it is filled, and joins it when the user moves to another row.
+    <Fact>
+    Public Sub AppendedRowJoinsTableWhenLeft()
+        Dim view As GridView = Nothing
+        Dim grid = MakeGrid(view)
+        Dim table = CType(grid.DataSource, DataSet).Tables("Table1")
+        table.Columns("NAME").AllowDBNull = False
+        Using f As New Form
+            f.Controls.Add(grid)
+            f.Show()
+            view.AddNewRow()
+            view.SetFocusedRowCellValue("NAME", "d")
+            Assert.Equal({4, 3}, {view.RowCount, table.Rows.Count})
+            Dim cells = grid.Controls(0).Controls.OfType(Of DataGridView)().Single()
+            cells.CurrentCell = cells.Rows(0).Cells(0)
+            Assert.Equal({4, 4}, {view.RowCount, table.Rows.Count})
+            Assert.Equal("d", table.Rows(3)("NAME"))
+        End Using
     End Sub
 
     <Fact>

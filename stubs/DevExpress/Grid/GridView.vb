@@ -685,16 +685,19 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Protected Overrides Sub OnRowValidating(e As DataGridViewCellCancelEventArgs)
             MyBase.OnRowValidating(e)
-            If Syncing Then Return
-            Dim edited = _rowEdited, err As String = ""
+            If Not _rowEdited OrElse Syncing Then Return
             _rowEdited = False
-            If edited AndAlso Not _view.RaiseValidateRow(e.RowIndex, err) Then
+            Dim err As String = ""
+            If Not _view.RaiseValidateRow(e.RowIndex, err) Then
                 e.Cancel = True
                 MessageBox.Show(If(String.IsNullOrEmpty(err), "Invalid row", err), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ElseIf Not _view.EndNewRow() Then
-                ' The row is left: a new row still pending goes into the table, or the focus stays on it.
-                e.Cancel = True
             End If
+        End Sub
+
+        ' The row is left: a new row still pending goes into the table (refused, it stays pending and the error is shown).
+        Protected Overrides Sub OnRowLeave(e As DataGridViewCellEventArgs)
+            MyBase.OnRowLeave(e)
+            If Not Syncing Then _view.EndNewRow()
         End Sub
 
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
