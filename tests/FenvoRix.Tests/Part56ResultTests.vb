@@ -559,7 +559,7 @@ Public Class Part56ResultTests
     End Sub
 
     ' Unplanned result: the screen loads its lists on opening, a finish goods row and a remaining coil
-    ' entered freely get new pack numbers, saving makes them and a defect pack from the coil and flags
+    ' appended through the grids' navigators get new pack numbers, saving makes them and a defect pack from the coil and flags
     ' the job unplanned, its labels preview; cancel undoes it.
     <Fact>
     Public Sub CSCTR_UNP2_SaveFreePackAsUnplanned_CancelUndoesIt()
