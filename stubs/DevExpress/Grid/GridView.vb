@@ -694,6 +694,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ' The row is left: a new row still pending goes into the table (refused, it stays pending and the error is shown).
+        Protected Overrides Sub OnRowLeave(e As DataGridViewCellEventArgs)
+            MyBase.OnRowLeave(e)
+            If Not Syncing Then _view.EndNewRow()
+        End Sub
+
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
             e.ThrowException = False
         End Sub
