@@ -298,6 +298,8 @@ Partial Public Class CSCTR_UNP2
                     Else
                         lblCuttingMatCheckResult.Text = "NOT OK"
                         lblCuttingMatCheckResult.BackColor = Color.Red
+                        ' The focus move runs CboJobNo_Leave, which opens sqlconn itself.
+                        sqlconn.Close()
                         TbxMatNoCheck.Focus()
                         TbxMatNoCheck.Visible = True
                         BtnSubmit.Enabled = False

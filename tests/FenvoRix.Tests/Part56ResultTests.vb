@@ -186,8 +186,9 @@ Public Class Part56ResultTests
     Private Shared Sub ScanUnplannedCoil(f As Form)
         Find(f, "TbxOrderSheetNo").Text = OS
         Enter(Find(f, "TbxOrderSheetNo"))
-        Find(f, "TbxMatNoCheck").Focus()
+        Find(f, "CboJobNo").Focus()
         Find(f, "CboJobNo").Text = "1"
+        Find(f, "TbxMatNoCheck").Focus()
         Find(f, "TbxMatNoCheck").Text = "00100100000T05MC1"
         Enter(Find(f, "TbxMatNoCheck"))
         Find(f, "GridControl_FG").Focus()
@@ -585,6 +586,7 @@ Public Class Part56ResultTests
             Assert.Equal("01C3", Sql("SELECT WH_CODE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T05D1' AND IN_WT = 30"))
             Assert.Equal("*", Sql("SELECT UNPLANNED_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
             Assert.Equal(600D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
+            Assert.Equal(4, CInt(Sql("SELECT USE_QTY FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1' AND USE_WT = 400")))
             Assert.Equal("16", Sql("SELECT IN_TYPE FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1' AND IN_WT = 10"))
 
             ' Its labels: pack label 2D (all three packs), coil label (the coil that remains), scrap and scrap return.

@@ -814,6 +814,8 @@ Public Class Part8DeliveryTests
                     End Sub
         Ui.Run(Sub()
                    enter()
+                   ' Clicking SAVE takes the focus, as a user's click does.
+                   Find(f, "BtnSave").Focus()
                    Click(f, "BtnSave")
                    View(f, "XtraTabPage2", "BtnView")
                End Sub)

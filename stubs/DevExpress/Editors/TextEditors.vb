@@ -173,8 +173,9 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
-        ''' <summary>Moves the focus to the next control in tab order, as Tab does.</summary>
+        ''' <summary>Moves the focus to the next control in tab order, as Tab does; not when a KeyDown handler already moved it.</summary>
         Friend Shared Sub MoveToNextControl(c As Control)
+            If Not c.ContainsFocus Then Return
             Dim top As Control = c.FindForm()
             If top Is Nothing Then top = c.Parent
             If top IsNot Nothing Then top.SelectNextControl(c, True, True, True, True)
