@@ -56,7 +56,9 @@ Public Class Part56ResultTests
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
     End Function
 
+    ' The user presses Enter in the box, so the box has the focus.
     Private Shared Sub Enter(c As Control)
+        c.Focus()
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
