@@ -1,7 +1,6 @@
 ' Tests of the DevExpress grid stand-in (stubs/DevExpress/Grid): row handles under sorting, footer sums, .xls export.
 Imports System.Data
 Imports System.IO
-Imports System.Windows.Forms
 Imports DevExpress.Data
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Columns
