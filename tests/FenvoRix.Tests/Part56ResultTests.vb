@@ -575,6 +575,9 @@ Public Class Part56ResultTests
         Try
             Assert.Contains("T05C", Ui.Get(Function() DirectCast(Member(f, "ResCustCode_MAT"), DevExpress.XtraEditors.Repository.RepositoryItemComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()))
             Ui.Run(Sub() ScanUnplannedCoil(f))
+            ' The job shows its inspection page; the selected page still shows its grids.
+            Assert.True(Ui.Get(Function() DirectCast(Find(f, "XtraTabControl1"), DevExpress.XtraTab.XtraTabControl).SelectedTabPage.Visible))
+            Assert.True(Ui.Get(Function() Find(f, "GridControl_FG").Visible))
             ClearMessages()
             Ui.Run(Sub()
                        AppendRow(f, "GridControl_FG", "CUST_CODE", "T05C", "PART_CODE", "T05PART", "CUST_PO_NO", "T05CPO", "SIZE", "1.0X100X200",

@@ -88,6 +88,16 @@ Namespace DevExpress.XtraTab
             Add(p)
             Return p
         End Function
+        ''' <summary>A page is held once: one added again (the designer code selects a page, which adds it,
+        ''' before it adds all the pages) moves to its new place.</summary>
+        Protected Overrides Sub InsertItem(index As Integer, item As XtraTabPage)
+            Dim i = IndexOf(item)
+            If i >= 0 Then
+                Items.RemoveAt(i)
+                If i < index Then index -= 1
+            End If
+            MyBase.InsertItem(index, item)
+        End Sub
     End Class
 
     ''' <summary>A tab control whose TabPages holds every page (hidden ones too); only PageVisible pages are shown.</summary>

@@ -161,6 +161,8 @@ Namespace DevExpress.XtraGrid
                 detail.GridControl = Me
                 If _split Is Nothing Then
                     _split = New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Horizontal}
+                    ' Mono puts Panel2 first in the tab order: the main view takes the focus first, as with DevExpress.
+                    _split.Panel1.TabIndex = 0 : _split.Panel2.TabIndex = 1
                     Controls.Clear() : Controls.Add(_split)
                 End If
                 mainHost.Dock = DockStyle.Fill
