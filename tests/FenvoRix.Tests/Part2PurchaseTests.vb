@@ -804,6 +804,18 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("ทั้งสิ้น 1แถว", Messages())
         Assert.Equal(10000D, CDec(Sql("SELECT WT FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1' AND DELIVERY_MONTH = 2")))
+        ' A typed line that repeats the saved one is refused.
+        Ui.Run(Sub()
+                   Type(f, "TbxPONO", "T02PO1")
+                   Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
+                   Dim r = dt.NewRow()
+                   r("DELIVERY_MONTH") = 2 : r("DELIVERY_YEAR") = 2027 : r("QTY") = 1 : r("WT") = 5000
+                   r("PAY_MONTH") = 3 : r("PAY_YEAR") = 2027
+                   dt.Rows.Add(r)
+                   Click(f, "BtnSaveDelivery")
+               End Sub)
+        Assert.Contains("ซ้ำ", Messages())
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1'")))
         Ui.Run(Sub() f.Close())
         Dim bp = OpenFromMenu(Of FenvoRix.CSBP)("NavCSBP")
         Ui.Run(Sub()
