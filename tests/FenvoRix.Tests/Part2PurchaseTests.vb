@@ -794,25 +794,21 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Contains("ทั้งสิ้น 1แถว", Messages())
         Assert.Equal(3000D, CDec(Sql("SELECT BOOK_AMOUNT FROM CS_BOOK_INV WHERE BOOK_PO = 'T02PO1' AND BOOK_ID = 'T02INV1-T02BK3' AND CURRENCY_TYPE = 'USD'")))
-        Ui.Run(Sub()
-                   Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
-                   Dim r = dt.NewRow()
-                   r("DELIVERY_MONTH") = 2 : r("DELIVERY_YEAR") = 2027 : r("QTY") = 2 : r("WT") = 10000
-                   r("PAY_MONTH") = 3 : r("PAY_YEAR") = 2027
-                   dt.Rows.Add(r)
-                   Click(f, "BtnSaveDelivery")
-               End Sub)
+        Dim saveDeliveryLine As Action = Sub()
+                                             Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
+                                             Dim r = dt.NewRow()
+                                             r("DELIVERY_MONTH") = 2 : r("DELIVERY_YEAR") = 2027 : r("QTY") = 2 : r("WT") = 10000
+                                             r("PAY_MONTH") = 3 : r("PAY_YEAR") = 2027
+                                             dt.Rows.Add(r)
+                                             Click(f, "BtnSaveDelivery")
+                                         End Sub
+        Ui.Run(saveDeliveryLine)
         Assert.Contains("ทั้งสิ้น 1แถว", Messages())
         Assert.Equal(10000D, CDec(Sql("SELECT WT FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1' AND DELIVERY_MONTH = 2")))
-        ' A typed line that repeats the saved one is refused.
+        ' The same line typed again after the saved one is read back is refused.
         Ui.Run(Sub()
                    Type(f, "TbxPONO", "T02PO1")
-                   Dim dt = DirectCast(Field(f, "DataTable2"), DataTable)
-                   Dim r = dt.NewRow()
-                   r("DELIVERY_MONTH") = 2 : r("DELIVERY_YEAR") = 2027 : r("QTY") = 1 : r("WT") = 5000
-                   r("PAY_MONTH") = 3 : r("PAY_YEAR") = 2027
-                   dt.Rows.Add(r)
-                   Click(f, "BtnSaveDelivery")
+                   saveDeliveryLine()
                End Sub)
         Assert.Contains("ซ้ำ", Messages())
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_PO_DELIVERY WHERE PO_NO = 'T02PO1'")))
