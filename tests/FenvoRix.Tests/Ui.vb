@@ -74,7 +74,7 @@ Public Module Ui
                           End Try
                           done.Set()
                       End Sub)
-        If Not done.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("UI action did not finish")
+        If Not done.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("UI action did not finish; forms open: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(o) o.GetType().Name)))
         If err IsNot Nothing Then Throw New Exception(err.GetType.Name & ": " & err.Message, err)
     End Sub
 
@@ -92,13 +92,22 @@ Public Module Ui
         End SyncLock
     End Sub
 
-    ''' <summary>Once Mono's file dialog shows, types the file name into it and clicks Save (or Open).</summary>
+    ''' <summary>Once Mono's file dialog shows and has listed its folder, types the file name into it and
+    ''' clicks Save (or Open). The list is made on a thread of its own, which fails when the dialog
+    ''' closes before the list is in.</summary>
     Public Sub AnswerFileDialog(fileName As String)
         Dim hidden = BindingFlags.Instance Or BindingFlags.NonPublic
         SyncLock Pending
             Pending.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic),
                 Sub(f)
                     Dim dialog = f.GetType().GetField("owner", hidden).GetValue(f)
+                    Dim vfs = GetType(FileDialog).GetField("vfs", hidden).GetValue(dialog)
+                    Dim lister = DirectCast(vfs.GetType().GetField("worker", hidden).GetValue(vfs), Thread)
+                    Do While lister IsNot Nothing AndAlso lister.IsAlive
+                        Application.DoEvents()
+                        Thread.Sleep(10)
+                    Loop
+                    Application.DoEvents()
                     DirectCast(GetType(FileDialog).GetField("fileNameComboBox", hidden).GetValue(dialog), ComboBox).Text = fileName
                     DirectCast(GetType(FileDialog).GetField("openSaveButton", hidden).GetValue(dialog), Button).PerformClick()
                 End Sub))
