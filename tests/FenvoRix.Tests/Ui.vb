@@ -16,9 +16,12 @@ Public Module Ui
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The button that closes the next message boxes.</summary>
     Public MessageAnswer As DialogResult = DialogResult.OK
-    ''' <summary>The folder of the files the tests give the file dialogs: a folder of few files, as the
-    ''' dialogs list the folder last used (Mono's list fails on a folder of thousands).</summary>
+    ''' <summary>The folder of the files the tests give the file dialogs.</summary>
     Public ReadOnly Files As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix.Tests")).FullName
+    ''' <summary>An empty folder, the one the file dialogs list (the folder last used): Mono lists it on a
+    ''' thread of its own, so an empty one is listed at once.</summary>
+    Private ReadOnly Listed As String = IO.Directory.CreateDirectory(IO.Path.Combine(Files, "listed")).FullName
+    Private Dumped As Boolean
     ''' <summary>Pictures given to the dialogs, apart: a dialog listing a picture makes its thumbnail on a
     ''' thread of its own, which ends the process when the dialog closes under it.</summary>
     Public ReadOnly Pictures As String = IO.Directory.CreateDirectory(IO.Path.Combine(Files, "pictures")).FullName
@@ -26,6 +29,7 @@ Public Module Ui
     Private Sub Start()
         If Started Then Return
         Started = True
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Listed})
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
                                 ' A control with a handle gives the thread its message queue for the timers.
@@ -74,7 +78,11 @@ Public Module Ui
                           End Try
                           done.Set()
                       End Sub)
-        If Not done.WaitOne(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("UI action did not finish; forms open: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(o) o.GetType().Name)))
+        If Not done.WaitOne(TimeSpan.FromSeconds(120)) Then
+            ' The first time, Mono prints every thread's stack (SIGQUIT), to show what holds the UI thread.
+            If Not Dumped Then Dumped = True : Process.Start("kill", "-QUIT " & Process.GetCurrentProcess().Id).WaitForExit() : Thread.Sleep(2000)
+            Throw New TimeoutException("UI action did not finish; forms open: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(o) o.GetType().Name)))
+        End If
         If err IsNot Nothing Then Throw New Exception(err.GetType.Name & ": " & err.Message, err)
     End Sub
 
