@@ -110,9 +110,12 @@ Public Module Ui
                 Sub(f)
                     Dim dialog = f.GetType().GetField("owner", hidden).GetValue(f)
                     Dim vfs = GetType(FileDialog).GetField("vfs", hidden).GetValue(dialog)
-                    Dim lister = DirectCast(vfs.GetType().GetField("worker", hidden).GetValue(vfs), Thread)
-                    Do While lister IsNot Nothing AndAlso lister.IsAlive
+                    ' The thread is read again each time: an update of the list starts another.
+                    Dim worker = vfs.GetType().GetField("worker", hidden)
+                    Do
                         Application.DoEvents()
+                        Dim lister = DirectCast(worker.GetValue(vfs), Thread)
+                        If lister Is Nothing OrElse Not lister.IsAlive Then Exit Do
                         Thread.Sleep(10)
                     Loop
                     Application.DoEvents()
