@@ -79,11 +79,18 @@ Public Module Ui
                           done.Set()
                       End Sub)
         If Not done.WaitOne(TimeSpan.FromSeconds(120)) Then
-            ' The first time, Mono prints every thread's stack (SIGQUIT), to show what holds the UI thread.
-            If Not Dumped Then Dumped = True : Process.Start("kill", "-QUIT " & Process.GetCurrentProcess().Id).WaitForExit() : Thread.Sleep(2000)
+            DumpThreads()
             Throw New TimeoutException("UI action did not finish; forms open: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(o) o.GetType().Name)))
         End If
         If err IsNot Nothing Then Throw New Exception(err.GetType.Name & ": " & err.Message, err)
+    End Sub
+
+    ''' <summary>Once, Mono prints every thread's stack (SIGQUIT): what holds the UI thread when it hangs.</summary>
+    Private Sub DumpThreads()
+        If Dumped Then Return
+        Dumped = True
+        Process.Start("kill", "-QUIT " & Process.GetCurrentProcess().Id).WaitForExit()
+        Thread.Sleep(2000)
     End Sub
 
     ''' <summary>Runs the function on the UI thread and returns its value.</summary>
@@ -111,11 +118,14 @@ Public Module Ui
                     Dim dialog = f.GetType().GetField("owner", hidden).GetValue(f)
                     Dim vfs = GetType(FileDialog).GetField("vfs", hidden).GetValue(dialog)
                     ' The thread is read again each time: an update of the list starts another.
+                    ' A listing still running after 30 s of an empty folder is stuck, and shown.
                     Dim worker = vfs.GetType().GetField("worker", hidden)
+                    Dim waited = Stopwatch.StartNew()
                     Do
                         Application.DoEvents()
                         Dim lister = DirectCast(worker.GetValue(vfs), Thread)
                         If lister Is Nothing OrElse Not lister.IsAlive Then Exit Do
+                        If waited.Elapsed.TotalSeconds > 30 Then DumpThreads() : Exit Do
                         Thread.Sleep(10)
                     Loop
                     Application.DoEvents()
