@@ -18,8 +18,9 @@ Public Module Ui
     Public MessageAnswer As DialogResult = DialogResult.OK
     ''' <summary>The folder of the files the tests give the file dialogs.</summary>
     Public ReadOnly Files As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix.Tests")).FullName
-    ''' <summary>An empty folder, the one the file dialogs list (the folder last used): Mono lists it on a
-    ''' thread of its own, so an empty one is listed at once.</summary>
+    ''' <summary>An empty folder, the one the file dialogs list (the folder last used, which Mono keeps in
+    ''' ~/.mono/mwf_config: a saved folder that no longer exists leaves the dialog unanswerable). Mono lists
+    ''' it on a thread of its own, so an empty one is listed at once.</summary>
     Private ReadOnly Listed As String = IO.Directory.CreateDirectory(IO.Path.Combine(Files, "listed")).FullName
     Private Dumped As Boolean
     ''' <summary>Pictures given to the dialogs, apart: a dialog listing a picture makes its thumbnail on a
