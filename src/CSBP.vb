@@ -203,7 +203,7 @@ Public Class CSBP
                 sqlcmd.Parameters.AddWithValue("@p_cur_type", CboType.Text.Trim)
                 sqlcmd.Parameters.AddWithValue("@p_exc_rate", TbxExcRate.Text.Trim)
                 sqlcmd.Parameters.AddWithValue("@p_amount", TbxAmount.Text.Trim)
-                sqlcmd.Parameters.AddWithValue("@p_book_amount", TbxBookAmount.Text.Trim)
+                sqlcmd.Parameters.AddWithValue("@p_book_amount", If(TbxBookAmount.Text.Trim = "", CObj(TBP), TbxBookAmount.Text.Trim))
                 sqlcmd.Parameters.AddWithValue("@p_book_no", TbxBookNo.Text.Trim)
                 sqlcmd.Parameters.AddWithValue("@p_USER_ID", LoginUser)
 
