@@ -8,15 +8,18 @@ Partial Public Class CSBR01
         Try
             Dim sqlcmd As SqlCommand
             sqlconn.Open()
+            Dim sqltran As SqlTransaction = sqlconn.BeginTransaction()
             Dim sqlcommand As SqlCommand
             sqlcommand = sqlconn.CreateCommand
             sqlcommand.Connection = sqlconn
+            sqlcommand.Transaction = sqltran
             ' Every saved booking row for this PO is deleted first and then re-inserted from
             ' DataTable3, so the grid must hold the complete set for the PO.
             sqlcommand.CommandText = "DELETE FROM CS_BOOK_PO WHERE BOOK_PO = @PO_NO"
             sqlcommand.Parameters.AddWithValue("@PO_NO", TbxPONO.Text.Trim)
             sqlcommand.ExecuteNonQuery()
             sqlcmd = sqlconn.CreateCommand
+            sqlcmd.Transaction = sqltran
             sqlcmd.CommandType = CommandType.StoredProcedure
             sqlcmd.CommandText = "[CS_BR01_BOOK_PO_SAVE]"
             sqlcmd.Parameters.AddWithValue("@PO_NO", TbxPONO.Text.Trim)
@@ -49,6 +52,7 @@ Partial Public Class CSBR01
                     n = n + 1
                 End If
             Next
+            sqltran.Commit()
             ' n counts only the rows actually sent, not the rows in the grid.
             MsgBox("บันทึกข้อมูล BOOK PO ทั้งสิ้น " & n.ToString & "แถว เรียบร้อยแล้ว")
         Catch ex As Exception
