@@ -158,12 +158,12 @@ Public Class CSCHSTK1
 
         Dim IsComplete As Boolean = False
 
-        sqlconn.Open()
-        Dim SqlTran As SqlTransaction
-        ' All rows go in under one transaction. One failed insert rolls back the whole file.
-        SqlTran = sqlconn.BeginTransaction
+        Dim SqlTran As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            ' All rows go in under one transaction. One failed insert rolls back the whole file.
+            SqlTran = sqlconn.BeginTransaction
 
             Dim cmd As SqlCommand
 
@@ -196,7 +196,7 @@ Public Class CSCHSTK1
 
         Catch ex As Exception
             MsgBox(ex.Message)
-            SqlTran.Rollback()
+            If SqlTran IsNot Nothing Then SqlTran.Rollback()
         Finally
             sqlconn.Close()
         End Try
@@ -339,12 +339,12 @@ Public Class CSCHSTK1
 
             cmd.ExecuteNonQuery()
             SqlTran.Commit()
+
+            MsgBox("Update Stock Area Completed.")
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
             sqlconn.Close()
         End Try
-
-        MsgBox("Update Stock Area Completed.")
     End Sub
 End Class
