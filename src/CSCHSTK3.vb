@@ -294,6 +294,7 @@ Public Class CSCHSTK3
                         MsgBox("Data Save Completed.")
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                        Return
                     Finally
                         sqlconn.Close()
                     End Try
