@@ -25,8 +25,8 @@ Partial Public Class CSCHSTK6
                     TbxJISNo.Text = dr.Item("JIS_NO")
 
                     ' The import type lookup is keyed by an integer, so the stored value is
-                    ' converted before it is assigned.
-                    LueImportType.EditValue = CInt(dr.Item("IMPORT_TYPE"))
+                    ' converted before it is assigned. A NULL leaves the lookup with no selection.
+                    LueImportType.EditValue = If(IsDBNull(dr.Item("IMPORT_TYPE")), Nothing, CObj(CInt(dr.Item("IMPORT_TYPE"))))
 
                     GTbxMatNo.Text = dr.Item("MAT_NO")
                     TbxCheckStockMatNo.Text = dr.Item("IN_NO")
