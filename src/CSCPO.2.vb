@@ -17,7 +17,7 @@ Partial Public Class CSCPO
         TbxAddress2.Text = ""
         TbxPaymentTerm.Text = ""
         TbxDeliveryPlace.Text = ""
-        GCboUnitPrice.SelectedItem = 0
+        GCboUnitPrice.SelectedIndex = 0
         GTbxSpec.Text = ""
         GTbxThick.Text = ""
         GTbxMatCode.Text = ""
