@@ -84,7 +84,7 @@ Partial Public Class CSCPO
         ' This runs after the row block whether or not RowValidated passed. A delivery date
         ' outside the window exits before reaching it. A changed part number is written to
         ' CS_PART_CODE at once, separately from the order rows.
-        If GTbxPartNo.Text.Trim <> GTbxPartCode.GetColumnValue("PART_NO").ToString Then
+        If GTbxPartCode.GetColumnValue("PART_NO") IsNot Nothing AndAlso GTbxPartNo.Text.Trim <> GTbxPartCode.GetColumnValue("PART_NO").ToString Then
 
             Try
                 sqlconn.Open()
