@@ -1584,7 +1584,7 @@ Partial Class CSCTO
     Me.TbxPONo.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.TbxPONo.Properties.Appearance.Options.UseFont = True
     Me.TbxPONo.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.None
-    Me.TbxPONo.Properties.Mask.EditMask = "(CSN,BOI)\d\d(0?[1-9]|1[012])\d\d\d"
+    Me.TbxPONo.Properties.Mask.EditMask = "(CSN|BOI)\d\d(0?[1-9]|1[012])\d\d\d"
     Me.TbxPONo.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
     Me.TbxPONo.Properties.Mask.ShowPlaceHolders = False
     Me.TbxPONo.Properties.ReadOnly = True
