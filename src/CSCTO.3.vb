@@ -315,9 +315,8 @@ Partial Public Class CSCTO
             sqlcmdlimit = sqlconn.CreateCommand()
 
             ' The aggregate has no GROUP BY, so it always returns exactly one row, even when no
-            ' item or part code matches. The result is then NULL and ToString gives "", so the
-            ' limits read from the header are blanked. Header limits survive only if this query
-            ' throws.
+            ' item or part code matches. The result is then NULL and ToString gives "". These
+            ' values only fill limits that no header was read for or that the header left empty.
             sqlcmdlimit.CommandText = " SELECT MIN(P.LIMIT_THICK) LIMIT_THICK, MIN(P.LIMIT_WIDTH) LIMIT_WIDTH, MIN(P.LIMIT_HIGHT) LIMIT_LENGTH " & _
             " FROM CS_ORDER_SHEET O LEFT JOIN  " & _
             " 	(  " & _
@@ -339,9 +338,9 @@ Partial Public Class CSCTO
 
             Dim sdrLimit = sqlcmdlimit.ExecuteReader()
             If sdrLimit.Read() Then
-                TbxLimitW.Text = sdrLimit.Item("LIMIT_WIDTH").ToString
-                TbxLimitT.Text = sdrLimit.Item("LIMIT_THICK").ToString
-                TbxLimitL.Text = sdrLimit.Item("LIMIT_LENGTH").ToString
+                If Not CreateSucces OrElse TbxLimitW.Text = "" Then TbxLimitW.Text = sdrLimit.Item("LIMIT_WIDTH").ToString
+                If Not CreateSucces OrElse TbxLimitT.Text = "" Then TbxLimitT.Text = sdrLimit.Item("LIMIT_THICK").ToString
+                If Not CreateSucces OrElse TbxLimitL.Text = "" Then TbxLimitL.Text = sdrLimit.Item("LIMIT_LENGTH").ToString
             End If
 
         Catch ex As Exception
