@@ -31,7 +31,7 @@ Partial Public Class CSCTO
             Dim _CalKeepQty As Integer = _KeepPc \ SpnKeepPack.EditValue
             Dim _LastKeepQty As Integer = _KeepPc - (_CalKeepQty * (SpnKeepPack.EditValue - 1))
             '---------------------------------------------
-            Dim _PcWt As Decimal = Val(_tmpDataRow("DELI_WT")) / _DeliPc
+            Dim _PcWt As Decimal = IIf(_DeliPc = 0, 0, Val(_tmpDataRow("DELI_WT")) / _DeliPc)
             '---------------------------------------------
             For _RowIndex As Integer = 1 To SpnPack.EditValue
                 Dim _newRow As DataRow = DataTable_Packing.NewRow
@@ -94,7 +94,7 @@ Partial Public Class CSCTO
             Dim _CalKeepQty As Integer = _KeepPc \ SpnKeepPack.EditValue
             Dim _LastKeepQty As Integer = _KeepPc - (_CalKeepQty * (SpnKeepPack.EditValue - 1))
             '---------------------------------------------
-            Dim _PcWt As Decimal = Val(_tmpDataRow("DELI_WT")) / _DeliPc
+            Dim _PcWt As Decimal = IIf(_DeliPc = 0, 0, Val(_tmpDataRow("DELI_WT")) / _DeliPc)
             '---------------------------------------------
             For _RowIndex As Integer = 1 To SpnPack.EditValue
                 Dim _newRow As DataRow = DataTable_Packing.NewRow
@@ -145,7 +145,7 @@ Partial Public Class CSCTO
             Dim _CalKeepQty As Integer = _KeepPc \ SpnKeepPack.EditValue
             Dim _LastKeepQty As Integer = _KeepPc - (_CalKeepQty * (SpnKeepPack.EditValue - 1))
             '---------------------------------------------
-            Dim _PcWt As Decimal = Val(_tmpDataRow("DELI_WT")) / _DeliPc
+            Dim _PcWt As Decimal = IIf(_DeliPc = 0, 0, Val(_tmpDataRow("DELI_WT")) / _DeliPc)
             '---------------------------------------------
             For _RowIndex As Integer = 1 To SpnPack.EditValue
                 Dim _newRow As DataRow = DataTable_Packing.NewRow
@@ -180,7 +180,7 @@ Partial Public Class CSCTO
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         ' This is the DevExpress invalid row handle, raised when no row is focused.
-        If e.FocusedRowHandle = -999999 Then Exit Sub
+        If e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
         ' Both spellings of the finished-goods type are accepted.
         If GridView1.GetFocusedRowCellValue("RESULT_TYPE").ToString = "Customer Finish Goods" Or GridView1.GetFocusedRowCellValue("RESULT_TYPE").ToString = "Customer Finished Goods" Then
             ' The keep-pack controls are shown only for finished goods whose gain differs from
