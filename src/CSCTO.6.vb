@@ -179,6 +179,7 @@ Partial Public Class CSCTO
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
