@@ -149,6 +149,8 @@ Partial Public Class CSCTO
                 ' straight from the data set.
                 img.Save(ms2D, System.Drawing.Imaging.ImageFormat.Gif)
                 rpt.DataSet1.Tables(0).Rows(i).Item("barcode2d") = ms2D.ToArray
+                img.Dispose()
+                ms2D.Dispose()
 
             Next
 
