@@ -47,7 +47,7 @@ Partial Public Class CSCTR
             End If
 
             ' If Actual Wt is not zero, Qty cannot be zero
-            If CInt(DataTable_Packing.Rows(i).Item("ACTUAL_WT").ToString) > 0 And CInt(DataTable_Packing.Rows(i).Item("ACTUAL_PC").ToString) = 0 Then
+            If Val(DataTable_Packing.Rows(i).Item("ACTUAL_WT").ToString) > 0 And Val(DataTable_Packing.Rows(i).Item("ACTUAL_PC").ToString) = 0 Then
                 MsgBox("Qty can not be zero.")
                 GridView2.Focus()
                 GridView2.FocusedRowHandle = GridView2.GetRowHandle(i)
@@ -92,13 +92,13 @@ Partial Public Class CSCTR
                 ' Replace changes every "BS" in the number, not just the prefix.
                 If TbxScrap.Text <> TbxOrderSheetNo.Text.Trim.Replace("BS", "SCR") & "-" & CboJobNo.Text.Trim Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             Else
                 If TbxScrap.Text <> TbxOrderSheetNo.Text.Trim.Replace("OS", "SCR") & "-" & CboJobNo.Text.Trim Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             End If
@@ -238,7 +238,7 @@ Partial Public Class CSCTR
             ' If no coil or pack matches, no scrap field is changed.
             If sqlreader.Read Then              ' have coil data
                 If sqlreader.Item("CONSIGN_FLAG").ToString = "*" Then
-                    TbxScrapKGs.Text = TbxScrap.Text
+                    TbxScrapKGs.Text = TbxScrapReturnWg.Text
                     ' A negative scrap weight for a consigned coil is held at 0.
                     If Convert.ToDecimal(TbxScrapKGs.Text) < 0 Then
                         TbxScrapKGs.Text = "0"
