@@ -190,7 +190,7 @@ Partial Public Class CSCTR
 
       sqlComBF.Parameters.AddWithValue("@p_ORDER_SHEET_NO", TbxOrderSheetNo.Text.Trim)
       sqlComBF.Parameters.AddWithValue("@p_JOB_NO", CboJobNo.Text.Trim)
-      sqlComBF.Parameters.AddWithValue("@P_SCRAP_WT", (Val(TbxScrapKGs.Text.Trim) + Val(TbxTopEndKG.Text.Trim)).ToString & Val(TbxScrapWg.Text.Trim).ToString)
+      sqlComBF.Parameters.AddWithValue("@P_SCRAP_WT", (Val(TbxScrapKGs.Text.Trim) + Val(TbxTopEndKG.Text.Trim) + Val(TbxScrapWg.Text.Trim)).ToString)
       sqlComBF.Parameters.AddWithValue("@p_USER_ID", LoginUser)
 
       sqlComBF.ExecuteNonQuery()
