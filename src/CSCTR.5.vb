@@ -121,8 +121,8 @@ Partial Public Class CSCTR
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused Then
-            ' -999999 is the grid's invalid row handle, meaning no row is focused.
-            If e.FocusedRowHandle = -999999 Then
+            ' InvalidRowHandle is the grid's invalid row handle, meaning no row is focused.
+            If e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Exit Sub
             End If
             TbxDefectWT.Text = GridView1.GetFocusedRowCellValue("WT").ToString
