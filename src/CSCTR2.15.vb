@@ -16,15 +16,18 @@ Partial Public Class CSCTR2
     Private Sub BtnSaveInspection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveInspection.Click
         ' Nothing is deleted or written unless validation passes.
         If ValidatedSaveInspection() Then
+            Dim deleteTrn As SqlClient.SqlTransaction = Nothing
             ' The old rows are cleared only when an earlier inspection exists, so a second save
             ' replaces the first instead of adding to it.
             If IsExistLoadInspectionCheck() Then
                 Try
-                    ' sqlconn is a single form-level connection. The Finally block must close it
-                    ' before the insert block below opens it again, or the second Open fails.
+                    ' sqlconn is a single form-level connection. On success it stays open with the
+                    ' delete pending in deleteTrn, and the insert block below reuses both.
                     sqlconn.Open()
+                    deleteTrn = sqlconn.BeginTransaction
                     Dim sqlcmd As SqlClient.SqlCommand = sqlconn.CreateCommand
                     sqlcmd.Connection = sqlconn
+                    sqlcmd.Transaction = deleteTrn
                     ' The delete is keyed on order sheet and job only, so it removes every item
                     ' and sub-coil saved for that job.
                     sqlcmd.CommandText = "DELETE FROM CS_PLANNING_MESUREMENT " + _
@@ -38,18 +41,18 @@ Partial Public Class CSCTR2
                     sqlcmd.ExecuteNonQuery()
                 Catch ex As Exception
                     MsgBox(ex.Message)
-                Finally
                     sqlconn.Close()
+                    Exit Sub
                 End Try
             End If
-            ' This block runs whether or not the delete ran.
+            ' This block runs when the delete succeeded or was not needed.
             Try
-                sqlconn.Open()
+                If deleteTrn Is Nothing Then sqlconn.Open()
                 Dim sqltrn As SqlClient.SqlTransaction
                 Dim sqlcmd As SqlClient.SqlCommand
                 ' All sub-coil rows share one transaction. Commit is reached only after every row
                 ' has executed; an exception jumps to the message instead.
-                sqltrn = sqlconn.BeginTransaction
+                sqltrn = If(deleteTrn, sqlconn.BeginTransaction)
                 sqlcmd = sqlconn.CreateCommand
                 sqlcmd.Connection = sqlconn
                 sqlcmd.Transaction = sqltrn
