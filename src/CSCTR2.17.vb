@@ -401,14 +401,14 @@ Partial Public Class CSCTR2
         End If
         If e.Column Is BandedGridView2.Columns("OD") Then
             Dim DT As DataRow = Nothing
-            Dim rawID As Integer
+            Dim rawID As String
             If e.RowHandle = -999998 Then
                 DT = BandedGridView2.GetDataRow(e.RowHandle)
             Else
                 DT = DataTable5.Rows(BandedGridView2.GetDataSourceRowIndex(e.RowHandle))
             End If
-            ' CUT_L is converted to Integer here, and each row's CUT_L text is then compared with
-            ' that number. Every row sharing the edited row's cut length gets the same OD,
+            ' CUT_L is read as text here, and each row's CUT_L text is then compared with
+            ' that text. Every row sharing the edited row's cut length gets the same OD,
             ' including the edited row itself.
             rawID = DT.Item("CUT_L").ToString
             ' An OD of zero or of non-numeric text is not copied to the other rows.
