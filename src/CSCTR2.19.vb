@@ -19,36 +19,27 @@ Partial Public Class CSCTR2
     ''' </summary>
     Private Sub BtnSaveInspectionSheet_Click(sender As System.Object, e As System.EventArgs) Handles BtnSaveInspectionSheet.Click
         If ValidatedSaveInspectionSheet() = True Then
-            ' The delete runs and finishes on its own connection use before the save transaction
-            ' opens, so the loop below cannot undo it. If the delete throws, its error is shown
-            ' and the save below still runs.
-            If IsExistLoadInspectionCheck() = True Then
-                'Delete  Old Data  when Click  SAVE 
-                Try
-                    ' sqlconn is a shared field that is opened and closed for each step. The
-                    ' Finally must close it here, or the Open for the save would fail on a
-                    ' connection that is already open.
-                    sqlconn.Open()
-                    Dim cmdDeleteSubData As SqlCommand = sqlconn.CreateCommand
-                    cmdDeleteSubData.Connection = sqlconn
-                    ' This removes every row for the order sheet and job, including sub-coils that
-                    ' are not in DataTable5.
-                    cmdDeleteSubData.CommandText = "DELETE FROM CS_PLANNING_MESUREMENT WHERE [ORDER_SHEET_NO] = @ORDERSHEETNO AND [JOB_NO] = @JOBNO"
-                    cmdDeleteSubData.Parameters.AddWithValue("@ORDERSHEETNO", TbxOrderSheetNo.Text.Trim)
-                    cmdDeleteSubData.Parameters.AddWithValue("@JOBNO", CboJobNo.Text.Trim)
-                    cmdDeleteSubData.ExecuteNonQuery()
-                Catch ex As Exception
-                    MsgBox(ex.Message)
-                Finally
-                    sqlconn.Close()
-                End Try
-            End If
+            ' The delete runs inside the save transaction, so an error in the save also undoes
+            ' it. If the delete throws, its error is shown and nothing is saved.
+            Dim isExistOldData As Boolean = IsExistLoadInspectionCheck()
             Try
                 sqlconn.Open()
                 ' Commit is reached only if every row's call succeeds. If an error skips it,
                 ' closing the connection in the Finally rolls back the rows already sent, because
                 ' SqlConnection.Close rolls back a pending transaction.
                 Dim sqlTrans As SqlTransaction = sqlconn.BeginTransaction
+                If isExistOldData = True Then
+                    'Delete  Old Data  when Click  SAVE 
+                    Dim cmdDeleteSubData As SqlCommand = sqlconn.CreateCommand
+                    cmdDeleteSubData.Connection = sqlconn
+                    cmdDeleteSubData.Transaction = sqlTrans
+                    ' This removes every row for the order sheet and job, including sub-coils that
+                    ' are not in DataTable5.
+                    cmdDeleteSubData.CommandText = "DELETE FROM CS_PLANNING_MESUREMENT WHERE [ORDER_SHEET_NO] = @ORDERSHEETNO AND [JOB_NO] = @JOBNO"
+                    cmdDeleteSubData.Parameters.AddWithValue("@ORDERSHEETNO", TbxOrderSheetNo.Text.Trim)
+                    cmdDeleteSubData.Parameters.AddWithValue("@JOBNO", CboJobNo.Text.Trim)
+                    cmdDeleteSubData.ExecuteNonQuery()
+                End If
                 Dim SQLSave As SqlCommand = sqlconn.CreateCommand
                 SQLSave.Connection = sqlconn
                 SQLSave.Transaction = sqlTrans
