@@ -268,6 +268,7 @@ Partial Public Class CSCTR2
             Dim dr As SqlDataReader
             dr = Sql.ExecuteReader
             CboCutL.Properties.Items.Clear()
+            CboCutLSheet.Properties.Items.Clear()
             While dr.Read
                 CboCutL.Properties.Items.Add(dr("CUT_L").ToString)
                 CboCutLSheet.Properties.Items.Add(dr("CUT_L").ToString)
