@@ -16,6 +16,7 @@ Partial Public Class CSCTR2
             sqlda.SelectCommand.Parameters.AddWithValue("@JOB_NO", JobNo)
 
             DataTable1.Clear()
+            DataTable2.Clear()
             sqlda.Fill(DataTable1)
 
 
@@ -98,26 +99,19 @@ Partial Public Class CSCTR2
         Dim ArrPrvCoilNo() As String
         Dim intAryLen As Integer = 0
         PrvTempCoilNoB = ""
-        ' RangeCoil is never reset per pack. It reaches CoilNo_Block only at the last matched coil
-        ' of the whole table, and that is the only point where a pending range gets its closing "
-        ' = weight".
+        ' RangeCoil and CoilNo_Block are reset for each pack. RangeCoil reaches CoilNo_Block only at
+        ' the pack's last matched coil, and that is the only point where a pending range gets its
+        ' closing " = weight".
         Dim RangeCoil As Integer = 1
         Dim CoilNo_Block As Integer = 0
 
-        ' CoilNo_Block is the number of coil rows that match any pack, across all packs.
-        If CoilNo_Block = 0 Then
-            For Each dr As DataRow In DataTable1.Rows
-                For Each drCoil As DataRow In DataTable2.Rows
-                    If drCoil("PACK_NO").ToString = dr("PACK_NO").ToString Then
-
-                        CoilNo_Block = CoilNo_Block + 1
-                    End If
-                Next
-            Next
-        End If
-
 
         For Each dr As DataRow In DataTable1.Rows
+            RangeCoil = 1
+            CoilNo_Block = 0
+            For Each drCount As DataRow In DataTable2.Rows
+                If drCount.RowState <> DataRowState.Deleted AndAlso drCount("PACK_NO").ToString = dr("PACK_NO").ToString Then CoilNo_Block = CoilNo_Block + 1
+            Next
             For Each drCoil As DataRow In DataTable2.Rows
                 ' The summary is built only for packs whose COIL_DETAIL is still blank, so a
                 ' stored value is never overwritten. Runs of coils with the same weight collapse
