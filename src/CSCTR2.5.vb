@@ -76,7 +76,7 @@ Partial Public Class CSCTR2
                 ' without trimming.
                 If TbxScrap.Text <> (TbxOrderSheetNo.Text.Trim.Replace("BS", "SCR") & "-" & CboJobNo.Text.Trim) Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             Else
@@ -84,7 +84,7 @@ Partial Public Class CSCTR2
                 ' with job 2 gives SCR123-2.
                 If TbxScrap.Text <> (TbxOrderSheetNo.Text.Trim.Replace("OS", "SCR") & "-" & CboJobNo.Text.Trim) Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             End If
@@ -242,7 +242,7 @@ Partial Public Class CSCTR2
                     'this mat no may be outsourced cutting
                     'or may be treated mat no
                     'so do not check
-                    If Me.TbxMatNo.Text.Substring(0, 2) = "TM" Or Me.TbxCutMachine.Text = "OUTSOURCE" Then
+                    If Me.TbxMatNo.Text.StartsWith("TM", StringComparison.Ordinal) Or Me.TbxCutMachine.Text = "OUTSOURCE" Then
                         Me.lblCuttingMatCheckResult.Text = "OK"
                         Me.lblCuttingMatCheckResult.BackColor = Drawing.Color.Green
 
