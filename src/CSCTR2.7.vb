@@ -156,6 +156,8 @@ Partial Public Class CSCTR2
                 bmp = enc.EncodeImage(CStr(IIf(strBarcode = "", " ", strBarcode)), opt)
                 bmp.Save(ms, System.Drawing.Imaging.ImageFormat.Gif)
                 report.DataSet1.Tables(0).Rows(i).Item("barcode2d") = ms.ToArray
+                bmp.Dispose()
+                ms.Dispose()
             Next
 
             ' Opens a non-modal preview, unlike the A4 and scrap labels, which open modal dialogs.
@@ -225,9 +227,8 @@ Partial Public Class CSCTR2
     Private Sub ChkScrapReturn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkScrapReturn.CheckedChanged
         If ChkScrapReturn.Checked = True Then
             TbxScrapReturnNo.Enabled = True
-            ' The order sheet number needs at least two characters here or Substring throws. Any
-            ' prefix other than "OS" is handled as "BS".
-            If TbxOrderSheetNo.Text.Trim.Substring(0, 2) = "OS" Then
+            ' Any prefix other than "OS" is handled as "BS".
+            If TbxOrderSheetNo.Text.Trim.StartsWith("OS") Then
                 TbxScrapReturnNo.Text = TbxOrderSheetNo.Text.Trim.Replace("OS", "RTN") & "-" & CboJobNo.Text.Trim
             Else
                 TbxScrapReturnNo.Text = TbxOrderSheetNo.Text.Trim.Replace("BS", "RTN") & "-" & CboJobNo.Text.Trim
@@ -348,9 +349,9 @@ Partial Public Class CSCTR2
     Private Sub TbxBarcode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TbxBarcode.KeyDown
         If e.KeyCode = Keys.Enter Then
             If TbxBarcode.Text.Trim <> "" Then
-                ' The first 9 characters of the barcode are the order sheet number, so a shorter
-                ' barcode makes Substring throw.
-                TbxOrderSheetNo.Text = TbxBarcode.Text.Substring(0, 9).ToUpper
+                ' The first 9 characters of the barcode are the order sheet number; a shorter
+                ' barcode is taken whole.
+                TbxOrderSheetNo.Text = TbxBarcode.Text.Substring(0, Math.Min(9, TbxBarcode.Text.Length)).ToUpper
                 ClearControl()
                 ClearControlCheckMC()
                 CboJobNo.Text = ""
