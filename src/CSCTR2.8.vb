@@ -195,8 +195,8 @@ Partial Public Class CSCTR2
                 ' The first 11 characters of the scan are skipped and the material number is
                 ' compared with the characters that follow, ignoring case. For example, material
                 ' number "AB123" is matched against scan characters 12 to 16. A scan shorter than
-                ' 11 plus that length raises an exception here, outside the Try.
-                If TbxMatNo.Text.Trim.ToUpper = TbxMatNoCheck.Text.Trim.ToUpper.Substring(11, TbxMatNo.Text.Length) Then
+                ' 11 plus that length is reported as a mismatch.
+                If TbxMatNoCheck.Text.Trim.Length >= 11 + TbxMatNo.Text.Length AndAlso TbxMatNo.Text.Trim.ToUpper = TbxMatNoCheck.Text.Trim.ToUpper.Substring(11, TbxMatNo.Text.Length) Then
                     lblCuttingMatCheckResult.Text = "OK"
                     lblCuttingMatCheckResult.BackColor = Color.Green
                     TbxMatNoCheck.Visible = False
@@ -354,6 +354,8 @@ Partial Public Class CSCTR2
                     pic = encoder.EncodeImage(IIf(d2_str = "", " ", d2_str), options)
                     pic.Save(ms, System.Drawing.Imaging.ImageFormat.Gif)
                     v_rpt.DataSet1.Tables(0).Rows(i2).Item("barcode2d") = ms.ToArray
+                    ms.Dispose()
+                    pic.Dispose()
                 Next
                 '------------------------------------------
                 v_rpt.ShowPreview()
