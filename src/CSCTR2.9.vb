@@ -248,7 +248,7 @@ vbTab & ", M.MAT_SPEC, C.CUST_NAME, PO.CUST_REF_NO CUST_REF_NO, MC.HRB    " & _
 
     Private Sub ResPrint_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles ResPrint.ButtonClick
         Dim txtEdit As DevExpress.XtraEditors.ButtonEdit = CType(sender, DevExpress.XtraEditors.ButtonEdit)
-        Dim X As String = txtEdit.EditValue.ToString
+        Dim X As String = Convert.ToString(txtEdit.EditValue)
         If X = "" Then Exit Sub
 
         Dim dr As DataRow
@@ -315,6 +315,8 @@ vbTab & ", M.MAT_SPEC, C.CUST_NAME, PO.CUST_REF_NO CUST_REF_NO, MC.HRB    " & _
                         ' The 2D code is stored as GIF bytes in the byte-array column for the
                         ' report to render.
                         _Report.DataSet1.Tables(0).Rows(i)("barcode2d") = tmpStream.ToArray()
+                        bmp2d.Dispose()
+                        tmpStream.Dispose()
                     Next i
                     ' This preview is not modal, unlike the other previews, so the handler returns
                     ' while it stays open.
