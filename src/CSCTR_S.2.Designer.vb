@@ -983,7 +983,7 @@ Partial Class CSCTR_S
         Me.colQTY.Caption = "QTY"
         Me.colQTY.FieldName = "QTY"
         Me.colQTY.Name = "colQTY"
-        Me.colQTY.SummaryItem.FieldName = "IN_QTY"
+        Me.colQTY.SummaryItem.FieldName = "QTY"
         Me.colQTY.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         Me.colQTY.Visible = True
         Me.colQTY.VisibleIndex = 9
@@ -1000,7 +1000,7 @@ Partial Class CSCTR_S
         Me.colWT.Caption = "WT"
         Me.colWT.FieldName = "WT"
         Me.colWT.Name = "colWT"
-        Me.colWT.SummaryItem.FieldName = "IN_WT"
+        Me.colWT.SummaryItem.FieldName = "WT"
         Me.colWT.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         Me.colWT.Visible = True
         Me.colWT.VisibleIndex = 10
@@ -1575,7 +1575,7 @@ Partial Class CSCTR_S
         Me.colQTYD.Caption = "QTY"
         Me.colQTYD.FieldName = "QTY"
         Me.colQTYD.Name = "colQTYD"
-        Me.colQTYD.SummaryItem.FieldName = "IN_QTY"
+        Me.colQTYD.SummaryItem.FieldName = "QTY"
         Me.colQTYD.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         Me.colQTYD.Visible = True
         Me.colQTYD.VisibleIndex = 9
@@ -1592,7 +1592,7 @@ Partial Class CSCTR_S
         Me.colWTD.Caption = "WT"
         Me.colWTD.FieldName = "WT"
         Me.colWTD.Name = "colWTD"
-        Me.colWTD.SummaryItem.FieldName = "IN_WT"
+        Me.colWTD.SummaryItem.FieldName = "WT"
         Me.colWTD.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         Me.colWTD.Visible = True
         Me.colWTD.VisibleIndex = 10
