@@ -211,7 +211,7 @@ Partial Public Class CSCTR_S
     ''' Sub and Remark are optional.
     ''' </summary>
     Private Function RowValidatedDefect() As Boolean
-        If GTbxPackNoD.Text = "" Then
+        If GTbxPackNoD.Text.Trim = "" Then
             MsgBox("Please Fill [Pack No] before Add.")
             GTbxPackNoD.Focus()
             Return False
@@ -241,19 +241,19 @@ Partial Public Class CSCTR_S
             Return False
         End If
 
-        If GTbxQtyD.Text = "" Then
+        If GTbxQtyD.Text.Trim = "" Then
             MsgBox("Please Fill [Qty] before Add.")
             GTbxQtyD.Focus()
             Return False
         End If
 
-        If GTbxWtD.Text = "" Then
+        If GTbxWtD.Text.Trim = "" Then
             MsgBox("Please Fill [Wt] before Add.")
             GTbxWtD.Focus()
             Return False
         End If
 
-        If GTbxStAreaD.Text = "" Then
+        If GTbxStAreaD.Text.Trim = "" Then
             MsgBox("Please Fill [Stock Area] before Add.")
             GTbxStAreaD.Focus()
             Return False
