@@ -480,7 +480,7 @@ Partial Public Class CSCTR_UNP
         End If
 
         ' Any defect pallet number that already exists as a finished goods pack blocks the save. A
-        ' failed query only shows its message and the loop goes on.
+        ' failed query shows its message and also blocks the save.
         For i As Integer = 0 To DataTable_Defect.Rows.Count - 1
             Try
                 Dim sqlcmd As SqlCommand
@@ -500,6 +500,7 @@ Partial Public Class CSCTR_UNP
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return False
             Finally
                 sqlconn.Close()
             End Try
@@ -513,13 +514,13 @@ Partial Public Class CSCTR_UNP
             If FenvoRix.Configuration.CF_ACC_BRANCH_CODE = "CSNBOI" Then
                 If TbxScrap.Text <> TbxOrderSheetNo.Text.Trim.Replace("BS", "SCR") & "-" & CboJobNo.Text.Trim Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             Else
                 If TbxScrap.Text <> TbxOrderSheetNo.Text.Trim.Replace("OS", "SCR") & "-" & CboJobNo.Text.Trim Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             End If
