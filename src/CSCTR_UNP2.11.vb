@@ -13,26 +13,9 @@ Partial Public Class CSCTR_UNP2
     ''' </summary>
     Private Sub BtnSaveInspection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSaveInspection.Click
         If ValidatedSaveInspection() = True Then
-            ' This delete is not part of the transaction opened below. An error here is only shown
-            ' in a message box, and the save below still runs.
-            If IsExistLoadInspectionCheck() = True Then
-                Try
-                    ' sqlconn is shared by the whole form. It is opened and closed per block, and
-                    ' the Open further down relies on this Finally having closed it.
-                    sqlconn.Open()
-                    Dim cmd As SqlCommand = sqlconn.CreateCommand
-                    cmd.Connection = sqlconn
-                    cmd.CommandText = "DELETE FROM CS_PLANNING_MESUREMENT WHERE [ORDER_SHEET_NO] = @ORDERSHEETNO AND [JOB_NO] = @JOBNO "
-                    cmd.Parameters.AddWithValue("@ORDERSHEETNO", TbxOrderSheetNo.Text.Trim)
-                    cmd.Parameters.AddWithValue("@JOBNO", CboJobNo.Text.Trim)
-                    cmd.Parameters.AddWithValue("@CUT_L", CboCutL.Text.Trim)
-                    cmd.ExecuteNonQuery()
-                Catch ex As Exception
-                    MsgBox(ex.Message)
-                Finally
-                    sqlconn.Close()
-                End Try
-            End If
+            ' The delete of earlier measurements runs inside the transaction opened below, so it
+            ' is rolled back together with the rows if the save fails.
+            Dim hasEarlier As Boolean = IsExistLoadInspectionCheck()
             Try
                 ' All rows share this one connection and transaction. Closing the connection in
                 ' Finally without a commit rolls back every row sent so far.
@@ -41,6 +24,14 @@ Partial Public Class CSCTR_UNP2
                 Dim cmd As SqlCommand = sqlconn.CreateCommand
                 cmd.Connection = sqlconn
                 cmd.Transaction = tx
+                If hasEarlier = True Then
+                    cmd.CommandText = "DELETE FROM CS_PLANNING_MESUREMENT WHERE [ORDER_SHEET_NO] = @ORDERSHEETNO AND [JOB_NO] = @JOBNO "
+                    cmd.Parameters.AddWithValue("@ORDERSHEETNO", TbxOrderSheetNo.Text.Trim)
+                    cmd.Parameters.AddWithValue("@JOBNO", CboJobNo.Text.Trim)
+                    cmd.Parameters.AddWithValue("@CUT_L", CboCutL.Text.Trim)
+                    cmd.ExecuteNonQuery()
+                    cmd.Parameters.Clear()
+                End If
                 cmd.CommandType = CommandType.StoredProcedure
                 ' The procedure name must match the database exactly as written here. The
                 ' parameter names below must also match its parameter list.
