@@ -11,29 +11,8 @@ Partial Public Class CSCTR_UNP2
         If Not ValidatedSaveInspectionSheet() Then
             Return
         End If
-        ' The delete runs only when earlier inspection data is found for this order and job.
-        If IsExistLoadInspectionCheck() Then
-            Try
-                sqlconn.Open()
-                Dim CmdDel As SqlClient.SqlCommand = sqlconn.CreateCommand
-                CmdDel.Connection = sqlconn
-
-                ' Both keys are trimmed the same way as @P_ORDER_SHEET_NO and @P_JOB_NO below.
-                ' Keep them matching so the delete targets exactly the rows the inserts will
-                ' replace.
-                CmdDel.CommandText = "DELETE FROM CS_PLANNING_MESUREMENT WHERE [ORDER_SHEET_NO] = @ORDERSHEETNO AND [JOB_NO] = @JOBNO"
-                CmdDel.Parameters.AddWithValue("@ORDERSHEETNO", TbxOrderSheetNo.Text.Trim)
-                CmdDel.Parameters.AddWithValue("@JOBNO", CboJobNo.Text.Trim)
-                CmdDel.ExecuteNonQuery()
-
-            Catch ex As Exception
-                MsgBox(ex.Message)
-            Finally
-                ' The connection must be closed here because the insert block opens it again, and
-                ' calling Open on an already open connection throws InvalidOperationException.
-                sqlconn.Close()
-            End Try
-        End If
+        ' Earlier inspection data is looked up before the connection is opened for the save.
+        Dim HasEarlierInspection As Boolean = IsExistLoadInspectionCheck()
 
 
         ' One command and one set of parameters are reused for all rows. The header values set
@@ -42,6 +21,22 @@ Partial Public Class CSCTR_UNP2
         Try
             sqlconn.Open()
             Dim Tx As SqlClient.SqlTransaction = sqlconn.BeginTransaction
+
+            ' The delete runs only when earlier inspection data is found for this order and job.
+            ' It runs inside Tx, so the earlier rows stay if any later step fails.
+            If HasEarlierInspection Then
+                Dim CmdDel As SqlClient.SqlCommand = sqlconn.CreateCommand
+                CmdDel.Connection = sqlconn
+                CmdDel.Transaction = Tx
+
+                ' Both keys are trimmed the same way as @P_ORDER_SHEET_NO and @P_JOB_NO below.
+                ' Keep them matching so the delete targets exactly the rows the inserts will
+                ' replace.
+                CmdDel.CommandText = "DELETE FROM CS_PLANNING_MESUREMENT WHERE [ORDER_SHEET_NO] = @ORDERSHEETNO AND [JOB_NO] = @JOBNO"
+                CmdDel.Parameters.AddWithValue("@ORDERSHEETNO", TbxOrderSheetNo.Text.Trim)
+                CmdDel.Parameters.AddWithValue("@JOBNO", CboJobNo.Text.Trim)
+                CmdDel.ExecuteNonQuery()
+            End If
 
             Dim CmdIns As SqlClient.SqlCommand = sqlconn.CreateCommand
             CmdIns.Connection = sqlconn
