@@ -61,7 +61,7 @@ Partial Public Class CSCTR_UNP2
                     Dim row_berikut As System.Data.DataRow = DataTable4.Rows.Item(BandedGridView1.GetDataSourceRowIndex(e.RowHandle + 1))
 
                     Dim x As System.Data.DataRow
-                    For Each x In DataTable4.Rows
+                    For Each x In DataTable4.Select()
                         ' Width carries to every row of the next length cut (CUT_L + 1) with the
                         ' same CUT_W and WIDTH. W2 of cut 3 becomes W1 of cut 4, so a shared edge
                         ' is keyed in once.
@@ -146,7 +146,7 @@ Partial Public Class CSCTR_UNP2
                     Dim row_berikut As System.Data.DataRow = DataTable4.Rows.Item(BandedGridView1.GetDataSourceRowIndex(e.RowHandle + 1))
 
                     Dim x As System.Data.DataRow
-                    For Each x In DataTable4.Rows
+                    For Each x In DataTable4.Select()
                         ' Thickness carries the same way as width: T2 of cut n becomes T1 of every
                         ' matching row of cut n + 1.
                         If x("CUT_L") = Val(row_sekarang("CUT_L")) + 1 And x("CUT_W") = row_sekarang("CUT_W") And x("WIDTH") = row_sekarang("WIDTH") Then
@@ -446,7 +446,7 @@ Partial Public Class CSCTR_UNP2
             ' positions across cut 2.
             If Val(e.Value) <> 0 And Val(row1("CUT_W").ToString) = 1 Then
                 Dim x As System.Data.DataRow
-                For Each x In DataTable4.Rows
+                For Each x In DataTable4.Select()
                     If CDbl(x("CUT_L").ToString) = cutL Then
                         x("L1") = e.Value
                         DataTable4.AcceptChanges()
@@ -469,7 +469,7 @@ Partial Public Class CSCTR_UNP2
             ' row sharing its CUT_L.
             If Val(e.Value) <> 0 And Val(row1("CUT_W").ToString) = 1 Then
                 Dim x As System.Data.DataRow
-                For Each x In DataTable4.Rows
+                For Each x In DataTable4.Select()
                     If CDbl(x("CUT_L").ToString) = cutL Then
                         x("OD") = e.Value
                         DataTable4.AcceptChanges()
