@@ -19,7 +19,10 @@ Partial Public Class CSCTR_UNP2
     Private Sub TbxScrapWg_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles TbxScrapWg.Leave
 
         ' Only zero is reformatted, so "0" or "0.0" becomes "0.00"; nonzero text stays as typed.
-        If CDec(TbxScrapWg.Text) = 0 Then TbxScrapWg.Text = "0.00"
+        Try
+            If CDec(TbxScrapWg.Text) = 0 Then TbxScrapWg.Text = "0.00"
+        Catch ex As InvalidCastException
+        End Try
 
     End Sub
 
