@@ -56,7 +56,7 @@ Partial Public Class CSCTR_UNP2
             Next
             ''''นำCoilNoไปใส่ในCELL COIL_DETAIL ของเศษคงเหลือ'''
             Dim text1 As String = ""
-            Dim textLast As Decimal
+            Dim textLast As String = ""
             Dim textLast0 As String = ""
             Dim arrnum As Integer
             Dim text2 As String = ""
@@ -94,7 +94,7 @@ Partial Public Class CSCTR_UNP2
                         If texttemp = Loop0 Then
                             ''''เมื่อลูปสุดท้ายมาZ30=Z10+Z19,ABCD=Z10+Z19+41+E22
                             ''''ถ้า textLast ไม่เท่ากับ COIL_WT'''
-                            If textLast <> Row3("COIL_WT").ToString Then
+                            If Val(textLast) <> Val(Row3("COIL_WT").ToString) Then
                                 ' The last row's weight differs from the open run. The run is
                                 ' closed with the suffix after the final "-" of its last coil, and
                                 ' the last coil is added as its own entry. A COIL_NO with no "-"
@@ -118,7 +118,7 @@ Partial Public Class CSCTR_UNP2
                             End If
                         Else
                             ''''ถ้าใบแรกจะใช้ไม่หมด  ABCD=Z10+Z19+41'''
-                            If textLast <> Row3("COIL_WT").ToString Then
+                            If Val(textLast) <> Val(Row3("COIL_WT").ToString) Then
                                 ''''คำนวณ ตรงทุบเอา Cell COIL_NOเปลี่ยนไปตามการตัดของพาเลท'''
                                 Dim where As Char() = {"-"}
                                 ' The weight changed mid-pack, so the open run is closed. A run of
@@ -221,7 +221,7 @@ Partial Public Class CSCTR_UNP2
             Next
             ''''นำCoilNoไปใส่ในCELL COIL_DETAIL ของเศษคงเหลือ'''
             Dim text1 As String = ""
-            Dim textLast As Decimal
+            Dim textLast As String = ""
             Dim textLast0 As String = ""
             Dim arrnum As Integer
             Dim text2 As String = ""
@@ -252,7 +252,7 @@ Partial Public Class CSCTR_UNP2
                         If texttemp = Loop0 Then
                             ''''เมื่อลูปสุดท้ายมาZ30=Z10+Z19,ABCD=Z10+Z19+41+E22
                             ''''ถ้า textLast ไม่เท่ากับ COIL_WT'''
-                            If textLast <> Row3("COIL_WT").ToString Then
+                            If Val(textLast) <> Val(Row3("COIL_WT").ToString) Then
                                 Dim where As Char() = {"-"}
                                 Dim strArr3 As String() = textLast0.Split(where)
                                 ''''คำนวณ ตรงทุบเอา Cell COIL_NOเปลี่ยนไปตามการตัดของพาเลท'''
@@ -270,7 +270,7 @@ Partial Public Class CSCTR_UNP2
                             End If
                         Else
                             ''''ถ้าใบแรกจะใช้ไม่หมด  ABCD=Z10+Z19+41'''
-                            If textLast <> Row3("COIL_WT").ToString Then
+                            If Val(textLast) <> Val(Row3("COIL_WT").ToString) Then
                                 ''''คำนวณ ตรงทุบเอา Cell COIL_NOเปลี่ยนไปตามการตัดของพาเลท'''
                                 Dim where As Char() = {"-"}
                                 Dim strArr3 As String() = textLast0.Split(where)
