@@ -350,6 +350,7 @@ Partial Public Class CSCTR_UNP2
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return False
             Finally
                 sqlconn.Close()
             End Try
@@ -363,13 +364,13 @@ Partial Public Class CSCTR_UNP2
                 ' "OS6001" with job "2" gives "SCR6001-2".
                 If TbxScrap.Text <> TbxOrderSheetNo.Text.Trim.Replace("BS", "SCR") & "-" & CboJobNo.Text.Trim Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             Else
                 If TbxScrap.Text <> TbxOrderSheetNo.Text.Trim.Replace("OS", "SCR") & "-" & CboJobNo.Text.Trim Then
                     MsgBox("Please Check [Scrap No.] before Save.")
-                    TbxScrapReturnWg.Focus()
+                    TbxScrap.Focus()
                     Return False
                 End If
             End If
@@ -434,7 +435,7 @@ Partial Public Class CSCTR_UNP2
             GridView1.ExpandAllGroups()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
