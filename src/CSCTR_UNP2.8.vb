@@ -176,14 +176,16 @@ Partial Public Class CSCTR_UNP2
                 sqlcmdCoilDetail.Parameters("@p_PACK_NO").Value = rowRemain_1("PALLETE_NO")
                 sqlcmdCoilDetail.Parameters("@p_PART_CODE").Value = DBNull.Value
                 sqlcmdCoilDetail.Parameters("@p_SIZE").Value = rowRemain_1("SIZE")
-                ' One call is made per row of DataTable1 for each leftover row. Every value comes
-                ' from the leftover row, and the DataTable1 row itself is not read.
+                ' One call is made per DataTable1 row whose PACK_NO matches the leftover row's
+                ' pack. Coil values come from the matched DataTable1 row.
                 For Each rowCoilDetail In DataTable1.Rows
-                    sqlcmdCoilDetail.Parameters("@p_COIL_NO").Value = rowRemain_1("COIL_NO")
-                    sqlcmdCoilDetail.Parameters("@p_ACTUAL_PC").Value = rowRemain_1("COIL_QTY")
-                    sqlcmdCoilDetail.Parameters("@p_ACTUAL_WT").Value = rowRemain_1("COIL_WT")
-                    sqlcmdCoilDetail.Parameters("@p_COIL_REMARK").Value = rowRemain_1("COIL_REMARK")
-                    sqlcmdCoilDetail.ExecuteNonQuery()
+                    If rowRemain_1("PALLETE_NO").ToString = rowCoilDetail("PACK_NO").ToString Then
+                        sqlcmdCoilDetail.Parameters("@p_COIL_NO").Value = rowCoilDetail("COIL_NO")
+                        sqlcmdCoilDetail.Parameters("@p_ACTUAL_PC").Value = rowCoilDetail("COIL_QTY")
+                        sqlcmdCoilDetail.Parameters("@p_ACTUAL_WT").Value = rowCoilDetail("COIL_WT")
+                        sqlcmdCoilDetail.Parameters("@p_COIL_REMARK").Value = rowCoilDetail("COIL_REMARK")
+                        sqlcmdCoilDetail.ExecuteNonQuery()
+                    End If
                 Next
             Next
 
@@ -285,12 +287,12 @@ Partial Public Class CSCTR_UNP2
                     ' the finished-goods row's PACK_NO. A pack with no match gets no coil-detail
                     ' call.
                     If rowFG_1("PACK_NO").ToString = rowCoilDetail("PACK_NO").ToString Then
-                        ' The values come from the finished-goods row, so each match writes that
-                        ' row's coil fields.
-                        sqlcmdCoilDetail.Parameters("@p_COIL_NO").Value = rowFG_1("COIL_NO")
-                        sqlcmdCoilDetail.Parameters("@p_ACTUAL_PC").Value = rowFG_1("COIL_QTY")
-                        sqlcmdCoilDetail.Parameters("@p_ACTUAL_WT").Value = rowFG_1("COIL_WT")
-                        sqlcmdCoilDetail.Parameters("@p_COIL_REMARK").Value = rowFG_1("COIL_REMARK")
+                        ' The values come from the matched coil-detail row, so each match writes
+                        ' that row's coil fields.
+                        sqlcmdCoilDetail.Parameters("@p_COIL_NO").Value = rowCoilDetail("COIL_NO")
+                        sqlcmdCoilDetail.Parameters("@p_ACTUAL_PC").Value = rowCoilDetail("COIL_QTY")
+                        sqlcmdCoilDetail.Parameters("@p_ACTUAL_WT").Value = rowCoilDetail("COIL_WT")
+                        sqlcmdCoilDetail.Parameters("@p_COIL_REMARK").Value = rowCoilDetail("COIL_REMARK")
                         sqlcmdCoilDetail.Parameters("@p_ORDER_SHEET_NO").Value = TbxOrderSheetNo.Text.ToString
                         sqlcmdCoilDetail.Parameters("@p_JOB_NO").Value = CboJobNo.Text.ToString
                         sqlcmdCoilDetail.ExecuteNonQuery()
