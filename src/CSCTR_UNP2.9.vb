@@ -144,6 +144,7 @@ Partial Public Class CSCTR_UNP2
                 ' Empty text is encoded as a single space so every row still gets an image.
                 PartImg = bcenc.EncodeImage(IIf(strQRCode = "", " ", strQRCode), bcopt)
                 PartImg.Save(MMS, ImageFormat.Gif)
+                PartImg.Dispose()
                 rpt.DataSet1.Tables(0).Rows(iRow).Item("barcode2d") = MMS.ToArray()
             Next
 
@@ -189,8 +190,8 @@ Partial Public Class CSCTR_UNP2
 
         If TbxBarcode.Text.Trim <> "" Then
             ' The first 9 characters are the order sheet number. A barcode shorter than 9
-            ' characters throws here, outside any Try.
-            TbxOrderSheetNo.Text = TbxBarcode.Text.Substring(0, 9).ToUpper
+            ' characters is taken whole.
+            TbxOrderSheetNo.Text = Mid(TbxBarcode.Text, 1, 9).ToUpper
             ' Old results are cleared before the lookup, so a failed scan leaves an empty form.
             ClearControl()
 
@@ -370,8 +371,8 @@ Partial Public Class CSCTR_UNP2
 
             Dim s As String = e.Value.ToString
             ' Rejects a size whose third X-separated part is "0", such as "1.2X100X0". The split
-            ' is case-sensitive, and a size with fewer than three parts throws.
-            If s.Split("X")(2) = "0" Then
+            ' is case-sensitive, and a size with fewer than three parts is rejected too.
+            If s.Split("X").Length < 3 OrElse s.Split("X")(2) = "0" Then
                 e.ErrorText = "กรอก size ไม่ถูกต้อง"
                 e.Valid = False
                 Exit Sub
