@@ -18,7 +18,7 @@ Partial Public Class CSINB
             sqlcmd.CommandText = " SELECT YEAR LOCK_YEAR, MONTH LOCK_MONTH, " & _
                     "CASE WHEN LOCK_FLAG IS NULL THEN 'FALSE' ELSE 'TRUE' END LOCK_FLAG, " & _
                     "USER_ID, UPDATE_TIME " & _
-                    " FROM CS_PROCESS_LOCK WHERE YEAR = @YEAR "
+                    " FROM CS_PROCESS_LOCK WHERE YEAR = @YEAR ORDER BY UPDATE_TIME "
 
             sqlcmd.Parameters.AddWithValue("@YEAR", strYear)
             rd = sqlcmd.ExecuteReader
@@ -42,8 +42,8 @@ Partial Public Class CSINB
                     Case "12" : chkDEC.Checked = rd("LOCK_FLAG")
                 End Select
 
-                ' Each row overwrites these labels, so they hold the last row read, and the query
-                ' sets no order.
+                ' Each row overwrites these labels, so they hold the last row read, which the query
+                ' orders by UPDATE_TIME to be the latest change.
                 TbxUpdateUser.Text = rd("USER_ID").ToString()
                 ' A null UPDATE_TIME throws here and ends the read in the message box.
                 Dim updatedate = CDate(rd("UPDATE_TIME"))
