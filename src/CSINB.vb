@@ -57,12 +57,14 @@ Partial Public Class CSINB
             firstYear = Convert.ToInt16(CbxYEAR.Properties.Items(0).ToString)
             ' The loop below adds firstYear+1 through the current year. For example, with first
             ' year Y and current year Y+3, remainYear is 2, i runs from Y to Y+2, and Y+1, Y+2 and
-            ' Y+3 are added. When firstYear is the current year or later, remainYear makes the
+            ' Y+3 are added unless already listed. When firstYear is the current year or later, remainYear makes the
             ' loop range empty and nothing is added.
             remainYear = DateTime.Today.Year - firstYear - 1
             For i As Integer = firstYear To firstYear + remainYear
                 ' These entries are Integers, while the queried entries are strings.
-                CbxYEAR.Properties.Items.Add(i + 1)
+                If Not CbxYEAR.Properties.Items.Contains((i + 1).ToString) Then
+                    CbxYEAR.Properties.Items.Add(i + 1)
+                End If
             Next
         End If
 
