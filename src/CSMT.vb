@@ -491,6 +491,7 @@ Public Class CSMT
                         TbxWt.Text = r2.Item("REMAIN_WT").ToString()
                     Else
                         MsgBox("This Pallete No. Not Found")
+                        ClearDetailGrid()
                         TbxPalette.Focus()
                         Exit Sub
                     End If
