@@ -262,10 +262,11 @@ Public Class CSNCP
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
-        ' This sits after the Try block, so it also runs when the save raised an error. It then
+        ' This sits after the Try block and runs only when the save succeeded. It then
         ' reloads whatever is stored under the number in TbxNCPNO.
         LoadDetail()
     End Sub
