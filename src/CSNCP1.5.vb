@@ -138,12 +138,12 @@ Partial Public Class CSNCP1
         End If
 
 
-        If DataTable1.Rows.Count = 0 Then
+        If DataTable1.Select().Length = 0 Then
             MsgBox("กรุณากรอกข้อมูลในตาราง")
             Return False
         End If
 
-        For Each dr As DataRow In DataTable1.Rows
+        For Each dr As DataRow In DataTable1.Select()
             If dr("MAKER_CODE").ToString = "" Then
                 MsgBox("กรุณากรอกข้อมูล Maker ในตาราง")
                 Return False
@@ -207,8 +207,6 @@ Partial Public Class CSNCP1
             sqlcmd.Parameters("@OUT_NCPNO").Direction = ParameterDirection.Output
 
             sqlcmd.ExecuteNonQuery()
-            ' The form shows the returned number so the next save updates the same report.
-            TbxNCPNO.Text = sqlcmd.Parameters("@OUT_NCPNO").Value
             NEW_NCPNO = sqlcmd.Parameters("@OUT_NCPNO").Value
 
             sqlcmd1 = sqlconn.CreateCommand
@@ -276,6 +274,8 @@ Partial Public Class CSNCP1
             Next
 
             trans.Commit()
+            ' The form shows the returned number so the next save updates the same report.
+            TbxNCPNO.Text = NEW_NCPNO
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
         Catch ex As Exception
