@@ -63,7 +63,7 @@ Partial Public Class CSNCP1
             Do While dr.Read()
                 CboCauseby.Properties.Items.Add(dr("ITEM_VALUE").ToString)
             Loop
-            CboCSIncharge.SelectedIndex = 0
+            CboCauseby.SelectedIndex = 0
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -163,7 +163,7 @@ Partial Public Class CSNCP1
     ''' </summary>
     Private Sub GridView1_CellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView1.CellValueChanged
         If e.Column Is GridView1.Columns("ORDER_SHEET_NO") Then
-            If GridView1.Columns("ORDER_SHEET_NO").ToString <> "" Then
+            If Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "ORDER_SHEET_NO")) <> "" Then
                 Dim selectedRow As DataRow = Nothing
                 ' A handle equal to -999998 is read through the view. Any other handle is mapped
                 ' through the data-source index into DataTable1, so the row changed is the one
@@ -202,7 +202,7 @@ Partial Public Class CSNCP1
 
         If e.Column Is GridView1.Columns("JOB_NO") Then
 
-            If GridView1.Columns("JOB_NO").ToString <> "" And GridView1.Columns("ORDER_SHEET_NO").ToString <> "" Then
+            If Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "JOB_NO")) <> "" And Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "ORDER_SHEET_NO")) <> "" Then
                 Dim selectedRow As DataRow = Nothing
                 If e.RowHandle = -999998 Then
                     selectedRow = GridView1.GetDataRow(e.RowHandle)
@@ -236,7 +236,7 @@ Partial Public Class CSNCP1
 
         If e.Column Is GridView1.Columns("PACK_NO") Then
 
-            If GridView1.Columns("PACK_NO").ToString <> "" And GridView1.Columns("ORDER_SHEET_NO").ToString <> "" And GridView1.Columns("JOB_NO").ToString <> "" Then
+            If Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "PACK_NO")) <> "" And Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "ORDER_SHEET_NO")) <> "" And Convert.ToString(GridView1.GetRowCellValue(e.RowHandle, "JOB_NO")) <> "" Then
                 Dim selectedRow As DataRow = Nothing
                 If e.RowHandle = -999998 Then
                     selectedRow = GridView1.GetDataRow(e.RowHandle)
