@@ -14,6 +14,7 @@ Partial Public Class CSNCP1
                 sttData = DataTable1.Rows(i).Item("PACK_NO").ToString.Trim
                 If sttData = GCboPalletNo.Text.Trim Then 'ถ้ากรอกซ้ำ
                     MessageBox.Show("PALLET NO นี้กรอกซ้ำ", "คำเตือน", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    GridView1.FocusedRowHandle = GridView1.GetRowHandle(i)
                     ' On a duplicate, no row is added. The existing row is loaded into the editors
                     ' and the form switches to update mode instead.
                     GTbxITEM.Text = DataTable1.Rows(i).Item("ITEM").ToString
