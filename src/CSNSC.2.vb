@@ -98,7 +98,7 @@ Partial Public Class CSNSC
 
     Private Sub CalFinalClaimAmount()
         Dim TotalEstimatingAmount As Decimal = 0
-        If (tbxAUnitPrice.EditValue IsNot Nothing) And (tbxEClaim.EditValue IsNot Nothing) Then
+        If (tbxAUnitPrice.EditValue IsNot Nothing) And (tbxFinalClaimWT.EditValue IsNot Nothing) AndAlso Not IsDBNull(tbxFinalClaimWT.EditValue) Then
             ' This is the same formula as the estimate, but multiplied by the weight of the
             ' claimed coils only.
             TotalEstimatingAmount = Math.Round((CDec(tbxAUnitPrice.EditValue) + CDec(tbxBImportDuty.EditValue) + CDec(tbxCOther.EditValue) - CDec(tbxDScrap.EditValue)) * CDec(tbxFinalClaimWT.EditValue), 2, MidpointRounding.AwayFromZero)
