@@ -120,11 +120,11 @@ Partial Class CSNSC
     End Sub
 
     ''' <summary>
-    ''' Returns False only when the unit price text converts to zero, so "0" and "0.00" both block
-    ''' saving.
+    ''' Returns False when the unit price text is empty or converts to zero, so "", "0" and "0.00"
+    ''' all block saving.
     ''' </summary>
     Private Function ValidateSave() As Boolean
-        If CDec(tbxAUnitPrice.Text.Trim) = 0 Then
+        If tbxAUnitPrice.Text.Trim = "" OrElse CDec(tbxAUnitPrice.Text.Trim) = 0 Then
             MsgBox("กรุณากรอก Unit Price ก่อนสั่งบันทึก")
             Return False
         End If
