@@ -97,7 +97,7 @@ Partial Public Class CSNSC
                 If dr.RowState = DataRowState.Deleted Then Continue For
                 cmd2.Parameters("@ITEM").Value = dr("ITEM")
                 cmd2.Parameters("@NCP_NO").Value = IIf(dr("NCP_NO").ToString = "", DBNull.Value, dr("NCP_NO"))
-                cmd2.Parameters("@NCP_DATE").Value = IIf(dr("NCP_DATE").ToString = "", DBNull.Value, DateFunction.ThDate2DBDate(CStr(dr("NCP_DATE"))))
+                cmd2.Parameters("@NCP_DATE").Value = If(dr("NCP_DATE").ToString = "", DBNull.Value, CObj(DateFunction.ThDate2DBDate(CStr(dr("NCP_DATE")))))
                 cmd2.Parameters("@COIL_NO").Value = IIf(dr("COIL_NO").ToString = "", DBNull.Value, dr("COIL_NO"))
                 cmd2.Parameters("@SIZE").Value = IIf(dr("SIZE").ToString = "", DBNull.Value, dr("SIZE"))
                 cmd2.Parameters("@T").Value = IIf(dr("T").ToString = "", DBNull.Value, dr("T"))
@@ -228,8 +228,9 @@ Partial Public Class CSNSC
                     End If
 
                 Catch ex As Exception
-                    ' If the lookup fails, the error is shown and e.Valid is left unchanged.
+                    ' If the lookup fails, the error is shown and the value is not accepted.
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
