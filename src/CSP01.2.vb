@@ -419,9 +419,9 @@ Partial Public Class CSP01
         GTbxMillNo.Focus()
     End Sub
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the XtraGrid invalid row handle, meaning no row is focused, so there is
+        ' GridControl.InvalidRowHandle means no row is focused, so there is
         ' nothing to delete.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' Simpan dulu yang sudah di-save ke database
             If DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))("MAT_NO").ToString <> "" Then
                 Dim dr2 As DataRow = DataTable2.NewRow
