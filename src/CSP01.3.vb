@@ -81,6 +81,7 @@ Partial Public Class CSP01
     ''' </summary>
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If ValidatedSave() Then
+            Dim saved As Boolean = False
             Try
                 Dim sqlcmd As System.Data.SqlClient.SqlCommand
                 Dim dtlSqlcmd As System.Data.SqlClient.SqlCommand
@@ -178,15 +179,18 @@ Partial Public Class CSP01
                 ' Any exception above skips Commit. Closing the connection in Finally then
                 ' discards the uncommitted work.
                 sqltx.Commit()
+                saved = True
                 MsgBox("Data Save Completed.")
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally
                 sqlconn.Close()
             End Try
-            ' Reloads the grid from the database whether the save succeeded or failed. Unsaved
-            ' edits are therefore replaced by stored data.
-            LoadTable(TbxPONo.Text.Trim, LueLotNo.Text.Trim, CboSubLotNo.Text)
+            ' Reloads the grid from the database only after a successful save, so unsaved
+            ' edits are kept when the save fails.
+            If saved Then
+                LoadTable(TbxPONo.Text.Trim, LueLotNo.Text.Trim, CboSubLotNo.Text)
+            End If
         End If
     End Sub
 
