@@ -111,6 +111,7 @@ Partial Public Class CSP01
                 TbxMakerCode.Text = Reader("MAKER_CODE").ToString
                 TbxMakerName.Text = Reader("MAKER_NAME").ToString
                 TbxWLDate.Text = Reader("WL_DATE").ToString
+                TbxOrderNo.Text = Reader("ORDER_NO").ToString
                 TbxContractNo.Text = Reader("CONTRACT_NO").ToString
                 TbxLCNo.Text = Reader("LC_NO").ToString
                 TbxVSSL.Text = Reader("VSSL_NAME").ToString
@@ -133,7 +134,9 @@ Partial Public Class CSP01
             SqlCmd.Parameters.AddWithValue("@PO_NO", TbxPONo.Text.Trim)
             Reader = SqlCmd.ExecuteReader
             If Reader.Read Then
-                TbxOrderNo.Text = Reader("cust_po_no").ToString
+                TbxCustPONO.Text = Reader("cust_po_no").ToString
+                ' A lot with no order number stored yet takes the supplier P/O number, as a new P/O does.
+                If TbxOrderNo.Text = "" Then TbxOrderNo.Text = TbxCustPONO.Text
             End If
         Catch ex As Exception
             ' Errors are shown to the user and not rethrown, so the caller carries on with partly
