@@ -142,12 +142,12 @@ Partial Public Class CSP01_SUBCON
             GTbxCoilNo.Focus()
             Return False
         End If
-        If GTbxSheet.Text = "" Then
+        If GTbxSheet.Text.Trim = "" Then
             MsgBox("Please Fill [Sheet] before Add.")
             GTbxSheet.Focus()
             Return False
         End If
-        If GTbxNetWT.Text = "" Then
+        If GTbxNetWT.Text.Trim = "" Then
             MsgBox("Please Fill [Net Wt] before Add.")
             GTbxNetWT.Focus()
             Return False
@@ -191,9 +191,9 @@ Partial Public Class CSP01_SUBCON
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the DevExpress invalid row handle, meaning no row has focus, so nothing is
+        ' A negative row handle means no data row has focus, so nothing is
         ' deleted.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle >= 0 Then
             ' Only rows that already carry a MAT_NO are recorded in DataTable2 before removal.
             ' Rows added on this screen get DBNull MAT_NO, so deleting them leaves no record.
             If Not DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)) _
@@ -275,7 +275,7 @@ Partial Public Class CSP01_SUBCON
 
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If RowValidated() = False Then Exit Sub
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle >= 0 Then
             With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
                 .Item("HEAT_NO") = IIf(GTbxMillNo.Text.Trim = "", DBNull.Value, GTbxMillNo.Text.Trim)
                 .Item("MAT_NO") = IIf(GTbxMatNo.Text.Trim = "", DBNull.Value, GTbxMatNo.Text.Trim)
