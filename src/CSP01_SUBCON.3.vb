@@ -20,6 +20,7 @@ Partial Public Class CSP01_SUBCON
         If ValidatedSave() = False Then
             Exit Sub 'validate textbox not pass
         End If
+        Dim strPrevInNo As String = TbxInNo.Text
         Try
             Dim sqlcmdMAT As SqlCommand
             Dim sqlcmdRPT_D As SqlCommand
@@ -131,12 +132,13 @@ Partial Public Class CSP01_SUBCON
         Catch ex As Exception
             ' No rollback call here; the uncommitted transaction ends when Finally closes the
             ' connection.
+            TbxInNo.Text = strPrevInNo
             MsgBox(ex.Message)
         Finally
             sqlconn.Close()
         End Try
         ' Runs whether or not the save succeeded. It reloads from the receipt number now in the
-        ' textbox, which a failed save may already have changed.
+        ' textbox, which a failed save puts back to its value from before the save.
         LoadTable(TbxInNo.Text.Trim, CboLotNo.Text.Trim) 'RefreshData
     End Sub
 
