@@ -104,7 +104,7 @@ Public Class CSP02_SUBCON
                 If DR("IN_DATE").ToString.Trim = "" Then
                     MsgBox("Please Fill [Actual IN Date] in Table before Save.")
                     Return False
-                ElseIf DR("IN_DATE").ToString.Substring(6, 4) <> tbxYear.Text.ToString Then
+                ElseIf DR("IN_DATE").ToString.Length < 10 OrElse DR("IN_DATE").ToString.Substring(6, 4) <> tbxYear.Text.ToString Then
                     MsgBox("Actual In Date is not a Valid Year")
                     Return False
                 ElseIf DR("ST_AREA").ToString.Trim = "" Then
