@@ -29,6 +29,7 @@ Public Class CSP03_1
         TbxSize_Length.Text = ""
         TbxOldCoil.Text = ""
         ChkConsigment.Checked = False
+        CboNewGrade.Text = "C"
         CboStockArea.Text = ""
         TbxWHCode.Text = "01CC"
         TbxRemark.Text = ""
