@@ -219,7 +219,7 @@ Partial Class CSP03_2
         Me.TbxPrecessNo.Properties.Appearance.BackColor = System.Drawing.Color.Azure
         Me.TbxPrecessNo.Properties.Appearance.Options.UseBackColor = True
         Me.TbxPrecessNo.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.None
-        Me.TbxPrecessNo.Properties.Mask.EditMask = "TX(\d\d)(0+[1-9]|1+[012])(\d){3}"
+        Me.TbxPrecessNo.Properties.Mask.EditMask = "TX(\d\d)(0[1-9]|1[012])(\d){3}"
         Me.TbxPrecessNo.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxPrecessNo.Properties.Mask.ShowPlaceHolders = False
         Me.TbxPrecessNo.Size = New System.Drawing.Size(116, 20)
