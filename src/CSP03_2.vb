@@ -206,8 +206,8 @@ Public Class CSP03_2
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the grid's invalid row handle, meaning no row is focused.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        ' InvalidRowHandle is the grid's invalid row handle, meaning no row is focused.
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Delete()
             ' AcceptChanges removes the deleted row from Rows at once. Without it the row stays in
             ' Rows in the Deleted state, grid indexes stop matching Rows, and RearrangeItem fails
@@ -356,7 +356,7 @@ Public Class CSP03_2
                                                       " from CS_FINISH_GOODS FG, CS_MATERIAL M " & _
                                                       " where FG.MAT_CODE = M.MAT_CODE " & _
                                                       "   and FG.IN_NO = @IN_NO " & _
-                                                      " order by FG.PACK_NO"
+                                                      " order by LEN(FG.PACK_NO), FG.PACK_NO"
                     sqlda.SelectCommand.Parameters.AddWithValue("@IN_NO", TbxPrecessNo.Text)
                     DataTable1.Clear()
                     sqlda.Fill(DataTable1)
@@ -452,7 +452,7 @@ Public Class CSP03_2
                                                       " from CS_FINISH_GOODS FG, CS_MATERIAL M " & _
                                                       " where FG.MAT_CODE = M.MAT_CODE " & _
                                                       "   and FG.IN_NO = @IN_NO " & _
-                                                      " order by FG.PACK_NO"
+                                                      " order by LEN(FG.PACK_NO), FG.PACK_NO"
                     sqlda.SelectCommand.Parameters.AddWithValue("@IN_NO", TbxPrecessNo.Text)
                     DataTable1.Clear()
                     sqlda.Fill(DataTable1)
