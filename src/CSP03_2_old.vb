@@ -11,8 +11,8 @@ Public Class CSP03_2_old
 #Region "| SUBS AREA - CONTROL HELPER |"
     ''' <summary>
     ''' Resets every field except TbxProcessNo.Text, so the Leave handler can still read the number
-    ''' it was given after clearing the screen. Save and Cancel stay disabled until a transfer has
-    ''' been loaded.
+    ''' it was given after clearing the screen. Save is enabled for a new transfer, and Cancel stays
+    ''' disabled until a transfer has been loaded.
     ''' </summary>
     Private Sub ClearControl()
         TbxProcessNo.Enabled = True
@@ -25,6 +25,7 @@ Public Class CSP03_2_old
         TbxNewQty.Text = ""
         TbxNewWt.Text = ""
 
+        CboNewGrade.Text = "T"
         TbxCustCode.Text = ""
         TbxCustName.Text = ""
 
@@ -42,7 +43,7 @@ Public Class CSP03_2_old
         CboStockArea.Text = ""
         TbxWHCode.Text = ""
         TbxRemark.Text = ""
-        BtnSave.Enabled = False
+        BtnSave.Enabled = True
         BtnCancel.Enabled = False
     End Sub
 
@@ -188,6 +189,7 @@ Public Class CSP03_2_old
             If rd.Read Then
                 TbxProcessNo.Text = rd.Item("OUT_PROCESS_NO").ToString
                 TbxProcessNo.Enabled = False
+                BtnSave.Enabled = False
                 MsgBox("Save Data Completed.")
             End If
         Catch ex As Exception
@@ -253,7 +255,7 @@ Public Class CSP03_2_old
             sqlconn.Close()
         End Try
 
-        ' Runs after the area list is filled so the form starts with both action buttons disabled.
+        ' Runs after the area list is filled so the form starts ready for a new transfer with Cancel disabled.
         ClearControl()
     End Sub
 
@@ -498,8 +500,8 @@ Public Class CSP03_2_old
                 TbxWHCode.Text = rd.Item("WH_CODE").ToString
                 TbxRemark.Text = rd.Item("REMARK").ToString
 
-                ' Saving is possible only after an existing transfer has loaded.
-                BtnSave.Enabled = True
+                ' A loaded transfer is not saved again, because the save procedure always creates a new one.
+                BtnSave.Enabled = False
                 _result = True
             Else
                 MsgBox("This Process No. Not Found.")
