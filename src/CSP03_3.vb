@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Public Class CSP03_3
 
     ''' <summary>
-    ''' Resets every editable field and disables Save and Cancel. The process number text and the
+    ''' Resets every editable field, enables Save for a new entry and disables Cancel. The process number text and the
     ''' fixed grade "S" are kept.
     ''' </summary>
     Private Sub ClearControl()
@@ -31,7 +31,7 @@ Public Class CSP03_3
         TbxWHCode.Text = ""
         TbxRemark.Text = ""
 
-        BtnSave.Enabled = False
+        BtnSave.Enabled = True
         BtnCancel.Enabled = False
     End Sub
 
@@ -214,6 +214,7 @@ Public Class CSP03_3
             If sqlreader.Read Then
                 TbxProcessNo.Text = sqlreader.Item("OUT_PROCESS_NO").ToString
                 TbxProcessNo.Enabled = False
+                BtnSave.Enabled = False
                 MsgBox("Save Data Completed.")
             End If
 
@@ -276,7 +277,7 @@ Public Class CSP03_3
             sqlconn.Close()
         End Try
 
-        ' Runs after loading so both buttons start disabled.
+        ' Runs after loading so Save starts enabled for a new entry and Cancel starts disabled.
         ClearControl()
     End Sub
 
@@ -555,8 +556,8 @@ Public Class CSP03_3
     End Sub
 
     ''' <summary>
-    ''' Every time focus leaves the process number, the whole form is wiped and both buttons are
-    ''' disabled before the lookup. ClearControl keeps the process number text itself, so the lookup
+    ''' Every time focus leaves the process number, the whole form is wiped, Save is enabled and
+    ''' Cancel disabled before the lookup. ClearControl keeps the process number text itself, so the lookup
     ''' still has it.
     ''' </summary>
     Private Sub TbxProcessNo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxProcessNo.Leave
@@ -623,9 +624,9 @@ Public Class CSP03_3
                 TbxWHCode.Text = sqlreader.Item("WH_CODE").ToString
                 TbxRemark.Text = sqlreader.Item("REMARK").ToString
 
-                ' Save becomes possible only after a process number has loaded. ClearControl turns
-                ' it off again.
-                BtnSave.Enabled = True
+                ' A loaded record cannot be saved again, since saving always creates a new process
+                ' number. ClearControl turns Save back on.
+                BtnSave.Enabled = False
 
                 FoundFG = True
             Else
