@@ -173,6 +173,12 @@ Public Class CSP13
             Exit Sub
         End If
 
+        If GTbxPackNo.Text.Trim = "" OrElse GTbxOldMatCode.Text.Trim = "" Then
+            MsgBox("Please Fill a found [Pallet No.] before Add.")
+            GTbxPackNo.Focus()
+            Exit Sub
+        End If
+
         Try
             ' PACK_NO is the table's primary key, so a pallet can appear only once in a batch.
             If DataTable1.Rows.Find(GTbxPackNo.Text.Trim) IsNot Nothing Then
@@ -285,21 +291,35 @@ Public Class CSP13
             Exit Sub
         End If
 
+        If GTbxPackNo.Text.Trim = "" OrElse GTbxOldMatCode.Text.Trim = "" Then
+            MsgBox("Please Fill a found [Pallet No.] before Update.")
+            GTbxPackNo.Focus()
+            Exit Sub
+        End If
+
         If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Exit Sub
         End If
 
-        ' Only PACK_NO and the new values are written back. The old values, QTY and WT stay as
-        ' they were when the row was added. PACK_NO must stay unique, because the primary key
-        ' rejects a value held by another row.
-        With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
-            .Item("PACK_NO") = GTbxPackNo.Text.Trim
-            .Item("NEW_MAT_SPEC") = GTbxNewSpec.Text.Trim
-            .Item("NEW_MAT_CODE") = GTbxNewMatCode.Text.Trim
-            .Item("NEW_SIZE") = GTbxNewSize.Text.Trim
-        End With
+        ' PACK_NO, the new values, the old values, QTY and WT are written back. PACK_NO must stay
+        ' unique, because the primary key rejects a value held by another row.
+        Try
+            With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
+                .Item("PACK_NO") = GTbxPackNo.Text.Trim
+                .Item("NEW_MAT_SPEC") = GTbxNewSpec.Text.Trim
+                .Item("NEW_MAT_CODE") = GTbxNewMatCode.Text.Trim
+                .Item("NEW_SIZE") = GTbxNewSize.Text.Trim
+                .Item("QTY") = GTbxQty.Text.Trim
+                .Item("WT") = GTbxWt.Text.Trim
+                .Item("OLD_MAT_CODE") = GTbxOldMatCode.Text.Trim
+                .Item("OLD_MAT_SPEC") = GTbxOldSpec.Text.Trim
+                .Item("OLD_SIZE") = GTbxOldSize.Text.Trim
+            End With
 
-        BtnUpdateRow.Visible = False
+            BtnUpdateRow.Visible = False
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
