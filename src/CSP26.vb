@@ -280,6 +280,10 @@ Public Class CSP26
             MsgBox("Please Add Data to Table Before Save.")
             Return False
         End If
+        If DataTable1.Rows.Count > MAXITEM Then
+            MsgBox("Table Can Not Have More Than " & MAXITEM.ToString & " Rows.")
+            Return False
+        End If
 
         Return True
     End Function
@@ -365,6 +369,7 @@ Public Class CSP26
                 ' The procedure returns the new process number as OUT_PROCESS_NO. If it returns no
                 ' row, the field keeps its old text but the completion message still shows.
                 TbxProcessNo.Text = dr("OUT_PROCESS_NO").ToString
+                BtnSave.Text = "SAVE"
             End If
             MsgBox("Data Save Completed.")
 
@@ -749,9 +754,8 @@ Public Class CSP26
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
         ' Del data from table
         If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
-            ' The row handle is used as the table index. This holds only while the grid is not
-            ' sorted, grouped or filtered.
-            DataTable1.Rows(GridView1.FocusedRowHandle).Delete()
+            ' The row handle is mapped to its data row, so sorting or filtering does not matter.
+            GridView1.GetDataRow(GridView1.FocusedRowHandle).Delete()
             ' This removes the Deleted row physically, so RearrangeItem never reads a deleted row,
             ' which would throw.
             DataTable1.AcceptChanges()
