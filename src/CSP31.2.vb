@@ -9,6 +9,7 @@ Partial Public Class CSP31
 
         If ValidatedSave() Then
             For Each r As DataRow In DataTable1.Rows
+                If r.RowState = DataRowState.Deleted Then Continue For
                 If r.Item("COST").ToString <> "" Then
                     totalAmt += CDec(r.Item("COST").ToString)
                 End If
@@ -135,12 +136,12 @@ Partial Public Class CSP31
                 Next
                 trans.Commit()
                 MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
+                BtnSave.Enabled = False
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally
                 sqlconn.Close()
             End Try
-            BtnSave.Enabled = False
         End If
     End Sub
 
@@ -234,7 +235,7 @@ Partial Public Class CSP31
 
             ' COST uses the same two-place, away-from-zero rounding as the saved line amount, so
             ' the VAT base matches the lines. Example: 28.5 × 1,250.25 gives 35,632.13.
-            row.Item("COST") = Math.Round((CDec(row.Item("COST_PER_KGS")) * CDec(row.Item("WT"))), 2, _
+            row.Item("COST") = Math.Round((CDec(Val(row.Item("COST_PER_KGS").ToString)) * CDec(Val(row.Item("WT").ToString))), 2, _
                       MidpointRounding.AwayFromZero)
 
         End If
