@@ -83,13 +83,13 @@ Partial Public Class CSP31
         FindGridRow = 0
         Try
             Column = GridView.Columns(ColumnName)
-            ' LocateByValue returns -999999, the invalid row handle, when nothing matches; the
+            ' LocateByValue returns GridControl.InvalidRowHandle when nothing matches; the
             ' focus is left as it was then.
             FindGridRow = GridView.LocateByValue(0, Column, SearchText)
             ' The Tag holds "FINDING" only while the focused row is being moved, and it is cleared
             ' right after.
             GridCtr.Tag = "FINDING"
-            If FindGridRow <> -999999 Then GridViewCtr.FocusedRowHandle = FindGridRow
+            If FindGridRow <> GridControl.InvalidRowHandle Then GridViewCtr.FocusedRowHandle = FindGridRow
             GridCtr.Tag = Nothing
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -299,7 +299,7 @@ Partial Public Class CSP31
                                               " FROM CS_PLATING_ITEM I" & _
                                             " WHERE I.PPO_NO = @PPO_NO "
 
-                da.SelectCommand.Parameters.AddWithValue("@PPO_NO", TbxPPONO.Text)
+                da.SelectCommand.Parameters.AddWithValue("@PPO_NO", TbxPPONO.Text.Trim)
                 ' DataSet1 was cleared above, so Fill does not mix these items with those of an
                 ' earlier order.
                 da.Fill(DataTable1)
@@ -338,7 +338,7 @@ Partial Public Class CSP31
             Return False
         End If
 
-        If DataTable1.Rows.Count = 0 Then
+        If DataTable1.Select("", "", DataViewRowState.CurrentRows).Length = 0 Then
             MsgBox("Please Choose Material before save")
             Return False
         End If
@@ -368,16 +368,16 @@ Partial Public Class CSP31
     Private Sub LueSupplier_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LueSupplier.EditValueChanged
         If LueSupplier.EditValue IsNot Nothing Then
             ' DBNull columns give an empty text here.
-            TbxSupplierName.Text = (LueSupplier.GetColumnValue("NAME_ENG")).ToString()
-            TbxAddress1.Text = (LueSupplier.GetColumnValue("ADDRESS1")).ToString()
-            TbxAddress2.Text = (LueSupplier.GetColumnValue("ADDRESS2")).ToString()
-            TbxCredit.Text = (LueSupplier.GetColumnValue("CREDIT")).ToString()
+            TbxSupplierName.Text = Convert.ToString(LueSupplier.GetColumnValue("NAME_ENG"))
+            TbxAddress1.Text = Convert.ToString(LueSupplier.GetColumnValue("ADDRESS1"))
+            TbxAddress2.Text = Convert.ToString(LueSupplier.GetColumnValue("ADDRESS2"))
+            TbxCredit.Text = Convert.ToString(LueSupplier.GetColumnValue("CREDIT"))
         End If
     End Sub
 
     Private Sub lueCustomer_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lueCustomer.EditValueChanged
         If lueCustomer.EditValue IsNot Nothing Then
-            TbxCustomerName.Text = (lueCustomer.GetColumnValue("CUST_NAME")).ToString()
+            TbxCustomerName.Text = Convert.ToString(lueCustomer.GetColumnValue("CUST_NAME"))
         End If
     End Sub
 
