@@ -496,6 +496,7 @@ Partial Class CSP32
         '
         Me.RepDate.AutoHeight = False
         Me.RepDate.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
+        Me.RepDate.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.RepDate.Name = "RepDate"
         '
         'colMAT_NO
