@@ -330,6 +330,7 @@ Public Class CSP32
             sqlcmd.Parameters("@OUT_SCRAP_NO").Direction = ParameterDirection.Output
             Dim OUT_NEW_MAT_NO As String
             Dim OUT_SCRAP_NO As String
+            Dim SavedRows As New System.Collections.Generic.List(Of Object())
 
             ' Only rows with both an invoice number and an invoice date are sent, which is the
             ' same filter ValidatedSave checks; change both together. Every other row is skipped
@@ -369,20 +370,24 @@ Public Class CSP32
 
                     sqlcmd.ExecuteNonQuery()
                     ' The procedure returns the material and scrap numbers it used. They are
-                    ' written back into the row so the grid shows them without reloading.
+                    ' kept and written back into the row after the commit so the grid shows
+                    ' them without reloading.
                     OUT_NEW_MAT_NO = CStr(sqlcmd.Parameters("@OUT_NEW_MAT_NO").Value)
                     OUT_SCRAP_NO = CStr(sqlcmd.Parameters("@OUT_SCRAP_NO").Value)
-                    DRo("NEW_MAT_NO") = OUT_NEW_MAT_NO
-                    DRo("SCRAP_NO") = OUT_SCRAP_NO
-                    ' AcceptChanges runs after each saved row, so the table's change tracking only
-                    ' ever reflects the rows not yet sent.
-                    Me.DataTable1.AcceptChanges()
+                    SavedRows.Add(New Object() {DRo, OUT_NEW_MAT_NO, OUT_SCRAP_NO})
                 End If
             Next
 
             ' Nothing is committed until every qualifying row has been sent. An exception skips
             ' this commit and the message is shown instead.
             sqltrans.Commit()
+            For Each Saved As Object() In SavedRows
+                Dim SavedRow As DataRow = CType(Saved(0), DataRow)
+                SavedRow("NEW_MAT_NO") = Saved(1)
+                SavedRow("SCRAP_NO") = Saved(2)
+            Next
+            ' AcceptChanges runs only once the save is committed.
+            Me.DataTable1.AcceptChanges()
             MsgBox("Data Save Completed.")
             Me.BtnCancel.Enabled = True
             Me.BtnSave.Enabled = False
