@@ -194,6 +194,7 @@ Public Class CSP33
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return
             Finally
                 sqlconn.Close()
             End Try
@@ -210,7 +211,7 @@ Public Class CSP33
     End Sub
 
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
-        Dim STR_PRCH_NO = GridView1.GetFocusedRowCellValue("PO_NO").ToString
+        Dim STR_PRCH_NO = Convert.ToString(GridView1.GetFocusedRowCellValue("PO_NO"))
         Dim success As Boolean = False
         If STR_PRCH_NO = "" Then Return
         Try
@@ -223,6 +224,7 @@ Public Class CSP33
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return
         Finally
             sqlconn.Close()
         End Try
