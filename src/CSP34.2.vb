@@ -79,7 +79,7 @@ Partial Public Class CSP34
             ' Tag reads "FINDING" only while focus is moved here, and is set back to Nothing
             ' afterwards.
             GridCtr.Tag = "FINDING"
-            If FindGridRow <> -999999 Then
+            If FindGridRow <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GridViewCtr.FocusedRowHandle = FindGridRow
             End If
             GridCtr.Tag = Nothing
@@ -279,7 +279,7 @@ Partial Public Class CSP34
             Return False
         End If
 
-        If DataTable1.Rows.Count = 0 Then
+        If DataTable1.Select("", "", DataViewRowState.CurrentRows).Length = 0 Then
             MsgBox("Please Choose Material before save")
             Return False
         End If
@@ -301,7 +301,7 @@ Partial Public Class CSP34
 
         ' A cleared lookup returns here, so the name and address boxes keep their old text.
         ' ClearControl empties them itself.
-        If LueSupplier.EditValue Is Nothing Then
+        If LueSupplier.EditValue Is Nothing OrElse LueSupplier.GetColumnValue("NAME_ENG") Is Nothing Then
             Exit Sub
         End If
         TbxSupplierName.Text = LueSupplier.GetColumnValue("NAME_ENG").ToString
@@ -313,7 +313,7 @@ Partial Public Class CSP34
 
     Private Sub lueCustomer_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lueCustomer.EditValueChanged
 
-        If lueCustomer.EditValue Is Nothing Then
+        If lueCustomer.EditValue Is Nothing OrElse lueCustomer.GetColumnValue("CUST_NAME") Is Nothing Then
             Exit Sub
         End If
         TbxCustomerName.Text = lueCustomer.GetColumnValue("CUST_NAME").ToString
