@@ -66,9 +66,11 @@ Partial Public Class CSP34
                 If Dr("AMOUNT").ToString <> "" Then
                     ' VAT is rounded per line and then summed, so it can differ by cents from VAT
                     ' taken on the total. For example, AMOUNT 1234.55 at 7 gives 86.4185, which
-                    ' rounds to 86.42. CboVat must hold whole-number text, because CInt is applied
-                    ' to it for every line.
-                    VATAmt += Math.Round(((CDec(Dr("AMOUNT").ToString) / 100.0) * CInt(CboVat.Text)), 2, MidpointRounding.AwayFromZero)
+                    ' rounds to 86.42. The CboVat rate is applied as a decimal for every line, and an
+                    ' empty rate adds no VAT.
+                    If CboVat.Text.Trim <> "" Then
+                        VATAmt += Math.Round(((CDec(Dr("AMOUNT").ToString) / 100D) * CDec(CboVat.Text.Trim)), 2, MidpointRounding.AwayFromZero)
+                    End If
                 End If
             End If
         Next
@@ -223,12 +225,12 @@ Partial Public Class CSP34
            Or e.Column Is GridView2.Columns("PO_WT") Or e.Column Is GridView2.Columns("UNIT_PRICE") Then
             Dim drTemp As DataRow = Nothing
             ' The new-item row is not yet in DataTable1, so it is read from the view. Other
-            ' handles are mapped to table positions because sorting or filtering makes handles
-            ' differ from row indexes.
+            ' handles are also read from the view because sorting, filtering or deleted rows make
+            ' handles differ from table row indexes.
             If e.RowHandle = GridControl.NewItemRowHandle Then
                 drTemp = GridView2.GetDataRow(e.RowHandle)
             Else
-                drTemp = Me.DataTable1.Rows(GridView2.GetDataSourceRowIndex(e.RowHandle))
+                drTemp = GridView2.GetDataRow(e.RowHandle)
             End If
             ' With no price type or unit price, AMOUNT is left unchanged.
             If drTemp.Item("UNIT_PRICE_TYPE").ToString = "" Or drTemp.Item("UNIT_PRICE").ToString = "" Then
