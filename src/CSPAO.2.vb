@@ -73,6 +73,7 @@ Partial Public Class CSPAO
                 ' GetDataSourceRowIndex maps the grid's row handle to the table row, and the two
                 ' differ once the grid is sorted or filtered.
                 DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle)).Item("QTY") = 0
+                DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle)).Item("WT") = 0
                 Exit Sub
             Else
                 ' Weight follows the new quantity, rounded to three decimal places. CInt turns a
@@ -83,6 +84,7 @@ Partial Public Class CSPAO
     End Sub
 
     Private Sub BtnSetPack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnSetPack.Click
+        If CInt(SpnPack.EditValue) = 0 Then Exit Sub
         If DataTable1.Rows.Count > 0 Then
             ' The confirmation is asked only when rows exist; an empty table is filled without a
             ' prompt.
@@ -100,7 +102,8 @@ Partial Public Class CSPAO
         Dim qty As Integer = Val(TbxDeliPC.Text.Trim)
         ' Integer division gives each pack the rounded-down share, and the last pack takes the
         ' rest, so the packs always add up to the delivery quantity. For example, 10 pieces in 3
-        ' packs gives 3, 3 and 4. A pack count of zero makes this division fail.
+        ' packs gives 3, 3 and 4. A pack count of zero, which would make this division fail, is
+        ' turned back at the top.
         Dim split As Integer = qty \ SpnPack.EditValue
         Dim remain As Integer = qty - (split * (SpnPack.EditValue - 1))
 
@@ -465,6 +468,8 @@ Partial Public Class CSPAO
                 EncBitmap.Save(EncMemoryStream, ImageFormat.Gif)
 
                 report.DataSet1.Tables(0).Rows(i)("barcode2d") = EncMemoryStream.ToArray
+                EncBitmap.Dispose()
+                EncMemoryStream.Dispose()
             Next
             ' Unlike the other label previews, this one is not shown as a modal dialog.
             report.ShowPreview()
