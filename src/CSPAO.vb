@@ -20,6 +20,7 @@ Partial Public Class CSPAO
         TbxSize.Text = ""
         TbxRemainWt.Text = ""
         TbxRemainQty.Text = ""
+        TbxRemainAfter.Text = ""
         TbxDeliPC.Text = ""
         TbxDeliWT.Text = ""
         TbxCustPoNo.Text = ""
@@ -97,8 +98,8 @@ Partial Public Class CSPAO
             If ReadFlag.Read Then
                 ' Only the text "*" marks keep-stock. With no matching row the flag stays False.
                 KeepStock = IIf(ReadFlag("KEEP_STOCK").ToString = "*", True, False)
-                ReadFlag.Close()
             End If
+            ReadFlag.Close()
 
 
             Dim command As SqlCommand = sqlconn.CreateCommand
