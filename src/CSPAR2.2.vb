@@ -20,7 +20,7 @@ Partial Public Class CSPAR2
             If indexghead = 0 Then
 
                 For Each DetailKey In DataTable2.Rows
-                    If DetailKey.Item("PACK_NO").ToString() = FocusView.GetFocusedRowCellValue("PACK_NO").ToString Then
+                    If DetailKey.RowState <> DataRowState.Deleted AndAlso DetailKey.Item("PACK_NO").ToString() = FocusView.GetFocusedRowCellValue("PACK_NO").ToString Then
                         DetailKey.Item("COIL_WT") = Val(FocusView.GetFocusedRowCellValue("COIL_WT").ToString())
                     End If
                 Next
@@ -40,7 +40,7 @@ Partial Public Class CSPAR2
 
             ' The total uses Val, so a blank or non-numeric COIL_WT adds 0.
             For Each detail In DataTable2.Rows
-                If detail.Item("PACK_NO").ToString = FocusView.GetFocusedRowCellValue("PACK_NO").ToString() Then
+                If detail.RowState <> DataRowState.Deleted AndAlso detail.Item("PACK_NO").ToString = FocusView.GetFocusedRowCellValue("PACK_NO").ToString() Then
                     totalWT += Val((detail.Item("COIL_WT").ToString))
                 End If
             Next
@@ -71,7 +71,7 @@ Partial Public Class CSPAR2
             ' for the open run.
             If coil_count = 0 Then
                 For Each detail In DataTable2.Rows
-                    If detail.Item("PACK_NO").ToString = FocusView.GetFocusedRowCellValue("PACK_NO").ToString Then
+                    If detail.RowState <> DataRowState.Deleted AndAlso detail.Item("PACK_NO").ToString = FocusView.GetFocusedRowCellValue("PACK_NO").ToString Then
                         coil_count += 1
                     End If
                 Next
@@ -82,17 +82,16 @@ Partial Public Class CSPAR2
             ' final "-", and the run weight. For example, A-1 = 500, A-2 = 500 and A-3 = 480 give
             ' "A-1-2 = 500,A-3 = 480". A pack with a single coil gives just "A-1 = 500".
             For Each detail In DataTable2.Rows
-                If detail.Item("PACK_NO").ToString = FocusView.GetFocusedRowCellValue("PACK_NO").ToString Then
+                If detail.RowState <> DataRowState.Deleted AndAlso detail.Item("PACK_NO").ToString = FocusView.GetFocusedRowCellValue("PACK_NO").ToString Then
                     If current_coil_no = "" Then
 
                         If order = coil_count Then
                             current_coil_no = detail.Item("COIL_NO").ToString & " = " & detail.Item("COIL_WT").ToString
                         Else
                             current_coil_no = detail.Item("COIL_NO").ToString
-                            ' CDec needs COIL_WT to hold numeric text here and throws when it does
-                            ' not. The totals above use Val instead, which counts a blank weight
-                            ' as 0.
-                            old_wt = CDec(detail.Item("COIL_WT").ToString)
+                            ' CoilWt counts a blank weight as 0, as the totals above do with
+                            ' Val.
+                            old_wt = CoilWt(detail)
                             old_coil_no = detail.Item("COIL_NO").ToString
                         End If
 
@@ -102,7 +101,7 @@ Partial Public Class CSPAR2
                             ' closes the open run and adds itself as its own "coil = weight"
                             ' entry. If the weight is the same, it ends the open run at its own
                             ' number.
-                            If old_wt <> detail.Item("COIL_WT").ToString Then
+                            If old_wt <> CoilWt(detail) Then
                                 stwt = old_coil_no.Split("-")
                                 old_indexcoil = stwt.Length - 1
 
@@ -113,22 +112,22 @@ Partial Public Class CSPAR2
                                 old_indexcoil = stwt.Length - 1
 
                                 current_coil_no = current_coil_no & "-" & stwt(old_indexcoil) & " = " & old_wt.ToString
-                                old_wt = CDec(detail.Item("COIL_WT").ToString)
+                                old_wt = CoilWt(detail)
                                 old_coil_no = detail.Item("COIL_NO").ToString
                             End If
                         Else
                             ' A middle row with the same weight only extends the run. A different
                             ' weight closes the run at the previous coil and starts a new one with
                             ' this coil's number.
-                            If old_wt = detail.Item("COIL_WT").ToString Then
-                                old_wt = CDec(detail.Item("COIL_WT").ToString)
+                            If old_wt = CoilWt(detail) Then
+                                old_wt = CoilWt(detail)
                                 old_coil_no = detail.Item("COIL_NO").ToString
                             Else
                                 stwt = old_coil_no.Split("-")
                                 old_indexcoil = stwt.Length - 1
 
                                 current_coil_no = current_coil_no & "-" & stwt(old_indexcoil) & " = " & old_wt.ToString & "," & detail.Item("COIL_NO").ToString
-                                old_wt = CDec(detail.Item("COIL_WT").ToString)
+                                old_wt = CoilWt(detail)
                                 old_coil_no = detail.Item("COIL_NO").ToString
                             End If
                         End If
@@ -459,9 +458,9 @@ Partial Public Class CSPAR2
         current_coil_no = ""
         order = 1
 
-        ' Here coil_count counts the detail rows that match any header, across all packs. order is
-        ' not reset between headers, so order = coil_count is reached only on the last matching
-        ' coil of the whole job.
+        ' Here coil_count counts the detail rows that match any header, across all packs. Both
+        ' order and coil_count are set again for each pack in the loop below, so order =
+        ' coil_count is reached on the last coil of each pack.
         If coil_count = 0 Then
             For Each header As DataRow In DataTable1.Rows
                 For Each detail As DataRow In DataTable2.Rows
@@ -474,6 +473,13 @@ Partial Public Class CSPAR2
 
 
         For Each header As DataRow In DataTable1.Rows
+            order = 1
+            coil_count = 0
+            For Each detail As DataRow In DataTable2.Rows
+                If detail.RowState <> DataRowState.Deleted AndAlso detail.Item("PACK_NO").ToString = header.Item("PACK_NO").ToString Then
+                    coil_count += 1
+                End If
+            Next
             For Each detail As DataRow In DataTable2.Rows
                 If detail.RowState <> DataRowState.Deleted Then
                     ' A header that already holds COIL_DETAIL keeps it. The text is built only for
@@ -485,12 +491,12 @@ Partial Public Class CSPAR2
                                     current_coil_no = detail.Item("COIL_NO").ToString & " = " & detail.Item("COIL_WT").ToString
                                 Else
                                     current_coil_no = detail.Item("COIL_NO").ToString
-                                    old_wt = CDec(detail.Item("COIL_WT").ToString)
+                                    old_wt = CoilWt(detail)
                                     old_coil_no = detail.Item("COIL_NO").ToString
                                 End If
                             Else
                                 If order = coil_count Then
-                                    If old_wt <> detail.Item("COIL_WT").ToString Then
+                                    If old_wt <> CoilWt(detail) Then
                                         stwt = old_coil_no.Split("-")
                                         old_indexcoil = stwt.Length - 1
                                         current_coil_no = current_coil_no & "-" & stwt(old_indexcoil) & " = " & old_wt.ToString & "," & _
@@ -499,18 +505,18 @@ Partial Public Class CSPAR2
                                         stwt = detail.Item("COIL_NO").ToString.Split("-")
                                         old_indexcoil = stwt.Length - 1
                                         current_coil_no = current_coil_no & "-" & stwt(old_indexcoil) & " = " & old_wt.ToString
-                                        old_wt = CDec(detail.Item("COIL_WT").ToString)
+                                        old_wt = CoilWt(detail)
                                         old_coil_no = detail.Item("COIL_NO").ToString
                                     End If
                                 Else
-                                    If old_wt = detail.Item("COIL_WT").ToString Then
-                                        old_wt = CDec(detail.Item("COIL_WT").ToString)
+                                    If old_wt = CoilWt(detail) Then
+                                        old_wt = CoilWt(detail)
                                         old_coil_no = detail.Item("COIL_NO").ToString
                                     Else
                                         stwt = old_coil_no.Split("-")
                                         old_indexcoil = stwt.Length - 1
                                         current_coil_no = current_coil_no & "-" & stwt(old_indexcoil) & " = " & old_wt.ToString & "," & detail.Item("COIL_NO").ToString
-                                        old_wt = CDec(detail.Item("COIL_WT").ToString)
+                                        old_wt = CoilWt(detail)
                                         old_coil_no = detail.Item("COIL_NO").ToString
                                     End If
                                 End If
@@ -530,4 +536,13 @@ Partial Public Class CSPAR2
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' Reads COIL_WT of a detail row as Decimal. A blank or null weight counts as 0.
+    ''' </summary>
+    Private Function CoilWt(ByVal detail As DataRow) As Decimal
+        Dim wt As String = detail.Item("COIL_WT").ToString
+        If wt.Trim = "" Then Return 0
+        Return CDec(wt)
+    End Function
 End Class
