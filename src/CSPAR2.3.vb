@@ -161,6 +161,7 @@ Partial Public Class CSPAR2
         Dim SumActualWt, TotalWt As Decimal
         SumActualWt = 0
         For i As Integer = 0 To DataTable1.Rows.Count - 1
+            If DataTable1.Rows(i).RowState = DataRowState.Deleted Then Continue For
             ' Stops at the first row with no weight and moves the grid focus to that row's
             ' TOTAL_WT cell.
             If DataTable1.Rows(i)("TOTAL_WT").ToString = "" Then
@@ -176,11 +177,13 @@ Partial Public Class CSPAR2
         Next
 
         ' Pack weights are compared against the job's USE_WT loaded from the order sheet.
-        TotalWt = CDec(TbxUseWt.Text.ToString)
+        If TbxUseWt.Text.Trim <> "" Then
+            TotalWt = CDec(TbxUseWt.Text.ToString)
+        End If
 
         ' This only warns. It does not return False, so a pack total above the used weight can
         ' still be saved.
-        If SumActualWt > TotalWt Then
+        If TbxUseWt.Text.Trim <> "" AndAlso SumActualWt > TotalWt Then
             MsgBox("น้ำหนักที่แยก Pack มากกว่าน้ำหนัก Material")
         End If
 
