@@ -133,6 +133,7 @@ Partial Public Class CSPAR2
                     ' The GIF bytes, not the Bitmap, go into the row, so the Byte[] column holds
                     ' one image per label row.
                     BCImage.Save(ms, System.Drawing.Imaging.ImageFormat.Gif)
+                    BCImage.Dispose()
 
                     rpt.DataSet1.Tables(0).Rows(iRow).Item("barcode2d") = ms.ToArray
 
@@ -232,6 +233,7 @@ Partial Public Class CSPAR2
                 Dim ms As New System.IO.MemoryStream
                 Dim BCImage As System.Drawing.Bitmap = encoder.EncodeImage(IIf(str = "", " ", str), options)
                 BCImage.Save(ms, System.Drawing.Imaging.ImageFormat.Gif)
+                BCImage.Dispose()
 
                 rpt.DataSet1.Tables(0).Rows(iRow).Item("barcode2d") = ms.ToArray
 
