@@ -91,7 +91,7 @@ Partial Public Class CSPAR2
 
         SumQty = 0
         For Each row1 In DataTable2.Rows
-            If row1.Item("PACK_NO").ToString = MasterRow.Item("PACK_NO").ToString Then
+            If row1.RowState <> DataRowState.Deleted AndAlso row1.Item("PACK_NO").ToString = MasterRow.Item("PACK_NO").ToString Then
                 ' Val reads the leading number of the text. A blank or non-numeric value adds 0,
                 ' and "12kg" adds 12.
                 SumQty = SumQty + Val(row1.Item("COIL_QTY").ToString)
@@ -110,7 +110,7 @@ Partial Public Class CSPAR2
 
         SumWt = 0
         For Each row2 In DataTable2.Rows
-            If row2.Item("PACK_NO").ToString = MasterRow.Item("PACK_NO").ToString Then
+            If row2.RowState <> DataRowState.Deleted AndAlso row2.Item("PACK_NO").ToString = MasterRow.Item("PACK_NO").ToString Then
                 SumWt = SumWt + Val(row2.Item("COIL_WT").ToString)
             End If
         Next
