@@ -6,7 +6,7 @@ Partial Public Class CSPD
 
     ''' <summary>
     ''' Each right is granted only when its column holds "*". This method only disables controls and
-    ''' never enables them, and if no row matches the level, nothing is disabled.
+    ''' never enables them, and if no row matches the level or the query fails, every right is disabled.
     ''' </summary>
     Public Sub CheckLevel()
 
@@ -36,9 +36,16 @@ Partial Public Class CSPD
                 If dr("DELETE").ToString() <> "*" Then
                     BtnCancel.Enabled = False
                 End If
+            Else
+                TbxProcessNo.Enabled = False
+                BtnSave.Enabled = False
+                BtnCancel.Enabled = False
             End If
 
         Catch ex As Exception
+            TbxProcessNo.Enabled = False
+            BtnSave.Enabled = False
+            BtnCancel.Enabled = False
             MessageBox.Show(ex.Message)
 
         Finally
@@ -161,6 +168,7 @@ Partial Public Class CSPD
 
 
         If DataTable1.Rows.Count > 0 Then
+            Dim strProcessNo As String = Me.TbxProcessNo.Text
             Try
                 sqlconn.Open()
 
@@ -220,6 +228,8 @@ Partial Public Class CSPD
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Me.TbxProcessNo.Text = strProcessNo
+                Exit Sub
 
             Finally
                 sqlconn.Close()
