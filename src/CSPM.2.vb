@@ -162,10 +162,9 @@ Partial Public Class CSPM
                 TbxCustName.Text = myReader("CUST_NAME").ToString
                 TbxAlloy.Text = myReader("COMMODITY_CODE").ToString
                 TbxCoilNo.Text = myReader("PALLETE_NO").ToString
-                ' A NULL USE_WT becomes an empty string, which CDec rejects. The exception skips
-                ' the total weight and the packing list. wt keeps the planned use weight even
-                ' though TbxWeight is replaced below.
-                wt = CDec(myReader("USE_WT").ToString)
+                ' A NULL USE_WT becomes an empty string and is taken as 0. wt keeps the planned
+                ' use weight even though TbxWeight is replaced below.
+                wt = CDec(IIf(myReader("USE_WT").ToString = "", 0, myReader("USE_WT").ToString))
                 ' This value is always overwritten a few lines later by the produced total. A SUM
                 ' with no GROUP BY always returns one row.
                 TbxWeight.Text = myReader("USE_WT").ToString
@@ -226,13 +225,13 @@ Partial Public Class CSPM
                    " , FG.IN_QTY QTY, I.PC_WT, FG.IN_WT WT, I.EYE, I.REMARK, FG.REMAIN_QTY ACTUAL_PC, FG.REMAIN_WT ACTUAL_WT, '' ST_AREA, '' WH_CODE, '' COIL_DETAIL " & _
                    " from CS_CUTTING_ORDER_ITEM I INNER join CS_TEMP_MATERIAL FG ON FG.TEMP_MAT_NO = I.PACK_NO WHERE I.ORDER_SHEET_NO = @ORDER_SHEET_NO and I.JOB_NO = @JOB_NO "
             Else
-                ' The first part reads unqualified tables and the second part reads qualified
-                ' ones, so the two halves may come from different databases.
+                ' Both parts read tables qualified with the other database, so the two halves
+                ' come from the same database.
                 Before.SelectCommand.CommandText = " select C.ORDER_SHEET_NO, C.JOB_NO, ISNULL(I.ITEM, 0) ITEM, ISNULL(I.PACK_NO, FG.PACK_NO) PACK_NO, ISNULL(I.RESULT_TYPE, 'UNPLAN') RESULT_TYPE " & _
                   " , ISNULL(I.CUST_PO_NO,FG.ORDER_NO) CUST_PO_NO, FG.PART_CODE, FG.SIZE  " & _
                   " , FG.IN_QTY QTY, I.PC_WT, FG.IN_WT WT, I.EYE, I.REMARK, FG.REMAIN_QTY ACTUAL_PC, FG.REMAIN_WT ACTUAL_WT, FG.ST_AREA, FG.WH_CODE, FG.COIL_DETAIL " & _
-                  " from CS_CUTTING_ORDER C LEFT JOIN CS_FINISH_GOODS FG ON FG.ORDER_SHEET_NO = C.ORDER_SHEET_NO AND FG.JOB_NO = C.JOB_NO " & _
-                  "                           LEFT JOIN CS_CUTTING_ORDER_ITEM I ON FG.PACK_NO = I.PACK_NO " & _
+                  " from LORROZA_FACTORY_BOI.DBO.CS_CUTTING_ORDER C LEFT JOIN LORROZA_FACTORY_BOI.DBO.CS_FINISH_GOODS FG ON FG.ORDER_SHEET_NO = C.ORDER_SHEET_NO AND FG.JOB_NO = C.JOB_NO " & _
+                  "                           LEFT JOIN LORROZA_FACTORY_BOI.DBO.CS_CUTTING_ORDER_ITEM I ON FG.PACK_NO = I.PACK_NO " & _
                   "       WHERE C.ORDER_SHEET_NO = @ORDER_SHEET_NO and C.JOB_NO = @JOB_NO AND FG.IN_TYPE <> '16' " & _
                   " UNION " & _
                   " select I.ORDER_SHEET_NO, I.JOB_NO, I.ITEM, I.PACK_NO PACK_NO, I.RESULT_TYPE, I.CUST_PO_NO, I.PART_CODE, I.SIZE " & _
