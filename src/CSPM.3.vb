@@ -51,11 +51,11 @@ Partial Public Class CSPM
             da.Fill(DataSet1)
             da.SelectCommand = sqlconn.CreateCommand
             If OrderSheetNo.Substring(0, 2) = "OS" Then
-                ' UNION removes duplicate rows, so a scrap and a return pack with the same IN_WT
-                ' are summed once.
-                da.SelectCommand.CommandText = " SELECT SUM(IN_WT) WT FROM  (SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @SCR  UNION  SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @RTN) A "
+                ' UNION ALL keeps duplicate rows, so a scrap and a return pack with the same IN_WT
+                ' are both summed.
+                da.SelectCommand.CommandText = " SELECT SUM(IN_WT) WT FROM  (SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @SCR  UNION ALL  SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @RTN) A "
             Else
-                da.SelectCommand.CommandText = " SELECT SUM(IN_WT) WT FROM  (SELECT IN_WT FROM lorroza_factory_boi.dbo.CS_FINISH_GOODS WHERE PACK_NO =  @SCR  UNION  SELECT IN_WT FROM lorroza_factory_boi.dbo.CS_FINISH_GOODS WHERE PACK_NO = @RTN) A "
+                da.SelectCommand.CommandText = " SELECT SUM(IN_WT) WT FROM  (SELECT IN_WT FROM lorroza_factory_boi.dbo.CS_FINISH_GOODS WHERE PACK_NO =  @SCR  UNION ALL  SELECT IN_WT FROM lorroza_factory_boi.dbo.CS_FINISH_GOODS WHERE PACK_NO = @RTN) A "
             End If
             ' Pack numbers drop the first two characters of the sheet number. For example, sheet
             ' "OS12345" with job "2" gives "SCR12345-2" and "RTN12345-2".
