@@ -44,7 +44,7 @@ Public Class CSPM_EXCEL
                 ' Rows with IN_MC 'PACK_PRO' are left out of both halves. The result column names
                 ' must stay equal to the DataTable1 column names, because Fill matches columns by
                 ' name.
-                da.SelectCommand.CommandText = " SELECT CONVERT(VARCHAR(10), CO.ACTUAL_CUT_DATE, 103) ACTUAL_CUT_DATE, MAT.PALLETE_NO MAT_NO, CO.ORDER_SHEET_NO, CO.JOB_NO  " & vbNewLine & _
+                da.SelectCommand.CommandText = " SELECT * FROM ( SELECT CONVERT(VARCHAR(10), CO.ACTUAL_CUT_DATE, 103) ACTUAL_CUT_DATE, MAT.PALLETE_NO MAT_NO, CO.ORDER_SHEET_NO, CO.JOB_NO  " & vbNewLine & _
                                                     " , CO.CUT_MACHINE, FG.PACK_NO, MAT.MAKER_CODE, M.MAT_SPEC, MAT.SIZE, FG.SIZE FG_SIZE  " & vbNewLine & _
                                                     " , CASE WHEN FG.IN_TYPE <> '16' THEN FG.IN_QTY ELSE 0 END IN_QTY  " & vbNewLine & _
                                                     " , CASE WHEN FG.IN_TYPE <> '16' THEN FG.IN_WT ELSE 0 END IN_WT  " & vbNewLine & _
@@ -97,7 +97,7 @@ Public Class CSPM_EXCEL
                                                     "  AND PA.ACTUAL_PACK_DATE >= CONVERT(DATETIME, @BDATE, 20)  " & vbNewLine & _
                                                     "  AND PA.ACTUAL_PACK_DATE <= CONVERT(DATETIME, @EDATE, 20)  " & vbNewLine & _
                                                     "  AND FG.IN_MC <> 'PACK_PRO'  " & vbNewLine & _
-                                                    "  ORDER BY ACTUAL_CUT_DATE, MAT.PALLETE_NO   "
+                                                    "  ) X ORDER BY CONVERT(DATETIME, X.ACTUAL_CUT_DATE, 103), X.MAT_NO   "
 
                 ' Both bounds go through CONVERT style 20 (yyyy-mm-dd hh:mi:ss), so the text
                 ' passed in must be in that form. The dates are bound as parameters, never joined
