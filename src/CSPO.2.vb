@@ -245,7 +245,7 @@ Partial Public Class CSPO
 
     Private Sub GenBookRateType()
         ' Index 1 offers only Domestic and selects it. Otherwise types 1 and 2 are offered and the
-        ' current value is kept, which may be "0" from an earlier Domestic choice.
+        ' current value is kept, except that "0" from an earlier Domestic choice becomes "2".
         If RdoUnitPrice.SelectedIndex = 1 Then
             Try
 
@@ -271,6 +271,9 @@ Partial Public Class CSPO
                 LueBOOK_TYPE.Properties.DataSource = dtBookRatetype
                 LueBOOK_TYPE.Properties.DisplayMember = "BOOK_TYPE_NAME"
                 LueBOOK_TYPE.Properties.ValueMember = "BOOK_TYPE"
+                If Convert.ToString(LueBOOK_TYPE.EditValue) = "0" Then
+                    LueBOOK_TYPE.EditValue = "2"
+                End If
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -316,10 +319,14 @@ Partial Public Class CSPO
         ' A month outside 1 to 12 leaves MonthStr empty, giving entries like "Top//24".
         CboDeliveryDate.Properties.Items.Clear()
         ' Substring(2, 2) keeps the last two digits of a four-digit year, so "2024" gives "24". A
-        ' year shorter than four characters throws here.
-        CboDeliveryDate.Properties.Items.Add("Top/" & MonthStr & "/" & TbxShipYear.Text.Substring(2, 2))
-        CboDeliveryDate.Properties.Items.Add("Mid/" & MonthStr & "/" & TbxShipYear.Text.Substring(2, 2))
-        CboDeliveryDate.Properties.Items.Add("End/" & MonthStr & "/" & TbxShipYear.Text.Substring(2, 2))
+        ' year shorter than four characters is used as entered.
+        Dim YearStr As String = TbxShipYear.Text
+        If YearStr.Length >= 4 Then
+            YearStr = YearStr.Substring(2, 2)
+        End If
+        CboDeliveryDate.Properties.Items.Add("Top/" & MonthStr & "/" & YearStr)
+        CboDeliveryDate.Properties.Items.Add("Mid/" & MonthStr & "/" & YearStr)
+        CboDeliveryDate.Properties.Items.Add("End/" & MonthStr & "/" & YearStr)
 
     End Sub
 
