@@ -153,6 +153,8 @@ Partial Public Class CSPO
                 If SqlDataReader1.Item("DOMESTIC").ToString = "D" Then
                     RdoUnitPrice.SelectedIndex = 1
                     RdoUnitPrice.Enabled = False
+                Else
+                    RdoUnitPrice.Enabled = True
                 End If
             Else
                 MsgBox("This Supplier not Found.")
@@ -191,6 +193,7 @@ Partial Public Class CSPO
                 TbxCustCode.Text = SqlDataReader1.Item("CUST_CODE").ToString
                 TbxCustName.Text = SqlDataReader1.Item("CUST_NAME").ToString
             Else
+                TbxCustName.Text = ""
                 MsgBox("This Customer not Found.")
                 TbxCustCode.Focus()
             End If
