@@ -93,8 +93,11 @@ Partial Public Class CSPO
     Private Sub TbxPONo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxPONo.Leave, TbxSupplierPO.Leave
         'ประกาศตัวแปร
         Dim SuccessFlag As Boolean = False
-        ' Runs before the empty check, so leaving a blank PO No still wipes the form. This handler
-        ' also fires when leaving the supplier PO box, and it always reloads by TbxPONo.
+        If sender Is TbxSupplierPO Then
+            Exit Sub
+        End If
+        ' Runs before the empty check, so leaving a blank PO No still wipes the form. Leaving the
+        ' supplier PO box returns above without clearing or reloading.
         ClearControl()
         If TbxPONo.Text.Trim = "" Then
             Exit Sub
