@@ -71,7 +71,8 @@ Partial Public Class CSPO
         If tbxTPlus.Text.ToString = "" Then
             tbxTPlus.Text = "0.00"
         Else
-            If CDec(tbxTPlus.Text.ToString) = 0 Then tbxTPlus.Text = "0.00"
+            Dim tPlusValue As Decimal
+            If Decimal.TryParse(tbxTPlus.Text.ToString, tPlusValue) AndAlso tPlusValue = 0 Then tbxTPlus.Text = "0.00"
         End If
     End Sub
 
