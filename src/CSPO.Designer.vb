@@ -1058,6 +1058,7 @@ Partial Class CSPO
         'DataColumn8
         '
         Me.DataColumn8.ColumnName = "AMOUNT"
+        Me.DataColumn8.DataType = GetType(Decimal)
         '
         'DataColumn9
         '
