@@ -219,13 +219,14 @@ Partial Public Class CSPO2
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
 
         End Try
 
 
-        ' If the check above throws, the error is only shown and the confirmation still follows.
+        ' If the check above throws, the error is shown and the cancel stops before the confirmation.
         If MessageBox.Show("Do You Want to Cancel this Data ?", "Action Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
 
             Try
