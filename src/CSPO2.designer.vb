@@ -239,6 +239,7 @@ Partial Class CSPO2
         Me.DataColumn7.DataType = GetType(Decimal)
         'DataColumn8
         Me.DataColumn8.ColumnName = "AMOUNT"
+        Me.DataColumn8.DataType = GetType(Decimal)
         'DataColumn9
         Me.DataColumn9.ColumnName = "JIS"
         'DataColumn10
