@@ -367,6 +367,7 @@ Partial Class CSPO_CLOSE
         Me.DataColumn7.DataType = GetType(Decimal)
         'DataColumn8
         Me.DataColumn8.ColumnName = "PO_AMT"
+        Me.DataColumn8.DataType = GetType(Decimal)
         'DataColumn9
         Me.DataColumn9.ColumnName = "INVOICE_NO"
         'DataColumn10
