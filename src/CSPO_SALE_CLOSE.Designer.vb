@@ -576,7 +576,7 @@ Partial Class CSPO_SALE_CLOSE
         'DataColumn52
         '
         Me.DataColumn52.ColumnName = "DELIVERY_WT"
-        Me.DataColumn52.DataType = GetType(Integer)
+        Me.DataColumn52.DataType = GetType(Decimal)
         '
         'GridView1
         '
@@ -1255,7 +1255,7 @@ Partial Class CSPO_SALE_CLOSE
         Me.colPO_QTY1.Caption = "Delivery QTY"
         Me.colPO_QTY1.FieldName = "DELIVERY_QTY"
         Me.colPO_QTY1.Name = "colPO_QTY1"
-        Me.colPO_QTY1.SummaryItem.FieldName = "PO_QTY"
+        Me.colPO_QTY1.SummaryItem.FieldName = "DELIVERY_QTY"
         Me.colPO_QTY1.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         Me.colPO_QTY1.Visible = True
         Me.colPO_QTY1.VisibleIndex = 6
@@ -1266,7 +1266,7 @@ Partial Class CSPO_SALE_CLOSE
         Me.colPO_WT1.Caption = "Delivery WT"
         Me.colPO_WT1.FieldName = "DELIVERY_WT"
         Me.colPO_WT1.Name = "colPO_WT1"
-        Me.colPO_WT1.SummaryItem.FieldName = "PO_WT"
+        Me.colPO_WT1.SummaryItem.FieldName = "DELIVERY_WT"
         Me.colPO_WT1.SummaryItem.SummaryType = DevExpress.Data.SummaryItemType.Sum
         Me.colPO_WT1.Visible = True
         Me.colPO_WT1.VisibleIndex = 7
