@@ -209,6 +209,7 @@ Partial Class CSPP
         Me.TbxProcessDate.Location = New System.Drawing.Point(153, 47)
         Me.TbxProcessDate.Name = "TbxProcessDate"
         Me.TbxProcessDate.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
+        Me.TbxProcessDate.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxProcessDate.Properties.Mask.ShowPlaceHolders = False
         Me.TbxProcessDate.Size = New System.Drawing.Size(116, 20)
         Me.TbxProcessDate.TabIndex = 5
