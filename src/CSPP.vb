@@ -288,8 +288,11 @@ Public Class CSPP
         Dim sum_pack_wt As Decimal = SummaryColumn(DataTable_PreProcess, "REMAIN_WT")
 
         ' Every new pack gets the same weight per unit. For example, 10 units weighing 25.000 give
-        ' 2.5 per unit. A total qty of zero makes this Decimal division throw
-        ' DivideByZeroException, and it is not caught here.
+        ' 2.5 per unit. A total qty of zero cannot be split, so the packs are not set.
+        If sum_pack_qty = 0 Then
+            MsgBox("Summary Qty of Pre-Process Pack must be more than 0.")
+            Exit Sub
+        End If
         pack_wt_temp = sum_pack_wt / sum_pack_qty
         ' Whole packs per row, using integer division. For example, 10 units into 3 packs gives 3
         ' per row. If the pack count is larger than the qty, this is 0, so the earlier rows get 0
@@ -301,6 +304,7 @@ Public Class CSPP
 
         Dim pre_dr As DataRow
         Dim post_dr As DataRow
+        Dim pack_wt_sum As Decimal = 0
 
         DataTable_PostProcess.Clear()
         For i As Integer = 1 To SpnMergePack.EditValue
@@ -318,10 +322,15 @@ Public Class CSPP
             post_dr("CONSIGN_FLAG") = pre_dr("CONSIGN_FLAG")
 
             post_dr("REMAIN_QTY") = IIf(i = SpnMergePack.EditValue, pack_qty_last_row, pack_qty_per_row)
-            ' Each weight is rounded to 3 places on its own, so the rounded weights can differ
-            ' from the source total. For example, 10.000 over 3 packs of 1 unit gives 3.333 * 3 =
-            ' 9.999. ValidatedSave then refuses the save until a weight cell is edited.
-            post_dr("REMAIN_WT") = Decimal.Round(New Decimal(Val(post_dr("REMAIN_QTY").ToString)) * pack_wt_temp, 3)
+            ' Each weight is rounded to 3 places on its own, and the last pack takes what is left
+            ' of the source total, so the weights add up to that total. For example, 10.000 over 3
+            ' packs of 1 unit gives 3.333, 3.333 and 3.334.
+            If i = SpnMergePack.EditValue Then
+                post_dr("REMAIN_WT") = sum_pack_wt - pack_wt_sum
+            Else
+                post_dr("REMAIN_WT") = Decimal.Round(New Decimal(Val(post_dr("REMAIN_QTY").ToString)) * pack_wt_temp, 3)
+            End If
+            pack_wt_sum += CDec(post_dr("REMAIN_WT"))
 
             DataTable_PostProcess.Rows.Add(post_dr)
         Next
