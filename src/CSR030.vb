@@ -231,6 +231,8 @@ Public Class CSR030
                     ' The image is stored as GIF bytes in that row's barcode2d cell.
                     myimage.Save(mystream, System.Drawing.Imaging.ImageFormat.Gif)
                     frm.DataSet1.Tables(0).Rows(i)("barcode2d") = mystream.ToArray
+                    myimage.Dispose()
+                    mystream.Dispose()
                 End With
             Next
 
