@@ -330,6 +330,7 @@ Public Class CSR030B
                 QCImg2 = deQc.EncodeImage(IIf(dmtxstr2 = "", " ", dmtxstr2), BarcodeEncoder)
                 ' The image is kept as GIF bytes in the Byte[] column for the report to bind to.
                 QCImg2.Save(CodeMemoryStream2, System.Drawing.Imaging.ImageFormat.Gif)
+                QCImg2.Dispose()
                 PreviewForm.DataSet1.Tables(0).Rows(i).Item("barcode2d") = CodeMemoryStream2.ToArray()
 
             Next
