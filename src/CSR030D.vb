@@ -100,6 +100,8 @@ Public Class CSR030D
                 ' Each row holds its 2D matrix image as GIF bytes in the Byte[] column
                 ' "barcode2d".
                 rpt.DataSet1.Tables(0).Rows(i)("barcode2d") = ms.ToArray()
+                barcodeString1.Dispose()
+                ms.Dispose()
             Next
 
             rpt.ShowPreview()
