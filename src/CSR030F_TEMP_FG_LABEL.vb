@@ -10,10 +10,10 @@ Public Class CSR030F_TEMP_FG_LABEL
             LblBOI.Visible = False
         End If
 
-        ' With no rows, LblSubcon keeps its previous visibility. Only the first row's CONSIGN_FLAG
+        ' With no rows, LblSubcon keeps its previous visibility. The current row's CONSIGN_FLAG
         ' decides; "*" after trimming means subcontracted.
         If Me.DataTable1.Rows.Count > 0 Then
-            If Me.DataTable1.Rows(0).Item("CONSIGN_FLAG").ToString.Trim = "*" Then
+            If Convert.ToString(Me.GetCurrentColumnValue("CONSIGN_FLAG")).Trim = "*" Then
                 LblSubcon.Visible = True
             Else
                 LblSubcon.Visible = False

@@ -51,6 +51,7 @@ Namespace DevExpress.XtraReports.UI
 
         Private _unit As ReportUnit = ReportUnit.HundredthsOfAnInch
         Private _bands As BandCollection
+        Private _currentRow As DataRow
 
         Public Property DataSource As Object
         Public Property DataMember As String = ""
@@ -140,6 +141,12 @@ Namespace DevExpress.XtraReports.UI
             For Each child As XRControl In c.Controls : ApplyBindings(child, row) : Next
         End Sub
 
+        ''' <summary>The named column of the row that the detail band is printing.</summary>
+        Public Function GetCurrentColumnValue(ByVal columnName As String) As Object
+            If _currentRow Is Nothing OrElse Not _currentRow.Table.Columns.Contains(columnName) Then Return Nothing
+            Return _currentRow(columnName)
+        End Function
+
         ''' <summary>Runs the bands over the data and returns the pages as lists of drawings (millimetres).</summary>
         Friend Function CreatePages() As List(Of List(Of Action(Of Canvas)))
             Dim pages As New List(Of List(Of Action(Of Canvas)))
@@ -154,6 +161,7 @@ Namespace DevExpress.XtraReports.UI
                 Dim table As DataTable = DetailTable(band)
                 If table Is Nothing Then rows.Add(Nothing) Else rows.AddRange(table.Select())
                 For Each row As DataRow In rows
+                    _currentRow = row
                     ApplyBindings(band, row)
                     Dim e As New PrintEventArgs()
                     band.RaiseBeforePrint(e)
