@@ -14,10 +14,10 @@ Public Class CSR030F_TEMP_FG_LABEL_A4
             Me.LblBOI.Visible = False
         End If
 
-        ' With no rows, SUB CON keeps its designed visibility; otherwise row 0's CONSIGN_FLAG
-        ' alone decides it for every label printed.
+        ' With no rows, SUB CON keeps its designed visibility; otherwise the current row's CONSIGN_FLAG
+        ' decides it for the label being printed.
         If (Me.DataTable1.Rows.Count > 0) Then
-            If Me.DataTable1.Rows(0)("CONSIGN_FLAG").ToString.Trim = "*" Then
+            If Convert.ToString(Me.GetCurrentColumnValue("CONSIGN_FLAG")).Trim = "*" Then
                 Me.LblSubcon.Visible = True
             Else
                 Me.LblSubcon.Visible = False
