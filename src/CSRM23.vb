@@ -29,10 +29,10 @@ Public Class CSRM23
 
             'If Stored Procedure must replace Location
 
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 ' Stored procedure tables need their location qualified with the runtime database
                 ' and the dbo schema. Any table whose name contains "proc", in any letter case, is
-                ' treated this way.
+                ' treated this way unless its location already carries that prefix.
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             End If
 
@@ -297,7 +297,7 @@ Public Class CSRM23
                 builder = New System.Text.StringBuilder
 
                 For Each col As DataColumn In table.Columns
-                    builder.Append(sep).Append("""" & row(col.ColumnName) & """")
+                    builder.Append(sep).Append("""" & row(col.ColumnName).ToString().Replace("""", """""") & """")
                     sep = sepChar
                 Next
                 writer.WriteLine(builder.ToString())
@@ -311,9 +311,14 @@ Public Class CSRM23
         Dim BDate As String
         Dim EDate As String
         Dim SupCode As String
+        If TableParameterList.Rows(0)("Default").ToString.Length < 8 Or TableParameterList.Rows(1)("Default").ToString.Length < 8 Then
+            MsgBox("กรุณากรอกข้อมูลในรูปแบบวันที่")
+            Exit Sub
+        End If
         ' Closing first means a connection left open by an earlier click does not make Open throw.
         sqlconn.Close()
         sqlconn.Open()
+        Try
 
         Dim XlSDlADapter As New SqlClient.SqlDataAdapter
         XlSDlADapter.SelectCommand = sqlconn.CreateCommand
@@ -347,12 +352,13 @@ Public Class CSRM23
         ' The rows are bound to the grid first, because ExportToXls writes what GridView1 shows.
         GridControl1.DataSource = DT1
 
-        SaveFileDialog1.ShowDialog()
-
-        ' An empty FileName skips the export.
-        If Not SaveFileDialog1.FileName = "" Then
+        ' A cancelled dialog or an empty FileName skips the export.
+        If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso Not SaveFileDialog1.FileName = "" Then
             GridView1.ExportToXls(SaveFileDialog1.FileName, True)
         End If
+        Finally
+            sqlconn.Close()
+        End Try
 
     End Sub
 End Class
