@@ -758,11 +758,11 @@ Partial Class CSRM48_EXCEL
         'ResN0
         '
         Me.ResN0.AutoHeight = False
-        Me.ResN0.DisplayFormat.FormatString = "n3"
+        Me.ResN0.DisplayFormat.FormatString = "n0"
         Me.ResN0.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.ResN0.EditFormat.FormatString = "n3"
+        Me.ResN0.EditFormat.FormatString = "n0"
         Me.ResN0.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.ResN0.Mask.EditMask = "n3"
+        Me.ResN0.Mask.EditMask = "n0"
         Me.ResN0.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.ResN0.Name = "ResN0"
         '
@@ -804,7 +804,7 @@ Partial Class CSRM48_EXCEL
         'colPROBLEM_DESC
         '
         Me.colPROBLEM_DESC.Caption = "PROBLEM DESC"
-        Me.colPROBLEM_DESC.FieldName = "PROBLEM"
+        Me.colPROBLEM_DESC.FieldName = "PROBLEM_DESC"
         Me.colPROBLEM_DESC.Name = "colPROBLEM_DESC"
         Me.colPROBLEM_DESC.Visible = True
         Me.colPROBLEM_DESC.Width = 95
