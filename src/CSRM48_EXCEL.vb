@@ -68,7 +68,7 @@ Public Class CSRM48_EXCEL
             adpt.SelectCommand.Parameters.AddWithValue("@CLOSE_FLAG", RdoCloseFlag.EditValue)
             ' "0" stands for any customer. The SQL tests for it explicitly.
             adpt.SelectCommand.Parameters.AddWithValue("@CUST_CODE", IIf(TbxCustCode.Text.Trim = "", "0", TbxCustCode.Text.Trim))
-            adpt.SelectCommand.Parameters.AddWithValue("@PROBLEM", IIf(cboProblem.Text.Trim = "", "0", cboProblem.Text.Trim))
+            adpt.SelectCommand.Parameters.AddWithValue("@PROBLEM", IIf(cboProblem.Text.Trim = "", "ALL", cboProblem.Text.Trim))
             ' Fill opens and closes sqlconn itself, so the connection is never held open between
             ' searches. Columns are matched to DataTable1 by name.
             adpt.Fill(DataTable1)
