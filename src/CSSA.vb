@@ -187,8 +187,8 @@ Public Class CSSA
             Dr = sqlcmd2.ExecuteReader()
 
             If Dr.Read Then
-                ' OUT_FLAG "*" is reported as not found. The typed number is kept in the box, but
-                ' the detail boxes are not refilled.
+                ' OUT_FLAG "*" is reported as not found. The typed number is removed from the box,
+                ' and the detail boxes are not refilled.
                 If Not Dr("OUT_FLAG").ToString = "*" Then
 
                     TbxPalette.Text = Dr("PACK_NO").ToString
@@ -199,6 +199,7 @@ Public Class CSSA
                     TbxINDate.Text = Dr("IN_DATE").ToString
                 Else
                     MsgBox("This Pallete No. Not Found")
+                    TbxPalette.Text = ""
                 End If
             Else
                 MsgBox("This Pallete No. Not Found")
@@ -430,8 +431,8 @@ Public Class CSSA
     End Sub
 
     Private Sub TbxPalette_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxPalette.Leave
-        ' The lookup runs every time the box loses focus, including when it is empty.
-        Call LoadDetailGrid()
+        ' The lookup runs when the box loses focus and is not empty.
+        If TbxPalette.Text <> "" Then Call LoadDetailGrid()
         If TbxPalette.Text = "" Then
             Call ClearDetailGrid()
         End If
@@ -529,6 +530,7 @@ Public Class CSSA
         Catch ex As Exception
 
             MsgBox(ex.Message)
+            Exit Sub
 
         Finally
 
@@ -537,7 +539,7 @@ Public Class CSSA
         End Try
 
         MsgBox("Data Cancel Completed.")
-        ' The form is cleared after the cancel attempt, including the process number.
+        ' The form is cleared after a successful cancel, including the process number.
         Call Clearform()
         BtnSave.Enabled = True
         SimpleButton6.Enabled = True
