@@ -168,7 +168,7 @@ Public Class CSSAR
                     TbxINDate.Text = Rd.Item("IN_DATE").ToString
                 Else
                     MsgBox("This Pallete No. Not Found")
-
+                    TbxPalette.Text = ""
                 End If
 
             Else
@@ -398,7 +398,7 @@ Public Class CSSAR
 
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
