@@ -315,6 +315,7 @@ Public Class CSSD
                         MsgBox("Data Save Completed.")
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                        Exit Sub
                     Finally
                         sqlconn.Close()
                     End Try
