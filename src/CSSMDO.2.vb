@@ -131,12 +131,10 @@ Partial Public Class CSSMDO
         If TbxDONo.Text.Trim = "" Then
             STATE = "A"
         Else
-            ' If the lookup raises an error it returns "", so STATE stays empty and the expiry
-            ' comparison below is skipped.
-            If ISDATAEXIST() = "A" Then
-                STATE = "A"
-            ElseIf ISDATAEXIST() = "U" Then
-                STATE = "U"
+            ' If the lookup raises an error it returns "", and the save is refused.
+            STATE = ISDATAEXIST()
+            If STATE = "" Then
+                Return False
             End If
         End If
 
@@ -198,6 +196,7 @@ Partial Public Class CSSMDO
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return False
             Finally
                 sqlconn.Close()
             End Try
