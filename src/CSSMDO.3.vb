@@ -129,6 +129,7 @@ Partial Public Class CSSMDO
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                res = False
             Finally
                 sqlconn.Close()
             End Try
@@ -301,6 +302,11 @@ Partial Public Class CSSMDO
 
         If ValidateRow() Then
             If GridView1.FocusedRowHandle <> GridControl.InvalidRowHandle Then
+                Dim FoundRow As DataRow = DataTable1.Rows.Find(GTbxPalleteNo.Text.Trim)
+                If FoundRow IsNot Nothing AndAlso FoundRow IsNot DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)) Then
+                    MsgBox("This Item was already Added.")
+                    Return
+                End If
                 With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
                     .Item("PALLETE_NO") = IIf(GTbxPalleteNo.Text.Trim = "", DBNull.Value, GTbxPalleteNo.Text.Trim)
                     .Item("MAT_SPEC") = IIf(GTbxSpec.Text.Trim = "", DBNull.Value, GTbxSpec.Text.Trim)
