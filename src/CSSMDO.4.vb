@@ -36,8 +36,8 @@ Partial Public Class CSSMDO
             ' shown.
             SQLComm.Parameters.AddWithValue("@P_DELI_CODE", IIf(LueDeliveryPlace.Text.Trim = "", DBNull.Value, LueDeliveryPlace.GetColumnValue("DELI_PLACE_CODE")))
             SQLComm.Parameters.AddWithValue("@P_REMARK", IIf(TbxRemark.Text.Trim = "", DBNull.Value, TbxRemark.Text.Trim))
-            ' SelectedText is read here, and the load handlers set SelectedText from SEND_REM.
-            SQLComm.Parameters.AddWithValue("@P_DELIVERY", IIf(CboDelivery.SelectedText.Trim = "", DBNull.Value, CboDelivery.SelectedText.Trim))
+            ' Text is read here, and the load handlers set Text from SEND_REM.
+            SQLComm.Parameters.AddWithValue("@P_DELIVERY", IIf(CboDelivery.Text.Trim = "", DBNull.Value, CboDelivery.Text.Trim))
             SQLComm.Parameters.AddWithValue("@P_SCRAP_WT", IIf(TbxScrapWt.Text.Trim = "", DBNull.Value, TbxScrapWt.Text.Trim))
 
             SQLComm.Parameters.AddWithValue("@P_USER_ID", Configuration.LoginUser)
@@ -167,7 +167,7 @@ Partial Public Class CSSMDO
                 TbxCustPoNo.Text = sdr.Item("CUST_PO_NO").ToString
                 TbxScrapWt.EditValue = sdr.Item("SCRAP_WT").ToString
                 TbxDeliveryDate.Text = sdr.Item("OUT_DATE").ToString
-                CboDelivery.SelectedText = sdr.Item("SEND_REM").ToString
+                CboDelivery.Text = sdr.Item("SEND_REM").ToString
                 LueDeliveryPlace.EditValue = sdr.Item("DELI_PLACE_CODE").ToString
                 TbxCustCode.Text = sdr.Item("CUST_CODE").ToString
                 BtnSave.Enabled = True
@@ -340,13 +340,14 @@ Partial Public Class CSSMDO
 
             Dim sdr As SqlClient.SqlDataReader = SQLComm.ExecuteReader()
             If sdr.Read = True Then
+                TbxDONo.Text = ""
                 TbxDODate.Text = sdr.Item("DO_DATE").ToString
                 TbxDueDate.Text = sdr.Item("DUE_DATE").ToString
                 TbxRemark.Text = sdr.Item("REMARKS").ToString
                 TbxCustPoNo.Text = sdr.Item("CUST_PO_NO").ToString
                 TbxScrapWt.EditValue = sdr.Item("SCRAP_WT").ToString
                 TbxDeliveryDate.Text = sdr.Item("OUT_DATE").ToString
-                CboDelivery.SelectedText = sdr.Item("SEND_REM").ToString
+                CboDelivery.Text = sdr.Item("SEND_REM").ToString
                 LueDeliveryPlace.EditValue = sdr.Item("DELI_PLACE_CODE").ToString
                 TbxCustCode.Text = sdr.Item("CUST_CODE").ToString
                 BtnSave.Enabled = True
@@ -379,6 +380,7 @@ Partial Public Class CSSMDO
                                                 " ORDER BY ITEM "
                 sda.SelectCommand.Parameters.AddWithValue("@DO_NO", TbxTempDoNo.Text.Trim)
 
+                DataTable1.Clear()
                 sda.Fill(DataTable1)
                 RearrangeItem(DataTable1, "ITEM")
 
