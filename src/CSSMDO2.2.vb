@@ -222,6 +222,7 @@ Partial Public Class CSSMDO2
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return False
             Finally
                 sqlconn.Close()
             End Try
@@ -262,6 +263,7 @@ Partial Public Class CSSMDO2
                 MsgBox("This [Customer] not Found.")
                 Return Nothing
             End If
+            Return True
 
         Catch ex As Exception
             MsgBox(ex.Message)
