@@ -60,13 +60,14 @@ Partial Public Class CSSMDO2
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            bRet = False
         Finally
             sqlconn.Close()
         End Try
 
         ' The delivery places load only while bRet is True. A cancelled P/O fills the header but
-        ' gets no delivery places. An exception in the first query leaves bRet True, so this block
-        ' still runs and the function reports success.
+        ' gets no delivery places. An exception in the first query sets bRet False, so this block
+        ' is skipped and the function reports failure.
         If bRet Then
             Try
                 ' Fill opens and closes the closed connection by itself, so the Finally above must
@@ -180,8 +181,8 @@ Partial Public Class CSSMDO2
     '' Delete Select Rows 
     ''----------------------------------------------------------------------------
     Private Sub BtnDel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the grid's invalid row handle, meaning no row has focus.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        ' InvalidRowHandle is the grid's invalid row handle, meaning no row has focus.
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The view may be sorted or filtered, so the grid handle is mapped to the DataTable
             ' row index before the row is touched.
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Delete()
@@ -251,8 +252,10 @@ Partial Public Class CSSMDO2
         End If
 
         ' Update when edit
-        Dim UpdRow As Object
+        Dim UpdRow As Object = Nothing
+        Try
         UpdRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
+        UpdRow.BeginEdit()
         ' On update, every blank field becomes DBNull, unlike on add.
         UpdRow("PALLETE_NO") = IIf(GTbxPalleteNo.Text.Trim = "", DBNull.Value, GTbxPalleteNo.Text.Trim)
         UpdRow("MAT_SPEC") = IIf(GTbxSpec.Text.Trim = "", DBNull.Value, GTbxSpec.Text.Trim)
@@ -263,8 +266,13 @@ Partial Public Class CSSMDO2
         UpdRow("WT") = IIf(GTbxWt.Text.Trim = "", DBNull.Value, GTbxWt.Text.Trim)
         UpdRow("ST_AREA") = IIf(GtbxWHCode.Text.Trim = "", DBNull.Value, GtbxWHCode.Text.Trim)
         UpdRow("CUST_DATA") = IIf(GTbxCustData.Text.Trim = "", DBNull.Value, GTbxCustData.Text.Trim)
+        UpdRow.EndEdit()
 
         BtnUpdateRow.Visible = False
+        Catch ex As Exception
+            If UpdRow IsNot Nothing Then UpdRow.CancelEdit()
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     ''----------------------------------------------------------------------------
@@ -279,6 +287,7 @@ Partial Public Class CSSMDO2
         GTbxInMC.Text = ""
         GTbxQty.Text = ""
         GTbxWt.Text = ""
+        GtbxWHCode.Text = ""
 
 
         If GTbxPalleteNo.Text.Trim = "" Then
