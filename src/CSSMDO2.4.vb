@@ -51,7 +51,7 @@ Partial Public Class CSSMDO2
                 ' orders reachable from this screen.
                 .Parameters.AddWithValue("@P_CONSIGN_FLAG", "*")
                 .Parameters.AddWithValue("@P_REMARK", IIf(TbxRemark.Text.Trim = "", DBNull.Value, TbxRemark.Text.Trim))
-                .Parameters.AddWithValue("@P_DELIVERY", IIf(CboDelivery.SelectedText.Trim = "", DBNull.Value, CboDelivery.SelectedText.Trim))
+                .Parameters.AddWithValue("@P_DELIVERY", IIf(CboDelivery.Text.Trim = "", DBNull.Value, CboDelivery.Text.Trim))
                 .Parameters.AddWithValue("@P_SCRAP_WT", IIf(TbxScrapWt.Text.Trim = "", DBNull.Value, TbxScrapWt.Text.Trim))
                 .Parameters.AddWithValue("@P_USER_ID", FenvoRix.Configuration.LoginUser)
                 .Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255)
@@ -192,7 +192,7 @@ Partial Public Class CSSMDO2
                 TbxCustPoNo.Text = dr("CUST_PO_NO").ToString
                 TbxScrapWt.EditValue = dr("SCRAP_WT").ToString
                 TbxDeliveryDate.Text = dr("OUT_DATE").ToString
-                CboDelivery.SelectedText = dr("SEND_REM").ToString
+                CboDelivery.Text = dr("SEND_REM").ToString
                 LueDeliveryPlace.EditValue = dr("DELI_PLACE_CODE").ToString
 
                 ' Enable Save Button
