@@ -39,9 +39,9 @@ Partial Public Class CSSMDO2_OT
         ' Focus changes raised while the grid itself does not have focus, such as when the table
         ' is refilled, leave the editors alone.
         If GridControl1.IsFocused Then
-            ' -999999 is the grid's invalid row handle, meaning no row is focused. In that case
+            ' InvalidRowHandle is the grid's invalid row handle, meaning no row is focused. In that case
             ' the update button is hidden so it cannot write to a missing row.
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Me.GTbxPalleteNo.Text = GridView1.GetFocusedRowCellValue("PALLETE_NO").ToString()
                 Me.GTbxMatNo.Text = GridView1.GetFocusedRowCellValue("MAT_NO").ToString()
                 Me.GTbxSpec.Text = GridView1.GetFocusedRowCellValue("MAT_SPEC").ToString()
