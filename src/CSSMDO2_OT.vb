@@ -211,6 +211,7 @@ Partial Public Class CSSMDO2_OT
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            IsValidated = False
         Finally
             sqlConn.Close()
         End Try
