@@ -34,6 +34,8 @@ Public Class CSSMDO3
         TbxAddress2.Text = ""
         TbxPaymentTerm.Text = ""
         TbxDeliveryPlace.Text = ""
+        TbxCRCreditUsed.Text = ""
+        TbxCRCreditLine.Text = ""
     End Sub
 
     Private Function FindMaxItem(ByVal DT As DataTable, ByVal ItemColName As String) As Integer
@@ -64,8 +66,16 @@ Public Class CSSMDO3
             Return False
         End If
 
-        ' CInt rounds before comparing, e.g. credit used 100000.4 against a line of 100000 passes.
-        If CInt(TbxCRCreditUsed.Text) > CInt(TbxCRCreditLine.Text) Then
+        ' Credit used and credit line are compared as decimals, without rounding. Empty or
+        ' unreadable credit boxes block the save.
+        Dim CreditUsed As Decimal
+        Dim CreditLine As Decimal
+        If Not Decimal.TryParse(TbxCRCreditUsed.Text, CreditUsed) OrElse Not Decimal.TryParse(TbxCRCreditLine.Text, CreditLine) Then
+            MsgBox("Customer's credit could not be read. Please check [Cust P/O No.] before Save.")
+            TbxCustPoNo.Focus()
+            Return False
+        End If
+        If CreditUsed > CreditLine Then
             MsgBox("Customer's credit is over maximum credit line.")
             Return False
         End If
@@ -234,7 +244,7 @@ Public Class CSSMDO3
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' GetDataSourceRowIndex maps the grid row to its DataTable position, which can differ
             ' from the visible order once the grid is sorted.
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Delete()
@@ -292,6 +302,7 @@ Public Class CSSMDO3
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If ValidateRow() Then
             If GridView1.FocusedRowHandle <> -999999 Then
+                Try
                 Dim DR As Object = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
                 DR("PALLETE_NO") = IIf(GTbxPalleteNo.Text.Trim = "", DBNull.Value, GTbxPalleteNo.Text.Trim)
                 DR("MAT_SPEC") = IIf(GTbxSpec.Text.Trim = "", DBNull.Value, GTbxSpec.Text.Trim)
@@ -301,6 +312,9 @@ Public Class CSSMDO3
                 DR("QTY") = IIf(GTbxQty.Text.Trim = "", DBNull.Value, GTbxQty.Text.Trim)
                 DR("WT") = IIf(GTbxWt.Text.Trim = "", DBNull.Value, GTbxWt.Text.Trim)
                 BtnUpdateRow.Visible = False
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End If
     End Sub
@@ -496,7 +510,9 @@ Public Class CSSMDO3
         ' Runs after the header connection is closed. LoadCustPoNoDetail opens sqlconn itself, and
         ' Fill opens and closes a closed connection on its own.
         If Found Then
+            Dim DeliveryDate As String = TbxDeliveryDate.Text
             LoadCustPoNoDetail(TbxCustPoNo.Text.Trim)
+            TbxDeliveryDate.Text = DeliveryDate
             Try
                 Dim SA As New SqlClient.SqlDataAdapter
                 SA.SelectCommand = sqlconn.CreateCommand
