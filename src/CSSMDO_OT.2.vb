@@ -37,8 +37,8 @@ Partial Public Class CSSMDO_OT
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused = True Then
 
-            ' A focused handle of -999999 hides the update button instead of loading row values.
-            If e.FocusedRowHandle <> -999999 Then
+            ' A focused handle that is not a data row hides the update button instead of loading row values.
+            If GridView1.IsDataRow(e.FocusedRowHandle) Then
 
                 GTbxPalleteNo.Text = GridView1.GetFocusedRowCellValue("PALLETE_NO").ToString
                 GTbxMatNo.Text = GridView1.GetFocusedRowCellValue("MAT_NO").ToString
@@ -66,7 +66,7 @@ Partial Public Class CSSMDO_OT
         ' The row is written only if ValidateRow passes. The changes stay in DataTable1 until Save
         ' sends every row to the database.
         If ValidateRow() = True Then
-            If GridView1.FocusedRowHandle <> -999999 Then
+            If GridView1.IsDataRow(GridView1.FocusedRowHandle) Then
 
                 ' GetDataSourceRowIndex converts the view's row handle into the DataTable1 row
                 ' index. Handles follow the grid's sort and grouping order, so indexing
