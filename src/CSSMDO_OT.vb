@@ -192,6 +192,7 @@ Partial Public Class CSSMDO_OT
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            LoadCustPoNoDetail = False
         Finally
             sqlconn.Close()
         End Try
