@@ -44,10 +44,12 @@ Partial Public Class CSSMOS
                 " from CS_CUST_PO_ITEM CPI, CS_PART_CODE P, CS_MATERIAL_SPEC MS " & _
                 " where CPI.PART_CODE *= P.PART_CODE " & _
                 "   and CPI.MAT_SPEC *= MS.MAT_SPEC " & _
-                "   and CPI.PART_CODE = @PART_CODE "
+                "   and CPI.PART_CODE = @PART_CODE " & _
+                "   and CPI.CUST_PO_NO = @CUST_PO_NO "
             cmd.Parameters.AddWithValue("@PART_CODE", PartCode)
+            cmd.Parameters.AddWithValue("@CUST_PO_NO", TbxCUST_PO_NO.Text.Trim)
             Dim dr As SqlDataReader = cmd.ExecuteReader
-            ' The query matches on PART_CODE alone and only the first row read is used, so that
+            ' The query matches on PART_CODE within the PO on screen and only the first row read is used, so that
             ' row supplies the size, spec and price.
             If dr.Read Then
                 TbxSize.Text = dr("SIZE").ToString
