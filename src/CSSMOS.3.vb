@@ -66,9 +66,9 @@ Partial Public Class CSSMOS
         ' Validation runs before the focus check, so its result applies even when no row is
         ' focused.
         If RowValidated() Then
-            ' -999999 is the grid's invalid row handle, meaning no row is focused. Passing it on
+            ' A negative handle means no data row is focused (no rows, or a group row). Passing it on
             ' would not give a valid Rows index.
-            If GridView1.FocusedRowHandle = -999999 Then Exit Sub
+            If GridView1.FocusedRowHandle < 0 Then Exit Sub
             Dim Row As DataRow
             ' The focused handle is a view position that moves with sorting and grouping.
             ' GetDataSourceRowIndex turns it into the row's index in the bound list, and that
@@ -120,7 +120,7 @@ Partial Public Class CSSMOS
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
         ' This is the same no-focus guard as in the update handler. Without it Delete would be
         ' called with a bad index.
-        If GridView1.FocusedRowHandle = -999999 Then Exit Sub
+        If GridView1.FocusedRowHandle < 0 Then Exit Sub
         DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Delete()
         ' AcceptChanges removes the deleted row from Rows at once. Otherwise it would stay in Rows
         ' while the grid's data source skips it, and later indexes from GetDataSourceRowIndex
