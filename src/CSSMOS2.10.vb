@@ -9,7 +9,7 @@ Partial Public Class CSSMOS2
 
     ''' <summary>
     ''' The received check runs before anything is cleared, so a rejected pallet leaves the previous
-    ''' fields in place. The Leave handler checks the already-used state instead and clears first.
+    ''' fields in place. The Leave handler clears first and checks both the already-used and received states.
     ''' </summary>
     Private Sub Pack_TbxPalleteNo_KeyChange(ByVal key As String) Handles Pack_TbxPalleteNo.KeyChange
         'Material Check IN
@@ -59,6 +59,11 @@ Partial Public Class CSSMOS2
             Exit Sub
         End If
         If Pack_TbxPalleteNo.Text.Trim = "" Then Exit Sub
+        'Material Check IN
+        If Not IsInMat(Pack_TbxPalleteNo.Text) Then
+            MessageBox.Show("Material is not yet received (RI2)")
+            Exit Sub
+        End If
 
         GetMaterialDetail(Pack_TbxPalleteNo.Text.Trim, "3")
         ClearPackJob_MaterialResult()
