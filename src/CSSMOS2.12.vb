@@ -109,7 +109,7 @@ Partial Public Class CSSMOS2
                 TbxCredit.Text = DtReader("CREDIT").ToString
 
                 TbxCreditExpireDate.Text = DtReader("CREDIT_EXPIRE_DATE").ToString
-                LueDeliveryPlace.EditValue = DtReader("CREDIT")
+                LueDeliveryPlace.EditValue = Nothing
                 TbxCRCreditLine.Text = DtReader("CREDIT_LINE").ToString
 
                 ' Narrows each pallet search box to this customer.
