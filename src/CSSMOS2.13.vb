@@ -64,6 +64,7 @@ Partial Public Class CSSMOS2
                 pass = True
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
             Finally
                 sqlconn.Close()
             End Try
@@ -127,6 +128,7 @@ Partial Public Class CSSMOS2
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
@@ -323,7 +325,7 @@ Partial Public Class CSSMOS2
         If (Slit_TbxTotalWidth.Text.Trim <> "") And (Slit_TbxTotalWidth.Text.Trim <> "0") Then
             ' Use width as a percentage of total width. Example: 100 / 1219 * 600 = 49.22. The
             ' check skips the calculation when total width is blank or "0".
-            Slit_tbxWidthRatio.Text = Format(Val(100 / CDbl(Slit_TbxTotalWidth.Text.Trim) * CDbl(Slit_TbxUseWidth.Text.Trim)), "0.00")
+            Slit_tbxWidthRatio.Text = Format(Val(100 / CDbl(Slit_TbxTotalWidth.Text.Trim) * If(Slit_TbxUseWidth.Text.Trim = "", 0, CDbl(Slit_TbxUseWidth.Text.Trim))), "0.00")
         End If
     End Sub
 
