@@ -161,7 +161,7 @@ Partial Public Class CSSMOS2
     End Sub
     Private Sub ClearDeliOnlyJob()
         ClearDeliOnly_MaterialUse()
-        Pack_TbxPalleteNo.Text = ""
+        DeliOnly_TbxSearchMatFG.Text = ""
         ClearDeliOnlyJob_MaterialResult()
         DeliOnly_CboPoNo.Text = ""
         DeliOnly_LuePartCode.Text = ""
