@@ -63,6 +63,7 @@ Partial Public Class CSSMOS2
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Success = False
         End Try
         Return Success
     End Function
