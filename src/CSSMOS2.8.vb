@@ -60,7 +60,7 @@ Partial Public Class CSSMOS2
             SQLCmd.Parameters.AddWithValue("@p_REMARK", IIf(Slit_TbxRemark.Text.Trim = "", DBNull.Value, Slit_TbxRemark.Text.Trim))
             SQLCmd.Parameters.AddWithValue("@p_PALLETE_NO", IIf(Slit_TbxPalleteNoSearch.Text.Trim() = "", DBNull.Value, Slit_TbxPalleteNoSearch.Text.Trim()))
             SQLCmd.Parameters.AddWithValue("@p_USE_PC", IIf(Slit_TbxUseQty.Text.Trim() = "", DBNull.Value, Slit_TbxUseQty.Text.Trim()))
-            SQLCmd.Parameters.AddWithValue("@p_USE_WT", IIf(Slit_TbxTotalGainWt.Text.Trim() = "", DBNull.Value, Slit_TbxTotalGainWt.Text.Trim()))
+            SQLCmd.Parameters.AddWithValue("@p_USE_WT", IIf(Slit_TbxUseWt.Text.Trim() = "", DBNull.Value, Slit_TbxUseWt.Text.Trim()))
             ' If the spin edit holds no value, ToString throws here. Nothing has been executed
             ' yet, so nothing is written.
             SQLCmd.Parameters.AddWithValue("@p_CUT_L", Slit_SpnCutL.EditValue.ToString)
