@@ -184,7 +184,7 @@ possDupKey_Cut:
 
             sqlcomm.Parameters.AddWithValue("@p_PALLETE_NO", IIf(Cut_TbxPalleteNo.Text.Trim = "", DBNull.Value, Cut_TbxPalleteNo.Text.Trim))
             sqlcomm.Parameters.AddWithValue("@p_USE_PC", IIf(Cut_TbxUseQty.Text.Trim = "", DBNull.Value, Cut_TbxUseQty.Text.Trim))
-            sqlcomm.Parameters.AddWithValue("@p_USE_WT", IIf(Cut_TbxTotalGainWt.Text.Trim = "", DBNull.Value, Cut_TbxTotalGainWt.Text.Trim))
+            sqlcomm.Parameters.AddWithValue("@p_USE_WT", IIf(Cut_TbxUseWt.Text.Trim = "", DBNull.Value, Cut_TbxUseWt.Text.Trim))
             sqlcomm.Parameters.AddWithValue("@p_USE_L", IIf(Cut_TbxTotalUseL.Text.Trim = "", DBNull.Value, Cut_TbxTotalUseL.Text.Trim))
             sqlcomm.Parameters.AddWithValue("@p_MAT_COST", IIf(Cut_TbxMatCost.Text.Trim = "", DBNull.Value, Cut_TbxMatCost.Text.Trim))
             sqlcomm.Parameters.AddWithValue("@p_SCRAP_RATIO", DBNull.Value)
@@ -196,7 +196,7 @@ possDupKey_Cut:
             ' 20 − 5 = 15. Blank text makes CInt throw, so the save ends in the Catch and returns
             ' False.
             sqlcomm.Parameters.AddWithValue("@p_REMAIN_QTY", CInt(Cut_TbxMatRemainQty.Text) - CInt(Cut_TbxUseQty.Text))
-            sqlcomm.Parameters.AddWithValue("@p_REMAIN_WT", CInt(Cut_TbxMatRemainWt.Text) - CInt(Cut_TbxUseWt.Text))
+            sqlcomm.Parameters.AddWithValue("@p_REMAIN_WT", CDec(Cut_TbxMatRemainWt.Text) - CDec(Cut_TbxUseWt.Text))
             sqlcomm.Parameters.AddWithValue("@p_USER_ID", LoginUser)
             ' The procedure fills this output with the order sheet number. The item lines use it,
             ' and it is shown only after Commit.
