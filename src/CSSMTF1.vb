@@ -288,9 +288,9 @@ Public Class CSSMTF1
 
 #Region "SUB MODULE DataEntry"
     Private Sub BtnDel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the grid's handle for "no valid row". Without this check, the index lookup
+        ' InvalidRowHandle is the grid's handle for "no valid row". Without this check, the index lookup
         ' below would have no row to address.
-        If Me.GridView1.FocusedRowHandle <> -999999 Then
+        If Me.GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
 
             ' Delete followed by AcceptChanges removes the row from the table outright. The
             ' renumbering below and the save loop then see only the remaining rows.
@@ -354,13 +354,21 @@ Public Class CSSMTF1
             ' GetDataSourceRowIndex maps the grid's row handle to the DataTable index, so the
             ' right row is edited even when the grid is sorted.
             With Me.DataTable1.Rows(Me.GridView1.GetDataSourceRowIndex(Me.GridView1.FocusedRowHandle))
-                .Item("MAT_NO") = Me.GTbxMatNo.Text.Trim
-                .Item("MAT_CODE") = Me.GTbxMatCode.Text.Trim
-                .Item("SPEC") = Me.GTbxSpec.Text.Trim
-                .Item("SIZE") = Me.GTbxSize.Text.Trim
-                .Item("QTY") = Me.GTbxQty.Text.Trim
-                .Item("WT") = Me.GTbxWt.Text.Trim
-                .Item("CUSTOM_DATA") = IIf(Me.GTbxCustData.Text.Trim = "", DBNull.Value, Me.GTbxCustData.Text.Trim)
+                Try
+                    .BeginEdit()
+                    .Item("MAT_NO") = Me.GTbxMatNo.Text.Trim
+                    .Item("MAT_CODE") = Me.GTbxMatCode.Text.Trim
+                    .Item("SPEC") = Me.GTbxSpec.Text.Trim
+                    .Item("SIZE") = Me.GTbxSize.Text.Trim
+                    .Item("QTY") = Me.GTbxQty.Text.Trim
+                    .Item("WT") = Me.GTbxWt.Text.Trim
+                    .Item("CUSTOM_DATA") = IIf(Me.GTbxCustData.Text.Trim = "", DBNull.Value, Me.GTbxCustData.Text.Trim)
+                    .EndEdit()
+                Catch ex As Exception
+                    .CancelEdit()
+                    MsgBox(ex.Message)
+                    Exit Sub
+                End Try
             End With
             Me.BtnUpdateRow.Visible = False
         End If
