@@ -382,13 +382,21 @@ Public Class CSSMTF2
 
         If GridView1.FocusedRowHandle <> GridControl.InvalidRowHandle Then
             With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
-                .Item("PALLETE_NO") = GTbxPalleteNo.Text.Trim
-                .Item("MAT_CODE") = GTbxMatCode.Text.Trim
-                .Item("SPEC") = GTbxSpec.Text.Trim
-                .Item("SIZE") = GTbxSize.Text.Trim
-                .Item("QTY") = GTbxQty.Text.Trim
-                .Item("WT") = GTbxWt.Text.Trim
-                .Item("CUSTOM_DATA") = IIf(GTbxCustData.Text.Trim = "", System.DBNull.Value, GTbxCustData.Text.Trim)
+                Try
+                    .BeginEdit()
+                    .Item("PALLETE_NO") = GTbxPalleteNo.Text.Trim
+                    .Item("MAT_CODE") = GTbxMatCode.Text.Trim
+                    .Item("SPEC") = GTbxSpec.Text.Trim
+                    .Item("SIZE") = GTbxSize.Text.Trim
+                    .Item("QTY") = GTbxQty.Text.Trim
+                    .Item("WT") = GTbxWt.Text.Trim
+                    .Item("CUSTOM_DATA") = IIf(GTbxCustData.Text.Trim = "", System.DBNull.Value, GTbxCustData.Text.Trim)
+                    .EndEdit()
+                Catch ex As Exception
+                    .CancelEdit()
+                    MsgBox(ex.Message)
+                    Exit Sub
+                End Try
             End With
 
             BtnUpdateRow.Visible = False
