@@ -25,9 +25,9 @@ Partial Public Class CSSMTM
             If reader.Read Then
                 TbxCRCreditUsed.Text = reader.Item("CREDIT").ToString
                 TbxCRCreditLine.Text = reader.Item("CREDIT_LINE").ToString
-                ' CInt throws on blank text or on values beyond the Int32 range, and the Catch
-                ' then shows that message instead of the credit warning.
-                If CInt(TbxCRCreditUsed.Text) <= CInt(TbxCRCreditLine.Text) Then
+                ' CDec throws on blank text, and the Catch then shows that message instead of the
+                ' credit warning.
+                If CDec(TbxCRCreditUsed.Text) <= CDec(TbxCRCreditLine.Text) Then
                 Else
                     MsgBox("Customer's credit is over maximum credit line.")
                     TbxCRCreditUsed.Focus()
@@ -87,6 +87,7 @@ Partial Public Class CSSMTM
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                retVal = False
             Finally
                 sqlconn.Close()
             End Try
@@ -130,13 +131,12 @@ Partial Public Class CSSMTM
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                retVal = False
             Finally
                 sqlconn.Close()
             End Try
         End If
 
-        ' An exception in the lookup above leaves retVal True, so delivery places and credit still
-        ' load.
         If retVal Then
             Try
                 Dim da As New SqlDataAdapter
@@ -294,6 +294,7 @@ Partial Public Class CSSMTM
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If ValidateRow() = False Then Return
         If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            Try
             With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
                 ' Unlike Add, every blank box is stored as DBNull here. PALLETE_NO cannot be blank
                 ' because ValidateRow ran first.
@@ -308,6 +309,10 @@ Partial Public Class CSSMTM
                 .Item("CUST_DATA") = IIf(GTbxCustData.Text.Trim = "", DBNull.Value, GTbxCustData.Text.Trim)
 
             End With
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Return
+            End Try
 
             BtnUpdateRow.Visible = False
         End If
@@ -424,6 +429,12 @@ Partial Public Class CSSMTM
             Dim reader As SqlDataReader = command.ExecuteReader
             If reader.Read Then
                 MsgBox("This [Pallete No.] Use in Order Sheet No ['" & reader.Item("ORDER_SHEET_NO").ToString & "']")
+                GTbxSpec.Text = ""
+                GTbxSize.Text = ""
+                GTbxPartCode.Text = ""
+                GTbxInMC.Text = ""
+                GTbxQty.Text = ""
+                GTbxWt.Text = ""
                 GTbxPalleteNo.Focus()
             End If
         Catch ex As Exception
