@@ -29,7 +29,7 @@ Partial Public Class CSSMTM
             cmd.Parameters.AddWithValue("@P_CUST_CODE", IIf(TbxCustCode.Text.Trim = "", DBNull.Value, TbxCustCode.Text.Trim))
             cmd.Parameters.AddWithValue("@P_DELI_CODE", IIf(LueDeliveryPlace.Text.Trim = "", DBNull.Value, LueDeliveryPlace.GetColumnValue("DELI_PLACE_CODE")))
             cmd.Parameters.AddWithValue("@P_REMARK", IIf(TbxRemark.Text.Trim = "", DBNull.Value, TbxRemark.Text.Trim))
-            cmd.Parameters.AddWithValue("@P_DELIVERY", IIf(CboDelivery.SelectedText.Trim = "", DBNull.Value, CboDelivery.SelectedText.Trim))
+            cmd.Parameters.AddWithValue("@P_DELIVERY", IIf(CboDelivery.Text.Trim = "", DBNull.Value, CboDelivery.Text.Trim))
             cmd.Parameters.AddWithValue("@P_SCRAP_WT", IIf(TbxScrapWt.Text.Trim = "", DBNull.Value, TbxScrapWt.Text.Trim))
             cmd.Parameters.AddWithValue("@P_USER_ID", LoginUser)
             cmd.Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255)
@@ -149,7 +149,7 @@ Partial Public Class CSSMTM
                     TbxCustPoNo.Text = dr("CUST_PO_NO").ToString
                     TbxScrapWt.EditValue = dr("SCRAP_WT").ToString
                     TbxDeliveryDate.Text = dr("OUT_DATE").ToString
-                    CboDelivery.SelectedText = dr("SEND_REM").ToString
+                    CboDelivery.Text = dr("SEND_REM").ToString
 
                     LueDeliveryPlace.EditValue = dr("DELI_PLACE_CODE").ToString
                     TbxCustCode.Text = dr("CUST_CODE").ToString
