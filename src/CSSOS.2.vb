@@ -269,6 +269,11 @@ Partial Public Class CSSOS
         ' row's SPEC and SIZE must equal the text that GetPartCodeDetail put in TbxSpec and
         ' TbxSize.
         Dim RowDate As DataRowView = LueLotNo.Properties.GetDataSourceRowByDisplayValue(LueLotNo.Text.Trim())
+        If RowDate Is Nothing Then
+            MsgBox("Please Select Correct [Lot No.] to This Sheet Order.")
+            LueLotNo.Focus()
+            Return False
+        End If
         Dim LotSpec As String = RowDate.Row.Item("SPEC").ToString()
         Dim LotSize As String = RowDate.Row.Item("SIZE").ToString()
         If Not LotSpec = TbxSpec.Text.Trim() Then
@@ -336,6 +341,9 @@ Partial Public Class CSSOS
             End If
             ' GetDataSourceRowIndex maps the grid's focused handle to the DataTable row index. The
             ' two can differ when the grid is sorted or filtered.
+            Dim EditRow As DataRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
+            EditRow.BeginEdit()
+            Try
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("JOBNO") = TbxJobNo.Text.Trim()
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("PROCESS") = CboProcess.Text.Trim()
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("PART_CODE") = CboPartCode.Text.Trim()
@@ -355,6 +363,12 @@ Partial Public Class CSSOS
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("REMARK") = TbxRemark.Text.Trim()
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("DELIVERY_TIME") = TbxDeliveryTime.Text.Trim()
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("HAND_TO") = TbxHandTo.Text.Trim()
+                EditRow.EndEdit()
+            Catch ex As Exception
+                EditRow.CancelEdit()
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             ' Hiding the button means another update needs a fresh click on a grid row.
             BtnUpdateRow.Visible = False
         End If
