@@ -78,6 +78,7 @@ Partial Public Class CS_CLAIM
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Return
                 Finally
                     sqlconn.Close()
                 End Try
@@ -326,6 +327,7 @@ Partial Public Class CS_CLAIM
             Command.Parameters.AddWithValue("@p_user_id", LoginUser)
             Command.Parameters.Add("@p_out_pack_no", SqlDbType.VarChar, 255)
             Command.Parameters("@p_out_pack_no").Direction = ParameterDirection.Output
+            Dim NewPacks As New System.Collections.Generic.List(Of Object)
 
             For Each Rows As DataRow In DataTable1.Rows
                 Command.Parameters("@p_item").Value = Rows("ITEM")
@@ -343,13 +345,16 @@ Partial Public Class CS_CLAIM
                 Command.Parameters("@p_unit_price_type").Value = Rows("UNIT_PRICE_TYPE")
                 Command.Parameters("@p_unit_price").Value = Rows("UNIT_PRICE")
                 Command.ExecuteNonQuery()
-                ' The pack number returned for each line is written back to NEW_PACK. From then
-                ' on, deleting that line goes through CS_CLAIM_CANCEL, and a later save passes the
-                ' existing pack number.
-                Rows("NEW_PACK") = Command.Parameters("@p_out_pack_no").Value
+                ' The pack number returned for each line is written back to NEW_PACK once the
+                ' transaction commits. From then on, deleting that line goes through
+                ' CS_CLAIM_CANCEL, and a later save passes the existing pack number.
+                NewPacks.Add(Command.Parameters("@p_out_pack_no").Value)
             Next
 
             Transaction.Commit()
+            For i As Integer = 0 To NewPacks.Count - 1
+                DataTable1.Rows(i)("NEW_PACK") = NewPacks(i)
+            Next
             ' The returned process number is shown only after Commit has succeeded.
             TbxProcessNo.Text = NewProcessNo
             MsgBox("Data Save Completed.")
