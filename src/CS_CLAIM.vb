@@ -110,6 +110,7 @@ Partial Public Class CS_CLAIM
 
             cmd.SelectCommand.Parameters.AddWithValue("@DO_NO", Me.TbxDoNo.Text.Trim)
             ' Fill opens the closed connection itself and closes it again afterwards.
+            DataTable2.Clear()
             cmd.Fill(DataTable2)
 
             GTbxOldPack.Properties.Items.Clear()
@@ -229,6 +230,16 @@ Partial Public Class CS_CLAIM
                     TbxCustCode.Text = Dr("CUST_CODE").ToString()
 
                     flagValidated = True
+
+                Else
+
+                    TbxDoDate.Text = ""
+                    TbxCustCode.Text = ""
+                    DataTable2.Clear()
+                    GTbxOldPack.Properties.Items.Clear()
+                    GTbxOldPack.Text = ""
+
+                    SetEnableInvalidInput(True)
 
                 End If
 
