@@ -424,7 +424,7 @@ Partial Class CS_PLAN
         Me.TbxSearchSize.Properties.Appearance.Options.UseBackColor = True
         Me.TbxSearchSize.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.None
         Me.TbxSearchSize.Properties.Mask.EditMask = "[OB]S\d\d(0?[1-9]|1[012])\d\d\d"
-        Me.TbxSearchSize.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.TbxSearchSize.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
         Me.TbxSearchSize.Properties.Mask.ShowPlaceHolders = False
         Me.TbxSearchSize.Size = New System.Drawing.Size(137, 20)
         Me.TbxSearchSize.TabIndex = 66
