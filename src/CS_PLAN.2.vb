@@ -69,7 +69,7 @@ Partial Public Class CS_PLAN
                 sqlcmd.CommandText &= "                                 UNION "
                 sqlcmd.CommandText &= "                                 SELECT TEMP_MAT_NO PALLETE_NO, TM.MAT_CODE, '' PART_CODE, MAT_SIZE [SIZE], TM.IN_NO PO_NO, TM.IN_NO HEAT_NO, TM.[ID], TM.OD, TM.REMAIN_QTY QTY, TM.REMAIN_WT WT, MC.MAKER_CODE FROM LORROZA_FACTORY_BOI.DBO.CS_TEMP_MATERIAL TM LEFT JOIN LORROZA_FACTORY_BOI.DBO.CS_MOTHER_COIL MC ON TM.COIL_NO = MC.MAT_NO WHERE USE_FLAG IS NULL "
                 sqlcmd.CommandText &= "                                 ) MAT ON O.PALLETE_NO = MAT.PALLETE_NO "
-                sqlcmd.CommandText &= " 	LEFT JOIN LORROZA_FACTORY.DBO.CS_MATERIAL MS ON MAT.MAT_CODE = MS.MAT_CODE, LORROZA_FACTORY.DBO.CS_CUSTOMER CUST "
+                sqlcmd.CommandText &= " 	LEFT JOIN LORROZA_FACTORY_BOI.DBO.CS_MATERIAL MS ON MAT.MAT_CODE = MS.MAT_CODE, LORROZA_FACTORY_BOI.DBO.CS_CUSTOMER CUST "
                 sqlcmd.CommandText &= " WHERE O.CUST_CODE = CUST.CUST_CODE AND P.ORDER_SHEET_NO = PA.ORDER_SHEET_NO "
                 sqlcmd.CommandText &= " AND P.JOB_NO = PA.JOB_NO "
                 sqlcmd.CommandText &= " AND P.ORDER_SHEET_NO = O.ORDER_SHEET_NO "
