@@ -266,7 +266,7 @@ Partial Public Class CS_PLAN
 
             Dim dr As SqlDataReader = sqlcomm.ExecuteReader
             While dr.Read
-                If maxJobNo <= dr("job_no").ToString Then
+                If Val(maxJobNo) <= Val(dr("job_no").ToString) Then
                     Dim OrderSheetNo As String = dr("order_sheet_no").ToString
                     maxJobNo = dr("job_no").ToString
                     pass = True
@@ -283,14 +283,14 @@ Partial Public Class CS_PLAN
         If CboJobNo.Text = "" Then
             If pass Then
                 For H = 0 To DataTable_Detail.Rows.Count - 1
-                    If DataTable_Detail.Rows(H)("BOOK_PLAN_NO").ToString = TbxOrderSheetNoSpecial.Text.Trim AndAlso DataTable_Detail.Rows(H)("BOOK_JOB_NO") >= maxJobNo Then
+                    If DataTable_Detail.Rows(H)("BOOK_PLAN_NO").ToString = TbxOrderSheetNoSpecial.Text.Trim AndAlso Val(DataTable_Detail.Rows(H)("BOOK_JOB_NO").ToString) >= Val(maxJobNo) Then
                         maxJobNo = DataTable_Detail.Rows(H)("BOOK_JOB_NO")
                     End If
                 Next
                 TbxJobNoSpecial.Text = (CInt(maxJobNo) + 1).ToString
             Else
                 For I = 0 To DataTable_Detail.Rows.Count - 1
-                    If DataTable_Detail.Rows(I)("BOOK_PLAN_NO").ToString = TbxOrderSheetNoSpecial.Text.Trim AndAlso DataTable_Detail.Rows(I)("BOOK_JOB_NO") >= maxJobNo Then
+                    If DataTable_Detail.Rows(I)("BOOK_PLAN_NO").ToString = TbxOrderSheetNoSpecial.Text.Trim AndAlso Val(DataTable_Detail.Rows(I)("BOOK_JOB_NO").ToString) >= Val(maxJobNo) Then
                         maxJobNo = DataTable_Detail.Rows(I)("BOOK_JOB_NO")
                     End If
                 Next
@@ -306,6 +306,7 @@ Partial Public Class CS_PLAN
     ''' </summary>
     Private Sub BtnGenOrderSheetNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnGenOrderSheetNo.Click
         GenOrderSheetNoSpecial()
+        If CboCutMachine.Text = "" OrElse CboShift.Text = "" OrElse TbxPlanDate.Text = "" OrElse TbxOrderSheetNo.Text <> "" Then Exit Sub
         GenJobNoSpecial()
     End Sub
 
