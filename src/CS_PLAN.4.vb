@@ -8,9 +8,9 @@ Partial Public Class CS_PLAN
 
     Private Sub BtnUpdateRow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If RowValidated() Then
-            ' -999999 is the DevExpress invalid row handle, so nothing happens when no grid row
+            ' The DevExpress invalid row handle is checked, so nothing happens when no grid row
             ' has focus.
-            If GridView1.FocusedRowHandle <> -999999 Then
+            If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 ' The focused handle is mapped to its DataTable index, so the edit lands on the
                 ' right row even when the grid shows rows in another order.
                 Dim dw As Object = DataTable_Detail.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
