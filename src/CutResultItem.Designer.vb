@@ -162,7 +162,7 @@
         Me.TbxWidthNFG.Location = New System.Drawing.Point(99, 20)
         Me.TbxWidthNFG.Name = "TbxWidthNFG"
         Me.TbxWidthNFG.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Optimistic
-        Me.TbxWidthNFG.Properties.Mask.EditMask = "[0-9]+[\.]?[0-9]+"
+        Me.TbxWidthNFG.Properties.Mask.EditMask = "[0-9]+([\.][0-9]+)?"
         Me.TbxWidthNFG.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxWidthNFG.Properties.Mask.ShowPlaceHolders = False
         Me.TbxWidthNFG.Size = New System.Drawing.Size(51, 20)
