@@ -466,6 +466,9 @@ Public Class CutResultItem
         TbxWidthTM.Text = GetWidth(UCMaterialSize).ToString
 
         If GlobalFunction.GetLength(UCMaterialSize) = "COIL" Then
+            TbxWidthNFG.Enabled = False
+            TbxWidthTM.Enabled = False
+
             LblQtyPcCFG.Visible = False
             LblQtyPcKFG.Visible = False
             LblQtyPcNFG.Visible = False
@@ -871,7 +874,9 @@ Public Class CutResultItem
             'Get Size from Part Code
             LoadPartCodeSize(LuePartCode.Text.Trim)
             'Get Unit Price & Unit Price Type
-            LoadCustPoNoItemDetail(CboCustPoNo.Text.Trim, LuePartCode.GetColumnValue("ITEM").ToString)
+            If LuePartCode.GetColumnValue("ITEM") IsNot Nothing Then
+                LoadCustPoNoItemDetail(CboCustPoNo.Text.Trim, LuePartCode.GetColumnValue("ITEM").ToString)
+            End If
         End If
     End Sub
 
