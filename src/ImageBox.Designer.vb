@@ -59,7 +59,7 @@ Partial Class ImageBox
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.DefaultExt = "*.jpg;*.bmp;*.png;*.gif"
+        Me.OpenFileDialog1.DefaultExt = "jpg"
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         Me.OpenFileDialog1.Filter = "Image File|*.jpg;*.bmp;*.png;*.gif"
         '
