@@ -76,8 +76,9 @@ Public Class ImageBox
     End Property
 
     Public Sub LoadImageFromStream(ByVal DataStream As Object)
-        ' DBNull leaves the current picture unchanged rather than clearing it.
+        ' DBNull clears the current picture.
         If DataStream Is DBNull.Value Then
+            PictureEdit1.Image = Nothing
             Exit Sub
         End If
         ' The stream is left open because GDI+ reads from it for the life of the image.
@@ -134,6 +135,7 @@ Public Class ImageBox
 
 
         g.DrawImage(InputImage, 0, 0, ResizeRatio.Width, ResizeRatio.Height)
+        g.Dispose()
         Return backbuffer
     End Function
 
@@ -142,6 +144,7 @@ Public Class ImageBox
             Dim TempImage As Image
             TempImage = Image.FromFile(OpenFileDialog1.FileName)
             PictureEdit1.Image = ResizeImage(TempImage, LimitSize)
+            If PictureEdit1.Image IsNot TempImage Then TempImage.Dispose()
         End If
     End Sub
 
