@@ -15,6 +15,7 @@ Public Class InputPasswordBox
         Lbl_Prompt.Text = PromptText
         Me.Text = TitleText
         TbxPassword.Text = DefaultText
+        TbxPassword_TextChanged(TbxPassword, System.EventArgs.Empty)
 
         Me.ShowDialog()
 
