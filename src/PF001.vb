@@ -3,6 +3,7 @@ Public Class PF001
 
 
     Private Sub ClearControl()
+        TbxLastItem.Text = ""
         ChkInFlag.Checked = False
         TbxInType.Text = ""
         TbxInDate.Text = ""
