@@ -173,6 +173,8 @@ Partial Public Class PF005
             sqlconn.Close()
         End Try
 
+        If _RecFound Then CheckLevel()
+
     End Sub
 
     '===============================================================================
