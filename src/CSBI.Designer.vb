@@ -706,7 +706,7 @@ Partial Class CSBI
         Me.TbxPONo.Properties.Appearance.BackColor = System.Drawing.Color.Azure
         Me.TbxPONo.Properties.Appearance.Options.UseBackColor = True
         Me.TbxPONo.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.None
-        Me.TbxPONo.Properties.Mask.EditMask = "(LORROZA|BOI)\d\d(0?[1-9]|1[012])\d\d\d"
+        Me.TbxPONo.Properties.Mask.EditMask = "(CSN|BOI)\d\d(0?[1-9]|1[012])\d\d\d"
         Me.TbxPONo.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxPONo.Properties.Mask.ShowPlaceHolders = False
         Me.TbxPONo.Size = New System.Drawing.Size(134, 20)

@@ -205,12 +205,13 @@ Partial Public Class CSPO
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
 
         ' The user is asked to confirm only after the receipt check passes. A query error there is
-        ' shown but does not block the cancel.
+        ' shown and stops the cancel.
         If (MessageBox.Show("Do You Want to Cancel this Data ?", "Action Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes) Then
         Else
             Exit Sub

@@ -223,7 +223,7 @@ Partial Public Class CSPO2
 
     Private Sub GenBookRateType()
         ' Index 1 allows only the Domestic book type and preselects it. Other choices offer two
-        ' types and leave EditValue as it was.
+        ' types and leave EditValue as it was, except that "0" from Domestic becomes "2".
         If RdoUnitPrice.SelectedIndex = 1 Then 'invoice
             Try
 
@@ -256,6 +256,9 @@ Partial Public Class CSPO2
                 LueBOOK_TYPE.Properties.DataSource = DT
                 LueBOOK_TYPE.Properties.DisplayMember = "BOOK_TYPE_NAME"
                 LueBOOK_TYPE.Properties.ValueMember = "BOOK_TYPE"
+                If Convert.ToString(LueBOOK_TYPE.EditValue) = "0" Then
+                    LueBOOK_TYPE.EditValue = "2"
+                End If
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -297,11 +300,13 @@ Partial Public Class CSPO2
                     MonthStr = "Dec"
             End Select
             CboDeliveryDate.Properties.Items.Clear()
-            ' Year needs at least four characters; a shorter one throws here. Month 3 and year
+            ' A year shorter than four characters is used as entered. Month 3 and year
             ' 2024 give Top/Mar/24, Mid/Mar/24 and End/Mar/24.
-            CboDeliveryDate.Properties.Items.Add("Top/" + MonthStr + "/" + TbxShipYear.Text.Substring(2, 2))
-            CboDeliveryDate.Properties.Items.Add("Mid/" + MonthStr + "/" + TbxShipYear.Text.Substring(2, 2))
-            CboDeliveryDate.Properties.Items.Add("End/" + MonthStr + "/" + TbxShipYear.Text.Substring(2, 2))
+            Dim YearStr As String = TbxShipYear.Text
+            If YearStr.Length >= 4 Then YearStr = YearStr.Substring(2, 2)
+            CboDeliveryDate.Properties.Items.Add("Top/" + MonthStr + "/" + YearStr)
+            CboDeliveryDate.Properties.Items.Add("Mid/" + MonthStr + "/" + YearStr)
+            CboDeliveryDate.Properties.Items.Add("End/" + MonthStr + "/" + YearStr)
         End If
     End Sub
 

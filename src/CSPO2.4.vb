@@ -119,10 +119,10 @@ Partial Public Class CSPO2
     End Sub
 
     ''' <summary>
-    ''' Leaving either PO box clears the form first, so a blank, missing or cancelled PO leaves an
+    ''' Leaving the PO box clears the form first, so a blank, missing or cancelled PO leaves an
     ''' empty screen.
     ''' </summary>
-    Private Sub TbxPONo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxSupplierPO.Leave, TbxPONo.Leave
+    Private Sub TbxPONo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxPONo.Leave
         ClearControl()
         If TbxPONo.Text.Trim = "" Then Exit Sub
 
