@@ -145,6 +145,16 @@ Public Class Part2PurchaseTests
                End Sub)
         Assert.Equal(2, Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count))
         Assert.Equal("T02SUP", Ui.Get(Function() Find(f, "CboSupplierCode").Text))
+        ' A supplier P/O typed into the loaded order stays when its box is left.
+        Ui.Run(Sub() Type(f, "TbxSupplierPO", "T02SPO1"))
+        Assert.Equal("T02SPO1", Ui.Get(Function() Find(f, "TbxSupplierPO").Text))
+        Assert.Equal(2, Ui.Get(Function() DirectCast(Field(f, "DataTable1"), DataTable).Rows.Count))
+        ' A two-digit ship year gives the delivery periods of that year.
+        Ui.Run(Sub()
+                   Type(f, "TbxShipmonth", "1")
+                   Type(f, "TbxShipYear", "27")
+               End Sub)
+        Assert.Equal("Top/Jan/27", Ui.Get(Function() CStr(DirectCast(Find(f, "CboDeliveryDate"), DevExpress.XtraEditors.ComboBoxEdit).Properties.Items(0))))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
@@ -482,6 +492,18 @@ Public Class Part2PurchaseTests
         Ui.MessageAnswer = DialogResult.OK
         Assert.Contains("Data Cancel Completed.", Messages())
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_BOOK_PO WHERE BOOK_PO = 'T02PO1'")))
+        ' With the book amount left blank, 90 percent of the amount is booked.
+        Ui.Run(Sub()
+                   Type(f, "TbxPONo", "T02PO1")
+                   Type(f, "TbxPaymentMonth", "1")
+                   Type(f, "TbxPaymentYear", "2027")
+                   Type(f, "CboType", "USD")
+                   Type(f, "TbxAmount", "10000")
+                   Type(f, "TbxBookNo", "T02BK1")
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal(9000D, CDec(Sql("SELECT BOOK_AMOUNT FROM CS_BOOK_PO WHERE BOOK_PO = 'T02PO1'")))
         Ui.Run(Sub() f.Close())
         Cleanup()
     End Sub
