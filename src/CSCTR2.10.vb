@@ -61,7 +61,9 @@ Partial Public Class CSCTR2
                 ' The image is stored as GIF bytes in the row. A new stream is made for each row,
                 ' so one row's image never carries into the next.
                 result2dbar.Save(tmpStream, Drawing.Imaging.ImageFormat.Gif)
+                result2dbar.Dispose()
                 myRpt.DataSet1.Tables(0).Rows(i).Item("barcode2d") = tmpStream.ToArray()
+                tmpStream.Dispose()
 
             Next
             ' The preview opens without blocking, unlike ShowPreviewDialog in the plain label

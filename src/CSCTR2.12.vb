@@ -73,7 +73,7 @@ Partial Public Class CSCTR2
                     ' The following cut is every row whose CUT_L is one higher and whose CUT_W and
                     ' WIDTH match. Its W1 takes this W2. The value goes straight into the DataRow,
                     ' so no W1_C mark is set for that row here.
-                    For Each row As DataRow In DataTable4.Rows
+                    For Each row As DataRow In DataTable4.Select()
                         If row("CUT_L") = Val(drv("CUT_L")) + 1 And row("CUT_W") = drv("CUT_W") And row("WIDTH") = drv("WIDTH") Then
                             row("W1") = drv("W2")
                             DataTable4.AcceptChanges()
@@ -155,7 +155,7 @@ Partial Public Class CSCTR2
                     Dim drv As DataRow = DataTable4.Rows(BandedGridView1.GetDataSourceRowIndex(e.RowHandle))
                     Dim drv1 As DataRow = DataTable4.Rows(BandedGridView1.GetDataSourceRowIndex(e.RowHandle + 1))
 
-                    For Each row As DataRow In DataTable4.Rows
+                    For Each row As DataRow In DataTable4.Select()
                         ' Same matching as W2: next CUT_L with the same CUT_W and WIDTH. T2
                         ' becomes that row's T1.
                         If row("CUT_L") = Val(drv("CUT_L")) + 1 And row("CUT_W") = drv("CUT_W") And row("WIDTH") = drv("WIDTH") Then
@@ -436,7 +436,7 @@ Partial Public Class CSCTR2
             ' empty entry is not copied, so clearing it leaves the values already copied to the
             ' other widths.
             If Val(e.Value) <> 0 And Val(drv("CUT_W").ToString) = 1 Then
-                For Each row As DataRow In DataTable4.Rows
+                For Each row As DataRow In DataTable4.Select()
                     If row("CUT_L").ToString = cut_l Then
                         row("L1") = e.Value
                         DataTable4.AcceptChanges()
@@ -455,11 +455,11 @@ Partial Public Class CSCTR2
                 drv = DataTable4.Rows(BandedGridView1.GetDataSourceRowIndex(e.RowHandle))
             End If
 
-            Dim cut_l As Integer = drv("CUT_L").ToString
+            Dim cut_l As String = drv("CUT_L").ToString
 
             ' Same rule as L1: a nonzero OD on a CUT_W 1 row goes to every row of that CUT_L.
             If Val(e.Value) <> 0 And Val(drv("CUT_W").ToString) = 1 Then
-                For Each row As DataRow In DataTable4.Rows
+                For Each row As DataRow In DataTable4.Select()
                     If row("CUT_L").ToString = cut_l Then
                         row("OD") = e.Value
                         DataTable4.AcceptChanges()

@@ -413,7 +413,7 @@ Partial Public Class CSCTR2
             rawID = DT.Item("CUT_L").ToString
             ' An OD of zero or of non-numeric text is not copied to the other rows.
             If Val(e.Value) <> 0 Then
-                For Each s As DataRow In DataTable5.Rows
+                For Each s As DataRow In DataTable5.Select()
                     If s.Item("CUT_L").ToString = rawID Then
                         s.Item("OD") = e.Value
                         ' AcceptChanges commits every pending change in DataTable5, not only this

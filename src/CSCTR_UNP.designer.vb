@@ -1575,7 +1575,7 @@ Partial Class CSCTR_UNP
         '
         Me.ResSize_DEF.AutoHeight = False
         Me.ResSize_DEF.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Optimistic
-        Me.ResSize_DEF.Mask.EditMask = "\d+(\.\d{1,3})X\d+(\.\d{1,2})?X((\d+(\.\d{1,2})?)(/\d+(\.\d{1,2})?)?|(COIL))"
+        Me.ResSize_DEF.Mask.EditMask = "\d+(\.\d{1,3})?X\d+(\.\d{1,2})?X((\d+(\.\d{1,2})?)(/\d+(\.\d{1,2})?)?|(COIL))"
         Me.ResSize_DEF.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.ResSize_DEF.Mask.ShowPlaceHolders = False
         Me.ResSize_DEF.Name = "ResSize_DEF"

@@ -464,13 +464,13 @@ Partial Public Class CSCTR_UNP2
             Else
                 row1 = DataTable4.Rows.Item(BandedGridView1.GetDataSourceRowIndex(e.RowHandle))
             End If
-            Dim cutL As Integer = row1("CUT_L").ToString
+            Dim cutL As String = row1("CUT_L").ToString
             ' Outer diameter follows the same rule as L1: entered on CUT_W 1, then copied to every
             ' row sharing its CUT_L.
             If Val(e.Value) <> 0 And Val(row1("CUT_W").ToString) = 1 Then
                 Dim x As System.Data.DataRow
                 For Each x In DataTable4.Select()
-                    If CDbl(x("CUT_L").ToString) = cutL Then
+                    If x("CUT_L").ToString = cutL Then
                         x("OD") = e.Value
                         DataTable4.AcceptChanges()
                     End If

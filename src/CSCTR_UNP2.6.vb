@@ -170,6 +170,19 @@ Partial Public Class CSCTR_UNP2
                 sqlAdapter.SelectCommand = sqlconn.CreateCommand
                 sqlAdapter.SelectCommand.CommandType = CommandType.StoredProcedure
                 sqlAdapter.SelectCommand.CommandText = "CS_CUTTING_RESULT_LOAD_INSPECTION_SHEET"
+                TbxMicrometerSheet.Text = ""
+                TbxVernierSheet.Text = ""
+                TbxDialGuageSheet.Text = ""
+                TbxOtherSheet.Text = ""
+                TbxInspectionSheetUserID.Text = ""
+                ChkFilmColor.Checked = False
+                ChkNoFilm.Checked = False
+                ChkExBeside.Checked = False
+                ChkExOnFire.Checked = False
+                ChkBottomMelt.Checked = False
+                ChkTopMelt.Checked = False
+                TbxFilmColor.Text = ""
+                tbxLengthMc.Text = ""
                 sqlAdapter.SelectCommand.Parameters.AddWithValue("@ORDER_SHEET_NO", OrderSheetNo)
                 sqlAdapter.SelectCommand.Parameters.AddWithValue("@JOB_NO", JobNo)
 
@@ -289,7 +302,7 @@ Partial Public Class CSCTR_UNP2
                     BtnSave.Enabled = True
                 Else
                     ' Pallet numbers starting with "TM" are accepted without a recorded check.
-                    If TbxPalleteNo.Text.Substring(0, 2) = "TM" Then
+                    If TbxPalleteNo.Text.StartsWith("TM", StringComparison.Ordinal) Then
                         lblCuttingMatCheckResult.Text = "OK"
                         lblCuttingMatCheckResult.BackColor = Color.Green
                         TbxMatNoCheck.Visible = False

@@ -158,10 +158,9 @@ Partial Public Class CSCTR_UNP2
     Private Sub CheckEdit1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckEdit1.CheckedChanged
         If CheckEdit1.Checked Then
             TbxScrapReturnNo.Enabled = True
-            ' Substring throws if the order sheet text is shorter than two characters. For
-            ' example, OS1234567 with job 3 gives RTN1234567-3. Replace changes every "OS" or "BS"
-            ' in the text, not only the prefix.
-            If TbxOrderSheetNo.Text.Trim.Substring(0, 2) = "OS" Then
+            ' For example, OS1234567 with job 3 gives RTN1234567-3. Replace changes every "OS" or
+            ' "BS" in the text, not only the prefix.
+            If TbxOrderSheetNo.Text.Trim.StartsWith("OS") Then
                 TbxScrapReturnNo.Text = TbxOrderSheetNo.Text.Trim.Replace("OS", "RTN") & "-" & CboJobNo.Text.Trim
             Else
                 TbxScrapReturnNo.Text = TbxOrderSheetNo.Text.Trim.Replace("BS", "RTN") & "-" & CboJobNo.Text.Trim
@@ -439,6 +438,7 @@ Partial Public Class CSCTR_UNP2
 
                     PartImg = bcenc.EncodeImage(IIf(strQRCode = "", " ", strQRCode), bcopt)
                     PartImg.Save(MMS, ImageFormat.Gif)
+                    PartImg.Dispose()
                     rpt.DataSet1.Tables(0).Rows(iRow).Item("barcode2d") = MMS.ToArray()
                 Next
 
@@ -513,6 +513,7 @@ Partial Public Class CSCTR_UNP2
 
                 PartImg = bcenc.EncodeImage(IIf(strQRCode = "", " ", strQRCode), bcopt)
                 PartImg.Save(MMS, ImageFormat.Gif)
+                PartImg.Dispose()
                 rpt.DataSet1.Tables(0).Rows(iRow).Item("barcode2d") = MMS.ToArray()
             Next
 

@@ -243,9 +243,9 @@ Partial Public Class CSPAR2
     Private Sub TbxBarcode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TbxBarcode.KeyDown
         If e.KeyCode = Keys.Enter Then
             If TbxBarcode.Text.Trim <> "" Then
-                ' The barcode must have at least nine characters. The first nine, upper-cased, are
-                ' taken as the order sheet number.
-                TbxOrderSheetNo.Text = TbxBarcode.Text.Substring(0, 9).ToUpper
+                ' The first nine characters, upper-cased, are taken as the order sheet number; a
+                ' shorter barcode is taken whole.
+                TbxOrderSheetNo.Text = TbxBarcode.Text.Substring(0, Math.Min(9, TbxBarcode.Text.Length)).ToUpper
 
                 ClearControl()
                 CboJobNo.Text = ""
@@ -397,6 +397,7 @@ Partial Public Class CSPAR2
 
                 Dim ms As New System.IO.MemoryStream()
                 bm.Save(ms, System.Drawing.Imaging.ImageFormat.Gif)
+                bm.Dispose()
 
                 objRpt.DataSet1.Tables(0).Rows(i).Item("barcode2d") = ms.ToArray
 
