@@ -134,7 +134,7 @@ Public Class Part56ResultTests
     End Function
 
     Private Shared Sub RemoveRows()
-        Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T05%' OR PACK_NO LIKE '%T050001%'")
+        Sql("DELETE FROM CS_COIL_DETAIL WHERE PACK_NO LIKE 'T05%' OR PACK_NO LIKE '%T050001%' OR COIL_NO LIKE 'T05%'")
         Sql("DELETE FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' OR PACK_NO LIKE 'T05%'")
         Sql("DELETE FROM CS_SCRAP WHERE PROCESS_NO LIKE '" & OS & "%'")
         Sql("DELETE FROM CS_TEMP_MATERIAL WHERE ORDER_SHEET_NO = '" & OS & "'")
@@ -294,6 +294,27 @@ Public Class Part56ResultTests
             Assert.Equal(DBNull.Value, Sql("SELECT IN_FLAG FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'"))
         Finally
             Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' A coil job of two packs of two coils each: on loading, each pack's coil detail lists both its
+    ' coils with their weights.
+    <Fact>
+    Public Sub CSCTR2_CoilDetailOfEachPackListsItsCoils()
+        UseDatabase()
+        MakeCuttingJob()
+        Sql("UPDATE CS_CUTTING_ORDER_ITEM SET SIZE = '1.0X100XCOIL' WHERE ORDER_SHEET_NO = '" & OS & "'")
+        Sql("INSERT INTO CS_COIL_DETAIL (PACK_NO, COIL_NO, SIZE, QTY, WT) VALUES ('T05P1', 'T05P1-1', '1.0X100XCOIL', 1, 50), " &
+            "('T05P1', 'T05P1-2', '1.0X100XCOIL', 1, 50), ('T05TM2', 'T05TM2-1', '1.0X100XCOIL', 1, 40), ('T05TM2', 'T05TM2-2', '1.0X100XCOIL', 1, 60)")
+        Dim f = OpenCuttingJob()
+        Try
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Dim detail = Function(pack As String) Ui.Get(Function() dt.Select("PACK_NO = '" & pack & "'")(0)("COIL_DETAIL").ToString)
+            Assert.Matches("^T05P1-1-2 = 50(\.0+)?$", detail("T05P1"))
+            Assert.Matches("^T05TM2-1.* = 40(\.0+)?,T05TM2-2 = 60(\.0+)?$", detail("T05TM2"))
+        Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
         End Try
@@ -612,6 +633,45 @@ Public Class Part56ResultTests
             Assert.Equal(1000D, CDec(Sql("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T05MC1'")))
         Finally
             Ui.MessageAnswer = DialogResult.OK
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Unplanned result: the coils given in a finish goods pack and in the coil that remains are saved,
+    ' each with its own number and weight.
+    <Fact>
+    Public Sub CSCTR_UNP2_CoilsOfPacksSaved()
+        UseDatabase()
+        MakeCuttingJob()
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSCTR_UNP2)("NavCSCTR_UNP2")
+        Try
+            Ui.Run(Sub() ScanUnplannedCoil(f))
+            ClearMessages()
+            Ui.Run(Sub()
+                       AppendRow(f, "GridControl_FG", "CUST_CODE", "T05C", "PART_CODE", "T05PART", "CUST_PO_NO", "T05CPO", "SIZE", "1.0X100XCOIL",
+                                 "ACTUAL_PC", 2, "ACTUAL_WT", 300, "ST_AREA", "T05A", "TOTAL_QTY", 2, "TOTAL_WT", 300)
+                       AppendRow(f, "GridControl_MAT", "CUST_CODE", "T05C", "SIZE", "1.0X100XCOIL", "QTY", 2, "WT", 60, "ST_AREA", "T05A")
+                       Dim fg = DirectCast(Member(f, "DataTable_FG"), DataTable).Rows(0)("PACK_NO")
+                       Dim remain = DirectCast(Member(f, "DataTable_RemainMat"), DataTable).Rows(0)("PALLETE_NO")
+                       For Each c In {New Object() {"DataTable2", fg, "T05G1", 100}, New Object() {"DataTable2", fg, "T05G2", 200},
+                                      New Object() {"DataTable1", remain, "T05K1", 25}, New Object() {"DataTable1", remain, "T05K2", 35}}
+                           Dim coils = DirectCast(Member(f, CStr(c(0))), DataTable)
+                           Dim cr = coils.NewRow()
+                           cr("PACK_NO") = c(1) : cr("COIL_NO") = c(2) : cr("SIZE") = "1.0X100XCOIL" : cr("COIL_QTY") = 1 : cr("COIL_WT") = c(3)
+                           coils.Rows.Add(cr)
+                       Next
+                       Find(f, "TbxScrap").Text = "SCRT050001-1"
+                       Find(f, "TbxScrapWg").Text = "10"
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(4, CInt(Sql("SELECT COUNT(*) FROM CS_COIL_DETAIL WHERE COIL_NO LIKE 'T05%'")))
+            For Each c In {New Object() {"T05G1", 100D}, New Object() {"T05G2", 200D}, New Object() {"T05K1", 25D}, New Object() {"T05K2", 35D}}
+                Assert.Equal(CDec(c(1)), CDec(Sql("SELECT WT FROM CS_COIL_DETAIL WHERE COIL_NO = '" & CStr(c(0)) & "'")))
+            Next
+        Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
         End Try
