@@ -302,7 +302,7 @@ Partial Public Class CSCTO
     End Sub
 
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
-        If GridView2.FocusedRowHandle <> -999999 Then
+        If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' GetDataSourceRowIndex maps the view's row handle to the DataTable index, so the
             ' right row is updated even when the grid is sorted or filtered.
             Dim row As Object = Me.DataTable_Packing.Rows(Me.GridView2.GetDataSourceRowIndex(Me.GridView2.FocusedRowHandle))

@@ -46,7 +46,7 @@ Partial Public Class CSCTR_S
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' GetDataSourceRowIndex maps the grid handle to the DataTable row, which can differ
             ' from the grid position when the view is sorted or filtered.
             DataTable_Packing.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Delete()
@@ -104,7 +104,7 @@ Partial Public Class CSCTR_S
     ''' </summary>
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused = True Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GTbxPackNo.Text = GridView1.GetFocusedRowCellValue("PACK_NO").ToString
                 GTbxMatSpec.Text = GridView1.GetFocusedRowCellValue("MAT_SPEC").ToString
                 GTbxMatCode.Text = GridView1.GetFocusedRowCellValue("MAT_CODE").ToString
@@ -135,7 +135,7 @@ Partial Public Class CSCTR_S
 
         Dim ChkRowPos As Integer = GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)
 
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' ITEM is not assigned here, so an edited line keeps its number.
             With DataTable_Packing.Rows(ChkRowPos)
                 .Item("PACK_NO") = IIf(GTbxPackNo.Text.Trim = "", DBNull.Value, GTbxPackNo.Text.Trim)

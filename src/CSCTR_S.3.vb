@@ -3,8 +3,8 @@ Partial Public Class CSCTR_S
     Inherits System.Windows.Forms.Form
 
     Private Sub BtnDelDefect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelDefect.Click
-        ' -999999 is the grid's invalid row handle, meaning no row is focused.
-        If GridView2.FocusedRowHandle <> -999999 Then
+        ' InvalidRowHandle is the grid's invalid row handle, meaning no row is focused.
+        If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The focused row handle is mapped back to a DataTable index because a sorted or
             ' filtered view gives handles that differ from table positions.
             DataTable_Defect.Rows(GridView2.GetDataSourceRowIndex(GridView2.FocusedRowHandle)).Delete()
@@ -58,7 +58,7 @@ Partial Public Class CSCTR_S
 
     Private Sub GridView2_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView2.FocusedRowChanged
         If GridControl2.IsFocused Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GTbxPackNoD.Text = GridView2.GetFocusedRowCellValue("PACK_NO").ToString
                 GTbxMatSpecD.Text = GridView2.GetFocusedRowCellValue("MAT_SPEC").ToString
                 GTbxMatCodeD.Text = GridView2.GetFocusedRowCellValue("MAT_CODE").ToString
@@ -87,7 +87,7 @@ Partial Public Class CSCTR_S
 
     Private Sub BtnUpdateRowDefect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRowDefect.Click
         If RowValidatedDefect() Then
-            If GridView2.FocusedRowHandle <> -999999 Then
+            If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 With DataTable_Defect.Rows(GridView2.GetDataSourceRowIndex(GridView2.FocusedRowHandle))
                     ' Blank boxes are stored as DBNull so the row holds null instead of an empty
                     ' string.

@@ -315,7 +315,7 @@ Partial Public Class CSCTR_S
     ''' focus. Qty and Wt are not checked for being numbers here.
     ''' </summary>
     Private Function RowValidated() As Boolean
-        If GTbxPackNo.Text = "" Then
+        If GTbxPackNo.Text.Trim = "" Then
             MsgBox("Please Fill [Pack No] before Add.")
             GTbxPackNo.Focus()
             Return False
@@ -340,17 +340,17 @@ Partial Public Class CSCTR_S
             GTbxPartCode.Focus()
             Return False
         End If
-        If GTbxQty.Text = "" Then
+        If GTbxQty.Text.Trim = "" Then
             MsgBox("Please Fill [Qty] before Add.")
             GTbxQty.Focus()
             Return False
         End If
-        If GTbxWt.Text = "" Then
+        If GTbxWt.Text.Trim = "" Then
             MsgBox("Please Fill [Wt] before Add.")
             GTbxWt.Focus()
             Return False
         End If
-        If GTbxSTArea.Text = "" Then
+        If GTbxSTArea.Text.Trim = "" Then
             MsgBox("Please Fill [Stock Area] before Add.")
             GTbxSTArea.Focus()
             Return False

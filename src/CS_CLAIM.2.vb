@@ -51,9 +51,9 @@ Partial Public Class CS_CLAIM
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
         Dim rows As DataRow
-        ' -999999 is the grid's invalid row handle. It means no row is focused, so there is
+        ' InvalidRowHandle is the grid's invalid row handle. It means no row is focused, so there is
         ' nothing to delete.
-        If GridView1.FocusedRowHandle = -999999 Then Return
+        If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Return
         ' Grid row handles follow the view's sorting and grouping. GetDataSourceRowIndex converts
         ' the handle to the matching DataTable1 row.
         rows = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
@@ -139,7 +139,7 @@ Partial Public Class CS_CLAIM
         ' The same focus guard applies here. Adding or removing rows moves the focused row without
         ' the user touching the grid.
         If GridControl1.IsFocused = True Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GTbxOldPack.Text = GridView1.GetFocusedRowCellValue("OLD_PACK").ToString
                 GTbxMatCode.Text = GridView1.GetFocusedRowCellValue("MAT_CODE").ToString
                 GTbxMatSpec.Text = GridView1.GetFocusedRowCellValue("MAT_SPEC").ToString
@@ -174,7 +174,7 @@ Partial Public Class CS_CLAIM
         End If
         ' This check comes after validation, so an input error is still reported even when no row
         ' is selected.
-        If GridView1.FocusedRowHandle = -999999 Then Exit Sub
+        If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
 
         ' The handle is converted to the DataTable1 index because sorting the grid changes handles
         ' but not table positions.

@@ -457,7 +457,9 @@ Public Class RerollResultItem
         ' price.
         If LuePartCode.Text.Trim = "" Then Exit Sub
 
-        LoadCustPoNoItemDetail(CboCustPoNo.Text.Trim, LuePartCode.GetColumnValue("ITEM").ToString)
+        If LuePartCode.GetColumnValue("ITEM") IsNot Nothing Then
+            LoadCustPoNoItemDetail(CboCustPoNo.Text.Trim, LuePartCode.GetColumnValue("ITEM").ToString)
+        End If
     End Sub
 
     Private Sub TbxLengthCFG_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxLengthCFG.EditValueChanged

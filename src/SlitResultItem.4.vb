@@ -211,7 +211,9 @@ Partial Public Class SlitResultItem
         ' The size must be loaded first, because the two weight lines below take the width from
         ' TbxSizeCFG.
         LoadPartCodeSize(LuePartCode.Text.Trim)
-        LoadCustPoNoItemDetail(CboCustPoNo.Text.Trim, LuePartCode.GetColumnValue("ITEM").ToString)
+        If LuePartCode.GetColumnValue("ITEM") IsNot Nothing Then
+            LoadCustPoNoItemDetail(CboCustPoNo.Text.Trim, LuePartCode.GetColumnValue("ITEM").ToString)
+        End If
         ' Weight is the slit weight per coil times the pieces. Example: 250.5 per coil × 4 pieces
         ' = 1002. Val turns non-numeric text into 0, so an empty piece count gives 0.
         TbxGainWtCFG.EditValue = Convert.ToDouble(CalSlitedWtPerCoil(GetWidth(TbxSizeCFG.Text.Trim))) * Val(TbxGainPcCFG.EditValue)

@@ -809,7 +809,7 @@ Partial Class SlitResultItem
         Me.TbxWidthNFG.Location = New System.Drawing.Point(98, 20)
         Me.TbxWidthNFG.Name = "TbxWidthNFG"
         Me.TbxWidthNFG.Properties.Mask.AutoComplete = DevExpress.XtraEditors.Mask.AutoCompleteType.Strong
-        Me.TbxWidthNFG.Properties.Mask.EditMask = "[0-9]+[\.]?[0-9]+"
+        Me.TbxWidthNFG.Properties.Mask.EditMask = "[0-9]+([\.][0-9]+)?"
         Me.TbxWidthNFG.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxWidthNFG.Properties.Mask.ShowPlaceHolders = False
         Me.TbxWidthNFG.Size = New System.Drawing.Size(86, 20)
