@@ -178,6 +178,33 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
+    ' Cutting order: a slit item whose pieces all go to stock (none delivered) is set in packs; its
+    ' keep packs share the pieces.
+    <Fact>
+    Public Sub CSCTO_SetPackOfItemAllKeptToStock()
+        Connect()
+        CleanUp()
+        Try
+            AddCoil()
+            Sql("INSERT INTO CS_ORDER_SHEET (ORDER_SHEET_NO, JOB_NO, JOB_TYPE, CUST_CODE, PALLETE_NO, USE_PC, USE_WT) VALUES ('T04OS2', '1', '1', 'T04C', 'T04COIL', 1, 5000)")
+            Sql("INSERT INTO CS_ORDER_SHEET_SLIT_ITEM (ORDER_SHEET_NO, JOB_NO, ITEM, RESULT_TYPE, TEMP_MAT_NO, SIZE, GAIN_PC, GAIN_WT, DELI_PC, DELI_WT) " & _
+                "VALUES ('T04OS2', '1', 1, 'CFG', 'T04TM1', '1.0X600XCOIL', 10, 2400, 0, 0)")
+            Dim kept As Integer() = Nothing
+            Dim msgs = WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f)
+                TypeIn(f, "TbxOrderSheetNo", "T04OS2", True)
+                TypeIn(f, "CboJobNo", "1", True)
+                CallByName(Field(f, "SpnPack"), "EditValue", CallType.Let, 1)
+                CallByName(Field(f, "SpnKeepPack"), "EditValue", CallType.Let, 2)
+                Click(f, "BtnSetPack")
+                kept = DirectCast(Field(f, "DataTable_Packing"), DataTable).Select("RESULT_TYPE = 'Keep to Stock'").Select(Function(r) CInt(r("QTY"))).ToArray()
+            End Sub)
+            Assert.Empty(msgs)
+            Assert.Equal({5, 5}, kept)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
     ' The text the report viewer of a ReportViewerMini shows (the report and its parameters).
     Private Shared Function Viewer(f As Form, mini As String) As String
         Return DirectCast(Field(f, mini), Control).Controls.Find("CrystalReportViewer1", True)(0).Text

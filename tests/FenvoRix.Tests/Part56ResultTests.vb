@@ -964,8 +964,9 @@ Public Class Part56ResultTests
         End Try
     End Sub
 
-    ' Older cutting result with a short pack: Make Defect makes the defect pack, the scrap piece is kept,
-    ' and picking the defect moves part of its weight to the scrap (the two must add up as before).
+    ' Older cutting result with a short pack: a pack given its weight but no quantity is refused first;
+    ' Make Defect makes the defect pack, the scrap piece is kept, and picking the defect moves part of
+    ' its weight to the scrap (the two must add up as before).
     <Fact>
     Public Sub CSCTR_DefectSaved_ItsWeightMovedToScrap()
         UseDatabase()
@@ -980,16 +981,21 @@ Public Class Part56ResultTests
             Ui.Run(Sub()
                        TypeJob(f, "1", "GridControl2")
                        Dim r = DirectCast(Member(f, "DataTable_Packing"), DataTable).Rows(0)
-                       r("ST_AREA") = "T05A" : r("ACTUAL_PC") = 1 : r("ACTUAL_WT") = 50
+                       r("ST_AREA") = "T05A" : r("ACTUAL_PC") = DBNull.Value : r("ACTUAL_WT") = 50
+                       Click(f, "BtnSave")
+                       r("ACTUAL_PC") = 1
                        Click(f, "BtnMakeDefect")
                        Find(f, "TbxScrap").Text = "SCRT050001-1"
                        Find(f, "TbxScrapWg").Text = "10"
                        Find(f, "TbxScrapKGs").Text = "5"
                        Click(f, "BtnSave")
                    End Sub)
+            Assert.StartsWith("Qty can not be zero.|", Messages())
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND WH_CODE = '01C3'")))
             Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
+            ' The job's scrap is scrap kg, top end and scrap piece added up: 5 + 0 + 10.
+            Assert.Equal(15D, CDec(Sql("SELECT TSCRAP_WT FROM CS_CUTTING_ORDER WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '1'")))
 
             ClearMessages()
             Ui.Run(Sub()
