@@ -355,19 +355,19 @@ Partial Public Class CSP01
     ''' Checks one coil row before it is added; the first failing field gets focus.
     ''' </summary>
     Private Function RowValidated() As Boolean
-        ' Unlike ValidatedSave, these checks do not trim, so a field holding only spaces passes.
+        ' Only Sheet and Net Wt are trimmed here, so another field holding only spaces passes.
         If GTbxCoilNo.Text = "" Then
             MsgBox("Please Fill [Coil No.] before Add.")
             GTbxCoilNo.Focus()
             Return False
         End If
-        If GTbxSheet.Text = "" Then
+        If GTbxSheet.Text.Trim = "" Then
             MsgBox("Please Fill [Sheet] before Add.")
             GTbxSheet.Focus()
             Return False
         End If
 
-        If GTbxNetWT.Text = "" Then
+        If GTbxNetWT.Text.Trim = "" Then
             MsgBox("Please Fill [Net Wt] before Add.")
             GTbxNetWT.Focus()
             Return False

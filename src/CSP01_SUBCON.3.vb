@@ -21,6 +21,7 @@ Partial Public Class CSP01_SUBCON
             Exit Sub 'validate textbox not pass
         End If
         Dim strPrevInNo As String = TbxInNo.Text
+        Dim saved As Boolean = False
         Try
             Dim sqlcmdMAT As SqlCommand
             Dim sqlcmdRPT_D As SqlCommand
@@ -126,6 +127,7 @@ Partial Public Class CSP01_SUBCON
 
             ' Commit only after every detail and delete call has run without an exception.
             tr.Commit()
+            saved = True
             MsgBox("Data Save Completed.")
 
 
@@ -137,9 +139,11 @@ Partial Public Class CSP01_SUBCON
         Finally
             sqlconn.Close()
         End Try
-        ' Runs whether or not the save succeeded. It reloads from the receipt number now in the
-        ' textbox, which a failed save puts back to its value from before the save.
-        LoadTable(TbxInNo.Text.Trim, CboLotNo.Text.Trim) 'RefreshData
+        ' Reloads only after a successful save, from the receipt number now in the textbox, so
+        ' unsaved rows are kept when the save fails.
+        If saved Then
+            LoadTable(TbxInNo.Text.Trim, CboLotNo.Text.Trim) 'RefreshData
+        End If
     End Sub
 
     Private Sub BtnClear_Click(sender As System.Object, e As System.EventArgs) Handles BtnClear.Click

@@ -30,7 +30,7 @@ Partial Public Class CSP02
                     Return False
                 End If
                 ' ถ้าปีไม่เท่ากับปีที่ตั้งไว้ใน CS_Year Table
-                If aRow("IN_DATE").ToString.Substring(6, 4) <> tbxYear.Text.ToString() Then
+                If aRow("IN_DATE").ToString.Length < 10 OrElse aRow("IN_DATE").ToString.Substring(6, 4) <> tbxYear.Text.ToString() Then
                     MsgBox("Actual In Date is not a Valid Year")
                     Return False
                 End If

@@ -34,7 +34,8 @@ Public Class CSP03_1
         TbxWHCode.Text = "01CC"
         TbxRemark.Text = ""
 
-        ' Cancel stays off until a loaded claim passes CheckIsCancelable.
+        ' Save is on for a new claim. Cancel stays off until a loaded claim passes CheckIsCancelable.
+        BtnSave.Enabled = True
         BtnCancel.Enabled = False
 
     End Sub
@@ -249,6 +250,7 @@ Public Class CSP03_1
                 ' After a save, the process no can only be re-entered after ClearControl, which is
                 ' reached through Clear or Cancel.
                 TbxProcessNo.Enabled = False
+                BtnSave.Enabled = False
                 MsgBox("Save Data Completed.")
             End If
         Catch ex As Exception
@@ -658,7 +660,8 @@ Public Class CSP03_1
                 TbxWHCode.Text = dr("WH_CODE").ToString
                 TbxRemark.Text = dr("REMARK").ToString
 
-                BtnSave.Enabled = True
+                ' A loaded claim is not saved again, since saving always creates a new process no.
+                BtnSave.Enabled = False
                 ValidProcess = True
 
             Else

@@ -244,7 +244,7 @@ Public Class CSP03_2
         ' IsFocused limits this to user navigation. Focus changes caused by code, such as Fill or
         ' Rows.Add, must not overwrite the entry boxes.
         If GridControl1.IsFocused Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GTbxSpec.Text = GridView1.GetFocusedRowCellValue("MAT_SPEC").ToString
                 GTbxMatCode.Text = GridView1.GetFocusedRowCellValue("MAT_CODE").ToString
                 GTbxSize.Text = GridView1.GetFocusedRowCellValue("SIZE").ToString
@@ -265,7 +265,7 @@ Public Class CSP03_2
     End Sub
 
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
-        If RowValidated() AndAlso GridView1.FocusedRowHandle <> -999999 Then
+        If RowValidated() AndAlso GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' ITEM is left unchanged, so the row keeps its position and its future pack number.
             With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
                 .Item("MAT_SPEC") = GTbxSpec.Text.Trim

@@ -136,7 +136,7 @@ Public Class CSP08D
                 Me.TbxTerm.Text = reader1.Item("credit").ToString
                 Me.TbxDueDate.Text = reader1.Item("due_date").ToString
 
-                Me.ChkCPO.Checked = IIf(reader1.Item("consign_flag").ToString = "*", True, False)
+                Me.ChkConsigment.Checked = IIf(reader1.Item("consign_flag").ToString = "*", True, False)
 
                 Me.TbxCustCode.Text = reader1.Item("cust_code").ToString
                 Me.TbxCustName.Text = reader1.Item("cust_name").ToString

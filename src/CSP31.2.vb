@@ -17,9 +17,9 @@ Partial Public Class CSP31
 
             ' VAT is worked out once on the sum of every row's COST, and blank COST cells are
             ' skipped. Rows with RCV_FLAG set still count here, though they are not resent below.
-            ' CboVat must hold a whole number. Example: 35,632.13 at 7 gives 2,494.2491, stored as
-            ' 2,494.25.
-            totalVat = CDec(Math.Round(CDbl(totalAmt) / 100 * CInt(CboVat.Text), 2, MidpointRounding.AwayFromZero))
+            ' The CboVat rate is read with Val, so a decimal rate is kept and an empty one gives no VAT.
+            ' Example: 35,632.13 at 7 gives 2,494.2491, stored as 2,494.25.
+            totalVat = CDec(Math.Round(CDbl(totalAmt) / 100 * Val(CboVat.Text), 2, MidpointRounding.AwayFromZero))
             Try
                 sqlconn.Open()
 
@@ -180,12 +180,12 @@ Partial Public Class CSP31
     Private Sub GridView2_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView2.CellValueChanged
         If e.Column Is GridView2.Columns("NEW_MAT_SPEC") Then
             Dim row As DataRow = Nothing
-            ' For handle -999998 the row comes from the view itself; any other handle is mapped
-            ' through its data source index into DataTable1.
+            ' Every handle is read from the view itself, because deleted rows make handles differ
+            ' from DataTable1 row indexes.
             If e.RowHandle = -999998 Then
                 row = GridView2.GetDataRow(e.RowHandle)
             Else
-                row = DataTable1.Rows(GridView2.GetDataSourceRowIndex(e.RowHandle))
+                row = GridView2.GetDataRow(e.RowHandle)
             End If
 
             Try
@@ -215,7 +215,7 @@ Partial Public Class CSP31
             If e.RowHandle = -999998 Then
                 row = GridView2.GetDataRow(e.RowHandle)
             Else
-                row = DataTable1.Rows(GridView2.GetDataSourceRowIndex(e.RowHandle))
+                row = GridView2.GetDataRow(e.RowHandle)
             End If
             ' A DBNull cell is not Nothing, so it passes this check and becomes an empty code.
             ' NEW_MAT_CODE, not the selector column, is what gets saved.
@@ -230,7 +230,7 @@ Partial Public Class CSP31
             If e.RowHandle = -999998 Then
                 row = GridView2.GetDataRow(e.RowHandle)
             Else
-                row = DataTable1.Rows(GridView2.GetDataSourceRowIndex(e.RowHandle))
+                row = GridView2.GetDataRow(e.RowHandle)
             End If
 
             ' COST uses the same two-place, away-from-zero rounding as the saved line amount, so

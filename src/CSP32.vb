@@ -74,7 +74,7 @@ Public Class CSP32
             ' straight after.
             GridCtr.Tag = "FINDING"
             ' The focus only moves when the search returned something other than this value.
-            If RowToFocus <> -999999 Then
+            If RowToFocus <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GridViewCtr.FocusedRowHandle = RowToFocus
             End If
             GridCtr.Tag = Nothing

@@ -150,7 +150,7 @@ Public Class CSP33
         If GridControl1.IsFocused Then
             ' Only this handler's IsFocused check keeps it from acting on focus changes made by
             ' code, such as a reload or FindGridRow.
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Dim STR_PRCH_NO = GridView1.GetFocusedRowCellValue("PO_NO").ToString
                 TbxApproveBy.Text = GridView1.GetFocusedRowCellValue("APPROVE_NAME").ToString
                 TbxApproveTime.Text = GridView1.GetFocusedRowCellValue("APPROVE_TIME").ToString

@@ -173,7 +173,7 @@ Public Class CSP35
         If Not GridControl1.IsFocused Then
             Exit Sub
         End If
-        If e.FocusedRowHandle = -999999 Then
+        If e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Exit Sub
         End If
 
@@ -226,6 +226,7 @@ Public Class CSP35
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
@@ -241,7 +242,7 @@ Public Class CSP35
     End Sub
 
     Private Sub BtnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnCancel.Click
-        Dim poNo As String = GridView1.GetFocusedRowCellValue("PO_NO").ToString()
+        Dim poNo As String = Convert.ToString(GridView1.GetFocusedRowCellValue("PO_NO"))
         If poNo = "" Then
             Exit Sub
         End If
@@ -257,6 +258,7 @@ Public Class CSP35
             cmdUP.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
