@@ -537,6 +537,7 @@ Public Class Part3ReceivingTests
                    Type(f, "LueLotNo", "1")
                    Find(f, "TbxContractNo").Text = "T03CT"
                    Find(f, "TbxLCNo").Text = "T03LC"
+                   Find(f, "TbxOrderNo").Text = "T03ORD"
                    DirectCast(Find(f, "LueImportType"), DevExpress.XtraEditors.LookUpEdit).EditValue = 903D
                    For Each coil In {"T03COIL1", "T03COIL2"}
                        Find(f, "GTbxCoilNo").Text = coil
@@ -563,6 +564,8 @@ Public Class Part3ReceivingTests
                End Sub)
         Assert.Equal({"Data Save Completed."}, Messages())
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO' AND CANCEL_FLAG IS NULL")))
+        ' The reloaded lot keeps its own order number, so the save after the delete writes it back unchanged.
+        Assert.Equal("T03ORD", Sql("SELECT ORDER_NO FROM CS_MOTHER_COIL WHERE IN_NO = 'T03PO' AND CANCEL_FLAG IS NULL"))
         Assert.Equal(1, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
         Assert.Contains("PoNo = T03PO", Printed(f))
         Ui.Run(Sub() f.Close())
@@ -653,6 +656,8 @@ Public Class Part3ReceivingTests
         Assert.Equal(processNo, Ui.Get(Function() Find(f, "TbxNewPacking").Text))
         Assert.Equal("T03PK1 1X100X200 T03A", Sql("SELECT MAT_NO + ' ' + SIZE + ' ' + ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "' AND IN_NO = '" & processNo & "'"))
         Assert.Equal(60D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "'")))
+        ' A claim of another grade is loaded; once the screen is cleared, a new claim is graded C again.
+        Sql("UPDATE CS_CLAIM SET NEW_GRADE = 'X' WHERE PROCESS_NO = '" & processNo & "'")
         Ui.MessageAnswer = DialogResult.Yes
         Try
             Ui.Run(Sub()
@@ -665,28 +670,35 @@ Public Class Part3ReceivingTests
             Ui.MessageAnswer = DialogResult.OK
         End Try
         Assert.Equal({"Do You Want to Delete this Data ?", "Delete Data Completed."}, Messages())
+        Assert.Equal("C", Ui.Get(Function() Find(f, "CboNewGrade").Text))
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "'"))
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_CLAIM WHERE PROCESS_NO = '" & processNo & "'"))
         Ui.Run(Sub() f.Close())
         CleanUp()
     End Sub
 
-    ' CSP03_3 (old MainMenu): Save opens only on a loaded scrap receipt; saving it again gives a new S process
-    ' and pack with the new weight (a weight above the old one is refused); the new one cancels.
+    ' CSP03_3 (old MainMenu): a delivered pack comes back as scrap under a new S process and pack with the
+    ' new weight (a weight above the old one is refused); the loaded receipt is not saved again; it cancels.
     <Fact>
     Public Sub CSP03_3_ScrapReceivingSavesAndCancels()
         SetUp()
         Sql("INSERT INTO CS_DO (DO_NO, DO_DATE, CUST_CODE, DO_FLAG, DO_TYPE) VALUES ('T03D1', '2031-02-03', 'T03C', '*', '1')")
-        Sql("INSERT INTO CS_SCRAP (PROCESS_NO, PROCESS_TYPE, PROCESS_DATE, DO_NO, DO_DATE, OLD_PACK, OLD_QTY, OLD_WT, QTY, WT, GRADE, CUST_CODE, MAT_CODE, SIZE) " &
-            "VALUES ('T03S1', '5', '2031-02-04', 'T03D1', '2031-02-03', 'T03PK1', 5, 100, 5, 100, 'S', 'T03C', 'T03M', '1X100X200')")
-        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, IN_NO, MAT_CODE, CUST_CODE, T, W, L, SIZE, ST_AREA, WH_CODE, REMAIN_QTY, REMAIN_WT) VALUES ('T03S1', 'T03S1', 'T03M', 'T03C', 1, 100, 200, '1X100X200', 'T03A', '01CC', 5, 100)")
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, CUST_CODE, T, W, L, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', 'T03C', 1, 100, 200, '1X100X200', 5, 100, 0, 0)")
         Dim f = FromMenu(Of FenvoRix.CSP03_3)("NavCSP03_3", oldMenu:=True)
         Messages()
         Ui.Run(Sub()
-                   Type(f, "TbxProcessNo", "T03S1")
+                   Find(f, "TbxDate").Focus()
+                   Find(f, "TbxDate").Text = "04/02/2031"
+                   Type(f, "TbxDONo", "T03D1")
+                   Type(f, "TbxOldPacking", "T03PK1")
+                   Find(f, "TbxNewQty").Text = "5"
+                   Find(f, "TbxSize_Width").Text = "100"
+                   Find(f, "TbxSize_Length").Text = "200"
+                   Find(f, "TbxWHCode").Text = "01CC"
                    Find(f, "TbxNewWt").Text = "120"
                    Click(f, "BtnSave")
                    Find(f, "TbxNewWt").Text = "80"
+                   Click(f, "BtnSave")
                    Click(f, "BtnSave")
                End Sub)
         Assert.Equal({"New Wt Must Less Than or Equal to Wt Qty.", "Save Data Completed."}, Messages())
@@ -698,16 +710,17 @@ Public Class Part3ReceivingTests
             Ui.Run(Sub()
                        Click(f, "BtnClear")
                        Type(f, "TbxProcessNo", processNo)
+                       Click(f, "BtnSave")
                        Click(f, "BtnCancel")
                    End Sub)
         Finally
             Ui.MessageAnswer = DialogResult.OK
         End Try
         Assert.Equal({"Do You Want to Delete this Data ?", "Delete Data Completed."}, Messages())
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_SCRAP WHERE CUST_CODE = 'T03C'")))
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_SCRAP WHERE PROCESS_NO = '" & processNo & "'"))
         Assert.Equal(0D, CDec(Sql("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = '" & processNo & "'")))
         Ui.Run(Sub() f.Close())
-        Sql("DELETE FROM CS_FINISH_GOODS WHERE PACK_NO = 'T03S1'")
         CleanUp()
     End Sub
 
