@@ -424,7 +424,7 @@ Public Class CSSAR
 #End Region
 
     Private Sub TbxPalette_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxPalette.Leave
-        LoadDetailGrid()
+        If TbxPalette.Text <> "" Then LoadDetailGrid()
         ' LoadDetailGrid blanks the box when the pallet is missing, and then the other detail
         ' fields are cleared as well.
         If TbxPalette.Text = "" Then

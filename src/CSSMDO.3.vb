@@ -74,6 +74,7 @@ Partial Public Class CSSMDO
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                res = False
             Finally
                 sqlconn.Close()
             End Try
@@ -335,6 +336,7 @@ Partial Public Class CSSMDO
         GTbxInMC.Text = ""
         GTbxQty.Text = ""
         GTbxWt.Text = ""
+        GtbxWHCode.Text = ""
 
         If GTbxPalleteNo.Text.Trim = "" Then
             GTbxPalleteNo.Text = ""

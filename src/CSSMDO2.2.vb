@@ -139,15 +139,21 @@ Partial Public Class CSSMDO2
             Return False
         End If
 
-        ' CInt needs both credit fields to hold whole-number text within Integer range. Blank text
-        ' throws here, and this method does not catch it.
-        If CInt(TbxCRCreditUsed.Text) > CInt(TbxCRCreditLine.Text) Then
+        ' Credit used and credit line are compared as decimals, without rounding. Empty or
+        ' unreadable credit boxes block the save.
+        Dim CreditUsed As Decimal
+        Dim CreditLine As Decimal
+        If Not Decimal.TryParse(TbxCRCreditUsed.Text, CreditUsed) OrElse Not Decimal.TryParse(TbxCRCreditLine.Text, CreditLine) Then
+            MsgBox("Customer's credit could not be read. Please check [Cust P/O No.] before Save.")
+            TbxCustPoNo.Focus()
+            Return False
+        End If
+        If CreditUsed > CreditLine Then
             MsgBox("Customer's credit is over maximum credit line.")
             Return False
         End If
-        ' A blank D/O number is treated as a new D/O without querying. Otherwise ISDATAEXIST may
-        ' run twice. If both calls fail, the flag stays "" and the expiry-date comparison below is
-        ' skipped.
+        ' A blank D/O number is treated as a new D/O without querying. If the lookup raises an
+        ' error it returns "", and the save is refused.
         Dim ISDATAEXISTFLAG As String = ""
 
         'Check Insert or Update by ถ้ามี D/O NO นี้อยู่ใน Data แล้ว = Update
@@ -156,10 +162,11 @@ Partial Public Class CSSMDO2
 
         If TbxDONo.Text.Trim = "" Then
             ISDATAEXISTFLAG = "A"
-        ElseIf ISDATAEXIST() = "A" Then
-            ISDATAEXISTFLAG = "A"
-        ElseIf ISDATAEXIST() = "U" Then
-            ISDATAEXISTFLAG = "U"
+        Else
+            ISDATAEXISTFLAG = ISDATAEXIST()
+            If ISDATAEXISTFLAG = "" Then
+                Return False
+            End If
         End If
 
         ' The expiry date is compared only for new D/Os. Existing ones still need a non-blank
@@ -253,7 +260,7 @@ Partial Public Class CSSMDO2
                 TbxCRCreditUsed.Text = dr("CREDIT").ToString
                 TbxCRCreditLine.Text = dr("CREDIT_LINE").ToString
 
-                If CInt(TbxCRCreditUsed.Text) > CInt(TbxCRCreditLine.Text) Then
+                If CDec(TbxCRCreditUsed.Text) > CDec(TbxCRCreditLine.Text) Then
                     MsgBox("Customer's credit is over maximum credit line.")
                     TbxCRCreditUsed.Focus()
                     Return Nothing

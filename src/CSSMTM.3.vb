@@ -146,14 +146,15 @@ Partial Public Class CSSMTM
 
         Dim wt_type As String = ""
 
-        ' A blank D/O No. always counts as new. If the lookup fails, ISDATAEXIST returns "",
-        ' wt_type stays blank and the expiry comparison is skipped.
+        ' A blank D/O No. always counts as new. If the lookup fails, ISDATAEXIST returns "" and
+        ' the save is refused.
         If TbxDONo.Text.Trim = "" Then
             wt_type = "A"
-        ElseIf ISDATAEXIST() = "A" Then
-            wt_type = "A"
-        ElseIf ISDATAEXIST() = "U" Then
-            wt_type = "U"
+        Else
+            wt_type = ISDATAEXIST()
+            If wt_type = "" Then
+                Return False
+            End If
         End If
 
         ' Orders with Cust P/O No. SALE-SCRAP skip both credit expiry checks.
@@ -216,6 +217,7 @@ Partial Public Class CSSMTM
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Return False
             Finally
                 sqlconn.Close()
             End Try
