@@ -143,6 +143,30 @@ Public Class Part8DeliveryTests
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG IS NULL AND REMAIN_WT = 500 AND PACK_NO LIKE 'T08P%'")))
     End Sub
 
+    ' CSSMDO keeps the delivery picked in its combo, and a D/O looked up again and saved keeps it too.
+    <Fact>
+    Public Sub CSSMDO_SavesPickedDelivery()
+        Dim f = OpenFrom(Of FenvoRix.CSSMDO)(Menu1(), "NavCSSMDO")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustPoNo", "T08PO1")
+                   Type(f, "GTbxPalleteNo", "T08P001")
+                   Click(f, "BtnAdd")
+                   DirectCast(Find(f, "CboDelivery"), DevExpress.XtraEditors.ComboBoxEdit).SelectedIndex = 1
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Dim doNo = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.Equal("OTHERS", CStr(Sql("SELECT SEND_REM FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
+        Ui.Run(Sub()
+                   ClickOwn(f, "BtnClear")
+                   Type(f, "TbxDONo", doNo)
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Contains("Data Save Completed.", Messages())
+        Assert.Equal("OTHERS", CStr(Sql("SELECT SEND_REM FROM CS_DO WHERE DO_NO = '" & doNo & "'")))
+    End Sub
+
     ' CSSMDO refuses a save without a customer P/O, for a customer on credit without a credit line,
     ' and for one whose credit has expired.
     <Fact>
@@ -790,10 +814,8 @@ Public Class Part8DeliveryTests
         Assert.Equal("*", Sql("SELECT CANCEL_FLAG FROM CS_DO WHERE DO_NO = '" & no & "'"))
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE OUT_FLAG IS NULL AND PACK_NO LIKE 'T08P%'")))
     End Sub
-    ' CSSMDO: a D/O is made from a temporary D/O (number + Enter) and viewed; the temporary D/O cannot be issued twice.
-    <Fact>
-    Public Sub CSSMDO_IssuesTemporaryDoOnceAndViewsIt()
-        Dim temp As String
+    ' A temporary D/O of customer T08C holding the given packs, items numbered from 1.
+    Private Shared Function MakeTempDo(ParamArray packs As String()) As String
         Using conn As New SqlConnection(ConnText)
             conn.Open()
             Dim h As New SqlCommand("CS_DO_TEMP_HEADER", conn) With {.CommandType = CommandType.StoredProcedure}
@@ -803,16 +825,48 @@ Public Class Part8DeliveryTests
             h.Parameters.AddWithValue("@P_USER_ID", "T08USER")
             h.Parameters.Add("@P_OUT_DO_NO", SqlDbType.VarChar, 255).Direction = ParameterDirection.Output
             h.ExecuteNonQuery()
-            temp = CStr(h.Parameters("@P_OUT_DO_NO").Value)
-            For Each p In {"T08P001", "T08P002"}
+            Dim temp = CStr(h.Parameters("@P_OUT_DO_NO").Value)
+            For i = 0 To packs.Length - 1
                 Dim d As New SqlCommand("CS_DO_TEMP_DETAIL", conn) With {.CommandType = CommandType.StoredProcedure}
                 d.Parameters.AddWithValue("@P_DO_NO", temp)
-                d.Parameters.AddWithValue("@P_ITEM", p.Substring(6))
-                d.Parameters.AddWithValue("@P_PACK_NO", p)
+                d.Parameters.AddWithValue("@P_ITEM", CStr(i + 1))
+                d.Parameters.AddWithValue("@P_PACK_NO", packs(i))
                 d.Parameters.AddWithValue("@P_USER_ID", "T08USER")
                 d.ExecuteNonQuery()
             Next
+            Return temp
         End Using
+    End Function
+
+    ' CSSMDO: a temporary D/O entered while another D/O is on screen is made into a D/O of its own;
+    ' the D/O that was on screen keeps its lines.
+    <Fact>
+    Public Sub CSSMDO_TemporaryDoAfterLoadedDoMakesNewDo()
+        Dim shown = MakeDo("T08P001")
+        Dim temp = MakeTempDo("T08P002")
+        Dim f = OpenFrom(Of FenvoRix.CSSMDO)(Menu1(), "NavCSSMDO")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxDONo", shown)
+                   Dim c = Find(f, "TbxTempDoNo")
+                   c.Focus()
+                   c.Text = temp
+                   GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+                   Find(f, "BtnSave").Focus()
+                   Click(f, "BtnSave")
+               End Sub)
+        Assert.Equal("Data Save Completed.", Messages())
+        Dim no = Ui.Get(Function() Find(f, "TbxDONo").Text)
+        Assert.NotEqual(shown, no)
+        Assert.Equal(no, CStr(Sql("SELECT OUT_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P002'")))
+        Assert.Equal(shown, CStr(Sql("SELECT OUT_NO FROM CS_FINISH_GOODS WHERE PACK_NO = 'T08P001'")))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM CS_DO_ITEM WHERE DO_NO = '" & shown & "'")))
+    End Sub
+
+    ' CSSMDO: a D/O is made from a temporary D/O (number + Enter) and viewed; the temporary D/O cannot be issued twice.
+    <Fact>
+    Public Sub CSSMDO_IssuesTemporaryDoOnceAndViewsIt()
+        Dim temp = MakeTempDo("T08P001", "T08P002")
         Dim f = OpenFrom(Of FenvoRix.CSSMDO)(Menu1(), "NavCSSMDO")
         Messages()
         Dim enter = Sub()

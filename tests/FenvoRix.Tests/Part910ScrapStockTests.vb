@@ -254,6 +254,26 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' A pallet already out is reported as not found, and Add then adds nothing.
+    <Fact>
+    Public Sub CSSA_PalletAlreadyOutIsNotAdded()
+        Connect()
+        Seed()
+        Try
+            Sql("UPDATE CS_FINISH_GOODS SET OUT_FLAG = '*' WHERE PACK_NO = 'T09P1'")
+            Dim added As Integer = -1
+            Dim msgs = WithScreen(Of FenvoRix.CSSA)("NavCSSA", Sub(f)
+                                                                   TypeIn(f, "TbxCustCode", "T09C")
+                                                                   TypeIn(f, "TbxPalette", "T09P1") : Click(f, "SimpleButton6")
+                                                                   added = Rows(f).Rows.Count
+                                                               End Sub)
+            Assert.Contains("This Pallete No. Not Found", msgs)
+            Assert.Equal(0, added)
+        Finally
+            Cleanup()
+        End Try
+    End Sub
+
     ' Saving a scrap sale without a customer is refused.
     <Fact>
     Public Sub CSSA_SaveWithoutCustomerIsRefused()
