@@ -18,9 +18,9 @@ Partial Public Class CSSMDO
                 TbxCRCreditUsed.Text = DS.Item("CREDIT").ToString
                 TbxCRCreditLine.Text = DS.Item("CREDIT_LINE").ToString
 
-                ' CInt throws on empty text, for example from a NULL CREDIT. The Catch below
+                ' CDec throws on empty text, for example from a NULL CREDIT. The Catch below
                 ' reports it, and the 85% shading still runs on the shown values.
-                If CInt(TbxCRCreditUsed.Text) > CInt(TbxCRCreditLine.Text) Then
+                If CDec(TbxCRCreditUsed.Text) > CDec(TbxCRCreditLine.Text) Then
                     MsgBox("Customer's credit is over maximum credit line.")
                     TbxCRCreditUsed.Focus()
                 End If

@@ -100,7 +100,7 @@ Public Class CSSMDO3
                 TbxCRCreditUsed.Text = R.Item("CREDIT").ToString()
                 TbxCRCreditLine.Text = R.Item("CREDIT_LINE").ToString()
                 ' Here an over-limit customer only gets a warning. ValidatedSave blocks the save.
-                If CInt(TbxCRCreditUsed.Text) > CInt(TbxCRCreditLine.Text) Then
+                If CDec(TbxCRCreditUsed.Text) > CDec(TbxCRCreditLine.Text) Then
                     MsgBox("Customer's credit is over maximum credit line.")
                     TbxCRCreditUsed.Focus()
                     ' Exit Function still runs Finally, so the connection is closed.

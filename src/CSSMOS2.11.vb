@@ -47,7 +47,7 @@ Partial Public Class CSSMOS2
                 .Parameters.AddWithValue("@p_REMARK", IIf(Reroll_TbxRemark.Text.Trim = "", DBNull.Value, Reroll_TbxRemark.Text.Trim))
                 .Parameters.AddWithValue("@p_PALLETE_NO", IIf(Reroll_TbxPalleteNo.Text.Trim = "", DBNull.Value, Reroll_TbxPalleteNo.Text.Trim))
                 .Parameters.AddWithValue("@p_USE_PC", IIf(Reroll_TbxUseQty.Text.Trim = "", DBNull.Value, Reroll_TbxUseQty.Text.Trim))
-                .Parameters.AddWithValue("@p_USE_WT", IIf(Reroll_TbxTotalGainWt.Text.Trim = "", DBNull.Value, Reroll_TbxTotalGainWt.Text.Trim))
+                .Parameters.AddWithValue("@p_USE_WT", IIf(Reroll_TbxUseWt.Text.Trim = "", DBNull.Value, Reroll_TbxUseWt.Text.Trim))
                 .Parameters.AddWithValue("@p_USE_L", IIf(Reroll_TbxTotalUseL.Text.Trim = "", DBNull.Value, Reroll_TbxTotalUseL.Text.Trim))
                 .Parameters.AddWithValue("@p_MAT_COST", IIf(Reroll_TbxMatCost.Text.Trim = "", DBNull.Value, Reroll_TbxMatCost.Text.Trim))
                 ' Always sent. EditValue must not be Nothing, or ToString throws and the save ends
