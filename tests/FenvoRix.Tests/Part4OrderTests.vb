@@ -323,6 +323,8 @@ Public Class Part4OrderTests
             Assert.Equal("1", Sql("SELECT JOB_TYPE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
             Assert.Equal(1, Sql("SELECT 1 FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO = @n AND RESULT_TYPE = 'NFG'", "@n", sheet).Rows.Count)
             Assert.Equal(0D, CDec(Sql("SELECT P_REMAIN_QTY FROM CS_MOTHER_COIL WHERE MAT_NO = 'T04COIL'").Rows(0)(0)))
+            ' The job uses the whole coil's weight, whatever its items gain.
+            Assert.Equal("5000", Val(Job(sheet)("USE_WT").ToString()).ToString())
 
             Ui.MessageAnswer = DialogResult.Yes
             Try
@@ -414,7 +416,7 @@ Public Class Part4OrderTests
                 TypeIn(f, "Reroll_TbxUseQty", "1", True)
                 CallByName(Field(f, "RerollResultItem1"), "ResultAs", CallType.Let, "NFG")
             End Sub)
-            Assert.Equal("6", Job(sheet)("JOB_TYPE").ToString())
+            Assert.Equal({"6", "5000"}, {Job(sheet)("JOB_TYPE").ToString(), Val(Job(sheet)("USE_WT").ToString()).ToString()})
             Assert.Equal("NFG", Sql("SELECT RESULT_TYPE FROM CS_ORDER_SHEET_REROLL_ITEM WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
             Assert.Equal(0D, CoilRemainQty())
         Finally
