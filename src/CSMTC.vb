@@ -526,6 +526,7 @@ Public Class CSMTC
                         TbxWt.Text = R2("P_REMAIN_WT").ToString
                     Else
                         MsgBox("This Pallete No. Not Found")
+                        ClearDetailGrid()
                         Exit Sub
                     End If
                 Else

@@ -156,9 +156,9 @@ Partial Public Class CSNCP1
 
     ''' <summary>
     ''' The header is saved first because its output number is the key for every item row. Nothing
-    ''' is committed unless every item call succeeds.
+    ''' is committed unless every item call succeeds. Returns True only after the commit.
     ''' </summary>
-    Private Sub SaveData()
+    Private Function SaveData() As Boolean
         Dim NEW_NCPNO As String = ""
         Dim NCP_TYPE As String = ""
 
@@ -277,13 +277,14 @@ Partial Public Class CSNCP1
             ' The form shows the returned number so the next save updates the same report.
             TbxNCPNO.Text = NEW_NCPNO
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
+            Return True
 
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
             sqlconn.Close()
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Only an enabled row in CS_NCP_USER for the login user enables closing. No row disables the

@@ -319,6 +319,7 @@ Partial Public Class CSNCP1
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+                e.Valid = False
             Finally
                 Me.sqlconn.Close()
             End Try

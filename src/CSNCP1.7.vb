@@ -129,8 +129,7 @@ Partial Public Class CSNCP1
         ' Nothing is written unless ValidateSave passes; LoadDetail then reloads the saved record
         ' into the form.
         If ValidateSave() Then
-            SaveData()
-            LoadDetail()
+            If SaveData() Then LoadDetail()
         End If
     End Sub
 
