@@ -209,6 +209,28 @@ Public Class Part3ReceivingTests
         CleanUp()
     End Sub
 
+    ' CSMT: a coil that is out, looked up after a pallet, is not found and clears the pallet's details,
+    ' so Add cannot put the coil in with the pallet's spec, qty and weight.
+    <Fact>
+    Public Sub CSMT_CoilOutAfterPalletClearsDetails()
+        SetUp()
+        Sql("INSERT INTO CS_FINISH_GOODS (PACK_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT) VALUES ('T03PK1', 'T03M', '1X100X200', 5, 100, 5, 100)")
+        Sql("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, SIZE, IN_QTY, IN_WT, REMAIN_QTY, REMAIN_WT, OUT_FLAG) VALUES ('T03MC1', 'T03M', '1X100XCOIL', 1, 500, 0, 0, '*')")
+        Dim f = FromMenu(Of FenvoRix.CSMT)("NavCSMT")
+        Messages()
+        Ui.Run(Sub()
+                   Type(f, "TbxCustCode", "T03C")
+                   Type(f, "TbxPalette", "T03PK1")
+                   Type(f, "TbxPalette", "T03MC1")
+                   Click(f, "BtnAdd")
+               End Sub)
+        Assert.Equal({"This Pallete No. Not Found", "Please Fill [Pallete No.] before Add."}, Messages())
+        Assert.Equal("", Ui.Get(Function() Find(f, "TbxWt").Text))
+        Assert.Equal(0, Ui.Get(Function() Grid(f, "GridControl1").RowCount))
+        Ui.Run(Sub() f.Close())
+        CleanUp()
+    End Sub
+
     ' CSMTC: two pallets of cut stock are transferred under a new TC number (without the customer the
     ' pallet is refused) and the transfer prints; the (hidden) Cancel button's handler cancels the pallet
     ' of the focused row (it sent the number 22 as the pack before, so nothing came back); the number

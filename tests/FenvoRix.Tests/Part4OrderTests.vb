@@ -796,6 +796,32 @@ Public Class Part4OrderTests
         End Try
     End Sub
 
+    ' Plan: Generate gives the booking of machine, date and shift the job after its highest saved job,
+    ' counted as numbers (jobs 1 to 10 give 11, not 10 again).
+    <Fact>
+    Public Sub CS_PLAN_GenerateBookingJobAfterTenSavedJobs()
+        Connect()
+        CleanUp()
+        Try
+            For saved As Integer = 1 To 10
+                Sql("INSERT INTO CS_PLANNING (ORDER_SHEET_NO, JOB_NO, MC_CODE) VALUES ('20990105-T04MC-D', @j, 'T04MCX')", "@j", saved.ToString())
+            Next
+            Dim booking As String = Nothing, job As String = Nothing
+            WithScreen(Of FenvoRix.CS_PLAN)("NavCSPLAN", Sub(f)
+                TypeIn(f, "CboCutMachine", "T04MC")
+                TypeIn(f, "CboShift", "D")
+                TypeIn(f, "TbxPlanDate", "05/01/2099")
+                Click(f, "BtnGenOrderSheetNo")
+                booking = DirectCast(Field(f, "TbxOrderSheetNoSpecial"), Control).Text
+                job = DirectCast(Field(f, "TbxJobNoSpecial"), Control).Text
+            End Sub)
+            Assert.Equal("20990105-T04MC-D", booking)
+            Assert.Equal("11", job)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
     ' Plan: a cutting order's job and a booked row are added, the booking moved up and both saved in
     ' that order; the job is then refused on another plan of the date and leaves the search.
     <Fact>

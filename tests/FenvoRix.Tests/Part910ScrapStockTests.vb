@@ -771,6 +771,37 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
+    ' Supplier claim: the lines of an NCP saved without a date are saved with the claim, their date left empty.
+    <Fact>
+    Public Sub CSNSC_SavesClaimOfNcpWithoutDate()
+        Connect()
+        Seed()
+        Dim no As String = Nothing
+        Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N5'")
+        Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N5'")
+        Sql("INSERT INTO CS_NCP_HEADER (NCP_NO, NCP_TYPE, CUST_CODE, LINE) VALUES ('T09N5', '1', 'T09C', 'T09L')")
+        Sql("INSERT INTO CS_NCP_ITEM (NCP_NO, ITEM, PACK_NO, COIL_NO, SIZE, QTY, WT, PROBLEM) VALUES ('T09N5', 1, 'T09P1', 'T09C1', '1.2X100X200', 1, 2.5, 'DENT')")
+        Try
+            Dim msgs = WithScreen(Of FenvoRix.CSNSC)("NavCSNSC", Sub(f)
+                                                                     DirectCast(Field(f, "TbxSCFDate"), Control).Text = Today
+                                                                     DirectCast(Field(f, "TbxSearchNCPNo"), Control).Text = "T09N5"
+                                                                     PressEnter(f, "TbxSearchNCPNo")
+                                                                     DirectCast(Field(f, "tbxSupplier"), Control).Text = "T09 SUPPLIER"
+                                                                     TypeIn(f, "tbxAUnitPrice", "100")
+                                                                     Click(f, "BtnSave")
+                                                                     no = DirectCast(Field(f, "TbxSCFNo"), Control).Text
+                                                                 End Sub)
+            Assert.Matches("^SCF\d{7}$", no)
+            Assert.Equal("T09P1 1", Value("SELECT CONCAT(COIL_NO, ' ', NCP_DATE IS NULL) FROM CS_SUPPLIER_CLAIM_ITEM WHERE SCF_NO = @n", "@n", no))
+        Finally
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM_ITEM WHERE NCP_NO = 'T09N5'")
+            Sql("DELETE FROM CS_SUPPLIER_CLAIM WHERE SUPPLIER_NAME = 'T09 SUPPLIER'")
+            Sql("DELETE FROM CS_NCP_ITEM WHERE NCP_NO = 'T09N5'")
+            Sql("DELETE FROM CS_NCP_HEADER WHERE NCP_NO = 'T09N5'")
+            Cleanup()
+        End Try
+    End Sub
+
     ' Plating PO: a coil found by spec and size is added and saved under a new PP number with its line amount,
     ' printed, then cancelled.
     <Fact>
