@@ -894,7 +894,7 @@ Partial Class TALTAFEN06
         Me.TbxGrade.Location = New System.Drawing.Point(127, 14)
         Me.TbxGrade.Name = "TbxGrade"
         Me.TbxGrade.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
-        Me.TbxGrade.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.TbxGrade.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.None
         Me.TbxGrade.Properties.Mask.ShowPlaceHolders = False
         Me.TbxGrade.Size = New System.Drawing.Size(116, 20)
         Me.TbxGrade.TabIndex = 0
