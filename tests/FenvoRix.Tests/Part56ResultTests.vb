@@ -461,7 +461,7 @@ Public Class Part56ResultTests
     End Sub
 
     ' Packing order of 4 pcs: more packs than pieces are cut back to 4, and a pack qty that brings the
-    ' total over the 4 pcs is set back to 0.
+    ' total over the 4 pcs is set back to 0, and so is that pack's weight.
     <Fact>
     Public Sub CSPAO_PackCountAndQtyKeptWithinDeliveryQty()
         UseDatabase()
@@ -480,6 +480,7 @@ Public Class Part56ResultTests
             Assert.Contains("Total Qty Must not More than DELI PC.", Messages())
             Dim qty = Ui.Get(Function() String.Join(",", DirectCast(Member(f, "DataTable1"), DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("QTY").ToString)))
             Assert.Equal("0,1,1,1", qty)
+            Assert.Equal(0D, Ui.Get(Function() CDec(DirectCast(Member(f, "DataTable1"), DataTable).Rows(0)("WT"))))
         Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
@@ -1065,6 +1066,66 @@ Public Class Part56ResultTests
             PreviewRows(f, "BtnPreview3MC")
             PreviewRows(f, "SimpleButton1")
             PreviewRows(f, "BtnPrintCoilLabel2D")
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Packing result of a coil job whose two packs hold two coils each, one coil still without weight:
+    ' the job loads, and each pack's coil detail closes its run with the weight.
+    <Fact>
+    Public Sub CSPAR2_CoilDetailOfEachPackClosesWithItsWeight()
+        UseDatabase()
+        MakePackingOrder()
+        Sql("INSERT INTO CS_COIL_DETAIL (PACK_NO, COIL_NO, SIZE, QTY, WT) VALUES ('T05Q1', 'T05Q1-1', '1.0X100XCOIL', 1, 100), " &
+            "('T05Q1', 'T05Q1-2', '1.0X100XCOIL', 1, 100), ('T05Q2', 'T05Q2-1', '1.0X100XCOIL', 1, 100), ('T05Q2', 'T05Q2-2', '1.0X100XCOIL', 1, NULL)")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                   End Sub)
+            Ui.Run(Sub() Find(f, "GridControl1").Focus())
+            Assert.Equal("", Messages())
+            Dim detail = Ui.Get(Function() DirectCast(Member(f, "DataTable1"), DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) r("PACK_NO").ToString, Function(r) r("COIL_DETAIL").ToString))
+            Assert.Equal(2, detail.Count)
+            Assert.Matches("^T05Q1-1-2 = 100(\.0+)?$", detail("T05Q1"))
+            Assert.Contains("T05Q2-2", detail("T05Q2"))
+        Finally
+            Ui.Run(Sub() f.Close())
+            RemoveRows()
+        End Try
+    End Sub
+
+    ' Packing result of a job whose order sheet holds no used weight: its packs are saved.
+    <Fact>
+    Public Sub CSPAR2_JobWithoutUsedWeightIsSaved()
+        UseDatabase()
+        MakePackingOrder()
+        Sql("UPDATE CS_ORDER_SHEET SET USE_WT = NULL WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2'")
+        ClearMessages()
+        Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
+        Try
+            Ui.Run(Sub()
+                       Find(f, "TbxOrderSheetNo").Text = OS
+                       Enter(Find(f, "TbxOrderSheetNo"))
+                       Find(f, "CboJobNo").Text = "2"
+                   End Sub)
+            Ui.Run(Sub() Find(f, "GridControl1").Focus())
+            Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("ST_AREA") = "T05A"
+                           r("TOTAL_QTY") = 2
+                           r("TOTAL_WT") = 200
+                       Next
+                       Click(f, "BtnSave")
+                   End Sub)
+            Assert.Contains("Data Save Completed.", Messages())
+            Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE ORDER_SHEET_NO = '" & OS & "' AND JOB_NO = '2' AND IN_FLAG = '*'")))
         Finally
             Ui.Run(Sub() f.Close())
             RemoveRows()
