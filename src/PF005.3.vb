@@ -305,7 +305,7 @@ Partial Public Class PF005
         '-- SET QUERY
         '-- คำสั่งนี้ ถ้าแอดมิน
         Dim cmd As SqlCommand = sqlconn.CreateCommand
-        ' If no CS_USER_LEVEL row matches the login level, nothing in this method is disabled.
+        ' If no CS_USER_LEVEL row matches the login level, or the query fails, all is disabled.
         ' Each permission column must hold "*" to allow its action; any other value, including
         ' NULL, denies it.
         Dim str As String = "SELECT * FROM [CSN_FACTORY].[dbo].[CS_USER_LEVEL] WHERE [LEVEL] = @LEVEL "
@@ -356,11 +356,18 @@ Partial Public Class PF005
                     '=====================================================================================
                 End If
 
+            Else
+                TbxPACK_NO.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
             End If
 
             '-- CATCH ERROR
             '-- กรณี TRY มี ERROR ให้ code นี้ทำงาน เป็น script
         Catch ex As Exception
+            TbxPACK_NO.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
 
             '-- แสดงข้อความ ERROR 
             MessageBox.Show(ex.Message)

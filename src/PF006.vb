@@ -179,8 +179,8 @@ Public Class PF006
             Dim rd As SqlClient.SqlDataReader
             rd = cmd.ExecuteReader
             If rd.Read = True Then
-                ' A right is granted only by "*". If the level has no row, the controls are left
-                ' as they are. These checks only ever disable controls.
+                ' A right is granted only by "*". If the level has no row, or the query fails,
+                ' every right is disabled. These checks only ever disable controls.
                 If rd("READ").ToString <> "*" Then
                     TbxDO_NO.Enabled = False
                 End If
@@ -195,9 +195,16 @@ Public Class PF006
                 If rd("DELETE").ToString <> "*" Then
                     ChkCancelled.Enabled = False
                 End If
+            Else
+                TbxDO_NO.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
             End If
 
         Catch ex As Exception
+            TbxDO_NO.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -215,8 +215,8 @@ Public Class PF008
         MainMenu1.NavPF008.Enabled = True
     End Sub
     ''' <summary>
-    ''' If no CS_USER_LEVEL row matches the login level, nothing is changed. The process number box
-    ''' is only ever disabled here, never re-enabled.
+    ''' If no CS_USER_LEVEL row matches the login level, or the query fails, the process number box
+    ''' is disabled. It is only ever disabled here, never re-enabled.
     ''' </summary>
     Sub CheckLevel()
         Dim comm As SqlClient.SqlCommand = sqlconn.CreateCommand
@@ -235,8 +235,11 @@ Public Class PF008
                 If Not dr("READ").ToString = "*" Then
                     TbxPROCESS_NO.Enabled = False
                 End If
+            Else
+                TbxPROCESS_NO.Enabled = False
             End If
         Catch ex As Exception
+            TbxPROCESS_NO.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -218,7 +218,7 @@ Public Class RF001
         Try
             sqlconn.Open()
             Dim datareader = sqlcmd.ExecuteReader
-            ' If no row matches the level, nothing is disabled.
+            ' If no row matches the level or the query fails, every right is disabled.
             If (datareader.Read) Then
                 If datareader("READ").ToString <> "*" Then
                     TbxMC_CODE.Enabled = False
@@ -235,8 +235,17 @@ Public Class RF001
                     Me.ChkCancelled.Enabled = False
                     Me.BtnDelete.Enabled = False
                 End If
+            Else
+                TbxMC_CODE.Enabled = False
+                Me.BtnSave.Enabled = False
+                Me.ChkCancelled.Enabled = False
+                Me.BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            TbxMC_CODE.Enabled = False
+            Me.BtnSave.Enabled = False
+            Me.ChkCancelled.Enabled = False
+            Me.BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

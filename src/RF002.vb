@@ -370,8 +370,8 @@ Public Class RF002
 
     ''' <summary>
     ''' Only ever disables controls, never enables them, so a lock stays until something else
-    ''' re-enables the control. "*" in a column grants the right. If no row matches the level,
-    ''' nothing is locked.
+    ''' re-enables the control. "*" in a column grants the right. If no row matches the level
+    ''' or the query fails, everything is locked.
     ''' </summary>
     Public Sub CheckLevel()
 
@@ -406,9 +406,18 @@ Public Class RF002
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxCUST_CODE.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
 
         Catch ex As Exception
+            TbxCUST_CODE.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -192,8 +192,8 @@ Public Class RF003
         My.Forms.MainMenu1.NavRF003.Enabled = True
     End Sub
     ''' <summary>
-    ''' This only ever disables controls and never re-enables them. If no row matches the level,
-    ''' nothing is restricted. Callers must have closed sqlconn first.
+    ''' This only ever disables controls and never re-enables them. If no row matches the level
+    ''' or the query fails, every right is disabled. Callers must have closed sqlconn first.
     ''' </summary>
     Public Sub CheckLevel()
 
@@ -226,9 +226,18 @@ Public Class RF003
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxMAT_CODE.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
 
         Catch ex As Exception
+            TbxMAT_CODE.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

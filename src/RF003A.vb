@@ -175,7 +175,7 @@ Public Class RF003A
     ''' <summary>
     ''' This only ever disables controls and never re-enables them. A permission counts only when
     ''' its column holds "*". ADD and EDIT both gate BtnSave, so lacking either one blocks both
-    ''' adding and updating. If no row matches the level, nothing is changed.
+    ''' adding and updating. If no row matches the level or the query fails, every right is disabled.
     ''' </summary>
     Public Sub CheckLevel()
         Dim cmd As SqlCommand = Me.sqlconn.CreateCommand
@@ -210,8 +210,17 @@ Public Class RF003A
                 End If
 
 
+            Else
+                Me.TbxMAT_SPEC.Enabled = False
+                Me.BtnSave.Enabled = False
+                Me.ChkCancelled.Enabled = False
+                Me.BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            Me.TbxMAT_SPEC.Enabled = False
+            Me.BtnSave.Enabled = False
+            Me.ChkCancelled.Enabled = False
+            Me.BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             Me.sqlconn.Close()

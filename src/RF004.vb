@@ -139,7 +139,7 @@ Public Class RF004
     ''' <summary>
     ''' Permissions can only switch controls off; nothing here turns them back on, so a disabled
     ''' control stays disabled for the life of the form. A right counts as granted only when its
-    ''' column holds "*". If no row matches the level, nothing is changed.
+    ''' column holds "*". If no row matches the level or the query fails, every right is disabled.
     ''' </summary>
     Public Sub CheckLevel()
         Dim SqlCmd = sqlconn.CreateCommand
@@ -172,8 +172,17 @@ Public Class RF004
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxMAKER_CODE.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            TbxMAKER_CODE.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -185,7 +185,7 @@ Public Class RF005
 
             dr = sqlCmd.ExecuteReader
 
-            ' With no row for the level, nothing is disabled here. A column must hold "*" to grant
+            ' With no row for the level or a failed query, all is disabled. A column must hold "*" to grant
             ' the right.
             If dr.Read Then
 
@@ -208,9 +208,18 @@ Public Class RF005
                     BtnDelete.Enabled = False
                 End If
 
+            Else
+                TbxPACK_TYPE.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
 
         Catch ex As Exception
+            TbxPACK_TYPE.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             System.Windows.Forms.MessageBox.Show(ex.Message)
 
         Finally

@@ -114,7 +114,7 @@ Partial Public Class RF006
             Dim myReaderLib As SqlDataReader = CmdLib.ExecuteReader()
             If myReaderLib.Read Then
                 ' A right is granted only by "*" in its column. With no row for the level, or a
-                ' failed query, every control stays enabled.
+                ' failed query, every control is disabled.
                 If myReaderLib("READ").ToString <> "*" Then
                     Me.TbxPART_CODE.Enabled = False
                 End If
@@ -132,8 +132,17 @@ Partial Public Class RF006
                     Me.BtnDelete.Enabled = False
 
                 End If
+            Else
+                Me.TbxPART_CODE.Enabled = False
+                Me.BtnSave.Enabled = False
+                Me.ChkCancelled.Enabled = False
+                Me.BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            Me.TbxPART_CODE.Enabled = False
+            Me.BtnSave.Enabled = False
+            Me.ChkCancelled.Enabled = False
+            Me.BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

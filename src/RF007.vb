@@ -139,8 +139,8 @@ Public Class RF007
       sqlconn.Open()
 
       Dim sdr As SqlDataReader = sqlcmd.ExecuteReader
-      ' Permissions only ever disable controls and never re-enable them. If no level row matches,
-      ' nothing is restricted.
+      ' Permissions only ever disable controls and never re-enable them. If no level row matches
+      ' or the query fails, everything is restricted.
       If sdr.Read = True Then
         'ADD,DELETE,EDIT,[READ],[PRINT],[SAVE]
 
@@ -150,9 +150,12 @@ Public Class RF007
         If sdr.Item("EDIT").ToString <> "*" Then BtnSave.Enabled = False
         If sdr.Item("DELETE").ToString <> "*" Then ChkCancelled.Enabled = False : BtnDelete.Enabled = False
 
+      Else
+        TbxPROCESS.Enabled = False : BtnSave.Enabled = False : ChkCancelled.Enabled = False : BtnDelete.Enabled = False
       End If
 
     Catch ex As Exception
+      TbxPROCESS.Enabled = False : BtnSave.Enabled = False : ChkCancelled.Enabled = False : BtnDelete.Enabled = False
       MessageBox.Show(ex.Message)
     Finally
       sqlconn.Close()

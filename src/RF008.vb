@@ -193,7 +193,7 @@ Public Class RF008
 
     ''' <summary>
     ''' This only ever disables controls; nothing here turns them back on. If no row matches
-    ''' LoginLevel, nothing changes. Missing either the ADD or the EDIT right disables Save for both
+    ''' LoginLevel or a query fails, all is disabled. Missing either ADD or EDIT disables Save for both
     ''' adding and updating.
     ''' </summary>
     Sub CheckLevel()
@@ -224,8 +224,17 @@ Public Class RF008
                     Me.BtnDelete.Enabled = False
                 End If
 
+            Else
+                Me.TbxSUPPLIER_CODE.Enabled = False
+                Me.BtnSave.Enabled = False
+                Me.ChkCancelled.Enabled = False
+                Me.BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            Me.TbxSUPPLIER_CODE.Enabled = False
+            Me.BtnSave.Enabled = False
+            Me.ChkCancelled.Enabled = False
+            Me.BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -134,7 +134,7 @@ Public Class RF009
             sqlconn.Open()
             Dim oReader As SqlDataReader
             oReader = cmd.ExecuteReader()
-            ' If no row matches the level, no control is disabled.
+            ' If no row matches the level or the query fails, every right is disabled.
             If oReader.Read Then
                 If oReader("READ").ToString <> "*" Then
                     TbxWH_CODE.Enabled = False
@@ -151,8 +151,17 @@ Public Class RF009
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxWH_CODE.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            TbxWH_CODE.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -162,7 +162,7 @@ Public Class RF010
 
     ''' <summary>
     ''' "*" in a rights column grants that right. This only ever disables controls, so running it
-    ''' again never restores one. If no row matches LoginLevel, nothing is disabled.
+    ''' again never restores one. If no row matches LoginLevel or the query fails, all are disabled.
     ''' </summary>
     Public Sub CheckLevel()
         Dim sqlCmd As SqlCommand = Me.sqlconn.CreateCommand
@@ -192,9 +192,18 @@ Public Class RF010
                     Me.ChkCancelled.Enabled = False
                     Me.BtnDelete.Enabled = False
                 End If
+            Else
+                Me.TbxDELIVERY_CODE.Enabled = False
+                Me.BtnSave.Enabled = False
+                Me.ChkCancelled.Enabled = False
+                Me.BtnDelete.Enabled = False
             End If
 
         Catch ex As Exception
+            Me.TbxDELIVERY_CODE.Enabled = False
+            Me.BtnSave.Enabled = False
+            Me.ChkCancelled.Enabled = False
+            Me.BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             Me.sqlconn.Close()

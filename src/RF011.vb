@@ -263,7 +263,7 @@ Public Class RF011
         SQLText = "SELECT * FROM [LORROZA_FACTORY].[dbo].[CS_USER_LEVEL] WHERE [LEVEL] = @LEVEL "
         cmd.CommandText = SQLText
         ' Concatenating with "" turns a Nothing level into an empty string, so the parameter is
-        ' never null. If no row matches, nothing is disabled.
+        ' never null. If no row matches or the query fails, every right is disabled.
         cmd.Parameters.AddWithValue("@LEVEL", CStr(Configuration.LoginLevel & ""))
         Try
             ' This opens sqlconn itself, so every caller must have closed it first; the Finally
@@ -289,8 +289,19 @@ Public Class RF011
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxMAT_CODE.Enabled = False
+                TbxMAT_SIZE.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            TbxMAT_CODE.Enabled = False
+            TbxMAT_SIZE.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -150,7 +150,7 @@ Public Class RF012
         Try
             sqlconn.Open()
             Dim result As SqlDataReader = cmd.ExecuteReader()
-            ' With no row for the level, the controls keep their current state.
+            ' With no row for the level, or a failed query, every right is disabled.
             If result.Read() Then
                 ' CheckLevel only ever disables controls and never re-enables them, so a
                 ' restriction lasts for the life of the form.
@@ -169,8 +169,17 @@ Public Class RF012
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxST_AREA.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            TbxST_AREA.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message())
         Finally
             sqlconn.Close()

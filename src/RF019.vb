@@ -199,7 +199,7 @@ Public Class RF019
         Try
             sqlconn.Open()
             Dim dr_userlv As SqlClient.SqlDataReader = cmd.ExecuteReader
-            ' If no row matches the level, no control is disabled.
+            ' If no row matches the level or the query fails, every right is disabled.
             If (dr_userlv.Read()) Then
                 If dr_userlv("READ").ToString <> "*" Then
                     TbxQPoint.Enabled = False
@@ -220,8 +220,17 @@ Public Class RF019
                     BtnDelete.Enabled = False
                 End If
 
+            Else
+                TbxQPoint.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            TbxQPoint.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()

@@ -203,7 +203,7 @@ Public Class RF020
 
     ''' <summary>
     ''' Looks up the rights for LoginLevel. A Nothing level is sent as "". Rights are only ever
-    ''' taken away here, never given back. If no row matches, nothing changes.
+    ''' taken away here, never given back. If no row matches or the query fails, all are taken away.
     ''' </summary>
     Sub CheckLevel()
         Dim zCmd As SqlCommand = sqlconn.CreateCommand
@@ -229,9 +229,18 @@ Public Class RF020
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxLimitSample.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
 
         Catch ex As Exception
+            TbxLimitSample.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
 
             MessageBox.Show(ex.Message)
 

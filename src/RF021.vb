@@ -174,7 +174,7 @@ Public Class RF021
     Public Sub CheckLevel()
         Dim cmd As System.Data.SqlClient.SqlCommand
         cmd = sqlconn.CreateCommand
-        ' When no row matches the level, nothing is disabled.
+        ' When no row matches the level or the query fails, every right is disabled.
         Dim str As String = "SELECT * FROM [LORROZA_FACTORY].[dbo].[CS_USER_LEVEL] WHERE [LEVEL] = @LEVEL "
         cmd.CommandText = str
         ' Concatenation turns the level into a string, with Nothing becoming "".
@@ -199,8 +199,17 @@ Public Class RF021
                     ChkCancelled.Enabled = False
                     BtnDelete.Enabled = False
                 End If
+            Else
+                TbxTISID.Enabled = False
+                BtnSave.Enabled = False
+                ChkCancelled.Enabled = False
+                BtnDelete.Enabled = False
             End If
         Catch ex As Exception
+            TbxTISID.Enabled = False
+            BtnSave.Enabled = False
+            ChkCancelled.Enabled = False
+            BtnDelete.Enabled = False
             MessageBox.Show(ex.Message)
         Finally
             sqlconn.Close()
