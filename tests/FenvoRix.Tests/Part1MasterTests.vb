@@ -112,6 +112,18 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
+    ' A login level with no row in CS_USER_LEVEL has no rights: the screen opens with Save off.
+    <Fact>
+    Public Sub LevelWithoutRightsRowOpensWithSaveOff()
+        UseDatabase()
+        FenvoRix.Configuration.LoginLevel = "T01NOROW"
+        Try
+            WithScreen("NavRF001", Sub(f) Assert.False(Find(f, "BtnSave").Enabled))
+        Finally
+            FenvoRix.Configuration.LoginLevel = "1"
+        End Try
+    End Sub
+
     ' On a database just made by db/, the screens that select the first entry of a list no screen
     ' writes open: delivery types (RF002), checkers and approvers (CSPO), import types (CSP01_SUBCON).
     <Theory>

@@ -30,6 +30,7 @@ Public Module Ui
     Private Sub Start()
         If Started Then Return
         Started = True
+        If FenvoRix.Configuration.LoginLevel = "" Then FenvoRix.Configuration.LoginLevel = "1" ' logged in: the seeded admin level (db/01-login.sql)
         GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Listed})
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
