@@ -254,20 +254,6 @@ Partial Public Class CSCTR2
                 tempCoilSql.SelectCommand = sqlconn.CreateCommand()
                 tempCoilSql.SelectCommand.CommandType = CommandType.StoredProcedure
                 tempCoilSql.SelectCommand.CommandText = "CS_CUTTING_RESULT_LOAD_INSPECTION_SHEET"
-                TbxInspectionDateSheet.Text = ""
-                TbxMicrometerSheet.Text = ""
-                TbxVernierSheet.Text = ""
-                TbxDialGuageSheet.Text = ""
-                TbxOtherSheet.Text = ""
-                TbxInspectionSheetUserID.Text = ""
-                ChkFilmColor.Checked = False
-                ChkNoFilm.Checked = False
-                ChkExBeside.Checked = False
-                ChkExOnFire.Checked = False
-                ChkBottomMelt.Checked = False
-                ChkTopMelt.Checked = False
-                TbxFilmColor.Text = ""
-                tbxLengthMc.Text = ""
 
                 tempCoilSql.SelectCommand.Parameters.AddWithValue("@ORDER_SHEET_NO", OrderSheetNo)
                 tempCoilSql.SelectCommand.Parameters.AddWithValue("@JOB_NO", JobNo)

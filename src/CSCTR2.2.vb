@@ -161,6 +161,7 @@ Partial Public Class CSCTR2
         TbxVernierSheet.Text = ""
         TbxDialGuageSheet.Text = ""
         TbxOtherSheet.Text = ""
+        TbxInspectionSheetUserID.Text = ""
         CboCutLSheet.Properties.Items.Clear()
         CboCutLSheet.Text = ""
         TbxInspectionDateSheet.Text = ""

@@ -421,6 +421,20 @@ Partial Public Class CSCTR_UNP2
 
         TbxMatNoCheck.Text = ""
 
+        TbxMicrometerSheet.Text = ""
+        TbxVernierSheet.Text = ""
+        TbxDialGuageSheet.Text = ""
+        TbxOtherSheet.Text = ""
+        TbxInspectionSheetUserID.Text = ""
+        ChkFilmColor.Checked = False
+        ChkNoFilm.Checked = False
+        ChkExBeside.Checked = False
+        ChkExOnFire.Checked = False
+        ChkBottomMelt.Checked = False
+        ChkTopMelt.Checked = False
+        TbxFilmColor.Text = ""
+        tbxLengthMc.Text = ""
+
         ' Empties every table in DataSet1, which keeps their schema, so bound grids show no rows.
         DataSet1.Clear()
 

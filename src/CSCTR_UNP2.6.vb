@@ -170,19 +170,6 @@ Partial Public Class CSCTR_UNP2
                 sqlAdapter.SelectCommand = sqlconn.CreateCommand
                 sqlAdapter.SelectCommand.CommandType = CommandType.StoredProcedure
                 sqlAdapter.SelectCommand.CommandText = "CS_CUTTING_RESULT_LOAD_INSPECTION_SHEET"
-                TbxMicrometerSheet.Text = ""
-                TbxVernierSheet.Text = ""
-                TbxDialGuageSheet.Text = ""
-                TbxOtherSheet.Text = ""
-                TbxInspectionSheetUserID.Text = ""
-                ChkFilmColor.Checked = False
-                ChkNoFilm.Checked = False
-                ChkExBeside.Checked = False
-                ChkExOnFire.Checked = False
-                ChkBottomMelt.Checked = False
-                ChkTopMelt.Checked = False
-                TbxFilmColor.Text = ""
-                tbxLengthMc.Text = ""
                 sqlAdapter.SelectCommand.Parameters.AddWithValue("@ORDER_SHEET_NO", OrderSheetNo)
                 sqlAdapter.SelectCommand.Parameters.AddWithValue("@JOB_NO", JobNo)
 
