@@ -33,9 +33,12 @@ Public Class PF008
     End Sub
     ''' <summary>
     ''' Reads at most one record for the process number and selected kind. Each failure is shown in
-    ''' a message box. CheckLevel always runs afterwards.
+    ''' a message box. CheckLevel runs first, and nothing is read when it disables the process
+    ''' number box; otherwise it also runs afterwards.
     ''' </summary>
     Private Sub LoadDetail()
+        CheckLevel()
+        If Not TbxPROCESS_NO.Enabled Then Exit Sub
         Try
             sqlconn.Open()
             Dim comm As SqlClient.SqlCommand = sqlconn.CreateCommand
