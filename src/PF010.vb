@@ -35,10 +35,13 @@ Public Class PF010
         TbxCoilNo.Text = ""
         TbxCoilDetail.Text = ""
         TbxINDate.Text = ""
+        TbxOutOrderSheetNo.Text = ""
+        TbxOutJobNo.Text = ""
         TbxOutDate.Text = ""
         TbxUserID.Text = ""
         TbxUpdateTime.Text = ""
         ChkCancelled.Checked = False
+        DataTable2.Clear()
     End Sub
 
     Private Sub LoadDetail()
