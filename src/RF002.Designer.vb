@@ -345,7 +345,8 @@ Partial Class RF002
         Me.TbxCustBranchNo.EnterMoveNextControl = True
         Me.TbxCustBranchNo.Location = New System.Drawing.Point(703, 15)
         Me.TbxCustBranchNo.Name = "TbxCustBranchNo"
-        Me.TbxCustBranchNo.Properties.Mask.EditMask = "\d\d\d\d\d\d\d\d\d\d\d\d\d"
+        Me.TbxCustBranchNo.Properties.Mask.EditMask = "\d{1,13}"
+        Me.TbxCustBranchNo.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxCustBranchNo.Properties.Mask.ShowPlaceHolders = False
         Me.TbxCustBranchNo.Size = New System.Drawing.Size(116, 20)
         Me.TbxCustBranchNo.TabIndex = 5
