@@ -72,6 +72,10 @@ Public Class RF002
         TbxCreditExpireDate.Enabled = True
         TbxCreditLine.Enabled = True
         TbxVatRate.Enabled = True
+        ChkPcs.Enabled = True
+        BtnSave.Enabled = True
+        ' Re-applies the permission locks over the Save button enabled above.
+        CheckLevel()
     End Sub
 
     ''' <summary>
@@ -177,6 +181,8 @@ Public Class RF002
                     TbxCreditExpireDate.Enabled = False
                     TbxCreditLine.Enabled = False
                     TbxVatRate.Enabled = False
+                    ChkPcs.Enabled = False
+                    BtnSave.Enabled = False
                 Else
                     BtnDelete.Text = "DELETE"
                 End If
@@ -500,6 +506,7 @@ Public Class RF002
         ' prompt.
         If BtnDelete.Text = "RE-USE" Then
             ReUseData()
+            ClearControl()
             LoadDetail()
         Else
             If MessageBox.Show("Do You Want to Delete this Data ?", "Action Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
