@@ -438,7 +438,7 @@ Partial Class RF003
         Me.TbxThickness.EnterMoveNextControl = True
         Me.TbxThickness.Location = New System.Drawing.Point(137, 98)
         Me.TbxThickness.Name = "TbxThickness"
-        Me.TbxThickness.Properties.Mask.EditMask = "[0-9]+.[0-9]+"
+        Me.TbxThickness.Properties.Mask.EditMask = "[0-9]+(\.[0-9]+)?"
         Me.TbxThickness.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxThickness.Size = New System.Drawing.Size(116, 20)
         Me.TbxThickness.TabIndex = 2
