@@ -94,7 +94,7 @@ Public Class RF003A
     End Sub
     Private Function ValidateSave() As Boolean
         ' The mat spec is the only required field.
-        If Me.TbxMAT_SPEC.Text = "" Then
+        If Me.TbxMAT_SPEC.Text.Trim = "" Then
             MsgBox("Please Fill [Mat Spec] Before Save.")
             Me.TbxMAT_SPEC.Focus()
             Return False
@@ -119,7 +119,7 @@ Public Class RF003A
             cmd.Parameters.AddWithValue("@p_commodity_code", IIf(Me.TbxCommodityCode.Text.Trim = "", DBNull.Value, Me.TbxCommodityCode.Text.Trim))
             cmd.Parameters.AddWithValue("@p_hardness", IIf(Me.TbxHardness.Text.Trim = "", DBNull.Value, Me.TbxHardness.Text.Trim))
             cmd.Parameters.AddWithValue("@p_alloy", IIf(Me.TbxAlloy.Text.Trim = "", DBNull.Value, Me.TbxAlloy.Text.Trim))
-            cmd.Parameters.AddWithValue("@p_temper", IIf(Me.TbxTemper.Text.Trim = "", DBNull.Value, Me.TbxTemper.Text))
+            cmd.Parameters.AddWithValue("@p_temper", IIf(Me.TbxTemper.Text.Trim = "", DBNull.Value, Me.TbxTemper.Text.Trim))
             cmd.Parameters.AddWithValue("@p_surface", IIf(Me.TbxSurface.Text.Trim = "", DBNull.Value, Me.TbxSurface.Text.Trim))
             cmd.Parameters.AddWithValue("@p_standard", IIf(Me.TbxStandard.Text.Trim = "", DBNull.Value, Me.TbxStandard.Text.Trim))
             cmd.Parameters.AddWithValue("@p_HS_CODE", IIf(Me.TbxHSCode.Text.Trim = "", DBNull.Value, Me.TbxHSCode.Text.Trim))
