@@ -60,7 +60,7 @@ Public Class RF004
         End Try
     End Sub
     Private Function ValidateSave() As Boolean
-        If TbxMAKER_CODE.Text = "" Then
+        If TbxMAKER_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [Maker Code] Before Save.")
             TbxMAKER_CODE.Focus()
             Return False
