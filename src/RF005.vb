@@ -265,11 +265,15 @@ Public Class RF005
         If e.Button Is TbxImageFile.Properties.Buttons(0) Then
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 TbxImageFile.Text = OpenFileDialog1.FileName
-                PictureEdit1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                Dim OldImage As Image = PictureEdit1.Image
+                PictureEdit1.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(OpenFileDialog1.FileName)))
+                If OldImage IsNot Nothing Then OldImage.Dispose()
 
             End If
         ElseIf e.Button Is TbxImageFile.Properties.Buttons(1) Then
+            Dim OldImage As Image = PictureEdit1.Image
             PictureEdit1.Image = Nothing
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             TbxImageFile.Text = ""
         End If
     End Sub
