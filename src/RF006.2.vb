@@ -127,6 +127,7 @@ Partial Public Class RF006
         ChkQ2.Checked = False
         ChkLORROZA.Checked = False
         ChkSDCustomer.Checked = False
+        tbxSDCustomer.Text = ""
         TbxPartNo.Text = ""
         TbxPartName.Text = ""
         TbxLimitThick.Text = ""
@@ -320,6 +321,7 @@ Partial Public Class RF006
                 ' them is checked.
                 ChkLORROZA.Checked = IIf(sqlRead("SD_BY").ToString = "LORROZA", True, False)
                 ChkSDCustomer.Checked = IIf(sqlRead("SD_BY").ToString = "CUSTOMER", True, False)
+                tbxSDCustomer.Text = sqlRead("SD_CUSTOMER_NO").ToString
                 TbxPartNo.Text = sqlRead("PART_NO").ToString
                 TbxPartName.Text = sqlRead("PART_NAME").ToString
                 TbxLimitThick.Text = sqlRead("LIMIT_THICK").ToString
