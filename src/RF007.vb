@@ -53,11 +53,11 @@ Public Class RF007
   End Sub
 
   Private Function ValidateSave() As Boolean
-    If TbxPROCESS.Text = "" Then
+    If TbxPROCESS.Text.Trim() = "" Then
       MsgBox("Please Fill [Process] Before Save.")
       TbxPROCESS.Focus()
       Return False
-    ElseIf TbxProcessName.Text = "" Then
+    ElseIf TbxProcessName.Text.Trim() = "" Then
       MsgBox("Please Fill [Process Name] Before Save.")
       TbxProcessName.Focus()
       Return False
@@ -76,7 +76,7 @@ Public Class RF007
       sqlcmd.CommandText = "[RF007_PROC001]"
       sqlcmd.Parameters.AddWithValue("@p_ACTION", ACTION)
       sqlcmd.Parameters.AddWithValue("@p_process", TbxPROCESS.Text.Trim())
-      ' Validation checks the untrimmed text, so a name of only spaces passes and is sent as NULL.
+      ' Validation checks the trimmed text, so a name of only spaces does not reach this point.
       sqlcmd.Parameters.AddWithValue("@p_process_name", IIf(TbxProcessName.Text.Trim() = "", DBNull.Value, TbxProcessName.Text.Trim()))
       sqlcmd.Parameters.AddWithValue("@p_USER_ID", Configuration.LoginUser)
       sqlcmd.ExecuteNonQuery()
