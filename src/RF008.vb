@@ -15,6 +15,7 @@ Public Class RF008
         TbxAddress2.Text = ""
         TbxRemark.Text = ""
 
+        TbxBeginDate.Text = ""
         TbxUserID.Text = ""
         TbxUpdateTime.Text = ""
         BtnSave.Text = "ADD"
