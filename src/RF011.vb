@@ -27,9 +27,9 @@ Public Class RF011
 
         sqlTextSearchCount = "SELECT COUNT(*) ITEM_COUNT FROM CS_MAT_REF_SIZE WHERE SIZE LIKE '_@KEY' + '%' and MAT_CODE = '" + MatCode + "'"
 
-        sqlTextFirst = "SELECT TOP 1 SIZE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = '" + MatCode + "'"
+        sqlTextFirst = "SELECT TOP 1 SIZE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = '" + MatCode + "' ORDER BY SIZE"
 
-        sqlTextNext = "SELECT TOP 1 SIZE FROM CS_MAT_REF_SIZE WHERE SIZE > '_@KEY' and MAT_CODE = '" + MatCode + "'"
+        sqlTextNext = "SELECT TOP 1 SIZE FROM CS_MAT_REF_SIZE WHERE SIZE > '_@KEY' and MAT_CODE = '" + MatCode + "' ORDER BY SIZE"
 
         sqlTextLast = "SELECT TOP 1 SIZE FROM CS_MAT_REF_SIZE WHERE MAT_CODE = '" + MatCode + "' ORDER BY SIZE DESC"
 
@@ -117,7 +117,7 @@ Public Class RF011
             firstsize = TbxRefThick.Text.Trim.ToString.Split("X")(0).Split(".")(0)
 
             'Find Second Size
-            If TbxRefThick.Text.Trim.Length > 1 Then
+            If TbxRefThick.Text.Trim.ToString.Split("X")(0).Split(".").Length > 1 Then
                 secondsize = TbxRefThick.Text.Trim.ToString.Split("X")(0).Split(".")(1)
             Else
                 secondsize = 0
