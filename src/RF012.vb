@@ -61,12 +61,12 @@ Public Class RF012
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If TbxST_AREA.Text = "" Then
+        If TbxST_AREA.Text.Trim = "" Then
             MsgBox("Please Fill [ST Area] Before Save.")
             TbxST_AREA.Focus()
             Return False
         End If
-        If TbxAreaName.Text = "" Then
+        If TbxAreaName.Text.Trim = "" Then
             MsgBox("Please Fill [Area Name] Before Save.")
             TbxAreaName.Focus()
             Return False
@@ -87,8 +87,7 @@ Public Class RF012
             cmd.CommandText = "[RF012_PROC001]"
             cmd.Parameters.AddWithValue("@p_ACTION", action)
             cmd.Parameters.AddWithValue("@p_ST_AREA", TbxST_AREA.Text.Trim)
-            ' A name of only spaces passes ValidateSave, because that check does not trim, and is
-            ' sent here as NULL.
+            ' An empty trimmed name is sent here as NULL.
             cmd.Parameters.AddWithValue("@p_AREA_NAME", IIf(TbxAreaName.Text.Trim = "", DBNull.Value, TbxAreaName.Text.Trim))
             cmd.Parameters.AddWithValue("@p_USER_ID", LoginUser)
             cmd.ExecuteNonQuery()
