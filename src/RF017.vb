@@ -134,11 +134,11 @@ Public Class RF017
             Exit Sub
         End If
 
-        sqlconn.Open()
-        Dim T As SqlTransaction
-        T = sqlconn.BeginTransaction
+        Dim T As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            T = sqlconn.BeginTransaction
 
             Dim sqlcmd As SqlCommand
             sqlcmd = sqlconn.CreateCommand
@@ -170,7 +170,7 @@ Public Class RF017
 
         Catch ex As Exception
             MsgBox(ex.Message)
-            T.Rollback()
+            If T IsNot Nothing Then T.Rollback()
         Finally
             sqlconn.Close()
         End Try
