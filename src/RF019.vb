@@ -290,12 +290,19 @@ Public Class RF019
 
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 TbxImageFile.Text = OpenFileDialog1.FileName
-                ' Image.FromFile keeps the file open for as long as the image exists.
-                PictureEdit1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                ' Image.FromFile keeps the file open for as long as the image exists, so a copy is
+                ' shown and the file image is released at once.
+                Dim OldImage As Image = PictureEdit1.Image
+                Using FileImage As Image = Image.FromFile(OpenFileDialog1.FileName)
+                    PictureEdit1.Image = New Bitmap(FileImage)
+                End Using
+                If OldImage IsNot Nothing Then OldImage.Dispose()
             End If
 
         ElseIf e.Button Is TbxImageFile.Properties.Buttons(1) Then
+            Dim OldImage As Image = PictureEdit1.Image
             PictureEdit1.Image = Nothing
+            If OldImage IsNot Nothing Then OldImage.Dispose()
             TbxImageFile.Text = ""
         End If
 
