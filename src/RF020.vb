@@ -282,14 +282,17 @@ Public Class RF020
     Private Sub TbxImageFile_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles TbxImageFile.ButtonClick
 
         ' Buttons(0) is Browse and Buttons(1) is Clear, in the order the designer adds them.
+        Dim zOldImage As Image = PictureEdit1.Image
         If e.Button Is TbxImageFile.Properties.Buttons(0) Then
             If (OpenFileDialog1.ShowDialog() = DialogResult.OK) Then
                 TbxImageFile.Text = OpenFileDialog1.FileName
                 ' Image.FromFile keeps the file locked until the image is disposed.
                 PictureEdit1.Image = Image.FromFile(OpenFileDialog1.FileName)
+                If zOldImage IsNot Nothing Then zOldImage.Dispose()
             End If
         ElseIf e.Button Is TbxImageFile.Properties.Buttons(1) Then
             PictureEdit1.Image = Nothing
+            If zOldImage IsNot Nothing Then zOldImage.Dispose()
             TbxImageFile.Text = ""
         End If
 
