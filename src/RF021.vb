@@ -31,6 +31,7 @@ Public Class RF021
         TbxTISLink.Text = ""
         tbxTISMessage.Text = ""
         TbxImageFileQRCode.Text = ""
+        TbxImageFileLogo.Text = ""
         PicQRCode.Image = Nothing
         PicLogo.Image = Nothing
         ChkCuttingLicense.Checked = False
@@ -245,10 +246,14 @@ Public Class RF021
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 TbxImageFileQRCode.Text = OpenFileDialog1.FileName
                 ' Image.FromFile keeps the file locked until the image is disposed.
+                Dim oldImage As Image = PicQRCode.Image
                 PicQRCode.Image = Image.FromFile(OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
         ElseIf e.Button Is TbxImageFileQRCode.Properties.Buttons(1) Then
+            Dim oldImage As Image = PicQRCode.Image
             PicQRCode.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             TbxImageFileQRCode.Text = ""
         End If
     End Sub
