@@ -65,10 +65,11 @@ Public Class ReportViewerMini
             myTableLogonInfo.ConnectionInfo = myConnectionInfo
             myTable.ApplyLogOnInfo(myTableLogonInfo)
             'added script -----------------------------------------------------------------------------------------
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
-                ' Adds the database prefix on every call, e.g. database "CF" and location
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso
+                Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
+                ' Adds the database prefix once, e.g. database "CF" and location
                 ' "procSales" become "CF.dbo.procSales"; a second ViewReport on the same report
-                ' prefixes it again.
+                ' leaves it as it is.
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             End If
 
