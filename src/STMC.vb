@@ -158,8 +158,8 @@ Public Class STMC
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the grid's invalid row handle, meaning no row is focused.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        ' The grid's invalid row handle means no row is focused.
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Delete()
             ' AcceptChanges removes the deleted row for good, so RearrangeItem sees no Deleted
             ' rows and renumbers ITEM 1..n in row order. For example, deleting item 2 of 1,2,3
@@ -208,7 +208,7 @@ Public Class STMC
         If RowValidated() = False Then
             Exit Sub
         End If
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The row is overwritten in place, so its ITEM number is kept.
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))("MAT_NO") = TbxMatNo1.Text.Trim
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))("SIZE") = TbxSize1.Text.Trim

@@ -26,7 +26,7 @@ Namespace DevExpress.XtraGrid
         Inherits UserControl
         Implements ISupportInitialize
 
-        Public Const InvalidRowHandle As Integer = -999999
+        Public Const InvalidRowHandle As Integer = Integer.MinValue
         Public Const NewItemRowHandle As Integer = -999998
 
         Private _dataSource As Object
