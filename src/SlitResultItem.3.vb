@@ -245,14 +245,16 @@ Partial Public Class SlitResultItem
             Dim Command As SqlClient.SqlCommand = UCSqlconn.CreateCommand
             Dim Reader As SqlClient.SqlDataReader
 
-            ' Only open orders are listed: neither cancelled nor closed, and holding an item of
-            ' this spec. Distinct keeps a PO with several matching items from appearing twice.
+            ' Only the customer's open orders are listed: neither cancelled nor closed, and holding
+            ' an item of this spec. Distinct keeps a PO with several matching items from appearing twice.
             Command.CommandText = " select distinct CP.CUST_PO_NO " & _
                 " from CS_CUST_PO CP, CS_CUST_PO_ITEM CPI " & _
                 " where CP.CANCEL_FLAG is null and CP.CLOSE_FLAG is null  " & _
                 "  and CPI.CUST_PO_NO = CP.CUST_PO_NO  " & _
-                "  and CPI.MAT_SPEC = @MAT_SPEC "
+                "  and CPI.MAT_SPEC = @MAT_SPEC " & _
+                "  and CP.CUST_CODE = @CUST_CODE "
             Command.Parameters.AddWithValue("@MAT_SPEC", Spec)
+            Command.Parameters.AddWithValue("@CUST_CODE", CustCode)
             Reader = Command.ExecuteReader
 
             ' The list is cleared only after the query has run, so a failed query keeps the
