@@ -8,9 +8,7 @@ Public Class TALTAFEN03
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        OpenExcelFile.ShowDialog()
-
-        If OpenExcelFile.CheckFileExists = True Then
+        If OpenExcelFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             txtFilename.Text = OpenExcelFile.FileName
         Else
             MessageBox.Show("File not found", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -116,6 +114,7 @@ Public Class TALTAFEN03
 
                 ' Only the parse table is emptied here. The rows copied into DB_Check are kept.
                 XLSds.Clear()
+                sr.Close()
             End Try
         Else
             MessageBox.Show("This file already to add  or File not found.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -318,7 +317,7 @@ Public Class TALTAFEN03
         For i As Integer = 1 To XLSds.Tables("xls").Rows.Count
             ' Quotes are doubled so the filter stays valid. O'B becomes 'O''B'.
             DBset.Tables("DB_Check").DefaultView.RowFilter = "MAT_NO= '" & XLSds.Tables("xls").Rows(i - 1)("MAT_NO").ToString.Replace("'", "''") & "'"
-            If DBset.Tables("DB_Check").DefaultView.Count > 1 Then
+            If DBset.Tables("DB_Check").DefaultView.Count > 0 Then
                 chk_Set = XLSds.Tables("xls").Rows(i - 1)("MAT_NO").ToString
 
                 i += XLSds.Tables("xls").Rows.Count
