@@ -126,16 +126,16 @@ Partial Public Class TALTAFEN04
                     TbxMatDate.BackColor = Color.OldLace
                     TbxOutDate.BackColor = Color.OldLace
                 Else
-                    ' This branch also resets TbxOutDate, which was set to OldLace at the top, so
-                    ' for finished goods it ends up white.
+                    ' This branch keeps TbxOutDate and TbxOrderWt in OldLace, because the
+                    ' finished-goods update also writes OUT_DATE and IN_WT.
                     TbxMatSpec.BackColor = Color.White
-                    TbxOrderWt.BackColor = Color.White
+                    TbxOrderWt.BackColor = Color.OldLace
                     TbxDONo.BackColor = Color.White
                     TbxDODate.BackColor = Color.White
                     TbxHRB.BackColor = Color.White
                     TbxInNo2.BackColor = Color.White
                     TbxMatDate.BackColor = Color.White
-                    TbxOutDate.BackColor = Color.White
+                    TbxOutDate.BackColor = Color.OldLace
                 End If
             Else
                 TbxMatCode.BackColor = Color.White
