@@ -6,7 +6,7 @@ Partial Public Class TALTAFEN04
     Private Function InsertData() As String
         Dim SSQL As String = ""
         ' The number is generated before the statement is built, so TbxMatCode and ChkConsignFlag
-        ' must already hold their final values. If generation fails, this becomes an empty string.
+        ' must already hold their final values. If generation fails, the exception is rethrown.
         TbxMAT_NO.Text = GenMAT_NO()
         ' Each checkbox is stored as '*' when ticked and NULL otherwise. Every other field is
         ' written as a quoted string, so numbers and dates are converted by the database.
@@ -34,7 +34,7 @@ Partial Public Class TALTAFEN04
     End Function
     ''' <summary>
     ''' This runs on sqlconn without opening it, so the caller must already have the connection
-    ''' open. On any error it shows the message and returns an empty string.
+    ''' open. On any error it rethrows the exception, whose message SaveData shows.
     ''' </summary>
     Private Function GenMAT_NO() As String
         Try
@@ -51,8 +51,7 @@ Partial Public Class TALTAFEN04
             cmd.ExecuteNonQuery()
             Return cmd.Parameters("@out_seq").Value.ToString
         Catch ex As Exception
-            MessageBox.Show(ex.Message)
-            Return ""
+            Throw
         End Try
     End Function
 
