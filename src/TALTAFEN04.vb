@@ -207,9 +207,9 @@ Partial Public Class TALTAFEN04
                     TbxMAT_NO.Text = dr2("PACK_NO").ToString
                     ChkInFlag.Checked = IIf(dr2("IN_FLAG").ToString = "*", True, False)
                     TbxInType.Text = dr2("IN_TYPE").ToString
-                    ' Convert.ToDateTime throws on a NULL value. A pack with no IN_DATE, OUT_DATE
-                    ' or UPDATE_TIME therefore ends in the Catch, with the later fields unfilled
-                    ' and the mode not switched.
+                    ' Convert.ToDateTime throws on a NULL value. A pack with no IN_DATE or
+                    ' UPDATE_TIME therefore ends in the Catch, with the later fields unfilled
+                    ' and the mode not switched. A NULL OUT_DATE shows as an empty box.
                     TbxInDate.Text = Convert.ToDateTime(dr2("IN_DATE")).ToString("dd/MM/yyyy")
                     TbxInNo.Text = dr2("IN_NO").ToString
                     TbxOrderNo.Text = dr2("ORDER_NO").ToString
@@ -218,7 +218,11 @@ Partial Public Class TALTAFEN04
 
                     TbxGrade.Text = dr2("GRADE").ToString
                     ChkOutFlag.Checked = IIf(dr2("OUT_FLAG").ToString = "*", True, False)
-                    TbxOutDate.Text = Convert.ToDateTime(dr2("OUT_DATE")).ToString("dd/MM/yyyy")
+                    If IsDBNull(dr2("OUT_DATE")) Then
+                        TbxOutDate.Text = ""
+                    Else
+                        TbxOutDate.Text = Convert.ToDateTime(dr2("OUT_DATE")).ToString("dd/MM/yyyy")
+                    End If
                     TbxMatCode.Text = dr2("MAT_CODE").ToString
                     TbxSize.Text = dr2("SIZE").ToString
                     TbxOD.Text = dr2("OD").ToString
