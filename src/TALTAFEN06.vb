@@ -307,8 +307,8 @@ Public Class TALTAFEN06
     Private Sub TbxPACK_NO_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxPACK_NO.Leave
         ' Fields are cleared before the lookup so that a pack number with no match shows blank
         ' fields instead of the previous pack's.
-        ClearControl()
         If TbxPACK_NO.Text.Trim = "" Then Exit Sub
+        ClearControl()
         ' Once a pack number is entered the screen is in view/cancel mode: ADD is disabled and
         ' CANCEL is enabled.
         BtnUpdate.Enabled = False
@@ -320,8 +320,8 @@ Public Class TALTAFEN06
     ''' This does the same as TbxPACK_NO_Leave, for a key chosen through the search box.
     ''' </summary>
     Private Sub TbxPACK_NO_KeyChange(ByVal key As String) Handles TbxPACK_NO.KeyChange
-        ClearControl()
         If TbxPACK_NO.Text.Trim = "" Then Exit Sub
+        ClearControl()
         BtnUpdate.Enabled = False
         btnCancel.Enabled = True
         LoadDetail()
@@ -334,6 +334,7 @@ Public Class TALTAFEN06
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
         ClearControl()
         TbxPACK_NO.Text = ""
+        BtnUpdate.Enabled = True
         TbxPACK_NO.Focus()
     End Sub
 
