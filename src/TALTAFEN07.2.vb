@@ -16,8 +16,10 @@ Partial Public Class TALTAFEN07
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub SaveData()
+        Dim Trans As SqlTransaction = Nothing
         Try
             sqlconn.Open()
+            Trans = sqlconn.BeginTransaction()
             Dim UpdateSql As String = _
                 "update CS_MOTHER_COIL set   MAT_CODE = @MAT_CODE, " & _
                 "SIZE = @SIZE, " & _
@@ -44,7 +46,7 @@ Partial Public Class TALTAFEN07
                 "UPDATE_TIME= GETDATE()" & _
                 " where MAT_NO =@MAT_NO"
 
-            Dim SqlCommand As SqlCommand = New SqlCommand(UpdateSql, sqlconn)
+            Dim SqlCommand As SqlCommand = New SqlCommand(UpdateSql, sqlconn, Trans)
             SqlCommand.Parameters.AddWithValue("@MAT_CODE", TbxMatCode.Text)
             SqlCommand.Parameters.AddWithValue("@SIZE", TbxSize.Text)
             SqlCommand.Parameters.AddWithValue("@OD", IIf(TbxOD.Text <> "", CObj(TbxOD.Text), DBNull.Value))
@@ -65,13 +67,18 @@ Partial Public Class TALTAFEN07
             SqlCommand.Parameters.AddWithValue("@OUT_DATE", IIf(TbxOutDate.Text <> "", CObj(TbxOutDate.Text), DBNull.Value))
             SqlCommand.Parameters.AddWithValue("@USER_ID", CStr(LoginUser))
             SqlCommand.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text.Trim)
-            Dim SqlCommand2 As SqlCommand = New SqlCommand(txtsql.Text, sqlconn)
+            Dim SqlCommand2 As SqlCommand = New SqlCommand(txtsql.Text, sqlconn, Trans)
             SqlCommand.ExecuteNonQuery()
             SqlCommand2.ExecuteNonQuery()
+            Trans.Commit()
             MsgBox("Save Data Completed.")
 
 
         Catch ex As Exception
+            Try
+                If Trans IsNot Nothing Then Trans.Rollback()
+            Catch
+            End Try
             MsgBox(ex.Message)
         Finally
             sqlconn.Close()
@@ -80,8 +87,6 @@ Partial Public Class TALTAFEN07
 
     Private Sub TextInit(ByVal Stat As String)
         Try
-            sqlconn.Open()
-
             If Stat = "UPDATE" Then
                 TbxOutDate.BackColor = Color.OldLace
                 TbxMatCode.BackColor = Color.OldLace
@@ -126,9 +131,8 @@ Partial Public Class TALTAFEN07
                 TbxMatDate.BackColor = Color.White
                 TbxOutDate.BackColor = Color.White
             End If
-        Catch
-        Finally
-            sqlconn.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
