@@ -40,8 +40,8 @@ Partial Public Class TALTAFEN07
         Else
             btnCancel.Enabled = True
             btnUpDate.Enabled = True
-            Call LoadDetail()
             Call TextInit("UPDATE")
+            Call LoadDetail()
         End If
     End Sub
 
@@ -54,8 +54,8 @@ Partial Public Class TALTAFEN07
         Else
             btnCancel.Enabled = True
             btnUpDate.Enabled = True
-            Call LoadDetail()
             Call TextInit("UPDATE")
+            Call LoadDetail()
         End If
     End Sub
 
@@ -64,6 +64,7 @@ Partial Public Class TALTAFEN07
     ''' when the next lookup finds nothing. TbxMAT_NO is not touched, so the lookup key survives.
     ''' </summary>
     Private Sub ClearControl()
+        TbxLastItem.Text = ""
         ChkInFlag.Checked = False
         TbxInType.Text = ""
         TbxInDate.Text = ""
