@@ -158,8 +158,10 @@ Partial Public Class TALTAFEN08
 
     Private Sub SaveData()
         Dim ssql As String
+        Dim trans As SqlTransaction = Nothing
         Try
             sqlconn.Open()
+            trans = sqlconn.BeginTransaction()
             ssql = "update CS_FINISH_GOODS set " & _
               "  MAT_CODE = @MAT_CODE" & _
               ", SIZE = @SIZE" & _
@@ -188,7 +190,7 @@ Partial Public Class TALTAFEN08
               ",USER_ID = @USER_ID" & _
                 ",UPDATE_TIME= GETDATE()" & _
               " where PACK_NO = @PACK_NO"
-            Dim cmdsql As SqlCommand = New SqlCommand(ssql, sqlconn)
+            Dim cmdsql As SqlCommand = New SqlCommand(ssql, sqlconn, trans)
             cmdsql.Parameters.AddWithValue("@MAT_CODE", TbxMatCode.Text)
             cmdsql.Parameters.AddWithValue("@SIZE", TbxSize.Text)
             cmdsql.Parameters.AddWithValue("@OD", IIf(TbxOD.Text <> "", TbxOD.Text, DBNull.Value))
@@ -211,11 +213,19 @@ Partial Public Class TALTAFEN08
             cmdsql.Parameters.AddWithValue("@WH_CODE", TbxWhCode.Text)
             cmdsql.Parameters.AddWithValue("@USER_ID", CStr(LoginUser))
             cmdsql.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text.Trim)
-            Dim cmdgentxt As SqlCommand = New SqlCommand(txtsql.Text, sqlconn)
+            Dim cmdgentxt As SqlCommand = New SqlCommand(txtsql.Text, sqlconn, trans)
             cmdsql.ExecuteNonQuery()
             cmdgentxt.ExecuteNonQuery()
+            trans.Commit()
+            trans = Nothing
             MsgBox("Save Data Completed.")
         Catch ex As Exception
+            If trans IsNot Nothing Then
+                Try
+                    trans.Rollback()
+                Catch
+                End Try
+            End If
             MsgBox(ex.Message)
         Finally
             sqlconn.Close()
