@@ -45,9 +45,10 @@ Public Class TALTAFEN09
     End Sub
 
     ''' <summary>
-    ''' This leaves TbxMAT_NO and TbxLastItem untouched, so the typed key survives a reload.
+    ''' This leaves TbxMAT_NO untouched, so the typed key survives a reload.
     ''' </summary>
     Private Sub ClearControl()
+        TbxLastItem.Text = ""
         ChkInFlag.Checked = False
         TbxInType.Text = ""
         TbxInDate.Text = ""
