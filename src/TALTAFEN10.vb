@@ -186,6 +186,7 @@ Public Class TALTAFEN10
     End Sub
 
     Private Sub BtnDELETE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDELETE.Click
+        If Not ValidateSave() Then Exit Sub
         Try
             sqlconn.Open()
 
@@ -195,7 +196,11 @@ Public Class TALTAFEN10
             str = "update  CS_FINISH_GOODS set OUT_FLAG = '*',OUT_DATE = getdate() where PACK_NO = @PACK_NO"
             Dim sqlCmd As New SqlClient.SqlCommand(str, sqlconn)
             sqlCmd.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text.Trim)
-            sqlCmd.ExecuteNonQuery()
+            If sqlCmd.ExecuteNonQuery() = 0 Then
+                MsgBox("Pack No. Not Found.")
+                sqlconn.Close()
+                Exit Sub
+            End If
             InsertTmp()
             MsgBox("Delete Completed.")
             ' The connection is closed before LoadDetail because LoadDetail opens it again, and
