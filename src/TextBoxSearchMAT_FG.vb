@@ -170,6 +170,7 @@ Public Class TextBoxSearchMAT_FG
             MsgBox(ex.Message)
         Finally
             Me.Cursor = Cursors.Default
+            DataUpdating = False
             ' The connection is closed in Finally, so it is closed again after a query that fails.
             SearchSqlconn.Close()
         End Try
@@ -223,6 +224,7 @@ Public Class TextBoxSearchMAT_FG
                                                "FG.CUST_CODE, " + _
                                                "CONVERT(VARCHAR(30),FG.IN_DATE,103) [IN_DATE], " + _
                                                "MC.MAKER_CODE, " + _
+                                               "FG.IN_DATE IN_DATE_ORDER, " + _
                                                "FG.ORDER_NO "
             End If
 
@@ -247,7 +249,7 @@ Public Class TextBoxSearchMAT_FG
             If ChkFIFO.Checked Then
                 Myda.SelectCommand.CommandText += " order by IN_DATE_ORDER "
             Else
-                Myda.SelectCommand.CommandText += " order by YEAR(ISNULL(MC.IN_DATE, FG.IN_DATE)), MONTH(ISNULL(MC.IN_DATE, FG.IN_DATE)), M.MAT_SPEC, FG.SIZE, FG.IN_DATE "
+                Myda.SelectCommand.CommandText += " order by YEAR(ISNULL(MC.IN_DATE, FG.IN_DATE)), MONTH(ISNULL(MC.IN_DATE, FG.IN_DATE)), M.MAT_SPEC, FG.SIZE, IN_DATE_ORDER "
             End If
 
             Myda.SelectCommand.Parameters.AddWithValue("@SPEC", TbxSpec.Text.Trim)
@@ -264,6 +266,7 @@ Public Class TextBoxSearchMAT_FG
             MsgBox(ex.Message)
         Finally
             Me.Cursor = Cursors.Default
+            DataUpdating = False
             SearchSqlconn.Close()
         End Try
     End Sub
@@ -347,6 +350,7 @@ Public Class TextBoxSearchMAT_FG
             MsgBox(ex.Message)
         Finally
             Me.Cursor = Cursors.Default
+            DataUpdating = False
             SearchSqlconn.Close()
         End Try
 
