@@ -70,8 +70,6 @@ Partial Public Class TALTAFEN04
     End Sub
 
     Private Sub TbxMAT_NO_KeyChange(ByVal key As String) Handles TbxMAT_NO.KeyChange
-        ClearControl()
-
         ' A blank key switches the form to add mode and hides the ship button. Any other key loads
         ' that record for update.
         If TbxMAT_NO.Text.Trim = "" Then
@@ -79,21 +77,21 @@ Partial Public Class TALTAFEN04
             btnDelete.Visible = False
             TextInit("ADD")
         Else
+            ClearControl()
             LoadDetail()
-            TextInit("UPDATE")
+            TextInit(BtnSave.Text)
         End If
     End Sub
 
     Private Sub TbxMAT_NO_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxMAT_NO.Leave
-        ClearControl()
-
         If TbxMAT_NO.Text.Trim = "" Then
             BtnSave.Text = "ADD"
             btnDelete.Visible = False
             TextInit("ADD")
         Else
+            ClearControl()
             LoadDetail()
-            TextInit("UPDATE")
+            TextInit(BtnSave.Text)
         End If
     End Sub
 

@@ -249,7 +249,7 @@ Public Class TALTAFEN05
     End Sub
     ''' <summary>
     ''' TbxMAT_NO and TbxLastItem are not cleared here. The Leave and KeyChange handlers call this
-    ''' first and still need the number just typed.
+    ''' before a lookup and still need the number just typed.
     ''' </summary>
     Private Sub ClearControl()
         ChkInFlag.Checked = False
@@ -305,12 +305,11 @@ Public Class TALTAFEN05
     ''' record and loads it.
     ''' </summary>
     Private Sub TbxMAT_NO_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxMAT_NO.Leave
-        Call ClearControl()
-
         If TbxMAT_NO.Text.Trim = "" Then
             btnAdd.Enabled = True
             btnCancel.Enabled = False
         Else
+            Call ClearControl()
             btnAdd.Enabled = False
             btnCancel.Enabled = True
             Call LoadDetail()
@@ -322,12 +321,11 @@ Public Class TALTAFEN05
     ''' record without leaving the box.
     ''' </summary>
     Private Sub TbxMAT_NO_KeyChange(ByVal key As String) Handles TbxMAT_NO.KeyChange
-        Call ClearControl()
-
         If TbxMAT_NO.Text.Trim = "" Then
             btnAdd.Enabled = True
             btnCancel.Enabled = False
         Else
+            Call ClearControl()
             btnAdd.Enabled = False
             btnCancel.Enabled = True
             Call LoadDetail()

@@ -14,7 +14,11 @@ Public Class TALTAFEN09
             SqlUpdate = "update  CS_MOTHER_COIL set OUT_FLAG = '*',OUT_DATE = getdate() where MAT_NO = @MAT_NO"
             Dim CmdCollect As New SqlCommand(SqlUpdate, sqlconn)
             CmdCollect.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text.Trim)
-            CmdCollect.ExecuteNonQuery()
+            If CmdCollect.ExecuteNonQuery() = 0 Then
+                MsgBox("Mat No Not Found")
+                sqlconn.Close()
+                Exit Sub
+            End If
             ' The log insert runs on this still-open connection, so it must stay before Close. The
             ' two statements share no transaction, so an exception here leaves the flag update in
             ' place.
