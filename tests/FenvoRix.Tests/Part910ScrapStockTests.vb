@@ -407,8 +407,9 @@ Public Class Part910ScrapStockTests
         Sql("DELETE FROM CS_FINISH_GOODS WHERE MAT_CODE = 'T09M'")
     End Sub
 
-    ' TALTAFEN05 (add material): a coil typed in is added under a new number and logged; an unknown
-    ' number is refused; Cancel on the added coil takes it out and marks its log row NO.
+    ' TALTAFEN05 (add material): a coil typed in is added under a new number and logged (focus passing
+    ' through the empty number box keeps what was typed); an unknown number is refused; Cancel on the
+    ' added coil takes it out and marks its log row NO.
     <Fact>
     Public Sub TALTAFEN05_AddsCoilAndCancelsIt()
         Connect()
@@ -425,6 +426,7 @@ Public Class Part910ScrapStockTests
                                                                                             "TbxRemainQty:1", "TbxRemainWt:800", "TbxUserID:T09USER"}
                                                                                DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
                                                                            Next
+                                                                           TypeIn(f, "TbxMAT_NO", "")
                                                                            Click(f, "btnAdd")
                                                                            no = DirectCast(Field(f, "TbxMAT_NO"), Control).Text
                                                                            TypeIn(f, "TbxMAT_NO", no)
@@ -439,25 +441,30 @@ Public Class Part910ScrapStockTests
         End Try
     End Sub
 
-    ' TALTAFEN06 (add FG): a pack typed in is added under a new number and logged; Cancel on it takes it out.
+    ' TALTAFEN06 (add FG): a pack typed in is added under a new number and logged (focus passing through the
+    ' empty pack box keeps what was typed); Cancel on it takes it out; Clear then gives ADD back.
     <Fact>
     Public Sub TALTAFEN06_AddsPackAndCancelsIt()
         Connect()
         CleanTemp()
         Seed()
         Try
-            Dim no As String = Nothing
+            Dim no As String = Nothing, addable As Boolean
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN06)("NavAddFG", Sub(f)
                                                                           For Each box In {"TbxMatCode:T09M", "TbxSize:1X2X3", "TbxInQty:2", "TbxInWt:1.5", "TbxStArea:T09A",
                                                                                            "TbxRamainQty:2", "TbxRemainWt:1.5", "TbxCustCode:T09C", "TbxUserID:T09USER"}
                                                                               DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
                                                                           Next
+                                                                          TypeIn(f, "TbxPACK_NO", "")
                                                                           Click(f, "BtnUpdate")
                                                                           no = DirectCast(Field(f, "TbxPACK_NO"), Control).Text
                                                                           TypeIn(f, "TbxPACK_NO", no)
                                                                           Click(f, "btnCancel")
+                                                                          Click(f, "BtnClear")
+                                                                          addable = DirectCast(Field(f, "BtnUpdate"), Control).Enabled
                                                                       End Sub)
             Assert.Equal({"Add Data Completed", "Cancel Data Completed"}, msgs)
+            Assert.True(addable)
             Assert.Equal(1.5D, CDec(Value("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @n AND CUST_CODE = 'T09C' AND OUT_FLAG = '*'", "@n", no)))
             Assert.Equal("NO", Value("SELECT STATUS FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n AND ACTION = 'ADD'", "@n", no))
         Finally
