@@ -7,6 +7,8 @@ Partial Public Class PF005
     ' DESC: โหลดรายละเอียดเข้าจอ
     '===============================================================================
     Private Sub LoadDetail()
+        CheckLevel()
+        If Not TbxPACK_NO.Enabled Then Exit Sub
 
         Dim _RecFound As Boolean = False
 
@@ -182,6 +184,7 @@ Partial Public Class PF005
     ' DESC: โหลดรายละเอียด Coil Detail
     '===============================================================================
     Private Sub LoadCoilDetail()
+        If Not TbxPACK_NO.Enabled Then Exit Sub
 
         ' Fill adds to the rows already in DataTable_CoilDetail, so that table must be emptied
         ' first. DataSet1.Clear does this only while the table belongs to DataSet1.

@@ -24,6 +24,8 @@ Public Class PF006
         BtnSave.Enabled = True
     End Sub
     Private Sub LoadDetail()
+        CheckLevel()
+        If Not TbxDO_NO.Enabled Then Exit Sub
         Try
             sqlconn.Open()
             Dim cmd As SqlCommand

@@ -77,7 +77,7 @@ Public Class RF001
     Private Function ValidateSave() As Boolean
         ' Only an empty code is rejected. Every other field is optional and is stored as NULL when
         ' blank.
-        If TbxMC_CODE.Text = "" Then
+        If TbxMC_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [MC Code] Before Save.")
             TbxMC_CODE.Focus()
             Return False

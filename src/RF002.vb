@@ -206,7 +206,7 @@ Public Class RF002
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If TbxCUST_CODE.Text = "" Then
+        If TbxCUST_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [Cust Code] Before Save.")
             TbxCUST_CODE.Focus()
             Return False

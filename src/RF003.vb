@@ -97,7 +97,7 @@ Public Class RF003
 
     End Sub
     Private Function ValidateSave() As Boolean
-        If TbxMAT_CODE.Text = "" Then
+        If TbxMAT_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [Mat Code] Before Save.")
             TbxMAT_CODE.Focus()
             Return False

@@ -81,7 +81,7 @@ Public Class RF005
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If TbxPACK_TYPE.Text = "" Then
+        If TbxPACK_TYPE.Text.Trim = "" Then
             MsgBox("Please Fill [Pack Type] Before Save.")
             TbxPACK_TYPE.Focus()
             Return False

@@ -474,8 +474,8 @@ Partial Public Class RF006
     ''' move focus to the field.
     ''' </summary>
     Private Function ValidateSave() As Boolean
-        ' Only an exactly empty box fails here; a code made of spaces passes.
-        If TbxPART_CODE.Text = "" Then
+        ' A code made only of spaces fails here too, as the save trims it.
+        If TbxPART_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [Part Code] Before Save.")
             TbxPART_CODE.Focus()
             Return False

@@ -364,8 +364,8 @@ Partial Public Class RF006
     End Sub
 
     Private Sub TbxLastSize_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxLastSize.Leave
-        ' A size change refreshes only the width and thickness limits. Length and diagonal limits
-        ' are recomputed only when their own tolerance fields are left.
+        ' A size change refreshes the width and thickness limits, then the length and diagonal
+        ' limits through their own tolerance handlers.
         If tbxWidthPlus.Text.Trim <> "" Then
             Try
                 ' sqlconn is one shared connection, so each block must close it in Finally before
@@ -453,6 +453,10 @@ Partial Public Class RF006
                 sqlconn.Close()
             End Try
         End If
+        tbxLengthPlus_Leave(sender, e)
+        tbxLengthMinus_Leave(sender, e)
+        tbxCrossPlus_Leave(sender, e)
+        tbxCrossMinus_Leave(sender, e)
 
     End Sub
 
