@@ -101,9 +101,12 @@ Public Class Part1MasterTests
                                  shown.AddRange(Messages())
                                  Assert.Equal("*", CStr(Sql("SELECT CANCEL_FLAG" & where)))
                                  Assert.Equal("RE-USE", Find(f, "BtnDelete").Text)
+                                 ' The customer screen keeps a cancelled customer read-only.
+                                 If link = "NavRF002" Then Assert.False(Find(f, "BtnSave").Enabled)
                                  Click(f, "BtnDelete")
                                  shown.AddRange(Messages())
                                  Assert.IsType(Of DBNull)(Sql("SELECT CANCEL_FLAG" & where))
+                                 Assert.True(Find(f, box).Enabled AndAlso Find(f, "BtnSave").Enabled)
                              End Sub)
             Assert.Equal({"Save Data Completed.", "Delete Data Completed.", "Recover Data Completed."}, shown.Where(Function(m) Not m.StartsWith("Do You")).ToArray())
         Finally
@@ -281,8 +284,10 @@ Public Class Part1MasterTests
                                        Click(f, "BtnSave")
                                        shown.AddRange(Messages())
                                        Click(f, "BtnClear")
+                                       Assert.Equal("", Find(f, "tbxSDCustomer").Text)
                                        Type(f, "TbxPART_CODE", "T01RF6")
                                        boxes.Add(ticks(f))
+                                       Assert.Equal("T01DOC", Find(f, "tbxSDCustomer").Text)
                                    End Sub)
             Assert.Equal({"Save Data Completed.", "Save Data Completed.", "Please Fill [Customer Document No.] Before Save.", "Save Data Completed."}, shown.ToArray())
             Assert.Equal({"LORROZA", "- -", "ChkCSN -", "", "- ChkSDCustomer", "- ChkSDCustomer"}, boxes.ToArray())
@@ -290,6 +295,22 @@ Public Class Part1MasterTests
         Finally
             Sql("DELETE" & where)
         End Try
+    End Sub
+
+    ' A size changed after the length tolerance was typed refreshes the length limit with the others.
+    <Fact>
+    Public Sub PartSizeChangeRefreshesLengthLimit()
+        UseDatabase()
+        Dim limits As String = Nothing
+        WithScreen("NavRF006", Sub(f)
+                                   Type(f, "TbxLastSize", "1.2X400X300")
+                                   Type(f, "tbxWidthPlus", "1")
+                                   Type(f, "tbxLengthPlus", "3")
+                                   Type(f, "TbxLastSize", "1.2X400X500")
+                                   limits = Find(f, "tbxWidthMax").Text & " " & Find(f, "tbxLengthMax").Text
+                               End Sub)
+        Assert.Equal("401.000 503.000", limits)
+        Assert.Empty(Messages())
     End Sub
 
     ' A material code picked from the search list loads whole: the record with its TIS id, logos
@@ -345,17 +366,23 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
-    ' Saving without the code is refused before anything is written.
+    ' Saving without the code, or with a code of spaces only, is refused before anything is written.
     <Fact>
     Public Sub SaveWithoutCodeIsRefused()
         UseDatabase()
-        Dim shown As String() = Nothing
+        Sql("DELETE FROM CS_MAKER WHERE MAKER_NAME = 'T01 NO CODE'")
+        Dim shown As String() = Nothing, spaces As String() = Nothing
         WithScreen("NavRF004", Sub(f)
                                    Type(f, "TbxMakerName", "T01 NO CODE")
                                    Click(f, "BtnSave")
                                    shown = Messages()
+                                   Type(f, "TbxMAKER_CODE", "   ")
+                                   Type(f, "TbxMakerName", "T01 NO CODE")
+                                   Click(f, "BtnSave")
+                                   spaces = Messages()
                                End Sub)
         Assert.Equal({"Please Fill [Maker Code] Before Save."}, shown)
+        Assert.Equal(shown, spaces)
         Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM CS_MAKER WHERE MAKER_NAME = 'T01 NO CODE'")))
     End Sub
     ' A reference size is stored with its thickness, width and length taken from the size text;

@@ -643,6 +643,15 @@ Public Class Part7ProductionTests
         ' A number of another kind is not found.
         Ui.Run(Sub() Type(f, "TbxPROCESS_NO", "T07PR0"))
         Assert.Equal("", Ui.Get(Function() Find(f, "TbxCoilNo").Text))
+        ' A level with no rights row is shown nothing, not even for the first number it types.
+        Dim level = FenvoRix.Configuration.LoginLevel
+        FenvoRix.Configuration.LoginLevel = "T07NOROW"
+        Try
+            Ui.Run(Sub() Type(f, "TbxPROCESS_NO", "T07PR5"))
+            Assert.Equal("", Ui.Get(Function() Find(f, "TbxCoilNo").Text))
+        Finally
+            FenvoRix.Configuration.LoginLevel = level
+        End Try
         Ui.Run(Sub() f.Close())
         Assert.True(Ui.Get(Function() nav.Enabled))
         clean()
