@@ -88,15 +88,15 @@ Public Class RF008
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If TbxSUPPLIER_CODE.Text = "" Then
+        If TbxSUPPLIER_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [Supplier Code] Before Save.")
             TbxSUPPLIER_CODE.Focus()
             Return False
-        ElseIf TbxNameEng.Text = "" Then
+        ElseIf TbxNameEng.Text.Trim = "" Then
             MsgBox("Please Fill [Full Name ENG] Before Save.")
             TbxNameEng.Focus()
             Return False
-        ElseIf TbxAddress1.Text = "" Then
+        ElseIf TbxAddress1.Text.Trim = "" Then
             MsgBox("Please Fill [Address] Before Save.")
             TbxAddress1.Focus()
             Return False

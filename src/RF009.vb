@@ -49,13 +49,13 @@ Public Class RF009
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If TbxWH_CODE.Text = "" Then
+        If TbxWH_CODE.Text.Trim() = "" Then
             MsgBox("Please Fill [WH Code] Before Save.")
             TbxWH_CODE.Focus()
             Return False
         End If
 
-        If TbxWHName.Text = "" Then
+        If TbxWHName.Text.Trim() = "" Then
             MsgBox("Please Fill [WH Name] Before Save.")
             TbxWHName.Focus()
             Return False
@@ -74,8 +74,8 @@ Public Class RF009
             cmd.CommandText = "[RF009_PROC001]"
             cmd.Parameters.AddWithValue("@p_ACTION", oAction)
             cmd.Parameters.AddWithValue("@p_wh_code", TbxWH_CODE.Text.Trim())
-            ' An untrimmed check in ValidateSave lets a whitespace-only name through, and it
-            ' arrives here as NULL.
+            ' ValidateSave rejects a whitespace-only name, so a blank name does not arrive
+            ' here as NULL.
             cmd.Parameters.AddWithValue("@p_wh_name", IIf(TbxWHName.Text.Trim() = "", DBNull.Value, TbxWHName.Text.Trim))
             cmd.Parameters.AddWithValue("@p_USER_ID", LoginUser)
             cmd.ExecuteNonQuery()

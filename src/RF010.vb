@@ -73,15 +73,15 @@ Public Class RF010
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If Me.TbxDELIVERY_CODE.Text = "" Then
+        If Me.TbxDELIVERY_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [Delivery Place Code] Before Save.")
             Me.TbxDELIVERY_CODE.Focus()
             Return False
-        ElseIf Me.TbxDeliPlaceName.Text = "" Then
+        ElseIf Me.TbxDeliPlaceName.Text.Trim = "" Then
             MsgBox("Please Fill [Delivery Place Name] Before Save.")
             Me.TbxDeliPlaceName.Focus()
             Return False
-        ElseIf Me.TbxCustCode.Text = "" Then
+        ElseIf Me.TbxCustCode.Text.Trim = "" Then
             MsgBox("Please Fill [Customer] Before Save.")
             Me.TbxCustCode.Focus()
             Return False

@@ -134,7 +134,7 @@ Public Class RF011
 
     Private Function ValidateSave() As Boolean
         'Check Field MAT_CODE
-        If TbxMAT_CODE.Text = "" Then
+        If TbxMAT_CODE.Text.Trim = "" Then
             MsgBox("Please Fill [Mat Code] Before Save.")
             TbxMAT_CODE.Focus()
             Return False
@@ -162,13 +162,13 @@ Public Class RF011
             End Try
         End If
 
-        If TbxItem.Text = "" Then
+        If TbxItem.Text.Trim = "" Then
             MsgBox("Please Fill [Item] Before Save.")
             TbxItem.Focus()
             Return False
         End If
 
-        If TbxUnitType.Text = "" Then
+        If TbxUnitType.Text.Trim = "" Then
             MsgBox("Please Fill [Unit Type] Before Save.")
             TbxUnitType.Focus()
             Return False

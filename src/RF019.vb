@@ -97,7 +97,7 @@ Public Class RF019
 
     Private Function ValidateSave() As Boolean
 
-        If TbxQPoint.Text = "" Then
+        If TbxQPoint.Text.Trim = "" Then
             MsgBox("Please Fill [Q POINT] Before Save.")
             TbxQPoint.Focus()
             Return False

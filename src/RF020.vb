@@ -112,7 +112,7 @@ Public Class RF020
 
     Private Function ValidateSave() As Boolean
 
-        If TbxLimitSample.Text = "" Then
+        If TbxLimitSample.Text.Trim = "" Then
             MsgBox("Please Fill [LIMIT SAMPLE] Before Save.")
             TbxLimitSample.Focus()
             Return False

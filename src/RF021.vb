@@ -93,7 +93,7 @@ Public Class RF021
         End Try
     End Sub
     Private Function ValidateSave() As Boolean
-        If TbxTISID.Text = "" Then
+        If TbxTISID.Text.Trim = "" Then
             MsgBox("Please Fill TIS ID Before Save.")
             TbxTISID.Focus()
             Return False
@@ -287,10 +287,14 @@ Public Class RF021
         If e.Button Is TbxImageFileLogo.Properties.Buttons(0) Then
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 TbxImageFileLogo.Text = OpenFileDialog1.FileName
+                Dim oldImage As Image = PicLogo.Image
                 PicLogo.Image = Image.FromFile(OpenFileDialog1.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
         ElseIf e.Button Is TbxImageFileLogo.Properties.Buttons(1) Then
+            Dim oldImage As Image = PicLogo.Image
             PicLogo.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             TbxImageFileLogo.Text = ""
         End If
     End Sub
