@@ -115,6 +115,30 @@ Public Class Part1MasterTests
         End Try
     End Sub
 
+    ' A name of only spaces is refused as an empty one is; nothing is written.
+    <Theory>
+    <InlineData("NavRF007", "TbxPROCESS", "CS_PROCESS", "PROCESS", "TbxProcessName", "Please Fill [Process Name] Before Save.")>
+    <InlineData("NavRF009", "TbxWH_CODE", "CS_WAREHOUSE_CODE", "WH_CODE", "TbxWHName", "Please Fill [WH Name] Before Save.")>
+    <InlineData("NavRF012", "TbxST_AREA", "CS_STOCK_AREA", "ST_AREA", "TbxAreaName", "Please Fill [Area Name] Before Save.")>
+    Public Sub NameOfOnlySpacesIsRefused(link As String, keyBox As String, table As String, keyCol As String, box As String, refusal As String)
+        UseDatabase()
+        Dim where = " FROM " & table & " WHERE " & keyCol & " = 'T01K'"
+        Sql("DELETE" & where)
+        Try
+            Dim shown As String() = Nothing
+            WithScreen(link, Sub(f)
+                                 Type(f, keyBox, "T01K")
+                                 Type(f, box, "   ")
+                                 Click(f, "BtnSave")
+                                 shown = Messages()
+                             End Sub)
+            Assert.Equal({refusal}, shown)
+            Assert.Equal(0L, CLng(Sql("SELECT COUNT(*)" & where)))
+        Finally
+            Sql("DELETE" & where)
+        End Try
+    End Sub
+
     ' A login level with no row in CS_USER_LEVEL has no rights: the screen opens with Save off.
     <Fact>
     Public Sub LevelWithoutRightsRowOpensWithSaveOff()
@@ -216,6 +240,27 @@ Public Class Part1MasterTests
             Assert.Equal({"Export Completed."}, Messages())
         Finally
             Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE = 'T01SUP'")
+        End Try
+    End Sub
+
+    ' A supplier code that is not found leaves an empty ADD form, without the begin date of the
+    ' supplier shown before.
+    <Fact>
+    Public Sub UnknownSupplierShowsNoEarlierBeginDate()
+        UseDatabase()
+        Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE IN ('T01SUP', 'T01NEW')")
+        Sql("INSERT INTO CS_SUPPLY (SUP_CODE, NAME_ENG, BEGIN_DATE) VALUES ('T01SUP', 'T01 STEEL', '2024-02-01')")
+        Try
+            Dim dates As New List(Of String)
+            WithScreen("NavRF008", Sub(f)
+                                       Type(f, "TbxSUPPLIER_CODE", "T01SUP")
+                                       dates.Add(Find(f, "TbxBeginDate").Text)
+                                       Type(f, "TbxSUPPLIER_CODE", "T01NEW")
+                                       dates.Add(Find(f, "TbxBeginDate").Text)
+                                   End Sub)
+            Assert.Equal({"01/02/2024", ""}, dates.ToArray())
+        Finally
+            Sql("DELETE FROM CS_SUPPLY WHERE SUP_CODE IN ('T01SUP', 'T01NEW')")
         End Try
     End Sub
 
