@@ -267,7 +267,7 @@ Public Class CSCHSTK3
 
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
         'Process
-        If GridView2.FocusedRowHandle <> -999999 Then
+        If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             If GridView2.GetFocusedRowCellValue("PACK_NO").ToString <> "" Then
 
                 ' The cancel procedure runs only when there is a process number. With no number,

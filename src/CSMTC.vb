@@ -292,11 +292,11 @@ Public Class CSMTC
     End Sub
 
     ''' <summary>
-    ''' -999999 is the grid's handle for "no focused row". Removing a pallet needs a saved process
+    ''' InvalidRowHandle is the grid's handle for "no focused row". Removing a pallet needs a saved process
     ''' number because it is cancelled in the database, not only in the grid.
     ''' </summary>
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             If TbxProcessNo.Text.Trim = "" Then
                 TbxProcessNo.Focus()
                 Exit Sub

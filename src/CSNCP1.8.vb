@@ -79,9 +79,9 @@ Partial Public Class CSNCP1
 
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If ValidateRow() Then
-            ' -999999 is the DevExpress handle for "no focused row". Without a focused row,
+            ' InvalidRowHandle is the DevExpress handle for "no focused row". Without a focused row,
             ' nothing is written.
-            If GridView1.FocusedRowHandle <> -999999 Then
+            If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 ' The grid handle is mapped to a DataTable index because the grid's order can
                 ' differ from the table's after sorting or filtering.
                 With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
@@ -120,7 +120,7 @@ Partial Public Class CSNCP1
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Dim isDel As Boolean = False
             If MessageBox.Show("ต้องการลบรายการที่เลือกออกจากตารางหรือไม่?", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 

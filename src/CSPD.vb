@@ -188,8 +188,8 @@ Partial Public Class CSPD
     End Sub
 
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
-        ' Nothing is removed while the focused handle is -999999.
-        If GridView2.FocusedRowHandle <> -999999 Then
+        ' Nothing is removed while the focused handle is the grid's invalid row handle.
+        If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The view handle is turned into a data-source index because sorting or filtering can
             ' make the grid order differ from the table order.
             Me.DataTable1.Rows(Me.GridView2.GetDataSourceRowIndex(Me.GridView2.FocusedRowHandle)).Delete()

@@ -305,9 +305,9 @@ Partial Public Class CSPO
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the DevExpress invalid row handle, meaning no row is focused, so there is
+        ' InvalidRowHandle is the DevExpress invalid row handle, meaning no row is focused, so there is
         ' nothing to delete.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' Delete only marks the row; AcceptChanges removes it from Rows, so Rows.Count and
             ' later row indexes no longer count it, and RearrangeItem runs on the remaining rows
             ' only.
@@ -364,7 +364,7 @@ Partial Public Class CSPO
         ' Same guard as the click handler. Here the invalid handle, not the row count, decides
         ' whether there is a row to copy.
         If GridControl1.IsFocused = False Then Exit Sub
-        If e.FocusedRowHandle <> -999999 Then
+        If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             GtbxMill.Text = GridView1.GetFocusedRowCellValue("MILL_NO").ToString
             GTbxSpec.Text = GridView1.GetFocusedRowCellValue("SPEC").ToString
             GTbxMatCode.Text = GridView1.GetFocusedRowCellValue("MAT_CODE").ToString
@@ -397,7 +397,7 @@ Partial Public Class CSPO
 
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If RowValidated() = False Then Exit Sub
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The view handle can differ from the table index once the grid is sorted or filtered,
             ' so it is mapped back to the DataTable row. ITEM is left unchanged on update.
             With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))

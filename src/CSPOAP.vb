@@ -187,7 +187,7 @@ Public Class CSPOAP
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If (GridControl1.IsFocused = True) Then
-            If (e.FocusedRowHandle = -999999) Then
+            If (e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle) Then
                 Exit Sub
             End If
 

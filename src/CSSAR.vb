@@ -281,8 +281,8 @@ Public Class CSSAR
         End If
     End Sub
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
-        ' A focused handle of -999999 is treated as no row to take MAT_NO from.
-        If GridView1.FocusedRowHandle = -999999 Then
+        ' The grid's invalid row handle is treated as no row to take MAT_NO from.
+        If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Exit Sub
         End If
         ' Only a process that has a number can have a pallet cancelled, so a blank number just

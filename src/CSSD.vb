@@ -289,8 +289,8 @@ Public Class CSSD
 
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
 
-        ' -999999 is the grid's invalid row handle, meaning no row has focus.
-        If GridView2.FocusedRowHandle <> -999999 Then
+        ' InvalidRowHandle is the grid's invalid row handle, meaning no row has focus.
+        If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             If GridView2.GetFocusedRowCellValue("PACK_NO").ToString <> "" Then
 
                 ' Without a process number the row was never saved, so it is only removed from the

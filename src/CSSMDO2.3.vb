@@ -221,7 +221,7 @@ Partial Public Class CSSMDO2
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused() Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 GTbxPalleteNo.Text = GridView1.GetFocusedRowCellValue("PALLETE_NO").ToString
                 GTbxSpec.Text = GridView1.GetFocusedRowCellValue("MAT_SPEC").ToString
                 GTbxSize.Text = GridView1.GetFocusedRowCellValue("SIZE").ToString
@@ -247,7 +247,7 @@ Partial Public Class CSSMDO2
         If Not ValidateRow() Then Return
 
         ' Check Validate
-        If GridView1.FocusedRowHandle = -999999 Then
+        If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Exit Sub
         End If
 

@@ -70,7 +70,7 @@ Partial Public Class CSSMDO2_OT
     ''' </summary>
     Private Sub BtnUpdateRow_Click(sender As Object, e As System.EventArgs) Handles BtnUpdateRow.Click
         If Me.ValidateRow Then
-            If GridView1.FocusedRowHandle <> -999999 Then
+            If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 ' The focused handle is a position in the view, which sorting or filtering can
                 ' change. GetDataSourceRowIndex maps it back to the matching DataTable1 row.
                 With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))

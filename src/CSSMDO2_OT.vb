@@ -396,8 +396,8 @@ Partial Public Class CSSMDO2_OT
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        ' -999999 is the grid's invalid row handle, so nothing is deleted when no row has focus.
-        If Me.GridView1.FocusedRowHandle <> -999999 Then
+        ' InvalidRowHandle is the grid's invalid row handle, so nothing is deleted when no row has focus.
+        If Me.GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The focused handle belongs to the view, which may be sorted or filtered, so it is
             ' mapped back to the DataTable1 row index before deleting.
             DataTable1.Rows(GridView1.GetDataSourceRowIndex(Me.GridView1.FocusedRowHandle)).Delete()

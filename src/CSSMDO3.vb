@@ -285,7 +285,7 @@ Public Class CSSMDO3
             Exit Sub
         End If
 
-        If e.FocusedRowHandle <> -999999 Then
+        If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             GTbxPalleteNo.Text = GridView1.GetFocusedRowCellValue("PALLETE_NO").ToString
             GTbxSpec.Text = GridView1.GetFocusedRowCellValue("MAT_SPEC").ToString
             GTbxSize.Text = GridView1.GetFocusedRowCellValue("SIZE").ToString
@@ -301,7 +301,7 @@ Public Class CSSMDO3
 
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If ValidateRow() Then
-            If GridView1.FocusedRowHandle <> -999999 Then
+            If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Try
                 Dim DR As Object = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
                 DR("PALLETE_NO") = IIf(GTbxPalleteNo.Text.Trim = "", DBNull.Value, GTbxPalleteNo.Text.Trim)

@@ -287,9 +287,9 @@ Partial Public Class CSSMOS2
 
 
         If GridControl1.IsFocused Then
-            ' -999999 is the grid's invalid row handle. The IsFocused check ignores row changes
+            ' InvalidRowHandle is the grid's invalid row handle. The IsFocused check ignores row changes
             ' made from code.
-            If (DataTable_OrderJob.Rows.Count > 0 And GridView1.FocusedRowHandle <> -999999) Then
+            If (DataTable_OrderJob.Rows.Count > 0 And GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle) Then
                 LoadDetailFromGrid()
             End If
         End If
@@ -298,7 +298,7 @@ Partial Public Class CSSMOS2
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused AndAlso sqlconn.State = ConnectionState.Closed Then
-            If (e.FocusedRowHandle <> -999999) Then
+            If (e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle) Then
                 LoadDetailFromGrid()
             End If
         End If
@@ -314,7 +314,7 @@ Partial Public Class CSSMOS2
             Dim QTY As Integer = 0
             Dim WT As Decimal = 0
             Dim LatestJobNo As Integer = 0
-            If GridView1.FocusedRowHandle <> -999999 Then
+            If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 ' Pallet, quantity, weight and job number are read from the focused row before any
                 ' database work, and are then passed to CS_ORDER_SHEET_REMOVE.
                 palleteno = DataTable_OrderJob.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))("PALLETE_NO").ToString

@@ -332,7 +332,7 @@ Public Class CSSMTF1
         ' Same focus guard as the click handler.
         If GridControl1.IsFocused = False Then Exit Sub
         ' ROW MOVE CHANGE
-        If e.FocusedRowHandle <> -999999 Then
+        If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Me.GTbxMatNo.Text = Me.GridView1.GetFocusedRowCellValue("MAT_NO").ToString
             Me.GTbxMatCode.Text = Me.GridView1.GetFocusedRowCellValue("MAT_CODE").ToString
             Me.GTbxSpec.Text = Me.GridView1.GetFocusedRowCellValue("SPEC").ToString
@@ -350,7 +350,7 @@ Public Class CSSMTF1
 
     Private Sub BtnUpdateRow_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If Me.ValidateRow = False Then Exit Sub
-        If Me.GridView1.FocusedRowHandle <> -999999 Then
+        If Me.GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' GetDataSourceRowIndex maps the grid's row handle to the DataTable index, so the
             ' right row is edited even when the grid is sorted.
             With Me.DataTable1.Rows(Me.GridView1.GetDataSourceRowIndex(Me.GridView1.FocusedRowHandle))

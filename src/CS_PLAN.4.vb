@@ -202,7 +202,7 @@ Partial Public Class CS_PLAN
         End Try
     End Sub
     Private Sub BtnMoveUp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnMoveUp.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The values are copied into a fresh row, which is inserted at the new position after
             ' the original is removed.
             Dim dw1D As DataRow = DataTable_Detail.NewRow()
@@ -225,7 +225,7 @@ Partial Public Class CS_PLAN
         End If
     End Sub
     Private Sub BtnMoveDown_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnMoveDown.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Dim dw1D As DataRow = DataTable_Detail.NewRow()
             Dim dw As DataRow = DataTable_Detail.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
             dw1D.ItemArray = dw.ItemArray

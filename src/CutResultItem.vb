@@ -415,16 +415,18 @@ Public Class CutResultItem
         Try
             UCSqlconn.Open()
             Dim Sql As SqlCommand = UCSqlconn.CreateCommand
-            ' Only POs with neither a cancel nor a close flag and at least one item of this spec
-            ' are listed. DISTINCT stops a PO with several matching items from being listed once
+            ' Only the customer's POs with neither a cancel nor a close flag and at least one item
+            ' of this spec are listed. DISTINCT stops a PO with several matching items from being listed once
             ' per item.
             Sql.CommandText = " select distinct CP.CUST_PO_NO " & _
                                 " from CS_CUST_PO CP, CS_CUST_PO_ITEM CPI " & _
                                 " where CP.CANCEL_FLAG is null" & _
                                 " and CP.CLOSE_FLAG is null" & _
                                 "    and CPI.CUST_PO_NO = CP.CUST_PO_NO" & _
-                                "    and CPI.MAT_SPEC = @MAT_SPEC "
+                                "    and CPI.MAT_SPEC = @MAT_SPEC " & _
+                                "    and CP.CUST_CODE = @CUST_CODE "
             Sql.Parameters.AddWithValue("@MAT_SPEC", Spec)
+            Sql.Parameters.AddWithValue("@CUST_CODE", CustCode)
 
             Dim Dr As SqlDataReader
             Dr = Sql.ExecuteReader

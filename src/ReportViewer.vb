@@ -17,7 +17,7 @@ Public Class ReportViewer
             Dim myTableLogonInfo As TableLogOnInfo = myTable.LogOnInfo
             myTableLogonInfo.ConnectionInfo = myConnectionInfo
             myTable.ApplyLogOnInfo(myTableLogonInfo)
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             End If
             myTable.LogOnInfo.ConnectionInfo.ServerName = myConnectionInfo.ServerName

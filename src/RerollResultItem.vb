@@ -241,9 +241,11 @@ Public Class RerollResultItem
                                 "and CP.CLOSE_FLAG is null " & _
                                 "   and CPI.CUST_PO_NO = CP.CUST_PO_NO " & _
                                 "   and CPI.MAT_SPEC = @MAT_SPEC " & _
-                                "   and CPI.[SIZE] = @SIZE"
+                                "   and CPI.[SIZE] = @SIZE" & _
+                                "   and CP.CUST_CODE = @CUST_CODE"
             cmd.Parameters.AddWithValue("@MAT_SPEC", Spec)
             cmd.Parameters.AddWithValue("@SIZE", Size)
+            cmd.Parameters.AddWithValue("@CUST_CODE", CustCode)
             Dim rd As SqlDataReader = cmd.ExecuteReader
 
             ' The list is cleared only after the query has run, so a failing query keeps the

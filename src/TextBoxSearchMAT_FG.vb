@@ -382,7 +382,7 @@ Public Class TextBoxSearchMAT_FG
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused And Not DataUpdating Then
             ' Skips the grid's invalid row handle, which is reported when no data row is focused.
-            If e.FocusedRowHandle = -999999 Then Exit Sub
+            If e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
             PopUpTextBox.Text = GridView1.GetFocusedRowCellValue("PALLETE_NO").ToString
         End If
     End Sub
