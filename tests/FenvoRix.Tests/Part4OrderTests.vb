@@ -299,14 +299,17 @@ Public Class Part4OrderTests
     End Sub
 
     ' Order sheet: a slit job of one coil with one result item is added; the sheet gets its 'OS'
-    ' number and the coil's planned remain is taken. Del then removes the job and gives it back.
+    ' number and the coil's planned remain is taken; another customer's P/O of the spec is not
+    ' offered. Del then removes the job and gives it back.
     <Fact>
     Public Sub CSSMOS2_AddSlitJob()
         Connect()
         CleanUp()
         Try
             AddCoil()
-            Dim sheet As String = Nothing
+            AddCustomerPO()
+            Sql("UPDATE CS_CUST_PO SET CUST_CODE = 'T04X' WHERE CUST_PO_NO = 'T04PO'")
+            Dim sheet As String = Nothing, offered As Integer = -1
             Dim msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
                 TypeIn(f, "TbxOrderCustCode", "T04C", True)
                 ' The screen opens on the slit job, sale type 4 and the first delivery type.
@@ -314,11 +317,13 @@ Public Class Part4OrderTests
                 TypePallet(f, "Slit_TbxPalleteNoSearch", "T04COIL")
                 TypeIn(f, "Slit_TbxUseQty", "1", True)
                 Dim item = Field(f, "SlitResultItem1")
+                offered = DirectCast(Field(item, "CboCustPoNo"), DevExpress.XtraEditors.ComboBoxEdit).Properties.Items.Count
                 CallByName(item, "ResultAs", CallType.Let, "NFG")
                 Click(f, "BtnAdd")
                 sheet = DirectCast(Field(f, "TbxORDER_SHEET_NO"), Control).Text
             End Sub)
             Assert.Contains("Data Save Completed.", msgs)
+            Assert.Equal(0, offered)
             Assert.StartsWith("OS", sheet)
             Assert.Equal("1", Sql("SELECT JOB_TYPE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
             Assert.Equal(1, Sql("SELECT 1 FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO = @n AND RESULT_TYPE = 'NFG'", "@n", sheet).Rows.Count)
