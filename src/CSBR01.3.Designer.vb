@@ -1,4 +1,0 @@
-Partial Public Class CSBR01
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSCTO
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSCTR_S
-    Inherits System.Windows.Forms.Form
-
-End Class

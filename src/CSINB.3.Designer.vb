@@ -1,4 +1,0 @@
-Partial Class CSINB
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSP01
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSP01_SUBCON
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSP31
-    Inherits System.Windows.Forms.Form
-
-End Class

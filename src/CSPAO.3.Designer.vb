@@ -1,4 +1,0 @@
-Partial Class CSPAO
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSPAR
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSPO_CLOSE
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSRM58_EXCEL
-    Inherits System.Windows.Forms.Form
-
-End Class

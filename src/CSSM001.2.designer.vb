@@ -1,4 +1,0 @@
-Partial Class CSSM001
-    Inherits System.Windows.Forms.Form
-
-End Class

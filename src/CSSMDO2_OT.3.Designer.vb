@@ -1,4 +1,0 @@
-Partial Class CSSMDO2_OT
-    Inherits System.Windows.Forms.Form
-
-End Class

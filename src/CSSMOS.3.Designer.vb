@@ -1,4 +1,0 @@
-Partial Class CSSMOS
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class CSSOS
-    Inherits System.Windows.Forms.Form
-
-End Class

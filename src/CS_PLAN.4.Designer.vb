@@ -1,4 +1,0 @@
-Partial Class CS_PLAN
-    Inherits System.Windows.Forms.Form
-
-End Class

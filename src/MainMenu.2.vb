@@ -1,4 +1,0 @@
-Partial Public Class MainMenu
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class RF006
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class TALTAFEN04
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class

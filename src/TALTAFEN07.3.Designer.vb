@@ -1,4 +1,0 @@
-Partial Class TALTAFEN07
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
