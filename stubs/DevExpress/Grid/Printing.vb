@@ -25,7 +25,7 @@ Namespace DevExpress.XtraPrinting
         Total
     End Enum
 
-    ''' <summary>Placeholder named by a class import in the program (src/TALTAFEN07.2.vb); no export options are used.</summary>
+    ''' <summary>Placeholder named by a class import in the program (src/TALTAFEN07.SaveAndTextInit.vb); no export options are used.</summary>
     Public NotInheritable Class ExportOptions
     End Class
 

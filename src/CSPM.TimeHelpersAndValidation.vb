@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' The helpers that CSPM.3.vb calls: time arithmetic on the H:mm boxes, clearing, validation and the
+''' The helpers that CSPM.EventsSaveAndTimes.vb calls: time arithmetic on the H:mm boxes, clearing, validation and the
 ''' job list. Times are typed as H:mm (hours 0-23); durations are shown the same way.
 ''' </summary>
 Partial Public Class CSPM
