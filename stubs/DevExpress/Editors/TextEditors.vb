@@ -474,7 +474,7 @@ Namespace DevExpress.XtraEditors
         Inherits Form
         Private ReadOnly _content As Control
         Private ReadOnly _closeOnDeactivate As Boolean
-        Public Event Closed2 As EventHandler
+        Public Event WindowClosed As EventHandler
 
         Public Sub New(owner As Control, content As Control, size As Size, closeOnDeactivate As Boolean)
             FormBorderStyle = FormBorderStyle.None
@@ -503,7 +503,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnFormClosed(e As FormClosedEventArgs)
             Controls.Remove(_content)
             MyBase.OnFormClosed(e)
-            RaiseEvent Closed2(Me, EventArgs.Empty)
+            RaiseEvent WindowClosed(Me, EventArgs.Empty)
         End Sub
     End Class
 
@@ -556,7 +556,7 @@ Namespace DevExpress.XtraEditors
             Dim content = CreatePopupContent()
             If content Is Nothing Then Return
             _popup = New PopupWindow(Me, content, PopupSize(content), CloseOnDeactivate())
-            AddHandler _popup.Closed2, AddressOf PopupClosed
+            AddHandler _popup.WindowClosed, AddressOf PopupClosed
             _popup.Show(FindForm())
             RaiseEvent Popup(Me, EventArgs.Empty)
         End Sub
