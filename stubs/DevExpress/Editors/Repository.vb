@@ -192,7 +192,7 @@ Namespace DevExpress.XtraEditors.Repository
     ''' <summary>Lookup settings: the list (DataSource, DataMember), the shown field and the value field.</summary>
     Public Class RepositoryItemLookUpEditBase
         Inherits RepositoryItemPopupBase
-        Private _ds As Object, _display As String = "", _value As String = ""
+        Private _ds As Object, _displayMember As String = "", _valueMember As String = ""
 
         Public Property DataSource As Object
             Get
@@ -204,18 +204,18 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
         Public Property DisplayMember As String
             Get
-                Return _display
+                Return _displayMember
             End Get
             Set(value As String)
-                _display = If(value, "") : OnPropertiesChanged()
+                _displayMember = If(value, "") : OnPropertiesChanged()
             End Set
         End Property
         Public Property ValueMember As String
             Get
-                Return _value
+                Return _valueMember
             End Get
             Set(value As String)
-                _value = If(value, "") : OnPropertiesChanged()
+                _valueMember = If(value, "") : OnPropertiesChanged()
             End Set
         End Property
         Public Property PopupWidth As Integer
@@ -269,7 +269,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Function FindRowIndexByValue(value As Object) As Integer
             If value Is Nothing OrElse IsDBNull(value) Then Return -1
             Dim rows = GetRows()
-            Dim vm = If(_value <> "", _value, _display)
+            Dim vm = If(_valueMember <> "", _valueMember, _displayMember)
             For i = 0 To rows.Count - 1
                 If ValuesEqual(GetFieldValue(rows(i), vm), value) Then Return i
             Next
@@ -280,7 +280,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Function FindRowIndexByDisplayText(text As String) As Integer
             If String.IsNullOrEmpty(text) Then Return -1
             Dim rows = GetRows()
-            Dim dm = If(_display <> "", _display, _value)
+            Dim dm = If(_displayMember <> "", _displayMember, _valueMember)
             For i = 0 To rows.Count - 1
                 If String.Equals(FieldText(rows(i), dm), text, StringComparison.CurrentCultureIgnoreCase) Then Return i
             Next
@@ -297,14 +297,14 @@ Namespace DevExpress.XtraEditors.Repository
         Public Function GetKeyValue(i As Integer) As Object
             Dim rows = GetRows()
             If i < 0 OrElse i >= rows.Count Then Return Nothing
-            Return GetFieldValue(rows(i), If(_value <> "", _value, _display))
+            Return GetFieldValue(rows(i), If(_valueMember <> "", _valueMember, _displayMember))
         End Function
 
         ''' <summary>The shown text of row i.</summary>
         Public Function GetRowDisplayText(i As Integer) As String
             Dim rows = GetRows()
             If i < 0 OrElse i >= rows.Count Then Return ""
-            Return FieldText(rows(i), If(_display <> "", _display, _value))
+            Return FieldText(rows(i), If(_displayMember <> "", _displayMember, _valueMember))
         End Function
 
         ''' <summary>The row whose shown field has this text, or Nothing.</summary>
