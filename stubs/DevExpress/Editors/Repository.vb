@@ -63,8 +63,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         ''' <summary>A new editor control that uses these settings.</summary>
         Public Overridable Function CreateEditor() As Control
-            Dim ed As New TextEdit
-            Return ed
+            Return New TextEdit
         End Function
 
         ''' <summary>The text a value shows with these settings.</summary>

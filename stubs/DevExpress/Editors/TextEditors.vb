@@ -632,8 +632,7 @@ Namespace DevExpress.XtraEditors
 
         Public Property SelectedIndex As Integer
             Get
-                Dim i = Properties.Items.IndexOf(_editValue)
-                Return i
+                Return Properties.Items.IndexOf(_editValue)
             End Get
             Set(value As Integer)
                 If value < 0 OrElse value >= Properties.Items.Count Then
