@@ -12,7 +12,7 @@ Public Class CSP29
     End Sub
 
     Private Sub CSP29_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        sqlconn.ConnectionString = CStr(GetSqlConnString())
+        sqlconn.ConnectionString = GetSqlConnString()
         TbxFromDate.Text = ""
         TbxToDate.Text = ""
     End Sub

@@ -14,7 +14,7 @@ Public Class CSP30
     End Sub
 
     Private Sub CSP30_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        sqlconn.ConnectionString = CStr(GetSqlConnString())
+        sqlconn.ConnectionString = GetSqlConnString()
         TbxFromDate.Text = THDateNow()
         TbxToDate.Text = THDateNow()
     End Sub

@@ -48,7 +48,7 @@ Public Module DateFunction
         Using conn As New SqlConnection(GetSqlConnString())
             Dim cmd As SqlCommand = conn.CreateCommand
             cmd.CommandText = "SELECT COUNT(*) FROM CS_PROCESS_LOCK WHERE YEAR = @YEAR AND MONTH = @MONTH AND LOCK_FLAG IS NOT NULL"
-            cmd.Parameters.AddWithValue("@YEAR", CStr(Year).Trim)
+            cmd.Parameters.AddWithValue("@YEAR", Year.Trim)
             cmd.Parameters.AddWithValue("@MONTH", CStr(Val(Month)))
             conn.Open()
             Return CInt(cmd.ExecuteScalar()) > 0

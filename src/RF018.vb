@@ -24,7 +24,7 @@ Public Class RF018
     End Sub
 
     Private Sub RF018_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        sqlconn.ConnectionString = CStr(GetSqlConnString())
+        sqlconn.ConnectionString = GetSqlConnString()
         ClearControl()
     End Sub
 
