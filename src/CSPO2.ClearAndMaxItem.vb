@@ -27,7 +27,7 @@ Partial Public Class CSPO2
         ' Removes the rows of every table in DataSet1, including the material lines, so the zeroed
         ' totals above agree with an empty grid.
         DataSet1.Clear()
-        TbxPurchasingBy.Text = CStr(LoginUser)
+        TbxPurchasingBy.Text = LoginUser
         ' SelectedIndex = 0 throws ArgumentOutOfRangeException when the combo has no items, so
         ' both approver lists must be filled before the form is cleared.
         CboCheckBy.SelectedIndex = 0

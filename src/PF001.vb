@@ -227,7 +227,7 @@ Public Class PF001
         Dim strfind As String = "SELECT * FROM [LORROZA_FACTORY].[dbo].[CS_USER_LEVEL] WHERE [LEVEL] = @LEVEL "
         cmdText.CommandText = strfind
         ' The level is passed as text.
-        cmdText.Parameters.AddWithValue("@LEVEL", CStr(LoginLevel))
+        cmdText.Parameters.AddWithValue("@LEVEL", LoginLevel)
         Try
             sqlconn.Open()
 

@@ -113,7 +113,7 @@ vbTab & "GROUP BY PO.PO_NO, POI.MAT_CODE, POI.SPEC, POI.[SIZE],POI.PRICE, POI.PO
         Dim sqlcmd As SqlCommand = sqlconn.CreateCommand()
         Dim sqlQry As String = "SELECT * FROM [LORROZA_FACTORY].[dbo].[CS_USER_LEVEL] WHERE [LEVEL] = @LEVEL "
         sqlcmd.CommandText = sqlQry
-        sqlcmd.Parameters.AddWithValue("@LEVEL", CStr(LoginLevel))
+        sqlcmd.Parameters.AddWithValue("@LEVEL", LoginLevel)
 
         Try
             sqlconn.Open()

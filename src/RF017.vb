@@ -79,7 +79,7 @@ Public Class RF017
         Dim cmd As SqlClient.SqlCommand = sqlconn.CreateCommand
         Dim sql As String = "SELECT * FROM [LORROZA_FACTORY].[dbo].[CS_USER_LEVEL] WHERE [LEVEL] = @LEVEL "
         cmd.CommandText = sql
-        cmd.Parameters.AddWithValue("@LEVEL", CStr(LoginLevel) & "")
+        cmd.Parameters.AddWithValue("@LEVEL", LoginLevel & "")
 
         Try
             sqlconn.Open()

@@ -86,9 +86,9 @@ Public Class ReportViewerMini
     Private Function PrepareReportConnection() As ConnectionInfo
         Dim myConnectionInfo As ConnectionInfo = New ConnectionInfo
         myConnectionInfo.AllowCustomConnection = True
-        myConnectionInfo.ServerName = CStr(CFDataSource)
-        myConnectionInfo.DatabaseName = CStr(CFDatabase)
-        myConnectionInfo.UserID = CStr(CFUser)
+        myConnectionInfo.ServerName = CFDataSource
+        myConnectionInfo.DatabaseName = CFDatabase
+        myConnectionInfo.UserID = CFUser
         If CFDataSource = "reports-host.example" Then
             myConnectionInfo.Password = "<remote-db-password>"
         Else

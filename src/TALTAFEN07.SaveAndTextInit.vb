@@ -65,7 +65,7 @@ Partial Public Class TALTAFEN07
             SqlCommand.Parameters.AddWithValue("@IN_NO2", TbxInNo2.Text)
             SqlCommand.Parameters.AddWithValue("@MAT_DATE", IIf(TbxMatDate.Text <> "", CObj(TbxMatDate.Text), DBNull.Value))
             SqlCommand.Parameters.AddWithValue("@OUT_DATE", IIf(TbxOutDate.Text <> "", CObj(TbxOutDate.Text), DBNull.Value))
-            SqlCommand.Parameters.AddWithValue("@USER_ID", CStr(LoginUser))
+            SqlCommand.Parameters.AddWithValue("@USER_ID", LoginUser)
             SqlCommand.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text.Trim)
             Dim SqlCommand2 As SqlCommand = New SqlCommand(txtsql.Text, sqlconn, Trans)
             SqlCommand.ExecuteNonQuery()

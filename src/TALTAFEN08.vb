@@ -211,7 +211,7 @@ Partial Public Class TALTAFEN08
             cmdsql.Parameters.AddWithValue("@NEW_SPEC", TbxNewSpec.Text)
             cmdsql.Parameters.AddWithValue("@NEW_SIZE", TbxNewSize.Text)
             cmdsql.Parameters.AddWithValue("@WH_CODE", TbxWhCode.Text)
-            cmdsql.Parameters.AddWithValue("@USER_ID", CStr(LoginUser))
+            cmdsql.Parameters.AddWithValue("@USER_ID", LoginUser)
             cmdsql.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text.Trim)
             Dim cmdgentxt As SqlCommand = New SqlCommand(txtsql.Text, sqlconn, trans)
             cmdsql.ExecuteNonQuery()
