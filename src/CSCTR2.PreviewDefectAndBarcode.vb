@@ -14,7 +14,7 @@ Partial Public Class CSCTR2
 
         ' Val drops leading zeros, so a month of "05" is passed as "5".
         Dim chk_year As String = Val(TbxActualCutDate.ToString.Substring(6, 4)).ToString
-        Dim chk_month As String = Val(TbxActualCutDate.ToString.ToString.Substring(3, 2)).ToString
+        Dim chk_month As String = Val(TbxActualCutDate.ToString.Substring(3, 2)).ToString
         ' The lock check runs before the confirmation prompt, so a locked month never reaches the
         ' prompt.
         If IsYearMonthLocked(chk_year, chk_month) Then

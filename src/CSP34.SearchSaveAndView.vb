@@ -97,7 +97,7 @@ Partial Public Class CSP34
                 ' each price change. It is not recalculated from DataTable1 here.
                 sqlcmdMain.Parameters.AddWithValue("@TOTAL_AMT", GridView2.Columns("AMOUNT").SummaryItem.SummaryValue.ToString)
                 sqlcmdMain.Parameters.AddWithValue("@VAT_PERCENT", ParamText(CboVat.Text.Trim))
-                sqlcmdMain.Parameters.AddWithValue("@VAT_AMT", CDec(VATAmt))
+                sqlcmdMain.Parameters.AddWithValue("@VAT_AMT", VATAmt)
                 ' The closed state is stored as "*", and open as NULL.
                 sqlcmdMain.Parameters.AddWithValue("@CLOSE_FLAG", IIf(chkCloseFlag.Checked = True, "*", DBNull.Value))
                 sqlcmdMain.Parameters.AddWithValue("@USER_ID", LoginUser)

@@ -173,7 +173,7 @@ Partial Public Class CSSMDO2
         ' expiry date below.
         If ISDATAEXISTFLAG = "A" And TbxCreditExpireDate.Text.Trim <> "" Then
 
-            Dim vDateCredit_Expire As DateTime = Date.Parse(DateFunction.ThDate2DBDate(CStr(TbxCreditExpireDate.Text)), New System.Globalization.CultureInfo("en-US"))
+            Dim vDateCredit_Expire As DateTime = Date.Parse(DateFunction.ThDate2DBDate(TbxCreditExpireDate.Text), New System.Globalization.CultureInfo("en-US"))
             'เทียบวันที่ เกิน credit expire date ไม่สามารถออก D/O ได้
 
             Dim vMonthDO As Integer
@@ -187,7 +187,7 @@ Partial Public Class CSSMDO2
             ' Builds today's date as day/month/year without zero padding, using the en-US
             ' Gregorian year. Day 5 of month 3 gives "5/3/" followed by the four-digit year.
             Dim vD As String = vDateDO & "/" & vMonthDO & "/" & vYearDO
-            Dim vD1 As DateTime = Date.Parse(DateFunction.ThDate2DBDate(CStr(vD)), New System.Globalization.CultureInfo("en-US"))
+            Dim vD1 As DateTime = Date.Parse(DateFunction.ThDate2DBDate(vD), New System.Globalization.CultureInfo("en-US"))
             Dim BeforDate As DateTime = vD1.AddDays(-2)
             Dim LastDate As DateTime = vD1.AddDays(2)
             Dim BeforDateC As DateTime = vD1.AddDays(-1)

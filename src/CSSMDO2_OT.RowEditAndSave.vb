@@ -174,7 +174,7 @@ Partial Public Class CSSMDO2_OT
                 With sqlCmdDT
                     .Parameters.AddWithValue("@P_DO_NO", vDONO)
                     .Parameters.AddWithValue("@P_DO_DATE", GlobalFunction.ParamText(DateFunction.ThDate2DBDate(Me.TbxDODate.Text.Trim)))
-                    .Parameters.AddWithValue("@P_CUST_CODE", GlobalFunction.ParamText(CStr(Me.TbxCustCode.Text)))
+                    .Parameters.AddWithValue("@P_CUST_CODE", GlobalFunction.ParamText(Me.TbxCustCode.Text))
 
                     ' The item command is built once and its per-row parameters are reassigned on
                     ' each pass of the loop below.

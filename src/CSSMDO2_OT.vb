@@ -66,7 +66,7 @@ Partial Public Class CSSMDO2_OT
         For Each Dr In DT.Rows
             ' Val gives 0 for text with no leading number, so such rows never raise the maximum;
             ' an empty table yields 0 and the first item gets 1.
-            If CInt(FindMaxItem) < Val(Dr(ItemColName)) Then
+            If FindMaxItem < Val(Dr(ItemColName)) Then
                 FindMaxItem = Val(Dr(ItemColName))
             End If
         Next
