@@ -43,8 +43,7 @@ Partial Public Class CSCTR2
         ' The stream is left open because an Image from Image.FromStream needs its stream for as
         ' long as the image is used.
         Dim s As MemoryStream = New MemoryStream(CType(DataStream, Byte()), 0, DataStream.Length)
-        Dim i As Object = Image.FromStream(s)
-        Return CType(i, Image)
+        Return Image.FromStream(s)
     End Function
 
     Private Sub ClearControl()

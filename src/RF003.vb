@@ -12,8 +12,7 @@ Public Class RF003
         ' The stream is left open on purpose, because GDI+ reads from it for the image's whole
         ' lifetime. Disposing it here would break drawing PicLogo later.
         Dim ms As New System.IO.MemoryStream(DataStream, 0, DataStream.Length)
-        Dim myObject As Object = Image.FromStream(ms)
-        Return CType(myObject, Image)
+        Return Image.FromStream(ms)
     End Function
     Private Sub ClearControl()
         CboMatSpec.Text = ""

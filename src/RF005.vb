@@ -6,8 +6,7 @@ Public Class RF005
         ' A NULL PICTURE column yields Nothing, which empties the picture box.
         If DataStream Is DBNull.Value Then Return Nothing
         Dim MTmp As New IO.MemoryStream(CType(DataStream, Byte()), 0, DataStream.Length)
-        Dim ImageTmp = Image.FromStream(MTmp)
-        Return CType(ImageTmp, Image)
+        Return Image.FromStream(MTmp)
     End Function
 
     Private Function ImageToStream(ByVal InputImage As Image) As Byte()

@@ -18,8 +18,7 @@ Public Class RF020
         End If
 
         Dim ms As New MemoryStream(DataStream, 0, DataStream.Length)
-        Dim img As Object = Image.FromStream(ms)
-        Return CType(img, Image)
+        Return Image.FromStream(ms)
 
     End Function
 

@@ -11,8 +11,7 @@ Public Class RF021
             ' The stream stays open because GDI+ reads an image from its stream for as long as the
             ' image lives.
             Dim ms As System.IO.MemoryStream = New System.IO.MemoryStream(DataStream, 0, DataStream.Length)
-            Dim img = Image.FromStream(ms)
-            Return img
+            Return Image.FromStream(ms)
         End If
     End Function
     Private Function ImageToStream(ByVal InputImage As Image) As Byte()
