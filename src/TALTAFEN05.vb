@@ -137,8 +137,7 @@ Public Class TALTAFEN05
         wCmd_gen_matno.Parameters("@out_seq").Direction = ParameterDirection.Output
         wCmd_gen_matno.CommandType = CommandType.StoredProcedure
         wCmd_gen_matno.ExecuteNonQuery()
-        Dim wSeq As String = wCmd_gen_matno.Parameters("@out_seq").Value.ToString
-        Return wSeq
+        Return wCmd_gen_matno.Parameters("@out_seq").Value.ToString
     End Function
 
     Private Sub LoadDetail()
