@@ -60,9 +60,9 @@ Partial Public Class CSPO2
             cmd.Connection = sqlconn
             cmd.Transaction = Transaction
 
-            ' 4 is CommandType.StoredProcedure, so parameters are matched by name and the order in
+            ' As a stored procedure call, parameters are matched by name and the order in
             ' which they are added does not matter.
-            cmd.CommandType = 4
+            cmd.CommandType = CommandType.StoredProcedure
             cmd.CommandText = "[CSPO2_HEADER]"
             ' A blank PO number is sent as NULL so that the header procedure returns a number
             ' through @p_OUT_PO_NO.
@@ -117,7 +117,7 @@ Partial Public Class CSPO2
             cmd1.Connection = sqlconn
             cmd1.Transaction = Transaction
 
-            cmd1.CommandType = 4
+            cmd1.CommandType = CommandType.StoredProcedure
             cmd1.CommandText = "[CSPO2_DETAIL]"
             ' This takes the number just returned by the header procedure rather than the one
             ' typed in.
@@ -236,7 +236,7 @@ Partial Public Class CSPO2
                 Dim cmd As SqlCommand
 
                 cmd = sqlconn.CreateCommand
-                cmd.CommandType = 4
+                cmd.CommandType = CommandType.StoredProcedure
                 cmd.CommandText = "[CSPO2_02_CANCEL]"
                 cmd.Parameters.AddWithValue("@p_po_no", TbxPONo.Text.Trim)
                 cmd.Parameters.AddWithValue("@p_user_id", Configuration.LoginUser)
@@ -268,7 +268,7 @@ Partial Public Class CSPO2
             Dim IsEnquiryFromCS As String
             Dim cmd_pmss As SqlCommand
             cmd_pmss = sqlconn.CreateCommand
-            cmd_pmss.CommandType = 4
+            cmd_pmss.CommandType = CommandType.StoredProcedure
             cmd_pmss.CommandText = "[CSPO_VIEWABLE]"
 
             cmd_pmss.Parameters.AddWithValue("@PO_NO", TbxPONo.Text.Trim)
