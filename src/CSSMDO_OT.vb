@@ -348,7 +348,7 @@ Partial Public Class CSSMDO_OT
     End Sub
 
     Private Sub BtnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDel.Click
-        If GridView1.FocusedRowHandle = -999999 OrElse GridView1.FocusedRowHandle < 0 Then
+        If GridView1.FocusedRowHandle = GridControl.InvalidRowHandle OrElse GridView1.FocusedRowHandle < 0 Then
             Exit Sub
         End If
 
