@@ -6,7 +6,7 @@ Imports System.Reflection
 Imports DevExpress.XtraNavBar
 
 <Collection("Configuration")>
-Public Class Part1MasterTests
+Public Class MasterTests
 
     Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
 

@@ -8,7 +8,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraNavBar
 
 <Collection("Configuration")>
-Public Class Part7ProductionTests
+Public Class ProductionTests
 
     Private Const ConnText As String = "Data Source=127.0.0.1;Initial Catalog=LORROZA_FACTORY;User ID=sa;Password=YOUR_DB_PASSWORD"
 

@@ -7,7 +7,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 ' opened by its MainMenu1 link and driven as a user does. Needs MariaDB with db/ loaded (p09-scrap.sql,
 ' p10-stockcheck.sql), the SQL Server replacement on 127.0.0.1:1433 and a display. Test rows use T09.
 <Collection("Configuration")>
-Public Class Part910ScrapStockTests
+Public Class ScrapStockTests
 
     Private Shared Sub Connect()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix-p0910-" & Guid.NewGuid.ToString("N") & ".ini")

@@ -8,7 +8,7 @@ Imports DevExpress.XtraNavBar
 ' Needs MariaDB with db/ loaded, the SQL Server replacement on 127.0.0.1:1433 and a display. Test rows
 ' use keys starting with T04 and are removed.
 <Collection("Configuration")>
-Public Class Part4OrderTests
+Public Class OrderTests
 
     Private Shared Sub Connect()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "FenvoRix-p04-" & Guid.NewGuid.ToString("N") & ".ini")
