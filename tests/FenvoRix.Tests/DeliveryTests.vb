@@ -1,4 +1,4 @@
-' Part 8: customer P/O, delivery notes (D/O), transfers and D/O posting, each job done once as a user
+' Customer P/O, delivery notes (D/O), transfers and D/O posting, each job done once as a user
 ' does (open from the menu, type, leave the box, click), and the rules the jobs rest on. They need MariaDB
 ' with db/ loaded, the SQL Server replacement on 127.0.0.1:1433 and a display (xvfb-run).
 ' Test rows use keys starting with T08 and are removed before and after each test.

@@ -1,4 +1,4 @@
-' The master-data screens of part 1 (RF001-RF021), each opened from its MainMenu1 link and driven
+' The master-data screens (RF001-RF021), each opened from its MainMenu1 link and driven
 ' as a user does: type the code, leave the box, fill the fields, ADD, DELETE (cancel) and RE-USE,
 ' through the RF*_PROC00n procedures of db/p01-master.sql. Needs MariaDB with db/ loaded, the SQL
 ' Server replacement on 127.0.0.1:1433 and a display (xvfb-run). Test keys start with T01.

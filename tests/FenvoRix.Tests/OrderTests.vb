@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports DevExpress.XtraNavBar
 
-' Part 4: production plan (CS_PLAN), cutting order (CSCTO), make order sheet (CSSMOS2) and the older
+' Production plan (CS_PLAN), cutting order (CSCTO), make order sheet (CSSMOS2) and the older
 ' order sheets (CSSMOS, CSSOS), each opened by its link on MainMenu1 (CSSMOS: by its link's handler,
 ' the link being in no group; CSSOS: shown by the test, nothing opens it) and driven as a user does.
 ' Needs MariaDB with db/ loaded, the SQL Server replacement on 127.0.0.1:1433 and a display. Test rows

@@ -1,4 +1,4 @@
-' Part 7 jobs driven as a user does them: the productivity record (CSPM), its exports (CSPM_EXCEL,
+' Production jobs driven as a user does them: the productivity record (CSPM), its exports (CSPM_EXCEL,
 ' CSPM_EXCEL2), the measurement and plan/actual exports (CSRM58_EXCEL, CSRM63_EXCEL), the label
 ' screens (CSR030B-F) and the transaction-data screens PF001-PF010 (PF003/PF006/PF007 from the old
 ' MainMenu). Needs MariaDB with db/ loaded, the SQL Server replacement on 127.0.0.1:1433 and a

@@ -1,4 +1,4 @@
-' Part 2: purchase orders, rate booking, inventory book and the stock and P/O lists, each job done once
+' Purchase orders, rate booking, inventory book and the stock and P/O lists, each job done once
 ' from its MainMenu1 link as a user does it (type, leave the box, click), and the rules they rest on.
 ' They need MariaDB with db/ loaded (db/p02-purchase.sql for the procedures), the SQL Server
 ' replacement on 127.0.0.1:1433 and a display (xvfb-run). Test rows use keys starting with T02 (the

@@ -1,5 +1,5 @@
-' Part 3 (receiving, returns and stock moves): each job once as a user does it (type, leave the box,
-' click) against MariaDB through the SQL Server replacement, then the rules of the part's procedures.
+' Receiving, returns and stock moves: each job once as a user does it (type, leave the box,
+' click) against MariaDB through the SQL Server replacement, then the rules of their procedures.
 ' They need MariaDB with db/ loaded, the replacement on 127.0.0.1:1433 and a display (xvfb-run).
 ' Test rows use keys starting with T03 and are removed before and after.
 Imports System.Reflection

@@ -1,4 +1,4 @@
-' Part 5 and 6: cutting results (CSCTR2, CSCTR, CSCTR_S), unplanned results (CSCTR_UNP2, CSCTR_UNP),
+' Cutting results (CSCTR2, CSCTR, CSCTR_S), unplanned results (CSCTR_UNP2, CSCTR_UNP),
 ' packing orders (CSPAO), packing results (CSPAR2, CSPAR) and the pack process (CSPP), each job driven
 ' through the screen's controls against MariaDB through the SQL Server replacement.
 ' Test rows use keys with T05 (order sheet OST050001, coil T05MC1, packs T05P.., T05Q.., T05S..,

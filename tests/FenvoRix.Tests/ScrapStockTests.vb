@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports DevExpress.XtraNavBar
 Imports DevExpress.XtraGrid.Views.Grid
 
-' Part 9 and 10 jobs (scrap down, scrap sale, stock check, adjust out, stock area backup), each screen
+' Scrap and stock check jobs (scrap down, scrap sale, stock check, adjust out, stock area backup), each screen
 ' opened by its MainMenu1 link and driven as a user does. Needs MariaDB with db/ loaded (p09-scrap.sql,
 ' p10-stockcheck.sql), the SQL Server replacement on 127.0.0.1:1433 and a display. Test rows use T09.
 <Collection("Configuration")>
@@ -1025,7 +1025,7 @@ Public Class ScrapStockTests
         End Try
     End Sub
 
-    ' The part's report links open their report in a viewer, which shows it for the dates typed on VIEW REPORT.
+    ' These report links open their report in a viewer, which shows it for the dates typed on VIEW REPORT.
     <Fact>
     Public Sub ReportLinksShowTheirReports()
         Connect()

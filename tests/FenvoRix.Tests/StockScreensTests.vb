@@ -1,4 +1,4 @@
-' The screens written for the missing forms CSR030E, CSCHSTK4, CSCHSTK5, CSP29 and CSP30, each doing
+' The screens CSR030E, CSCHSTK4, CSCHSTK5, CSP29 and CSP30, each doing
 ' its job once as a user does (type, leave the box, click), and the time rule of CSPM. They need
 ' MariaDB with db/ loaded, the SQL Server replacement on 127.0.0.1:1433 and a display (xvfb-run).
 ' Test rows use numbers starting with T11 and are removed first.
