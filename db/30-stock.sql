@@ -544,7 +544,7 @@ CREATE TABLE IF NOT EXISTS CS_TRANSFER (
   `WT` DECIMAL(18,4) NULL
 );
 
--- Adjust-in documents of screen CSCHSTK5 (new; the program's screen was missing): the header and one row
+-- Adjust-in documents of screen CSCHSTK5: the header and one row
 -- per pack/coil put back into stock, with the out data it had, so that a cancel can restore it.
 CREATE TABLE IF NOT EXISTS CS_ADJUST_IN (
   `PROCESS_NO` VARCHAR(50) NOT NULL,

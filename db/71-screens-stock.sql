@@ -1,4 +1,4 @@
--- Stored procedures of the stock screens written for the missing forms: CSCHSTK5 (adjust in), and
+-- Stored procedures of the stock screens: CSCHSTK5 (adjust in), and
 -- TMP_MAT_LABEL_SELECT, which CSR030E calls as CSR030C, CSCTO, CSCTR2 and CSPAO do.
 -- Named and parameterised as the screen calls them (without '@'). Tables: CS_ADJUST_IN and
 -- CS_ADJUST_IN_ITEM in 30-stock.sql.

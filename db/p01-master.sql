@@ -1,4 +1,4 @@
--- Stored procedures of the master-data screens RF001-RF012, RF003A, RF017, RF019-RF021 (part 1).
+-- Stored procedures of the master-data screens RF001-RF012, RF003A, RF017, RF019-RF021.
 -- Each screen calls PROC001 to save (p_ACTION 'A' adds, 'U' updates the row the screen loaded),
 -- PROC002 to cancel (CANCEL_FLAG = '*', the row stays) and PROC003 to re-use a cancelled row
 -- (CANCEL_FLAG cleared). Named and parameterised as the screens call them (without '@'); blank

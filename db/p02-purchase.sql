@@ -1,4 +1,4 @@
--- Stored procedures of part 2: purchase orders (CSPO, CSPO2, CSPOAP, CSPO_CLOSE, CSPO_SALE_CLOSE, RF013),
+-- Stored procedures of purchase orders (CSPO, CSPO2, CSPOAP, CSPO_CLOSE, CSPO_SALE_CLOSE, RF013),
 -- rate booking (CSBN, CSBP, CSBI, CSBR01), the inventory book (CSINB, CSINC), the PO balance report
 -- (CSRM45) and the stock list (MTST). Named and parameterised as the screens call them (without '@').
 -- Values come as text from the screens: a blank number or date is taken as NULL (NUM_TEXT(x)).

@@ -1,4 +1,4 @@
--- Stored procedures of part 3 (receiving, returns and stock moves): CSP01, CSP01_SUBCON, CSP02, CSP02_SUBCON,
+-- Stored procedures of receiving, returns and stock moves: CSP01, CSP01_SUBCON, CSP02, CSP02_SUBCON,
 -- CSP03_1, CSP03_2, CSP03_3, CSP13, CSP26, CS_CLAIM, CSMT, CSMTC (CS_TRANFER_*; CSSA and CSSAR call
 -- CS_TRANFER_CANCEL too), STFG, STMC. Named and parameterised as the screens call them (without '@').
 -- Dates come as 'yyyy-MM-dd' text (DateFunction.ThDate2DBDate) or NULL; '' is taken as NULL.

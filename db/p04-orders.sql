@@ -1,4 +1,4 @@
--- Stored procedures of part 4 (order sheets, planning, cutting orders): CS_PLAN (production plan),
+-- Stored procedures of order sheets, planning and cutting orders: CS_PLAN (production plan),
 -- CSCTO (cutting order) and the CSSMOS2 job checks. Named and parameterised as the screens call them
 -- (without '@'). Tables: CS_PLANNING, CS_CUTTING_ORDER(_ITEM), CS_ORDER_SHEET in 40-production.sql.
 

@@ -1,4 +1,4 @@
--- Part 5: cutting and slitting results (CSCTR2, CSCTR, CSCTR_S; CSCTR_UNP2 shares some of them).
+-- Cutting and slitting results (CSCTR2, CSCTR, CSCTR_S; CSCTR_UNP2 shares some of them).
 -- Stored procedures named and parameterised as the screens call them (parameter names without '@').
 -- Stock moves: the result takes the job's material (CS_ORDER_SHEET.PALLETE_NO: a mother coil MAT_NO,
 -- a finish goods PACK_NO or a temp material TEMP_MAT_NO) down by the used qty/wt, and creates the

@@ -1,4 +1,4 @@
--- Part 6: packing orders (CSPAO), packing results (CSPAR2, CSPAR), coil labels of the unplanned result.
+-- Packing orders (CSPAO), packing results (CSPAR2, CSPAR), coil labels of the unplanned result.
 -- Named and parameterised as the screens call them (without '@'). Uses P05_MAT_MOVE, P05_FG_PUT and
 -- CS_CUTTING_RESULT_COIL_DETAIL of db/p05-results.sql: a packing result takes the job's material
 -- (CS_ORDER_SHEET.PALLETE_NO) down by the used qty/wt and creates the new packs in CS_FINISH_GOODS.

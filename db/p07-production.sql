@@ -1,4 +1,4 @@
--- Stored procedures of part 7 (productivity, label printing, exports, transaction-data fix screens):
+-- Stored procedures of productivity, label printing, exports and the transaction-data fix screens:
 -- CSPM (CS_PLANNING_SAVE, CS_PLANNING_MANAGE_CANCEL), CSPM_EXCEL2 (CSPM_SELECT), CSR030D (COIL_LABEL_SELECT,
 -- also called by CSCTO, CSCTR2, CSPAO and CSPAR2), CSRM58_EXCEL (CSRM58_EXCEL_SELECT), CSRM63_EXCEL
 -- (CSR63_EXCEL_SELECT), PF001, PF005, PF006 (PF00n_PROC001) and PF010 (PF010_LOAD_DATA, PF010_EXCEL_SELECT).

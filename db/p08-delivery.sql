@@ -1,4 +1,4 @@
--- Stored procedures of part 8 (customer P/O, delivery notes, transfers, D/O posting): CSCPO, CSSMDO,
+-- Stored procedures of customer P/O, delivery notes, transfers and D/O posting: CSCPO, CSSMDO,
 -- CSSMDO2, CSSMDO3, CSSMDO4, CSSMDO_OT, CSSMDO2_OT, CSSMTM, CSSMTF1, CSSMTF2, CSPD, CSP08, CSP12, CSP24,
 -- CSSM001. Named and parameterised as the screens call them (without '@').
 -- A D/O (CS_DO, series DO_DONO) takes packs (CS_FINISH_GOODS) or coils (CS_MOTHER_COIL) out of stock:

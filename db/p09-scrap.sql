@@ -1,4 +1,4 @@
--- Stored procedures of part 9 (scrap, quality claims, plating and outsourcing): scrap down (CSSD),
+-- Stored procedures of scrap, quality claims, plating and outsourcing: scrap down (CSSD),
 -- scrap sale and scrap return sale (CSSA, CSSAR). Named and parameterised as the screens call them
 -- (without '@'). CSSA and CSSAR cancel a pallet with CS_TRANFER_CANCEL of p03-receiving.sql (CSMT's),
 -- which puts a pack taken out here back in stock from its CS_MAT_TRANFER_ITEM line.

@@ -1,4 +1,4 @@
--- Stored procedures of part 10 (physical stock check and stock adjustment): CSCHSTK1 (freeze stock, update
+-- Stored procedures of the physical stock check and stock adjustment: CSCHSTK1 (freeze stock, update
 -- stock areas), CSCHSTK2 (check lists), CSCHSTK3 (adjust out), CSCHSTK6 (list), CSCHSTK9 (unit prices),
 -- TALTAFEN01 (stock area backup), TALTAFEN03 (imported counts). Named and parameterised as the screens call
 -- them (without '@'). CS_ADJUST_OUT_DETAIL/_CANCEL use P09_STOCK_OUT/P09_STOCK_BACK of p09-scrap.sql.
