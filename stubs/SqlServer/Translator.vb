@@ -68,7 +68,7 @@ Public Module Translator
         If s(0).Is_("BEGIN") AndAlso s.Count >= 2 AndAlso s(1).Is_("TRAN", "TRANSACTION") Then Return New List(Of String) From {"#BEGIN"}
         If s(0).Is_("COMMIT") Then Return New List(Of String) From {"#COMMIT"}
         If s(0).Is_("ROLLBACK") Then Return New List(Of String) From {"#ROLLBACK"}
-        Dim L = XLevel(s)
+        Dim L = TranslateLevel(s)
         If L(0).Is_("SELECT") Then NameUnnamed(L)
         Return New List(Of String) From {Emit(L)}
     End Function
@@ -257,7 +257,7 @@ Public Module Translator
                     Case "!>" : Return "<="
                 End Select
                 Return n.Text
-            Case "g"c : Return "(" & Emit(XLevel(n.Kids)) & ")"
+            Case "g"c : Return "(" & Emit(TranslateLevel(n.Kids)) & ")"
             Case "s"c
                 Dim d = DateText(n.Text.Substring(1, n.Text.Length - 2))
                 If d IsNot Nothing Then Return "'" & d & "'"
@@ -287,7 +287,7 @@ Public Module Translator
     End Function
 
     ' ---- one level: functions, groups and CASE first, then + chains, then statement shapes ----
-    Private Function XLevel(nodes As List(Of Node)) As List(Of Node)
+    Private Function TranslateLevel(nodes As List(Of Node)) As List(Of Node)
         Dim L As New List(Of Node)
         Dim i = 0
         While i < nodes.Count
@@ -296,7 +296,7 @@ Public Module Translator
                 L.Add(Func(n, nodes(i + 1).Kids))
                 i += 2
             ElseIf n.Kind = "g"c Then
-                Dim inner = XLevel(n.Kids)
+                Dim inner = TranslateLevel(n.Kids)
                 L.Add(Raw("(" & Emit(inner) & ")", inner.Count = 1 AndAlso inner(0).Str, inner))
                 i += 1
             ElseIf n.Is_("CASE") Then
@@ -307,7 +307,7 @@ Public Module Translator
                     If depth = 0 Then Exit Do
                     j += 1
                 Loop While j < nodes.Count
-                Dim inner = XLevel(nodes.GetRange(i + 1, Math.Min(j, nodes.Count) - i - 1))
+                Dim inner = TranslateLevel(nodes.GetRange(i + 1, Math.Min(j, nodes.Count) - i - 1))
                 Dim str = False
                 For k = 1 To inner.Count - 1
                     If inner(k - 1).Is_("THEN", "ELSE") AndAlso inner(k).Str Then str = True
@@ -609,7 +609,7 @@ Public Module Translator
     Private Function Func(nameNode As Node, argNodes As List(Of Node)) As Node
         Dim name = If(nameNode.Kind = "m"c, nameNode.Kids.Last().Text, nameNode.Text).ToUpperInvariant()
         Dim rawArgs = If(argNodes.Count = 0, New List(Of List(Of Node)), Split(argNodes, Function(x) x.Kind = ","c))
-        Dim xs = rawArgs.Select(Function(x) XLevel(x)).ToList()
+        Dim xs = rawArgs.Select(Function(x) TranslateLevel(x)).ToList()
         Dim a = xs.Select(Function(x) Emit(x)).ToList()
         Dim all = xs.SelectMany(Function(x) x).ToList()
         Dim anyStr = xs.Any(Function(x) x.Count = 1 AndAlso x(0).Str)
@@ -636,8 +636,8 @@ Public Module Translator
                 Return c
             Case "CAST"
                 Dim asAt = argNodes.FindLastIndex(Function(x) x.Is_("AS"))
-                Dim c = CastTo(Emit(XLevel(argNodes.GetRange(0, asAt))), argNodes.Skip(asAt + 1).ToList(), Nothing)
-                c.Quals.UnionWith(QualsOf(XLevel(argNodes.GetRange(0, asAt))))
+                Dim c = CastTo(Emit(TranslateLevel(argNodes.GetRange(0, asAt))), argNodes.Skip(asAt + 1).ToList(), Nothing)
+                c.Quals.UnionWith(QualsOf(TranslateLevel(argNodes.GetRange(0, asAt))))
                 Return c
             Case "DATEADD"
                 Return R("DATE_ADD(CAST(" & a(2) & " AS DATETIME(3)), INTERVAL (" & a(1) & ") " & Unit(a(0)) & ")", False)
