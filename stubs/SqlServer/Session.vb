@@ -113,12 +113,12 @@ Public Class Session
             Return False
         End Try
         If String.IsNullOrEmpty(loginDb) Then loginDb = db.Database
-        Dim packet = BitConverter.ToInt32(msg, 8)
+        Dim packetSize = BitConverter.ToInt32(msg, 8)
         w.EnvChange(1, loginDb, "master")
         w.Message(&HAB, 5701, 0, "Changed database context to '" & loginDb & "'.")
         w.EnvChangeBin(7, Collation, New Byte() {})
         w.EnvChange(2, "us_english", "")
-        w.EnvChange(4, If(packet > 0, packet, 4096).ToString(), "4096")
+        w.EnvChange(4, If(packetSize > 0, packetSize, 4096).ToString(), "4096")
         w.LoginAck(If((version >> 24) >= 7, version, &H74000004UI))
         w.Done(&HFD, 0, 0, 0)
         Return True

@@ -463,8 +463,8 @@ Public Class TdsType
                     Case &H28 : Return New DateTime(1, 1, 1).AddDays(IntLE(b, 0, 3))
                     Case &H29 : Return New DateTime(1900, 1, 1).Add(New TimeSpan(IntLE(b, 0, n) * CLng(Math.Pow(10, 7 - Scale))))
                     Case Else
-                        Dim tl = If(Code = &H2B, n - 5, n - 3)
-                        Dim dt = New DateTime(1, 1, 1).AddDays(IntLE(b, tl, 3)).AddTicks(IntLE(b, 0, tl) * CLng(Math.Pow(10, 7 - Scale)))
+                        Dim timeLen = If(Code = &H2B, n - 5, n - 3)
+                        Dim dt = New DateTime(1, 1, 1).AddDays(IntLE(b, timeLen, 3)).AddTicks(IntLE(b, 0, timeLen) * CLng(Math.Pow(10, 7 - Scale)))
                         If Code = &H2B Then dt = dt.AddMinutes(CShort(IntLE(b, n - 2, 2)))
                         Return dt
                 End Select
