@@ -145,8 +145,7 @@ Public Class Session
     Private Sub Batch(msg As Byte(), w As TdsWriter)
         Dim r As New TdsReader(msg)
         r.SkipAllHeaders()
-        Dim text = Encoding.Unicode.GetString(msg, r.Pos, msg.Length - r.Pos)
-        RunSql(text, New List(Of RpcParam), w, False)
+        RunSql(Encoding.Unicode.GetString(msg, r.Pos, msg.Length - r.Pos), New List(Of RpcParam), w, False)
     End Sub
 
     ' Runs T-SQL text; returns False after an error (which has been written).
