@@ -352,8 +352,7 @@ Public Module Translator
                 j = e + 1
             End While
             If terms.Count >= 2 AndAlso terms.Any(Function(t) t.Count = 1 AndAlso t(0).Str) Then
-                Dim all = L.GetRange(s, j - s)
-                Dim c = Raw("CONCAT(" & String.Join(", ", terms.Select(Function(t) Emit(t))) & ")", True, all)
+                Dim c = Raw("CONCAT(" & String.Join(", ", terms.Select(Function(t) Emit(t))) & ")", True, L.GetRange(s, j - s))
                 L.RemoveRange(s, j - s)
                 L.Insert(s, c)
                 i = s + 1
@@ -542,8 +541,7 @@ Public Module Translator
 
     Private Function CastTo(expr As String, typeNodes As List(Of Node), style As String) As Node
         Dim len As String = Nothing, scale As String = Nothing
-        Dim t = TypeOf_(typeNodes, len, scale)
-        Select Case t
+        Select Case TypeOf_(typeNodes, len, scale)
             Case "VARCHAR", "NVARCHAR", "CHAR", "NCHAR", "TEXT", "NTEXT", "SYSNAME"
                 Dim fmt As String = Nothing
                 Select Case style
