@@ -68,6 +68,9 @@ Partial Public Class TALTAFEN07
             SqlCommand.Parameters.AddWithValue("@USER_ID", LoginUser)
             SqlCommand.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text.Trim)
             Dim SqlCommand2 As SqlCommand = New SqlCommand(txtsql.Text, sqlconn, Trans)
+            For Each p As SqlParameter In txtsqlParams.Parameters
+                SqlCommand2.Parameters.AddWithValue(p.ParameterName, p.Value)
+            Next
             SqlCommand.ExecuteNonQuery()
             SqlCommand2.ExecuteNonQuery()
             Trans.Commit()

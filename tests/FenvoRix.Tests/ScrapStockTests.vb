@@ -474,12 +474,14 @@ Public Class ScrapStockTests
     End Sub
 
     ' TALTAFEN07 (adjust material): the coil's remaining weight is changed and the old values kept in its
-    ' log row; Cancel puts the old values back.
+    ' log row (a remark with an apostrophe, an empty quantity, the import type's code); Cancel puts the old
+    ' values back.
     <Fact>
     Public Sub TALTAFEN07_AdjustsCoilAndCancelPutsItBack()
         Connect()
         CleanTemp()
         Seed()
+        Sql("UPDATE CS_MOTHER_COIL SET REMARK = 'O''Neil', IN_QTY = NULL, IMPORT_TYPE = '1' WHERE MAT_NO = 'T09C1'")
         Try
             Dim adjusted As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN07)("NavAdjMat", Sub(f)
@@ -492,6 +494,7 @@ Public Class ScrapStockTests
             Assert.Equal({"Save Data Completed.", "Save Data Completed."}, msgs)
             Assert.Equal(500D, CDec(adjusted))
             Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = 'T09C1' AND ACTION = 'UPDATE'")))
+            Assert.Equal("O'Neil", Value("SELECT REMARK FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = 'T09C1' AND IMPORT_TYPE = '1' AND IN_QTY IS NULL"))
             Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'")))
         Finally
             CleanTemp()
