@@ -1,6 +1,10 @@
 Partial Public Class TALTAFEN08
     Inherits DevExpress.XtraEditors.XtraForm
 
+    ' The values of the statement that genSQL puts in txtsql, taken when genSQL runs; SaveData copies them
+    ' onto the command that runs txtsql.Text.
+    Private txtsqlParams As New SqlClient.SqlCommand
+
     Private Sub genSQL()
         Dim sqlconn As New System.Data.SqlClient.SqlConnection
         sqlconn.ConnectionString = GetSqlConnString()
@@ -14,6 +18,29 @@ Partial Public Class TALTAFEN08
             Dim rowData As String
 
             sqladapter.Fill(DriverData, "count")
+            txtsqlParams.Parameters.Clear()
+            ' The values both statements take; each branch adds its own.
+            txtsqlParams.Parameters.AddWithValue("@MAT_CODE", TbxMatCode.Text)
+            txtsqlParams.Parameters.AddWithValue("@MAT_SPEC", TbxMatSpec.Text)
+            txtsqlParams.Parameters.AddWithValue("@SIZE", TbxSize.Text)
+            txtsqlParams.Parameters.AddWithValue("@OD", IIf(TbxOD.Text <> "", TbxOD.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@ID", IIf(TbxID.Text <> "", TbxID.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@IN_QTY", IIf(TbxInQty.Text <> "", TbxInQty.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@ST_AREA", TbxStArea.Text)
+            txtsqlParams.Parameters.AddWithValue("@REMAIN_QTY", IIf(TbxRamainQty.Text <> "", TbxRamainQty.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@REMAIN_WT", IIf(TbxRemainWt.Text <> "", TbxRemainWt.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@IN_WT", IIf(TbxInWt.Text <> "", TbxInWt.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@REMARK", TbxRemark.Text)
+            txtsqlParams.Parameters.AddWithValue("@OUT_DATE", IIf(TbxOutDate.Text <> "", TbxOutDate.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@OUT_QTY", IIf(TbxOutQty.Text <> "", TbxOutQty.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@OUT_WT", IIf(TbxOutWt.Text <> "", TbxOutWt.Text, DBNull.Value))
+            txtsqlParams.Parameters.AddWithValue("@OUT_NO", TbxOutNo.Text)
+            txtsqlParams.Parameters.AddWithValue("@OUT_MC", TbxOutMC.Text)
+            txtsqlParams.Parameters.AddWithValue("@OUT_TYPE", TbxOutType.Text)
+            txtsqlParams.Parameters.AddWithValue("@NEW_MAT", TbxNewMat.Text)
+            txtsqlParams.Parameters.AddWithValue("@NEW_SPEC", TbxNewSpec.Text)
+            txtsqlParams.Parameters.AddWithValue("@NEW_SIZE", TbxNewSize.Text)
+            txtsqlParams.Parameters.AddWithValue("@WH_CODE", TbxWhCode.Text)
             rowData = DriverData.Tables("count").Rows(0)("NO").ToString
             If rowData = "" Or rowData = "0" Then
 
@@ -65,84 +92,102 @@ Partial Public Class TALTAFEN08
                                             ")" & _
                                             "" & _
                                             "values(" & _
-                                            "'" & TbxPACK_NO.Text & "'," & _
-                                            "'" & TbxGrade.Text & "'," & _
-                                            "'" & TbxRootMatNo.Text & "'," & _
-                                            "'" & TbxOrderNo.Text & "'," & _
-                                            "'" & TbxContractNo.Text & "'," & _
-                                            "'" & TbxDueDate.Text & "'," & _
-                                            "'" & TbxCoilNo.Text & "'," & _
-                                            "'" & TbxInMC.Text & "'," & _
-                                            "'" & TbxPartCode.Text & "'," & _
-                                            "'" & TbxCustCode.Text & "'," & _
-                                            "'" & TbxSkidSize.Text & "'," & _
-                                            "'" & TbxInDate.Text & "'," & _
-                                            "'" & TbxInNo.Text & "'," & _
-                                            "'" & TbxInType.Text & "'," & _
+                                            "@PACK_NO," & _
+                                            "@GRADE," & _
+                                            "@MAT_NO," & _
+                                            "@ORDER_NO," & _
+                                            "@CONTRACT_NO," & _
+                                            "@DUE_DATE," & _
+                                            "@COIL_NO," & _
+                                            "@IN_MC," & _
+                                            "@PART_CODE," & _
+                                            "@CUST_CODE," & _
+                                            "@SKID_SIZE," & _
+                                            "@IN_DATE," & _
+                                            "@IN_NO," & _
+                                            "@IN_TYPE," & _
                                             IIf(ChkInFlag.Checked, "'*'", "NULL") & "," & _
-                                            "'" & TbxMatCode.Text & "'," & _
-                                            "'" & TbxMatSpec.Text & "'," & _
-                                            "'" & TbxSize.Text & "'," & _
-                                            "'" & TbxOD.Text & "'," & _
-                                            "'" & TbxID.Text & "'," & _
-                                            "'" & TbxInQty.Text & "'," & _
-                                            "'" & TbxInWt.Text & "'," & _
-                                            "'" & TbxStArea.Text & "'," & _
-                                            "'" & TbxOutQty.Text & "'," & _
-                                            "'" & TbxOutWt.Text & "'," & _
-                                            "'" & TbxRamainQty.Text & "'," & _
-                                            "'" & TbxRemainWt.Text & "'," & _
-                                            "'" & TbxOutDate.Text & "'," & _
-                                            "'" & TbxOutNo.Text & "'," & _
+                                            "@MAT_CODE," & _
+                                            "@MAT_SPEC," & _
+                                            "@SIZE," & _
+                                            "@OD," & _
+                                            "@ID," & _
+                                            "@IN_QTY," & _
+                                            "@IN_WT," & _
+                                            "@ST_AREA," & _
+                                            "@OUT_QTY," & _
+                                            "@OUT_WT," & _
+                                            "@REMAIN_QTY," & _
+                                            "@REMAIN_WT," & _
+                                            "@OUT_DATE," & _
+                                            "@OUT_NO," & _
                                             IIf(ChkOutFlag.Checked, "'*'", "NULL") & "," & _
-                                            "'" & TbxOutMC.Text & "'," & _
-                                            "'" & TbxOutType.Text & "'," & _
+                                            "@OUT_MC," & _
+                                            "@OUT_TYPE," & _
                                             IIf(ChkConsignFlag.Checked, "'*'", "NULL") & "," & _
-                                            "'" & TbxRemark.Text & "'," & _
+                                            "@REMARK," & _
                                             IIf(ChkChangeSpec.Checked, "'*'", "NULL") & "," & _
                                             IIf(ChkSplitFlag.Checked, "'*'", "NULL") & "," & _
-                                            "'" & TbxNewMat.Text & "'," & _
-                                            "'" & TbxNewSpec.Text & "'," & _
-                                            "'" & TbxNewSize.Text & "'," & _
-                                            "'" & TbxWhCode.Text & "'," & _
-                                            "'" & TbxUserID.Text & "'," & _
-                                            "'" & TbxUpdateTime.Text & "'," & _
+                                            "@NEW_MAT," & _
+                                            "@NEW_SPEC," & _
+                                            "@NEW_SIZE," & _
+                                            "@WH_CODE," & _
+                                            "@USER_ID," & _
+                                            "@UPDATE_TIME," & _
                                             IIf(ChkCancelled.Checked, "'*'", "NULL") & "," & _
                                             "'UPDATE'," & _
                                             "'YES'" & _
                                             ")"
+                txtsqlParams.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text)
+                txtsqlParams.Parameters.AddWithValue("@GRADE", TbxGrade.Text)
+                txtsqlParams.Parameters.AddWithValue("@MAT_NO", TbxRootMatNo.Text)
+                txtsqlParams.Parameters.AddWithValue("@ORDER_NO", TbxOrderNo.Text)
+                txtsqlParams.Parameters.AddWithValue("@CONTRACT_NO", TbxContractNo.Text)
+                txtsqlParams.Parameters.AddWithValue("@DUE_DATE", IIf(TbxDueDate.Text <> "", TbxDueDate.Text, DBNull.Value))
+                txtsqlParams.Parameters.AddWithValue("@COIL_NO", TbxCoilNo.Text)
+                txtsqlParams.Parameters.AddWithValue("@IN_MC", TbxInMC.Text)
+                txtsqlParams.Parameters.AddWithValue("@PART_CODE", TbxPartCode.Text)
+                txtsqlParams.Parameters.AddWithValue("@CUST_CODE", TbxCustCode.Text)
+                txtsqlParams.Parameters.AddWithValue("@SKID_SIZE", TbxSkidSize.Text)
+                txtsqlParams.Parameters.AddWithValue("@IN_DATE", IIf(TbxInDate.Text <> "", TbxInDate.Text, DBNull.Value))
+                txtsqlParams.Parameters.AddWithValue("@IN_NO", TbxInNo.Text)
+                txtsqlParams.Parameters.AddWithValue("@IN_TYPE", TbxInType.Text)
+                txtsqlParams.Parameters.AddWithValue("@USER_ID", TbxUserID.Text)
+                txtsqlParams.Parameters.AddWithValue("@UPDATE_TIME", IIf(TbxUpdateTime.Text <> "", TbxUpdateTime.Text, DBNull.Value))
             Else
                 sqlText = "update CS_FINISH_GOODS_TEMP set  " & _
-                                                " MAT_CODE = '" & TbxMatCode.Text & "'" & _
-                                                ",MAT_SPEC = '" & TbxMatSpec.Text & "'" & _
-                                                ", SIZE = '" & TbxSize.Text & "'" & _
-                                                ", OD = " & IIf(TbxOD.Text <> "", TbxOD.Text, "NULL") & _
-                                                ", ID = " & IIf(TbxID.Text <> "", TbxID.Text, "NULL") & _
-                                                ", IN_QTY = " & TbxInQty.Text & _
-                                                ", ST_AREA = '" & TbxStArea.Text & "'" & _
-                                                ", REMAIN_QTY = " & IIf(TbxRamainQty.Text <> "", TbxRamainQty.Text, "NULL") & _
-                                                ", REMAIN_WT = " & IIf(TbxRemainWt.Text <> "", TbxRemainWt.Text, "NULL") & _
-                                                ", IN_WT = " & IIf(TbxInWt.Text <> "", TbxInWt.Text, "NULL") & _
-                                                ", REMARK = '" & TbxRemark.Text & "'" & _
-                                                ", OUT_DATE = " & IIf(TbxOutDate.Text <> "", "'" & TbxOutDate.Text & "'", "NULL") & _
+                                                " MAT_CODE = @MAT_CODE" & _
+                                                ",MAT_SPEC = @MAT_SPEC" & _
+                                                ", SIZE = @SIZE" & _
+                                                ", OD = @OD" & _
+                                                ", ID = @ID" & _
+                                                ", IN_QTY = @IN_QTY" & _
+                                                ", ST_AREA = @ST_AREA" & _
+                                                ", REMAIN_QTY = @REMAIN_QTY" & _
+                                                ", REMAIN_WT = @REMAIN_WT" & _
+                                                ", IN_WT = @IN_WT" & _
+                                                ", REMARK = @REMARK" & _
+                                                ", OUT_DATE = @OUT_DATE" & _
                                                 ", OUT_FLAG = " & IIf(ChkOutFlag.Checked, "'*'", "NULL") & _
                            ", CONSIGN_FLAG = " & IIf(ChkConsignFlag.Checked, "'*'", "NULL") & _
-                                                ", OUT_QTY = " & IIf(TbxOutQty.Text <> "", TbxOutQty.Text, "NULL") & _
-                                                ", OUT_WT = " & IIf(TbxOutWt.Text <> "", TbxOutWt.Text, "NULL") & _
-                                                ", OUT_NO = '" & TbxOutNo.Text & "'" & _
-                                                ", OUT_MC = '" & TbxOutMC.Text & "'" & _
-                           ", OUT_TYPE = '" & TbxOutType.Text & "'" & _
+                                                ", OUT_QTY = @OUT_QTY" & _
+                                                ", OUT_WT = @OUT_WT" & _
+                                                ", OUT_NO = @OUT_NO" & _
+                                                ", OUT_MC = @OUT_MC" & _
+                           ", OUT_TYPE = @OUT_TYPE" & _
                                                 ", CHGSPEC_FLAG = " & IIf(ChkChangeSpec.Checked, "'*'", "NULL") & _
                                                 ", SPLIT_FLAG = " & IIf(ChkSplitFlag.Checked, "'*'", "NULL") & _
-                                                ", NEW_MAT = '" & TbxNewMat.Text & "'" & _
-                                                ", NEW_SPEC = '" & TbxNewSpec.Text & "'" & _
-                                                ", NEW_SIZE = '" & TbxNewSize.Text & "'" & _
-                                                ", WH_CODE = '" & TbxWhCode.Text & "'" & _
-                                                ",USER_ID = '" & LoginUser & "'" & _
+                                                ", NEW_MAT = @NEW_MAT" & _
+                                                ", NEW_SPEC = @NEW_SPEC" & _
+                                                ", NEW_SIZE = @NEW_SIZE" & _
+                                                ", WH_CODE = @WH_CODE" & _
+                                                ",USER_ID = @USER_ID" & _
                                                 ",UPDATE_TIME= GETDATE()" & _
                                                 ",[ACTION] = 'UPDATE'" & _
                                                 ",STATUS = 'YES'" & _
-                                                " where PACK_NO ='" & TbxPACK_NO.Text.Trim & "'"
+                                                " where PACK_NO = @PACK_NO"
+                txtsqlParams.Parameters.AddWithValue("@USER_ID", LoginUser)
+                txtsqlParams.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text.Trim)
             End If
 
             txtsql.Text = sqlText

@@ -214,6 +214,9 @@ Partial Public Class TALTAFEN08
             cmdsql.Parameters.AddWithValue("@USER_ID", LoginUser)
             cmdsql.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text.Trim)
             Dim cmdgentxt As SqlCommand = New SqlCommand(txtsql.Text, sqlconn, trans)
+            For Each p As SqlParameter In txtsqlParams.Parameters
+                cmdgentxt.Parameters.AddWithValue(p.ParameterName, p.Value)
+            Next
             cmdsql.ExecuteNonQuery()
             cmdgentxt.ExecuteNonQuery()
             trans.Commit()

@@ -502,13 +502,14 @@ Public Class ScrapStockTests
         End Try
     End Sub
 
-    ' TALTAFEN08 (adjust FG): the pack's stock area is changed and the old values kept in its log row;
-    ' Cancel puts them back.
+    ' TALTAFEN08 (adjust FG): the pack's stock area is changed and the old values kept in its log row (a
+    ' remark with an apostrophe, an empty quantity and out date); Cancel puts them back.
     <Fact>
     Public Sub TALTAFEN08_AdjustsPackAndCancelPutsItBack()
         Connect()
         CleanTemp()
         Seed()
+        Sql("UPDATE CS_FINISH_GOODS SET REMARK = 'O''Neil', IN_QTY = NULL WHERE PACK_NO = 'T09P1'")
         Try
             Dim adjusted As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN08)("NavAdjFG", Sub(f)
@@ -521,6 +522,7 @@ Public Class ScrapStockTests
             Assert.Equal({"Save Data Completed.", "Save Data Completed."}, msgs)
             Assert.Equal("T09B", adjusted)
             Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = 'T09P1'"))
+            Assert.Equal("O'Neil", Value("SELECT REMARK FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = 'T09P1' AND IN_QTY IS NULL AND OUT_DATE IS NULL"))
             Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
         Finally
             CleanTemp()
