@@ -51,7 +51,7 @@ Partial Public Class TALTAFEN07
             SqlCommand.Parameters.AddWithValue("@SIZE", TbxSize.Text)
             SqlCommand.Parameters.AddWithValue("@OD", IIf(TbxOD.Text <> "", CObj(TbxOD.Text), DBNull.Value))
             SqlCommand.Parameters.AddWithValue("@ID", IIf(TbxID.Text <> "", CObj(TbxID.Text), DBNull.Value))
-            SqlCommand.Parameters.AddWithValue("@IN_QTY", TbxInQty.Text)
+            SqlCommand.Parameters.AddWithValue("@IN_QTY", IIf(TbxInQty.Text <> "", CObj(TbxInQty.Text), DBNull.Value))
             SqlCommand.Parameters.AddWithValue("@ST_AREA", TbxStArea.Text)
             SqlCommand.Parameters.AddWithValue("@REMAIN_QTY", IIf(TbxRemainQty.Text <> "", CObj(TbxRemainQty.Text), DBNull.Value))
             SqlCommand.Parameters.AddWithValue("@REMAIN_WT", IIf(TbxRemainWt.Text <> "", CObj(TbxRemainWt.Text), DBNull.Value))

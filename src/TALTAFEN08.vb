@@ -195,7 +195,7 @@ Partial Public Class TALTAFEN08
             cmdsql.Parameters.AddWithValue("@SIZE", TbxSize.Text)
             cmdsql.Parameters.AddWithValue("@OD", IIf(TbxOD.Text <> "", TbxOD.Text, DBNull.Value))
             cmdsql.Parameters.AddWithValue("@ID", IIf(TbxID.Text <> "", TbxID.Text, DBNull.Value))
-            cmdsql.Parameters.AddWithValue("@IN_QTY", TbxInQty.Text)
+            cmdsql.Parameters.AddWithValue("@IN_QTY", IIf(TbxInQty.Text <> "", TbxInQty.Text, DBNull.Value))
             cmdsql.Parameters.AddWithValue("@ST_AREA", TbxStArea.Text)
             cmdsql.Parameters.AddWithValue("@REMAIN_QTY", IIf(TbxRamainQty.Text <> "", TbxRamainQty.Text, DBNull.Value))
             cmdsql.Parameters.AddWithValue("@REMAIN_WT", IIf(TbxRemainWt.Text <> "", TbxRemainWt.Text, DBNull.Value))

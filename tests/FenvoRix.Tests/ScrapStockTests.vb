@@ -495,7 +495,7 @@ Public Class ScrapStockTests
             Assert.Equal(500D, CDec(adjusted))
             Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = 'T09C1' AND ACTION = 'UPDATE'")))
             Assert.Equal("O'Neil", Value("SELECT REMARK FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = 'T09C1' AND IMPORT_TYPE = '1' AND IN_QTY IS NULL"))
-            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1'")))
+            Assert.Equal(1000D, CDec(Value("SELECT REMAIN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = 'T09C1' AND IN_QTY IS NULL")))
         Finally
             CleanTemp()
             Cleanup()
@@ -523,7 +523,7 @@ Public Class ScrapStockTests
             Assert.Equal("T09B", adjusted)
             Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = 'T09P1'"))
             Assert.Equal("O'Neil", Value("SELECT REMARK FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = 'T09P1' AND IN_QTY IS NULL AND OUT_DATE IS NULL"))
-            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1'"))
+            Assert.Equal("T09A", Value("SELECT ST_AREA FROM CS_FINISH_GOODS WHERE PACK_NO = 'T09P1' AND IN_QTY IS NULL"))
         Finally
             CleanTemp()
             Cleanup()
