@@ -8,8 +8,9 @@ Partial Public Class TALTAFEN04
         ' The number is generated before the statement is built, so TbxMatCode and ChkConsignFlag
         ' must already hold their final values. If generation fails, the exception is rethrown.
         TbxMAT_NO.Text = GenMAT_NO()
-        ' Each checkbox is stored as '*' when ticked and NULL otherwise. Every other field is
-        ' written as a quoted string, so numbers and dates are converted by the database.
+        ' Each checkbox is stored as '*' when ticked and NULL otherwise. The row is stamped with
+        ' the login user and the server time. Every other field is written as a quoted string, so
+        ' numbers and dates are converted by the database.
         SSQL = "insert into CS_MOTHER_COIL" & _
                             "(MAT_NO,LAST_ITEM,IN_FLAG,IN_TYPE,IN_DATE,IN_NO,ORDER_NO,CONTRACT_NO," & _
                             "LC_NO,COIL_NO,HEAT_NO,MAKER_CODE,WL_DATE,GRADE,VSSL_NAME,CERT_NO,CERT_DATE," & _
@@ -20,7 +21,7 @@ Partial Public Class TALTAFEN04
                         "'" & EscapeQuotes(TbxLCNo.Text) & "','" & EscapeQuotes(TbxCoilNo.Text) & "','" & EscapeQuotes(TbxHeatNo.Text) & "','" & EscapeQuotes(TbxMakerCode.Text) & "','" & EscapeQuotes(TbxWLDate.Text) & "','" & EscapeQuotes(TbxGrade.Text) & "','" & EscapeQuotes(TbxVesselName.Text) & "','" & EscapeQuotes(TbxCertiNo.Text) & "','" & EscapeQuotes(TbxCertiDate.Text) & "'," & _
                         "'" & EscapeQuotes(TbxUnitPriceTHB.Text) & "','" & EscapeQuotes(TbxUnitPriceUSD.Text) & "','" & EscapeQuotes(TbxJISNo.Text) & "','" & EscapeQuotes(TbxImportType.Text) & "'," & IIf(ChkOutFlag.Checked = True, "'*'", "NULL") & ",'" & EscapeQuotes(TbxOutDate.Text) & "','" & EscapeQuotes(TbxMatCode.Text) & "'," & _
                         "'" & EscapeQuotes(TbxSize.Text) & "','" & EscapeQuotes(TbxOD.Text) & "','" & EscapeQuotes(TbxID.Text) & "','" & EscapeQuotes(TbxInQty.Text) & "','" & EscapeQuotes(TbxOrderWt.Text) & "','" & EscapeQuotes(TbxStArea.Text) & "','" & EscapeQuotes(TbxRemainQty.Text) & "','" & EscapeQuotes(TbxRemainWt.Text) & "','" & EscapeQuotes(TbxPRemainQty.Text) & "','" & EscapeQuotes(TbxPRemainWt.Text) & "'," & _
-                        "" & IIf(ChkRewindFlag.Checked = True, "'*'", "NULL") & "," & IIf(ChkConsignFlag.Checked = True, "'*'", "NULL") & ",'" & EscapeQuotes(TbxRemark.Text) & "','" & EscapeQuotes(TbxDONo.Text) & "','" & EscapeQuotes(TbxHRB.Text) & "','" & EscapeQuotes(TbxWHCode.Text) & "','" & EscapeQuotes(TbxInNo2.Text) & "','" & EscapeQuotes(TbxMatDate.Text) & "','" & EscapeQuotes(TbxUserID.Text) & "','" & EscapeQuotes(TbxUpdateTime.Text) & "'," & _
+                        "" & IIf(ChkRewindFlag.Checked = True, "'*'", "NULL") & "," & IIf(ChkConsignFlag.Checked = True, "'*'", "NULL") & ",'" & EscapeQuotes(TbxRemark.Text) & "','" & EscapeQuotes(TbxDONo.Text) & "','" & EscapeQuotes(TbxHRB.Text) & "','" & EscapeQuotes(TbxWHCode.Text) & "','" & EscapeQuotes(TbxInNo2.Text) & "','" & EscapeQuotes(TbxMatDate.Text) & "','" & EscapeQuotes(LoginUser) & "',GETDATE()," & _
                         "" & IIf(ChkCancelled.Checked = True, "'*'", "NULL") & ")"
 
         Return SSQL
