@@ -210,7 +210,7 @@ Public Class TALTAFEN06
                                 IIf(ChkSplitFlag.Checked = True, "'*'", "NULL") & "," & _
                                 "@NEW_MAT,@NEW_SPEC," & _
                                 "@NEW_SIZE,@WH_CODE," & _
-                                "@USER_ID,@UPDATE_TIME," & _
+                                "@USER_ID,GETDATE()," & _
                                 IIf(ChkCancelled.Checked = True, "'*'", "NULL") & ")"
 
 
@@ -251,10 +251,8 @@ Public Class TALTAFEN06
             sqlcomm.Parameters.AddWithValue("@NEW_SPEC", TbxNewSpec.Text)
             sqlcomm.Parameters.AddWithValue("@NEW_SIZE", TbxNewSize.Text)
             sqlcomm.Parameters.AddWithValue("@WH_CODE", TbxWhCode.Text)
-            sqlcomm.Parameters.AddWithValue("@USER_ID", TbxUserID.Text)
-            ' USER_ID and UPDATE_TIME are taken from the display boxes as they stand when ADD is
-            ' pressed.
-            sqlcomm.Parameters.AddWithValue("@UPDATE_TIME", TbxUpdateTime.Text)
+            ' The pack is stamped with the login user and the server time, not the display boxes.
+            sqlcomm.Parameters.AddWithValue("@USER_ID", LoginUser)
             sqlcomm.ExecuteNonQuery()
 
             ' This runs after the main insert on the same open connection. If it fails, the
@@ -276,12 +274,11 @@ Public Class TALTAFEN06
     ''' </summary>
     Private Sub InsertTmp()
         Dim SQL_TMP As String = " insert into CS_FINISH_GOODS_TEMP(PACK_NO,USER_ID,UPDATE_TIME,[ACTION],STATUS) " & _
-                                " values (@PACK_NO,@USER_ID,@UPDATE_TIME ,'ADD','YES')"
+                                " values (@PACK_NO,@USER_ID,GETDATE() ,'ADD','YES')"
 
         Dim sqlcomm As New SqlCommand(SQL_TMP, sqlconn)
         sqlcomm.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text)
-        sqlcomm.Parameters.AddWithValue("@USER_ID", TbxUserID.Text)
-        sqlcomm.Parameters.AddWithValue("@UPDATE_TIME", TbxUpdateTime.Text)
+        sqlcomm.Parameters.AddWithValue("@USER_ID", LoginUser)
         sqlcomm.ExecuteNonQuery()
     End Sub
 

@@ -449,15 +449,18 @@ Public Class ScrapStockTests
         CleanTemp()
         Seed()
         Try
-            Dim no As String = Nothing, addable As Boolean
+            Dim no As String = Nothing, addable As Boolean, stamped As String = Nothing, logged As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN06)("NavAddFG", Sub(f)
+                                                                          ' The user and update-time boxes are display-only and stay empty.
                                                                           For Each box In {"TbxMatCode:T09M", "TbxSize:1X2X3", "TbxInQty:2", "TbxInWt:1.5", "TbxStArea:T09A",
-                                                                                           "TbxRamainQty:2", "TbxRemainWt:1.5", "TbxCustCode:T09C", "TbxUserID:T09USER"}
+                                                                                           "TbxRamainQty:2", "TbxRemainWt:1.5", "TbxCustCode:T09C"}
                                                                               DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
                                                                           Next
                                                                           TypeIn(f, "TbxPACK_NO", "")
                                                                           Click(f, "BtnUpdate")
                                                                           no = DirectCast(Field(f, "TbxPACK_NO"), Control).Text
+                                                                          stamped = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_FINISH_GOODS WHERE PACK_NO = @n", "@n", no)
+                                                                          logged = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n", "@n", no)
                                                                           TypeIn(f, "TbxPACK_NO", no)
                                                                           Click(f, "btnCancel")
                                                                           Click(f, "BtnClear")
@@ -465,6 +468,8 @@ Public Class ScrapStockTests
                                                                       End Sub)
             Assert.Equal({"Add Data Completed", "Cancel Data Completed"}, msgs)
             Assert.True(addable)
+            Assert.Equal("T09USER now", stamped)
+            Assert.Equal("T09USER now", logged)
             Assert.Equal(1.5D, CDec(Value("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @n AND CUST_CODE = 'T09C' AND OUT_FLAG = '*'", "@n", no)))
             Assert.Equal("NO", Value("SELECT STATUS FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n AND ACTION = 'ADD'", "@n", no))
         Finally
