@@ -363,7 +363,7 @@ Public Class TALTAFEN06
             sqlcomm = New SqlCommand(SQL_UP, sqlconn)
             sqlcomm.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text.Trim)
             sqlcomm_TMP = New SqlCommand(SQL_UP_TMP, sqlconn)
-            sqlcomm_TMP.Parameters.AddWithValue("@USER_ID", TbxUserID.Text)
+            sqlcomm_TMP.Parameters.AddWithValue("@USER_ID", LoginUser)
             sqlcomm_TMP.Parameters.AddWithValue("@PACK_NO", TbxPACK_NO.Text)
 
             sqlcomm.ExecuteNonQuery()

@@ -462,7 +462,10 @@ Public Class ScrapStockTests
                                                                           stamped = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_FINISH_GOODS WHERE PACK_NO = @n", "@n", no)
                                                                           logged = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n", "@n", no)
                                                                           TypeIn(f, "TbxPACK_NO", no)
+                                                                          ' Another user cancels it.
+                                                                          FenvoRix.Configuration.LoginUser = "T09OTHER"
                                                                           Click(f, "btnCancel")
+                                                                          FenvoRix.Configuration.LoginUser = "T09USER"
                                                                           Click(f, "BtnClear")
                                                                           addable = DirectCast(Field(f, "BtnUpdate"), Control).Enabled
                                                                       End Sub)
@@ -471,7 +474,7 @@ Public Class ScrapStockTests
             Assert.Equal("T09USER now", stamped)
             Assert.Equal("T09USER now", logged)
             Assert.Equal(1.5D, CDec(Value("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @n AND CUST_CODE = 'T09C' AND OUT_FLAG = '*'", "@n", no)))
-            Assert.Equal("NO", Value("SELECT STATUS FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n AND ACTION = 'ADD'", "@n", no))
+            Assert.Equal("NO T09OTHER", Value("SELECT CONCAT(STATUS, ' ', USER_ID) FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n AND ACTION = 'ADD'", "@n", no))
         Finally
             CleanTemp()
             Cleanup()
