@@ -207,7 +207,7 @@ Partial Public Class CSCTO
 
     ''' <summary>
     ''' Works out the weight of one piece of length L from the width, thickness and density of the
-    ''' coil or pack. If the record's L is not COIL, it returns that stored L instead of a weight.
+    ''' coil or pack.
     ''' </summary>
     Private Function CoilWt(ByVal CoilNo As String, ByVal L As Decimal) As Decimal
         If CoilNo = "" Then Return 0
@@ -238,10 +238,6 @@ Partial Public Class CSCTO
             ' Only the first row is used. With no row or an error, W, T and density stay 0 and the
             ' result is 0.
             If rd.Read Then
-                If rd("L").ToString <> "COIL" Then
-                    Dim tFlen As Decimal = Val(rd("L"))
-                    Return tFlen
-                End If
                 W = Val(rd("W").ToString)
                 T = Val(rd("T").ToString)
                 Density = Val(rd("DENSITY").ToString)

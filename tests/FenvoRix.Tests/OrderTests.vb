@@ -200,6 +200,19 @@ Public Class OrderTests
             End Sub)
             Assert.Empty(msgs)
             Assert.Equal({5, 5}, kept)
+
+            ' A coil 3000 long of which the job uses 1000: the remain-coil row weighs the 2000 left
+            ' (density 2.7 x 1.0 x 1219 x 2000 / 1,000,000).
+            Sql("UPDATE CS_MATERIAL_SPEC SET DENSITY = 2.7 WHERE MAT_SPEC = 'T04SPEC'")
+            Sql("UPDATE CS_MOTHER_COIL SET L = '3000' WHERE MAT_NO = 'T04COIL'")
+            Sql("UPDATE CS_ORDER_SHEET SET USE_L = 1000 WHERE ORDER_SHEET_NO = 'T04OS2'")
+            Dim remainWt As Object = Nothing
+            WithScreen(Of FenvoRix.CSCTO)("NavCSCTO", Sub(f)
+                TypeIn(f, "TbxOrderSheetNo", "T04OS2", True)
+                TypeIn(f, "CboJobNo", "1", True)
+                remainWt = DirectCast(Field(f, "DataTable_SlitItem"), DataTable).Select("RESULT_TYPE = 'Remain Coil'").Single()("GAIN_WT")
+            End Sub)
+            Assert.Equal(6.583D, CDec(remainWt))
         Finally
             CleanUp()
         End Try
