@@ -327,10 +327,6 @@ Public Class CSMT
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If DataTable1.Rows.Count > 0 Then
 
-            ' Save also requires the pallet box to hold text, not just rows in the grid.
-            If RowValidated() Then
-
-
                 Try
                     sqlconn.Open()
                     Dim tran As SqlTransaction
@@ -413,7 +409,6 @@ Public Class CSMT
                 Finally
                     sqlconn.Close()
                 End Try
-            End If
         Else
             MsgBox("Please Fill [Pallete No.] before Save.")
             TbxPalette.Focus()

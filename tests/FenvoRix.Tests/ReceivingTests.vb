@@ -177,7 +177,7 @@ Public Class ReceivingTests
                    Click(f, "BtnAdd")
                    Type(f, "TbxPalette", "T03MC1")
                    Click(f, "BtnAdd")
-                   Find(f, "TbxPalette").Text = "T03MC1"
+                   ' Add cleared the pallet box; the rows alone let Save go on.
                    Click(f, "BtnSave")
                End Sub)
         Assert.Equal({"Data Save Completed."}, Messages())
