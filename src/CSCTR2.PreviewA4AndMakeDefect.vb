@@ -166,8 +166,8 @@ vbTab & ", M.MAT_SPEC, C.CUST_NAME, PO.CUST_REF_NO CUST_REF_NO, MC.HRB    " & _
                 If GetLength(RowA("SIZE").ToString) = "COIL" Then
                     ' Coil sizes get one defect row per missing piece, each with quantity 1 and
                     ' the piece weight. With QTY 5 and TOTAL_QTY 3 this adds two rows. Other sizes
-                    ' get a single row carrying the shortfall of 2. CInt rounds a fractional
-                    ' shortfall to the nearest even integer.
+                    ' get a single row carrying the shortfall of 2 and the weight of those 2 pieces.
+                    ' CInt rounds a fractional shortfall to the nearest even integer.
                     For i As Integer = 1 To CInt(Val(RowA("QTY").ToString) - Val(RowA("TOTAL_QTY").ToString))
                         Dim RowB As DataRow = DataTable_Defect.NewRow
                         ' ITEM is one more than FindMaxItem returns for the defect table, so it
@@ -197,7 +197,7 @@ vbTab & ", M.MAT_SPEC, C.CUST_NAME, PO.CUST_REF_NO CUST_REF_NO, MC.HRB    " & _
                     RowC("PART_CODE") = RowA("PART_CODE")
                     RowC("SIZE") = RowA("SIZE")
                     RowC("QTY") = Val(RowA("QTY").ToString) - Val(RowA("TOTAL_QTY").ToString)
-                    RowC("WT") = RowA("PC_WT")
+                    RowC("WT") = Val(RowA("PC_WT").ToString) * RowC("QTY")
                     RowC("EYE") = RowA("EYE")
                     RowC("ST_AREA") = RowA("ST_AREA")
                     RowC("WH_CODE") = "01C3"

@@ -922,6 +922,14 @@ Public Class ResultTests
         Dim f = OpenCuttingJob()
         Try
             Dim dt = DirectCast(Member(f, "DataTable1"), DataTable)
+            ' A shortfall of both pieces of T05P1 gives one defect row of 2 pieces and their 100 kg.
+            Ui.Run(Sub()
+                       For Each r As DataRow In dt.Rows
+                           r("TOTAL_QTY") = If(r("PACK_NO").ToString = "T05P1", 0, 2)
+                       Next
+                       Click(f, "BtnMakeDefect")
+                   End Sub)
+            Assert.Equal({"2/100"}, Ui.Get(Function() DirectCast(Member(f, "DataTable_Defect"), DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("QTY").ToString & "/" & Val(r("WT").ToString)).ToArray()))
             ClearMessages()
             Ui.Run(Sub()
                        For Each r As DataRow In dt.Rows
