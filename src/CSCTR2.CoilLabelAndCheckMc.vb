@@ -268,21 +268,20 @@ Partial Public Class CSCTR2
     Private Sub TbxCheckT1_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxCheckT1.EditValueChanged
         If TbxCheckT1.Text <> "" Then
             ' The deviation is the measured value minus the target in tbxChkSizeT, for example
-            ' 1.05 - 1.00 = 0.05. CDec raises an error if either text is not a number, and that
-            ' includes an empty tbxChkSizeT.
-            tbxChkT1.Text = CDec(TbxCheckT1.Text) - CDec(tbxChkSizeT.Text)
+            ' 1.05 - 1.00 = 0.05. Val reads an empty or not yet numeric text as 0.
+            tbxChkT1.Text = CDec(Val(TbxCheckT1.Text)) - CDec(Val(tbxChkSizeT.Text))
         End If
     End Sub
 
     Private Sub TbxCheckT2_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxCheckT2.EditValueChanged
         If TbxCheckT2.Text <> "" Then
-            tbxChkT2.Text = CDec(TbxCheckT2.Text) - CDec(tbxChkSizeT.Text)
+            tbxChkT2.Text = CDec(Val(TbxCheckT2.Text)) - CDec(Val(tbxChkSizeT.Text))
         End If
     End Sub
 
     Private Sub TbxCheckT3_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxCheckT3.EditValueChanged
         If TbxCheckT3.Text <> "" Then
-            tbxChkT3.Text = CDec(TbxCheckT3.Text) - CDec(tbxChkSizeT.Text)
+            tbxChkT3.Text = CDec(Val(TbxCheckT3.Text)) - CDec(Val(tbxChkSizeT.Text))
         End If
     End Sub
 

@@ -689,6 +689,10 @@ Public Class ResultTests
             ClearMessages()
             Ui.Run(Sub()
                        Find(f, "TbxCheckWT").Text = "1000"
+                       ' A value typed over: the first key of ".99" is not yet a number.
+                       Find(f, "TbxCheckT1").Focus()
+                       Find(f, "TbxCheckT1").Text = "1.1"
+                       Find(f, "TbxCheckT1").Text = "."
                        Find(f, "TbxCheckT1").Text = "1.01"
                        Find(f, "TbxCheckWidth").Text = "100"
                        Dim knife = DirectCast(Member(f, "DTKnifeSetting"), DataTable)
@@ -701,6 +705,7 @@ Public Class ResultTests
                    End Sub)
             ' A knife row without its finger is refused, and nothing is saved.
             Assert.Equal("Please complete Knife Setting before Save.", Messages())
+            Assert.Equal(0.01D, CDec(Ui.Get(Function() Find(f, "tbxChkT1").Text)))
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM CS_CHECK_MC WHERE MAT_NO = 'T05MC1'")))
             ClearMessages()
             Ui.Run(Sub()
