@@ -395,7 +395,8 @@ Partial Public Class CSCTR
             drDefect.Item("PART_CODE") = drPack.Item("PART_CODE")
             drDefect.Item("SIZE") = drPack.Item("SIZE")
             drDefect.Item("QTY") = 1
-            ' WT takes the pack's PC_WT unchanged, in both branches.
+            ' WT is the pack's PC_WT for each single piece here; the cut-by-length row below carries
+            ' PC_WT times its quantity.
             drDefect.Item("WT") = drPack.Item("PC_WT")
             drDefect.Item("EYE") = drPack.Item("EYE")
             drDefect.Item("ST_AREA") = drPack.Item("ST_AREA")
@@ -420,7 +421,7 @@ Partial Public Class CSCTR
           drDefect.Item("PART_CODE") = drPack.Item("PART_CODE")
           drDefect.Item("SIZE") = drPack.Item("SIZE")
           drDefect.Item("QTY") = Val(drPack.Item("QTY").ToString) - Val(drPack.Item("ACTUAL_PC").ToString)
-          drDefect.Item("WT") = drPack.Item("PC_WT")
+          drDefect.Item("WT") = Val(drPack.Item("PC_WT").ToString) * drDefect.Item("QTY")
           drDefect.Item("EYE") = drPack.Item("EYE")
           drDefect.Item("ST_AREA") = drPack.Item("ST_AREA")
           drDefect.Item("WH_CODE") = "01C3"

@@ -991,12 +991,17 @@ Public Class ResultTests
              "@p_SIZE", "1.0X100X200", "@p_QTY", "2", "@p_PC_WT", "50", "@p_WT", "100", "@p_USER_ID", "T05USER")
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSCTR)("NavCSCTR")
+        Dim twoShort As String = Nothing
         Try
             Ui.Run(Sub()
                        TypeJob(f, "1", "GridControl2")
                        Dim r = DirectCast(Member(f, "DataTable_Packing"), DataTable).Rows(0)
                        r("ST_AREA") = "T05A" : r("ACTUAL_PC") = DBNull.Value : r("ACTUAL_WT") = 50
                        Click(f, "BtnSave")
+                       r("ACTUAL_PC") = 0
+                       Click(f, "BtnMakeDefect")
+                       Dim defect = DirectCast(Member(f, "DataTable_Defect"), DataTable).Rows(0)
+                       twoShort = defect("QTY").ToString & "/" & Val(defect("WT").ToString)
                        r("ACTUAL_PC") = 1
                        Click(f, "BtnMakeDefect")
                        Find(f, "TbxScrap").Text = "SCRT050001-1"
@@ -1005,6 +1010,8 @@ Public Class ResultTests
                        Click(f, "BtnSave")
                    End Sub)
             Assert.StartsWith("Qty can not be zero.|", Messages())
+            ' Both pieces short: one defect row of 2 pieces and their 100 kg.
+            Assert.Equal("2/100", twoShort)
             Assert.Contains("Data Save Completed.", Messages())
             Assert.Equal(50D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'OST050001-101' AND WH_CODE = '01C3'")))
             Assert.Equal(10D, CDec(Sql("SELECT IN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = 'SCRT050001-1'")))
