@@ -76,7 +76,7 @@ Partial Public Class CSSMOS2
             SQLCmd.Parameters.AddWithValue("@p_TOTAL_MAT_WT", Slit_TbxTotalMatWt.Text.Trim())
             SQLCmd.Parameters.AddWithValue("@p_TOTAL_GAIN_WT", Slit_TbxTotalGainWt.Text.Trim())
             SQLCmd.Parameters.AddWithValue("@p_TOTAL_WIDTH", Slit_TbxTotalWidth.Text.Trim())
-            SQLCmd.Parameters.AddWithValue("@p_TOTAL_GAIN_W", Slit_TbxTotalGainWt.Text.Trim())
+            SQLCmd.Parameters.AddWithValue("@p_TOTAL_GAIN_W", Slit_TbxUseWidth.Text.Trim())
 
             SQLCmd.Parameters.AddWithValue("@p_W_RATIO", Slit_tbxWidthRatio.Text.Trim())
             SQLCmd.Parameters.AddWithValue("@p_USER_ID", LoginUser)

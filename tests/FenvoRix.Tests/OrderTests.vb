@@ -332,11 +332,14 @@ Public Class OrderTests
                 Dim item = Field(f, "SlitResultItem1")
                 offered = DirectCast(Field(item, "CboCustPoNo"), DevExpress.XtraEditors.ComboBoxEdit).Properties.Items.Count
                 CallByName(item, "ResultAs", CallType.Let, "NFG")
+                TypeIn(item, "TbxWidthNFG", "300", True)
                 Click(f, "BtnAdd")
                 sheet = DirectCast(Field(f, "TbxORDER_SHEET_NO"), Control).Text
             End Sub)
             Assert.Contains("Data Save Completed.", msgs)
             Assert.Equal(0, offered)
+            ' The job's gained width is its items' width (300 of the coil's 1219), not a weight.
+            Assert.Equal({"1219", "300"}, {"TOTAL_WIDTH", "TOTAL_GAIN_W"}.Select(Function(c) Val(Job(sheet)(c).ToString()).ToString()).ToArray())
             Assert.StartsWith("OS", sheet)
             Assert.Equal("1", Sql("SELECT JOB_TYPE FROM CS_ORDER_SHEET WHERE ORDER_SHEET_NO = @n", "@n", sheet).Rows(0)(0).ToString())
             Assert.Equal(1, Sql("SELECT 1 FROM CS_ORDER_SHEET_SLIT_ITEM WHERE ORDER_SHEET_NO = @n AND RESULT_TYPE = 'NFG'", "@n", sheet).Rows.Count)
