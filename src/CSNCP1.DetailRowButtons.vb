@@ -221,9 +221,9 @@ Partial Public Class CSNCP1
             ' A scan must be exactly 11 characters: the first 9 are the order sheet number and the
             ' last 2 the job number. For example, "ABC12345607" gives order sheet "ABC123456" and
             ' job "7". CInt drops the leading zero, so the job number matches stored values
-            ' written without padding. The last two characters must parse as an integer, and CInt
-            ' runs outside any Try, so a bad value raises an error here.
-            If (TbxBarcode.Text.Trim <> "") And (TbxBarcode.Text.Length = 11) Then
+            ' written without padding. A scan whose last two characters are not a number is
+            ' ignored, as one of another length is.
+            If (TbxBarcode.Text.Trim <> "") And (TbxBarcode.Text.Length = 11) AndAlso IsNumeric(TbxBarcode.Text.Substring(9, 2)) Then
                 sOS = TbxBarcode.Text.Substring(0, 9).ToUpper
                 sJobNo = CStr(CInt(TbxBarcode.Text.Substring(9, 2).ToUpper))
                 Try

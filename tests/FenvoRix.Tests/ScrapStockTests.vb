@@ -601,6 +601,9 @@ Public Class ScrapStockTests
         Try
             Dim page As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.CSNCP1)("NavCSNCP1", Sub(f)
+                                                                       ' A scan whose job part is not a number is ignored.
+                                                                       DirectCast(Field(f, "TbxBarcode"), Control).Text = "T09OS00010A"
+                                                                       PressEnter(f, "TbxBarcode")
                                                                        DirectCast(Field(f, "TbxCustCode"), Control).Text = "T09C"
                                                                        DirectCast(Field(f, "TbxNCPDATE"), Control).Text = Today
                                                                        DirectCast(Field(f, "CboTYPE"), Control).Text = "IN PROCESS"
