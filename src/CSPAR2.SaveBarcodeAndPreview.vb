@@ -295,9 +295,10 @@ Partial Public Class CSPAR2
                 End If
 
                 ' An eleven-character barcode carries the job number in characters 10 and 11. CInt
-                ' drops leading zeros, so "07" becomes "7". Text that is not numeric makes CInt
-                ' throw. The job text is set even when the sheet lookup failed.
-                If TbxBarcode.Text.Length = 11 Then
+                ' drops leading zeros, so "07" becomes "7". Text that is not numeric leaves the job
+                ' empty, as a barcode of another length does. The job text is set even when the
+                ' sheet lookup failed.
+                If TbxBarcode.Text.Length = 11 AndAlso IsNumeric(TbxBarcode.Text.Substring(9, 2)) Then
                     CboJobNo.Text = CInt(TbxBarcode.Text.Substring(9, 2).ToUpper)
                 End If
             End If

@@ -1353,6 +1353,12 @@ Public Class ResultTests
         ClearMessages()
         Dim f = OpenFromMenu(Of FenvoRix.CSPAR2)("NavCSPAR2")
         Try
+            ' A barcode whose job part is not a number opens the order sheet with no job picked.
+            Ui.Run(Sub()
+                       Find(f, "TbxBarcode").Text = OS & "0A"
+                       Enter(Find(f, "TbxBarcode"))
+                   End Sub)
+            Assert.Equal(OS & "/", Ui.Get(Function() Find(f, "TbxOrderSheetNo").Text & "/" & Find(f, "CboJobNo").Text))
             Ui.Run(Sub()
                        Find(f, "TbxBarcode").Text = OS & "02"
                        Enter(Find(f, "TbxBarcode"))
