@@ -39,6 +39,9 @@ Public Class CSP35
 
     Private Sub LoadPOList()
 
+        ' A reload drops the picked order, so its approver and buttons are cleared until a row of
+        ' the new list is picked.
+        ClearControl()
         Dim ApproveID As String = ""
         Try
             ' sqlconn is one shared connection that every action opens and closes. The Finally

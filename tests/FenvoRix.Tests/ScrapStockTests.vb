@@ -1297,7 +1297,7 @@ Public Class ScrapStockTests
         Sql("DELETE FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1'")
         Sql("INSERT INTO CS_PO_OUTSOURCE (PO_NO, PO_DATE, CUST_CODE, TOTAL_AMT) VALUES ('T09OP1', NOW(), 'T09C', 100)")
         Try
-            Dim approved As String = Nothing, listed As Boolean, page As String = Nothing, cancel As Boolean
+            Dim approved As String = Nothing, listed As Boolean, page As String = Nothing, cancel As Boolean, stale As Boolean = True
             WithScreen(Of FenvoRix.CSP35)("NavCSP35", Sub(f)
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = True
                                                           ' A click on the row shows Approve and the order's page.
@@ -1308,6 +1308,8 @@ Public Class ScrapStockTests
                                                           listed = Rows(f).Select("PO_NO = 'T09OP1'").Length = 1
                                                           ' This month's orders list it again; a click on it shows Cancel, which takes the approval back.
                                                           DirectCast(Field(f, "CheckNotApprove"), Object).Checked = False
+                                                          ' The reload keeps no button of the order picked before.
+                                                          stale = DirectCast(Field(f, "BtnApprove"), Control).Visible OrElse DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           ClickRow(f, "GridControl1", "PO_NO", "T09OP1")
                                                           cancel = DirectCast(Field(f, "BtnCancel"), Control).Visible
                                                           Click(f, "BtnCancel")
@@ -1315,6 +1317,7 @@ Public Class ScrapStockTests
             Assert.Contains("PO_NO = T09OP1", page)
             Assert.Equal("*", approved)
             Assert.False(listed)
+            Assert.False(stale)
             Assert.True(cancel)
             Assert.Null(Value("SELECT APPROVE_FLAG FROM CS_PO_OUTSOURCE WHERE PO_NO = 'T09OP1' AND APPROVE_FLAG IS NOT NULL"))
         Finally
