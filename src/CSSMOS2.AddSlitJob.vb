@@ -13,9 +13,10 @@ Partial Public Class CSSMOS2
     ''' <summary>
     ''' Saves the header, up to five result items and, optionally, the remaining coil, all in one
     ''' transaction. It returns True only after the commit. Any exception is shown to the user and
-    ''' the function returns False.
+    ''' the function returns False. Update Row passes the open transaction of its remove, which
+    ''' commits or drops with these rows.
     ''' </summary>
-    Private Function AddSlitJob(ByVal JobNo As Integer) As Boolean
+    Private Function AddSlitJob(ByVal JobNo As Integer, Optional ByVal sqlTran As SqlTransaction = Nothing) As Boolean
 
         Dim Result As Boolean = False
         Dim SQLCmd As SqlCommand
@@ -23,14 +24,15 @@ Partial Public Class CSSMOS2
 
         'Save Material Item
         Try
-            ' The connection is opened here and closed in Finally, so it must be closed on entry.
-            ' Opening an already open connection throws, and that lands in the Catch below.
-            sqlconn.Open()
-            Dim sqlTran As SqlTransaction
+            ' Without a transaction passed in, the connection is opened here, so it must be closed
+            ' on entry; it is closed in Finally either way.
             ' Every command below must be given this transaction. SqlClient refuses to run a
             ' command on a connection with a pending transaction unless the command is enlisted in
             ' it.
-            sqlTran = sqlconn.BeginTransaction
+            If sqlTran Is Nothing Then
+                sqlconn.Open()
+                sqlTran = sqlconn.BeginTransaction
+            End If
 
             SQLCmd = sqlconn.CreateCommand
             SQLCmd.Connection = sqlconn

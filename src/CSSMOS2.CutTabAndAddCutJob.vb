@@ -145,17 +145,18 @@ Partial Public Class CSSMOS2
     ''' only after Commit. Any exception skips Commit, shows the message and returns False, and the
     ''' connection is closed in every case.
     ''' </summary>
-    Private Function AddCutJob(ByVal JobNo As Integer) As Boolean
+    Private Function AddCutJob(ByVal JobNo As Integer, Optional ByVal mTrans As SqlClient.SqlTransaction = Nothing) As Boolean
 
         Dim mReturn As Boolean = False
         Try
-            sqlconn.Open()
-            Dim mTrans As SqlClient.SqlTransaction
             Dim mOrderSheetNo As String
             Dim sqlcomm As SqlClient.SqlCommand
             ' Every command below must have its Transaction set to mTrans, or it will not run on
-            ' this transaction.
-            mTrans = sqlconn.BeginTransaction
+            ' this transaction. Update Row passes the open transaction of its remove.
+            If mTrans Is Nothing Then
+                sqlconn.Open()
+                mTrans = sqlconn.BeginTransaction
+            End If
             '====================================   CS_ORDER_SHEET_CUT_JOB   ====================================
 possDupKey_Cut:
             sqlcomm = sqlconn.CreateCommand

@@ -8,11 +8,14 @@ Partial Public Class CSSMOS2
     ''' Saves a delivery-date job in one transaction through CS_ORDER_SHEET_DELIDATE_JOB. It returns
     ''' True only after a commit. Any exception shows a message and leaves the result False.
     ''' </summary>
-    Private Function AddDeliDateJob(ByVal JobNo As Integer) As Boolean
+    Private Function AddDeliDateJob(ByVal JobNo As Integer, Optional ByVal sqlTx As SqlTransaction = Nothing) As Boolean
         AddDeliDateJob = False
         Try
-            sqlconn.Open()
-            Dim sqlTx As SqlTransaction = sqlconn.BeginTransaction
+            ' Update Row passes the open transaction of its remove.
+            If sqlTx Is Nothing Then
+                sqlconn.Open()
+                sqlTx = sqlconn.BeginTransaction
+            End If
             Dim sqlCmd As SqlCommand = sqlconn.CreateCommand
             sqlCmd.Connection = sqlconn
             sqlCmd.Transaction = sqlTx

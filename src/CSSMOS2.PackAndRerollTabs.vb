@@ -144,13 +144,15 @@ Partial Public Class CSSMOS2
     ''' Returns True only after the commit succeeds. Any exception shows a message and leaves the
     ''' result False.
     ''' </summary>
-    Private Function AddPackJob(ByVal JobNo As Integer) As Boolean
+    Private Function AddPackJob(ByVal JobNo As Integer, Optional ByVal Tran As SqlTransaction = Nothing) As Boolean
         AddPackJob = False
         Try
-            ' The connection is opened and closed here, so it must be closed when this is called,
-            ' or Open throws.
-            sqlconn.Open()
-            Dim Tran As SqlTransaction = sqlconn.BeginTransaction
+            ' Unless Update Row passes the open transaction of its remove, the connection is opened
+            ' here, so it must be closed when this is called, or Open throws. It is closed here.
+            If Tran Is Nothing Then
+                sqlconn.Open()
+                Tran = sqlconn.BeginTransaction
+            End If
             Dim Command As SqlCommand = sqlconn.CreateCommand
             Command.Connection = sqlconn
             Command.Transaction = Tran

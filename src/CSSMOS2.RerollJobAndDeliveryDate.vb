@@ -6,17 +6,18 @@ Partial Public Class CSSMOS2
     ''' Saves a reroll order sheet header and up to three result items in one transaction. Returns
     ''' True only after the commit; on any error it shows the message and returns False.
     ''' </summary>
-    Private Function AddRerollJob(ByVal JobNo As Integer) As Boolean
+    Private Function AddRerollJob(ByVal JobNo As Integer, Optional ByVal transaction As SqlClient.SqlTransaction = Nothing) As Boolean
 
         AddRerollJob = False
         Dim OrderSheetNo As String
 
 
         Try
-            sqlconn.Open()
-
-            Dim transaction As SqlClient.SqlTransaction
-            transaction = sqlconn.BeginTransaction
+            ' Update Row passes the open transaction of its remove.
+            If transaction Is Nothing Then
+                sqlconn.Open()
+                transaction = sqlconn.BeginTransaction
+            End If
             Dim SqlComm As SqlClient.SqlCommand = sqlconn.CreateCommand
 
             With SqlComm

@@ -11,8 +11,8 @@ Partial Public Class CSSMOS2
 
     ''' <summary>
     ''' Rewrites the focused job: the stored procedure removes the old job, then the matching Add
-    ''' routine saves it again under the same JOB_NO. The remove and the add run as separate
-    ''' database steps.
+    ''' routine saves it again under the same JOB_NO. The remove and the add run in one
+    ''' transaction, which the Add routine commits, so a failed add keeps the old job.
     ''' </summary>
     Private Sub BtnUpdateRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnUpdateRow.Click
         If GridView1.FocusedRowHandle = GridControl.InvalidRowHandle Then Exit Sub
@@ -42,9 +42,10 @@ Partial Public Class CSSMOS2
             JOB_NO = CInt(DataTable_OrderJob.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("JOB_NO").ToString)
 
             Dim pass As Boolean = False
+            Dim sqltrans As SqlClient.SqlTransaction = Nothing
             Try
                 sqlconn.Open()
-                Dim sqltrans As SqlClient.SqlTransaction = sqlconn.BeginTransaction
+                sqltrans = sqlconn.BeginTransaction
                 Dim sqlcomm As SqlClient.SqlCommand = sqlconn.CreateCommand
                 sqlcomm.Connection = sqlconn
                 sqlcomm.Transaction = sqltrans
@@ -60,28 +61,31 @@ Partial Public Class CSSMOS2
                 sqlcomm.Parameters.AddWithValue("@p_USER_ID", LoginUser)
 
                 sqlcomm.ExecuteNonQuery()
-                sqltrans.Commit()
                 pass = True
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
                 Exit Sub
             Finally
-                sqlconn.Close()
+                ' The connection stays open after the remove, its transaction pending for the add.
+                If Not pass Then sqlconn.Close()
             End Try
 
             ' Only the Add result decides whether the grid reloads, because pass is overwritten
-            ' here.
+            ' here. The Add routine commits the remove with its own rows, or closes the connection
+            ' and so drops both.
             If CboJobType.SelectedValue.ToString = "1" Then
-                pass = AddSlitJob(JOB_NO)
+                pass = AddSlitJob(JOB_NO, sqltrans)
             ElseIf CboJobType.SelectedValue.ToString = "2" Then
-                pass = AddCutJob(JOB_NO)
+                pass = AddCutJob(JOB_NO, sqltrans)
             ElseIf CboJobType.SelectedValue.ToString = "3" Then
-                pass = AddPackJob(JOB_NO)
+                pass = AddPackJob(JOB_NO, sqltrans)
             ElseIf CboJobType.SelectedValue.ToString = "6" Then
-                pass = AddRerollJob(JOB_NO)
+                pass = AddRerollJob(JOB_NO, sqltrans)
             ElseIf CboJobType.SelectedValue.ToString = "9" Then
-                pass = AddDeliDateJob(JOB_NO)
+                pass = AddDeliDateJob(JOB_NO, sqltrans)
             End If
+            ' A job type with no Add routine here is not removed: closing drops the pending remove.
+            sqlconn.Close()
 
             If pass Then
                 LoadOrderJob(TbxORDER_SHEET_NO.Text.Trim)

@@ -479,6 +479,23 @@ Public Class OrderTests
             row = Job(sheet)
             Assert.Equal({"3", "4", "T04 UPDATED"}, {row("JOB_TYPE").ToString(), row("SALE_TYPE").ToString(), row("REMARK").ToString()})
             Assert.Equal(0D, CoilRemainQty())
+
+            ' An update whose save fails (the use quantity typed with its unit) keeps the job as it was.
+            msgs = WithScreen(Of FenvoRix.CSSMOS2)("NavCSSMOS2", Sub(f)
+                f.Activate()
+                DirectCast(Field(f, "TbxORDER_SHEET_NO"), Control).Focus()
+                TypeIn(f, "TbxORDER_SHEET_NO", sheet)
+                DirectCast(Field(f, "GridControl1"), Control).Focus()
+                GetType(DevExpress.XtraGrid.Views.Base.ColumnView).GetMethod("RaiseClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Field(f, "GridView1"), {EventArgs.Empty})
+                Click(f, "BtnReverse")
+                TypeIn(f, "Pack_TbxRemark", "T04 LOST")
+                TypeIn(f, "Pack_TbxUseQty", "1 pc")
+                Click(f, "BtnUpdateRow")
+            End Sub)
+            Assert.DoesNotContain("Data Save Completed.", msgs)
+            row = Job(sheet)
+            Assert.Equal("T04 UPDATED", row("REMARK").ToString())
+            Assert.Equal(0D, CoilRemainQty())
         Finally
             CleanUp()
         End Try
