@@ -388,8 +388,9 @@ Partial Public Class CSCTR2
                         GenJobNoList(TbxOrderSheetNo.Text.Trim)
                     End If
                     ' An 11-character barcode carries the job number in its last two characters.
-                    ' CInt drops a leading zero, e.g. "03" becomes "3", and throws on non-digits.
-                    If TbxBarcode.Text.Length = 11 Then
+                    ' CInt drops a leading zero, e.g. "03" becomes "3". Non-digits leave the job empty,
+                    ' as a barcode of another length does.
+                    If TbxBarcode.Text.Length = 11 AndAlso IsNumeric(TbxBarcode.Text.Substring(9, 2)) Then
                         CboJobNo.Text = CStr(CInt(TbxBarcode.Text.Substring(9, 2).ToUpper))
                     End If
                 End If

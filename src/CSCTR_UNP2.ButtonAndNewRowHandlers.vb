@@ -236,8 +236,9 @@ Partial Public Class CSCTR_UNP2
 
 
             ' An 11-character barcode carries the job number in its last two digits. CInt drops a
-            ' leading zero, so "03" gives job "3", and non-digits throw.
-            If TbxBarcode.Text.Length = 11 Then
+            ' leading zero, so "03" gives job "3". Non-digits leave the job empty, as a barcode of
+            ' another length does.
+            If TbxBarcode.Text.Length = 11 AndAlso IsNumeric(TbxBarcode.Text.Substring(9, 2)) Then
                 CboJobNo.Text = CInt(TbxBarcode.Text.Substring(9, 2).ToUpper)
             End If
 

@@ -357,6 +357,12 @@ Public Class ResultTests
                        Enter(Find(f, "TbxOrderSheetNo"))
                    End Sub)
             Assert.Contains("not Found", Messages())
+            ' A barcode whose job part is not a number opens the order sheet with no job picked.
+            Ui.Run(Sub()
+                       Find(f, "TbxBarcode").Text = OS & "0A"
+                       Enter(Find(f, "TbxBarcode"))
+                   End Sub)
+            Assert.Equal(OS & "/", Ui.Get(Function() Find(f, "TbxOrderSheetNo").Text & "/" & Find(f, "CboJobNo").Text))
             Ui.Run(Sub()
                        Find(f, "TbxBarcode").Text = OS & "01"
                        Enter(Find(f, "TbxBarcode"))
