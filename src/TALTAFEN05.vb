@@ -48,7 +48,7 @@ Public Class TALTAFEN05
                     & "@P_REMAIN_QTY,@P_REMAIN_WT," _
                     & IIf(ChkRewindFlag.Checked, "'*'", "NULL") & "," _
                     & IIf(ChkConsignFlag.Checked, "'*'", "NULL") & ",@REMARK,@DO_NO,@HRB,@WH_CODE,@IN_NO2," _
-                    & "@MAT_DATE,@USER_ID,@UPDATE_TIME," _
+                    & "@MAT_DATE,@USER_ID,GETDATE()," _
                     & IIf(ChkCancelled.Checked, "'*'", "NULL") & ")"
             Dim cmd As New SqlCommand(strsql, sqlconn)
             cmd.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text)
@@ -95,8 +95,8 @@ Public Class TALTAFEN05
             cmd.Parameters.AddWithValue("@WH_CODE", TbxWHCode.Text)
             cmd.Parameters.AddWithValue("@IN_NO2", TbxInNo2.Text)
             cmd.Parameters.AddWithValue("@MAT_DATE", IIf(TbxMatDate.Text <> "", Mid(TbxMatDate.Text, 4, 3) + Mid(TbxMatDate.Text, 1, 3) + Mid(TbxMatDate.Text, 7), DBNull.Value))
-            cmd.Parameters.AddWithValue("@USER_ID", TbxUserID.Text)
-            cmd.Parameters.AddWithValue("@UPDATE_TIME", TbxUpdateTime.Text)
+            ' The coil is stamped with the login user and the server time, not the display boxes.
+            cmd.Parameters.AddWithValue("@USER_ID", LoginUser)
             cmd.ExecuteNonQuery()
             Call InsertTmp()
             MessageBox.Show("Add Data Completed")
@@ -113,13 +113,12 @@ Public Class TALTAFEN05
         ' This runs on the connection InsertData already opened, so it must be called before that
         ' connection is closed.
         Dim strsql As String = " insert into CS_MOTHER_COIL_TEMP(MAT_NO,USER_ID,UPDATE_TIME,[ACTION],STATUS) " _
-                & " values (@MAT_NO,@USER_ID,@UPDATE_TIME" _
+                & " values (@MAT_NO,@USER_ID,GETDATE()" _
                 & " ,'ADD','YES')"
 
         Dim cmd2 As New SqlCommand(strsql, sqlconn)
         cmd2.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text)
-        cmd2.Parameters.AddWithValue("@USER_ID", TbxUserID.Text)
-        cmd2.Parameters.AddWithValue("@UPDATE_TIME", TbxUpdateTime.Text)
+        cmd2.Parameters.AddWithValue("@USER_ID", LoginUser)
         cmd2.ExecuteNonQuery()
 
     End Sub
@@ -345,9 +344,8 @@ Public Class TALTAFEN05
             cmd = New SqlCommand(stmt, sqlconn)
             cmd.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text.Trim)
             cmd2 = New SqlCommand(stmt2, sqlconn)
-            ' USER_ID is taken from the box that LoadDetail filled with the stored last-updated
-            ' user.
-            cmd2.Parameters.AddWithValue("@USER_ID", TbxUserID.Text)
+            ' USER_ID is the login user who cancels, not the coil's last-updated user.
+            cmd2.Parameters.AddWithValue("@USER_ID", LoginUser)
             cmd2.Parameters.AddWithValue("@MAT_NO", TbxMAT_NO.Text)
             ' Both updates run on the same open connection, the coil row first and the
             ' CS_MOTHER_COIL_TEMP row second.

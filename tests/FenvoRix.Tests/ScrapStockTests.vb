@@ -416,25 +416,33 @@ Public Class ScrapStockTests
         CleanTemp()
         Seed()
         Try
-            Dim no As String = Nothing
+            Dim no As String = Nothing, stamped As String = Nothing, logged As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN05)("NavAddMat", Sub(f)
                                                                            TypeIn(f, "TbxMAT_NO", "T09NONE")
                                                                            ' After a miss the user clears the number and leaves the empty box, which gives Add back.
                                                                            Click(f, "BtnClear")
                                                                            TypeIn(f, "TbxMAT_NO", "")
+                                                                           ' The user and update-time boxes are display-only and stay empty.
                                                                            For Each box In {"TbxMatCode:T09M", "TbxSize:1X2XCOIL", "TbxInQty:1", "TbxOrderWt:800", "TbxStArea:T09A",
-                                                                                            "TbxRemainQty:1", "TbxRemainWt:800", "TbxUserID:T09USER"}
+                                                                                            "TbxRemainQty:1", "TbxRemainWt:800"}
                                                                                DirectCast(Field(f, box.Split(":"c)(0)), Control).Text = box.Split(":"c)(1)
                                                                            Next
                                                                            TypeIn(f, "TbxMAT_NO", "")
                                                                            Click(f, "btnAdd")
                                                                            no = DirectCast(Field(f, "TbxMAT_NO"), Control).Text
+                                                                           stamped = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_MOTHER_COIL WHERE MAT_NO = @n", "@n", no)
+                                                                           logged = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = @n", "@n", no)
                                                                            TypeIn(f, "TbxMAT_NO", no)
+                                                                           ' Another user cancels it.
+                                                                           FenvoRix.Configuration.LoginUser = "T09OTHER"
                                                                            Click(f, "btnCancel")
+                                                                           FenvoRix.Configuration.LoginUser = "T09USER"
                                                                        End Sub)
             Assert.Equal({"Mat No Not Found", "Add Data Completed", "Cancel Data Completed"}, msgs)
+            Assert.Equal("T09USER now", stamped)
+            Assert.Equal("T09USER now", logged)
             Assert.Equal(800D, CDec(Value("SELECT IN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = @n AND MAT_CODE = 'T09M' AND OUT_FLAG = '*'", "@n", no)))
-            Assert.Equal("NO", Value("SELECT STATUS FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = @n AND ACTION = 'ADD'", "@n", no))
+            Assert.Equal("NO T09OTHER", Value("SELECT CONCAT(STATUS, ' ', USER_ID) FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = @n AND ACTION = 'ADD'", "@n", no))
         Finally
             CleanTemp()
             Cleanup()
