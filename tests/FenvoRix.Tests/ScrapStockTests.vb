@@ -416,7 +416,7 @@ Public Class ScrapStockTests
         CleanTemp()
         Seed()
         Try
-            Dim no As String = Nothing, stamped As String = Nothing, logged As String = Nothing
+            Dim no As String = Nothing, stamped As String = Nothing, logged As String = Nothing, blank As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN05)("NavAddMat", Sub(f)
                                                                            TypeIn(f, "TbxMAT_NO", "T09NONE")
                                                                            ' After a miss the user clears the number and leaves the empty box, which gives Add back.
@@ -432,6 +432,7 @@ Public Class ScrapStockTests
                                                                            no = DirectCast(Field(f, "TbxMAT_NO"), Control).Text
                                                                            stamped = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_MOTHER_COIL WHERE MAT_NO = @n", "@n", no)
                                                                            logged = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = @n", "@n", no)
+                                                                           blank = Value("SELECT COUNT(*) FROM CS_MOTHER_COIL WHERE MAT_NO = @n AND OUT_DATE IS NULL AND OD IS NULL AND UNIT_PRICE_THB IS NULL AND P_REMAIN_QTY IS NULL", "@n", no)
                                                                            TypeIn(f, "TbxMAT_NO", no)
                                                                            ' Another user cancels it.
                                                                            FenvoRix.Configuration.LoginUser = "T09OTHER"
@@ -441,6 +442,8 @@ Public Class ScrapStockTests
             Assert.Equal({"Mat No Not Found", "Add Data Completed", "Cancel Data Completed"}, msgs)
             Assert.Equal("T09USER now", stamped)
             Assert.Equal("T09USER now", logged)
+            ' The dates and numbers left empty are stored as NULL.
+            Assert.Equal("1", blank)
             Assert.Equal(800D, CDec(Value("SELECT IN_WT FROM CS_MOTHER_COIL WHERE MAT_NO = @n AND MAT_CODE = 'T09M' AND OUT_FLAG = '*'", "@n", no)))
             Assert.Equal("NO T09OTHER", Value("SELECT CONCAT(STATUS, ' ', USER_ID) FROM CS_MOTHER_COIL_TEMP WHERE MAT_NO = @n AND ACTION = 'ADD'", "@n", no))
         Finally
@@ -457,7 +460,7 @@ Public Class ScrapStockTests
         CleanTemp()
         Seed()
         Try
-            Dim no As String = Nothing, addable As Boolean, stamped As String = Nothing, logged As String = Nothing
+            Dim no As String = Nothing, addable As Boolean, stamped As String = Nothing, logged As String = Nothing, blank As String = Nothing
             Dim msgs = WithScreen(Of FenvoRix.TALTAFEN06)("NavAddFG", Sub(f)
                                                                           ' The user and update-time boxes are display-only and stay empty.
                                                                           For Each box In {"TbxMatCode:T09M", "TbxSize:1X2X3", "TbxInQty:2", "TbxInWt:1.5", "TbxStArea:T09A",
@@ -469,6 +472,7 @@ Public Class ScrapStockTests
                                                                           no = DirectCast(Field(f, "TbxPACK_NO"), Control).Text
                                                                           stamped = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_FINISH_GOODS WHERE PACK_NO = @n", "@n", no)
                                                                           logged = Value("SELECT CONCAT(USER_ID, ' ', CASE WHEN ABS(DATEDIFF(MINUTE, UPDATE_TIME, GETDATE())) < 5 THEN 'now' ELSE 'old' END) FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n", "@n", no)
+                                                                          blank = Value("SELECT COUNT(*) FROM CS_FINISH_GOODS WHERE PACK_NO = @n AND OUT_DATE IS NULL AND DUE_DATE IS NULL AND OD IS NULL AND OUT_QTY IS NULL", "@n", no)
                                                                           TypeIn(f, "TbxPACK_NO", no)
                                                                           ' Another user cancels it.
                                                                           FenvoRix.Configuration.LoginUser = "T09OTHER"
@@ -481,6 +485,8 @@ Public Class ScrapStockTests
             Assert.True(addable)
             Assert.Equal("T09USER now", stamped)
             Assert.Equal("T09USER now", logged)
+            ' The dates and numbers left empty are stored as NULL.
+            Assert.Equal("1", blank)
             Assert.Equal(1.5D, CDec(Value("SELECT REMAIN_WT FROM CS_FINISH_GOODS WHERE PACK_NO = @n AND CUST_CODE = 'T09C' AND OUT_FLAG = '*'", "@n", no)))
             Assert.Equal("NO T09OTHER", Value("SELECT CONCAT(STATUS, ' ', USER_ID) FROM CS_FINISH_GOODS_TEMP WHERE PACK_NO = @n AND ACTION = 'ADD'", "@n", no))
         Finally
